@@ -1,0 +1,65 @@
+Public Class frmCurrentHazMatTeamReportViewer
+
+    ''' <summary>
+    ''' Copied once at creation. CInt below throws on an empty or non-numeric ID, and the Load Error
+    ''' message is shown instead.
+    ''' </summary>
+    Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
+
+    Dim MouseScroll As Boolean = True
+
+    Private Sub frmCurrentHazMatReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Try
+
+            Dim StationParam As New Microsoft.Reporting.WinForms.ReportParameter("StationParameter", frmMainMenu.lblCurrentStation.Text)
+
+            ' Set before Fill, so a report without StationParameter fails before any query runs.
+            Me.ReportViewer1.LocalReport.SetParameters(New Microsoft.Reporting.WinForms.ReportParameter() {StationParam})
+
+            Me.MemberInformationTableAdapter.Fill(Me.DataDemonDataSet.MemberInformation, CInt(GlobalCustomerID))
+            Me.ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
+            Me.ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
+            Me.ReportViewer1.ZoomPercent = 100
+            Me.ReportViewer1.RefreshReport()
+
+        Catch ex As Exception
+
+            frmEquipmentInventory.Cursor = Cursors.Default
+
+            MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+        End Try
+    End Sub
+
+    Private Sub ReportViewer_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
+
+        MouseScroll = True
+
+    End Sub
+
+    Private Sub ReportViewer_PageNavigation(sender As Object, e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
+
+        ' If the navigation is occurring from turning a page rather than from dragging the scroll bars then cancel the event
+        Try
+            ' Starts True and is re-armed by every wheel turn, so one page change is cancelled
+            ' after load and after each wheel turn.
+            If MouseScroll Then
+                MouseScroll = False
+                e.Cancel = True
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub frm_Close(sender As Object, e As EventArgs) Handles Me.FormClosed
+        Try
+
+            frmReportSelectorTree.Cursor = Cursors.Default
+
+        Catch
+
+        End Try
+        MyBase.Dispose()
+    End Sub
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmIncidents
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Mobile_Property_TypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents NoneRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents InvolvedInIgnitionRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents CausedIgnitionRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents NotInvolvedRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents LabelDetectorType As System.Windows.Forms.Label
+    Friend WithEvents PanelDetectorType As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents SprinklerFlowRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents SmokeHeatRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents HeatRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents SmokeRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelPowerSupply As System.Windows.Forms.Label
+    Friend WithEvents PanelPowerSupply As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents HardwiredBatteryRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents PluginRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents HardwiredRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents BatteryRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents PanelDetectorPresent As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents UndeterminedRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents NonePresentRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents DetectorPresentRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents OtherDetRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents MoreDetRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents UndetermindDetRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents PlugBatteryRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents UndeterminedPowerRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents OtherPowerRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents MultiplePowerRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents MechanicalRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelDetectorOperation As System.Windows.Forms.Label
+    Friend WithEvents PanelDetOperaton As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents UndeterminedOperationRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents FailedtoOperateRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents OperatedProperlyRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents FireTooSmallRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelDetEffectiveness As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,376 @@
+Imports MySql.Data.MySqlClient
+Imports System.Windows.Forms.DataVisualization.Charting
+Partial Public Class frmMainMenu
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Counts this customer's incidents in the older table for each month of SelectedYear and
+    ''' overwrites JanCount through DecCount. Call it before GetMonthlyIncidentTotalsNERIS, which
+    ''' adds on top of these values.
+    ''' </summary>
+    Public Sub GetMonthlyIncidentTotalsNFIRS()
+
+        ' If any query fails, a message box is shown. Months already queried keep their new value,
+        ' and later months keep whatever they held before.
+        Try
+            'Get incidents count for current year by month
+            Dim StartDate As String = String.Empty
+            Dim EndDate As String = String.Empty
+            'Get incidents count for current year by month
+            Dim NFIRSMySqlConn As New MySqlConnection(MySqlDatabaseConnectionString)
+            ' One connection is opened and reused for all twelve month queries. Each command is
+            ' disposed right after its scalar is read.
+            NFIRSMySqlConn.Open()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-01-01 00:00:00"
+            ' The range is built from SelectedYear as text, for example SelectedYear followed by
+            ' "-01-01 00:00:00" through "-01-31 23:59:59". BETWEEN includes both ends, so the last
+            ' second of the month is counted.
+            EndDate = SelectedYear & "-01-31 23:59:59"
+            ' The customer ID and both bounds go in as parameters rather than being joined into
+            ' the SQL text. MySQL compares the date strings against DispatchDateNFIRS.
+            Dim SQLQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim NFIRSMySqlCommand As MySqlCommand = New MySqlCommand(SQLQuery, NFIRSMySqlConn)
+            NFIRSMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            NFIRSMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            NFIRSMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            ' COUNT(*) always returns a single non-null number, so ExecuteScalar never yields
+            ' Nothing here. CInt narrows it to Integer.
+            JanCount = CInt(NFIRSMySqlCommand.ExecuteScalar())
+            NFIRSMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-02-01 00:00:00"
+            EndDate = SelectedYear & "-02-29 23:59:59"
+            Dim SRQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim SRMySqlCommand As MySqlCommand = New MySqlCommand(SRQuery, NFIRSMySqlConn)
+            SRMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SRMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SRMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            FebCount = CInt(SRMySqlCommand.ExecuteScalar())
+            SRMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-03-01 00:00:00"
+            EndDate = SelectedYear & "-03-31 23:59:59"
+            Dim ODQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim ODMySqlCommand = New MySqlCommand(ODQuery, NFIRSMySqlConn)
+            ODMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            ODMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            ODMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            MarCount = CInt(ODMySqlCommand.ExecuteScalar())
+            ODMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-04-01 00:00:00"
+            EndDate = SelectedYear & "-04-30 23:59:59"
+            Dim LCQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim LCMySqlCommand = New MySqlCommand(LCQuery, NFIRSMySqlConn)
+            LCMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            LCMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            LCMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            AprCount = CInt(LCMySqlCommand.ExecuteScalar())
+            LCMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-05-01 00:00:00"
+            EndDate = SelectedYear & "-05-31 23:59:59"
+            Dim CLQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim CLMySqlCommand = New MySqlCommand(CLQuery, NFIRSMySqlConn)
+            CLMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            CLMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            CLMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            MayCount = CInt(CLMySqlCommand.ExecuteScalar())
+            CLMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-06-01 00:00:00"
+            EndDate = SelectedYear & "-06-30 23:59:59"
+            Dim SPQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim SPMySqlCommand = New MySqlCommand(SPQuery, NFIRSMySqlConn)
+            SPMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SPMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SPMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            JunCount = CInt(SPMySqlCommand.ExecuteScalar())
+            SPMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-07-01"
+            EndDate = SelectedYear & "-07-31 23:59:59"
+            Dim SUQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim SUMySqlCommand = New MySqlCommand(SUQuery, NFIRSMySqlConn)
+            SUMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SUMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SUMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            JulCount = CInt(SUMySqlCommand.ExecuteScalar())
+            SUMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-08-01 00:00:00"
+            EndDate = SelectedYear & "-08-31 23:59:59"
+            Dim AQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim AMySqlCommand = New MySqlCommand(AQuery, NFIRSMySqlConn)
+            AMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            AMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            AMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            AugCount = CInt(AMySqlCommand.ExecuteScalar())
+            AMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-09-01 00:00:00"
+            EndDate = SelectedYear & "-09-30 23:59:59"
+            Dim SQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim SMySqlCommand = New MySqlCommand(SQuery, NFIRSMySqlConn)
+            SMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            SepCount = CInt(SMySqlCommand.ExecuteScalar())
+            SMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-10-01 00:00:00"
+            EndDate = SelectedYear & "-10-31 23:59:59"
+            Dim OQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim OMySqlCommand = New MySqlCommand(OQuery, NFIRSMySqlConn)
+            OMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            OMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            OMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            OctCount = CInt(OMySqlCommand.ExecuteScalar())
+            OMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-11-01 00:00:00"
+            EndDate = SelectedYear & "-11-30 23:59:59"
+            Dim NQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim NMySqlCommand = New MySqlCommand(NQuery, NFIRSMySqlConn)
+            NMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            NMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            NMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            NovCount = CInt(NMySqlCommand.ExecuteScalar())
+            NMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-12-01 00:00:00"
+            EndDate = SelectedYear & "-12-31 23:59:59"
+            Dim DQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim DMySqlCommand = New MySqlCommand(DQuery, NFIRSMySqlConn)
+            DMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            DMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            DMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            DecCount = CInt(DMySqlCommand.ExecuteScalar())
+            DMySqlCommand.Dispose()
+            NFIRSMySqlConn.Close()
+            NFIRSMySqlConn.Dispose()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading monthly incident count", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Counts this customer's incidents in NERIS_core_mod_incident for each month of SelectedYear.
+    ''' The counts are added to JanCount through DecCount rather than replacing them. The result is
+    ''' the sum of both tables only if GetMonthlyIncidentTotalsNFIRS ran just before for the same
+    ''' SelectedYear and customer. Otherwise the counts pile up across calls.
+    ''' </summary>
+    Public Sub GetMonthlyIncidentTotalsNERIS()
+
+        Try
+            'Get incidents count for current year by month
+            Dim StartDate As String = String.Empty
+            Dim EndDate As String = String.Empty
+            'Get incidents count for current year by month
+            Dim NERISMySqlConn As New MySqlConnection(MySqlDatabaseConnectionString)
+            ' This uses the same connection string as the older-table query. The two tables are
+            ' read over separate connections, one after the other.
+            NERISMySqlConn.Open()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-01-01 00:00:00"
+            EndDate = SelectedYear & "-01-31 23:59:59"
+            ' The newer table keeps its dispatch time in DispatchDate, not DispatchDateNFIRS. Only
+            ' the table and column differ from the older-table query.
+            Dim SQLQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim NERISMySqlCommand As MySqlCommand = New MySqlCommand(SQLQuery, NERISMySqlConn)
+            NERISMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            NERISMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            NERISMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            ' += depends on JanCount already holding the older-table count. If this query fails,
+            ' the earlier months hold combined counts and the later months hold older-table counts
+            ' only.
+            JanCount += CInt(NERISMySqlCommand.ExecuteScalar())
+            NERISMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-02-01 00:00:00"
+            EndDate = SelectedYear & "-02-29 23:59:59"
+            Dim SRQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim SRMySqlCommand As MySqlCommand = New MySqlCommand(SRQuery, NERISMySqlConn)
+            SRMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SRMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SRMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            FebCount += CInt(SRMySqlCommand.ExecuteScalar())
+            SRMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-03-01 00:00:00"
+            EndDate = SelectedYear & "-03-31 23:59:59"
+            Dim ODQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim ODMySqlCommand = New MySqlCommand(ODQuery, NERISMySqlConn)
+            ODMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            ODMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            ODMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            MarCount += CInt(ODMySqlCommand.ExecuteScalar())
+            ODMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-04-01 00:00:00"
+            EndDate = SelectedYear & "-04-30 23:59:59"
+            Dim LCQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim LCMySqlCommand = New MySqlCommand(LCQuery, NERISMySqlConn)
+            LCMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            LCMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            LCMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            AprCount += CInt(LCMySqlCommand.ExecuteScalar())
+            LCMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-05-01 00:00:00"
+            EndDate = SelectedYear & "-05-31 23:59:59"
+            Dim CLQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim CLMySqlCommand = New MySqlCommand(CLQuery, NERISMySqlConn)
+            CLMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            CLMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            CLMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            MayCount += CInt(CLMySqlCommand.ExecuteScalar())
+            CLMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-06-01 00:00:00"
+            EndDate = SelectedYear & "-06-30 23:59:59"
+            Dim SPQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim SPMySqlCommand = New MySqlCommand(SPQuery, NERISMySqlConn)
+            SPMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SPMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SPMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            JunCount += CInt(SPMySqlCommand.ExecuteScalar())
+            SPMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-07-01 00:00:00"
+            EndDate = SelectedYear & "-07-31 23:59:59"
+            Dim SUQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim SUMySqlCommand = New MySqlCommand(SUQuery, NERISMySqlConn)
+            SUMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SUMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SUMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            JulCount += CInt(SUMySqlCommand.ExecuteScalar())
+            SUMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-08-01 00:00:00"
+            EndDate = SelectedYear & "-08-31 23:59:59"
+            Dim AQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim AMySqlCommand = New MySqlCommand(AQuery, NERISMySqlConn)
+            AMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            AMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            AMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            AugCount += CInt(AMySqlCommand.ExecuteScalar())
+            AMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-09-01 00:00:00"
+            EndDate = SelectedYear & "-09-30 23:59:59"
+            Dim SQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim SMySqlCommand = New MySqlCommand(SQuery, NERISMySqlConn)
+            SMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            SepCount += CInt(SMySqlCommand.ExecuteScalar())
+            SMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-10-01 00:00:00"
+            EndDate = SelectedYear & "-10-31 23:59:59"
+            Dim OQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim OMySqlCommand = New MySqlCommand(OQuery, NERISMySqlConn)
+            OMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            OMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            OMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            OctCount += CInt(OMySqlCommand.ExecuteScalar())
+            OMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-11-01 00:00:00"
+            EndDate = SelectedYear & "-11-30 23:59:59"
+            Dim NQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim NMySqlCommand = New MySqlCommand(NQuery, NERISMySqlConn)
+            NMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            NMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            NMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            NovCount += CInt(NMySqlCommand.ExecuteScalar())
+            NMySqlCommand.Dispose()
+            'Calculate month starting count
+            StartDate = SelectedYear & "-12-01 00:00:00"
+            EndDate = SelectedYear & "-12-31 23:59:59"
+            Dim DQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim DMySqlCommand = New MySqlCommand(DQuery, NERISMySqlConn)
+            DMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            DMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            DMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            DecCount += CInt(DMySqlCommand.ExecuteScalar())
+            DMySqlCommand.Dispose()
+            NERISMySqlConn.Close()
+            NERISMySqlConn.Dispose()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading monthly incident count", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills the yearly chart with the current year plus up to nine earlier years. It uses the
+    ''' YearNCount values as the two yearly methods leave them.
+    ''' </summary>
+    Public Sub LoadChartsYearlyTotal()
+
+        Try
+
+            'Set main menu cursor to busy
+            Cursor = Cursors.WaitCursor
+
+            'Get totals for current and past years
+            GetYearlyIncidentTotalsNFIRS()
+            GetYearlyIncidentTotalsNERIS()
+
+            'Set chart to display and get totals
+            Dim CY0 As String = CurrentYear
+            ' CurrentYear is a String. The subtraction converts it to a number, and the result is
+            ' stored back as text for the axis label. If CurrentYear is not numeric, this throws,
+            ' and the catch below reports it.
+            Dim CY1 As String = CurrentYear - 1
+            Dim CY2 As String = CurrentYear - 2
+            Dim CY3 As String = CurrentYear - 3
+            Dim CY4 As String = CurrentYear - 4
+            Dim CY5 As String = CurrentYear - 5
+            Dim CY6 As String = CurrentYear - 6
+            Dim CY7 As String = CurrentYear - 7
+            Dim CY8 As String = CurrentYear - 8
+            Dim CY9 As String = CurrentYear - 9
+
+            ' A line width of 0 hides the X axis line, and turning off the major grid removes the
+            ' vertical grid lines.
+            IncidentCountByYearChart.ChartAreas(0).AxisX.LineWidth = 0
+            IncidentCountByYearChart.ChartAreas(0).AxisX.MajorGrid.Enabled = False
+            ' An interval of 1 makes every added year get its own label instead of the chart
+            ' skipping some.
+            IncidentCountByYearChart.ChartAreas(0).AxisX.Interval = 1
+            ' The points are cleared first so that reloading the chart replaces the bars instead
+            ' of adding a second set.
+            IncidentCountByYearChart.Series(0).Points.Clear()
+
+            ' The current year is always added, even with zero incidents, so the series is never
+            ' empty.
+            IncidentCountByYearChart.Series(0).Points.AddXY(CY0, Year0Count)
+            ' A past year is added only when its count is above zero, so years with no incidents
+            ' leave no bar and no label. The points are added newest first, and that order sets
+            ' the order of the bars.
+            If Year1Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY1, Year1Count)
+            If Year2Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY2, Year2Count)
+            If Year3Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY3, Year3Count)
+            If Year4Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY4, Year4Count)
+            If Year5Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY5, Year5Count)
+            If Year6Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY6, Year6Count)
+            If Year7Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY7, Year7Count)
+            If Year8Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY8, Year8Count)
+            If Year9Count > 0 Then IncidentCountByYearChart.Series(0).Points.AddXY(CY9, Year9Count)
+            'Set main menu cursor back to default
+            Cursor = Cursors.Default
+        Catch ex As Exception
+            ' This reset is needed here because the Default assignment in the Try is skipped when
+            ' an exception is raised before it.
+            Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Error loading yearly charts", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+    End Sub
+
+End Class

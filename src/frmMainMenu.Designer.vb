@@ -1,0 +1,49 @@
+Partial Class frmMainMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HeaderPictureBox As PictureBox
+    Friend WithEvents picDDlogo As PictureBox
+    Friend WithEvents lblWelcome As Label
+    Friend WithEvents lblCurrentUser As Label
+    Friend WithEvents lblLicensed As Label
+    Friend WithEvents lblCurrentStation As Label
+    Friend WithEvents picTechSupport As PictureBox
+    Friend WithEvents lblTechupport As Label
+    Friend WithEvents lblStation As Label
+    Friend WithEvents PicStation As PictureBox
+    Friend WithEvents lblMembers As Label
+    Friend WithEvents PicMembers As PictureBox
+    Friend WithEvents lblUsers As Label
+    Friend WithEvents PicUsers As PictureBox
+    Friend WithEvents lblCalendar As Label
+    Friend WithEvents PicCalendar As PictureBox
+    Friend WithEvents lblAttendance As Label
+    Friend WithEvents PicAttendance As PictureBox
+    Friend WithEvents lblApparatus As Label
+    Friend WithEvents PicApparatus As PictureBox
+    Friend WithEvents lblIncidents As Label
+    Friend WithEvents PicIncidents As PictureBox
+    Friend WithEvents lblOfficers As Label
+    Friend WithEvents PicOfficers As PictureBox
+    Friend WithEvents lblMaintenance As Label
+    Friend WithEvents PicMaintenance As PictureBox
+    Friend WithEvents lblInventory As Label
+    Friend WithEvents PicInventory As PictureBox
+    Friend WithEvents lblSCBA As Label
+    Friend WithEvents PicSCBA As PictureBox
+    Friend WithEvents lblReports As Label
+    Friend WithEvents PicReports As PictureBox
+    Friend WithEvents lblDownloadUpdates As Label
+    Friend WithEvents PicDownloadUpdates As PictureBox
+    Friend WithEvents lblCheckInventory As Label
+    Friend WithEvents PicCheckInventory As PictureBox
+    Friend WithEvents lblSoftwareVersion As Label
+    Friend WithEvents lblCopyright As Label
+    Friend WithEvents lblCheckEquipment As Label
+    Friend WithEvents PicCheckEquipment As PictureBox
+    Friend WithEvents lblContacts As Label
+    Friend WithEvents PicContacts As PictureBox
+    Friend WithEvents tmrInactive As Timer
+    Friend WithEvents NotifyIconUpdateAvailable As NotifyIcon
+    Friend WithEvents lblCurrentAlarms As Label
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmMembers
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BlueLightApprovedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents BadgeColorComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents EditMemberNumber As System.Windows.Forms.PictureBox
+    Friend WithEvents MemberStatusComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ID_Pic As System.Windows.Forms.PictureBox
+    Friend WithEvents Print_Accountability_Tags_Pic As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteRetireDate As System.Windows.Forms.PictureBox
+    Friend WithEvents RetireDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DateOfBirthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CPRExpDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EMSExpDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HireDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DriversLicenceExpDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DeleteCPRExpDate As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteEMSExpDate As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteLastMaskFitTestDate As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteInteriorStartDate As System.Windows.Forms.PictureBox
+    Friend WithEvents CityComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ZipCodeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents StateComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents DeleteInteriorEndDate As System.Windows.Forms.PictureBox
+    Friend WithEvents InteriorEndDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents LastMaskFitTestTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents MembersLabel As Label
+    Friend WithEvents lblPrint As Label
+    Friend WithEvents lblDelete As Label
+    Friend WithEvents lblAdd As Label
+    Friend WithEvents lblSave As Label
+    Friend WithEvents lblViewStockRoom As Label
+    Friend WithEvents lblMoveInventory As Label
+    Friend WithEvents lblDeleteInventory As Label
+    Friend WithEvents lblAddInventory As Label
+    Friend WithEvents lblDeleteTraining As Label
+    Friend WithEvents lblAddTraining As Label
+    Friend WithEvents lblDeleteJournal As Label
+    Friend WithEvents lblAddJournal As Label
+    Friend WithEvents lblDeleteQualified As Label
+    Friend WithEvents lblAddQualified As Label
+    Friend WithEvents lblDeleteCme As Label
+    Friend WithEvents lblAddCme As Label
+    Friend WithEvents PicPrintInventory As PictureBox
+    Friend WithEvents lblPrintInventory As Label
+    Friend WithEvents PicPrintTraining As PictureBox
+    Friend WithEvents lblPrintTraining As Label
+    Friend WithEvents PicPrintJournal As PictureBox
+    Friend WithEvents Label20 As Label
+    Friend WithEvents PicPrintQualified As PictureBox
+    Friend WithEvents lblPrintQualified As Label
+    Friend WithEvents PicPrintCme As PictureBox
+    Friend WithEvents Label22 As Label
+    Friend WithEvents TabAttachments As TabPage
+    Friend WithEvents AttachmentsListBox As ListBox
+End Class

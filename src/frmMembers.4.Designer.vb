@@ -1,0 +1,55 @@
+Partial Class frmMembers
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label2 As Label
+    Friend WithEvents PicAddAttachment As PictureBox
+    Friend WithEvents PicDeleteAttachment As PictureBox
+    Friend WithEvents lblDeleteAttachment As Label
+    Friend WithEvents lblAddAttachment As Label
+    Friend WithEvents ErrorProvider1 As ErrorProvider
+    Friend WithEvents CurrentMembersOnlyCheckBox As CheckBox
+    Friend WithEvents CardNumberTextBox As TextBox
+    Friend WithEvents EnroleButton As Button
+    Friend WithEvents lblCardNumber As Label
+    Friend WithEvents DeleteCredentialButton As Button
+    Friend WithEvents DiveTeamCheckbox As CheckBox
+    Friend WithEvents RamsCheckBox As CheckBox
+    Friend WithEvents FemaTextBox As TextBox
+    Friend WithEvents StationComboBox As ComboBox
+    Friend WithEvents PicEditStationList As PictureBox
+    Friend WithEvents Print_ID_Cards_Pic As PictureBox
+    Friend WithEvents LoadTimer As System.Windows.Forms.Timer
+    Friend WithEvents TabPhysicals As TabPage
+    Friend WithEvents TabMaskFitTest As TabPage
+    Friend WithEvents PicAddPhysical As PictureBox
+    Friend WithEvents PicDeletePhysical As PictureBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents PicAddFitTest As PictureBox
+    Friend WithEvents PicDeleteFitTest As PictureBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents TblMemberPhysicalsDataGridView As DataGridView
+    Friend WithEvents TblMemberMaskFitTestDataGridView As DataGridView
+    Friend WithEvents PhysicalExpirationDateTextBox1 As TextBox
+    Friend WithEvents LastPhysicalTextBox1 As TextBox
+    Friend WithEvents PhysicalFrequencyNumericUpDown As NumericUpDown
+    Friend WithEvents FitTestFrequencyNumericUpDown As NumericUpDown
+    Friend WithEvents MaskFitTestExpDateTextBox1 As TextBox
+    Friend WithEvents LastMaskFitTestTextBox1 As TextBox
+    Friend WithEvents InteriorDutyStopDateTextBox As TextBox
+    Friend WithEvents InteriorDutyStartDateTextBox As TextBox
+    Friend WithEvents DeleteFirstAidExpDate As PictureBox
+    Friend WithEvents FirstAidExpDate As DateTimePicker
+    Friend WithEvents FirstAidExpDateTextBox As TextBox
+    Friend WithEvents DataDemonDataSet As DataDemonDataSet
+    Friend WithEvents MemberInformationBindingSource As BindingSource
+    Friend WithEvents MemberInformationTableAdapter As DataDemonDataSetTableAdapters.MemberInformationTableAdapter
+    Friend WithEvents TableAdapterManager1 As DataDemonDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Customers_CustomerIDTextBox As TextBox
+    Friend WithEvents TrainingBindingSource As BindingSource
+    Friend WithEvents TrainingTableAdapter As DataDemonDataSetTableAdapters.TrainingTableAdapter
+    Friend WithEvents IDNumberTextBox As TextBox
+    Friend WithEvents TrainingIDTextBox As TextBox
+    Friend WithEvents MemberIDTextBox As TextBox
+End Class

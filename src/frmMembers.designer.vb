@@ -1,0 +1,56 @@
+Partial Class frmMembers
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tblEmployeeInformationDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents PicEditStreetList As System.Windows.Forms.PictureBox
+    Friend WithEvents PicPrint As System.Windows.Forms.PictureBox
+    Friend WithEvents PicAdd As System.Windows.Forms.PictureBox
+    Friend WithEvents PicDelete As System.Windows.Forms.PictureBox
+    Friend WithEvents PicSave As System.Windows.Forms.PictureBox
+    Friend WithEvents MemberTabControl As System.Windows.Forms.TabControl
+    Friend WithEvents TabInformation As System.Windows.Forms.TabPage
+    Friend WithEvents TabInventory As System.Windows.Forms.TabPage
+    Friend WithEvents PicMember As System.Windows.Forms.PictureBox
+    Friend WithEvents txtIDNumber As System.Windows.Forms.TextBox
+    Friend WithEvents txtLastName As System.Windows.Forms.TextBox
+    Friend WithEvents txtFirstName As System.Windows.Forms.TextBox
+    Friend WithEvents MITextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AddressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents lblSelectMember As System.Windows.Forms.Label
+    Friend WithEvents PhotoButton As System.Windows.Forms.Button
+    Public WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Street_NameComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Street_TypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SuffixComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PicEditZipCodeList As System.Windows.Forms.PictureBox
+    Friend WithEvents PicEditTownList As System.Windows.Forms.PictureBox
+    Friend WithEvents TabEducation As System.Windows.Forms.TabPage
+    Friend WithEvents TabJournal As System.Windows.Forms.TabPage
+    Friend WithEvents TabQualified As System.Windows.Forms.TabPage
+    Friend WithEvents Rental_TypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ApartmentTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents State_EMS_ID_NumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents State_Fire_ID_NumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents National_Fire_ID_NumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DateOfBirth As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DriversLicenceExpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents SS_NubmerMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents LastMaskFitTestDate2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents InteriorStartDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Key_NumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Badge_NumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RelationshipComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CPRExpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents EMSExpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Emergency_ContactTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents RetireDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents HireDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents MemberEmailAddress As System.Windows.Forms.TextBox
+    Friend WithEvents Cell_PhoneMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Work_PhoneMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Home_PhoneMaskedTextBox As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Drivers_Licence_ClassTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Drivers_Licence_NumberTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Emergency_PhoneMaskedTextBox As System.Windows.Forms.MaskedTextBox
+End Class

@@ -1,0 +1,59 @@
+Partial Class frmNERIS_Incidents
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Structure_progression_conditionsComboBox As ComboBox
+    Friend WithEvents Structure_damageComboBox As ComboBox
+    Friend WithEvents Structure_floor_of_originNumericUpDown As NumericUpDown
+    Friend WithEvents Structure_room_of_originComboBox As ComboBox
+    Friend WithEvents Structure_fire_causeComboBox As ComboBox
+    Friend WithEvents OutsideFirePanel As Panel
+    Friend WithEvents Outside_fire_causeComboBox As ComboBox
+    Friend WithEvents Outside_fire_acres_burnedNumericUpDown As NumericUpDown
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents FireSuppressionApplianceCheckedListBox As CheckedListBox
+    Friend WithEvents Fire_water_supplyComboBox As ComboBox
+    Friend WithEvents MedicalHeadderPanel As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents MedicalPanel As Panel
+    Friend WithEvents NERIS_mod_medicalBindingSource As BindingSource
+    Friend WithEvents NERIS_mod_medicalTableAdapter As DataDemonDataSetTableAdapters.NERIS_mod_medicalTableAdapter
+    Friend WithEvents Patient_improved_statusComboBox As ComboBox
+    Friend WithEvents Patient_evaluation_careComboBox As ComboBox
+    Friend WithEvents Medical_dispositionComboBox As ComboBox
+    Friend WithEvents Patient_care_reportTextBox As TextBox
+    Friend WithEvents HazardsHeaderPanel As Panel
+    Friend WithEvents Label7 As Label
+    Friend WithEvents HazardsPanel As Panel
+    Friend WithEvents NERIS_mod_hazardBindingSource As BindingSource
+    Friend WithEvents NERIS_mod_hazardTableAdapter As DataDemonDataSetTableAdapters.NERIS_mod_hazardTableAdapter
+    Friend WithEvents Chemical_release_occurredCheckBox As CheckBox
+    Friend WithEvents Chemical_amount_estNumericUpDown As NumericUpDown
+    Friend WithEvents Chemical_release_causeComboBox As ComboBox
+    Friend WithEvents Chemical_release_intoComboBox As ComboBox
+    Friend WithEvents Chemical_physical_stateComboBox As ComboBox
+    Friend WithEvents Chemical_amount_est_unitsComboBox As ComboBox
+    Friend WithEvents Chemical_nameTextBox As TextBox
+    Friend WithEvents Chemical_dot_classComboBox As ComboBox
+    Friend WithEvents Hazsit_evacuatedNumericUpDown As NumericUpDown
+    Friend WithEvents Hazsit_dispositionComboBox As ComboBox
+    Friend WithEvents EmergingHazzardsHeadderPanel As Panel
+    Friend WithEvents Label13 As Label
+    Friend WithEvents EmergingHazardsPanel As Panel
+    Friend WithEvents NERIS_mod_emerging_hazardBindingSource As BindingSource
+    Friend WithEvents NERIS_mod_emerging_hazardTableAdapter As DataDemonDataSetTableAdapters.NERIS_mod_emerging_hazardTableAdapter
+    Friend WithEvents Csst_groundedComboBox As ComboBox
+    Friend WithEvents Csst_lightningComboBox As ComboBox
+    Friend WithEvents Powergen_pv_typeComboBox As ComboBox
+    Friend WithEvents Powergen_pv_ignitionComboBox As ComboBox
+    Friend WithEvents Powergen_hardware_typeComboBox As ComboBox
+    Friend WithEvents Elec_suppressComboBox As ComboBox
+    Friend WithEvents Elec_targetComboBox As ComboBox
+    Friend WithEvents ElectTypePanel As Panel
+    Friend WithEvents Elec_subtypeTextBox As TextBox
+    Friend WithEvents Elec_typeTextBox As TextBox
+    Friend WithEvents Elec_categoryTextBox As TextBox
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents PowerGenerationPanel As Panel
+    Friend WithEvents BatteryPanel As Panel
+
+End Class

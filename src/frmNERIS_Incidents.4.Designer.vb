@@ -1,0 +1,55 @@
+Partial Class frmNERIS_Incidents
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Csst_ignition_sourceCheckBox As CheckBox
+    Friend WithEvents Elec_vehicle_statusCheckBox As CheckBox
+    Friend WithEvents Elec_reignitionCheckBox As CheckBox
+    Friend WithEvents EmergingHazardContextMenuStrip As ContextMenuStrip
+    Friend WithEvents AddHazzard As ToolStripMenuItem
+    Friend WithEvents RemoveHazzard As ToolStripMenuItem
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents PV_Panel As Panel
+    Friend WithEvents RiskReductionFlowLayoutPanel As FlowLayoutPanel
+    Friend WithEvents SmokeAlarmHeadderPanel As Panel
+    Friend WithEvents Label18 As Label
+    Friend WithEvents SmokeAlarmPanel As Panel
+    Friend WithEvents NERIS_mod_risk_reductionBindingSource As BindingSource
+    Friend WithEvents NERIS_mod_risk_reductionTableAdapter As DataDemonDataSetTableAdapters.NERIS_mod_risk_reductionTableAdapter
+    Friend WithEvents Smoke_alarm_workingCheckBox As CheckBox
+    Friend WithEvents Smoke_alarm_presenceComboBox As ComboBox
+    Friend WithEvents Smoke_alarm_operation_actionComboBox As ComboBox
+    Friend WithEvents Smoke_alarm_operation_failComboBox As ComboBox
+    Friend WithEvents Smoke_alarm_operationComboBox As ComboBox
+    Friend WithEvents SmokeAlarmTypeCheckedListBox As CheckedListBox
+    Friend WithEvents Smoke_alarm_typeTextBox As TextBox
+    Friend WithEvents SmokeAlarmPresentPanel As Panel
+    Friend WithEvents FireAlarmHeadderPanel As Panel
+    Friend WithEvents Label19 As Label
+    Friend WithEvents FireAlarmPanel As Panel
+    Friend WithEvents Smoke_alarm_operation_actionLabel As Label
+    Friend WithEvents Smoke_alarm_operation_failLabel As Label
+    Friend WithEvents Fire_alarm_presenceComboBox As ComboBox
+    Friend WithEvents FireAlarmPresentPanel As Panel
+    Friend WithEvents OtherAlarmTypeCheckedListBox As CheckedListBox
+    Friend WithEvents Fire_alarm_typeComboBox As ComboBox
+    Friend WithEvents Fire_alarm_operationComboBox As ComboBox
+    Friend WithEvents Other_alarm_presenceComboBox As ComboBox
+    Friend WithEvents Other_alarm_typeTextBox As TextBox
+    Friend WithEvents OtherAlarmTypeLabel As Label
+    Friend WithEvents AutomaticSuppressionHeadderPanel As Panel
+    Friend WithEvents Label20 As Label
+    Friend WithEvents AutomaticSuppressionPanel As Panel
+    Friend WithEvents Fire_suppression_presenceComboBox As ComboBox
+    Friend WithEvents AutomaticSuppressionDetailsPanel As Panel
+    Friend WithEvents FireSuppressionTypeCheckedListBox As CheckedListBox
+    Friend WithEvents Fire_suppression_typeTextBox As TextBox
+    Friend WithEvents CookingFireSuppressionTypeCheckedListBox As CheckedListBox
+    Friend WithEvents Cooking_fire_suppression_presenceComboBox As ComboBox
+    Friend WithEvents Fire_suppression_operation_failureComboBox As ComboBox
+    Friend WithEvents Fire_suppression_operationComboBox As ComboBox
+    Friend WithEvents Fire_suppression_full_partialComboBox As ComboBox
+    Friend WithEvents Fire_suppression_operation_sprinklerNumericUpDown As System.Windows.Forms.NumericUpDown
+End Class

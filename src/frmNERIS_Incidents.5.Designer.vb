@@ -1,0 +1,56 @@
+Partial Class frmNERIS_Incidents
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Cooking_fire_suppression_typeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Cooking_fire_suppression_typeLabel As System.Windows.Forms.Label
+    Friend WithEvents Location_Use As System.Windows.Forms.TabPage
+    Friend WithEvents Casualties As System.Windows.Forms.TabPage
+    Friend WithEvents Narrative As System.Windows.Forms.TabPage
+    Friend WithEvents Attachments As System.Windows.Forms.TabPage
+    Friend WithEvents Fire_suppression_operation_failureLabel As System.Windows.Forms.Label
+    Friend WithEvents NERIS_mod_unit_responseBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents NERIS_mod_unit_responseTableAdapter As Data_Demon.DataDemonDataSetTableAdapters.NERIS_mod_unit_responseTableAdapter
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents ApparatusContextMenuStrip As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents UpdateFromAttendance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditUnit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteUnit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Incident_narrative_outcomeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents NarrativeTabControl As System.Windows.Forms.TabControl
+    Friend WithEvents Outcome As System.Windows.Forms.TabPage
+    Friend WithEvents Impedance As System.Windows.Forms.TabPage
+    Friend WithEvents Incident_narrative_impedanceTextBox As System.Windows.Forms.TextBox
+    Public WithEvents NERIS_mod_unit_responseDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents NERIS_mod_tactic_timestampsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents NERIS_mod_tactic_timestampsTableAdapter As Data_Demon.DataDemonDataSetTableAdapters.NERIS_mod_tactic_timestampsTableAdapter
+    Friend WithEvents WaterDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents KnockedDownDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CommandDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents UnderControlDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents SizeupCompletedDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents SuppressionCompleteDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents SearchStartedDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DeleteSuppressionCompleted As System.Windows.Forms.PictureBox
+    Friend WithEvents SearchCompletedDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DeleteUnderControl As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteSearchEnd As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteKnockedDown As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteSearchStart As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteWaterOnFire As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteSizeup As System.Windows.Forms.PictureBox
+    Friend WithEvents DeleteCommand As System.Windows.Forms.PictureBox
+    Friend WithEvents CommandDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SuppressionCompleteDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SearchCompletedDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UnderControlDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SearchStartDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KnockedDownDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SizeupCompletedDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WaterDateTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LOSAP_Call_TypeComboBox As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,55 @@
+Imports Microsoft.Reporting.WinForms
+
+Public Class frmScbaCylinderInventoryReportViewer
+    ''' <summary>
+    ''' Read once at form creation; later login changes don't reach this window.
+    ''' </summary>
+    Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
+    Private MouseScroll As Boolean = True
+
+    Private Sub frmScbaCylinderInventoryReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            Dim CompanyID = frmMainMenu.lblCurrentStation.Text
+            Dim Paramater1 As New ReportParameter("StationParameter", CompanyID)
+            ' Must match a parameter name in the embedded report, or SetParameters throws and Fill
+            ' is skipped.
+            ReportViewer2.LocalReport.SetParameters({Paramater1})
+
+            Me.ScbaCylinderInventoryTableAdapter.Fill(Me.DataDemonDataSet.ScbaCylinderInventory, GlobalCustomerID)
+
+            ReportViewer2.SetDisplayMode(DisplayMode.PrintLayout)
+            ReportViewer2.ZoomMode = ZoomMode.Percent
+            ReportViewer2.ZoomPercent = 100
+            ReportViewer2.RefreshReport()
+        Catch ex As Exception
+            frmEquipmentInventory.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+        ReportViewer2.RefreshReport()
+    End Sub
+
+    Private Sub ReportViewer_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
+        MouseScroll = True
+    End Sub
+
+    Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer2.PageNavigation
+        Try
+            ' Cancels one page change per wheel event, then clears the flag; it starts True, so
+            ' the first navigation is blocked too.
+            If MouseScroll = True Then
+                MouseScroll = False
+                e.Cancel = True
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub frm_Close(sender As Object, e As EventArgs) Handles Me.FormClosed
+        Try
+            frmReportSelectorTree.Cursor = Cursors.Default
+        Catch
+        End Try
+        Me.Dispose()
+    End Sub
+End Class

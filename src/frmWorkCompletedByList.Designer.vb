@@ -1,0 +1,227 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class frmWorkCompletedByList
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmWorkCompletedByList))
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.PicAdd = New System.Windows.Forms.PictureBox()
+        Me.PicSave = New System.Windows.Forms.PictureBox()
+        Me.PicDelete = New System.Windows.Forms.PictureBox()
+        Me.TblWorkCompByListDataGridView = New System.Windows.Forms.DataGridView()
+        Me.DataDemonDataSet = New Data_Demon.DataDemonDataSet()
+        Me.WorkCompletedByListBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.WorkCompletedByListTableAdapter = New Data_Demon.DataDemonDataSetTableAdapters.WorkCompletedByListTableAdapter()
+        Me.TableAdapterManager = New Data_Demon.DataDemonDataSetTableAdapters.TableAdapterManager()
+        Me.Customers_CustomerIDTextBox = New System.Windows.Forms.TextBox()
+        Me.WorkCompletedByDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Dim Customers_CustomerIDLabel As System.Windows.Forms.Label = New System.Windows.Forms.Label()
+        CType(Me.PicAdd, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicSave, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicDelete, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TblWorkCompByListDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataDemonDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.WorkCompletedByListBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PicAdd
+        '
+        Me.PicAdd.Image = CType(resources.GetObject("PicAdd.Image"), System.Drawing.Image)
+        Me.PicAdd.Location = New System.Drawing.Point(37, 5)
+        Me.PicAdd.Name = "PicAdd"
+        Me.PicAdd.Size = New System.Drawing.Size(28, 26)
+        Me.PicAdd.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PicAdd.TabIndex = 117
+        Me.PicAdd.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.PicAdd, "Add New Item")
+        '
+        'PicSave
+        '
+        Me.PicSave.Image = My.Resources.Resources.FloppyDisk
+        Me.PicSave.Location = New System.Drawing.Point(5, 5)
+        Me.PicSave.Name = "PicSave"
+        Me.PicSave.Size = New System.Drawing.Size(26, 26)
+        Me.PicSave.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PicSave.TabIndex = 116
+        Me.PicSave.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.PicSave, "Save Changes")
+        '
+        'PicDelete
+        '
+        Me.PicDelete.Image = My.Resources.Resources.delete
+        Me.PicDelete.Location = New System.Drawing.Point(71, 5)
+        Me.PicDelete.Name = "PicDelete"
+        Me.PicDelete.Size = New System.Drawing.Size(24, 26)
+        Me.PicDelete.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PicDelete.TabIndex = 115
+        Me.PicDelete.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.PicDelete, "Delete Selected Item")
+        '
+        'TblWorkCompByListDataGridView
+        '
+        Me.TblWorkCompByListDataGridView.AllowUserToAddRows = False
+        Me.TblWorkCompByListDataGridView.AllowUserToDeleteRows = False
+        Me.TblWorkCompByListDataGridView.AllowUserToOrderColumns = True
+        Me.TblWorkCompByListDataGridView.AllowUserToResizeColumns = False
+        Me.TblWorkCompByListDataGridView.AllowUserToResizeRows = False
+        Me.TblWorkCompByListDataGridView.AutoGenerateColumns = False
+        Me.TblWorkCompByListDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
+        Me.TblWorkCompByListDataGridView.ColumnHeadersHeight = 25
+        Me.TblWorkCompByListDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Me.TblWorkCompByListDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.WorkCompletedByDataGridViewTextBoxColumn})
+        Me.TblWorkCompByListDataGridView.DataSource = Me.WorkCompletedByListBindingSource
+        Me.TblWorkCompByListDataGridView.Location = New System.Drawing.Point(5, 37)
+        Me.TblWorkCompByListDataGridView.MultiSelect = False
+        Me.TblWorkCompByListDataGridView.Name = "TblWorkCompByListDataGridView"
+        Me.TblWorkCompByListDataGridView.RowHeadersWidth = 25
+        Me.TblWorkCompByListDataGridView.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
+        Me.TblWorkCompByListDataGridView.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TblWorkCompByListDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.TblWorkCompByListDataGridView.Size = New System.Drawing.Size(270, 519)
+        Me.TblWorkCompByListDataGridView.TabIndex = 0
+        '
+        'DataDemonDataSet
+        '
+        Me.DataDemonDataSet.DataSetName = "DataDemonDataSet"
+        Me.DataDemonDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'WorkCompletedByListBindingSource
+        '
+        Me.WorkCompletedByListBindingSource.DataMember = "WorkCompletedByList"
+        Me.WorkCompletedByListBindingSource.DataSource = Me.DataDemonDataSet
+        '
+        'WorkCompletedByListTableAdapter
+        '
+        Me.WorkCompletedByListTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.ApparatusListTableAdapter = Nothing
+        Me.TableAdapterManager.ApparatusMaintTableAdapter = Nothing
+        Me.TableAdapterManager.ApparatusTableAdapter = Nothing
+        Me.TableAdapterManager.ApprovedByListTableAdapter = Nothing
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.City_ZipCodeListTableAdapter = Nothing
+        Me.TableAdapterManager.CommentsListTableAdapter = Nothing
+        Me.TableAdapterManager.CompartmentListTableAdapter = Nothing
+        Me.TableAdapterManager.ContactsTableAdapter = Nothing
+        Me.TableAdapterManager.DeletedRecordsTableAdapter = Nothing
+        Me.TableAdapterManager.DrivingHoursTableAdapter = Nothing
+        Me.TableAdapterManager.EquipmentLocationsTableAdapter = Nothing
+        Me.TableAdapterManager.FireStationTableAdapter = Nothing
+        Me.TableAdapterManager.FuelUsageTableAdapter = Nothing
+        Me.TableAdapterManager.Global_MessagesTableAdapter = Nothing
+        Me.TableAdapterManager.HazMatLevelListTableAdapter = Nothing
+        Me.TableAdapterManager.InstructorListTableAdapter = Nothing
+        Me.TableAdapterManager.InventoryListTableAdapter = Nothing
+        Me.TableAdapterManager.InventoryTableAdapter = Nothing
+        Me.TableAdapterManager.JournalListTableAdapter = Nothing
+        Me.TableAdapterManager.JournalTableAdapter = Nothing
+        Me.TableAdapterManager.MaintenanceListTableAdapter = Nothing
+        Me.TableAdapterManager.ManufacturerListTableAdapter = Nothing
+        Me.TableAdapterManager.MaskFitTestTableAdapter = Nothing
+        Me.TableAdapterManager.MaxLosapCreditTableAdapter = Nothing
+        Me.TableAdapterManager.MemberInformationTableAdapter = Nothing
+        Me.TableAdapterManager.MemberQualificationsTableAdapter = Nothing
+        Me.TableAdapterManager.ModelListTableAdapter = Nothing
+        Me.TableAdapterManager.PhysicalsTableAdapter = Nothing
+        Me.TableAdapterManager.QualifiedToOperateListTableAdapter = Nothing
+        Me.TableAdapterManager.RankListTableAdapter = Nothing
+        Me.TableAdapterManager.RegisteredComputersTableAdapter = Nothing
+        Me.TableAdapterManager.SizeListTableAdapter = Nothing
+        Me.TableAdapterManager.StationListTableAdapter = Nothing
+        Me.TableAdapterManager.StreetNameListTableAdapter = Nothing
+        Me.TableAdapterManager.TrainingListTableAdapter = Nothing
+        Me.TableAdapterManager.TrainingTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = Data_Demon.DataDemonDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UsersTableAdapter = Nothing
+        Me.TableAdapterManager.WaterUsageTableAdapter = Nothing
+        Me.TableAdapterManager.WorkCompletedByListTableAdapter = Me.WorkCompletedByListTableAdapter
+        '
+        'Customers_CustomerIDLabel
+        '
+        Customers_CustomerIDLabel.AutoSize = True
+        Customers_CustomerIDLabel.Location = New System.Drawing.Point(20, 500)
+        Customers_CustomerIDLabel.Name = "Customers_CustomerIDLabel"
+        Customers_CustomerIDLabel.Size = New System.Drawing.Size(149, 16)
+        Customers_CustomerIDLabel.TabIndex = 119
+        Customers_CustomerIDLabel.Text = "Customers Customer ID:"
+        '
+        'Customers_CustomerIDTextBox
+        '
+        Me.Customers_CustomerIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.WorkCompletedByListBindingSource, "Customers_CustomerID", True))
+        Me.Customers_CustomerIDTextBox.Location = New System.Drawing.Point(175, 497)
+        Me.Customers_CustomerIDTextBox.Name = "Customers_CustomerIDTextBox"
+        Me.Customers_CustomerIDTextBox.Size = New System.Drawing.Size(80, 23)
+        Me.Customers_CustomerIDTextBox.TabIndex = 120
+        '
+        'WorkCompletedByDataGridViewTextBoxColumn
+        '
+        Me.WorkCompletedByDataGridViewTextBoxColumn.DataPropertyName = "WorkCompletedBy"
+        Me.WorkCompletedByDataGridViewTextBoxColumn.HeaderText = "Completed By"
+        Me.WorkCompletedByDataGridViewTextBoxColumn.Name = "WorkCompletedByDataGridViewTextBoxColumn"
+        Me.WorkCompletedByDataGridViewTextBoxColumn.Width = 250
+        '
+        'frmWorkCompletedByList
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(279, 561)
+        Me.Controls.Add(Me.TblWorkCompByListDataGridView)
+        Me.Controls.Add(Customers_CustomerIDLabel)
+        Me.Controls.Add(Me.Customers_CustomerIDTextBox)
+        Me.Controls.Add(Me.PicAdd)
+        Me.Controls.Add(Me.PicSave)
+        Me.Controls.Add(Me.PicDelete)
+        Me.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmWorkCompletedByList"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Work Completed By List"
+        CType(Me.PicAdd, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicSave, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicDelete, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TblWorkCompByListDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataDemonDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.WorkCompletedByListBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents PicAdd As PictureBox
+    Friend WithEvents PicSave As PictureBox
+    Friend WithEvents PicDelete As PictureBox
+    Friend WithEvents TblWorkCompByListDataGridView As DataGridView
+    Friend WithEvents DataDemonDataSet As DataDemonDataSet
+    Friend WithEvents WorkCompletedByListBindingSource As BindingSource
+    Friend WithEvents WorkCompletedByListTableAdapter As DataDemonDataSetTableAdapters.WorkCompletedByListTableAdapter
+    Friend WithEvents TableAdapterManager As DataDemonDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Customers_CustomerIDTextBox As TextBox
+    Friend WithEvents WorkCompletedByDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+End Class
