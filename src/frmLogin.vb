@@ -83,7 +83,7 @@ Public Class frmLogin
             End If
             Dim internetConnection As Boolean = False
             Try
-                If My.Computer.Network.Ping("8.8.8.8", 1000) Then
+                If My.Computer.Network.Ping(My.Settings.ConnectivityPingAddress, 1000) Then
                     internetConnection = True
                 End If
             Catch
@@ -91,7 +91,7 @@ Public Class frmLogin
             Try
                 If internetConnection = False Then
                     Using client = New System.Net.WebClient()
-                        Using stream = client.OpenRead("http://www.google.com")
+                        Using stream = client.OpenRead(My.Settings.ConnectivityCheckUrl)
                             internetConnection = True
                         End Using
                     End Using

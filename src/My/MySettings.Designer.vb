@@ -57,5 +57,38 @@ Namespace My
                 Return CType(Me("DataDemonConnectionString"),String)
             End Get
         End Property
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property ConnectivityPingAddress() As String
+            Get
+                Return CType(Me("ConnectivityPingAddress"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1/")>  _
+        Public ReadOnly Property ConnectivityCheckUrl() As String
+            Get
+                Return CType(Me("ConnectivityCheckUrl"),String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>
+        Friend ReadOnly Property Settings() As Global.Data_Demon.My.MySettings
+            Get
+                Return Global.Data_Demon.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
