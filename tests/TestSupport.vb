@@ -1,0 +1,83 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+'The local MariaDB loaded with src/schema.sql, and what a successful licence check and login leave behind.
+Public Module Db
+    Public ReadOnly ConnectionString As String =
+        If(Environment.GetEnvironmentVariable("DATADEMON_TEST_DB"), "server=127.0.0.1;user id=datademon;password=datademon;database=datademon;persistsecurityinfo=True")
+
+    Public Function Exec(sql As String, ParamArray args() As Object) As Integer
+        Using conn As New MySqlConnection(ConnectionString), cmd As New MySqlCommand(sql, conn)
+            For i As Integer = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Public Function Scalar(sql As String, ParamArray args() As Object) As Object
+        Using conn As New MySqlConnection(ConnectionString), cmd As New MySqlCommand(sql, conn)
+            For i As Integer = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    'A new department: its Customers row (what the licence check looks up) and its station settings.
+    Public Function NewCustomer(Optional fdid As String = "12345") As Integer
+        Exec("INSERT INTO Customers (FDID, Active, Suspended, ImporterName) VALUES (@p0, 1, 0, '')", fdid)
+        Dim id As Integer = CInt(Scalar("SELECT MAX(CustomerID) FROM Customers"))
+        Exec("INSERT INTO FireStation (Customers_CustomerID, FDID, State, Station, AutologoutTime) VALUES (@p0, @p1, 'NY', 'Test Station', '20')", id, fdid)
+        Return id
+    End Function
+
+    'Sets what frmLogin leaves after its licence check: the connection string and the customer id.
+    Public Sub BehindLicence(customerId As Integer)
+        Dim login = Data_Demon.My.MyProject.Forms.frmLogin
+        login.MySqlDatabaseConnectionString = ConnectionString
+        login.GlobalCustomerID = customerId.ToString
+        login.DepartmentFDID = "12345"
+        Data_Demon.My.MySettings.Default("DataDemonConnectionString") = ConnectionString
+        Data_Demon.My.MySettings.Default("DataDemonConnectionString1") = ConnectionString
+    End Sub
+End Module
+
+'Answers the modal dialogs a job shows: message boxes are closed with their default button and their text
+'kept; the forms named in Close are closed as soon as they show.
+Public Class DialogWatcher
+    Implements IDisposable
+    Private WithEvents tick As New Timer With {.Interval = 100}
+    Public ReadOnly Seen As New List(Of String)
+    Public ReadOnly CloseForms As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+
+    Public Sub New(ParamArray closeForms() As String)
+        Me.CloseForms.AddRange(closeForms)
+        tick.Start()
+    End Sub
+
+    Private Sub Poll(sender As Object, e As EventArgs) Handles tick.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim name As String = f.GetType().Name
+            If name.Contains("MessageBox") Then
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Seen.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
+                f.DialogResult = Answer
+                f.Close()
+            ElseIf CloseForms.Contains(name) AndAlso f.Visible Then
+                Seen.Add(name)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tick.Stop()
+        tick.Dispose()
+    End Sub
+End Class

@@ -1,0 +1,17 @@
+#!/usr/bin/env bash
+# Starts the local MariaDB and loads src/schema.sql into database datademon (user datademon, password datademon).
+set -euo pipefail
+cd "$(dirname "$0")/.."
+if ! mariadb -e 'select 1' >/dev/null 2>&1; then
+  (service mariadb start || service mysql start) >/dev/null 2>&1 || (mysqld_safe --user=mysql >/dev/null 2>&1 &)
+  for i in $(seq 1 30); do mariadb -e 'select 1' >/dev/null 2>&1 && break; sleep 1; done
+fi
+mariadb <<'SQL'
+DROP DATABASE IF EXISTS datademon;
+CREATE DATABASE datademon CHARACTER SET utf8mb4;
+CREATE USER IF NOT EXISTS 'datademon'@'localhost' IDENTIFIED BY 'datademon';
+CREATE USER IF NOT EXISTS 'datademon'@'127.0.0.1' IDENTIFIED BY 'datademon';
+GRANT ALL ON datademon.* TO 'datademon'@'localhost';
+GRANT ALL ON datademon.* TO 'datademon'@'127.0.0.1';
+SQL
+mariadb datademon < src/schema.sql
