@@ -463,6 +463,8 @@ CREATE TABLE IF NOT EXISTS `IncidentAttendance` (
   `NERIS_core_mod_incident_IncidentID` int DEFAULT NULL,
   `OmitFromLosap` tinyint(1) DEFAULT NULL,
   `Position` varchar(255) DEFAULT NULL,
+  `TimeStamp` datetime DEFAULT NULL,
+  `UserName` varchar(255) DEFAULT NULL,
   PRIMARY KEY (`IncidentAttendanceID`),
   KEY `Customers_CustomerID` (`Customers_CustomerID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
@@ -1190,14 +1192,14 @@ CREATE TABLE IF NOT EXISTS `NERIS_mod_location_use` (
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS `NERIS_mod_medical` (
-  `NERIS_mod_medicalID` int NOT NULL AUTO_INCREMENT,
+  `MedicalID` int NOT NULL AUTO_INCREMENT,
   `Customers_CustomerID` int NOT NULL DEFAULT 0,
   `Incident_IncidentID` int DEFAULT NULL,
   `medical_disposition` varchar(255) DEFAULT NULL,
   `patient_care_report` varchar(255) DEFAULT NULL,
   `patient_evaluation_care` varchar(255) DEFAULT NULL,
   `patient_improved_status` varchar(255) DEFAULT NULL,
-  PRIMARY KEY (`NERIS_mod_medicalID`),
+  PRIMARY KEY (`MedicalID`),
   KEY `Customers_CustomerID` (`Customers_CustomerID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
@@ -1306,7 +1308,7 @@ CREATE TABLE IF NOT EXISTS `NERIS_mod_risk_reduction` (
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS `NERIS_mod_tactic_timestamps` (
-  `NERIS_mod_tactic_timestampsID` int NOT NULL AUTO_INCREMENT,
+  `TacticTimestampID` int NOT NULL AUTO_INCREMENT,
   `Customers_CustomerID` int NOT NULL DEFAULT 0,
   `Incident_IncidentID` int DEFAULT NULL,
   `time_command_established` datetime DEFAULT NULL,
@@ -1318,7 +1320,7 @@ CREATE TABLE IF NOT EXISTS `NERIS_mod_tactic_timestamps` (
   `time_primary_search_complete` datetime DEFAULT NULL,
   `time_suppression_complete` datetime DEFAULT NULL,
   `time_water_on_fire` datetime DEFAULT NULL,
-  PRIMARY KEY (`NERIS_mod_tactic_timestampsID`),
+  PRIMARY KEY (`TacticTimestampID`),
   KEY `Customers_CustomerID` (`Customers_CustomerID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
