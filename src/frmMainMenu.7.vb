@@ -435,7 +435,7 @@ Partial Public Class frmMainMenu
                             Else
                                 ' Scans every row for an exact match on the shortened name. Names
                                 ' that differ only in spacing or case land in separate rows.
-                                For x = 0 To MutualAidDataGridView.Rows.Count - 1
+                                For x As Integer = 0 To MutualAidDataGridView.Rows.Count - 1
                                     CompareDepartmentName = MutualAidDataGridView.Rows(x).Cells(0).Value.ToString
                                     If CompareDepartmentName = element Then
                                         DepartmentFound = True
@@ -449,7 +449,7 @@ Partial Public Class frmMainMenu
                                     MutualAidDataGridView.Rows.Add(element, 1)
                                 Else
                                     ' Adds 1 to the count in the row whose name matches.
-                                    For x = 0 To MutualAidDataGridView.Rows.Count - 1
+                                    For x As Integer = 0 To MutualAidDataGridView.Rows.Count - 1
                                         CompareDepartmentName = MutualAidDataGridView.Rows(x).Cells(0).Value.ToString
                                         If CompareDepartmentName = element Then
                                             ThisCount = CInt(MutualAidDataGridView.Rows(x).Cells(1).Value)

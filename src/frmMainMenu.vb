@@ -189,4 +189,156 @@ Partial Public Class frmMainMenu
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Records the time of the last keyboard or mouse input anywhere in the program for the
+    ''' auto log-out. It only watches; every message still goes on to its control.
+    ''' </summary>
+    Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+        Select Case m.Msg
+            Case WM_KEYDOWN, WM_MOUSEMOVE, WM_LBUTTONDOWN, WM_RBUTTONDOWN, WM_MBUTTONDOWN, WM_XBUTTONDOWN, WM_MOUSEWHEEL
+                ftLastActivity = DateTime.Now
+        End Select
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Once AutologoutTime minutes have passed without input, frmAutoLogout counts down and then
+    ''' closes the main menu. Cancel there starts the idle time again.
+    ''' </summary>
+    Private Sub tmrInactive_Tick(sender As Object, e As EventArgs) Handles tmrInactive.Tick
+        Try
+            If DateTime.Now.Subtract(ftLastActivity).TotalMinutes >= CInt(AutologoutTime) Then
+                tmrInactive.Enabled = False
+                frmAutoLogout.ShowDialog()
+                If AutoShutdown = False Then
+                    ftLastActivity = DateTime.Now
+                    tmrInactive.Enabled = True
+                End If
+            End If
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Warns before a screen opens when there is no network or no internet connection. The
+    ''' address that is pinged and the page that is read come from My.Settings, as in frmLogin.
+    ''' </summary>
+    Private Sub CheckNetworkConnection()
+        Try
+            If My.Computer.Network.IsAvailable = False Then
+                MessageBox.Show("You have no local network connection." & vbNewLine & "Repair your connection and try again.", "Network Connection Failure", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
+            Dim internetConnection As Boolean = False
+            Try
+                If My.Computer.Network.Ping(My.Settings.ConnectivityPingAddress, 1000) Then
+                    internetConnection = True
+                End If
+            Catch
+            End Try
+            Try
+                If internetConnection = False Then
+                    Using client = New System.Net.WebClient()
+                        Using stream = client.OpenRead(My.Settings.ConnectivityCheckUrl)
+                            internetConnection = True
+                        End Using
+                    End Using
+                End If
+            Catch
+            End Try
+            If internetConnection = False Then
+                MessageBox.Show("You have no internet connection." & vbNewLine & "Repair your connection and try again.", "Internet Connection Failure", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads the department's station name, FDID, auto log-out minutes and backup path.
+    ''' </summary>
+    Private Sub GetStationSettings()
+        Try
+            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Dim QueryString As String = "SELECT Station, FDID, AutoLogoutTime, BackupPath FROM FireStation WHERE Customers_CustomerID = @CustomerID"
+            Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
+            DatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            DatabaseConnection.Open()
+            Dim reader As MySqlDataReader = DatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            If reader.Read() Then
+                If Not IsDBNull(reader("Station")) Then Station = reader("Station").ToString
+                If Not IsDBNull(reader("FDID")) Then FDID = reader("FDID").ToString
+                If Not IsDBNull(reader("AutoLogoutTime")) Then AutologoutTime = reader("AutoLogoutTime").ToString
+                If Not IsDBNull(reader("BackupPath")) Then BackupPath = reader("BackupPath").ToString
+            End If
+            reader.Close()
+            DatabaseConnection.Close()
+            DatabaseCommand.Dispose()
+            DatabaseConnection.Dispose()
+            lblCurrentStation.Text = Station
+            lblLicensed.Text = "Licensed to: " & FDID
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading station settings", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads the department's NERIS API credentials, which Config takes for the production API.
+    ''' </summary>
+    Private Sub GetNerisCredentials()
+        Try
+            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Dim QueryString As String = "SELECT neris_client_id, neris_secret FROM Customers WHERE CustomerID = @CustomerID"
+            Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
+            DatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            DatabaseConnection.Open()
+            Dim reader As MySqlDataReader = DatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            If reader.Read() Then
+                If Not IsDBNull(reader("neris_client_id")) Then neris_client_id = reader("neris_client_id").ToString
+                If Not IsDBNull(reader("neris_secret")) Then neris_secret = reader("neris_secret").ToString
+            End If
+            reader.Close()
+            DatabaseConnection.Close()
+            DatabaseCommand.Dispose()
+            DatabaseConnection.Dispose()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading NERIS settings", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads the vendor's message, the current software version and the FTP server settings.
+    ''' Global_Messages is shared by every customer, so it has no customer column to filter on.
+    ''' When the served version is newer than this program, the update balloon shows.
+    ''' </summary>
+    Private Sub GetGlobalMessages()
+        Try
+            Dim SoftwareVersionDD3 As String = String.Empty
+            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Dim QueryString As String = "SELECT Message, SoftwareVersionDD3, ftpUrl, ftpPort, ftpUser, ftpPW FROM Global_Messages ORDER BY idGlobal_Messages DESC LIMIT 1"
+            Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
+            DatabaseConnection.Open()
+            Dim reader As MySqlDataReader = DatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            If reader.Read() Then
+                If Not IsDBNull(reader("Message")) Then MessageTextBox.Text = reader("Message").ToString
+                If Not IsDBNull(reader("SoftwareVersionDD3")) Then SoftwareVersionDD3 = reader("SoftwareVersionDD3").ToString
+                If Not IsDBNull(reader("ftpUrl")) Then ftpUrl = reader("ftpUrl").ToString
+                If Not IsDBNull(reader("ftpPort")) Then ftpPort = reader("ftpPort").ToString
+                If Not IsDBNull(reader("ftpUser")) Then ftpUser = reader("ftpUser").ToString
+                If Not IsDBNull(reader("ftpPW")) Then ftpPW = reader("ftpPW").ToString
+            End If
+            reader.Close()
+            DatabaseConnection.Close()
+            DatabaseCommand.Dispose()
+            DatabaseConnection.Dispose()
+
+            Dim ServedVersion As Version = Nothing
+            If Version.TryParse(SoftwareVersionDD3, ServedVersion) AndAlso ServedVersion > New Version(Application.ProductVersion) Then
+                NotifyIconUpdateAvailable.Visible = True
+                NotifyIconUpdateAvailable.ShowBalloonTip(10000)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading messages", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
 End Class

@@ -1,0 +1,40 @@
+' Start of the main menu. Compiles once frmMainMenu.4.vb is in the build (SetCurrentYear,
+' QueryCurrentAlarms).
+Partial Public Class frmMainMenu
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Reads the department's settings, draws the charts for the current year, counts the current
+    ''' alerts on a background thread and starts watching for input for the auto log-out.
+    ''' </summary>
+    Private Sub frmMainMenu_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Try
+            Me.Cursor = Cursors.WaitCursor
+            lblCurrentUser.Text = frmLogin.CurrentUser
+            lblSoftwareVersion.Text = "Version " & Application.ProductVersion
+            lblCopyright.Text = My.Application.Info.Copyright
+
+            GetStationSettings()
+            GetNerisCredentials()
+            GetGlobalMessages()
+
+            SetCurrentYear()
+            LoadCharts()
+            LoadChartsYearlyTotal()
+
+            Thread2 = New System.Threading.Thread(AddressOf QueryCurrentAlarms)
+            Thread2.IsBackground = True
+            Thread2.Start()
+
+            ftLastActivity = DateTime.Now
+            Application.AddMessageFilter(Me)
+            tmrInactive.Enabled = True
+
+            Me.Cursor = Cursors.Default
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Error loading main menu", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+End Class

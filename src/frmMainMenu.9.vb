@@ -1,0 +1,9 @@
+' Layout of the main menu on resize. Compiles once frmMainMenu.2.vb is in the build (resizeform).
+Partial Public Class frmMainMenu
+    Inherits System.Windows.Forms.Form
+
+    Private Sub frmMainMenu_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+        resizeform()
+    End Sub
+
+End Class
