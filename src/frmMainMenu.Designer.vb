@@ -137,9 +137,9 @@ Partial Class frmMainMenu
         'picDDlogo
         '
         Me.picDDlogo.Image = Global.Data_Demon.My.Resources.Resources.datademon
-        Me.picDDlogo.Location = New System.Drawing.Point(1205, 60)
+        Me.picDDlogo.Location = New System.Drawing.Point(1240, 60)
         Me.picDDlogo.Name = "picDDlogo"
-        Me.picDDlogo.Size = New System.Drawing.Size(150, 110)
+        Me.picDDlogo.Size = New System.Drawing.Size(140, 110)
         Me.picDDlogo.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.picDDlogo.TabIndex = 1
         Me.picDDlogo.TabStop = False
@@ -150,7 +150,7 @@ Partial Class frmMainMenu
         Me.lblWelcome.BackColor = System.Drawing.Color.Transparent
         Me.lblWelcome.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblWelcome.ForeColor = System.Drawing.Color.White
-        Me.lblWelcome.Location = New System.Drawing.Point(1175, 190)
+        Me.lblWelcome.Location = New System.Drawing.Point(1180, 190)
         Me.lblWelcome.Name = "lblWelcome"
         Me.lblWelcome.TabIndex = 2
         Me.lblWelcome.Text = "Welcome"
@@ -161,7 +161,7 @@ Partial Class frmMainMenu
         Me.lblCurrentUser.BackColor = System.Drawing.Color.Transparent
         Me.lblCurrentUser.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCurrentUser.ForeColor = System.Drawing.Color.White
-        Me.lblCurrentUser.Location = New System.Drawing.Point(1270, 190)
+        Me.lblCurrentUser.Location = New System.Drawing.Point(1300, 190)
         Me.lblCurrentUser.Name = "lblCurrentUser"
         Me.lblCurrentUser.TabIndex = 3
         Me.lblCurrentUser.Text = ""
@@ -172,7 +172,7 @@ Partial Class frmMainMenu
         Me.lblCurrentStation.BackColor = System.Drawing.Color.Transparent
         Me.lblCurrentStation.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCurrentStation.ForeColor = System.Drawing.Color.White
-        Me.lblCurrentStation.Location = New System.Drawing.Point(1175, 215)
+        Me.lblCurrentStation.Location = New System.Drawing.Point(1180, 215)
         Me.lblCurrentStation.Name = "lblCurrentStation"
         Me.lblCurrentStation.TabIndex = 4
         Me.lblCurrentStation.Text = ""
@@ -183,7 +183,7 @@ Partial Class frmMainMenu
         Me.lblLicensed.BackColor = System.Drawing.Color.Transparent
         Me.lblLicensed.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLicensed.ForeColor = System.Drawing.Color.White
-        Me.lblLicensed.Location = New System.Drawing.Point(1175, 240)
+        Me.lblLicensed.Location = New System.Drawing.Point(1180, 240)
         Me.lblLicensed.Name = "lblLicensed"
         Me.lblLicensed.TabIndex = 5
         Me.lblLicensed.Text = "Licensed to:"
@@ -675,7 +675,7 @@ Partial Class frmMainMenu
         Me.lblMessage.BackColor = System.Drawing.Color.Transparent
         Me.lblMessage.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblMessage.ForeColor = System.Drawing.Color.White
-        Me.lblMessage.Location = New System.Drawing.Point(1175, 580)
+        Me.lblMessage.Location = New System.Drawing.Point(1180, 580)
         Me.lblMessage.Name = "lblMessage"
         Me.lblMessage.TabIndex = 48
         Me.lblMessage.Text = "Messages"
@@ -684,7 +684,7 @@ Partial Class frmMainMenu
         '
         Me.MessageTextBox.BackColor = System.Drawing.Color.White
         Me.MessageTextBox.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MessageTextBox.Location = New System.Drawing.Point(1175, 602)
+        Me.MessageTextBox.Location = New System.Drawing.Point(1180, 602)
         Me.MessageTextBox.Multiline = True
         Me.MessageTextBox.Name = "MessageTextBox"
         Me.MessageTextBox.ReadOnly = True
@@ -694,7 +694,7 @@ Partial Class frmMainMenu
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(1175, 770)
+        Me.TextBox1.Location = New System.Drawing.Point(1180, 770)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(210, 20)
         Me.TextBox1.TabIndex = 50
@@ -755,7 +755,7 @@ Partial Class frmMainMenu
         Series1.Legend = "Legend1"
         Series1.Name = "Series1"
         Me.IncidenTotalsPieChart.Series.Add(Series1)
-        Me.IncidenTotalsPieChart.Size = New System.Drawing.Size(450, 300)
+        Me.IncidenTotalsPieChart.Size = New System.Drawing.Size(420, 300)
         Me.IncidenTotalsPieChart.TabIndex = 55
         Title1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Title1.Name = "Title1"
@@ -769,14 +769,14 @@ Partial Class frmMainMenu
         Me.IncidentPercentagePieChart.ChartAreas.Add(ChartArea2)
         Legend2.Name = "Legend1"
         Me.IncidentPercentagePieChart.Legends.Add(Legend2)
-        Me.IncidentPercentagePieChart.Location = New System.Drawing.Point(780, 95)
+        Me.IncidentPercentagePieChart.Location = New System.Drawing.Point(750, 95)
         Me.IncidentPercentagePieChart.Name = "IncidentPercentagePieChart"
         Series2.ChartArea = "ChartArea1"
         Series2.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Pie
         Series2.Legend = "Legend1"
         Series2.Name = "Series1"
         Me.IncidentPercentagePieChart.Series.Add(Series2)
-        Me.IncidentPercentagePieChart.Size = New System.Drawing.Size(450, 300)
+        Me.IncidentPercentagePieChart.Size = New System.Drawing.Size(420, 300)
         Me.IncidentPercentagePieChart.TabIndex = 56
         Title2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Title2.Name = "Title1"
@@ -796,7 +796,7 @@ Partial Class frmMainMenu
         Series3.IsValueShownAsLabel = True
         Series3.Name = "Series1"
         Me.IncidentCountByMonthChart.Series.Add(Series3)
-        Me.IncidentCountByMonthChart.Size = New System.Drawing.Size(560, 260)
+        Me.IncidentCountByMonthChart.Size = New System.Drawing.Size(520, 260)
         Me.IncidentCountByMonthChart.TabIndex = 57
         Title3.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Title3.Name = "Title1"
@@ -816,7 +816,7 @@ Partial Class frmMainMenu
         Series4.IsValueShownAsLabel = True
         Series4.Name = "Series1"
         Me.IncidentCountByYearChart.Series.Add(Series4)
-        Me.IncidentCountByYearChart.Size = New System.Drawing.Size(910, 210)
+        Me.IncidentCountByYearChart.Size = New System.Drawing.Size(850, 210)
         Me.IncidentCountByYearChart.TabIndex = 58
         Title4.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Title4.Name = "Title1"
@@ -827,10 +827,10 @@ Partial Class frmMainMenu
         '
         Me.Panel1.BackColor = System.Drawing.Color.Black
         Me.Panel1.Controls.Add(Me.MutualAidDataGridView)
-        Me.Panel1.Location = New System.Drawing.Point(890, 405)
+        Me.Panel1.Location = New System.Drawing.Point(850, 405)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Padding = New System.Windows.Forms.Padding(2)
-        Me.Panel1.Size = New System.Drawing.Size(340, 260)
+        Me.Panel1.Size = New System.Drawing.Size(320, 260)
         Me.Panel1.TabIndex = 59
         '
         'MutualAidDataGridView
@@ -848,7 +848,7 @@ Partial Class frmMainMenu
         Me.MutualAidDataGridView.ReadOnly = True
         Me.MutualAidDataGridView.RowHeadersVisible = False
         Me.MutualAidDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.MutualAidDataGridView.Size = New System.Drawing.Size(336, 256)
+        Me.MutualAidDataGridView.Size = New System.Drawing.Size(316, 256)
         Me.MutualAidDataGridView.TabIndex = 60
         '
         'Department
@@ -885,7 +885,7 @@ Partial Class frmMainMenu
         '
         Me.ProgressBar1.Location = New System.Drawing.Point(320, 892)
         Me.ProgressBar1.Name = "ProgressBar1"
-        Me.ProgressBar1.Size = New System.Drawing.Size(910, 18)
+        Me.ProgressBar1.Size = New System.Drawing.Size(850, 18)
         Me.ProgressBar1.TabIndex = 61
         Me.ProgressBar1.Visible = False
         '

@@ -82,7 +82,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 If Not String.IsNullOrEmpty(t.Text) Then
                     Dim f As Font = If(t.Font, Font)
                     Dim sz As SizeF = g.MeasureString(t.Text, f, area.Width)
-                    Using b As New SolidBrush(t.ForeColor)
+                    Using b As New SolidBrush(Color.Black)
                         g.DrawString(t.Text, f, b, New RectangleF(area.X, area.Y, area.Width, sz.Height), New StringFormat With {.Alignment = StringAlignment.Center})
                     End Using
                     area.Y += CInt(Math.Ceiling(sz.Height)) + 2
@@ -213,11 +213,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             _points = New DataPointCollection(Me)
         End Sub
 
-        Public Sub New(name As String)
-            Me.New()
-            Me.Name = name
-        End Sub
-
         Friend Property Owner As Chart
         Public Property Name As String = String.Empty
         Public Property ChartType As SeriesChartType = SeriesChartType.Column
@@ -240,7 +235,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         ' Keywords the files use: #VALX, #VALY and #PERCENT{P0}.
         Friend Function FormatLabel(p As DataPoint, total As Double) As String
-            Dim text As String = If(Not String.IsNullOrEmpty(p.Label), p.Label, Label)
+            Dim text As String = Label
             If String.IsNullOrEmpty(text) Then text = "#VALY"
             Return Expand(text, p, total)
         End Function
@@ -304,8 +299,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property XValue As Double
         Public Property YValues As Double() = {0}
         Public Property AxisLabel As String = String.Empty
-        Public Property Label As String = String.Empty
-
         Public Property Color As Color
             Get
                 Return _color
@@ -324,13 +317,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class ChartArea
-        Public Sub New()
-        End Sub
-
-        Public Sub New(name As String)
-            Me.Name = name
-        End Sub
-
         Public Property Name As String = String.Empty
         Public ReadOnly Property AxisX As New Axis()
     End Class
@@ -346,27 +332,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class Title
-        Public Sub New()
-        End Sub
-
-        Public Sub New(text As String)
-            Me.Text = text
-        End Sub
-
         Public Property Name As String = String.Empty
         Public Property Text As String = String.Empty
         Public Property Font As Font
-        Public Property ForeColor As Color = Color.Black
     End Class
 
     Public Class Legend
-        Public Sub New()
-        End Sub
-
-        Public Sub New(name As String)
-            Me.Name = name
-        End Sub
-
         Public Property Name As String = String.Empty
     End Class
 
