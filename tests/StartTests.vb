@@ -16,3 +16,32 @@ Public Class StartTests
         End Using
     End Sub
 End Class
+
+Public Class LoginTests
+
+    <Fact>
+    Public Sub LoginOpensTheMainMenuWithTheUsersRightsAndRefusesAWrongPassword()
+        Dim customer = Db.NewCustomer()
+        Db.BehindLicence(customer)
+        Db.Exec("INSERT INTO Users (Customers_CustomerID, UserName, Password, MembersButtonEnabled, MembersButtonEdit, ScbaButtonEnabled) VALUES (@p0, 'chief', 'not this one', 1, 1, 0)", customer)
+        Dim login = Data_Demon.My.MyProject.Forms.frmLogin
+        Using watcher As New DialogWatcher()
+            login.UserNameComboBox.Text = "chief"
+            login.txtPassword.Text = "Engine-7"
+            login.login()
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Incorrect username or password"))
+            Assert.False(Data_Demon.My.MyProject.Forms.frmMainMenu.Visible)
+
+            'Store the password as login() compares it, then log in again.
+            Db.Exec("UPDATE Users SET Password = @p0 WHERE Customers_CustomerID = @p1", login.myPassword, customer)
+            login.txtPassword.Text = "Engine-7"
+            login.login()
+            Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
+            Assert.True(menu.Visible)
+            Assert.True(login.MembersButtonEdit)
+            Assert.False(login.ScbaButtonEnabled)
+            Assert.NotNull(Db.Scalar("SELECT LastLogin FROM Users WHERE Customers_CustomerID = @p0", customer))
+            menu.Close()
+        End Using
+    End Sub
+End Class

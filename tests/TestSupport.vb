@@ -32,7 +32,7 @@ Public Module Db
     Public Function NewCustomer(Optional fdid As String = "12345") As Integer
         Exec("INSERT INTO Customers (FDID, Active, Suspended, ImporterName) VALUES (@p0, 1, 0, '')", fdid)
         Dim id As Integer = CInt(Scalar("SELECT MAX(CustomerID) FROM Customers"))
-        Exec("INSERT INTO FireStation (Customers_CustomerID, FDID, State, Station, AutologoutTime) VALUES (@p0, @p1, 'NY', 'Test Station', '20')", id, fdid)
+        Exec("INSERT INTO FireStation (Customers_CustomerID, FDID, State, Station) VALUES (@p0, @p1, 'NY', 'Test Station')", id, fdid)
         Return id
     End Function
 

@@ -1,0 +1,33 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+'Typed DataSet and TableAdapters (issue "Typed DataSet..."): every adapter's SELECT queries run against src/schema.sql.
+Public Class TableAdapterTests
+
+    <Fact>
+    Public Sub EverySelectQueryRunsAgainstTheSchema()
+        Dim failures As New List(Of String)
+        Dim adapters = GetType(Data_Demon.DataDemonDataSet).Assembly.GetTypes().
+            Where(Function(t) t.Namespace = "Data_Demon.DataDemonDataSetTableAdapters" AndAlso t.Name.EndsWith("TableAdapter")).ToList()
+        Assert.NotEmpty(adapters)
+        Using conn As New MySqlConnection(Db.ConnectionString)
+            conn.Open()
+            For Each t In adapters
+                Dim adapter = Activator.CreateInstance(t)
+                Dim commands = CType(t.GetProperty("CommandCollection", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(adapter), MySqlCommand())
+                For Each cmd In commands.Where(Function(c) c.CommandText.TrimStart().StartsWith("SELECT", StringComparison.OrdinalIgnoreCase))
+                    cmd.Connection = conn
+                    For Each p As MySqlParameter In cmd.Parameters
+                        p.Value = DBNull.Value
+                    Next
+                    Try
+                        cmd.ExecuteReader().Close()
+                    Catch ex As MySqlException
+                        failures.Add(t.Name & ": " & ex.Message)
+                    End Try
+                Next
+            Next
+        End Using
+        Assert.Empty(failures)
+    End Sub
+End Class
