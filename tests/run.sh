@@ -2,7 +2,7 @@
 # Builds the program and its tests, then runs the xunit tests under Mono inside Xvfb against the local MariaDB.
 set -uo pipefail
 cd "$(dirname "$0")/.."
-dotnet build tests/DataDemon.Tests.vbproj -v q -nologo || exit 1
+dotnet build tests/DataDemon.Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
 out=tests/bin/Debug/net48
 MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/DataDemon.Tests.dll" -noshadow -xml "$out/results.xml"
