@@ -86,7 +86,7 @@ Namespace MailBee
                     If ch = ControlChars.Lf Then _atLineStart = True
                 Next
                 Try
-                    File.AppendAllText(Filename, sb.ToString, Encoding.UTF8)
+                    File.AppendAllText(Filename, sb.ToString, New UTF8Encoding(False))
                 Catch ex As IOException
                 Catch ex As UnauthorizedAccessException
                 End Try
