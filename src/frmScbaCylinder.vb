@@ -511,7 +511,7 @@ Public Class frmScbaCylinder
         End Try
     End Sub
 
-    Private Sub PicAddMaintenance_Mouse_Enter(sender As Object, e As EventArgs)
+    Private Sub PicAddMaintenance_Mouse_Enter(sender As Object, e As EventArgs) Handles PicAddMaintenance.MouseEnter
         Try
             PicSave.BorderStyle = BorderStyle.None
             PicAdd.BorderStyle = BorderStyle.None
@@ -524,7 +524,7 @@ Public Class frmScbaCylinder
         End Try
     End Sub
 
-    Private Sub PicPicDeleteMaintenance_Mouse_Enter(sender As Object, e As EventArgs)
+    Private Sub PicPicDeleteMaintenance_Mouse_Enter(sender As Object, e As EventArgs) Handles PicDeleteMaintenance.MouseEnter
         Try
             PicSave.BorderStyle = BorderStyle.None
             PicAdd.BorderStyle = BorderStyle.None
@@ -536,7 +536,7 @@ Public Class frmScbaCylinder
         Catch
         End Try
     End Sub
-    Private Sub PicPicPrintMaintenance_Mouse_Enter(sender As Object, e As EventArgs)
+    Private Sub PicPicPrintMaintenance_Mouse_Enter(sender As Object, e As EventArgs) Handles PicPrintMaintenance.MouseEnter
         Try
             PicSave.BorderStyle = BorderStyle.None
             PicAdd.BorderStyle = BorderStyle.None
