@@ -1,0 +1,172 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmTruckChecksByMonthReportViewer
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmTruckChecksByMonthReportViewer))
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.RefreshButton = New System.Windows.Forms.Button()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.EndDateTimePicker = New System.Windows.Forms.DateTimePicker()
+        Me.StartDateTimePicker = New System.Windows.Forms.DateTimePicker()
+        Me.lblSelect = New System.Windows.Forms.Label()
+        Me.DataDemonDataSet = New Data_Demon.DataDemonDataSet()
+        Me.CompletedEquipmentCkecklistReportBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.CompletedEquipmentCkecklistReportTableAdapter = New Data_Demon.DataDemonDataSetTableAdapters.CompletedEquipmentCkecklistReportTableAdapter()
+        CType(Me.DataDemonDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CompletedEquipmentCkecklistReportBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "DataSet1"
+        ReportDataSource1.Value = Me.CompletedEquipmentCkecklistReportBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "Data_Demon.rptTruckChecksByMonth.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.ServerReport.BearerToken = Nothing
+        Me.ReportViewer1.Size = New System.Drawing.Size(1382, 558)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'RefreshButton
+        '
+        Me.RefreshButton.Location = New System.Drawing.Point(1271, 1)
+        Me.RefreshButton.Name = "RefreshButton"
+        Me.RefreshButton.Size = New System.Drawing.Size(105, 23)
+        Me.RefreshButton.TabIndex = 20
+        Me.RefreshButton.Text = "Get Report"
+        Me.RefreshButton.UseVisualStyleBackColor = True
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.SystemColors.Control
+        Me.Label2.Location = New System.Drawing.Point(1098, 4)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(64, 16)
+        Me.Label2.TabIndex = 19
+        Me.Label2.Text = "End Date:"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.SystemColors.Control
+        Me.Label1.Location = New System.Drawing.Point(916, 4)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(71, 16)
+        Me.Label1.TabIndex = 18
+        Me.Label1.Text = "Start Date:"
+        '
+        'EndDateTimePicker
+        '
+        Me.EndDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.EndDateTimePicker.Location = New System.Drawing.Point(1166, 2)
+        Me.EndDateTimePicker.MaxDate = New Date(2099, 12, 31, 0, 0, 0, 0)
+        Me.EndDateTimePicker.MinDate = New Date(1901, 1, 1, 0, 0, 0, 0)
+        Me.EndDateTimePicker.Name = "EndDateTimePicker"
+        Me.EndDateTimePicker.Size = New System.Drawing.Size(97, 23)
+        Me.EndDateTimePicker.TabIndex = 17
+        Me.EndDateTimePicker.TabStop = False
+        Me.EndDateTimePicker.Value = New Date(2000, 12, 31, 0, 0, 0, 0)
+        '
+        'StartDateTimePicker
+        '
+        Me.StartDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.StartDateTimePicker.Location = New System.Drawing.Point(991, 2)
+        Me.StartDateTimePicker.MaxDate = New Date(2099, 12, 31, 0, 0, 0, 0)
+        Me.StartDateTimePicker.MinDate = New Date(1901, 1, 1, 0, 0, 0, 0)
+        Me.StartDateTimePicker.Name = "StartDateTimePicker"
+        Me.StartDateTimePicker.Size = New System.Drawing.Size(97, 23)
+        Me.StartDateTimePicker.TabIndex = 16
+        Me.StartDateTimePicker.TabStop = False
+        Me.StartDateTimePicker.Value = New Date(2000, 1, 1, 0, 0, 0, 0)
+        '
+        'lblSelect
+        '
+        Me.lblSelect.AutoSize = True
+        Me.lblSelect.BackColor = System.Drawing.SystemColors.Window
+        Me.lblSelect.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSelect.ForeColor = System.Drawing.Color.Red
+        Me.lblSelect.Location = New System.Drawing.Point(404, 153)
+        Me.lblSelect.Name = "lblSelect"
+        Me.lblSelect.Size = New System.Drawing.Size(390, 23)
+        Me.lblSelect.TabIndex = 21
+        Me.lblSelect.Text = "Select start and end dates to generate report"
+        Me.lblSelect.Visible = False
+        '
+        'DataDemonDataSet
+        '
+        Me.DataDemonDataSet.DataSetName = "DataDemonDataSet"
+        Me.DataDemonDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'CompletedEquipmentCkecklistReportBindingSource
+        '
+        Me.CompletedEquipmentCkecklistReportBindingSource.DataMember = "CompletedEquipmentCkecklistReport"
+        Me.CompletedEquipmentCkecklistReportBindingSource.DataSource = Me.DataDemonDataSet
+        '
+        'CompletedEquipmentCkecklistReportTableAdapter
+        '
+        Me.CompletedEquipmentCkecklistReportTableAdapter.ClearBeforeFill = True
+        '
+        'frmTruckChecksByMonthReportViewer
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1382, 558)
+        Me.Controls.Add(Me.lblSelect)
+        Me.Controls.Add(Me.RefreshButton)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.EndDateTimePicker)
+        Me.Controls.Add(Me.StartDateTimePicker)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmTruckChecksByMonthReportViewer"
+        Me.Text = "Truck Checks"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.DataDemonDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CompletedEquipmentCkecklistReportBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents RefreshButton As Button
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents EndDateTimePicker As DateTimePicker
+    Friend WithEvents StartDateTimePicker As DateTimePicker
+    Friend WithEvents lblSelect As Label
+    Friend WithEvents DataDemonDataSet As DataDemonDataSet
+    Friend WithEvents CompletedEquipmentCkecklistReportBindingSource As BindingSource
+    Friend WithEvents CompletedEquipmentCkecklistReportTableAdapter As DataDemonDataSetTableAdapters.CompletedEquipmentCkecklistReportTableAdapter
+End Class

@@ -1,0 +1,173 @@
+Imports Microsoft.Reporting.WinForms
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' Apparatus one member drove (as driver) between enroute and clear, in the chosen dates.
+''' </summary>
+Public Class frmVehicleOperationReportViewer
+
+    Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
+    Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
+    Dim GlobalMemberID As String = String.Empty
+    Dim IDNumber As String = String.Empty
+    Dim MouseScroll As Boolean = True
+
+    Private Sub frmVehicleOperationReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            ' The prompt stays visible until a report has been generated.
+            lblSelect.Visible = True
+            SetDefaultDates()
+            Load_Members()
+        Catch
+        End Try
+    End Sub
+
+    Private Sub SetDefaultDates()
+        Try
+            ' January 1 through December 31 of the current year, parsed with the current culture.
+            Dim CurrentDate As Date = Now.Date
+            Dim SelectedYear As String = CurrentDate.ToString("yyyy")
+            Dim Start_Date As Date = Convert.ToDateTime("1/1/" & SelectedYear)
+            Dim End_Date As Date = Convert.ToDateTime("12/31/" & SelectedYear)
+            StartDateTimePicker.Value = Start_Date
+            EndDateTimePicker.Value = End_Date
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Date Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub RefreshButton_Click(sender As Object, e As EventArgs) Handles RefreshButton.Click
+        Try
+            ' Combo items are "IDNumber  LastName, FirstName MI", so the ID is the text before the first space.
+            If MemberComboBox.Text.Length > 4 And MemberComboBox.Text.Contains(" ") Then
+                IDNumber = Mid(MemberComboBox.Text, 1, MemberComboBox.Text.IndexOf(" "))
+                Call LookUpGlobalMemberIdNumber()
+
+                lblSelect.Visible = True
+                lblSelect.Text = "Please Wait...  Generating Report"
+                ' Repaints now so the wait message shows before the fill blocks the UI thread.
+                Refresh()
+
+                Dim StationParameter As New ReportParameter("StationParameter", frmMainMenu.lblCurrentStation.Text)
+                Dim StartDateParameter As New ReportParameter("StartDateParameter", StartDateTimePicker.Value)
+                Dim EndDateParameter As New ReportParameter("EndDateParameter", EndDateTimePicker.Value)
+                ' 00:00:00 on the start date and 23:59:59 on the end date keep both whole days.
+                Dim Sdate As Date = StartDateTimePicker.Value.ToString("yyyy-MM-dd") + " 00:00:00"
+                Dim EDate As Date = EndDateTimePicker.Value.ToString("yyyy-MM-dd") + " 23:59:59"
+
+                ReportViewer1.LocalReport.SetParameters(StationParameter)
+                ReportViewer1.LocalReport.SetParameters(StartDateParameter)
+                ReportViewer1.LocalReport.SetParameters(EndDateParameter)
+                Dim MemberNameParameter As New ReportParameter("MemberNameParameter", MemberComboBox.Text)
+                ReportViewer1.LocalReport.SetParameters(MemberNameParameter)
+
+                Vehicle_Operation_ReportTableAdapter.Fill(DataDemonDataSet.Vehicle_Operation_Report, GlobalCustomerID, GlobalMemberID, Sdate, EDate)
+
+                ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
+                ReportViewer1.ZoomMode = ZoomMode.Percent
+                ReportViewer1.ZoomPercent = 100
+                ReportViewer1.RefreshReport()
+
+                lblSelect.Visible = False
+                ' Resets the text for the next time the label is shown.
+                lblSelect.Text = "Select start and end dates to generate report"
+            Else
+                MessageBox.Show("You must select a member!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub LookUpGlobalMemberIdNumber()
+        Try
+
+            Dim SearchMySQLDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            SearchMySQLDatabaseConnection.Open()
+
+            Dim SearchMySqlString = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
+
+            Dim SearchMySQLCommand As New MySqlCommand(SearchMySqlString, SearchMySQLDatabaseConnection)
+            SearchMySQLCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SearchMySQLCommand.Parameters.AddWithValue("@IDNumber", IDNumber)
+
+            Dim SearchMySQLReader As MySqlDataReader = SearchMySQLCommand.ExecuteReader(CommandBehavior.CloseConnection)
+
+            If SearchMySQLReader.HasRows = True Then
+                While SearchMySQLReader.Read
+                    GlobalMemberID = SearchMySQLReader("MemberID").ToString
+                End While
+            End If
+            SearchMySQLReader.Close()
+            SearchMySQLDatabaseConnection.Close()
+            SearchMySQLCommand.Dispose()
+            SearchMySQLDatabaseConnection.Dispose()
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Looking up member ID number", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Public Sub Load_Members()
+        Try
+            Dim MySTATION_NUMBER As String = Nothing
+            Dim MyFIRST_NAME As String = Nothing
+            Dim MyLAST_NAME As String = Nothing
+            Dim MyMI As String = Nothing
+
+            MemberComboBox.Items.Clear()
+
+            Dim MyMySqlConnection2 = New MySqlConnection(MysqlDatabaseConnectionString)
+            MyMySqlConnection2.Open()
+            Dim MyMySqlQuery = "SELECT IDNumber, LastName, FirstName, MI FROM MemberInformation WHERE Customers_CustomerID = @CustomerID " & " AND (Status = 'ACTIVE' OR Status = 'INACTIVE' OR Status = 'PROBATIONARY' OR Status = 'SOCIAL' OR Status = 'ASSOCIATE' OR Status = 'CAREER'  OR Status = 'SUPPORT STAFF') " & "ORDER BY LastName"
+
+            Dim MyMySqlCommand2 As New MySqlCommand(MyMySqlQuery, MyMySqlConnection2)
+            MyMySqlCommand2.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            Dim MyMySqlDataReader2 As MySqlDataReader = MyMySqlCommand2.ExecuteReader(CommandBehavior.CloseConnection)
+
+            If MyMySqlDataReader2.HasRows = True Then
+                While MyMySqlDataReader2.Read
+                    MySTATION_NUMBER = MyMySqlDataReader2("IDNumber").ToString
+                    MyLAST_NAME = MyMySqlDataReader2("LastName").ToString
+                    MyFIRST_NAME = MyMySqlDataReader2("FirstName").ToString
+                    MyMI = MyMySqlDataReader2("MI").ToString
+                    ' Same layout as frmEventAttendanceReportViewer: the ID is the text before the first space.
+                    MemberComboBox.Items.Add(MySTATION_NUMBER & "  " & MyLAST_NAME & ", " & MyFIRST_NAME & " " & MyMI)
+                End While
+            End If
+            MyMySqlDataReader2.Close()
+            MyMySqlConnection2.Close()
+            MyMySqlCommand2.Dispose()
+            MyMySqlConnection2.Dispose()
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Loading Members", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub ReportViewer_MouseWheel(sender As Object, e As MouseEventArgs) Handles Me.MouseWheel
+        MouseScroll = True
+    End Sub
+
+    Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
+        Try
+            ' The first page change after each wheel event is cancelled once.
+            If MouseScroll = True Then
+                MouseScroll = False
+                e.Cancel = True
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub frm_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosed
+        Try
+            ' Restores the selector form's cursor when this viewer closes.
+            frmReportSelectorTree.Cursor = Cursors.Default
+        Catch
+        End Try
+        MyBase.Dispose()
+    End Sub
+
+End Class
