@@ -1,0 +1,357 @@
+Imports System.IO
+
+'Reports (issues 17, 18, 19): each report is opened from its leaf in frmReportSelectorTree, as the main menu's
+'Reports tile opens the selector, on a department seeded with members, events, incidents, logs and equipment.
+Public Class ReportsTests
+
+    Private Shared ReadOnly Y As Integer = 2024
+
+    'Three members, three 2024 drills/meetings/training and one 2023 drill, two 2024 incidents (a structure fire and an EMS call).
+    Private Shared Function Seed() As Integer
+        Dim c = Db.NewCustomer()
+        Db.BehindLicence(c)
+        For Each m In {({"101", "Adams", "Amy"}), ({"102", "Baker", "Bob"}), ({"103", "Clark", "Cy"})}
+            Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, MI, Status, EmergencyContact) VALUES (@p0, @p1, @p2, @p3, '', 'ACTIVE', @p4)", c, m(0), m(1), m(2), "Contact of " & m(1))
+        Next
+        AddEvent(c, "Drills", "2024-03-05", "Pump ops", 1, False, {"101", "102"}, 2)
+        AddEvent(c, "Drills", "2024-04-02", "Ladders", 1, True, {"101"}, 2)
+        AddEvent(c, "Monthly Meeting", "2024-03-10", "March meeting", 1, False, {"102", "103"}, 1)
+        AddEvent(c, "Training", "2024-05-01", "Firefighter I", 3, True, {"101"}, 3)
+        AddEvent(c, "Drills", "2023-12-20", "Old drill", 1, False, {"103"}, 2)
+        AddIncident(c, "2024-03-07 14:00:00", "STRUCTURE FIRE", "FIRE||STRUCTURE_FIRE||RESIDENTIAL_SINGLE", {({"101", "E1", "Driver"}), ({"102", "E1", "Firefighter"})})
+        AddIncident(c, "2024-06-01 09:00:00", "EMS CALL", "MEDICAL||ILLNESS||OTHER", {({"101", "POV", "Firefighter"})})
+        Return c
+    End Function
+
+    Private Shared Function MemberId(c As Integer, idNumber As String) As Integer
+        Return CInt(Db.Scalar("SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = @p1", c, idNumber))
+    End Function
+
+    Private Shared Sub AddEvent(c As Integer, type As String, day As String, description As String, points As Decimal, iso As Boolean, members As String(), hours As Decimal)
+        Db.Exec("INSERT INTO Attendance (Customers_CustomerID, EventType, EventDate, Description, LosapPoints, ISOCredit, FundraiserCredit, DrillLength, OSHAFireSceneSafety) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0, @p6, 1)", c, type, day, description, points, iso, hours)
+        Dim eventId = CInt(Db.Scalar("SELECT MAX(EventID) FROM Attendance"))
+        For Each m In members
+            Db.Exec("INSERT INTO AttendanceLink (Customers_CustomerID, Attendance_EventID, MemberInformation_MemberID, IDNumber, CreditHours) VALUES (@p0, @p1, @p2, @p3, @p4)", c, eventId, MemberId(c, m), m, hours)
+        Next
+    End Sub
+
+    Private Shared Sub AddIncident(c As Integer, dispatched As String, nature As String, type As String, crew As String()())
+        Db.Exec("INSERT INTO NERIS_core_mod_incident (Customers_CustomerID, DispatchDate, Nature, incident_final_type, incident_internal_id, AttendancePoints) VALUES (@p0, @p1, @p2, @p3, @p2, 1)", c, dispatched, nature, type)
+        Dim incidentId = CInt(Db.Scalar("SELECT MAX(IncidentID) FROM NERIS_core_mod_incident"))
+        Db.Exec("INSERT INTO NERIS_mod_civic_location (Customers_CustomerID, Incident_IncidentID, sn_street_name) VALUES (@p0, @p1, 'Main')", c, incidentId)
+        For Each m In crew
+            Db.Exec("INSERT INTO IncidentAttendance (Customers_CustomerID, NERIS_core_mod_incident_IncidentID, MemberInformation_MemberID, IdNumber, ApparatusName, Position) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)", c, incidentId, MemberId(c, m(0)), m(0), m(1), m(2))
+        Next
+    End Sub
+
+    'Clicks the leaf in the report selector; while the viewer's dialog is up, sets the dates (and the member or
+    'other choice when the viewer asks for one), presses Get Report and keeps what the report shows.
+    Private Shared Function Report(leafText As String, Optional year As Integer = 2024, Optional member As String = Nothing, Optional choice As String = Nothing) As String()
+        Dim tree = Data_Demon.My.MyProject.Forms.frmReportSelectorTree
+        Dim lines As String() = Nothing
+        Dim viewerSeen As String = Nothing
+        Dim pending As Boolean = True
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick,
+            Sub()
+                If Not pending Then Return
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If f IsNot tree AndAlso f.Visible AndAlso f.Modal AndAlso f.Controls.Find("ReportViewer1", True).Length > 0 Then
+                        pending = False
+                        viewerSeen = f.GetType().Name
+                        Dim start = f.Controls.Find("StartDateTimePicker", True)
+                        If start.Length > 0 Then
+                            CType(start(0), DateTimePicker).Value = New Date(year, 1, 1)
+                            CType(f.Controls.Find("EndDateTimePicker", True)(0), DateTimePicker).Value = New Date(year, 12, 31)
+                            If member IsNot Nothing Then
+                                Dim combo = CType(f.Controls.Find("MemberComboBox", True)(0), ComboBox)
+                                combo.Text = combo.Items.Cast(Of String).First(Function(s) s.StartsWith(member & " "))
+                            End If
+                            If choice IsNot Nothing Then CType(f.Controls.Find("ChoiceComboBox", True)(0), ComboBox).Text = choice
+                            CType(f.Controls.Find("RefreshButton", True)(0), Button).PerformClick()
+                        End If
+                        lines = CType(f.Controls.Find("ReportViewer1", True)(0), Microsoft.Reporting.WinForms.ReportViewer).RenderedLines
+                        f.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        t.Start()
+        tree.Show()
+        Dim leaf = AllNodes(tree.ReportSeletorTreeView.Nodes).First(Function(n) n.Text = leafText)
+        tree.ReportSeletorTreeView.SelectedNode = leaf
+        t.Stop()
+        tree.Close()
+        Assert.True(lines IsNot Nothing, "no viewer opened for " & leafText)
+        Return lines
+    End Function
+
+    Private Shared Function AllNodes(nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+        Return nodes.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
+    End Function
+
+    'The data rows listed under the first data source (the stand-in prints a header line, the column names, then the rows).
+    Private Shared Function DataRows(lines As String()) As String()
+        Dim first = Array.FindIndex(lines, Function(l) l.StartsWith("Data source "))
+        Dim count = CInt(System.Text.RegularExpressions.Regex.Match(lines(first), "\((\d+) rows\)").Groups(1).Value)
+        Return lines.Skip(first + 2).Take(count).ToArray()
+    End Function
+
+    Private Shared Function Cell(lines As String(), row As String, column As String) As String
+        Dim header = lines(Array.FindIndex(lines, Function(l) l.StartsWith("Data source ")) + 1).Split({" | "}, StringSplitOptions.None)
+        Return row.Split({" | "}, StringSplitOptions.None)(Array.IndexOf(header, column))
+    End Function
+
+    ' ---- Members (issue 17)
+
+    <Fact>
+    Public Sub MemberPointsListsEachMembersEventsAndIncidentsInTheDates()
+        Dim c = Seed()
+        Using watcher As New DialogWatcher()
+            Dim lines = Report("Member Points")
+            Dim adams = DataRows(lines).Where(Function(r) r.Contains("Adams")).ToArray()
+            'Two drills, the training and two incidents in 2024, plus the empty row every listed member gets.
+            Assert.Equal(6, adams.Length)
+            Assert.Equal(2, adams.Count(Function(r) Cell(lines, r, "Activity") = "Incidents"))
+            Assert.DoesNotContain(DataRows(lines), Function(r) r.Contains("Old drill"))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmergencyContactsListEveryMemberAndVehicleOperationOnlyTheDriversRuns()
+        Dim c = Seed()
+        Using watcher As New DialogWatcher()
+            Dim contacts = Report("Emergency Contact Information")
+            Assert.Equal(3, DataRows(contacts).Length)
+            Assert.Contains(DataRows(contacts), Function(r) r.Contains("Contact of Baker"))
+
+            Dim incidentId = CInt(Db.Scalar("SELECT MIN(IncidentID) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", c))
+            Db.Exec("INSERT INTO NERIS_mod_unit_response (Customers_CustomerID, Incident_IncidentID, unit_id_reported, time_enroute_to_scene, time_unit_clear) VALUES (@p0, @p1, 'E1', '2024-03-07 14:02:00', '2024-03-07 15:30:00')", c, incidentId)
+            Assert.Single(DataRows(Report("Vehicle Operation Hours", member:="101")))
+            Assert.Empty(DataRows(Report("Vehicle Operation Hours", member:="102")))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    ' ---- Education (issue 17)
+
+    <Fact>
+    Public Sub CourseCompletionListsTheCoursesCompletedInTheDates()
+        Dim c = Seed()
+        Db.Exec("INSERT INTO Training (Customers_CustomerID, MemberInformation_MemberID, IDNumber, CourseName, HoursOfTraining, CompletionDate) VALUES (@p0, @p1, '101', 'Hazmat Ops', 8, '2024-02-01'), (@p0, @p2, '102', 'EMT', 120, '2024-09-01'), (@p0, @p2, '102', 'CPR', 4, '2023-09-01')", c, MemberId(c, "101"), MemberId(c, "102"))
+        Using watcher As New DialogWatcher()
+            Dim rows = DataRows(Report("List of members with course completion"))
+            Assert.Equal(2, rows.Length)
+            Assert.DoesNotContain(rows, Function(r) r.Contains("CPR"))
+        End Using
+    End Sub
+
+    ' ---- ISO (issue 17)
+
+    <Fact>
+    Public Sub IsoDrillHoursKeepOnlyIsoDrillsAndStructureFirePersonnelOnlyItsResponders()
+        Dim c = Seed()
+        Using watcher As New DialogWatcher()
+            Dim drills = DataRows(Report("Drill Hours"))
+            Assert.Single(drills)
+            Assert.Contains("Ladders", drills(0))
+            Dim training = DataRows(Report("Training Hours"))
+            Assert.Single(training)
+            Assert.Contains("Firefighter I", training(0))
+
+            Dim lines = Report("Structure Fire Personnel Response")
+            Assert.Single(DataRows(lines))
+            Dim responders = lines.SkipWhile(Function(l) Not l.StartsWith("Data source DataSet2")).Skip(2).ToArray()
+            Assert.Equal(2, responders.Length)
+            Assert.True(responders.All(Function(r) r.Contains("STRUCTURE FIRE")))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    ' ---- LOSAP (issue 17)
+
+    <Fact>
+    Public Sub LosapCapsEachActivityAtTheDepartmentsMaximumCredit()
+        Dim c = Seed()
+        Db.Exec("INSERT INTO MaxLosapCredit (Customers_CustomerID, Drills, Meetings, Training, Fire) VALUES (@p0, 1, 20, 25, 50)", c)
+        Using watcher As New DialogWatcher()
+            Dim lines = Report("LOSAP Report")
+            Dim adamsDrills = DataRows(lines).Single(Function(r) r.Contains("Adams") AndAlso Cell(lines, r, "Activity") = "Drills")
+            Assert.Equal(2D, CDec(Cell(lines, adamsDrills, "Points")))
+            Assert.Equal(1D, CDec(Cell(lines, adamsDrills, "Limit")))
+            Assert.Equal(1D, CDec(Cell(lines, adamsDrills, "CappedPoints")))
+            'Under the limit the points stay as earned; the 2023 drill is outside the dates.
+            Dim bakerDrills = DataRows(lines).Single(Function(r) r.Contains("Baker") AndAlso Cell(lines, r, "Activity") = "Drills")
+            Assert.Equal(1D, CDec(Cell(lines, bakerDrills, "CappedPoints")))
+            Assert.DoesNotContain(DataRows(lines), Function(r) r.Contains("Clark") AndAlso Cell(lines, r, "Activity") = "Drills")
+            Dim adamsCalls = DataRows(lines).Single(Function(r) r.Contains("Adams") AndAlso Cell(lines, r, "Activity") = "Incidents")
+            Assert.Equal(2D, CDec(Cell(lines, adamsCalls, "CappedPoints")))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    ' ---- OSHA (issue 17)
+
+    <Fact>
+    Public Sub OshaReportListsTheSafetyTopicsOfEachAttendance()
+        Dim c = Seed()
+        Using watcher As New DialogWatcher()
+            Dim lines = Report("OSHA Report")
+            Assert.Equal(6, DataRows(lines).Length)
+            Assert.True(DataRows(lines).All(Function(r) CDec(Cell(lines, r, "OSHAFireSceneSafety")) = 1D))
+            Assert.Empty(DataRows(Report("OSHA Report", year:=2022)))
+        End Using
+    End Sub
+
+    ' ---- Attendance (issue 18)
+
+    <Fact>
+    Public Sub AttendeesListKeepsTheEventTypeOfItsLeafAndTheDates()
+        Dim c = Seed()
+        Using watcher As New DialogWatcher()
+            Dim meeting = DataRows(Report("List of members that attended a meeting"))
+            Assert.Equal(2, meeting.Length)
+            Assert.DoesNotContain(meeting, Function(r) r.Contains("Adams"))
+            Dim drills = DataRows(Report("List of members that attended a drill"))
+            Assert.Equal(3, drills.Length)
+            Assert.Equal(1, DataRows(Report("List of members that attended a drill", year:=2023)).Length)
+            Assert.Empty(DataRows(Report("List of members that attended a drill", year:=2022)))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DrillCompletionListsOnlyTheChosenDescription()
+        Dim c = Seed()
+        Db.Exec("INSERT INTO EventDescriptionList (Customers_CustomerID, EventDescription) VALUES (@p0, 'Pump ops'), (@p0, 'Ladders')", c)
+        Using watcher As New DialogWatcher()
+            Dim rows = DataRows(Report("List of members by drill completion", choice:="Pump ops"))
+            Assert.Equal(2, rows.Length)
+            Assert.True(rows.All(Function(r) r.Contains("Pump ops")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IncidentAttendanceByMemberAndPercentageCountTheIncidents()
+        Dim c = Seed()
+        Using watcher As New DialogWatcher()
+            Assert.Equal(2, DataRows(Report("List of incidents attended by a member", member:="101")).Length)
+            Assert.Single(DataRows(Report("List of incidents attended by a member", member:="102")))
+            Dim lines = Report("Incident attendance percentage")
+            Assert.Contains("IncidentCountParameter = 2", lines)
+            Assert.Equal(3, DataRows(lines).Length)
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    ' ---- Incidents (issue 19)
+
+    <Fact>
+    Public Sub IncidentListFilteredKeepsTheChosenDispatchInformation()
+        Dim c = Seed()
+        Db.Exec("INSERT INTO IncidentDescriptionList (Customers_CustomerID, IncidentDescription) VALUES (@p0, 'STRUCTURE FIRE'), (@p0, 'EMS CALL')", c)
+        Using watcher As New DialogWatcher()
+            Dim rows = DataRows(Report("Incident List Filtered", choice:="EMS CALL"))
+            Assert.Single(rows)
+            Assert.Contains("EMS CALL", rows(0))
+            Assert.Equal(2, DataRows(Report("Incident List Filtered")).Length)
+            Assert.Empty(DataRows(Report("Incident List Filtered", year:=2023)))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HiddenNfirsEntriesAreOnTheTreeAndKeepTheDates()
+        Dim c = Seed()
+        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, DispatchDateNFIRS, IncidentTypeNFIRS) VALUES (@p0, 2401, '2024-02-02', '111'), (@p0, 2309, '2023-02-02', '321')", c)
+        Using watcher As New DialogWatcher()
+            Dim rows = DataRows(Report("Incident Summary by NFIRS Type"))
+            Assert.Single(rows)
+            Assert.Contains("2401", rows(0))
+            Assert.Empty(DataRows(Report("Firefighter Casualty List")))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    ' ---- Apparatus (issue 19)
+
+    <Fact>
+    Public Sub CompletedAndScheduledMaintenanceFollowTheirOwnDates()
+        Dim c = Seed()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName) VALUES (@p0, 'Engine 1')", c)
+        Dim a = CInt(Db.Scalar("SELECT MAX(ApparatusID) FROM Apparatus"))
+        Db.Exec("INSERT INTO ApparatusMaint (Customers_CustomerID, Apparatus_ApparatusID, ScheduledDate, CompletedDate, MaintItem, Cost) VALUES (@p0, @p1, '2024-01-10', '2024-01-12', 'Oil change', 80), (@p0, @p1, '2024-11-01', NULL, 'Pump test', NULL), (@p0, @p1, '2023-05-01', '2023-05-02', 'Tires', 900)", c, a)
+        Using watcher As New DialogWatcher()
+            Dim completed = DataRows(Report("Completed Maintenance"))
+            Assert.Single(completed)
+            Assert.Contains("Oil change", completed(0))
+            Assert.Equal(2, DataRows(Report("Scheduled Maintenance")).Length)
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    ' ---- Logs (issue 19)
+
+    <Fact>
+    Public Sub FuelAndWaterLogsListTheEntriesInTheDates()
+        Dim c = Seed()
+        Db.Exec("INSERT INTO FuelUsage (Customers_CustomerID, FuelDate, Vehicle, Gallons, Member) VALUES (@p0, '2024-02-01', 'Engine 1', 30, 'Adams'), (@p0, '2024-07-01', 'Tanker 1', 45, 'Baker'), (@p0, '2023-07-01', 'Tanker 1', 10, 'Baker')", c)
+        Db.Exec("INSERT INTO WaterUsage (Customers_CustomerID, DateUsed, Vehicle, Gallons, Member) VALUES (@p0, '2024-12-31 18:00:00', 'Tanker 1', 3000, 'Clark')", c)
+        Using watcher As New DialogWatcher()
+            Assert.Equal(2, DataRows(Report("Fuel Useage Log")).Length)
+            'The whole end day counts.
+            Assert.Single(DataRows(Report("Water Useage Log")))
+            Assert.Empty(DataRows(Report("Water Useage Log", year:=2023)))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    ' ---- Inventory and SCBA (issue 19)
+
+    <Fact>
+    Public Sub InventoryAndScbaInventoryListTheDepartmentsItems()
+        Dim c = Seed()
+        Db.Exec("INSERT INTO ScbaPackInventory (Customers_CustomerID, PackNumber, Manufacturer) VALUES (@p0, 'P-1', 'Scott'), (@p0, 'P-2', 'Scott')", c)
+        Dim other = Db.NewCustomer()
+        Db.Exec("INSERT INTO ScbaPackInventory (Customers_CustomerID, PackNumber) VALUES (@p0, 'X-9')", other)
+        Using watcher As New DialogWatcher()
+            Dim packs = DataRows(Report("Pack Inventory"))
+            Assert.Equal(2, packs.Length)
+            Assert.DoesNotContain(packs, Function(r) r.Contains("X-9"))
+        End Using
+    End Sub
+
+    ' ---- Export to CSV (issue 19)
+
+    <Fact>
+    Public Sub ExportWritesTheCheckedColumnsAndTheRowsOfTheDates()
+        Dim c = Seed()
+        Dim file = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "Export Events.csv")
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        Using watcher As New DialogWatcher()
+            Dim export = Data_Demon.My.MyProject.Forms.frmExportData
+            export.Show()
+            export.SelectedTableComboBox.SelectedItem = "Events"
+            export.Thread1.Join()
+            For Each column In {"EventType", "Description"}
+                export.SelectedFieldsCheckedListBox.SetItemChecked(export.SelectedFieldsCheckedListBox.Items.IndexOf(column), True)
+            Next
+            export.StartDateTimePicker.Value = New Date(2024, 1, 1)
+            export.EndDateTimePicker.Value = New Date(2024, 12, 31)
+            export.ExportButton.PerformClick()
+            While export.Thread2.IsAlive
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+            export.Close()
+            'The column list comes from information_schema by table name, so on a server holding several
+            'Data Demon databases a column is listed (and exported) once per database; the values repeat with it.
+            Dim lines = IO.File.ReadAllLines(file)
+            Assert.Equal({"EventType", "Description"}, lines(0).Split(","c).Distinct())
+            Assert.Equal(5, lines.Length)
+            Assert.Contains(lines, Function(l) l.StartsWith("Monthly Meeting,March meeting"))
+            Assert.DoesNotContain(lines, Function(l) l.Contains("Old drill"))
+        End Using
+    End Sub
+End Class
