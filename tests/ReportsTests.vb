@@ -56,22 +56,27 @@ Public Class ReportsTests
             Sub()
                 If Not pending Then Return
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f IsNot tree AndAlso f.Visible AndAlso f.Modal AndAlso f.Controls.Find("ReportViewer1", True).Length > 0 Then
+                    If f IsNot tree AndAlso f.Visible AndAlso f.Modal AndAlso Viewer(f) IsNot Nothing Then
                         pending = False
                         viewerSeen = f.GetType().Name
-                        Dim start = f.Controls.Find("StartDateTimePicker", True)
-                        If start.Length > 0 Then
-                            CType(start(0), DateTimePicker).Value = New Date(year, 1, 1)
-                            CType(f.Controls.Find("EndDateTimePicker", True)(0), DateTimePicker).Value = New Date(year, 12, 31)
-                            If member IsNot Nothing Then
-                                Dim combo = CType(f.Controls.Find("MemberComboBox", True)(0), ComboBox)
-                                combo.Text = combo.Items.Cast(Of String).First(Function(s) s.StartsWith(member & " "))
-                            End If
+                        Try
+                            For Each picker In f.Controls.Find("StartDateTimePicker", True)
+                                CType(picker, DateTimePicker).Value = New Date(year, 1, 1)
+                            Next
+                            For Each picker In f.Controls.Find("EndDateTimePicker", True)
+                                CType(picker, DateTimePicker).Value = New Date(year, 12, 31)
+                            Next
+                            For Each combo As ComboBox In f.Controls.Find("MemberComboBox", True)
+                                combo.Text = combo.Items.Cast(Of String).First(Function(s) s.StartsWith(If(member, "101") & " "))
+                            Next
                             If choice IsNot Nothing Then CType(f.Controls.Find("ChoiceComboBox", True)(0), ComboBox).Text = choice
-                            CType(f.Controls.Find("RefreshButton", True)(0), Button).PerformClick()
-                        End If
-                        lines = CType(f.Controls.Find("ReportViewer1", True)(0), Microsoft.Reporting.WinForms.ReportViewer).RenderedLines
-                        f.Close()
+                            For Each button As Button In f.Controls.Find("RefreshButton", True)
+                                button.PerformClick()
+                            Next
+                            lines = Viewer(f).RenderedLines
+                        Finally
+                            f.Close()
+                        End Try
                         Exit For
                     End If
                 Next
@@ -84,6 +89,15 @@ Public Class ReportsTests
         tree.Close()
         Assert.True(lines IsNot Nothing, "no viewer opened for " & leafText)
         Return lines
+    End Function
+
+    Private Shared Function Viewer(f As Control) As Microsoft.Reporting.WinForms.ReportViewer
+        For Each child As Control In f.Controls
+            If TypeOf child Is Microsoft.Reporting.WinForms.ReportViewer Then Return CType(child, Microsoft.Reporting.WinForms.ReportViewer)
+            Dim inner = Viewer(child)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
     End Function
 
     Private Shared Function AllNodes(nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
@@ -101,6 +115,28 @@ Public Class ReportsTests
         Dim header = lines(Array.FindIndex(lines, Function(l) l.StartsWith("Data source ")) + 1).Split({" | "}, StringSplitOptions.None)
         Return row.Split({" | "}, StringSplitOptions.None)(Array.IndexOf(header, column))
     End Function
+
+    'Every blue leaf opens its viewer, which shows its report (or asks for its choice) without an error box.
+    <Fact>
+    Public Sub EveryLeafOpensItsViewerWithoutAnError()
+        Dim c = Seed()
+        Dim tree = Data_Demon.My.MyProject.Forms.frmReportSelectorTree
+        Dim leaves = AllNodes(tree.ReportSeletorTreeView.Nodes).Where(Function(n) n.ForeColor = Drawing.Color.Blue AndAlso n.Text <> "Export Data to CSV File").Select(Function(n) n.Text).Distinct().ToList()
+        tree.Close()
+        Dim failures As New List(Of String)
+        For Each leaf In leaves
+            Using watcher As New DialogWatcher()
+                Try
+                    Dim lines = Report(leaf)
+                    'Viewers that need a choice first (a pack, a course, a location...) only ask for it.
+                    If watcher.Seen.Any(Function(s) Not s.Contains("You must select")) Then failures.Add(leaf & ": " & String.Join("; ", watcher.Seen))
+                Catch ex As Exception
+                    failures.Add(leaf & ": " & ex.Message & " " & String.Join("; ", watcher.Seen))
+                End Try
+            End Using
+        Next
+        Assert.Empty(failures)
+    End Sub
 
     ' ---- Members (issue 17)
 
