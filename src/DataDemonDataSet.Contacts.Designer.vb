@@ -31,6 +31,8 @@ Partial Public Class DataDemonDataSet
     Partial Public Class ContactsDataTable
         Inherits Global.System.Data.TypedTableBase(Of ContactsRow)
         
+        Private columnContactsID As Global.System.Data.DataColumn
+        
         Private columnCustomers_CustomerID As Global.System.Data.DataColumn
         
         Private columnAddress As Global.System.Data.DataColumn
@@ -91,6 +93,14 @@ Partial Public Class DataDemonDataSet
             MyBase.New(info, context)
             Me.InitVars
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ContactsIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactsID
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -235,13 +245,19 @@ Partial Public Class DataDemonDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Function AddContactsRow(ByVal parentCustomersRowByfk_Contacts_Customers As CustomersRow, ByVal Address As String, ByVal CompanyFax As String, ByVal CompanyName As String, ByVal CompanyPhone As String, ByVal CompanyServices As String, ByVal CompanyWebsite As String, ByVal ContactCellPhone As String, ByVal ContactEmailAddress As String, ByVal ContactFirstName As String, ByVal ContactLastName As String, ByVal ContactPhone As String, ByVal Notes As String) As ContactsRow
             Dim rowContactsRow As ContactsRow = CType(Me.NewRow,ContactsRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Address, CompanyFax, CompanyName, CompanyPhone, CompanyServices, CompanyWebsite, ContactCellPhone, ContactEmailAddress, ContactFirstName, ContactLastName, ContactPhone, Notes}
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Address, CompanyFax, CompanyName, CompanyPhone, CompanyServices, CompanyWebsite, ContactCellPhone, ContactEmailAddress, ContactFirstName, ContactLastName, ContactPhone, Notes}
             If (Not (parentCustomersRowByfk_Contacts_Customers) Is Nothing) Then
-                columnValuesArray(0) = parentCustomersRowByfk_Contacts_Customers(0)
+                columnValuesArray(1) = parentCustomersRowByfk_Contacts_Customers(0)
             End If
             rowContactsRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowContactsRow)
             Return rowContactsRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByContactsID(ByVal ContactsID As Integer) As ContactsRow
+            Return CType(Me.Rows.Find(New Object() {ContactsID}),ContactsRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -261,6 +277,7 @@ Partial Public Class DataDemonDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnContactsID = MyBase.Columns("ContactsID")
             Me.columnCustomers_CustomerID = MyBase.Columns("Customers_CustomerID")
             Me.columnAddress = MyBase.Columns("Address")
             Me.columnCompanyFax = MyBase.Columns("CompanyFax")
@@ -279,6 +296,8 @@ Partial Public Class DataDemonDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnContactsID = New Global.System.Data.DataColumn("ContactsID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnContactsID)
             Me.columnCustomers_CustomerID = New Global.System.Data.DataColumn("Customers_CustomerID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustomers_CustomerID)
             Me.columnAddress = New Global.System.Data.DataColumn("Address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -305,6 +324,12 @@ Partial Public Class DataDemonDataSet
             MyBase.Columns.Add(Me.columnContactPhone)
             Me.columnNotes = New Global.System.Data.DataColumn("Notes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNotes)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnContactsID}, true))
+            Me.columnContactsID.AutoIncrement = true
+            Me.columnContactsID.AutoIncrementSeed = -1
+            Me.columnContactsID.AutoIncrementStep = -1
+            Me.columnContactsID.AllowDBNull = false
+            Me.columnContactsID.Unique = true
             Me.columnCustomers_CustomerID.AllowDBNull = false
             Me.columnAddress.MaxLength = 255
             Me.columnCompanyFax.MaxLength = 255
@@ -461,6 +486,17 @@ Partial Public Class DataDemonDataSet
             MyBase.New(rb)
             Me.tableContacts = CType(Me.Table,ContactsDataTable)
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ContactsID() As Integer
+            Get
+                Return CType(Me(Me.tableContacts.ContactsIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableContacts.ContactsIDColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

@@ -31,7 +31,27 @@ Partial Public Class DataDemonDataSet
     Partial Public Class DeficientEquipmentChecklistReportDataTable
         Inherits Global.System.Data.TypedTableBase(Of DeficientEquipmentChecklistReportRow)
         
+        Private columnEquipmentInspectionID As Global.System.Data.DataColumn
+        
         Private columnCustomers_CustomerID As Global.System.Data.DataColumn
+        
+        Private columnInspectionID As Global.System.Data.DataColumn
+        
+        Private columnEquipmentType As Global.System.Data.DataColumn
+        
+        Private columnEquipmentDescription As Global.System.Data.DataColumn
+        
+        Private columnInspectionItem As Global.System.Data.DataColumn
+        
+        Private columnStation As Global.System.Data.DataColumn
+        
+        Private columnUserName As Global.System.Data.DataColumn
+        
+        Private columnTimeStamp As Global.System.Data.DataColumn
+        
+        Private columnComments As Global.System.Data.DataColumn
+        
+        Private columnChecked As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -70,9 +90,89 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property EquipmentInspectionIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEquipmentInspectionID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property Customers_CustomerIDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCustomers_CustomerID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property InspectionIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInspectionID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property EquipmentTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEquipmentType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property EquipmentDescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEquipmentDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property InspectionItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInspectionItem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property UserNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property TimeStampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property CommentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property CheckedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnChecked
             End Get
         End Property
         
@@ -113,15 +213,21 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddDeficientEquipmentChecklistReportRow(ByVal parentCustomersRowByfk_EquipmentInspections_Customers2 As CustomersRow) As DeficientEquipmentChecklistReportRow
+        Public Overloads Function AddDeficientEquipmentChecklistReportRow(ByVal parentCustomersRowByfk_EquipmentInspections_Customers2 As CustomersRow, ByVal InspectionID As Integer, ByVal EquipmentType As String, ByVal EquipmentDescription As String, ByVal InspectionItem As String, ByVal Station As String, ByVal UserName As String, ByVal TimeStamp As Date, ByVal Comments As String, ByVal Checked As String) As DeficientEquipmentChecklistReportRow
             Dim rowDeficientEquipmentChecklistReportRow As DeficientEquipmentChecklistReportRow = CType(Me.NewRow,DeficientEquipmentChecklistReportRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing}
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, InspectionID, EquipmentType, EquipmentDescription, InspectionItem, Station, UserName, TimeStamp, Comments, Checked}
             If (Not (parentCustomersRowByfk_EquipmentInspections_Customers2) Is Nothing) Then
-                columnValuesArray(0) = parentCustomersRowByfk_EquipmentInspections_Customers2(0)
+                columnValuesArray(1) = parentCustomersRowByfk_EquipmentInspections_Customers2(0)
             End If
             rowDeficientEquipmentChecklistReportRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowDeficientEquipmentChecklistReportRow)
             Return rowDeficientEquipmentChecklistReportRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByEquipmentInspectionID(ByVal EquipmentInspectionID As Integer) As DeficientEquipmentChecklistReportRow
+            Return CType(Me.Rows.Find(New Object() {EquipmentInspectionID}),DeficientEquipmentChecklistReportRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -141,15 +247,58 @@ Partial Public Class DataDemonDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnEquipmentInspectionID = MyBase.Columns("EquipmentInspectionID")
             Me.columnCustomers_CustomerID = MyBase.Columns("Customers_CustomerID")
+            Me.columnInspectionID = MyBase.Columns("InspectionID")
+            Me.columnEquipmentType = MyBase.Columns("EquipmentType")
+            Me.columnEquipmentDescription = MyBase.Columns("EquipmentDescription")
+            Me.columnInspectionItem = MyBase.Columns("InspectionItem")
+            Me.columnStation = MyBase.Columns("Station")
+            Me.columnUserName = MyBase.Columns("UserName")
+            Me.columnTimeStamp = MyBase.Columns("TimeStamp")
+            Me.columnComments = MyBase.Columns("Comments")
+            Me.columnChecked = MyBase.Columns("Checked")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnEquipmentInspectionID = New Global.System.Data.DataColumn("EquipmentInspectionID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEquipmentInspectionID)
             Me.columnCustomers_CustomerID = New Global.System.Data.DataColumn("Customers_CustomerID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustomers_CustomerID)
+            Me.columnInspectionID = New Global.System.Data.DataColumn("InspectionID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInspectionID)
+            Me.columnEquipmentType = New Global.System.Data.DataColumn("EquipmentType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEquipmentType)
+            Me.columnEquipmentDescription = New Global.System.Data.DataColumn("EquipmentDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEquipmentDescription)
+            Me.columnInspectionItem = New Global.System.Data.DataColumn("InspectionItem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInspectionItem)
+            Me.columnStation = New Global.System.Data.DataColumn("Station", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStation)
+            Me.columnUserName = New Global.System.Data.DataColumn("UserName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserName)
+            Me.columnTimeStamp = New Global.System.Data.DataColumn("TimeStamp", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimeStamp)
+            Me.columnComments = New Global.System.Data.DataColumn("Comments", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComments)
+            Me.columnChecked = New Global.System.Data.DataColumn("Checked", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChecked)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnEquipmentInspectionID}, true))
+            Me.columnEquipmentInspectionID.AutoIncrement = true
+            Me.columnEquipmentInspectionID.AutoIncrementSeed = -1
+            Me.columnEquipmentInspectionID.AutoIncrementStep = -1
+            Me.columnEquipmentInspectionID.AllowDBNull = false
+            Me.columnEquipmentInspectionID.Unique = true
             Me.columnCustomers_CustomerID.AllowDBNull = false
+            Me.columnEquipmentType.MaxLength = 255
+            Me.columnEquipmentDescription.MaxLength = 255
+            Me.columnInspectionItem.MaxLength = 255
+            Me.columnStation.MaxLength = 255
+            Me.columnUserName.MaxLength = 255
+            Me.columnComments.MaxLength = 255
+            Me.columnChecked.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -296,6 +445,17 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property EquipmentInspectionID() As Integer
+            Get
+                Return CType(Me(Me.tableDeficientEquipmentChecklistReport.EquipmentInspectionIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.EquipmentInspectionIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property Customers_CustomerID() As Integer
             Get
                 Return CType(Me(Me.tableDeficientEquipmentChecklistReport.Customers_CustomerIDColumn),Integer)
@@ -304,6 +464,249 @@ Partial Public Class DataDemonDataSet
                 Me(Me.tableDeficientEquipmentChecklistReport.Customers_CustomerIDColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property InspectionID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.InspectionIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InspectionID' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.InspectionIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property EquipmentType() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.EquipmentTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EquipmentType' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.EquipmentTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property EquipmentDescription() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.EquipmentDescriptionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EquipmentDescription' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.EquipmentDescriptionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property InspectionItem() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.InspectionItemColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InspectionItem' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.InspectionItemColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Station() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.StationColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Station' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.StationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property UserName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.UserNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UserName' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.UserNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property TimeStamp() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.TimeStampColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.TimeStampColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Comments() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.CommentsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comments' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.CommentsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Checked() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDeficientEquipmentChecklistReport.CheckedColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Checked' in table 'DeficientEquipmentChecklistReport' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDeficientEquipmentChecklistReport.CheckedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsInspectionIDNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.InspectionIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetInspectionIDNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.InspectionIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsEquipmentTypeNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.EquipmentTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetEquipmentTypeNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.EquipmentTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsEquipmentDescriptionNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.EquipmentDescriptionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetEquipmentDescriptionNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.EquipmentDescriptionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsInspectionItemNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.InspectionItemColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetInspectionItemNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.InspectionItemColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsStationNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.StationColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetStationNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.StationColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsUserNameNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.UserNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetUserNameNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.UserNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsTimeStampNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.TimeStampColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetTimeStampNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.TimeStampColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsCommentsNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.CommentsColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetCommentsNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.CommentsColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsCheckedNull() As Boolean
+            Return Me.IsNull(Me.tableDeficientEquipmentChecklistReport.CheckedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetCheckedNull()
+            Me(Me.tableDeficientEquipmentChecklistReport.CheckedColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
     '''<summary>

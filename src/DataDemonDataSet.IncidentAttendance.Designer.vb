@@ -55,6 +55,14 @@ Partial Public Class DataDemonDataSet
         
         Private columnPosition As Global.System.Data.DataColumn
         
+        Private columnTimeStamp As Global.System.Data.DataColumn
+        
+        Private columnUserName As Global.System.Data.DataColumn
+        
+        Private columnMI As Global.System.Data.DataColumn
+        
+        Private columnSuffix As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -187,6 +195,38 @@ Partial Public Class DataDemonDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property TimeStampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property UserNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMI
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property SuffixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSuffix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -223,9 +263,9 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddIncidentAttendanceRow(ByVal parentCustomersRowByfk_IncidentAttendance_Customers As CustomersRow, ByVal ApparatusName As String, ByVal FirstName As String, ByVal IdNumber As String, ByVal IncidentNumber As String, ByVal parentIncidentsRowByfk_IncidentAttendance_Incidents1 As IncidentsRow, ByVal LastName As String, ByVal parentMemberInformationRowByfk_IncidentAttendance_MemberInformation3 As MemberInformationRow, ByVal parentNERIS_core_mod_incidentRowByfk_IncidentAttendance_NERIS_core_mod_incident As NERIS_core_mod_incidentRow, ByVal OmitFromLosap As String, ByVal Position As String) As IncidentAttendanceRow
+        Public Overloads Function AddIncidentAttendanceRow(ByVal parentCustomersRowByfk_IncidentAttendance_Customers As CustomersRow, ByVal ApparatusName As String, ByVal FirstName As String, ByVal IdNumber As String, ByVal IncidentNumber As String, ByVal parentIncidentsRowByfk_IncidentAttendance_Incidents1 As IncidentsRow, ByVal LastName As String, ByVal parentMemberInformationRowByfk_IncidentAttendance_MemberInformation3 As MemberInformationRow, ByVal parentNERIS_core_mod_incidentRowByfk_IncidentAttendance_NERIS_core_mod_incident As NERIS_core_mod_incidentRow, ByVal OmitFromLosap As ULong, ByVal Position As String, ByVal TimeStamp As Date, ByVal UserName As String, ByVal MI As String, ByVal Suffix As String) As IncidentAttendanceRow
             Dim rowIncidentAttendanceRow As IncidentAttendanceRow = CType(Me.NewRow,IncidentAttendanceRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, ApparatusName, FirstName, IdNumber, IncidentNumber, Nothing, LastName, Nothing, Nothing, OmitFromLosap, Position}
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, ApparatusName, FirstName, IdNumber, IncidentNumber, Nothing, LastName, Nothing, Nothing, OmitFromLosap, Position, TimeStamp, UserName, MI, Suffix}
             If (Not (parentCustomersRowByfk_IncidentAttendance_Customers) Is Nothing) Then
                 columnValuesArray(1) = parentCustomersRowByfk_IncidentAttendance_Customers(0)
             End If
@@ -278,6 +318,10 @@ Partial Public Class DataDemonDataSet
             Me.columnNERIS_core_mod_incident_IncidentID = MyBase.Columns("NERIS_core_mod_incident_IncidentID")
             Me.columnOmitFromLosap = MyBase.Columns("OmitFromLosap")
             Me.columnPosition = MyBase.Columns("Position")
+            Me.columnTimeStamp = MyBase.Columns("TimeStamp")
+            Me.columnUserName = MyBase.Columns("UserName")
+            Me.columnMI = MyBase.Columns("MI")
+            Me.columnSuffix = MyBase.Columns("Suffix")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -303,10 +347,18 @@ Partial Public Class DataDemonDataSet
             MyBase.Columns.Add(Me.columnMemberInformation_MemberID)
             Me.columnNERIS_core_mod_incident_IncidentID = New Global.System.Data.DataColumn("NERIS_core_mod_incident_IncidentID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNERIS_core_mod_incident_IncidentID)
-            Me.columnOmitFromLosap = New Global.System.Data.DataColumn("OmitFromLosap", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOmitFromLosap = New Global.System.Data.DataColumn("OmitFromLosap", GetType(ULong), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOmitFromLosap)
             Me.columnPosition = New Global.System.Data.DataColumn("Position", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPosition)
+            Me.columnTimeStamp = New Global.System.Data.DataColumn("TimeStamp", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTimeStamp)
+            Me.columnUserName = New Global.System.Data.DataColumn("UserName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserName)
+            Me.columnMI = New Global.System.Data.DataColumn("MI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMI)
+            Me.columnSuffix = New Global.System.Data.DataColumn("Suffix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSuffix)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIncidentAttendanceID}, true))
             Me.columnIncidentAttendanceID.AutoIncrement = true
             Me.columnIncidentAttendanceID.AutoIncrementSeed = -1
@@ -319,8 +371,10 @@ Partial Public Class DataDemonDataSet
             Me.columnIdNumber.MaxLength = 255
             Me.columnIncidentNumber.MaxLength = 255
             Me.columnLastName.MaxLength = 255
-            Me.columnOmitFromLosap.MaxLength = 255
             Me.columnPosition.MaxLength = 255
+            Me.columnUserName.MaxLength = 255
+            Me.columnMI.MaxLength = 255
+            Me.columnSuffix.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -609,10 +663,10 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property OmitFromLosap() As String
+        Public Property OmitFromLosap() As ULong
             Get
                 Try 
-                    Return CType(Me(Me.tableIncidentAttendance.OmitFromLosapColumn),String)
+                    Return CType(Me(Me.tableIncidentAttendance.OmitFromLosapColumn),ULong)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'OmitFromLosap' in table 'IncidentAttendance' is DBNull.", e)
                 End Try
@@ -634,6 +688,66 @@ Partial Public Class DataDemonDataSet
             End Get
             Set
                 Me(Me.tableIncidentAttendance.PositionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property TimeStamp() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableIncidentAttendance.TimeStampColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'IncidentAttendance' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableIncidentAttendance.TimeStampColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property UserName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableIncidentAttendance.UserNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UserName' in table 'IncidentAttendance' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableIncidentAttendance.UserNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property MI() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableIncidentAttendance.MIColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MI' in table 'IncidentAttendance' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableIncidentAttendance.MIColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Suffix() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableIncidentAttendance.SuffixColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Suffix' in table 'IncidentAttendance' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableIncidentAttendance.SuffixColumn) = value
             End Set
         End Property
         
@@ -755,6 +869,54 @@ Partial Public Class DataDemonDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub SetPositionNull()
             Me(Me.tableIncidentAttendance.PositionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsTimeStampNull() As Boolean
+            Return Me.IsNull(Me.tableIncidentAttendance.TimeStampColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetTimeStampNull()
+            Me(Me.tableIncidentAttendance.TimeStampColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsUserNameNull() As Boolean
+            Return Me.IsNull(Me.tableIncidentAttendance.UserNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetUserNameNull()
+            Me(Me.tableIncidentAttendance.UserNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsMINull() As Boolean
+            Return Me.IsNull(Me.tableIncidentAttendance.MIColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetMINull()
+            Me(Me.tableIncidentAttendance.MIColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsSuffixNull() As Boolean
+            Return Me.IsNull(Me.tableIncidentAttendance.SuffixColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetSuffixNull()
+            Me(Me.tableIncidentAttendance.SuffixColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -31,6 +31,8 @@ Partial Public Class DataDemonDataSet
     Partial Public Class NERIS_mod_medicalDataTable
         Inherits Global.System.Data.TypedTableBase(Of NERIS_mod_medicalRow)
         
+        Private columnMedicalID As Global.System.Data.DataColumn
+        
         Private columnCustomers_CustomerID As Global.System.Data.DataColumn
         
         Private columnIncident_IncidentID As Global.System.Data.DataColumn
@@ -77,6 +79,14 @@ Partial Public Class DataDemonDataSet
             MyBase.New(info, context)
             Me.InitVars
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MedicalIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMedicalID
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -165,16 +175,22 @@ Partial Public Class DataDemonDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Function AddNERIS_mod_medicalRow(ByVal parentCustomersRowByfk_NERIS_mod_medical_Customers As CustomersRow, ByVal parentNERIS_core_mod_incidentRowByfk_NERIS_mod_medical_NERIS_core_mod_incident As NERIS_core_mod_incidentRow, ByVal medical_disposition As String, ByVal patient_care_report As String, ByVal patient_evaluation_care As String, ByVal patient_improved_status As String) As NERIS_mod_medicalRow
             Dim rowNERIS_mod_medicalRow As NERIS_mod_medicalRow = CType(Me.NewRow,NERIS_mod_medicalRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, medical_disposition, patient_care_report, patient_evaluation_care, patient_improved_status}
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, medical_disposition, patient_care_report, patient_evaluation_care, patient_improved_status}
             If (Not (parentCustomersRowByfk_NERIS_mod_medical_Customers) Is Nothing) Then
-                columnValuesArray(0) = parentCustomersRowByfk_NERIS_mod_medical_Customers(0)
+                columnValuesArray(1) = parentCustomersRowByfk_NERIS_mod_medical_Customers(0)
             End If
             If (Not (parentNERIS_core_mod_incidentRowByfk_NERIS_mod_medical_NERIS_core_mod_incident) Is Nothing) Then
-                columnValuesArray(1) = parentNERIS_core_mod_incidentRowByfk_NERIS_mod_medical_NERIS_core_mod_incident(0)
+                columnValuesArray(2) = parentNERIS_core_mod_incidentRowByfk_NERIS_mod_medical_NERIS_core_mod_incident(0)
             End If
             rowNERIS_mod_medicalRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowNERIS_mod_medicalRow)
             Return rowNERIS_mod_medicalRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByMedicalID(ByVal MedicalID As Integer) As NERIS_mod_medicalRow
+            Return CType(Me.Rows.Find(New Object() {MedicalID}),NERIS_mod_medicalRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -194,6 +210,7 @@ Partial Public Class DataDemonDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnMedicalID = MyBase.Columns("MedicalID")
             Me.columnCustomers_CustomerID = MyBase.Columns("Customers_CustomerID")
             Me.columnIncident_IncidentID = MyBase.Columns("Incident_IncidentID")
             Me.columnmedical_disposition = MyBase.Columns("medical_disposition")
@@ -205,6 +222,8 @@ Partial Public Class DataDemonDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnMedicalID = New Global.System.Data.DataColumn("MedicalID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMedicalID)
             Me.columnCustomers_CustomerID = New Global.System.Data.DataColumn("Customers_CustomerID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustomers_CustomerID)
             Me.columnIncident_IncidentID = New Global.System.Data.DataColumn("Incident_IncidentID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -217,6 +236,12 @@ Partial Public Class DataDemonDataSet
             MyBase.Columns.Add(Me.columnpatient_evaluation_care)
             Me.columnpatient_improved_status = New Global.System.Data.DataColumn("patient_improved_status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpatient_improved_status)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnMedicalID}, true))
+            Me.columnMedicalID.AutoIncrement = true
+            Me.columnMedicalID.AutoIncrementSeed = -1
+            Me.columnMedicalID.AutoIncrementStep = -1
+            Me.columnMedicalID.AllowDBNull = false
+            Me.columnMedicalID.Unique = true
             Me.columnCustomers_CustomerID.AllowDBNull = false
             Me.columnmedical_disposition.MaxLength = 255
             Me.columnpatient_care_report.MaxLength = 255
@@ -365,6 +390,17 @@ Partial Public Class DataDemonDataSet
             MyBase.New(rb)
             Me.tableNERIS_mod_medical = CType(Me.Table,NERIS_mod_medicalDataTable)
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property MedicalID() As Integer
+            Get
+                Return CType(Me(Me.tableNERIS_mod_medical.MedicalIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_medical.MedicalIDColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

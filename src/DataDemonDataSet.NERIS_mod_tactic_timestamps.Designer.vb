@@ -31,6 +31,8 @@ Partial Public Class DataDemonDataSet
     Partial Public Class NERIS_mod_tactic_timestampsDataTable
         Inherits Global.System.Data.TypedTableBase(Of NERIS_mod_tactic_timestampsRow)
         
+        Private columnTacticTimestampID As Global.System.Data.DataColumn
+        
         Private columnCustomers_CustomerID As Global.System.Data.DataColumn
         
         Private columnIncident_IncidentID As Global.System.Data.DataColumn
@@ -87,6 +89,14 @@ Partial Public Class DataDemonDataSet
             MyBase.New(info, context)
             Me.InitVars
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property TacticTimestampIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTacticTimestampID
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -215,16 +225,22 @@ Partial Public Class DataDemonDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Function AddNERIS_mod_tactic_timestampsRow(ByVal parentCustomersRowByfk_NERIS_mod_tactic_timestamps_Customers As CustomersRow, ByVal parentNERIS_core_mod_incidentRowByfk_NERIS_mod_tactic_timestamps_NERIS_core_mod_incident As NERIS_core_mod_incidentRow, ByVal time_command_established As Date, ByVal time_completed_sizeup As Date, ByVal time_extrication_complete As Date, ByVal time_fire_knocked_down As Date, ByVal time_fire_under_control As Date, ByVal time_primary_search_begin As Date, ByVal time_primary_search_complete As Date, ByVal time_suppression_complete As Date, ByVal time_water_on_fire As Date) As NERIS_mod_tactic_timestampsRow
             Dim rowNERIS_mod_tactic_timestampsRow As NERIS_mod_tactic_timestampsRow = CType(Me.NewRow,NERIS_mod_tactic_timestampsRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, time_command_established, time_completed_sizeup, time_extrication_complete, time_fire_knocked_down, time_fire_under_control, time_primary_search_begin, time_primary_search_complete, time_suppression_complete, time_water_on_fire}
+            Dim columnValuesArray() As Object = New Object() {Nothing, Nothing, Nothing, time_command_established, time_completed_sizeup, time_extrication_complete, time_fire_knocked_down, time_fire_under_control, time_primary_search_begin, time_primary_search_complete, time_suppression_complete, time_water_on_fire}
             If (Not (parentCustomersRowByfk_NERIS_mod_tactic_timestamps_Customers) Is Nothing) Then
-                columnValuesArray(0) = parentCustomersRowByfk_NERIS_mod_tactic_timestamps_Customers(0)
+                columnValuesArray(1) = parentCustomersRowByfk_NERIS_mod_tactic_timestamps_Customers(0)
             End If
             If (Not (parentNERIS_core_mod_incidentRowByfk_NERIS_mod_tactic_timestamps_NERIS_core_mod_incident) Is Nothing) Then
-                columnValuesArray(1) = parentNERIS_core_mod_incidentRowByfk_NERIS_mod_tactic_timestamps_NERIS_core_mod_incident(0)
+                columnValuesArray(2) = parentNERIS_core_mod_incidentRowByfk_NERIS_mod_tactic_timestamps_NERIS_core_mod_incident(0)
             End If
             rowNERIS_mod_tactic_timestampsRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowNERIS_mod_tactic_timestampsRow)
             Return rowNERIS_mod_tactic_timestampsRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByTacticTimestampID(ByVal TacticTimestampID As Integer) As NERIS_mod_tactic_timestampsRow
+            Return CType(Me.Rows.Find(New Object() {TacticTimestampID}),NERIS_mod_tactic_timestampsRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -244,6 +260,7 @@ Partial Public Class DataDemonDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
+            Me.columnTacticTimestampID = MyBase.Columns("TacticTimestampID")
             Me.columnCustomers_CustomerID = MyBase.Columns("Customers_CustomerID")
             Me.columnIncident_IncidentID = MyBase.Columns("Incident_IncidentID")
             Me.columntime_command_established = MyBase.Columns("time_command_established")
@@ -260,6 +277,8 @@ Partial Public Class DataDemonDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
+            Me.columnTacticTimestampID = New Global.System.Data.DataColumn("TacticTimestampID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTacticTimestampID)
             Me.columnCustomers_CustomerID = New Global.System.Data.DataColumn("Customers_CustomerID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustomers_CustomerID)
             Me.columnIncident_IncidentID = New Global.System.Data.DataColumn("Incident_IncidentID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -282,6 +301,12 @@ Partial Public Class DataDemonDataSet
             MyBase.Columns.Add(Me.columntime_suppression_complete)
             Me.columntime_water_on_fire = New Global.System.Data.DataColumn("time_water_on_fire", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntime_water_on_fire)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTacticTimestampID}, true))
+            Me.columnTacticTimestampID.AutoIncrement = true
+            Me.columnTacticTimestampID.AutoIncrementSeed = -1
+            Me.columnTacticTimestampID.AutoIncrementStep = -1
+            Me.columnTacticTimestampID.AllowDBNull = false
+            Me.columnTacticTimestampID.Unique = true
             Me.columnCustomers_CustomerID.AllowDBNull = false
         End Sub
         
@@ -426,6 +451,17 @@ Partial Public Class DataDemonDataSet
             MyBase.New(rb)
             Me.tableNERIS_mod_tactic_timestamps = CType(Me.Table,NERIS_mod_tactic_timestampsDataTable)
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property TacticTimestampID() As Integer
+            Get
+                Return CType(Me(Me.tableNERIS_mod_tactic_timestamps.TacticTimestampIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_tactic_timestamps.TacticTimestampIDColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

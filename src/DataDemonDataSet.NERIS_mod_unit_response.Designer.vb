@@ -31,51 +31,53 @@ Partial Public Class DataDemonDataSet
     Partial Public Class NERIS_mod_unit_responseDataTable
         Inherits Global.System.Data.TypedTableBase(Of NERIS_mod_unit_responseRow)
         
-        Private columnCustomers_CustomerID As Global.System.Data.DataColumn
-        
-        Private columnhospital_destination As Global.System.Data.DataColumn
-        
-        Private columnIncident_IncidentID As Global.System.Data.DataColumn
-        
-        Private columnresponse_mode As Global.System.Data.DataColumn
-        
-        Private columntime_arrived_hospital As Global.System.Data.DataColumn
-        
-        Private columntime_at_patient As Global.System.Data.DataColumn
-        
-        Private columntime_canceled_enroute As Global.System.Data.DataColumn
+        Private columnunit_id_reported As Global.System.Data.DataColumn
         
         Private columntime_dispatch As Global.System.Data.DataColumn
         
-        Private columntime_enroute_hospital As Global.System.Data.DataColumn
-        
         Private columntime_enroute_to_scene As Global.System.Data.DataColumn
-        
-        Private columntime_hospital_clear As Global.System.Data.DataColumn
-        
-        Private columntime_incident_clear As Global.System.Data.DataColumn
         
         Private columntime_on_scene As Global.System.Data.DataColumn
         
+        Private columntime_canceled_enroute As Global.System.Data.DataColumn
+        
         Private columntime_staging As Global.System.Data.DataColumn
+        
+        Private columntime_unit_clear As Global.System.Data.DataColumn
+        
+        Private columntime_incident_clear As Global.System.Data.DataColumn
+        
+        Private columntime_turnout As Global.System.Data.DataColumn
+        
+        Private columntime_travel As Global.System.Data.DataColumn
+        
+        Private columnresponse_mode As Global.System.Data.DataColumn
+        
+        Private columnUnitResponseID As Global.System.Data.DataColumn
+        
+        Private columnCustomers_CustomerID As Global.System.Data.DataColumn
+        
+        Private columnIncident_IncidentID As Global.System.Data.DataColumn
+        
+        Private columnunit_neris_id As Global.System.Data.DataColumn
+        
+        Private columnunit_staffing_reported As Global.System.Data.DataColumn
+        
+        Private columntransport_mode As Global.System.Data.DataColumn
+        
+        Private columnhospital_destination As Global.System.Data.DataColumn
+        
+        Private columntime_at_patient As Global.System.Data.DataColumn
+        
+        Private columntime_enroute_hospital As Global.System.Data.DataColumn
+        
+        Private columntime_arrived_hospital As Global.System.Data.DataColumn
         
         Private columntime_transfer_to_agency As Global.System.Data.DataColumn
         
         Private columntime_transfer_to_facility As Global.System.Data.DataColumn
         
-        Private columntime_travel As Global.System.Data.DataColumn
-        
-        Private columntime_turnout As Global.System.Data.DataColumn
-        
-        Private columntime_unit_clear As Global.System.Data.DataColumn
-        
-        Private columntransport_mode As Global.System.Data.DataColumn
-        
-        Private columnunit_id_reported As Global.System.Data.DataColumn
-        
-        Private columnunit_neris_id As Global.System.Data.DataColumn
-        
-        Private columnunit_staffing_reported As Global.System.Data.DataColumn
+        Private columntime_hospital_clear As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -114,57 +116,9 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property Customers_CustomerIDColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property unit_id_reportedColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnCustomers_CustomerID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property hospital_destinationColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnhospital_destination
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property Incident_IncidentIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIncident_IncidentID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property response_modeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnresponse_mode
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_arrived_hospitalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntime_arrived_hospital
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_at_patientColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntime_at_patient
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_canceled_enrouteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntime_canceled_enroute
+                Return Me.columnunit_id_reported
             End Get
         End Property
         
@@ -178,33 +132,9 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_enroute_hospitalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntime_enroute_hospital
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property time_enroute_to_sceneColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntime_enroute_to_scene
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_hospital_clearColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntime_hospital_clear
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_incident_clearColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntime_incident_clear
             End Get
         End Property
         
@@ -218,9 +148,137 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property time_canceled_enrouteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntime_canceled_enroute
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property time_stagingColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntime_staging
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property time_unit_clearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntime_unit_clear
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property time_incident_clearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntime_incident_clear
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property time_turnoutColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntime_turnout
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property time_travelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntime_travel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property response_modeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnresponse_mode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property UnitResponseIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnitResponseID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Customers_CustomerIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomers_CustomerID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Incident_IncidentIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncident_IncidentID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property unit_neris_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnunit_neris_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property unit_staffing_reportedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnunit_staffing_reported
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property transport_modeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntransport_mode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property hospital_destinationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnhospital_destination
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property time_at_patientColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntime_at_patient
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property time_enroute_hospitalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntime_enroute_hospital
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property time_arrived_hospitalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntime_arrived_hospital
             End Get
         End Property
         
@@ -242,57 +300,9 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_travelColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property time_hospital_clearColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columntime_travel
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_turnoutColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntime_turnout
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property time_unit_clearColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntime_unit_clear
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property transport_modeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columntransport_mode
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property unit_id_reportedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnunit_id_reported
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property unit_neris_idColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnunit_neris_id
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property unit_staffing_reportedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnunit_staffing_reported
+                Return Me.columntime_hospital_clear
             End Get
         End Property
         
@@ -333,18 +343,24 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddNERIS_mod_unit_responseRow(ByVal parentCustomersRowByfk_NERIS_mod_unit_response_Customers As CustomersRow, ByVal hospital_destination As String, ByVal parentNERIS_core_mod_incidentRowByfk_NERIS_mod_unit_response_NERIS_core_mod_incident As NERIS_core_mod_incidentRow, ByVal response_mode As String, ByVal time_arrived_hospital As Date, ByVal time_at_patient As Date, ByVal time_canceled_enroute As Date, ByVal time_dispatch As Date, ByVal time_enroute_hospital As Date, ByVal time_enroute_to_scene As Date, ByVal time_hospital_clear As Date, ByVal time_incident_clear As Date, ByVal time_on_scene As Date, ByVal time_staging As Date, ByVal time_transfer_to_agency As Date, ByVal time_transfer_to_facility As Date, ByVal time_travel As Global.System.TimeSpan, ByVal time_turnout As Global.System.TimeSpan, ByVal time_unit_clear As Date, ByVal transport_mode As String, ByVal unit_id_reported As String, ByVal unit_neris_id As String, ByVal unit_staffing_reported As String) As NERIS_mod_unit_responseRow
+        Public Overloads Function AddNERIS_mod_unit_responseRow(ByVal unit_id_reported As String, ByVal time_dispatch As Date, ByVal time_enroute_to_scene As Date, ByVal time_on_scene As Date, ByVal time_canceled_enroute As Date, ByVal time_staging As Date, ByVal time_unit_clear As Date, ByVal time_incident_clear As Date, ByVal time_turnout As Global.System.TimeSpan, ByVal time_travel As Global.System.TimeSpan, ByVal response_mode As String, ByVal parentCustomersRowByfk_NERIS_mod_unit_response_Customers As CustomersRow, ByVal parentNERIS_core_mod_incidentRowByfk_NERIS_mod_unit_response_NERIS_core_mod_incident As NERIS_core_mod_incidentRow, ByVal unit_neris_id As String, ByVal unit_staffing_reported As Integer, ByVal transport_mode As String, ByVal hospital_destination As String, ByVal time_at_patient As Date, ByVal time_enroute_hospital As Date, ByVal time_arrived_hospital As Date, ByVal time_transfer_to_agency As Date, ByVal time_transfer_to_facility As Date, ByVal time_hospital_clear As Date) As NERIS_mod_unit_responseRow
             Dim rowNERIS_mod_unit_responseRow As NERIS_mod_unit_responseRow = CType(Me.NewRow,NERIS_mod_unit_responseRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, hospital_destination, Nothing, response_mode, time_arrived_hospital, time_at_patient, time_canceled_enroute, time_dispatch, time_enroute_hospital, time_enroute_to_scene, time_hospital_clear, time_incident_clear, time_on_scene, time_staging, time_transfer_to_agency, time_transfer_to_facility, time_travel, time_turnout, time_unit_clear, transport_mode, unit_id_reported, unit_neris_id, unit_staffing_reported}
+            Dim columnValuesArray() As Object = New Object() {unit_id_reported, time_dispatch, time_enroute_to_scene, time_on_scene, time_canceled_enroute, time_staging, time_unit_clear, time_incident_clear, time_turnout, time_travel, response_mode, Nothing, Nothing, Nothing, unit_neris_id, unit_staffing_reported, transport_mode, hospital_destination, time_at_patient, time_enroute_hospital, time_arrived_hospital, time_transfer_to_agency, time_transfer_to_facility, time_hospital_clear}
             If (Not (parentCustomersRowByfk_NERIS_mod_unit_response_Customers) Is Nothing) Then
-                columnValuesArray(0) = parentCustomersRowByfk_NERIS_mod_unit_response_Customers(0)
+                columnValuesArray(12) = parentCustomersRowByfk_NERIS_mod_unit_response_Customers(0)
             End If
             If (Not (parentNERIS_core_mod_incidentRowByfk_NERIS_mod_unit_response_NERIS_core_mod_incident) Is Nothing) Then
-                columnValuesArray(2) = parentNERIS_core_mod_incidentRowByfk_NERIS_mod_unit_response_NERIS_core_mod_incident(0)
+                columnValuesArray(13) = parentNERIS_core_mod_incidentRowByfk_NERIS_mod_unit_response_NERIS_core_mod_incident(0)
             End If
             rowNERIS_mod_unit_responseRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowNERIS_mod_unit_responseRow)
             Return rowNERIS_mod_unit_responseRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByUnitResponseID(ByVal UnitResponseID As Integer) As NERIS_mod_unit_responseRow
+            Return CType(Me.Rows.Find(New Object() {UnitResponseID}),NERIS_mod_unit_responseRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -364,87 +380,95 @@ Partial Public Class DataDemonDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
-            Me.columnCustomers_CustomerID = MyBase.Columns("Customers_CustomerID")
-            Me.columnhospital_destination = MyBase.Columns("hospital_destination")
-            Me.columnIncident_IncidentID = MyBase.Columns("Incident_IncidentID")
-            Me.columnresponse_mode = MyBase.Columns("response_mode")
-            Me.columntime_arrived_hospital = MyBase.Columns("time_arrived_hospital")
-            Me.columntime_at_patient = MyBase.Columns("time_at_patient")
-            Me.columntime_canceled_enroute = MyBase.Columns("time_canceled_enroute")
-            Me.columntime_dispatch = MyBase.Columns("time_dispatch")
-            Me.columntime_enroute_hospital = MyBase.Columns("time_enroute_hospital")
-            Me.columntime_enroute_to_scene = MyBase.Columns("time_enroute_to_scene")
-            Me.columntime_hospital_clear = MyBase.Columns("time_hospital_clear")
-            Me.columntime_incident_clear = MyBase.Columns("time_incident_clear")
-            Me.columntime_on_scene = MyBase.Columns("time_on_scene")
-            Me.columntime_staging = MyBase.Columns("time_staging")
-            Me.columntime_transfer_to_agency = MyBase.Columns("time_transfer_to_agency")
-            Me.columntime_transfer_to_facility = MyBase.Columns("time_transfer_to_facility")
-            Me.columntime_travel = MyBase.Columns("time_travel")
-            Me.columntime_turnout = MyBase.Columns("time_turnout")
-            Me.columntime_unit_clear = MyBase.Columns("time_unit_clear")
-            Me.columntransport_mode = MyBase.Columns("transport_mode")
             Me.columnunit_id_reported = MyBase.Columns("unit_id_reported")
+            Me.columntime_dispatch = MyBase.Columns("time_dispatch")
+            Me.columntime_enroute_to_scene = MyBase.Columns("time_enroute_to_scene")
+            Me.columntime_on_scene = MyBase.Columns("time_on_scene")
+            Me.columntime_canceled_enroute = MyBase.Columns("time_canceled_enroute")
+            Me.columntime_staging = MyBase.Columns("time_staging")
+            Me.columntime_unit_clear = MyBase.Columns("time_unit_clear")
+            Me.columntime_incident_clear = MyBase.Columns("time_incident_clear")
+            Me.columntime_turnout = MyBase.Columns("time_turnout")
+            Me.columntime_travel = MyBase.Columns("time_travel")
+            Me.columnresponse_mode = MyBase.Columns("response_mode")
+            Me.columnUnitResponseID = MyBase.Columns("UnitResponseID")
+            Me.columnCustomers_CustomerID = MyBase.Columns("Customers_CustomerID")
+            Me.columnIncident_IncidentID = MyBase.Columns("Incident_IncidentID")
             Me.columnunit_neris_id = MyBase.Columns("unit_neris_id")
             Me.columnunit_staffing_reported = MyBase.Columns("unit_staffing_reported")
+            Me.columntransport_mode = MyBase.Columns("transport_mode")
+            Me.columnhospital_destination = MyBase.Columns("hospital_destination")
+            Me.columntime_at_patient = MyBase.Columns("time_at_patient")
+            Me.columntime_enroute_hospital = MyBase.Columns("time_enroute_hospital")
+            Me.columntime_arrived_hospital = MyBase.Columns("time_arrived_hospital")
+            Me.columntime_transfer_to_agency = MyBase.Columns("time_transfer_to_agency")
+            Me.columntime_transfer_to_facility = MyBase.Columns("time_transfer_to_facility")
+            Me.columntime_hospital_clear = MyBase.Columns("time_hospital_clear")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnCustomers_CustomerID = New Global.System.Data.DataColumn("Customers_CustomerID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCustomers_CustomerID)
-            Me.columnhospital_destination = New Global.System.Data.DataColumn("hospital_destination", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnhospital_destination)
-            Me.columnIncident_IncidentID = New Global.System.Data.DataColumn("Incident_IncidentID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIncident_IncidentID)
-            Me.columnresponse_mode = New Global.System.Data.DataColumn("response_mode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnresponse_mode)
-            Me.columntime_arrived_hospital = New Global.System.Data.DataColumn("time_arrived_hospital", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_arrived_hospital)
-            Me.columntime_at_patient = New Global.System.Data.DataColumn("time_at_patient", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_at_patient)
-            Me.columntime_canceled_enroute = New Global.System.Data.DataColumn("time_canceled_enroute", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_canceled_enroute)
+            Me.columnunit_id_reported = New Global.System.Data.DataColumn("unit_id_reported", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnunit_id_reported)
             Me.columntime_dispatch = New Global.System.Data.DataColumn("time_dispatch", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntime_dispatch)
-            Me.columntime_enroute_hospital = New Global.System.Data.DataColumn("time_enroute_hospital", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_enroute_hospital)
             Me.columntime_enroute_to_scene = New Global.System.Data.DataColumn("time_enroute_to_scene", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntime_enroute_to_scene)
-            Me.columntime_hospital_clear = New Global.System.Data.DataColumn("time_hospital_clear", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_hospital_clear)
-            Me.columntime_incident_clear = New Global.System.Data.DataColumn("time_incident_clear", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_incident_clear)
             Me.columntime_on_scene = New Global.System.Data.DataColumn("time_on_scene", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntime_on_scene)
+            Me.columntime_canceled_enroute = New Global.System.Data.DataColumn("time_canceled_enroute", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_canceled_enroute)
             Me.columntime_staging = New Global.System.Data.DataColumn("time_staging", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntime_staging)
+            Me.columntime_unit_clear = New Global.System.Data.DataColumn("time_unit_clear", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_unit_clear)
+            Me.columntime_incident_clear = New Global.System.Data.DataColumn("time_incident_clear", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_incident_clear)
+            Me.columntime_turnout = New Global.System.Data.DataColumn("time_turnout", GetType(Global.System.TimeSpan), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_turnout)
+            Me.columntime_travel = New Global.System.Data.DataColumn("time_travel", GetType(Global.System.TimeSpan), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_travel)
+            Me.columnresponse_mode = New Global.System.Data.DataColumn("response_mode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnresponse_mode)
+            Me.columnUnitResponseID = New Global.System.Data.DataColumn("UnitResponseID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitResponseID)
+            Me.columnCustomers_CustomerID = New Global.System.Data.DataColumn("Customers_CustomerID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomers_CustomerID)
+            Me.columnIncident_IncidentID = New Global.System.Data.DataColumn("Incident_IncidentID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIncident_IncidentID)
+            Me.columnunit_neris_id = New Global.System.Data.DataColumn("unit_neris_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnunit_neris_id)
+            Me.columnunit_staffing_reported = New Global.System.Data.DataColumn("unit_staffing_reported", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnunit_staffing_reported)
+            Me.columntransport_mode = New Global.System.Data.DataColumn("transport_mode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntransport_mode)
+            Me.columnhospital_destination = New Global.System.Data.DataColumn("hospital_destination", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhospital_destination)
+            Me.columntime_at_patient = New Global.System.Data.DataColumn("time_at_patient", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_at_patient)
+            Me.columntime_enroute_hospital = New Global.System.Data.DataColumn("time_enroute_hospital", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_enroute_hospital)
+            Me.columntime_arrived_hospital = New Global.System.Data.DataColumn("time_arrived_hospital", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_arrived_hospital)
             Me.columntime_transfer_to_agency = New Global.System.Data.DataColumn("time_transfer_to_agency", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntime_transfer_to_agency)
             Me.columntime_transfer_to_facility = New Global.System.Data.DataColumn("time_transfer_to_facility", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntime_transfer_to_facility)
-            Me.columntime_travel = New Global.System.Data.DataColumn("time_travel", GetType(Global.System.TimeSpan), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_travel)
-            Me.columntime_turnout = New Global.System.Data.DataColumn("time_turnout", GetType(Global.System.TimeSpan), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_turnout)
-            Me.columntime_unit_clear = New Global.System.Data.DataColumn("time_unit_clear", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntime_unit_clear)
-            Me.columntransport_mode = New Global.System.Data.DataColumn("transport_mode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntransport_mode)
-            Me.columnunit_id_reported = New Global.System.Data.DataColumn("unit_id_reported", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnunit_id_reported)
-            Me.columnunit_neris_id = New Global.System.Data.DataColumn("unit_neris_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnunit_neris_id)
-            Me.columnunit_staffing_reported = New Global.System.Data.DataColumn("unit_staffing_reported", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnunit_staffing_reported)
-            Me.columnCustomers_CustomerID.AllowDBNull = false
-            Me.columnhospital_destination.MaxLength = 255
-            Me.columnresponse_mode.MaxLength = 255
-            Me.columntransport_mode.MaxLength = 255
+            Me.columntime_hospital_clear = New Global.System.Data.DataColumn("time_hospital_clear", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime_hospital_clear)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnUnitResponseID}, true))
             Me.columnunit_id_reported.MaxLength = 255
+            Me.columnresponse_mode.MaxLength = 255
+            Me.columnUnitResponseID.AutoIncrement = true
+            Me.columnUnitResponseID.AutoIncrementSeed = -1
+            Me.columnUnitResponseID.AutoIncrementStep = -1
+            Me.columnUnitResponseID.AllowDBNull = false
+            Me.columnUnitResponseID.Unique = true
+            Me.columnCustomers_CustomerID.AllowDBNull = false
             Me.columnunit_neris_id.MaxLength = 255
-            Me.columnunit_staffing_reported.MaxLength = 255
+            Me.columntransport_mode.MaxLength = 255
+            Me.columnhospital_destination.MaxLength = 255
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -591,102 +615,16 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Customers_CustomerID() As Integer
-            Get
-                Return CType(Me(Me.tableNERIS_mod_unit_response.Customers_CustomerIDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.Customers_CustomerIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property hospital_destination() As String
+        Public Property unit_id_reported() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.hospital_destinationColumn),String)
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.unit_id_reportedColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'hospital_destination' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'unit_id_reported' in table 'NERIS_mod_unit_response' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableNERIS_mod_unit_response.hospital_destinationColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Incident_IncidentID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.Incident_IncidentIDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Incident_IncidentID' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.Incident_IncidentIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property response_mode() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.response_modeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'response_mode' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.response_modeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_arrived_hospital() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_arrived_hospitalColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_arrived_hospital' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.time_arrived_hospitalColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_at_patient() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_at_patientColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_at_patient' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.time_at_patientColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_canceled_enroute() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_canceled_enrouteColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_canceled_enroute' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.time_canceled_enrouteColumn) = value
+                Me(Me.tableNERIS_mod_unit_response.unit_id_reportedColumn) = value
             End Set
         End Property
         
@@ -707,21 +645,6 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_enroute_hospital() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_enroute_hospitalColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_enroute_hospital' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.time_enroute_hospitalColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property time_enroute_to_scene() As Date
             Get
                 Try 
@@ -732,36 +655,6 @@ Partial Public Class DataDemonDataSet
             End Get
             Set
                 Me(Me.tableNERIS_mod_unit_response.time_enroute_to_sceneColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_hospital_clear() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_hospital_clearColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_hospital_clear' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.time_hospital_clearColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_incident_clear() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_incident_clearColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_incident_clear' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.time_incident_clearColumn) = value
             End Set
         End Property
         
@@ -782,6 +675,21 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property time_canceled_enroute() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_canceled_enrouteColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_canceled_enroute' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.time_canceled_enrouteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property time_staging() As Date
             Get
                 Try 
@@ -792,6 +700,223 @@ Partial Public Class DataDemonDataSet
             End Get
             Set
                 Me(Me.tableNERIS_mod_unit_response.time_stagingColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property time_unit_clear() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_unit_clearColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_unit_clear' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.time_unit_clearColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property time_incident_clear() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_incident_clearColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_incident_clear' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.time_incident_clearColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property time_turnout() As Global.System.TimeSpan
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_turnoutColumn),Global.System.TimeSpan)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_turnout' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.time_turnoutColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property time_travel() As Global.System.TimeSpan
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_travelColumn),Global.System.TimeSpan)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_travel' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.time_travelColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property response_mode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.response_modeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'response_mode' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.response_modeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property UnitResponseID() As Integer
+            Get
+                Return CType(Me(Me.tableNERIS_mod_unit_response.UnitResponseIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.UnitResponseIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Customers_CustomerID() As Integer
+            Get
+                Return CType(Me(Me.tableNERIS_mod_unit_response.Customers_CustomerIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.Customers_CustomerIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Incident_IncidentID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.Incident_IncidentIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Incident_IncidentID' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.Incident_IncidentIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property unit_neris_id() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.unit_neris_idColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'unit_neris_id' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.unit_neris_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property unit_staffing_reported() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.unit_staffing_reportedColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'unit_staffing_reported' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.unit_staffing_reportedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property transport_mode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.transport_modeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'transport_mode' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.transport_modeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property hospital_destination() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.hospital_destinationColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'hospital_destination' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.hospital_destinationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property time_at_patient() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_at_patientColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_at_patient' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.time_at_patientColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property time_enroute_hospital() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_enroute_hospitalColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_enroute_hospital' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.time_enroute_hospitalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property time_arrived_hospital() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_arrived_hospitalColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_arrived_hospital' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableNERIS_mod_unit_response.time_arrived_hospitalColumn) = value
             End Set
         End Property
         
@@ -827,179 +952,29 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_travel() As Global.System.TimeSpan
+        Public Property time_hospital_clear() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_travelColumn),Global.System.TimeSpan)
+                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_hospital_clearColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_travel' in table 'NERIS_mod_unit_response' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_hospital_clear' in table 'NERIS_mod_unit_response' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableNERIS_mod_unit_response.time_travelColumn) = value
+                Me(Me.tableNERIS_mod_unit_response.time_hospital_clearColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_turnout() As Global.System.TimeSpan
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_turnoutColumn),Global.System.TimeSpan)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_turnout' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.time_turnoutColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_unit_clear() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.time_unit_clearColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'time_unit_clear' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.time_unit_clearColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property transport_mode() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.transport_modeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'transport_mode' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.transport_modeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property unit_id_reported() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.unit_id_reportedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'unit_id_reported' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.unit_id_reportedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property unit_neris_id() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.unit_neris_idColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'unit_neris_id' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.unit_neris_idColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property unit_staffing_reported() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableNERIS_mod_unit_response.unit_staffing_reportedColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'unit_staffing_reported' in table 'NERIS_mod_unit_response' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableNERIS_mod_unit_response.unit_staffing_reportedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Ishospital_destinationNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.hospital_destinationColumn)
+        Public Function Isunit_id_reportedNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.unit_id_reportedColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Sethospital_destinationNull()
-            Me(Me.tableNERIS_mod_unit_response.hospital_destinationColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function IsIncident_IncidentIDNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.Incident_IncidentIDColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub SetIncident_IncidentIDNull()
-            Me(Me.tableNERIS_mod_unit_response.Incident_IncidentIDColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Isresponse_modeNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.response_modeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Setresponse_modeNull()
-            Me(Me.tableNERIS_mod_unit_response.response_modeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_arrived_hospitalNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_arrived_hospitalColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_arrived_hospitalNull()
-            Me(Me.tableNERIS_mod_unit_response.time_arrived_hospitalColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_at_patientNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_at_patientColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_at_patientNull()
-            Me(Me.tableNERIS_mod_unit_response.time_at_patientColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_canceled_enrouteNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_canceled_enrouteColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_canceled_enrouteNull()
-            Me(Me.tableNERIS_mod_unit_response.time_canceled_enrouteColumn) = Global.System.Convert.DBNull
+        Public Sub Setunit_id_reportedNull()
+            Me(Me.tableNERIS_mod_unit_response.unit_id_reportedColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1016,18 +991,6 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_enroute_hospitalNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_enroute_hospitalColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_enroute_hospitalNull()
-            Me(Me.tableNERIS_mod_unit_response.time_enroute_hospitalColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Function Istime_enroute_to_sceneNull() As Boolean
             Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_enroute_to_sceneColumn)
         End Function
@@ -1036,30 +999,6 @@ Partial Public Class DataDemonDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub Settime_enroute_to_sceneNull()
             Me(Me.tableNERIS_mod_unit_response.time_enroute_to_sceneColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_hospital_clearNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_hospital_clearColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_hospital_clearNull()
-            Me(Me.tableNERIS_mod_unit_response.time_hospital_clearColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_incident_clearNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_incident_clearColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_incident_clearNull()
-            Me(Me.tableNERIS_mod_unit_response.time_incident_clearColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1076,6 +1015,18 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istime_canceled_enrouteNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_canceled_enrouteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settime_canceled_enrouteNull()
+            Me(Me.tableNERIS_mod_unit_response.time_canceled_enrouteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Function Istime_stagingNull() As Boolean
             Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_stagingColumn)
         End Function
@@ -1084,6 +1035,162 @@ Partial Public Class DataDemonDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub Settime_stagingNull()
             Me(Me.tableNERIS_mod_unit_response.time_stagingColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istime_unit_clearNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_unit_clearColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settime_unit_clearNull()
+            Me(Me.tableNERIS_mod_unit_response.time_unit_clearColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istime_incident_clearNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_incident_clearColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settime_incident_clearNull()
+            Me(Me.tableNERIS_mod_unit_response.time_incident_clearColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istime_turnoutNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_turnoutColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settime_turnoutNull()
+            Me(Me.tableNERIS_mod_unit_response.time_turnoutColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istime_travelNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_travelColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settime_travelNull()
+            Me(Me.tableNERIS_mod_unit_response.time_travelColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isresponse_modeNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.response_modeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setresponse_modeNull()
+            Me(Me.tableNERIS_mod_unit_response.response_modeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function IsIncident_IncidentIDNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.Incident_IncidentIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub SetIncident_IncidentIDNull()
+            Me(Me.tableNERIS_mod_unit_response.Incident_IncidentIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isunit_neris_idNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.unit_neris_idColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setunit_neris_idNull()
+            Me(Me.tableNERIS_mod_unit_response.unit_neris_idColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Isunit_staffing_reportedNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.unit_staffing_reportedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Setunit_staffing_reportedNull()
+            Me(Me.tableNERIS_mod_unit_response.unit_staffing_reportedColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istransport_modeNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.transport_modeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settransport_modeNull()
+            Me(Me.tableNERIS_mod_unit_response.transport_modeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Ishospital_destinationNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.hospital_destinationColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Sethospital_destinationNull()
+            Me(Me.tableNERIS_mod_unit_response.hospital_destinationColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istime_at_patientNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_at_patientColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settime_at_patientNull()
+            Me(Me.tableNERIS_mod_unit_response.time_at_patientColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istime_enroute_hospitalNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_enroute_hospitalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settime_enroute_hospitalNull()
+            Me(Me.tableNERIS_mod_unit_response.time_enroute_hospitalColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function Istime_arrived_hospitalNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_arrived_hospitalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub Settime_arrived_hospitalNull()
+            Me(Me.tableNERIS_mod_unit_response.time_arrived_hospitalColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1112,86 +1219,14 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_travelNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_travelColumn)
+        Public Function Istime_hospital_clearNull() As Boolean
+            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_hospital_clearColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_travelNull()
-            Me(Me.tableNERIS_mod_unit_response.time_travelColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_turnoutNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_turnoutColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_turnoutNull()
-            Me(Me.tableNERIS_mod_unit_response.time_turnoutColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istime_unit_clearNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.time_unit_clearColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settime_unit_clearNull()
-            Me(Me.tableNERIS_mod_unit_response.time_unit_clearColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Istransport_modeNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.transport_modeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Settransport_modeNull()
-            Me(Me.tableNERIS_mod_unit_response.transport_modeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Isunit_id_reportedNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.unit_id_reportedColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Setunit_id_reportedNull()
-            Me(Me.tableNERIS_mod_unit_response.unit_id_reportedColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Isunit_neris_idNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.unit_neris_idColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Setunit_neris_idNull()
-            Me(Me.tableNERIS_mod_unit_response.unit_neris_idColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function Isunit_staffing_reportedNull() As Boolean
-            Return Me.IsNull(Me.tableNERIS_mod_unit_response.unit_staffing_reportedColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub Setunit_staffing_reportedNull()
-            Me(Me.tableNERIS_mod_unit_response.unit_staffing_reportedColumn) = Global.System.Convert.DBNull
+        Public Sub Settime_hospital_clearNull()
+            Me(Me.tableNERIS_mod_unit_response.time_hospital_clearColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -127,7 +127,17 @@ Namespace DataDemonDataSetTableAdapters
             Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
             tableMapping.SourceTable = "Table"
             tableMapping.DataSetTable = "CompletedEquipmentCkecklistReport"
+            tableMapping.ColumnMappings.Add("EquipmentInspectionID", "EquipmentInspectionID")
             tableMapping.ColumnMappings.Add("Customers_CustomerID", "Customers_CustomerID")
+            tableMapping.ColumnMappings.Add("InspectionID", "InspectionID")
+            tableMapping.ColumnMappings.Add("EquipmentType", "EquipmentType")
+            tableMapping.ColumnMappings.Add("EquipmentDescription", "EquipmentDescription")
+            tableMapping.ColumnMappings.Add("InspectionItem", "InspectionItem")
+            tableMapping.ColumnMappings.Add("Station", "Station")
+            tableMapping.ColumnMappings.Add("UserName", "UserName")
+            tableMapping.ColumnMappings.Add("TimeStamp", "TimeStamp")
+            tableMapping.ColumnMappings.Add("Comments", "Comments")
+            tableMapping.ColumnMappings.Add("Checked", "Checked")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -144,7 +154,9 @@ Namespace DataDemonDataSetTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT        Customers_CustomerID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            EquipmentInspections"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Customers_CustomerID = @CustomerID) AND (`TimeStamp` BETWEEN @Star"& _ 
+            Me._commandCollection(0).CommandText = "SELECT        EquipmentInspectionID, Customers_CustomerID, InspectionID, Equipme"& _ 
+                "ntType, EquipmentDescription, InspectionItem, Station, UserName, `TimeStamp`, Co"& _ 
+                "mments, Checked"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            EquipmentInspections"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Customers_CustomerID = @CustomerID) AND (`TimeStamp` BETWEEN @Star"& _ 
                 "tDate AND @EndDate)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY `TimeStamp`"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()

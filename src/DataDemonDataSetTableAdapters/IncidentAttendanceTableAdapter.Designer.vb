@@ -139,6 +139,10 @@ Namespace DataDemonDataSetTableAdapters
             tableMapping.ColumnMappings.Add("NERIS_core_mod_incident_IncidentID", "NERIS_core_mod_incident_IncidentID")
             tableMapping.ColumnMappings.Add("OmitFromLosap", "OmitFromLosap")
             tableMapping.ColumnMappings.Add("Position", "Position")
+            tableMapping.ColumnMappings.Add("TimeStamp", "TimeStamp")
+            tableMapping.ColumnMappings.Add("UserName", "UserName")
+            tableMapping.ColumnMappings.Add("MI", "MI")
+            tableMapping.ColumnMappings.Add("Suffix", "Suffix")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
@@ -160,7 +164,9 @@ Namespace DataDemonDataSetTableAdapters
                 "ncidentAttendance.IdNumber, IncidentAttendance.IncidentNumber, IncidentAttendanc"& _ 
                 "e.Incidents_IncidentID, MemberInformation.LastName, IncidentAttendance.MemberInf"& _ 
                 "ormation_MemberID, IncidentAttendance.NERIS_core_mod_incident_IncidentID, Incide"& _ 
-                "ntAttendance.OmitFromLosap, IncidentAttendance.Position"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            IncidentAttendance INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MemberInformation ON IncidentAttendance.MemberInformati"& _ 
+                "ntAttendance.OmitFromLosap, IncidentAttendance.Position, IncidentAttendance.`Tim"& _ 
+                "eStamp`, IncidentAttendance.UserName, MemberInformation.MI, MemberInformation.Su"& _ 
+                "ffix"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            IncidentAttendance INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MemberInformation ON IncidentAttendance.MemberInformati"& _ 
                 "on_MemberID = MemberInformation.MemberID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (IncidentAttendance.Customers_CustomerID = @CustomerID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY IncidentAttendance.IncidentAttendanceID"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -178,7 +184,9 @@ Namespace DataDemonDataSetTableAdapters
                 "ncidentAttendance.IdNumber, IncidentAttendance.IncidentNumber, IncidentAttendanc"& _ 
                 "e.Incidents_IncidentID, MemberInformation.LastName, IncidentAttendance.MemberInf"& _ 
                 "ormation_MemberID, IncidentAttendance.NERIS_core_mod_incident_IncidentID, Incide"& _ 
-                "ntAttendance.OmitFromLosap, IncidentAttendance.Position"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            IncidentAttendance INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MemberInformation ON IncidentAttendance.MemberInformati"& _ 
+                "ntAttendance.OmitFromLosap, IncidentAttendance.Position, IncidentAttendance.`Tim"& _ 
+                "eStamp`, IncidentAttendance.UserName, MemberInformation.MI, MemberInformation.Su"& _ 
+                "ffix"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            IncidentAttendance INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MemberInformation ON IncidentAttendance.MemberInformati"& _ 
                 "on_MemberID = MemberInformation.MemberID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (IncidentAttendance.Customers_CustomerID = @CustomerID) AND (Incide"& _ 
                 "ntAttendance.IncidentAttendanceID = @IncidentAttendanceID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY IncidentAttendance.IncidentAttendanceID"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -205,7 +213,9 @@ Namespace DataDemonDataSetTableAdapters
                 "ncidentAttendance.IdNumber, IncidentAttendance.IncidentNumber, IncidentAttendanc"& _ 
                 "e.Incidents_IncidentID, MemberInformation.LastName, IncidentAttendance.MemberInf"& _ 
                 "ormation_MemberID, IncidentAttendance.NERIS_core_mod_incident_IncidentID, Incide"& _ 
-                "ntAttendance.OmitFromLosap, IncidentAttendance.Position"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            IncidentAttendance INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MemberInformation ON IncidentAttendance.MemberInformati"& _ 
+                "ntAttendance.OmitFromLosap, IncidentAttendance.Position, IncidentAttendance.`Tim"& _ 
+                "eStamp`, IncidentAttendance.UserName, MemberInformation.MI, MemberInformation.Su"& _ 
+                "ffix"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            IncidentAttendance INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MemberInformation ON IncidentAttendance.MemberInformati"& _ 
                 "on_MemberID = MemberInformation.MemberID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (IncidentAttendance.Customers_CustomerID = @CustomerID) AND (Incide"& _ 
                 "ntAttendance.Incidents_IncidentID = @IncidentID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY IncidentAttendance.IncidentAttendanceID"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
@@ -232,7 +242,9 @@ Namespace DataDemonDataSetTableAdapters
                 "ncidentAttendance.IdNumber, IncidentAttendance.IncidentNumber, IncidentAttendanc"& _ 
                 "e.Incidents_IncidentID, MemberInformation.LastName, IncidentAttendance.MemberInf"& _ 
                 "ormation_MemberID, IncidentAttendance.NERIS_core_mod_incident_IncidentID, Incide"& _ 
-                "ntAttendance.OmitFromLosap, IncidentAttendance.Position"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            IncidentAttendance INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MemberInformation ON IncidentAttendance.MemberInformati"& _ 
+                "ntAttendance.OmitFromLosap, IncidentAttendance.Position, IncidentAttendance.`Tim"& _ 
+                "eStamp`, IncidentAttendance.UserName, MemberInformation.MI, MemberInformation.Su"& _ 
+                "ffix"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            IncidentAttendance INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         MemberInformation ON IncidentAttendance.MemberInformati"& _ 
                 "on_MemberID = MemberInformation.MemberID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (IncidentAttendance.Customers_CustomerID = @CustomerID) AND (Incide"& _ 
                 "ntAttendance.NERIS_core_mod_incident_IncidentID = @IncidentID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY IncidentAttendance.IncidentAttendanceID"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
