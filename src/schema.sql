@@ -226,6 +226,7 @@ CREATE TABLE IF NOT EXISTS `Customers` (
   `ImporterName` varchar(255) DEFAULT NULL,
   `neris_id` varchar(255) DEFAULT NULL,
   `neris_secret` varchar(255) DEFAULT NULL,
+  `neris_client_id` varchar(255) DEFAULT NULL,
   `Suspended` bit(1) DEFAULT NULL,
   PRIMARY KEY (`CustomerID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
