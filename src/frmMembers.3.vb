@@ -27,7 +27,7 @@ Partial Public Class frmMembers
             ' Me, so this setting and the other frmMembers.X lines only reach the window on screen
             ' when it was opened through that default instance. Lines written without the prefix
             ' always act on Me.
-            frmMembers.Cursor = Cursors.WaitCursor
+            Me.Cursor = Cursors.WaitCursor
             ' This property is static and shared across the process. Once set, cross-thread checks
             ' stay off for every form, including after this one closes.
             Control.CheckForIllegalCrossThreadCalls = False
@@ -61,52 +61,52 @@ Partial Public Class frmMembers
             ' and the title is marked read-only. The input fields were already disabled above
             ' either way.
             If MembersButtonEdit = False Then
-                frmMembers.MembersLabel.Text = "Member Information (Read Only)"
+                Me.MembersLabel.Text = "Member Information (Read Only)"
 
-                frmMembers.PicSave.Visible = False
-                frmMembers.lblSave.Visible = False
-                frmMembers.PicAdd.Visible = False
-                frmMembers.lblAdd.Visible = False
-                frmMembers.PicDelete.Visible = False
-                frmMembers.lblDelete.Visible = False
-                frmMembers.EditMemberNumber.Visible = False
-                frmMembers.PicEditStreetList.Visible = False
-                frmMembers.PicEditTownList.Visible = False
-                frmMembers.PicEditZipCodeList.Visible = False
-                frmMembers.PhotoButton.Visible = False
+                Me.PicSave.Visible = False
+                Me.lblSave.Visible = False
+                Me.PicAdd.Visible = False
+                Me.lblAdd.Visible = False
+                Me.PicDelete.Visible = False
+                Me.lblDelete.Visible = False
+                Me.EditMemberNumber.Visible = False
+                Me.PicEditStreetList.Visible = False
+                Me.PicEditTownList.Visible = False
+                Me.PicEditZipCodeList.Visible = False
+                Me.PhotoButton.Visible = False
 
 
-                frmMembers.PicAddInventory.Visible = False
-                frmMembers.lblAddInventory.Visible = False
-                frmMembers.PicDeleteInventory.Visible = False
-                frmMembers.lblDeleteInventory.Visible = False
-                frmMembers.PicMoveInventory.Visible = False
-                frmMembers.lblMoveInventory.Visible = False
-                frmMembers.PicViewStockRoom.Visible = False
-                frmMembers.lblViewStockRoom.Visible = False
+                Me.PicAddInventory.Visible = False
+                Me.lblAddInventory.Visible = False
+                Me.PicDeleteInventory.Visible = False
+                Me.lblDeleteInventory.Visible = False
+                Me.PicMoveInventory.Visible = False
+                Me.lblMoveInventory.Visible = False
+                Me.PicViewStockRoom.Visible = False
+                Me.lblViewStockRoom.Visible = False
 
-                frmMembers.PicAddTraining.Visible = False
-                frmMembers.lblAddTraining.Visible = False
-                frmMembers.PicDeleteTraining.Visible = False
-                frmMembers.lblDeleteTraining.Visible = False
+                Me.PicAddTraining.Visible = False
+                Me.lblAddTraining.Visible = False
+                Me.PicDeleteTraining.Visible = False
+                Me.lblDeleteTraining.Visible = False
 
-                frmMembers.PicAddJournal.Visible = False
-                frmMembers.lblAddJournal.Visible = False
-                frmMembers.PicDeleteJournal.Visible = False
-                frmMembers.lblDeleteJournal.Visible = False
+                Me.PicAddJournal.Visible = False
+                Me.lblAddJournal.Visible = False
+                Me.PicDeleteJournal.Visible = False
+                Me.lblDeleteJournal.Visible = False
 
-                frmMembers.PicAddQualified.Visible = False
-                frmMembers.lblAddQualified.Visible = False
-                frmMembers.PicDeleteQualified.Visible = False
-                frmMembers.lblDeleteQualified.Visible = False
+                Me.PicAddQualified.Visible = False
+                Me.lblAddQualified.Visible = False
+                Me.PicDeleteQualified.Visible = False
+                Me.lblDeleteQualified.Visible = False
 
-                frmMembers.PicAddCme.Visible = False
-                frmMembers.lblAddCme.Visible = False
-                frmMembers.PicDeleteCme.Visible = False
-                frmMembers.lblDeleteCme.Visible = False
+                Me.PicAddCme.Visible = False
+                Me.lblAddCme.Visible = False
+                Me.PicDeleteCme.Visible = False
+                Me.lblDeleteCme.Visible = False
 
-                frmMembers.RankListPic.Visible = False
-                frmMembers.HazmatListPic.Visible = False
+                Me.RankListPic.Visible = False
+                Me.HazmatListPic.Visible = False
                 PicAddAttachment.Visible = False
                 lblAddAttachment.Visible = False
                 PicDeleteAttachment.Visible = False
@@ -131,36 +131,36 @@ Partial Public Class frmMembers
                 PhotoButton.Visible = True
 
 
-                frmMembers.lblAddInventory.Visible = True
-                frmMembers.PicDeleteInventory.Visible = True
-                frmMembers.lblDeleteInventory.Visible = True
-                frmMembers.PicMoveInventory.Visible = True
-                frmMembers.lblMoveInventory.Visible = True
+                Me.lblAddInventory.Visible = True
+                Me.PicDeleteInventory.Visible = True
+                Me.lblDeleteInventory.Visible = True
+                Me.PicMoveInventory.Visible = True
+                Me.lblMoveInventory.Visible = True
                 PicViewStockRoom.Visible = True
                 lblViewStockRoom.Visible = True
 
-                frmMembers.PicAddTraining.Visible = True
-                frmMembers.lblAddTraining.Visible = True
-                frmMembers.PicDeleteTraining.Visible = True
-                frmMembers.lblDeleteTraining.Visible = True
+                Me.PicAddTraining.Visible = True
+                Me.lblAddTraining.Visible = True
+                Me.PicDeleteTraining.Visible = True
+                Me.lblDeleteTraining.Visible = True
 
-                frmMembers.PicAddJournal.Visible = True
-                frmMembers.lblAddJournal.Visible = True
-                frmMembers.PicDeleteJournal.Visible = True
-                frmMembers.lblDeleteJournal.Visible = True
+                Me.PicAddJournal.Visible = True
+                Me.lblAddJournal.Visible = True
+                Me.PicDeleteJournal.Visible = True
+                Me.lblDeleteJournal.Visible = True
 
-                frmMembers.PicAddQualified.Visible = True
-                frmMembers.lblAddQualified.Visible = True
-                frmMembers.PicDeleteQualified.Visible = True
-                frmMembers.lblDeleteQualified.Visible = True
+                Me.PicAddQualified.Visible = True
+                Me.lblAddQualified.Visible = True
+                Me.PicDeleteQualified.Visible = True
+                Me.lblDeleteQualified.Visible = True
 
-                frmMembers.PicAddCme.Visible = True
-                frmMembers.lblAddCme.Visible = True
-                frmMembers.PicDeleteCme.Visible = True
-                frmMembers.lblDeleteCme.Visible = True
+                Me.PicAddCme.Visible = True
+                Me.lblAddCme.Visible = True
+                Me.PicDeleteCme.Visible = True
+                Me.lblDeleteCme.Visible = True
 
-                frmMembers.RankListPic.Visible = True
-                frmMembers.HazmatListPic.Visible = True
+                Me.RankListPic.Visible = True
+                Me.HazmatListPic.Visible = True
                 PicAddAttachment.Visible = True
                 lblAddAttachment.Visible = True
                 PicDeleteAttachment.Visible = True
@@ -233,7 +233,7 @@ Partial Public Class frmMembers
         Catch ex As Exception
             ' Any exception above skips every step after it. The timers are then never started,
             ' and the grids further down keep their default formats.
-            frmMembers.Cursor = Cursors.Default
+            Me.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error loading Members", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
