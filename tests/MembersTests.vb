@@ -1,0 +1,62 @@
+Imports System.Reflection
+Imports Data_Demon
+
+'Members (issue 7): frmMembers and the forms it opens, driven as the program joins them.
+Public Class MembersTests
+
+    Private Shared Sub ClickOn(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Pump(ms As Integer)
+        Dim t = Date.Now.AddMilliseconds(ms)
+        While Date.Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    'Behind the licence check with edit rights, a department with one member; frmMembers open on it.
+    Private Shared Function OpenMembers(ByRef customer As Integer, Optional idNumber As String = "101") As frmMembers
+        customer = Db.NewCustomer()
+        Db.BehindLicence(customer)
+        Data_Demon.My.MyProject.Forms.frmLogin.MembersButtonEdit = True
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, @p1, 'Smith', 'Ann', 'Active')", customer, idNumber)
+        Dim f = Data_Demon.My.MyProject.Forms.frmMembers
+        f.Show()
+        Pump(2600)
+        Return f
+    End Function
+
+    Private Shared Function MemberId(customer As Integer, idNumber As String) As Integer
+        Return CInt(Db.Scalar("SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = @p1", customer, idNumber))
+    End Function
+
+    <Fact>
+    Public Sub AddEditSaveAndDeleteAMember()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            ClickOn(f.PicAdd)
+            f.txtIDNumber.Text = "202"
+            f.txtLastName.Text = "Jones"
+            f.txtFirstName.Text = "Bob"
+            ClickOn(f.PicSave)
+            Assert.Equal("Jones", Db.Scalar("SELECT LastName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
+            Assert.Equal("Active", Db.Scalar("SELECT Status FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
+
+            f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "202").Cells(0)
+            f.txtFirstName.Text = "Robert"
+            ClickOn(f.PicSave)
+            Assert.Equal("Robert", Db.Scalar("SELECT FirstName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
+
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDelete)
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer)))
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND Description LIKE 'Deleted Member 202%'", customer)))
+            f.Close()
+        End Using
+    End Sub
+
+End Class
