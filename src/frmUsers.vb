@@ -98,7 +98,7 @@ Public Class frmUsers
                         LastUpdatedDateTimePicker.Value = Now
                         'encrypt password before saving'
                         Dim EncryptedPassword As String = ""
-                        Dim key As String = "KEY_PLACEHOLDER"
+                        Dim key As String = "LICENSE_KEY_PLACEHOLDER"
                         Dim clearBytes As Byte() = Encoding.Unicode.GetBytes(pass)
                         Using encryptor As Aes = Aes.Create()
                             Dim pdb As New Rfc2898DeriveBytes(key, Encoding.UTF8.GetBytes("SALT_PLACEHOLDER"))
