@@ -453,7 +453,7 @@ Partial Class frmIncidents
     ''' 1 present, 2 partial, 3 none and 9 undetermined. The detector presence uses 0 for none
     ''' instead.
     ''' </summary>
-    Private Sub SprinklerPresentRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub SprinklerPresentRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles SprinklerPresentRadioButton.CheckedChanged
         Try
             If SprinklerPresentRadioButton.Checked = True Then
                 Sprinkler_PresentTextBox.Text = "1"
@@ -477,7 +477,7 @@ Partial Class frmIncidents
     ''' <summary>
     ''' Same as the full-system handler, but writes "2" for a partial system.
     ''' </summary>
-    Private Sub PartialSystemPresentRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub PartialSystemPresentRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles PartialSystemPresentRadioButton.CheckedChanged
         Try
             If PartialSystemPresentRadioButton.Checked = True Then
                 Sprinkler_PresentTextBox.Text = "2"
@@ -500,7 +500,7 @@ Partial Class frmIncidents
     ''' themselves keep their check, so choosing present or partial again can bring the failure
     ''' section back.
     ''' </summary>
-    Private Sub NoSprinklersPresentRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub NoSprinklersPresentRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles NoSprinklersPresentRadioButton.CheckedChanged
         Try
             If NoSprinklersPresentRadioButton.Checked = True Then
                 Sprinkler_PresentTextBox.Text = "3"
@@ -519,7 +519,7 @@ Partial Class frmIncidents
     ''' <summary>
     ''' Same as the none handler, but writes "9".
     ''' </summary>
-    Private Sub UndetermindSpriklerPresentRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub UndetermindSpriklerPresentRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles UndetermindSpriklerPresentRadioButton.CheckedChanged
         Try
             If UndetermindSpriklerPresentRadioButton.Checked = True Then
                 Sprinkler_PresentTextBox.Text = "9"
@@ -584,7 +584,7 @@ Partial Class frmIncidents
         End Try
     End Sub
 
-    Private Sub HallogenRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub HallogenRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles HallogenRadioButton.CheckedChanged
         Try
             If HallogenRadioButton.Checked = True Then
                 Sprinkler_TypeTextBox.Text = "6"
@@ -593,7 +593,7 @@ Partial Class frmIncidents
         End Try
     End Sub
 
-    Private Sub CarbonDioxideRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CarbonDioxideRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles CarbonDioxideRadioButton.CheckedChanged
         Try
             If CarbonDioxideRadioButton.Checked = True Then
                 Sprinkler_TypeTextBox.Text = "7"
@@ -603,7 +603,7 @@ Partial Class frmIncidents
     End Sub
 
 
-    Private Sub SpecialHazardRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub SpecialHazardRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles SpecialHazardRadioButton.CheckedChanged
         Try
             If SpecialHazardRadioButton.Checked = True Then
                 Sprinkler_TypeTextBox.Text = "0"
@@ -611,7 +611,7 @@ Partial Class frmIncidents
         Catch
         End Try
     End Sub
-    Private Sub SprinklerTypeUndeterminedRadioButton_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub SprinklerTypeUndeterminedRadioButton_CheckedChanged(sender As Object, e As EventArgs) Handles SprinklerTypeUndeterminedRadioButton.CheckedChanged
         Try
             If SprinklerTypeUndeterminedRadioButton.Checked = True Then
                 Sprinkler_TypeTextBox.Text = "9"
