@@ -71,6 +71,7 @@ Public Class DialogWatcher
                 f.Close()
             ElseIf CloseForms.Contains(name) AndAlso f.Visible Then
                 Seen.Add(name)
+                f.DialogResult = DialogResult.Cancel
                 f.Close()
             End If
         Next
