@@ -32,7 +32,7 @@ Public Module Db
     Public Function NewCustomer(Optional fdid As String = "12345") As Integer
         Exec("INSERT INTO Customers (FDID, Active, Suspended, ImporterName) VALUES (@p0, 1, 0, '')", fdid)
         Dim id As Integer = CInt(Scalar("SELECT MAX(CustomerID) FROM Customers"))
-        Exec("INSERT INTO FireStation (Customers_CustomerID, FDID, State, Station) VALUES (@p0, @p1, 'NY', 'Test Station')", id, fdid)
+        Exec("INSERT INTO FireStation (Customers_CustomerID, FDID, State, Station, AutoLogoutTime) VALUES (@p0, @p1, 'NY', 'Test Station', 20)", id, fdid)
         Return id
     End Function
 
@@ -55,6 +55,9 @@ Public Class DialogWatcher
     Public ReadOnly Seen As New List(Of String)
     Public ReadOnly CloseForms As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    'Runs once on each form of the given type name when it first shows, instead of closing it.
+    Public ReadOnly OnShown As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly handled As New HashSet(Of Form)
 
     Public Sub New(ParamArray closeForms() As String)
         Me.CloseForms.AddRange(closeForms)
@@ -69,6 +72,9 @@ Public Class DialogWatcher
                 Seen.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
                 f.DialogResult = Answer
                 f.Close()
+            ElseIf OnShown.ContainsKey(name) AndAlso f.Visible AndAlso handled.Add(f) Then
+                Seen.Add(name)
+                OnShown(name)(f)
             ElseIf CloseForms.Contains(name) AndAlso f.Visible Then
                 Seen.Add(name)
                 f.DialogResult = DialogResult.Cancel
@@ -76,6 +82,16 @@ Public Class DialogWatcher
             End If
         Next
     End Sub
+
+    'Runs the message loop until the condition holds or the time is up.
+    Public Shared Function PumpUntil(condition As Func(Of Boolean), Optional seconds As Integer = 20) As Boolean
+        Dim stopAt = DateTime.Now.AddSeconds(seconds)
+        While Not condition() AndAlso DateTime.Now < stopAt
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return condition()
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         tick.Stop()
