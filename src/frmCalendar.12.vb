@@ -411,7 +411,11 @@ Partial Public Class frmCalendar
                 ' the stream.
                 Dim objNewWriter As PdfWriter = PdfWriter.GetInstance(objNewDoc, objNewStream)
 
-                Dim objImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(b, System.Drawing.Imaging.ImageFormat.Bmp)
+                ' iTextSharp.LGPLv2.Core has no GetInstance(System.Drawing.Image, ImageFormat): the
+                ' capture is handed over as the bytes of that format instead.
+                Dim objImageBytes As New MemoryStream
+                b.Save(objImageBytes, System.Drawing.Imaging.ImageFormat.Bmp)
+                Dim objImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(objImageBytes.ToArray())
                 ' Absolute position 0,0 is the bottom-left corner of the page in PDF coordinates.
                 objImage.SetAbsolutePosition(0, 0)
                 ' 842 by 595 points is A4 turned to landscape, so the image fills the whole page
@@ -450,7 +454,7 @@ Partial Public Class frmCalendar
 
     End Sub
 
-    Private Sub PicSend_Click(sender As Object, e As EventArgs)
+    Private Sub PicSend_Click(sender As Object, e As EventArgs) Handles PicSend.Click
 
         ' ShowDialog blocks until the share window closes, so the calendar cannot be used
         ' meanwhile.

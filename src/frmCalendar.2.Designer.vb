@@ -7,6 +7,7 @@ Partial Class frmCalendar
     Friend WithEvents PreviousYearButton As Button
     Friend WithEvents NextYearButton As Button
     Friend WithEvents PicPrint As PictureBox
+    Friend WithEvents PicSend As PictureBox
     Friend WithEvents Panel1 As Panel
     Friend WithEvents Label7 As Label
     Friend WithEvents Label6 As Label

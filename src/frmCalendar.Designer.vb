@@ -14,6 +14,7 @@ Partial Class frmCalendar
         Me.NextYearButton = New System.Windows.Forms.Button
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.PicPrint = New System.Windows.Forms.PictureBox
+        Me.PicSend = New System.Windows.Forms.PictureBox
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Day41ListBox = New System.Windows.Forms.ListBox
         Me.Day40ListBox = New System.Windows.Forms.ListBox
@@ -109,6 +110,7 @@ Partial Class frmCalendar
         Me.D0 = New System.Windows.Forms.TextBox
         Me.LoadTimer = New System.Windows.Forms.Timer(Me.components)
         CType(Me.PicPrint, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicSend, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -170,6 +172,17 @@ Partial Class frmCalendar
         Me.PicPrint.TabIndex = 119
         Me.PicPrint.TabStop = False
         Me.ToolTip1.SetToolTip(Me.PicPrint, "Print Calendar")
+        '
+        'PicSend
+        '
+        Me.PicSend.Image = My.Resources.Resources.Send_mail
+        Me.PicSend.Location = New System.Drawing.Point(927, 6)
+        Me.PicSend.Name = "PicSend"
+        Me.PicSend.Size = New System.Drawing.Size(45, 35)
+        Me.PicSend.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PicSend.TabIndex = 120
+        Me.PicSend.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.PicSend, "Share Events")
         '
         'Panel1
         '
@@ -271,6 +284,7 @@ Partial Class frmCalendar
         Me.Panel1.Controls.Add(Me.PreviousYearButton)
         Me.Panel1.Controls.Add(Me.NextYearButton)
         Me.Panel1.Controls.Add(Me.PicPrint)
+        Me.Panel1.Controls.Add(Me.PicSend)
         Me.Panel1.Location = New System.Drawing.Point(2, 5)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(1016, 703)
@@ -1218,6 +1232,7 @@ Partial Class frmCalendar
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Calendar"
         CType(Me.PicPrint, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicSend, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.ResumeLayout(False)

@@ -15,6 +15,7 @@ Partial Class frmEventAttendance
     Friend WithEvents lblDeleteAttendance As System.Windows.Forms.Label
     Friend WithEvents lblAddAttendance As System.Windows.Forms.Label
     Friend WithEvents PicFind As System.Windows.Forms.PictureBox
+    Friend WithEvents PicSend As System.Windows.Forms.PictureBox
     Friend WithEvents lblFind As System.Windows.Forms.Label
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
     Friend WithEvents PicAddAttendance1 As System.Windows.Forms.PictureBox

@@ -10,7 +10,7 @@ Partial Public Class frmEventAttendance
     ''' UpdateAll sees it. The calendar dialog opens only after a successful save. On failure
     ''' CancelEdit discards the current row's pending edit.
     ''' </summary>
-    Private Sub PicSend_Click(sender As Object, e As EventArgs)
+    Private Sub PicSend_Click(sender As Object, e As EventArgs) Handles PicSend.Click
         Try
             'end edit here
             Me.Validate()

@@ -60,6 +60,7 @@ Partial Class frmEventAttendance
         Me.PicAddAttendance = New System.Windows.Forms.PictureBox()
         Me.PicDeleteAttendance = New System.Windows.Forms.PictureBox()
         Me.PicFind = New System.Windows.Forms.PictureBox()
+        Me.PicSend = New System.Windows.Forms.PictureBox()
         Me.PicAddAttendance1 = New System.Windows.Forms.PictureBox()
         Me.PicEditStationList = New System.Windows.Forms.PictureBox()
         Me.PicSaveEdit = New System.Windows.Forms.PictureBox()
@@ -217,6 +218,7 @@ Partial Class frmEventAttendance
         CType(Me.PicAddAttendance, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicDeleteAttendance, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicFind, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicSend, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicAddAttendance1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicEditStationList, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicSaveEdit, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -742,6 +744,17 @@ Partial Class frmEventAttendance
         Me.PicFind.TabIndex = 418
         Me.PicFind.TabStop = False
         Me.ToolTip1.SetToolTip(Me.PicFind, "Find Event")
+        '
+        'PicSend
+        '
+        Me.PicSend.Image = My.Resources.Resources.Send_mail
+        Me.PicSend.Location = New System.Drawing.Point(192, 5)
+        Me.PicSend.Name = "PicSend"
+        Me.PicSend.Size = New System.Drawing.Size(39, 35)
+        Me.PicSend.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PicSend.TabIndex = 419
+        Me.PicSend.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.PicSend, "Share Events")
         '
         'PicAddAttendance1
         '
@@ -1962,6 +1975,7 @@ Partial Class frmEventAttendance
         Me.Controls.Add(Me.PicEditStationList)
         Me.Controls.Add(LocationLabel)
         Me.Controls.Add(Me.PicFind)
+        Me.Controls.Add(Me.PicSend)
         Me.Controls.Add(Me.lblFind)
         Me.Controls.Add(Me.PicAdd)
         Me.Controls.Add(Me.PicDelete)
@@ -2014,6 +2028,7 @@ Partial Class frmEventAttendance
         CType(Me.PicAddAttendance, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicDeleteAttendance, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicFind, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicSend, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicAddAttendance1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicEditStationList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicSaveEdit, System.ComponentModel.ISupportInitialize).EndInit()
