@@ -22,6 +22,8 @@ Public Class Config
             ClientSecret = "YOUR_TEST_CLIENT_SECRET"
             GrantType = "client_credentials"
         End If
+        ' The NerisApiBaseUrl setting, when it holds an address, is used in place of the one above.
+        If My.Settings.NerisApiBaseUrl <> "" Then BaseUrl = My.Settings.NerisApiBaseUrl
     End Sub
 
 End Class

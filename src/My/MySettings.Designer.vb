@@ -74,6 +74,15 @@ Namespace My
                 Return CType(Me("ConnectivityCheckUrl"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8765/v1")>  _
+        Public ReadOnly Property NerisApiBaseUrl() As String
+            Get
+                Return CType(Me("NerisApiBaseUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
