@@ -10,7 +10,8 @@ It keeps every incident it receives in memory and, with --store DIR, also writes
 DIR (one JSON file per request) so a test or a person can read what was sent.
 
 The neris_id follows the pattern frmNERIS_Exporter.ReadIncidentResponse checks:
-  {department}|{base.incident_number}|{10-digit epoch seconds}
+  {department}|{base.incident_number}-{8 hex digits}|{10-digit epoch seconds}
+(at least 27 characters, which UpdateExistingIncident requires before it sends a PUT).
 
 Start: python3 stubs/neris_api_server.py [--port 8765] [--prefix /v1] [--client-id ID --client-secret S]
         [--store DIR]. With --port 0 a free port is taken. The first line printed is
@@ -129,7 +130,7 @@ class NerisStandIn(BaseHTTPRequestHandler):
         now = datetime.now(timezone.utc).isoformat()
         with self.server.lock:
             if method == "POST":
-                neris_id = "%s|%s|%d" % (department, number, int(time.time()))
+                neris_id = "%s|%s-%s|%d" % (department, number, secrets.token_hex(4), int(time.time()))
             elif (department, neris_id) not in self.server.incidents:
                 return self._answer(404, {"detail": "Incident not found"})
             incident["neris_id"] = neris_id

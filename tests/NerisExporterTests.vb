@@ -1,0 +1,190 @@
+Imports System.IO
+Imports System.Reflection
+
+'Submit incidents to NERIS (issue 10): frmNERIS_Incidents' Check Errors button opens frmNERIS_Exporter, which checks
+'the incident's modules, writes NERIS\Incident.json and sends it through NerisApiClient to the local NERIS stand-in
+'(stubs/neris_api_server.py), which the NerisApiBaseUrl setting points at.
+Public Class NerisExporterTests
+    Implements IDisposable
+
+    Private ReadOnly server As Process
+    Private ReadOnly store As String = Path.Combine(Path.GetTempPath(), "neris-standin-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly work As String = store & "-exporter"
+    Private ReadOnly customer As Integer
+
+    Public Sub New()
+        'The program's UI thread: NerisApiClient's awaits come back to it, as in the running program.
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Dim script As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(script, "stubs", "neris_api_server.py"))
+            script = Path.GetDirectoryName(script.TrimEnd("/"c, "\"c))
+        Loop
+        server = Process.Start(New ProcessStartInfo("python3", """" & Path.Combine(script, "stubs", "neris_api_server.py") & """ --port 0 --client-id test-client --client-secret test-secret --store """ & store & """") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True})
+        Data_Demon.My.MySettings.Default("NerisApiBaseUrl") = server.StandardOutput.ReadLine().Replace("listening on ", "")
+
+        customer = Db.NewCustomer()
+        Db.BehindLicence(customer)
+        Db.Exec("UPDATE Customers SET neris_id = 'FD12345678' WHERE CustomerID = @p0", customer)
+        Dim login = Data_Demon.My.MyProject.Forms.frmLogin
+        login.UserNameComboBox.Text = "chief"
+        login.SendIncidentReports = True
+        login.IncidentsButtonEdit = True
+        Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
+        menu.neris_client_id = "test-client"
+        menu.neris_secret = "test-secret"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If TypeOf f Is Data_Demon.frmNERIS_Exporter OrElse TypeOf f Is Data_Demon.frmNERIS_Incidents Then f.Close()
+        Next
+        server.Kill()
+        server.WaitForExit()
+        If Directory.Exists(store) Then Directory.Delete(store, True)
+        If Directory.Exists(work) Then Directory.Delete(work, True)
+    End Sub
+
+    'A public-service incident of today that passes every module check: incident, location and one unit.
+    Private Function CompleteIncident() As Integer
+        Dim t As Date = Date.Today.AddHours(10)
+        Db.Exec("INSERT INTO NERIS_core_mod_incident (Customers_CustomerID, incident_internal_id, Nature, DispatchDate, close_date_time, incident_final_type, incident_actions_taken, incident_aid_direction, incident_people_present, incident_rescue_animal, incident_displaced_number, IncidentChecked, SubmitIncident) " &
+                "VALUES (@p0, '26-0001', 'Lift assist', @p1, @p2, 'PUBSERV|CITIZEN_ASSIST|PERSON_ASSIST', 'PROVIDE_SERVICES|ASSIST_PERSON', 'NONE', 1, 0, 0, 0, 0)", customer, t, t.AddHours(1))
+        Dim id As Integer = CInt(Db.Scalar("SELECT MAX(IncidentID) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer))
+        Db.Exec("INSERT INTO NERIS_mod_civic_location (Customers_CustomerID, Incident_incidentID, nl_site, nl_additional_info, an_number, sn_street_name, csop_postal_comm, csop_county, csop_state, csop_postal_code, csop_country) " &
+                "VALUES (@p0, @p1, 'Home', 'ADDRESS', 12, 'Main Street', 'Springfield', 'Clark', 'NY', '12345', 'US')", customer, id)
+        Db.Exec("INSERT INTO NERIS_mod_unit_response (Customers_CustomerID, Incident_incidentID, unit_id_reported, unit_staffing_reported, time_dispatch, time_enroute_to_scene, time_turnout, time_on_scene, time_travel, time_unit_clear) " &
+                "VALUES (@p0, @p1, 'E1', 3, @p2, @p3, '00:02:00', @p4, '00:06:00', @p5)", customer, id, t.AddMinutes(1), t.AddMinutes(3), t.AddMinutes(9), t.AddMinutes(50))
+        Return id
+    End Function
+
+    'Opens the incident screen on the incident, clicks Check Errors and answers every question with Yes until the
+    'dialog whose text holds waitFor has shown and the exporter has settled. Returns the exporter.
+    Private Function Submit(incidentId As Integer, watcher As DialogWatcher, waitFor As String) As Data_Demon.frmNERIS_Exporter
+        Dim incidents = Data_Demon.My.MyProject.Forms.frmNERIS_Incidents
+        incidents.Show()
+        Dim grid = incidents.IncidentListDataGridView
+        'The incident list and the dropdowns load on the form's timers after Load.
+        Dim row As DataGridViewRow = Nothing
+        Dim loaded As Date = Now.AddSeconds(10)
+        Do Until Now > loaded
+            If row Is Nothing Then
+                row = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells(0).Value) = incidentId.ToString)
+                If row IsNot Nothing Then loaded = Now.AddMilliseconds(300)
+            End If
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.NotNull(row)
+        grid.CurrentCell = row.Cells(1)
+        GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellMouseEventArgs(1, row.Index, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+        Dim exporter = Data_Demon.My.MyProject.Forms.frmNERIS_Exporter
+        Directory.CreateDirectory(Path.Combine(work, "NERIS"))
+        exporter.NERISFilePath = Path.Combine(work, "NERIS")
+        watcher.Answer = DialogResult.Yes
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(incidents.PicCheckErrors, {EventArgs.Empty})
+        Dim deadline As Date = Now.AddSeconds(30)
+        Do Until Now > deadline
+            If deadline > Now.AddSeconds(1) AndAlso watcher.Seen.Exists(Function(s) s.Contains(waitFor)) Then deadline = Now.AddMilliseconds(500)
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return exporter
+    End Function
+
+    Private Sub CloseAll(exporter As Form)
+        If Not exporter.IsDisposed Then exporter.Close()
+        Data_Demon.My.MyProject.Forms.frmNERIS_Incidents.Close()
+    End Sub
+
+    Private Function Received() As String()
+        If Not Directory.Exists(store) Then Return {}
+        Return Directory.GetFiles(store, "*.json").Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ExportingACompleteIncidentPostsItAndStoresTheReturnedNerisId()
+        Dim id = CompleteIncident()
+        Using watcher As New DialogWatcher()
+            Dim exporter = Submit(id, watcher, "Incident submitted to NERIS.")
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Incident submitted to NERIS."))
+            CloseAll(exporter)
+        End Using
+        Dim nerisId = CStr(Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+        Assert.Matches("^FD12345678\|DD" & id & "-[0-9a-f]{8}\|\d{10}$", nerisId)
+        Assert.Equal("chief", Db.Scalar("SELECT SubmitUser FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+        Assert.Equal(1, CInt(Db.Scalar("SELECT IncidentChecked + 0 FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id)))
+        'The stand-in kept the posted file: the Incident.json the exporter wrote.
+        Assert.Single(Received(), Function(f) f.StartsWith("001-POST-FD12345678_DD" & id & "-"))
+        Dim sent = File.ReadAllText(Directory.GetFiles(store, "001-POST-*")(0))
+        Assert.Contains("""incident_number"": ""DD" & id & """", sent)
+        Assert.Equal(File.ReadAllText(Path.Combine(work, "NERIS") & "\Incident.json").Trim(), sent.Trim())
+    End Sub
+
+    <Fact>
+    Public Sub UpdatingASubmittedIncidentPutsItAndStoresTheDate()
+        Dim id = CompleteIncident()
+        Using watcher As New DialogWatcher()
+            CloseAll(Submit(id, watcher, "Incident submitted to NERIS."))
+        End Using
+        Dim nerisId = CStr(Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+        Db.Exec("UPDATE NERIS_core_mod_incident SET incident_narrative_outcome = 'Helped back to bed on the second floor', SubmitTimestamp = '2020-01-01', SubmitUser = 'nobody' WHERE IncidentID = @p0", id)
+        Using watcher As New DialogWatcher()
+            Dim exporter = Submit(id, watcher, "Incident submitted to NERIS.")
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Incident submitted to NERIS."))
+            CloseAll(exporter)
+        End Using
+        Assert.Equal(nerisId, Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+        Assert.True(CDate(Db.Scalar("SELECT SubmitTimestamp FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id)) > #1/1/2021#)
+        Assert.Equal("chief", Db.Scalar("SELECT SubmitUser FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+        Assert.Equal(2, Received().Length)
+        Assert.StartsWith("002-PUT-", Received()(1))
+        Assert.Contains("second floor", File.ReadAllText(Path.Combine(store, Received()(1))))
+    End Sub
+
+    <Fact>
+    Public Sub AnIncidentThatFailsTheModuleCheckIsNotSentAndItsFailuresAreListed()
+        Dim id = CompleteIncident()
+        Db.Exec("UPDATE NERIS_core_mod_incident SET Nature = NULL WHERE IncidentID = @p0", id)
+        Db.Exec("UPDATE NERIS_mod_civic_location SET csop_county = '' WHERE Incident_incidentID = @p0", id)
+        Using watcher As New DialogWatcher()
+            Dim exporter = Submit(id, watcher, "Incident contains errors that must be corrected.")
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Incident contains errors that must be corrected."))
+            Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Submit Incident to NERIS?"))
+            Dim listed = exporter.ErrorListBox.Items.Cast(Of Object).Select(Function(o) o.ToString.Trim).ToList()
+            Assert.Contains("Incident Description can not be blank", listed)
+            Assert.Contains("County can not be blank", listed)
+            CloseAll(exporter)
+        End Using
+        Assert.Empty(Received())
+        Assert.IsType(Of DBNull)(Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+    End Sub
+
+    <Theory>
+    <InlineData("FD1234567X", "Entity ID is not complient with the NERIS standard.")>
+    <InlineData("FD123", "Entity ID must contain 10 characters.")>
+    Public Sub ADepartmentIdOfTheWrongFormIsRefusedWithItsMessage(departmentId As String, message As String)
+        Db.Exec("UPDATE Customers SET neris_id = @p0 WHERE CustomerID = @p1", departmentId, customer)
+        Dim id = CompleteIncident()
+        Using watcher As New DialogWatcher()
+            Dim exporter = Submit(id, watcher, message)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains(message))
+            CloseAll(exporter)
+        End Using
+        Assert.Empty(Received())
+        Assert.IsType(Of DBNull)(Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub CredentialsTheApiRefusesGetNoTokenAndNothingIsSent()
+        Data_Demon.My.MyProject.Forms.frmMainMenu.neris_secret = "not-the-secret"
+        Dim id = CompleteIncident()
+        Using watcher As New DialogWatcher()
+            Dim exporter = Submit(id, watcher, "Error Calling NERIS API")
+            Assert.Contains(watcher.Seen, Function(s) s.StartsWith("Error Calling NERIS API"))
+            CloseAll(exporter)
+        End Using
+        Assert.Empty(Received())
+        Assert.IsType(Of DBNull)(Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+    End Sub
+End Class
