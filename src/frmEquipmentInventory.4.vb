@@ -171,7 +171,7 @@ Partial Public Class frmEquipmentInventory
 
     End Sub
 
-    Private Sub DataGridView_DataError1(sender As Object, e As DataGridViewDataErrorEventArgs)
+    Private Sub DataGridView_DataError1(sender As Object, e As DataGridViewDataErrorEventArgs) Handles TblInventoryDataGridView.DataError
         Try
             InventoryBindingSource.CancelEdit()
         Catch

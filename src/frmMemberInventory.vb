@@ -995,7 +995,7 @@ Public Class frmMemberInventory
         End Try
     End Sub
 
-    Private Sub PicViewStockRoom_Mouse_Leave(sender As Object, e As EventArgs)
+    Private Sub PicViewStockRoom_Mouse_Leave(sender As Object, e As EventArgs) Handles PicPrint.MouseLeave
         Try
             PicAddInventory.BorderStyle = BorderStyle.None
             PicDeleteInventory.BorderStyle = BorderStyle.None
@@ -1016,7 +1016,7 @@ Public Class frmMemberInventory
         End Try
     End Sub
 
-    Private Sub DataGridView_DataError1(sender As Object, e As DataGridViewDataErrorEventArgs)
+    Private Sub DataGridView_DataError1(sender As Object, e As DataGridViewDataErrorEventArgs) Handles TblInventoryDataGridView.DataError
         Try
             InventoryBindingSource.CancelEdit()
         Catch

@@ -53,7 +53,7 @@ Public Class frmStockRoom
         End Try
     End Sub
 
-    Private Sub TblInventoryDataGridView_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs)
+    Private Sub TblInventoryDataGridView_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles TblInventoryDataGridView.DataBindingComplete
         Try
             For in_loop As Integer = 0 To TblInventoryDataGridView.RowCount - 1                                         'Code to hide dates that have not been validated by date input box on form
                 If IsDate(TblInventoryDataGridView.Rows(in_loop).Cells(10).Value) Then                                  'Cleans up UI for users to make it look better
@@ -289,7 +289,7 @@ Public Class frmStockRoom
         End Try
     End Sub
 
-    Private Sub DataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub DataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TblInventoryDataGridView.DataError
         Try
             ' A bad cell value cancels the current row's edit, so the row goes back to its last
             ' committed values.
