@@ -1,0 +1,267 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmEquipmentMaintenanceReportViewer
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmEquipmentMaintenanceReportViewer))
+        Me.EquipmentMaintenanceReportBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DataDemonDataSet = New Data_Demon.DataDemonDataSet()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.lblSelect = New System.Windows.Forms.Label()
+        Me.lblItem = New System.Windows.Forms.Label()
+        Me.lblItemName = New System.Windows.Forms.Label()
+        Me.RefreshButton = New System.Windows.Forms.Button()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.EndDateTimePicker = New System.Windows.Forms.DateTimePicker()
+        Me.StartDateTimePicker = New System.Windows.Forms.DateTimePicker()
+        Me.EquipmentMaintenanceReportTableAdapter = New Data_Demon.DataDemonDataSetTableAdapters.EquipmentMaintenanceReportTableAdapter()
+        Me.TableAdapterManager = New Data_Demon.DataDemonDataSetTableAdapters.TableAdapterManager()
+        CType(Me.EquipmentMaintenanceReportBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataDemonDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'EquipmentMaintenanceReportBindingSource
+        '
+        Me.EquipmentMaintenanceReportBindingSource.DataMember = "EquipmentMaintenanceReport"
+        Me.EquipmentMaintenanceReportBindingSource.DataSource = Me.DataDemonDataSet
+        '
+        'DataDemonDataSet
+        '
+        Me.DataDemonDataSet.DataSetName = "DataDemonDataSet"
+        Me.DataDemonDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "DataSet1"
+        ReportDataSource1.Value = Me.EquipmentMaintenanceReportBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "Data_Demon.rptEquipmentMaintenance.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.ServerReport.BearerToken = Nothing
+        Me.ReportViewer1.Size = New System.Drawing.Size(1274, 512)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'lblSelect
+        '
+        Me.lblSelect.AutoSize = True
+        Me.lblSelect.BackColor = System.Drawing.SystemColors.Window
+        Me.lblSelect.Font = New System.Drawing.Font("Tahoma", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSelect.ForeColor = System.Drawing.Color.Red
+        Me.lblSelect.Location = New System.Drawing.Point(356, 117)
+        Me.lblSelect.Name = "lblSelect"
+        Me.lblSelect.Size = New System.Drawing.Size(354, 23)
+        Me.lblSelect.TabIndex = 35
+        Me.lblSelect.Text = "Select dates to generate report"
+        Me.lblSelect.Visible = False
+        '
+        'lblItem
+        '
+        Me.lblItem.AutoSize = True
+        Me.lblItem.BackColor = System.Drawing.SystemColors.Control
+        Me.lblItem.Location = New System.Drawing.Point(1036, 5)
+        Me.lblItem.Name = "lblItem"
+        Me.lblItem.Size = New System.Drawing.Size(39, 16)
+        Me.lblItem.TabIndex = 34
+        Me.lblItem.Text = "Item:"
+        '
+        'lblItemName
+        '
+        Me.lblItemName.AutoEllipsis = True
+        Me.lblItemName.BackColor = System.Drawing.SystemColors.Control
+        Me.lblItemName.Location = New System.Drawing.Point(1079, 5)
+        Me.lblItemName.Name = "lblItemName"
+        Me.lblItemName.Size = New System.Drawing.Size(103, 16)
+        Me.lblItemName.TabIndex = 27
+        '
+        'RefreshButton
+        '
+        Me.RefreshButton.Location = New System.Drawing.Point(1188, 2)
+        Me.RefreshButton.Name = "RefreshButton"
+        Me.RefreshButton.Size = New System.Drawing.Size(78, 23)
+        Me.RefreshButton.TabIndex = 33
+        Me.RefreshButton.Text = "Get Report"
+        Me.RefreshButton.UseVisualStyleBackColor = True
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.SystemColors.Control
+        Me.Label2.Location = New System.Drawing.Point(853, 5)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(64, 16)
+        Me.Label2.TabIndex = 32
+        Me.Label2.Text = "End Date:"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.SystemColors.Control
+        Me.Label1.Location = New System.Drawing.Point(676, 5)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(71, 16)
+        Me.Label1.TabIndex = 31
+        Me.Label1.Text = "Start Date:"
+        '
+        'EndDateTimePicker
+        '
+        Me.EndDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.EndDateTimePicker.Location = New System.Drawing.Point(920, 2)
+        Me.EndDateTimePicker.MaxDate = New Date(2099, 12, 31, 0, 0, 0, 0)
+        Me.EndDateTimePicker.MinDate = New Date(2000, 1, 1, 0, 0, 0, 0)
+        Me.EndDateTimePicker.Name = "EndDateTimePicker"
+        Me.EndDateTimePicker.Size = New System.Drawing.Size(86, 23)
+        Me.EndDateTimePicker.TabIndex = 30
+        Me.EndDateTimePicker.TabStop = False
+        Me.EndDateTimePicker.Value = New Date(2000, 12, 31, 0, 0, 0, 0)
+        '
+        'StartDateTimePicker
+        '
+        Me.StartDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.StartDateTimePicker.Location = New System.Drawing.Point(750, 2)
+        Me.StartDateTimePicker.MaxDate = New Date(2099, 12, 31, 0, 0, 0, 0)
+        Me.StartDateTimePicker.MinDate = New Date(2000, 1, 1, 0, 0, 0, 0)
+        Me.StartDateTimePicker.Name = "StartDateTimePicker"
+        Me.StartDateTimePicker.Size = New System.Drawing.Size(87, 23)
+        Me.StartDateTimePicker.TabIndex = 29
+        Me.StartDateTimePicker.TabStop = False
+        Me.StartDateTimePicker.Value = New Date(2000, 1, 1, 0, 0, 0, 0)
+        '
+        'EquipmentMaintenanceReportTableAdapter
+        '
+        Me.EquipmentMaintenanceReportTableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.ApparatusListTableAdapter = Nothing
+        Me.TableAdapterManager.ApparatusMaintTableAdapter = Nothing
+        Me.TableAdapterManager.ApparatusTableAdapter = Nothing
+        Me.TableAdapterManager.ApprovedByListTableAdapter = Nothing
+        Me.TableAdapterManager.AttendanceTableAdapter = Nothing
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.City_ZipCodeListTableAdapter = Nothing
+        Me.TableAdapterManager.CivillianFireCasualtyTableAdapter = Nothing
+        Me.TableAdapterManager.CommentsListTableAdapter = Nothing
+        Me.TableAdapterManager.CompartmentListTableAdapter = Nothing
+        Me.TableAdapterManager.Connection = Nothing
+        Me.TableAdapterManager.ContactsTableAdapter = Nothing
+        Me.TableAdapterManager.CurrentAlertsTableAdapter = Nothing
+        Me.TableAdapterManager.DeletedRecordsTableAdapter = Nothing
+        Me.TableAdapterManager.DrivingHoursTableAdapter = Nothing
+        Me.TableAdapterManager.EquipmentLocationsTableAdapter = Nothing
+        Me.TableAdapterManager.EquipmentMaintTableAdapter = Nothing
+        Me.TableAdapterManager.EventDescriptionListTableAdapter = Nothing
+        Me.TableAdapterManager.FireServiceCasualtyTableAdapter = Nothing
+        Me.TableAdapterManager.FireStationTableAdapter = Nothing
+        Me.TableAdapterManager.FuelUsageTableAdapter = Nothing
+        Me.TableAdapterManager.Global_MessagesTableAdapter = Nothing
+        Me.TableAdapterManager.HazMatLevelListTableAdapter = Nothing
+        Me.TableAdapterManager.IncidentDescriptionListTableAdapter = Nothing
+        Me.TableAdapterManager.IncidentsTableAdapter = Nothing
+        Me.TableAdapterManager.InstructorListTableAdapter = Nothing
+        Me.TableAdapterManager.InventoryListTableAdapter = Nothing
+        Me.TableAdapterManager.InventoryTableAdapter = Nothing
+        Me.TableAdapterManager.JournalListTableAdapter = Nothing
+        Me.TableAdapterManager.JournalTableAdapter = Nothing
+        Me.TableAdapterManager.LosapReportCappedTableAdapter = Nothing
+        Me.TableAdapterManager.MaintenanceListTableAdapter = Nothing
+        Me.TableAdapterManager.ManufacturerListTableAdapter = Nothing
+        Me.TableAdapterManager.MaskFitTestTableAdapter = Nothing
+        Me.TableAdapterManager.MaxLosapCreditTableAdapter = Nothing
+        Me.TableAdapterManager.MemberInformationTableAdapter = Nothing
+        Me.TableAdapterManager.MemberPointsReportTableAdapter = Nothing
+        Me.TableAdapterManager.MemberQualificationsTableAdapter = Nothing
+        Me.TableAdapterManager.ModelListTableAdapter = Nothing
+        Me.TableAdapterManager.MutualAidListTableAdapter = Nothing
+        Me.TableAdapterManager.OfficerListTableAdapter = Nothing
+        Me.TableAdapterManager.PhysicalsTableAdapter = Nothing
+        Me.TableAdapterManager.PhysicianListTableAdapter = Nothing
+        Me.TableAdapterManager.PossitionListTableAdapter = Nothing
+        Me.TableAdapterManager.QualifiedToOperateListTableAdapter = Nothing
+        Me.TableAdapterManager.RankListTableAdapter = Nothing
+        Me.TableAdapterManager.RegisteredComputersTableAdapter = Nothing
+        Me.TableAdapterManager.ScannedInventoryTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaBatteryInventoryTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaBatteryMaintTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaCylinderInventoryTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaCylinderMaintTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaMaskInventoryTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaMaskMaintTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaPackInventoryTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaPackMaintTableAdapter = Nothing
+        Me.TableAdapterManager.SizeListTableAdapter = Nothing
+        Me.TableAdapterManager.StationListTableAdapter = Nothing
+        Me.TableAdapterManager.StreetNameListTableAdapter = Nothing
+        Me.TableAdapterManager.SupplementalLocationListTableAdapter = Nothing
+        Me.TableAdapterManager.TrainingListTableAdapter = Nothing
+        Me.TableAdapterManager.TrainingTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = Data_Demon.DataDemonDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UsersTableAdapter = Nothing
+        Me.TableAdapterManager.WaterUsageTableAdapter = Nothing
+        Me.TableAdapterManager.WorkCompletedByListTableAdapter = Nothing
+        '
+        'frmEquipmentMaintenanceReportViewer
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1274, 512)
+        Me.Controls.Add(Me.lblSelect)
+        Me.Controls.Add(Me.lblItem)
+        Me.Controls.Add(Me.lblItemName)
+        Me.Controls.Add(Me.RefreshButton)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.EndDateTimePicker)
+        Me.Controls.Add(Me.StartDateTimePicker)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmEquipmentMaintenanceReportViewer"
+        Me.Text = "Equipment Maintenance Report"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.EquipmentMaintenanceReportBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataDemonDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents lblSelect As Label
+    Friend WithEvents lblItem As Label
+    Friend WithEvents lblItemName As Label
+    Friend WithEvents RefreshButton As Button
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents EndDateTimePicker As DateTimePicker
+    Friend WithEvents StartDateTimePicker As DateTimePicker
+    Friend WithEvents DataDemonDataSet As DataDemonDataSet
+    Friend WithEvents EquipmentMaintenanceReportBindingSource As BindingSource
+    Friend WithEvents EquipmentMaintenanceReportTableAdapter As DataDemonDataSetTableAdapters.EquipmentMaintenanceReportTableAdapter
+    Friend WithEvents TableAdapterManager As DataDemonDataSetTableAdapters.TableAdapterManager
+End Class
