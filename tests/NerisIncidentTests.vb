@@ -1,0 +1,151 @@
+'NERIS incident reports (issue "NERIS incident reports"): frmNERIS_Incidents as the Incidents tile opens it.
+Public Class NerisIncidentTests
+    Implements IDisposable
+
+    'Every message box of a job is answered Yes (the add, remove and delete questions) and kept.
+    Private ReadOnly watcher As New DialogWatcher() With {.Answer = DialogResult.Yes}
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        watcher.Dispose()
+    End Sub
+
+    'Runs a form's own (private) handler, as the click on its control does.
+    Private Shared Sub Click(form As Form, handler As String)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {form, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function OpenIncidents(customer As Integer) As Data_Demon.frmNERIS_Incidents
+        Db.BehindLicence(customer)
+        Data_Demon.My.MyProject.Forms.frmLogin.IncidentsButtonEdit = True
+        Dim form = Data_Demon.My.MyProject.Forms.frmNERIS_Incidents
+        form.Show()
+        form.LoadIncidentList()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Private Function AddIncident(form As Data_Demon.frmNERIS_Incidents) As Integer
+        Click(form, "PicAdd_Click")
+        Return CInt(form.CurrentSelectedIncident)
+    End Function
+
+    <Fact>
+    Public Sub AddFillSaveReopenAndDeleteAnIncident()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            Dim id = AddIncident(form)
+            Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer)))
+            form.NatureComboBox.Text = "STRUCTURE FIRE"
+            form.LocationComboBox.Text = "ADDRESS"
+            form.Loc_numberNumericUpDown.Value = 12
+            form.Street_NameComboBox.Text = "MAIN"
+            form.CityComboBox.Text = "SPRINGFIELD"
+            form.CommandDateTextBox.Text = "2025-03-01 10:15"
+            form.SaveIncident()
+            Assert.Equal("STRUCTURE FIRE", Db.Scalar("SELECT Nature FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+            Assert.Equal("MAIN", Db.Scalar("SELECT sn_street_name FROM NERIS_mod_civic_location WHERE Incident_IncidentID = @p0", id))
+            Assert.NotNull(Db.Scalar("SELECT time_command_established FROM NERIS_mod_tactic_timestamps WHERE Incident_IncidentID = @p0", id))
+
+            form.LoadIncidentList()
+            Assert.Equal("12 MAIN     SPRINGFIELD", CStr(form.IncidentListDataGridView.Rows(0).Cells(4).Value))
+            Assert.Equal("MAIN", form.Street_NameComboBox.Text)
+
+            Click(form, "PicDelete_Click")
+            Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer)))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EachModuleIsAddedAndRemoved()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            Dim id = AddIncident(form)
+            Dim modules = New (Button As Button, Table As String)() {
+                (form.AddFireModuleButton, "NERIS_mod_fire"), (form.AddMedicalModuleButton, "NERIS_mod_medical"),
+                (form.AddHazMatModuleButton, "NERIS_mod_hazard"), (form.AddEmergingHazardsButton, "NERIS_mod_emerging_hazard"),
+                (form.AddFireAlarmModuleButton, "NERIS_mod_risk_reduction"), (form.AddLocationUseModuleButton, "NERIS_mod_location_use")}
+            For Each m In modules
+                m.Button.PerformClick()
+                Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM " & m.Table & " WHERE Incident_IncidentID = @p0", id)))
+                Assert.Equal("Remove Module", m.Button.Text)
+            Next
+            'Suppression shares the risk-reduction row with the alarms.
+            Assert.Equal("Remove Module", form.AddFireSuppressionButton.Text)
+            For Each m In modules
+                m.Button.PerformClick()
+                Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM " & m.Table & " WHERE Incident_IncidentID = @p0", id)))
+            Next
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ErrorCheckMarksTheMissingFieldsOfAnIncompleteIncident()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            AddIncident(form)
+            form.LocationComboBox.Text = "HIGHWAY"
+            form.IncidentTypeListBox.Items.Add("|FIRE, STRUCTURE_FIRE, ROOM_AND_CONTENTS_FIRE|")
+            form.BuildIncidentTypeStringArray()
+            Click(form, "PicCheckErrors_Click")
+            Assert.Equal("Highway can not be blank", form.ErrorProvider1.GetError(form.HighwayComboBox))
+            Assert.Equal("You must select at 1 to 5 actions taken", form.ErrorProvider1.GetError(form.ActionTakenListBox))
+            Assert.Equal("", form.ErrorProvider1.GetError(form.IncidentTypeListBox))
+            form.HighwayComboBox.Text = "I-90"
+            form.RunErrorCheck()
+            Assert.Equal("", form.ErrorProvider1.GetError(form.HighwayComboBox))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CivilianAndFirefighterCasualtiesAreAdded()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            Dim id = AddIncident(form)
+            form.AddNewCasualty = True
+            Dim civ = Data_Demon.My.MyProject.Forms.frmNERIS_CivilianCasualies
+            civ.Show()
+            civ.Nonff_rescue_genderComboBox1.Text = "FEMALE"
+            Click(civ, "PicSave_Click")
+            Dim ff = Data_Demon.My.MyProject.Forms.frmNERIS_FirefighterCasualies
+            ff.Show()
+            ff.Ff_casualty_typeComboBox.Text = "INJURY"
+            ff.Ff_rescue_maydayCheckBox.Checked = True
+            Click(ff, "PicSave_Click")
+            Assert.Equal("FEMALE", Db.Scalar("SELECT nonff_rescue_gender FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
+            Assert.Equal("INJURY", Db.Scalar("SELECT ff_casualty_type FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0", id))
+            Assert.Equal(1, form.NERIS_mod_rescue_ffDataGridView.RowCount)
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnitsComeFromTheIncidentAttendance()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            Dim id = AddIncident(form)
+            Db.Exec("INSERT INTO IncidentAttendance (Customers_CustomerID, NERIS_core_mod_incident_IncidentID, MemberInformation_MemberID, ApparatusName) VALUES (@p0, @p1, 1, 'E1'), (@p0, @p1, 2, 'E1'), (@p0, @p1, 3, 'L2')", customer, id)
+            form.UpdateUnitTimes()
+            Assert.Equal(2, form.NERIS_mod_unit_responseDataGridView.RowCount)
+            Assert.Equal(2, CInt(Db.Scalar("SELECT unit_staffing_reported FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0 AND unit_id_reported = 'E1'", id)))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+End Class
