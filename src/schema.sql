@@ -1,7 +1,7 @@
 -- Data Demon database schema (MariaDB 10.11 / MySQL).
 -- One CREATE TABLE per table that the program's SQL, TableAdapters and typed DataSet use.
 -- Every table is per customer (Customers_CustomerID) except Customers, Global_Messages,
--- NERIS_TypeList, StreetTypeList and type_location_use_List.
+-- NERIS_TypeList, StreetTypeList and the NERIS code tables type_*_List.
 -- Report DataTables (...Report, Education, EquipmentInventory, ...) are queries over these tables.
 -- Load: mariadb DATABASE < schema.sql
 
@@ -1045,8 +1045,8 @@ CREATE TABLE IF NOT EXISTS `NERIS_core_mod_incident` (
   `LosapCredit` varchar(20) DEFAULT NULL,
   `IncidentCloseReport` text DEFAULT NULL,
   `AttendancePoints` decimal(10,2) DEFAULT NULL,
-  `IncidentChecked` bit(1) DEFAULT NULL,
-  `SubmitIncident` bit(1) DEFAULT NULL,
+  `IncidentChecked` bit(1) NOT NULL DEFAULT b'0',
+  `SubmitIncident` bit(1) NOT NULL DEFAULT b'0',
   `close_date_time` datetime DEFAULT NULL,
   `SubmitUser` varchar(255) DEFAULT NULL,
   `SubmitTimestamp` datetime DEFAULT NULL,
@@ -1782,6 +1782,42 @@ CREATE TABLE IF NOT EXISTS `type_location_use_List` (
   `value_2` varchar(255) DEFAULT NULL,
   `value_3` varchar(255) DEFAULT NULL,
   PRIMARY KEY (`type_location_use_ListID`)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+
+CREATE TABLE IF NOT EXISTS `type_incident_List` (
+  `type_incident_ListID` int NOT NULL AUTO_INCREMENT,
+  `active` varchar(45) DEFAULT NULL,
+  `description_1` varchar(255) DEFAULT NULL,
+  `description_2` varchar(255) DEFAULT NULL,
+  `description_3` varchar(255) DEFAULT NULL,
+  `value_1` varchar(255) DEFAULT NULL,
+  `value_2` varchar(255) DEFAULT NULL,
+  `value_3` varchar(255) DEFAULT NULL,
+  PRIMARY KEY (`type_incident_ListID`)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+
+CREATE TABLE IF NOT EXISTS `type_action_tactic_List` (
+  `type_action_tactic_ListID` int NOT NULL AUTO_INCREMENT,
+  `active` varchar(45) DEFAULT NULL,
+  `description_1` varchar(255) DEFAULT NULL,
+  `description_2` varchar(255) DEFAULT NULL,
+  `description_3` varchar(255) DEFAULT NULL,
+  `value_1` varchar(255) DEFAULT NULL,
+  `value_2` varchar(255) DEFAULT NULL,
+  `value_3` varchar(255) DEFAULT NULL,
+  PRIMARY KEY (`type_action_tactic_ListID`)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
+
+CREATE TABLE IF NOT EXISTS `type_emerghaz_elec_List` (
+  `type_emerghaz_elec_ListID` int NOT NULL AUTO_INCREMENT,
+  `active` varchar(45) DEFAULT NULL,
+  `description_1` varchar(255) DEFAULT NULL,
+  `description_2` varchar(255) DEFAULT NULL,
+  `description_3` varchar(255) DEFAULT NULL,
+  `value_1` varchar(255) DEFAULT NULL,
+  `value_2` varchar(255) DEFAULT NULL,
+  `value_3` varchar(255) DEFAULT NULL,
+  PRIMARY KEY (`type_emerghaz_elec_ListID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS `Users` (
