@@ -62,7 +62,7 @@ Partial Class frmNERIS_FirefighterCasualies
         Me.Ff_casualty_actionComboBox = New System.Windows.Forms.ComboBox()
         Me.Ff_casualty_ppeComboBox = New System.Windows.Forms.ComboBox()
         Me.Ff_casualty_linked_unit_idTextBox = New System.Windows.Forms.TextBox()
-        Me.Ff_casualty_reported_unit_idTextBox = New System.Windows.Forms.TextBox()
+        Me.Ff_casualty_reported_unit_idComboBox = New System.Windows.Forms.ComboBox()
         Me.Ff_casualty_incident_timelineComboBox = New System.Windows.Forms.ComboBox()
         Me.Ff_casualty_serviceNumericUpDown = New System.Windows.Forms.NumericUpDown()
         Me.Ff_casualty_unit_contCheckBox = New System.Windows.Forms.CheckBox()
@@ -320,13 +320,13 @@ Partial Class frmNERIS_FirefighterCasualies
         Ff_casualty_reported_unit_idLabel.Name = "Ff_casualty_reported_unit_idLabel"
         Ff_casualty_reported_unit_idLabel.Text = "Reported unit:"
         '
-        'Ff_casualty_reported_unit_idTextBox
+        'Ff_casualty_reported_unit_idComboBox
         '
-        Me.Ff_casualty_reported_unit_idTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_reported_unit_id", True))
-        Me.Ff_casualty_reported_unit_idTextBox.Location = New System.Drawing.Point(680, 248)
-        Me.Ff_casualty_reported_unit_idTextBox.Name = "Ff_casualty_reported_unit_idTextBox"
-        Me.Ff_casualty_reported_unit_idTextBox.Size = New System.Drawing.Size(280, 21)
-        Me.Ff_casualty_reported_unit_idTextBox.TabIndex = 11
+        Me.Ff_casualty_reported_unit_idComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_reported_unit_id", True))
+        Me.Ff_casualty_reported_unit_idComboBox.Location = New System.Drawing.Point(680, 248)
+        Me.Ff_casualty_reported_unit_idComboBox.Name = "Ff_casualty_reported_unit_idComboBox"
+        Me.Ff_casualty_reported_unit_idComboBox.Size = New System.Drawing.Size(280, 21)
+        Me.Ff_casualty_reported_unit_idComboBox.TabIndex = 11
         '
         'Ff_casualty_incident_timelineLabel
         '
@@ -634,7 +634,7 @@ Partial Class frmNERIS_FirefighterCasualies
         Me.Controls.Add(Ff_casualty_linked_unit_idLabel)
         Me.Controls.Add(Me.Ff_casualty_linked_unit_idTextBox)
         Me.Controls.Add(Ff_casualty_reported_unit_idLabel)
-        Me.Controls.Add(Me.Ff_casualty_reported_unit_idTextBox)
+        Me.Controls.Add(Me.Ff_casualty_reported_unit_idComboBox)
         Me.Controls.Add(Ff_casualty_incident_timelineLabel)
         Me.Controls.Add(Me.Ff_casualty_incident_timelineComboBox)
         Me.Controls.Add(Ff_casualty_serviceLabel)
@@ -697,7 +697,7 @@ Partial Class frmNERIS_FirefighterCasualies
     Friend WithEvents Ff_casualty_actionComboBox As ComboBox
     Friend WithEvents Ff_casualty_ppeComboBox As ComboBox
     Friend WithEvents Ff_casualty_linked_unit_idTextBox As TextBox
-    Friend WithEvents Ff_casualty_reported_unit_idTextBox As TextBox
+    Friend WithEvents Ff_casualty_reported_unit_idComboBox As ComboBox
     Friend WithEvents Ff_casualty_incident_timelineComboBox As ComboBox
     Friend WithEvents Ff_casualty_serviceNumericUpDown As NumericUpDown
     Friend WithEvents Ff_casualty_unit_contCheckBox As CheckBox

@@ -14,6 +14,7 @@ Public Class frmNERIS_FirefighterCasualies
     Private Sub frmNERIS_FirefighterCasualies_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             LoadRank()
+            LoadApparatus()
             If My.Forms.frmNERIS_Incidents.IsHandleCreated = True Then
 
                 My.Forms.frmNERIS_Incidents.Enabled = False
@@ -65,6 +66,29 @@ Public Class frmNERIS_FirefighterCasualies
             Ff_casualty_rankComboBox.Text = CurrentText
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Ranks", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills the reported unit list from NERIS_Unit. frmApparatusList calls this after its list is edited.
+    ''' </summary>
+    Public Sub LoadApparatus()
+        Try
+            Dim CurrentText As String = Ff_casualty_reported_unit_idComboBox.Text
+            Ff_casualty_reported_unit_idComboBox.Items.Clear()
+            Using Connection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Connection.Open()
+                Dim Command As New MySqlCommand("SELECT unit_name FROM NERIS_Unit WHERE Customers_CustomerID = @CustomerID ORDER BY unit_name", Connection)
+                Command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+                Using Reader As MySqlDataReader = Command.ExecuteReader()
+                    While Reader.Read
+                        Ff_casualty_reported_unit_idComboBox.Items.Add(Reader.Item("unit_name").ToString)
+                    End While
+                End Using
+            End Using
+            Ff_casualty_reported_unit_idComboBox.Text = CurrentText
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading apparatus", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
