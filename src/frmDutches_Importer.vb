@@ -1,6 +1,7 @@
 Imports System.Data
 Imports MySql.Data.MySqlClient
 Imports System.IO
+Imports MailBee
 Imports MailBee.Mime
 Imports MailBee.Global
 Imports MailBee.Pop3Mail

@@ -838,7 +838,7 @@ Public Class frmGalnolix_Importer
                     'Remove City field from address line
                     Dim commacounter As Integer = 0
                     strlength = mysubstring.Length
-                    For x = 1 To strlength
+                    For x As Integer = 1 To strlength
                         If Mid(mysubstring, x, 1) = "," Then
                             commacounter += 1
                         End If
@@ -1574,7 +1574,7 @@ Public Class frmGalnolix_Importer
                     mysubstring = RawIncidentListBox.Items(Counter).trim
                     If mysubstring = unitname Then 'find unit name in line
                         Try
-                            For x = 1 To 9
+                            For x As Integer = 1 To 9
                                 mysubstring = RawIncidentListBox.Items(Counter + x)
                                 If mysubstring.Contains("ENROUTE") AndAlso mysubstring.Length > 10 AndAlso mysubstring.Contains("/") Then
                                     commapos = mysubstring.IndexOf("/")
@@ -1595,7 +1595,7 @@ Public Class frmGalnolix_Importer
                     mysubstring = RawIncidentListBox.Items(Counter).trim
                     If mysubstring = unitname Then 'find unit name in line
                         Try
-                            For x = 1 To 9
+                            For x As Integer = 1 To 9
                                 mysubstring = RawIncidentListBox.Items(Counter + x)
                                 If mysubstring.Contains("ON SCENE") AndAlso mysubstring.Length > 10 AndAlso mysubstring.Contains("/") Then
                                     commapos = mysubstring.IndexOf("/")

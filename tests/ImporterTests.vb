@@ -1,0 +1,238 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports MailKit
+Imports MailKit.Net.Imap
+Imports MimeKit
+
+'Dispatch importers that write NERIS incidents (issue 12): each importer form, behind the licence check, reads
+'a dispatch message from a local dovecot mailbox, writes the incident, its location and its units, and
+'deletes the message.
+Public Class ImporterTests
+    Implements IClassFixture(Of Mailbox)
+
+    Private ReadOnly box As Mailbox
+
+    Public Sub New(box As Mailbox)
+        Me.box = box
+        box.Clear()
+        If CLng(Db.Scalar("SELECT COUNT(*) FROM StreetTypeList")) = 0 Then
+            Db.Exec("INSERT INTO StreetTypeList (ShortStreetType, LongStreetType) VALUES ('RD','Road'),('ST','Street'),('AVE','Avenue'),('LN','Lane'),('DR','Drive')")
+        End If
+    End Sub
+
+    'Puts the messages in the mailbox, points FireStation at it and runs the importer's Get Mail button.
+    'Returns the new customer; the importer form is closed afterwards.
+    Private Function Import(Of T As {Form, New})(apparatus As String, ParamArray messages() As MimeMessage) As Integer
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE FireStation SET PopServerName = '127.0.0.1', popPortNumber = @p0, PopEmailAddress = @p1, PopPassword = @p2, " &
+                "popEmailFilter = 'dispatch@county.example', popSubjectFilter = 'CAD', `Fire Offset` = 0, `EMS Offset` = 0, ApparatusList = @p3 WHERE Customers_CustomerID = @p4",
+                box.PopPort, Mailbox.User, Mailbox.Password, apparatus, customer)
+        Db.BehindLicence(customer)
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Data"))
+        For Each m In messages
+            box.Put(m)
+        Next
+        Dim f As New T
+        Using watcher As New DialogWatcher()
+            f.Show()
+            Application.DoEvents()
+            f.GetType().GetMethod("GetMailButton_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+            'What the importer showed, for a failing test: Data/Import_test_log.txt beside its POP_log.txt.
+            File.WriteAllLines(Path.Combine(Application.StartupPath, "Data", "Import_test_log.txt"), watcher.Seen.Concat(
+                {"LogListBox", "IncidentListBox"}.SelectMany(Function(n) CType(f.Controls.Find(n, True)(0), ListBox).Items.Cast(Of Object).Select(Function(o) o.ToString()))))
+            f.Close()
+        End Using
+        Return customer
+    End Function
+
+    Private Shared Function Message(body As String, Optional subject As String = "CAD Dispatch", Optional from As String = "dispatch@county.example",
+                                    Optional attachment As String = Nothing, Optional attachmentData As Byte() = Nothing) As MimeMessage
+        Dim m As New MimeMessage()
+        m.From.Add(MailboxAddress.Parse(from))
+        m.To.Add(MailboxAddress.Parse(Mailbox.User & "@localhost"))
+        m.Subject = subject
+        Dim b As New BodyBuilder With {.TextBody = body}
+        If attachment IsNot Nothing Then b.Attachments.Add(attachment, attachmentData)
+        m.Body = b.ToMessageBody()
+        Return m
+    End Function
+
+    Private Shared Function Sample(name As String) As String
+        Return File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(ImporterTests).Assembly.Location), "data", name))
+    End Function
+
+    'The incident, its location and its units as one line each, to compare with what the message held.
+    Private Shared Function Row(sql As String, customer As Integer) As String
+        Dim parts As New List(Of String)
+        Using conn As New MySql.Data.MySqlClient.MySqlConnection(Db.ConnectionString), cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, conn)
+            cmd.Parameters.AddWithValue("@p0", customer)
+            conn.Open()
+            Using r = cmd.ExecuteReader()
+                While r.Read()
+                    Dim cols As New List(Of String)
+                    For i = 0 To r.FieldCount - 1
+                        cols.Add(If(TypeOf r(i) Is DateTime, CDate(r(i)).ToString("yyyy-MM-dd HH:mm"), r(i).ToString()))
+                    Next
+                    parts.Add(String.Join("|", cols))
+                End While
+            End Using
+        End Using
+        Return String.Join(";", parts)
+    End Function
+
+    Private Shared Function Incident(customer As Integer) As String
+        Return Row("SELECT LocalIncidentNumber, Nature, DispatchDate FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer)
+    End Function
+
+    Private Shared Function Location(customer As Integer) As String
+        Return Row("SELECT an_number, an_prefix, sn_street_name, sn_post_type, an_suffix, cross_street, csop_postal_comm FROM NERIS_mod_civic_location WHERE Customers_CustomerID = @p0", customer)
+    End Function
+
+    Private Shared Function Units(customer As Integer) As String
+        Return Row("SELECT unit_id_reported, time_dispatch, time_enroute_to_scene, time_on_scene, time_unit_clear FROM NERIS_mod_unit_response WHERE Customers_CustomerID = @p0 ORDER BY unit_id_reported", customer)
+    End Function
+
+    <Fact>
+    Public Sub Bryx()
+        Dim c = Import(Of Data_Demon.frmBryx_Importer)("", Message(Sample("bryx.txt")))
+        Assert.StartsWith("0x1234567890ab|250: VEHICLE LOCKOUT|" & Now.ToString("yyyy-MM-dd"), Incident(c))
+        Assert.Equal("123||FOX FIRE|Road||LONDON", Location(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+End Class
+
+'dovecot on 127.0.0.1 for one user from a passwd-file, with a Maildir under a temporary folder. Started for the
+'test class and stopped (its own process, by id) when the class is done.
+Public Class Mailbox
+    Implements IDisposable
+    Public Const User As String = "dispatch"
+    Public Const Password As String = "secret"
+    Public ReadOnly PopPort As Integer = FreePort()
+    Public ReadOnly ImapPort As Integer = FreePort()
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "dd-mailbox-" & Process.GetCurrentProcess().Id)
+    Private ReadOnly dovecot As Process
+
+    Public Sub New()
+        Directory.CreateDirectory(Path.Combine(dir, "run"))
+        Directory.CreateDirectory(Path.Combine(dir, "home"))
+        Dim uid = Run("id", "-u"), gid = Run("id", "-g"), who = Run("id", "-un")
+        Dim extra = ""
+        If uid = "0" Then
+            uid = "65534" : gid = "65534"
+            Run("chown", "65534:65534 " & Path.Combine(dir, "home"))
+        Else
+            extra = "default_internal_user = " & who & vbLf & "default_login_user = " & who & vbLf
+        End If
+        File.WriteAllText(Path.Combine(dir, "passwd"), $"{User}:{{PLAIN}}{Password}:{uid}:{gid}::{Path.Combine(dir, "home")}::" & vbLf)
+        File.WriteAllText(Path.Combine(dir, "dovecot.conf"), extra &
+            $"protocols = pop3 imap
+listen = 127.0.0.1
+base_dir = {dir}/run
+state_dir = {dir}/run
+log_path = {dir}/dovecot.log
+ssl = no
+disable_plaintext_auth = no
+auth_mechanisms = plain login
+mail_location = maildir:~/Maildir
+pop3_uidl_format = %08Xu%08Xv
+passdb {{
+  driver = passwd-file
+  args = {dir}/passwd
+}}
+userdb {{
+  driver = passwd-file
+  args = {dir}/passwd
+}}
+service imap-login {{
+  inet_listener imap {{
+    port = {ImapPort}
+  }}
+  inet_listener imaps {{
+    port = 0
+  }}
+}}
+service pop3-login {{
+  inet_listener pop3 {{
+    port = {PopPort}
+  }}
+  inet_listener pop3s {{
+    port = 0
+  }}
+}}
+")
+        dovecot = Process.Start(New ProcessStartInfo("/usr/sbin/dovecot", $"-F -c {dir}/dovecot.conf") With {.UseShellExecute = False})
+        For i = 1 To 100
+            Try
+                Using t As New TcpClient("127.0.0.1", ImapPort)
+                End Using
+                Exit For
+            Catch
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+    End Sub
+
+    'A free port below 10000: the importers' port boxes go up to 9999.
+    Private Shared Function FreePort() As Integer
+        Static rnd As New Random()
+        Do
+            Dim port = rnd.Next(9000, 9999)
+            Try
+                Dim l As New TcpListener(IPAddress.Loopback, port)
+                l.Start()
+                l.Stop()
+                Return port
+            Catch
+            End Try
+        Loop
+    End Function
+
+    Private Shared Function Run(cmd As String, args As String) As String
+        Using p = Process.Start(New ProcessStartInfo(cmd, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim s = p.StandardOutput.ReadToEnd().Trim()
+            p.WaitForExit()
+            Return s
+        End Using
+    End Function
+
+    Private Function Inbox(work As Action(Of MailKit.IMailFolder)) As Integer
+        Using c As New ImapClient()
+            c.Connect("127.0.0.1", ImapPort, MailKit.Security.SecureSocketOptions.None)
+            c.Authenticate(User, Password)
+            c.Inbox.Open(MailKit.FolderAccess.ReadWrite)
+            work(c.Inbox)
+            Dim n = c.Inbox.Count
+            c.Disconnect(True)
+            Return n
+        End Using
+    End Function
+
+    Public Sub Put(m As MimeMessage)
+        Inbox(Sub(f) f.Append(m))
+    End Sub
+
+    Public Function Count() As Integer
+        Return Inbox(Sub(f)
+                     End Sub)
+    End Function
+
+    Public Function Subjects() As List(Of String)
+        Dim s As New List(Of String)
+        Inbox(Sub(f) s.AddRange(f.Fetch(0, -1, MailKit.MessageSummaryItems.Envelope).Select(Function(x) x.Envelope.Subject)))
+        Return s
+    End Function
+
+    Public Sub Clear()
+        Inbox(Sub(f)
+                  If f.Count > 0 Then f.AddFlags(Enumerable.Range(0, f.Count).ToList(), MailKit.MessageFlags.Deleted, True) : f.Expunge()
+              End Sub)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        dovecot.Kill()
+        dovecot.WaitForExit()
+        Directory.Delete(dir, True)
+    End Sub
+End Class
