@@ -24,10 +24,10 @@ Public Class ImporterTests
 
     'Puts the messages in the mailbox, points FireStation at it and runs the importer's Get Mail button.
     'Returns the new customer; the importer form is closed afterwards.
-    Private Function Import(Of T As {Form, New})(apparatus As String, ParamArray messages() As MimeMessage) As Integer
+    Private Function Import(Of T As {Form, New})(apparatus As String, settings As String, ParamArray messages() As MimeMessage) As Integer
         Dim customer = Db.NewCustomer()
         Db.Exec("UPDATE FireStation SET PopServerName = '127.0.0.1', popPortNumber = @p0, PopEmailAddress = @p1, PopPassword = @p2, " &
-                "popEmailFilter = 'dispatch@county.example', popSubjectFilter = 'CAD', `Fire Offset` = 0, `EMS Offset` = 0, ApparatusList = @p3 WHERE Customers_CustomerID = @p4",
+                "popEmailFilter = 'dispatch@county.example', popSubjectFilter = 'CAD', `Fire Offset` = 0, `EMS Offset` = 0, ApparatusList = @p3" & settings & " WHERE Customers_CustomerID = @p4",
                 box.PopPort, Mailbox.User, Mailbox.Password, apparatus, customer)
         Db.BehindLicence(customer)
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Data"))
@@ -96,9 +96,36 @@ Public Class ImporterTests
 
     <Fact>
     Public Sub Bryx()
-        Dim c = Import(Of Data_Demon.frmBryx_Importer)("", Message(Sample("bryx.txt")))
+        Dim c = Import(Of Data_Demon.frmBryx_Importer)("", "", Message(Sample("bryx.txt")))
         Assert.StartsWith("0x1234567890ab|250: VEHICLE LOCKOUT|" & Now.ToString("yyyy-MM-dd"), Incident(c))
-        Assert.Equal("123||FOX FIRE|Road||LONDON", Location(c))
+        Assert.Equal("123||FOX FIRE|Road|||LONDON", Location(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Caldavel()
+        Dim c = Import(Of Data_Demon.frmCaldavel_Importer)("E1", ", CountyID = 'E1'", Message(Sample("caldavel.txt")))
+        Assert.Equal("FD24-CAL00123 12345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Dutches()
+        Dim c = Import(Of Data_Demon.frmDutches_Importer)("E1", ", CountyID = 'ARFD'", Message(Sample("dutches.txt")))
+        Assert.Equal("FD24-00001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||MILLBROOK", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ErieCharms()
+        Dim c = Import(Of Data_Demon.frmErie_CHARMS_Importer)("E1", "", Message(Sample("erie_charms.txt")))
+        Assert.Equal("24012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||AMHERST", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
 End Class
