@@ -104,7 +104,7 @@ Partial Public Class frmMainMenu
             MessageBox.Show("Check your Internet connection" & vbCrLf & ex.Message, "Update Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub ProgressBarTimer_Tick(sender As Object, e As EventArgs)
+    Private Sub ProgressBarTimer_Tick(sender As Object, e As EventArgs) Handles ProgressBarTimer.Tick
         Try
 
             ProgressBar1.Value += 1
@@ -217,7 +217,7 @@ Partial Public Class frmMainMenu
 
     End Sub
 
-    Private Sub PicLogs_Click(sender As Object, e As EventArgs)
+    Private Sub PicLogs_Click(sender As Object, e As EventArgs) Handles PicLogs.Click, lblLogs.Click
         Try
             CheckNetworkConnection()
             Me.Cursor = Cursors.WaitCursor
@@ -299,7 +299,7 @@ Partial Public Class frmMainMenu
         End Try
 
     End Sub
-    Private Sub PicEducation_Click(sender As Object, e As EventArgs)
+    Private Sub PicEducation_Click(sender As Object, e As EventArgs) Handles PicSearch.Click, lblSearch.Click
         Try
 
             frmFindInventoryItem.ShowDialog()

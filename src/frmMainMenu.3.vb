@@ -326,7 +326,7 @@ Partial Public Class frmMainMenu
     ''' No Handles clause, so this runs only if attached with AddHandler. It borders PicSearch, not
     ''' a control of its own name.
     ''' </summary>
-    Private Sub PicEducation_Enter(sender As Object, e As System.EventArgs)
+    Private Sub PicEducation_Enter(sender As Object, e As System.EventArgs) Handles PicSearch.MouseEnter
 
 
         Try
@@ -360,7 +360,7 @@ Partial Public Class frmMainMenu
     ''' No Handles clause either, so it runs only if attached with AddHandler. It borders
     ''' PicCurrentAlarmsRed.
     ''' </summary>
-    Private Sub PicCurrentAlarms_Enter(sender As Object, e As System.EventArgs)
+    Private Sub PicCurrentAlarms_Enter(sender As Object, e As System.EventArgs) Handles PicCurrentAlarmsRed.MouseEnter
 
         Try
             PicCurrentAlarmsRed.BorderStyle = BorderStyle.FixedSingle
@@ -390,7 +390,7 @@ Partial Public Class frmMainMenu
     ''' <summary>
     ''' No Handles clause either, so it runs only if attached with AddHandler. It borders PicLogs.
     ''' </summary>
-    Private Sub PicLogs_Enter(sender As Object, e As System.EventArgs)
+    Private Sub PicLogs_Enter(sender As Object, e As System.EventArgs) Handles PicLogs.MouseEnter
 
         Try
             PicLogs.BorderStyle = BorderStyle.FixedSingle
@@ -423,7 +423,7 @@ Partial Public Class frmMainMenu
     ''' starts a new thread and overwrites Thread3, and a thread from an earlier click is neither
     ''' stopped nor joined.
     ''' </summary>
-    Private Sub RefreshAlertsButton_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RefreshAlertsButton_Click(sender As System.Object, e As System.EventArgs) Handles RefreshAlertsButton.Click
         Try
             ' The wait cursor is set here but not reset in this method, so whatever ends the
             ' refresh has to restore it.

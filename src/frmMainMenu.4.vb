@@ -498,12 +498,12 @@ Partial Public Class frmMainMenu
 
     End Sub
 
-    Private Sub PicCurrentAlarms_Click(sender As Object, e As EventArgs)
+    Private Sub PicCurrentAlarms_Click(sender As Object, e As EventArgs) Handles PicCurrentAlarmsRed.Click
         frmCurrentAlerts.ShowDialog()
 
     End Sub
 
-    Private Sub PicCurrentAlarmsGreen_Click(sender As Object, e As EventArgs)
+    Private Sub PicCurrentAlarmsGreen_Click(sender As Object, e As EventArgs) Handles PicCurrentAlarmsGreen.Click
         frmCurrentAlerts.ShowDialog()
 
     End Sub
@@ -546,7 +546,7 @@ Partial Public Class frmMainMenu
 
     ''PREVIOUS YEAR BUTTON
 
-    Private Sub PreviousYearButton_Click(sender As Object, e As EventArgs)
+    Private Sub PreviousYearButton_Click(sender As Object, e As EventArgs) Handles PreviousYearButton.Click
 
         Try
 
@@ -577,7 +577,7 @@ Partial Public Class frmMainMenu
 
     ''NEXT YEAR BUTTON
 
-    Private Sub NextYearButton_Click(sender As Object, e As EventArgs)
+    Private Sub NextYearButton_Click(sender As Object, e As EventArgs) Handles NextYearButton.Click
 
         Try
 
@@ -610,7 +610,7 @@ Partial Public Class frmMainMenu
 
     ''MANUAL REFRESH BUTTON
 
-    Private Sub RefreshChartsButton_Click(sender As Object, e As EventArgs)
+    Private Sub RefreshChartsButton_Click(sender As Object, e As EventArgs) Handles RefreshChartsButton.Click
 
         ' Only this button reloads the yearly totals. The year buttons reload just LoadCharts.
         LoadCharts()

@@ -13,6 +13,8 @@ Partial Public Class frmMainMenu
             lblCurrentUser.Text = frmLogin.CurrentUser
             lblSoftwareVersion.Text = "Version " & Application.ProductVersion
             lblCopyright.Text = My.Application.Info.Copyright
+            PicExpressText.Visible = frmLogin.ExpressTextButtonEnabled
+            lblExpressText.Visible = frmLogin.ExpressTextButtonEnabled
 
             GetStationSettings()
             GetNerisCredentials()

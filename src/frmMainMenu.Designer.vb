@@ -68,6 +68,8 @@ Partial Class frmMainMenu
         Me.lblSearch = New System.Windows.Forms.Label()
         Me.lblLogs = New System.Windows.Forms.Label()
         Me.lblTechupport = New System.Windows.Forms.Label()
+        Me.PicExpressText = New System.Windows.Forms.PictureBox()
+        Me.lblExpressText = New System.Windows.Forms.Label()
         Me.lblSoftwareVersion = New System.Windows.Forms.Label()
         Me.lblCopyright = New System.Windows.Forms.Label()
         Me.lblCurrentAlarms = New System.Windows.Forms.Label()
@@ -113,6 +115,7 @@ Partial Class frmMainMenu
         CType(Me.PicSearch, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicLogs, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picTechSupport, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicExpressText, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicCurrentAlarmsRed, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PicCurrentAlarmsGreen, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.IncidenTotalsPieChart, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -625,6 +628,31 @@ Partial Class frmMainMenu
         Me.lblTechupport.TabIndex = 43
         Me.lblTechupport.Text = "Tech Support"
         '
+        'PicExpressText
+        '
+        Me.PicExpressText.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PicExpressText.Image = Global.Data_Demon.My.Resources.Resources.cellphone
+        Me.PicExpressText.Location = New System.Drawing.Point(1330, 480)
+        Me.PicExpressText.Name = "PicExpressText"
+        Me.PicExpressText.Size = New System.Drawing.Size(45, 40)
+        Me.PicExpressText.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PicExpressText.TabIndex = 64
+        Me.PicExpressText.TabStop = False
+        Me.PicExpressText.Visible = False
+        '
+        'lblExpressText
+        '
+        Me.lblExpressText.AutoSize = True
+        Me.lblExpressText.BackColor = System.Drawing.Color.Transparent
+        Me.lblExpressText.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblExpressText.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblExpressText.ForeColor = System.Drawing.Color.White
+        Me.lblExpressText.Location = New System.Drawing.Point(1312, 524)
+        Me.lblExpressText.Name = "lblExpressText"
+        Me.lblExpressText.TabIndex = 65
+        Me.lblExpressText.Text = "Express Text"
+        Me.lblExpressText.Visible = False
+        '
         'PicCurrentAlarmsRed
         '
         Me.PicCurrentAlarmsRed.Cursor = System.Windows.Forms.Cursors.Hand
@@ -978,6 +1006,8 @@ Partial Class frmMainMenu
         Me.Controls.Add(Me.PicLogs)
         Me.Controls.Add(Me.lblTechupport)
         Me.Controls.Add(Me.picTechSupport)
+        Me.Controls.Add(Me.lblExpressText)
+        Me.Controls.Add(Me.PicExpressText)
         Me.Controls.Add(Me.lblCopyright)
         Me.Controls.Add(Me.lblSoftwareVersion)
         Me.Controls.Add(Me.lblLicensed)
@@ -1015,6 +1045,7 @@ Partial Class frmMainMenu
         CType(Me.PicSearch, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicLogs, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picTechSupport, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PicExpressText, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicCurrentAlarmsRed, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PicCurrentAlarmsGreen, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.IncidenTotalsPieChart, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1036,6 +1067,8 @@ Partial Class frmMainMenu
     Friend WithEvents lblCurrentStation As Label
     Friend WithEvents picTechSupport As PictureBox
     Friend WithEvents lblTechupport As Label
+    Friend WithEvents PicExpressText As PictureBox
+    Friend WithEvents lblExpressText As Label
     Friend WithEvents lblStation As Label
     Friend WithEvents PicStation As PictureBox
     Friend WithEvents lblMembers As Label

@@ -87,6 +87,11 @@ Partial Public Class frmMainMenu
     Friend ApplicationPath As String = Application.StartupPath
     Friend DDupdatePath As String = ApplicationPath & "\Downloads\DD3update.exe"
     ''' <summary>
+    ''' OLE DB connection string of the legacy Access database (tblFireStation, tblCarrierList,
+    ''' tblEmployeeInformation) that frmExpressText reads, in the Data folder beside the program.
+    ''' </summary>
+    Friend pathString As String = "Provider=Microsoft.Ace.OleDb.12.0; Data Source = " & ApplicationPath & "\Data\DataDemon.mdb"
+    ''' <summary>
     ''' These are read from frmLogin once, when this form is constructed. frmLogin must have set
     ''' them first, and later changes there are not picked up here.
     ''' </summary>
@@ -216,6 +221,25 @@ Partial Public Class frmMainMenu
                 End If
             End If
         Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens Express Text (text and e-mail pages to members). The tile shows only for users with
+    ''' the ExpressTextButtonEnabled right (see Load); frmExpressText resets this form's cursor.
+    ''' </summary>
+    Private Sub PicExpressText_Click(sender As Object, e As EventArgs) Handles PicExpressText.Click, lblExpressText.Click
+        Try
+            CheckNetworkConnection()
+            Me.Cursor = Cursors.WaitCursor
+            lblExpressText.Text = "Loading..."
+            Refresh()
+            frmExpressText.ShowDialog()
+            lblExpressText.Text = "Express Text"
+            Me.Cursor = Cursors.Default
+        Catch
+            lblExpressText.Text = "Express Text"
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
