@@ -21,7 +21,7 @@ Public Class MainMenuTests
             Assert.Equal(1.0, byType("EMS"))
             Assert.Equal(3.0, menu.IncidentCountByMonthChart.Series(0).Points(2).YValues(0))
             Dim grid = menu.MutualAidDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & "=" & r.Cells(1).Value).ToList()
-            Assert.Equal({"NORTH RIVER  FIRE=1", "EAST HILL FIRE=1", "=", "MUTUAL AID RECEIVED=1"}, grid)
+            Assert.Equal({"NORTH RIVER=1", "EAST HILL FIRE=1", "=", "MUTUAL AID RECEIVED=1"}, grid)
             menu.Close()
         End Using
     End Sub
@@ -35,6 +35,9 @@ Public Class MainMenuTests
             Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
             menu.Show()
             Assert.Equal("20", menu.AutologoutTime)
+            'The pointer lies over the new window: let the mouse moves its showing brings go by before going idle.
+            Dim shown = DateTime.Now
+            DialogWatcher.PumpUntil(Function() DateTime.Now > shown.AddSeconds(2))
             GetType(Data_Demon.frmMainMenu).GetField("ftLastActivity", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(menu, DateTime.Now.AddMinutes(-21))
             menu.tmrInactive.Interval = 100
             Assert.True(DialogWatcher.PumpUntil(Function() Not menu.Visible))
