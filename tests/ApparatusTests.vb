@@ -372,4 +372,225 @@ Public Class ApparatusTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub UploadOpenAndDeleteApparatusAttachmentsOverFtps()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
+        Dim apparatusId = CInt(Db.Scalar("SELECT ApparatusID FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
+        Using server As New FtpsServer("apparatus_attachments"), watcher As New DialogWatcher()
+            'what the main menu reads from Global_Messages, and the folder the login makes
+            Forms.frmMainMenu.ftpUrl = "127.0.0.1"
+            Forms.frmMainMenu.ftpPort = server.Port.ToString
+            Forms.frmMainMenu.ftpUser = "anonymous"
+            Forms.frmMainMenu.ftpPW = "datademon"
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
+            Dim manual = IO.Path.Combine(server.Folder, "pump manual.txt")
+            IO.File.WriteAllText(manual, "Pump test every year")
+
+            Dim f = Forms.frmApparatus
+            f.Show()
+            Pump(800)
+            f.ApparatusTabControl.SelectedIndex = 1
+            Pump(200)
+
+            'upload: a file dropped on the list
+            Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {manual}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {drop})
+            Dim stored = "doc" & customer & "_VID" & apparatusId & "! pump manual.txt"
+            Assert.Equal("Pump test every year", IO.File.ReadAllText(server.PathOf(stored)))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusAttachments WHERE Customers_CustomerID = @p0 AND Apparatus_ApparatusID = @p1 AND ApparatusName = 'Engine 1' AND AttachmentFileName = @p2", customer, apparatusId, stored))
+            Assert.Equal({stored}, f.AttachmentsListBox.Items.Cast(Of String).ToArray())
+
+            'open: a double-click downloads it into the Attachments folder, then hands it to the default program
+            Dim local = IO.Path.Combine(Application.StartupPath, "Attachments", stored)
+            IO.File.Delete(local)
+            f.AttachmentsListBox.SelectedIndex = 0
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {EventArgs.Empty})
+            Dim until = Date.Now.AddSeconds(10)
+            While Not IO.File.Exists(local) AndAlso Date.Now < until
+                Pump(100)
+            End While
+            Pump(500)
+            Assert.Equal("Pump test every year", IO.File.ReadAllText(local))
+            IO.File.Delete(local)
+
+            'delete: after the question, gone from the table, the list and the server
+            f.AttachmentsListBox.SelectedIndex = 0
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDeleteAttachment)
+            until = Date.Now.AddSeconds(10)
+            While IO.File.Exists(server.PathOf(stored)) AndAlso Date.Now < until
+                Pump(100)
+            End While
+            Assert.False(IO.File.Exists(server.PathOf(stored)))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusAttachments WHERE Customers_CustomerID = @p0", customer))
+            Assert.Empty(f.AttachmentsListBox.Items)
+            f.Close()
+            'Under Mono, Process.Start of a data file finds no desktop handler and says "Access denied"; on Windows the default program opens it.
+            Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error") AndAlso s <> "Error Opening Attachemts : Access denied"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithoutEditRightsTheFormsAreReadOnly()
+        NewDepartment()
+        Forms.frmLogin.ApparatusButtonEdit = False
+        Forms.frmLogin.FuelUsageButtonEdit = False
+        Forms.frmLogin.EquipmentMaintButtonEdit = False
+        Using watcher As New DialogWatcher()
+            Dim a = Forms.frmApparatus
+            a.Show()
+            Pump(300)
+            Assert.Equal("Apparatus and Maintenance (Read Only)", a.ApparatusLabel.Text)
+            Assert.False(a.PicSave.Visible OrElse a.PicAdd.Visible OrElse a.PicDelete.Visible OrElse a.PicAddMaintenance.Visible OrElse a.PicDeleteMaintenance.Visible)
+            Dim fuel = Forms.frmFuelLogs
+            fuel.Show()
+            Pump(200)
+            Assert.Equal("Fuel Useage Log (Read Only)", fuel.FuelUseageLabel.Text)
+            Assert.False(fuel.PicSave.Visible OrElse fuel.PicAdd.Visible OrElse fuel.PicDelete.Visible OrElse fuel.PicEditList.Visible)
+            Dim m = Forms.frmMaintenance
+            m.Show()
+            Pump(200)
+            Assert.Equal("Equipment Maintenance (Read Only)", m.EquipmentMaintLabel.Text)
+            Assert.False(m.PicSaveMaintenance.Visible OrElse m.PicAddMaintenance.Visible OrElse m.PicDeleteMaintenance.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ABlankApparatusNameOrVehicleIsNotSaved()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
+        Db.Exec("INSERT INTO FuelUsage (Customers_CustomerID, Vehicle, Gallons, Odometer, Cost, FuelDate) VALUES (@p0, 'Engine 1', 10, '100', 0, CURDATE())", customer)
+        Using watcher As New DialogWatcher()
+            Dim a = Forms.frmApparatus
+            a.Show()
+            Pump(800)
+            ClickOn(a.PicAdd)
+            ClickOn(a.PicSave)
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusList WHERE Customers_CustomerID = @p0 AND Apparatus = ''", customer))
+            Dim fuel = Forms.frmFuelLogs
+            fuel.Show()
+            Pump(200)
+            ClickOn(fuel.PicAdd)
+            ClickOn(fuel.PicSave)
+            fuel.Close()
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM FuelUsage WHERE Customers_CustomerID = @p0", customer))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttachmentsRefuseZipExeAndFilesOverFiveMillionBytes()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "dd-attach-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Try
+            IO.File.WriteAllText(IO.Path.Combine(folder, "plans.zip"), "zip")
+            IO.File.WriteAllText(IO.Path.Combine(folder, "setup.exe"), "exe")
+            IO.File.WriteAllBytes(IO.Path.Combine(folder, "video.txt"), New Byte(5000000) {})
+            Using watcher As New DialogWatcher()
+                Dim f = Forms.frmApparatus
+                f.Show()
+                Pump(800)
+                Dim files = {"plans.zip", "setup.exe", "video.txt"}.Select(Function(n) IO.Path.Combine(folder, n)).ToArray()
+                Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+                GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {drop})
+                Assert.Equal({"FILE BLOCKED: Prohibited file type (.zip)", "FILE BLOCKED: Prohibited file type (.exe)", "FILE BLOCKED: File is too large to upload"}, watcher.Seen.ToArray())
+                Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusAttachments WHERE Customers_CustomerID = @p0", customer))
+            End Using
+        Finally
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+End Class
+
+'A local FTPS server for one test: vsftpd on 127.0.0.1 with a fresh self-signed certificate and anonymous
+'upload/delete in one folder. The program's FtpWebRequest checks the server certificate against the machine's
+'trusted roots (it sets no validation callback), so the certificate is put in Mono's trust store for the current
+'user while the server runs, as a real server's certificate chains to a trusted root.
+'Needs the Debian packages vsftpd and openssl, and root (vsftpd drops to its "ftp" user).
+Public Class FtpsServer
+    Implements IDisposable
+    Public ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "dd-ftps-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Port As Integer
+    Private ReadOnly Root As String
+    Private ReadOnly SubFolder As String
+    Private ReadOnly TrustFile As String
+    Private ReadOnly Daemon As Process
+
+    Public Sub New(subFolder As String)
+        Me.SubFolder = subFolder
+        Root = IO.Path.Combine(Folder, "root")
+        IO.Directory.CreateDirectory(IO.Path.Combine(Root, subFolder))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "empty"))
+        Run("chmod", "755 """ & Folder & """ """ & Root & """")
+        Run("chmod", "777 """ & IO.Path.Combine(Root, subFolder) & """")
+        Dim cert = IO.Path.Combine(Folder, "cert.pem"), key = IO.Path.Combine(Folder, "key.pem")
+        Run("openssl", "req -x509 -newkey rsa:2048 -nodes -days 1 -subj /CN=127.0.0.1 -addext subjectAltName=IP:127.0.0.1 -keyout """ & key & """ -out """ & cert & """")
+
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim conf = IO.Path.Combine(Folder, "vsftpd.conf")
+        IO.File.WriteAllText(conf, String.Join(vbLf, {
+            "listen=YES", "listen_address=127.0.0.1", "listen_port=" & Port, "background=NO",
+            "anonymous_enable=YES", "local_enable=NO", "no_anon_password=YES", "anon_root=" & Root,
+            "write_enable=YES", "anon_upload_enable=YES", "anon_other_write_enable=YES", "anon_umask=022",
+            "secure_chroot_dir=" & IO.Path.Combine(Folder, "empty"),
+            "ssl_enable=YES", "allow_anon_ssl=YES", "force_anon_logins_ssl=YES", "force_anon_data_ssl=YES",
+            "require_ssl_reuse=NO", "strict_ssl_read_eof=NO",
+            "rsa_cert_file=" & cert, "rsa_private_key_file=" & key,
+            "seccomp_sandbox=NO", "isolate=NO", "isolate_network=NO",
+            "log_ftp_protocol=YES", "xferlog_enable=YES", "xferlog_std_format=NO", "vsftpd_log_file=" & IO.Path.Combine(Folder, "vsftpd.log")}) & vbLf)
+        Daemon = Process.Start(New ProcessStartInfo("vsftpd", """" & conf & """") With {.UseShellExecute = False})
+        Dim until = Date.Now.AddSeconds(10)
+        Do
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", Port)
+                End Using
+                Exit Do
+            Catch ex As Net.Sockets.SocketException When Date.Now < until
+                Threading.Thread.Sleep(100)
+            End Try
+        Loop
+
+        Dim hash = Run("openssl", "x509 -noout -subject_hash -in """ & cert & """").Trim()
+        Dim trust = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), ".mono", "new-certs", "Trust")
+        IO.Directory.CreateDirectory(trust)
+        TrustFile = IO.Path.Combine(trust, hash & ".0")
+        IO.File.Copy(cert, TrustFile, True)
+    End Sub
+
+    Public Function PathOf(fileName As String) As String
+        Return IO.Path.Combine(Root, SubFolder, fileName)
+    End Function
+
+    Private Shared Function Run(program As String, arguments As String) As String
+        Using p = Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim output = p.StandardOutput.ReadToEnd()
+            p.StandardError.ReadToEnd()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Try
+            IO.File.Delete(TrustFile)
+        Catch
+        End Try
+        Try
+            If Not Daemon.HasExited Then Daemon.Kill()
+            Daemon.WaitForExit(5000)
+        Catch
+        End Try
+        Try
+            IO.Directory.Delete(Folder, True)
+        Catch
+        End Try
+    End Sub
 End Class
