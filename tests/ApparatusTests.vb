@@ -1,0 +1,596 @@
+Imports System.Reflection
+Imports Data_Demon
+
+'Apparatus, fuel and water logs, equipment maintenance (issue 14): the forms driven as the program joins them.
+Public Class ApparatusTests
+    Implements IDisposable
+
+    'Each test starts with fresh forms: the open ones are closed and the default instances dropped.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.DialogResult = DialogResult.Cancel
+            f.Close()
+        Next
+        Application.DoEvents()
+        For Each field In GetType(Data_Demon.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+            If GetType(Form).IsAssignableFrom(field.FieldType) AndAlso field.Name <> "m_frmLogin" AndAlso field.Name <> "m_frmMainMenu" Then
+                Dim f = CType(field.GetValue(Forms), Form)
+                If f IsNot Nothing Then
+                    f.Dispose()
+                    field.SetValue(Forms, Nothing)
+                End If
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub ClickOn(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Pump(ms As Integer)
+        Dim t = Date.Now.AddMilliseconds(ms)
+        While Date.Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    'What a user's focus change does: the typed value goes into the bound row.
+    Private Shared Sub Type(c As Control, value As String)
+        c.Text = value
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
+    Private Shared Sub PullInto(bs As BindingSource, root As Control)
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As ArgumentException
+                        'a value the column can't take (an empty key box) is left out, as .NET's pull does
+                    End Try
+                End If
+            Next
+            PullInto(bs, c)
+        Next
+    End Sub
+
+    'Runs a job that opens a modal form, and hands back that form's report lines when it shows.
+    Private Shared Function ReportOf(formName As String, job As Action) As String()
+        Dim lines As String() = Nothing
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.GetType().Name = formName AndAlso f.Visible AndAlso lines Is Nothing Then
+                                           Dim viewer = CType(f.Controls("ReportViewer1"), Microsoft.Reporting.WinForms.ReportViewer)
+                                           lines = viewer.RenderedLines
+                                           f.DialogResult = DialogResult.Cancel
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            job()
+        End Using
+        Return lines
+    End Function
+
+    Private Shared ReadOnly Property Forms As Data_Demon.My.MyProject.MyForms
+        Get
+            Return Data_Demon.My.MyProject.Forms
+        End Get
+    End Property
+
+    'Behind the licence check with edit rights for apparatus, logs and maintenance.
+    Private Shared Function NewDepartment() As Integer
+        Dim customer = Db.NewCustomer()
+        Db.BehindLicence(customer)
+        Forms.frmLogin.ApparatusButtonEdit = True
+        Forms.frmLogin.FuelUsageButtonEdit = True
+        Forms.frmLogin.EquipmentMaintButtonEdit = True
+        Forms.frmLogin.UserNameComboBox.Text = "tester"
+        Return customer
+    End Function
+
+    Private Shared Function Count(sql As String, ParamArray args() As Object) As Long
+        Return CLng(Db.Scalar(sql, args))
+    End Function
+
+    <Fact>
+    Public Sub AddEditSaveAndDeleteAnApparatus()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, Description, InserviceDate) VALUES (@p0, 'Engine 1', 'Pumper', '2020-01-01')", customer)
+        Using watcher As New DialogWatcher()
+            Dim f = Forms.frmApparatus
+            f.Show()
+            Pump(800)
+            ClickOn(f.PicAdd)
+            Type(f.ApparatusNameTextBox, "Rescue 7")
+            Type(f.DescriptionTextBox, "Heavy rescue")
+            ClickOn(f.PicSave)
+            Assert.Equal("Heavy rescue", Db.Scalar("SELECT Description FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Rescue 7'", customer))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusList WHERE Customers_CustomerID = @p0 AND Apparatus = 'Rescue 7'", customer))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM QualifiedToOperateList WHERE Customers_CustomerID = @p0 AND QualifiedToOperate = 'Rescue 7'", customer))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation = 'Rescue 7'", customer))
+
+            Type(f.DescriptionTextBox, "Rescue truck")
+            ClickOn(f.PicSave)
+            Assert.Equal("Rescue truck", Db.Scalar("SELECT Description FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Rescue 7'", customer))
+            'saving again adds nothing to the lists
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusList WHERE Customers_CustomerID = @p0 AND Apparatus = 'Rescue 7'", customer))
+
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDelete)
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Rescue 7'", customer))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND DeletedRecord = 'Deleted Apparatus Rescue 7' AND DeletedBy = 'tester'", customer))
+            f.Close()
+            Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordApparatusMaintenance()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
+        Dim apparatusId = CInt(Db.Scalar("SELECT ApparatusID FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
+        Db.Exec("INSERT INTO MaintenanceList (Customers_CustomerID, MaintenanceItem) VALUES (@p0, 'Oil change')", customer)
+        Using watcher As New DialogWatcher()
+            Dim f = Forms.frmApparatus
+            f.Show()
+            Pump(800)
+            ClickOn(f.PicAddMaintenance)
+            Dim m = Forms.frmEditApparatusMaintenance
+            Pump(300)
+            Assert.Contains("Oil change", m.MaintItemComboBox.Items.Cast(Of String))
+            m.MaintItemComboBox.Text = "Oil change"
+            m.Work_Completed_ByComboBox.Text = "County shop"
+            m.OdometerTextBox.Text = "12345"
+            m.CostNumericUpDown.Value = 89.5D
+            PullInto(m.ApparatusMaintBindingSource, m)
+            ClickOn(m.PicSaveInventory)
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusMaint WHERE Customers_CustomerID = @p0 AND Apparatus_ApparatusID = @p1 AND MaintItem = 'Oil change' AND Cost = 89.5 AND Odometer = '12345'", customer, apparatusId))
+            Assert.Equal(1, f.TblApparatusMaintDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+            'edit the entry: double-click its row
+            f.TblApparatusMaintDataGridView.CurrentCell = f.TblApparatusMaintDataGridView.Rows(0).Cells(1)
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TblApparatusMaintDataGridView, {New DataGridViewCellEventArgs(1, 0)})
+            Pump(300)
+            m = Forms.frmEditApparatusMaintenance
+            Assert.Equal("Oil change", m.MaintItemComboBox.Text)
+            Type(m.CommentsComboBox, "Filter replaced too")
+            ClickOn(m.PicSaveInventory)
+            Assert.Equal("Filter replaced too", Db.Scalar("SELECT Comments FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0", apparatusId))
+
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDeleteMaintenance)
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0", apparatusId))
+            f.Close()
+            Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddEditAndDeleteFuelLogEntries()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO ApparatusList (Customers_CustomerID, Apparatus) VALUES (@p0, 'Engine 1')", customer)
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '101', 'Smith', 'Ann', 'Active')", customer)
+        Using watcher As New DialogWatcher()
+            Dim f = Forms.frmFuelLogs
+            f.Show()
+            Pump(300)
+            Assert.Contains("Engine 1", f.txtVehicle.Items.Cast(Of String))
+            Assert.Contains("101  Smith, Ann    ", f.txtMember.Items.Cast(Of String))
+            ClickOn(f.PicAdd)
+            f.txtVehicle.Text = "Engine 1"
+            f.txtFuelType.Text = "Diesel"
+            f.txtMember.Text = "101  Smith, Ann    "
+            f.GallonsUsed.Value = 40
+            f.Odometer.Value = 12000
+            PullInto(f.FuelUsageBindingSource, f)
+            ClickOn(f.PicSave)
+            Assert.Equal(40D, CDec(Db.Scalar("SELECT Gallons FROM FuelUsage WHERE Customers_CustomerID = @p0 AND Vehicle = 'Engine 1' AND FuelType = 'Diesel' AND FuelDate = CURDATE()", customer)))
+
+            Type(f.txtNotes, "Topped off")
+            ClickOn(f.PicSave)
+            Assert.Equal("Topped off", Db.Scalar("SELECT Notes FROM FuelUsage WHERE Customers_CustomerID = @p0", customer))
+
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDelete)
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM FuelUsage WHERE Customers_CustomerID = @p0", customer))
+            f.Close()
+            Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AddEditAndDeleteWaterLogEntriesFromTheFuelLog()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO ApparatusList (Customers_CustomerID, Apparatus) VALUES (@p0, 'Tanker 3')", customer)
+        Using watcher As New DialogWatcher()
+            Dim fuel = Forms.frmFuelLogs
+            fuel.Show()
+            Pump(300)
+            Dim f As frmWaterLogs = Nothing
+            Dim t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   f = Forms.frmWaterLogs
+                                   Assert.Contains("Tanker 3", f.txtVehicle.Items.Cast(Of String))
+                                   ClickOn(f.PicAdd)
+                                   f.txtVehicle.Text = "Tanker 3"
+                                   f.GallonsUsed.Value = 2500
+                                   PullInto(f.WaterUsageBindingSource, f)
+                                   ClickOn(f.PicSave)
+                                   Type(f.txtNotes, "Brush fire")
+                                   ClickOn(f.PicSave)
+                                   f.DialogResult = DialogResult.OK
+                               End Sub
+            t.Start()
+            ClickOn(fuel.PicWater)
+            t.Dispose()
+            Assert.Equal("Brush fire", Db.Scalar("SELECT Notes FROM WaterUsage WHERE Customers_CustomerID = @p0 AND Vehicle = 'Tanker 3' AND Gallons = 2500", customer))
+
+            f = Forms.frmWaterLogs
+            f.Show()
+            Pump(300)
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDelete)
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM WaterUsage WHERE Customers_CustomerID = @p0", customer))
+            f.Close()
+            fuel.Close()
+            Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LogEquipmentMaintenanceEditItAndPrintTheLog()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO EquipmentLocations (Customers_CustomerID, EquipmentLocation) VALUES (@p0, 'Engine 1')", customer)
+        Dim locationId = CInt(Db.Scalar("SELECT EquipmentLocationsID FROM EquipmentLocations WHERE Customers_CustomerID = @p0", customer))
+        Db.Exec("INSERT INTO Inventory (Customers_CustomerID, InventoryItem, InventoryNumber, PersonalInventory, EquipmentLocation_LocationID, EquipmentLocation) VALUES (@p0, 'Hydraulic spreader', 'E-1', 0, @p1, 'Engine 1')", customer, locationId)
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '101', 'Smith', 'Ann', 'Active')", customer)
+        Dim memberId = CStr(Db.Scalar("SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @p0", customer))
+        Db.Exec("INSERT INTO Inventory (Customers_CustomerID, InventoryItem, InventoryNumber, PersonalInventory, MemberInformation_MemberID) VALUES (@p0, 'Turnout coat', 'P-9', 1, @p1)", customer, memberId)
+        Dim spreader = CInt(Db.Scalar("SELECT EquipmentID FROM Inventory WHERE InventoryItem = 'Hydraulic spreader' AND Customers_CustomerID = @p0", customer))
+        Dim coat = CInt(Db.Scalar("SELECT EquipmentID FROM Inventory WHERE InventoryItem = 'Turnout coat' AND Customers_CustomerID = @p0", customer))
+        Using watcher As New DialogWatcher()
+            Dim f = Forms.frmMaintenance
+            f.Show()
+            Pump(300)
+
+            'equipment on an apparatus
+            f.EquipmentInventoryCheckBox.Checked = True
+            Pump(200)
+            Assert.Equal(spreader, CInt(f.CurrentSelectedEquipmentID))
+            ClickOn(f.PicAddMaintenance)
+            Pump(300)
+            Dim m = Forms.frmEditEquipmentMaintenance
+            m.Maint_ItemComboBox.Text = "Annual service"
+            m.Work_Completed_ByComboBox.Text = "Vendor"
+            m.CostNumericUpDown.Value = 150
+            PullInto(m.EquipmentMaintBindingSource, m)
+            ClickOn(m.PicSave)
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM EquipmentMaint WHERE Customers_CustomerID = @p0 AND Inventory_EquipmentID = @p1 AND MaintItem = 'Annual service' AND Cost = 150 AND CompletedDate = CURDATE()", customer, spreader))
+
+            'a member's inventory item
+            f.MemberInventoryCheckBox.Checked = True
+            Pump(200)
+            Assert.Equal(coat, CInt(f.CurrentSelectedEquipmentID))
+            ClickOn(f.PicAddMaintenance)
+            Pump(300)
+            m = Forms.frmEditEquipmentMaintenance
+            m.Maint_ItemComboBox.Text = "Cleaned"
+            PullInto(m.EquipmentMaintBindingSource, m)
+            ClickOn(m.PicSave)
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM EquipmentMaint WHERE Inventory_EquipmentID = @p0 AND MaintItem = 'Cleaned'", coat))
+
+            'edit the coat's entry from the log grid
+            f.TblEquipmentMaintLogDataGridView.CurrentCell = f.TblEquipmentMaintLogDataGridView.Rows(0).Cells(1)
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TblEquipmentMaintLogDataGridView, {New DataGridViewCellEventArgs(1, 0)})
+            Pump(300)
+            m = Forms.frmEditEquipmentMaintenance
+            Assert.Equal("Cleaned", m.Maint_ItemComboBox.Text)
+            Type(m.CommentsComboBox, "Washed per NFPA 1851")
+            ClickOn(m.PicSave)
+            Assert.Equal("Washed per NFPA 1851", Db.Scalar("SELECT Comments FROM EquipmentMaint WHERE Inventory_EquipmentID = @p0", coat))
+
+            'print the log of the selected item
+            Dim lines = ReportOf("frmEquipmentMaintenanceReportViewer", Sub() ClickOn(f.PicPrint))
+            Assert.Contains("Report: Data_Demon.rptEquipmentMaintenance.rdlc", lines)
+            Assert.Contains("InventoryItemParameter = Turnout coat", lines)
+            Assert.Contains("Data source DataSet1 (1 rows)", lines)
+            Assert.Contains(lines, Function(l) l.Contains("Cleaned") AndAlso l.Contains("Washed per NFPA 1851"))
+            f.Close()
+            Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditTheMaintenanceLookupLists()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
+        Db.Exec("INSERT INTO CommentsList (Customers_CustomerID, Comments) VALUES (@p0, 'Old comment')", customer)
+        Using watcher As New DialogWatcher()
+            Dim f = Forms.frmApparatus
+            f.Show()
+            Pump(800)
+            ClickOn(f.PicAddMaintenance)
+            Pump(300)
+            Dim m = Forms.frmEditApparatusMaintenance
+
+            'each pencil opens its list as a dialog; a new entry shows in the editor's dropdown once the list closes
+            Dim cases = {
+                New With {.Pencil = CType(m.PicEditMaintItemList, Control), .Form = "frmMaintenanceItemList", .Box = CType(m.MaintItemComboBox, ComboBox), .Table = "MaintenanceList", .Column = "MaintenanceItem"},
+                New With {.Pencil = CType(m.PicEditWorkCompletedByList, Control), .Form = "frmWorkCompletedByList", .Box = m.Work_Completed_ByComboBox, .Table = "WorkCompletedByList", .Column = "WorkCompletedBy"},
+                New With {.Pencil = CType(m.PicEditCommentsList, Control), .Form = "frmCommentsList", .Box = m.CommentsComboBox, .Table = "CommentsList", .Column = "Comments"}}
+            For Each c In cases
+                Dim t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       Dim list = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = c.Form AndAlso x.Visible)
+                                       If list Is Nothing Then Return
+                                       t.Stop()
+                                       ClickOn(CType(list.Controls.Find("PicAdd", True)(0), Control))
+                                       Dim grid = list.Controls.OfType(Of DataGridView).First()
+                                       Dim bs = CType(grid.DataSource, BindingSource)
+                                       CType(bs.Current, DataRowView)(c.Column) = "New " & c.Column
+                                       PullInto(bs, list)
+                                       CType(bs.Current, DataRowView).Row(c.Column) = "New " & c.Column
+                                       list.DialogResult = DialogResult.OK
+                                   End Sub
+                t.Start()
+                ClickOn(c.Pencil)
+                t.Dispose()
+                Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & c.Table & " WHERE Customers_CustomerID = @p0 AND " & c.Column & " = @p1", customer, "New " & c.Column))
+                Assert.Contains("New " & c.Column, c.Box.Items.Cast(Of String))
+            Next
+
+            'delete an entry from a list
+            Dim d As New Timer With {.Interval = 200}
+            AddHandler d.Tick, Sub()
+                                   Dim list = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "frmCommentsList" AndAlso x.Visible)
+                                   If list Is Nothing Then Return
+                                   d.Stop()
+                                   Dim grid = list.Controls.OfType(Of DataGridView).First()
+                                   Dim bs = CType(grid.DataSource, BindingSource)
+                                   bs.Position = bs.Find("Comments", "Old comment")
+                                   watcher.Answer = DialogResult.Yes
+                                   ClickOn(CType(list.Controls.Find("PicDelete", True)(0), Control))
+                                   ClickOn(CType(list.Controls.Find("PicSave", True)(0), Control))
+                                   list.DialogResult = DialogResult.OK
+                               End Sub
+            d.Start()
+            ClickOn(m.PicEditCommentsList)
+            d.Dispose()
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM CommentsList WHERE Customers_CustomerID = @p0 AND Comments = 'Old comment'", customer))
+            m.Close()
+            f.Close()
+            Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UploadOpenAndDeleteApparatusAttachmentsOverFtps()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
+        Dim apparatusId = CInt(Db.Scalar("SELECT ApparatusID FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
+        Using server As New FtpsServer("apparatus_attachments"), watcher As New DialogWatcher()
+            'what the main menu reads from Global_Messages, and the folder the login makes
+            Forms.frmMainMenu.ftpUrl = "127.0.0.1"
+            Forms.frmMainMenu.ftpPort = server.Port.ToString
+            Forms.frmMainMenu.ftpUser = "anonymous"
+            Forms.frmMainMenu.ftpPW = "datademon"
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
+            Dim manual = IO.Path.Combine(server.Folder, "pump manual.txt")
+            IO.File.WriteAllText(manual, "Pump test every year")
+
+            Dim f = Forms.frmApparatus
+            f.Show()
+            Pump(800)
+            f.ApparatusTabControl.SelectedIndex = 1
+            Pump(200)
+
+            'upload: a file dropped on the list
+            Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {manual}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {drop})
+            Dim stored = "doc" & customer & "_VID" & apparatusId & "! pump manual.txt"
+            Assert.Equal("Pump test every year", IO.File.ReadAllText(server.PathOf(stored)))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusAttachments WHERE Customers_CustomerID = @p0 AND Apparatus_ApparatusID = @p1 AND ApparatusName = 'Engine 1' AND AttachmentFileName = @p2", customer, apparatusId, stored))
+            Assert.Equal({stored}, f.AttachmentsListBox.Items.Cast(Of String).ToArray())
+
+            'open: a double-click downloads it into the Attachments folder, then hands it to the default program
+            Dim local = IO.Path.Combine(Application.StartupPath, "Attachments", stored)
+            IO.File.Delete(local)
+            f.AttachmentsListBox.SelectedIndex = 0
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {EventArgs.Empty})
+            Dim until = Date.Now.AddSeconds(10)
+            While Not IO.File.Exists(local) AndAlso Date.Now < until
+                Pump(100)
+            End While
+            Pump(500)
+            Assert.Equal("Pump test every year", IO.File.ReadAllText(local))
+            IO.File.Delete(local)
+
+            'delete: after the question, gone from the table, the list and the server
+            f.AttachmentsListBox.SelectedIndex = 0
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDeleteAttachment)
+            until = Date.Now.AddSeconds(10)
+            While IO.File.Exists(server.PathOf(stored)) AndAlso Date.Now < until
+                Pump(100)
+            End While
+            Assert.False(IO.File.Exists(server.PathOf(stored)))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusAttachments WHERE Customers_CustomerID = @p0", customer))
+            Assert.Empty(f.AttachmentsListBox.Items)
+            f.Close()
+            'Under Mono, Process.Start of a data file finds no desktop handler and says "Access denied"; on Windows the default program opens it.
+            Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error") AndAlso s <> "Error Opening Attachemts : Access denied"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WithoutEditRightsTheFormsAreReadOnly()
+        NewDepartment()
+        Forms.frmLogin.ApparatusButtonEdit = False
+        Forms.frmLogin.FuelUsageButtonEdit = False
+        Forms.frmLogin.EquipmentMaintButtonEdit = False
+        Using watcher As New DialogWatcher()
+            Dim a = Forms.frmApparatus
+            a.Show()
+            Pump(300)
+            Assert.Equal("Apparatus and Maintenance (Read Only)", a.ApparatusLabel.Text)
+            Assert.False(a.PicSave.Visible OrElse a.PicAdd.Visible OrElse a.PicDelete.Visible OrElse a.PicAddMaintenance.Visible OrElse a.PicDeleteMaintenance.Visible)
+            Dim fuel = Forms.frmFuelLogs
+            fuel.Show()
+            Pump(200)
+            Assert.Equal("Fuel Useage Log (Read Only)", fuel.FuelUseageLabel.Text)
+            Assert.False(fuel.PicSave.Visible OrElse fuel.PicAdd.Visible OrElse fuel.PicDelete.Visible OrElse fuel.PicEditList.Visible)
+            Dim m = Forms.frmMaintenance
+            m.Show()
+            Pump(200)
+            Assert.Equal("Equipment Maintenance (Read Only)", m.EquipmentMaintLabel.Text)
+            Assert.False(m.PicSaveMaintenance.Visible OrElse m.PicAddMaintenance.Visible OrElse m.PicDeleteMaintenance.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ABlankApparatusNameOrVehicleIsNotSaved()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
+        Db.Exec("INSERT INTO FuelUsage (Customers_CustomerID, Vehicle, Gallons, Odometer, Cost, FuelDate) VALUES (@p0, 'Engine 1', 10, '100', 0, CURDATE())", customer)
+        Using watcher As New DialogWatcher()
+            Dim a = Forms.frmApparatus
+            a.Show()
+            Pump(800)
+            ClickOn(a.PicAdd)
+            ClickOn(a.PicSave)
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusList WHERE Customers_CustomerID = @p0 AND Apparatus = ''", customer))
+            Dim fuel = Forms.frmFuelLogs
+            fuel.Show()
+            Pump(200)
+            ClickOn(fuel.PicAdd)
+            ClickOn(fuel.PicSave)
+            fuel.Close()
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM FuelUsage WHERE Customers_CustomerID = @p0", customer))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttachmentsRefuseZipExeAndFilesOverFiveMillionBytes()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "dd-attach-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Try
+            IO.File.WriteAllText(IO.Path.Combine(folder, "plans.zip"), "zip")
+            IO.File.WriteAllText(IO.Path.Combine(folder, "setup.exe"), "exe")
+            IO.File.WriteAllBytes(IO.Path.Combine(folder, "video.txt"), New Byte(5000000) {})
+            Using watcher As New DialogWatcher()
+                Dim f = Forms.frmApparatus
+                f.Show()
+                Pump(800)
+                Dim files = {"plans.zip", "setup.exe", "video.txt"}.Select(Function(n) IO.Path.Combine(folder, n)).ToArray()
+                Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, files), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+                GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {drop})
+                Assert.Equal({"FILE BLOCKED: Prohibited file type (.zip)", "FILE BLOCKED: Prohibited file type (.exe)", "FILE BLOCKED: File is too large to upload"}, watcher.Seen.ToArray())
+                Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusAttachments WHERE Customers_CustomerID = @p0", customer))
+            End Using
+        Finally
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+End Class
+
+'A local FTPS server for one test: vsftpd on 127.0.0.1 with a fresh self-signed certificate and anonymous
+'upload/delete in one folder. The program's FtpWebRequest checks the server certificate against the machine's
+'trusted roots (it sets no validation callback), so the certificate is put in Mono's trust store for the current
+'user while the server runs, as a real server's certificate chains to a trusted root.
+'Needs the Debian packages vsftpd and openssl, and root (vsftpd drops to its "ftp" user).
+Public Class FtpsServer
+    Implements IDisposable
+    Public ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "dd-ftps-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly Port As Integer
+    Private ReadOnly Root As String
+    Private ReadOnly SubFolder As String
+    Private ReadOnly TrustFile As String
+    Private ReadOnly Daemon As Process
+
+    Public Sub New(subFolder As String)
+        Me.SubFolder = subFolder
+        Root = IO.Path.Combine(Folder, "root")
+        IO.Directory.CreateDirectory(IO.Path.Combine(Root, subFolder))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Folder, "empty"))
+        Run("chmod", "755 """ & Folder & """ """ & Root & """")
+        Run("chmod", "777 """ & IO.Path.Combine(Root, subFolder) & """")
+        Dim cert = IO.Path.Combine(Folder, "cert.pem"), key = IO.Path.Combine(Folder, "key.pem")
+        Run("openssl", "req -x509 -newkey rsa:2048 -nodes -days 1 -subj /CN=127.0.0.1 -addext subjectAltName=IP:127.0.0.1 -keyout """ & key & """ -out """ & cert & """")
+
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim conf = IO.Path.Combine(Folder, "vsftpd.conf")
+        IO.File.WriteAllText(conf, String.Join(vbLf, {
+            "listen=YES", "listen_address=127.0.0.1", "listen_port=" & Port, "background=NO",
+            "anonymous_enable=YES", "local_enable=NO", "no_anon_password=YES", "anon_root=" & Root,
+            "write_enable=YES", "anon_upload_enable=YES", "anon_other_write_enable=YES", "anon_umask=022",
+            "secure_chroot_dir=" & IO.Path.Combine(Folder, "empty"),
+            "ssl_enable=YES", "allow_anon_ssl=YES", "force_anon_logins_ssl=YES", "force_anon_data_ssl=YES",
+            "require_ssl_reuse=NO", "strict_ssl_read_eof=NO",
+            "rsa_cert_file=" & cert, "rsa_private_key_file=" & key,
+            "seccomp_sandbox=NO", "isolate=NO", "isolate_network=NO",
+            "log_ftp_protocol=YES", "xferlog_enable=YES", "xferlog_std_format=NO", "vsftpd_log_file=" & IO.Path.Combine(Folder, "vsftpd.log")}) & vbLf)
+        Daemon = Process.Start(New ProcessStartInfo("vsftpd", """" & conf & """") With {.UseShellExecute = False})
+        Dim until = Date.Now.AddSeconds(10)
+        Do
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", Port)
+                End Using
+                Exit Do
+            Catch ex As Net.Sockets.SocketException When Date.Now < until
+                Threading.Thread.Sleep(100)
+            End Try
+        Loop
+
+        Dim hash = Run("openssl", "x509 -noout -subject_hash -in """ & cert & """").Trim()
+        Dim trust = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), ".mono", "new-certs", "Trust")
+        IO.Directory.CreateDirectory(trust)
+        TrustFile = IO.Path.Combine(trust, hash & ".0")
+        IO.File.Copy(cert, TrustFile, True)
+    End Sub
+
+    Public Function PathOf(fileName As String) As String
+        Return IO.Path.Combine(Root, SubFolder, fileName)
+    End Function
+
+    Private Shared Function Run(program As String, arguments As String) As String
+        Using p = Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            Dim output = p.StandardOutput.ReadToEnd()
+            p.StandardError.ReadToEnd()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Try
+            IO.File.Delete(TrustFile)
+        Catch
+        End Try
+        Try
+            If Not Daemon.HasExited Then Daemon.Kill()
+            Daemon.WaitForExit(5000)
+        Catch
+        End Try
+        Try
+            IO.Directory.Delete(Folder, True)
+        Catch
+        End Try
+    End Sub
+End Class
