@@ -27,8 +27,9 @@ Public Class frmNERIS_Entity
             Me.NERIS_core_mod_entity_fdTableAdapter.Fill(Me.DataDemonDataSet.NERIS_core_mod_entity_fd, CInt(GlobalCustomerID))
             ' A department without an entity row gets a new one, saved with PicSave.
             If NERIS_core_mod_entity_fdBindingSource.Count = 0 Then
-                NERIS_core_mod_entity_fdBindingSource.AddNew()
-                Customers_CustomerIDTextBox.Text = GlobalCustomerID
+                Dim entityRow = CType(NERIS_core_mod_entity_fdBindingSource.AddNew(), DataRowView)
+                entityRow("Customers_CustomerID") = CInt(GlobalCustomerID)
+                NERIS_core_mod_entity_fdBindingSource.ResetCurrentItem()
             End If
             Me.NERIS_stationTableAdapter.Fill(Me.DataDemonDataSet.NERIS_station, CInt(GlobalCustomerID))
             SetStationId()
@@ -134,10 +135,14 @@ Public Class frmNERIS_Entity
         Try
             ' Pending edits are saved first, so the new station takes the department's saved ids.
             SaveEntity()
-            NERIS_stationBindingSource.AddNew()
-            Station_Customers_CustomerIDTextBox.Text = GlobalCustomerID
-            StationNeris_idTextBox.Text = Neris_idTextBox.Text
-            StationDept_nuidTextBox.Text = Dept_nuidTextBox.Text
+            ' The ids go into the new row itself, so they are kept even if the fields are never
+            ' validated.
+            Dim department = CType(NERIS_core_mod_entity_fdBindingSource.Current, DataRowView)
+            Dim stationRow = CType(NERIS_stationBindingSource.AddNew(), DataRowView)
+            stationRow("Customers_CustomerID") = CInt(GlobalCustomerID)
+            stationRow("neris_id") = department("fd_neris_id")
+            stationRow("dept_nuid") = department("EntityID")
+            NERIS_stationBindingSource.ResetCurrentItem()
             Station_numberTextBox.Focus()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Add Station Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
