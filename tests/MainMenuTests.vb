@@ -40,7 +40,7 @@ Public Class MainMenuTests
             DialogWatcher.PumpUntil(Function() DateTime.Now > shown.AddSeconds(2))
             GetType(Data_Demon.frmMainMenu).GetField("ftLastActivity", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(menu, DateTime.Now.AddMinutes(-21))
             menu.tmrInactive.Interval = 100
-            Assert.True(DialogWatcher.PumpUntil(Function() Not menu.Visible))
+            Assert.True(DialogWatcher.PumpUntil(Function() Not menu.Visible), String.Join(" / ", watcher.Seen))
             Assert.Contains("frmAutoLogout", watcher.Seen)
             Assert.True(menu.AutoShutdown)
         End Using
