@@ -1,15 +1,38 @@
 #!/usr/bin/env bash
-# Builds the program and its tests, then runs the xunit tests under Mono inside Xvfb against the local MariaDB.
+# Builds the program and its tests, then runs the xunit tests under Mono inside Xvfb against the local MariaDB
+# (database datademon unless DATADEMON_TEST_DB says otherwise), one process per test file, so that a file that
+# hangs fails alone after its time limit instead of stopping the run.
 set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/DataDemon.Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
 out=tests/bin/Debug/net48
-MONO_IOMAP=all xvfb-run -a mono "$runner" "$out/DataDemon.Tests.dll" -noshadow -xml "$out/results.xml"
-code=$?
-python3 - "$out/results.xml" <<'PY'
-import sys, xml.etree.ElementTree as ET
-a = ET.parse(sys.argv[1]).getroot().find('assembly')
-print(f"{int(a.get('passed'))} passed, {int(a.get('failed')) + int(a.get('errors', 0))} failed, {int(a.get('skipped'))} skipped")
+passed=0; failed=0; skipped=0
+for file in tests/*Tests.vb; do
+  name=$(basename "$file" .vb)
+  classes=$(python3 - "$file" <<'PY'
+import re, sys
+text = open(sys.argv[1]).read()
+for m in re.finditer(r'^Public Class (\w+)(.*?)^End Class', text, re.S | re.M):
+    if re.search(r'<(Fact|Theory)', m.group(2)): print('-class Data_Demon.Tests.' + m.group(1))
 PY
-exit $code
+)
+  [ -z "$classes" ] && continue
+  MONO_IOMAP=all xvfb-run -a timeout -k 10 "${TEST_FILE_TIMEOUT:-600}" mono "$runner" "$out/DataDemon.Tests.dll" -noshadow $classes -xml "$out/$name.xml"
+  code=$?
+  counts=$(python3 - "$out/$name.xml" <<'PY'
+import sys, xml.etree.ElementTree as ET
+try:
+    a = ET.parse(sys.argv[1]).getroot().find('assembly')
+    print(int(a.get('passed')), int(a.get('failed')) + int(a.get('errors', 0)), int(a.get('skipped')))
+except Exception:
+    print(0, 1, 0)
+PY
+)
+  read p f s <<< "$counts"
+  [ $code -ne 0 ] && [ "$f" = 0 ] && { echo "$name: ended with code $code"; f=1; }
+  rm -f "$out/$name.xml"
+  passed=$((passed + p)); failed=$((failed + f)); skipped=$((skipped + s))
+done
+echo "$passed passed, $failed failed, $skipped skipped"
+[ $failed -eq 0 ]
