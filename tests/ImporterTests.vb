@@ -59,6 +59,20 @@ Public Class ImporterTests
         Return m
     End Function
 
+    'A PDF (iTextSharp.LGPLv2.Core) with one paragraph a line of the given sample.
+    Private Shared Function Pdf(text As String) As Byte()
+        Using ms As New MemoryStream()
+            Dim doc As New iTextSharp.text.Document()
+            iTextSharp.text.pdf.PdfWriter.GetInstance(doc, ms)
+            doc.Open()
+            For Each line In text.Split({vbLf}, StringSplitOptions.None)
+                doc.Add(New iTextSharp.text.Paragraph(line))
+            Next
+            doc.Close()
+            Return ms.ToArray()
+        End Using
+    End Function
+
     Private Shared Function Sample(name As String) As String
         Return File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(ImporterTests).Assembly.Location), "data", name))
     End Function
@@ -125,6 +139,24 @@ Public Class ImporterTests
         Dim c = Import(Of Data_Demon.frmErie_CHARMS_Importer)("E1", "", Message(Sample("erie_charms.txt")))
         Assert.Equal("24012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||AMHERST", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GalnolixPdf()
+        Dim c = Import(Of Data_Demon.frmGalnolix_Importer)("E1", "", Message("See attached", attachment:="incident.pdf", attachmentData:=Pdf(Sample("galnolix.txt"))))
+        Assert.Equal("24-012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||HILLTOWN", Location(c))
+        Assert.Equal("E1|2024-06-08 09:16|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub WyomingPdf()
+        Dim c = Import(Of Data_Demon.frmWyoming_Importer)("E1", "", Message("See attached", attachment:="incident.pdf", attachmentData:=Pdf(Sample("wyoming.txt"))))
+        Assert.Equal("24-0012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||ARCADE", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
