@@ -179,6 +179,24 @@ Public Class ImporterTests
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:17|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
+
+    <Fact>
+    Public Sub Meldetec()
+        Dim c = Import(Of Data_Demon.frmMeldetec_Importer)("E1", ", CountyID = 'FD'", Message(Sample("meldetec.txt")))
+        Assert.Equal("24FD-0123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OnondagaTextAttachment()
+        Dim c = Import(Of Data_Demon.frmOnondaga_Importer)("E1", "", Message("See attached", attachment:="report.txt", attachmentData:=System.Text.Encoding.ASCII.GetBytes(Sample("onondaga.txt"))))
+        Assert.Equal("F2024-0001234|STRUCTURE FIRE,  RESIDENTIAL|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||LYSANDER", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
 End Class
 
 'dovecot on 127.0.0.1 for one user from a passwd-file, with a Maildir under a temporary folder. Started for the
