@@ -197,6 +197,24 @@ Public Class ImporterTests
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
+
+    <Fact>
+    Public Sub Oswego()
+        Dim c = Import(Of Data_Demon.frmOswego_Importer)("E1", ", CountyID = 'FD'", Message(Sample("oswego.txt")))
+        Assert.Equal("24FD00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Pelrinor()
+        Dim c = Import(Of Data_Demon.frmPelrinor_Importer)("E1", ", CountyID = 'FD'", Message(Sample("pelrinor.txt")))
+        Assert.Equal("24FD-00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
 End Class
 
 'dovecot on 127.0.0.1 for one user from a passwd-file, with a Maildir under a temporary folder. Started for the
