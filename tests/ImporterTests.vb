@@ -215,6 +215,24 @@ Public Class ImporterTests
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
+
+    <Fact>
+    Public Sub Solnolor()
+        Dim c = Import(Of Data_Demon.frmSolnolor_Importer)("E1", ", CountyID = 'SFD'", Message(Sample("solnolor.txt")))
+        Assert.Equal("24SFD0123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub StLawrence()
+        Dim c = Import(Of Data_Demon.frmStLawrence_Importer)("E1", "", Message(Sample("stlawrence.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|ST|||", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
 End Class
 
 'dovecot on 127.0.0.1 for one user from a passwd-file, with a Maildir under a temporary folder. Started for the
