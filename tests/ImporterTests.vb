@@ -233,6 +233,24 @@ Public Class ImporterTests
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
+
+    <Fact>
+    Public Sub Tioga()
+        Dim c = Import(Of Data_Demon.frmTioga_Importer)("E1", ", CountyID = 'T'", Message(Sample("tioga.txt")))
+        Assert.Equal("F24-T00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|ST|||", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Torlavex()
+        Dim c = Import(Of Data_Demon.frmTorlavex_Importer)("E1", "", Message(Sample("torlavex.txt")))
+        Assert.Equal("FD24-TOR00123 12345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
 End Class
 
 'dovecot on 127.0.0.1 for one user from a passwd-file, with a Maildir under a temporary folder. Started for the
