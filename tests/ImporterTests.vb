@@ -27,7 +27,7 @@ Public Class ImporterTests
     Private Function Import(Of T As {Form, New})(apparatus As String, settings As String, ParamArray messages() As MimeMessage) As Integer
         Dim customer = Db.NewCustomer()
         Db.Exec("UPDATE FireStation SET PopServerName = '127.0.0.1', popPortNumber = @p0, PopEmailAddress = @p1, PopPassword = @p2, " &
-                "popEmailFilter = 'dispatch@county.example', popSubjectFilter = 'CAD', `Fire Offset` = 0, `EMS Offset` = 0, ApparatusList = @p3" & settings & " WHERE Customers_CustomerID = @p4",
+                "popEmailFilter = 'dispatch@county.example', popSubjectFilter = 'CAD', `Fire Offset` = 0, `EMS Offset` = 0, NFIRSoffset = 0, ApparatusList = @p3" & settings & " WHERE Customers_CustomerID = @p4",
                 box.PopPort, Mailbox.User, Mailbox.Password, apparatus, customer)
         Db.BehindLicence(customer)
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Data"))
@@ -247,6 +247,24 @@ Public Class ImporterTests
     Public Sub Torlavex()
         Dim c = Import(Of Data_Demon.frmTorlavex_Importer)("E1", "", Message(Sample("torlavex.txt")))
         Assert.Equal("FD24-TOR00123 12345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Welvivia()
+        Dim c = Import(Of Data_Demon.frmWelvivia_Importer)("E1", ", CountyID = 'WFD'", Message(Sample("welvivia.txt")))
+        Assert.Equal("24WFD123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub IxnotoFire()
+        Dim c = Import(Of Data_Demon.frmIxnoto_Importer)("E1", ", CountyID = 'F'", Message(Sample("ixnoto.txt")))
+        Assert.Equal("F24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
