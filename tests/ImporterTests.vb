@@ -269,6 +269,42 @@ Public Class ImporterTests
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
+
+    'A message from another sender or with another subject is not imported (the importers delete it, as their
+    'log says: "Unknown Sender..Email Deleted", "Incorrect Subject..Email Deleted").
+    <Fact>
+    Public Sub MessagesOutsideTheFiltersAreNotImported()
+        Dim c = Import(Of Data_Demon.frmCaldavel_Importer)("E1", ", CountyID = 'E1'", Message(Sample("caldavel.txt"), from:="someone@else.example"),
+                                                          Message(Sample("caldavel.txt"), subject:="Lunch"))
+        Assert.Equal("", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'Setup tab: the mailbox settings are saved to FireStation with the save button.
+    <Fact>
+    Public Sub SavingTheMailboxSettingsStoresThemInFireStation()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE FireStation SET `Fire Offset` = 0, `EMS Offset` = 0, NFIRSoffset = 0, popPortNumber = 110 WHERE Customers_CustomerID = @p0", customer)
+        Db.BehindLicence(customer)
+        Dim f As New Data_Demon.frmBryx_Importer
+        f.Show()
+        f.TabControl1.SelectedTab = f.TabPage2
+        Application.DoEvents()
+        'Typed in as a user does: each box takes the focus, gets its text and is validated when the next one takes it.
+        Dim type = Sub(box As Control, text As String)
+                       f.ActiveControl = box
+                       box.Text = text
+                   End Sub
+        type(f.PortNumber2, "993")
+        type(f.PopServerNameTextBox2, "imap.county.example")
+        type(f.UserextBox2, "station7")
+        type(f.FromTextBox2, "cad@county.example")
+        f.ActiveControl = f.PortNumber2
+        f.GetType().GetMethod("PicSave_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+        f.Close()
+        Assert.Equal("imap.county.example|station7|cad@county.example|993",
+                     Row("SELECT PopServerName, PopEmailAddress, popEmailFilter, popPortNumber FROM FireStation WHERE Customers_CustomerID = @p0", customer))
+    End Sub
 End Class
 
 'dovecot on 127.0.0.1 for one user from a passwd-file, with a Maildir under a temporary folder. Started for the
