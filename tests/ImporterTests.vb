@@ -27,7 +27,7 @@ Public Class ImporterTests
     Private Function Import(Of T As {Form, New})(apparatus As String, settings As String, ParamArray messages() As MimeMessage) As Integer
         Dim customer = Db.NewCustomer()
         Db.Exec("UPDATE FireStation SET PopServerName = '127.0.0.1', popPortNumber = @p0, PopEmailAddress = @p1, PopPassword = @p2, " &
-                "popEmailFilter = 'dispatch@county.example', popSubjectFilter = 'CAD', `Fire Offset` = 0, `EMS Offset` = 0, ApparatusList = @p3" & settings & " WHERE Customers_CustomerID = @p4",
+                "popEmailFilter = 'dispatch@county.example', popSubjectFilter = 'CAD', `Fire Offset` = 0, `EMS Offset` = 0, NFIRSoffset = 0, ApparatusList = @p3" & settings & " WHERE Customers_CustomerID = @p4",
                 box.PopPort, Mailbox.User, Mailbox.Password, apparatus, customer)
         Db.BehindLicence(customer)
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Data"))
@@ -57,6 +57,20 @@ Public Class ImporterTests
         If attachment IsNot Nothing Then b.Attachments.Add(attachment, attachmentData)
         m.Body = b.ToMessageBody()
         Return m
+    End Function
+
+    'A PDF (iTextSharp.LGPLv2.Core) with one paragraph a line of the given sample.
+    Private Shared Function Pdf(text As String) As Byte()
+        Using ms As New MemoryStream()
+            Dim doc As New iTextSharp.text.Document()
+            iTextSharp.text.pdf.PdfWriter.GetInstance(doc, ms)
+            doc.Open()
+            For Each line In text.Split({vbLf}, StringSplitOptions.None)
+                doc.Add(New iTextSharp.text.Paragraph(line))
+            Next
+            doc.Close()
+            Return ms.ToArray()
+        End Using
     End Function
 
     Private Shared Function Sample(name As String) As String
@@ -127,6 +141,169 @@ Public Class ImporterTests
         Assert.Equal("123||MAIN|Street|||AMHERST", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GalnolixPdf()
+        Dim c = Import(Of Data_Demon.frmGalnolix_Importer)("E1", "", Message("See attached", attachment:="incident.pdf", attachmentData:=Pdf(Sample("galnolix.txt"))))
+        Assert.Equal("24-012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||HILLTOWN", Location(c))
+        Assert.Equal("E1|2024-06-08 09:16|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub WyomingPdf()
+        Dim c = Import(Of Data_Demon.frmWyoming_Importer)("E1", "", Message("See attached", attachment:="incident.pdf", attachmentData:=Pdf(Sample("wyoming.txt"))))
+        Assert.Equal("24-0012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||ARCADE", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Ixsatra()
+        Dim c = Import(Of Data_Demon.frmIxsatra_Importer)("E1", ", CountyID = 'FD'", Message(Sample("ixsatra.txt")))
+        Assert.Equal("24FD-00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'The on-scene search looks for "EN" as the enroute search does, so a unit arrives when it goes enroute.
+    <Fact>
+    Public Sub Jefferson()
+        Dim c = Import(Of Data_Demon.frmJefferson_Importer)("E1", "", Message(Sample("jefferson.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||WATERTOWN", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:17|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Meldetec()
+        Dim c = Import(Of Data_Demon.frmMeldetec_Importer)("E1", ", CountyID = 'FD'", Message(Sample("meldetec.txt")))
+        Assert.Equal("24FD-0123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OnondagaTextAttachment()
+        Dim c = Import(Of Data_Demon.frmOnondaga_Importer)("E1", "", Message("See attached", attachment:="report.txt", attachmentData:=System.Text.Encoding.ASCII.GetBytes(Sample("onondaga.txt"))))
+        Assert.Equal("F2024-0001234|STRUCTURE FIRE,  RESIDENTIAL|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||LYSANDER", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Oswego()
+        Dim c = Import(Of Data_Demon.frmOswego_Importer)("E1", ", CountyID = 'FD'", Message(Sample("oswego.txt")))
+        Assert.Equal("24FD00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Pelrinor()
+        Dim c = Import(Of Data_Demon.frmPelrinor_Importer)("E1", ", CountyID = 'FD'", Message(Sample("pelrinor.txt")))
+        Assert.Equal("24FD-00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Solnolor()
+        Dim c = Import(Of Data_Demon.frmSolnolor_Importer)("E1", ", CountyID = 'SFD'", Message(Sample("solnolor.txt")))
+        Assert.Equal("24SFD0123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub StLawrence()
+        Dim c = Import(Of Data_Demon.frmStLawrence_Importer)("E1", "", Message(Sample("stlawrence.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|ST|||", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Tioga()
+        Dim c = Import(Of Data_Demon.frmTioga_Importer)("E1", ", CountyID = 'T'", Message(Sample("tioga.txt")))
+        Assert.Equal("F24-T00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|ST|||", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Torlavex()
+        Dim c = Import(Of Data_Demon.frmTorlavex_Importer)("E1", "", Message(Sample("torlavex.txt")))
+        Assert.Equal("FD24-TOR00123 12345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Welvivia()
+        Dim c = Import(Of Data_Demon.frmWelvivia_Importer)("E1", ", CountyID = 'WFD'", Message(Sample("welvivia.txt")))
+        Assert.Equal("24WFD123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub IxnotoFire()
+        Dim c = Import(Of Data_Demon.frmIxnoto_Importer)("E1", ", CountyID = 'F'", Message(Sample("ixnoto.txt")))
+        Assert.Equal("F24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'A message from another sender or with another subject is not imported (the importers delete it, as their
+    'log says: "Unknown Sender..Email Deleted", "Incorrect Subject..Email Deleted").
+    <Fact>
+    Public Sub MessagesOutsideTheFiltersAreNotImported()
+        Dim c = Import(Of Data_Demon.frmCaldavel_Importer)("E1", ", CountyID = 'E1'", Message(Sample("caldavel.txt"), from:="someone@else.example"),
+                                                          Message(Sample("caldavel.txt"), subject:="Lunch"))
+        Assert.Equal("", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'Setup tab: the mailbox settings are saved to FireStation with the save button.
+    <Fact>
+    Public Sub SavingTheMailboxSettingsStoresThemInFireStation()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE FireStation SET `Fire Offset` = 0, `EMS Offset` = 0, NFIRSoffset = 0, popPortNumber = 110 WHERE Customers_CustomerID = @p0", customer)
+        Db.BehindLicence(customer)
+        Dim f As New Data_Demon.frmBryx_Importer
+        f.Show()
+        f.TabControl1.SelectedTab = f.TabPage2
+        Application.DoEvents()
+        'Typed in as a user does: each box takes the focus, gets its text and is validated when the next one takes it.
+        Dim type = Sub(box As Control, text As String)
+                       f.ActiveControl = box
+                       box.Text = text
+                   End Sub
+        type(f.PortNumber2, "993")
+        type(f.PopServerNameTextBox2, "imap.county.example")
+        type(f.UserextBox2, "station7")
+        type(f.FromTextBox2, "cad@county.example")
+        f.ActiveControl = f.PortNumber2
+        f.GetType().GetMethod("PicSave_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+        f.Close()
+        Assert.Equal("imap.county.example|station7|cad@county.example|993",
+                     Row("SELECT PopServerName, PopEmailAddress, popEmailFilter, popPortNumber FROM FireStation WHERE Customers_CustomerID = @p0", customer))
     End Sub
 End Class
 
