@@ -18,7 +18,7 @@ for m in re.finditer(r'^Public Class (\w+)(.*?)^End Class', text, re.S | re.M):
 PY
 )
   [ -z "$classes" ] && continue
-  MONO_IOMAP=all xvfb-run -a timeout -k 10 "${TEST_FILE_TIMEOUT:-600}" mono "$runner" "$out/DataDemon.Tests.dll" -noshadow $classes -xml "$out/$name.xml"
+  MONO_IOMAP=all xvfb-run -a timeout -k 10 "${TEST_FILE_TIMEOUT:-300}" mono "$runner" "$out/DataDemon.Tests.dll" -noshadow $classes -xml "$out/$name.xml"
   code=$?
   counts=$(python3 - "$out/$name.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
