@@ -59,6 +59,20 @@ Public Class ImporterTests
         Return m
     End Function
 
+    'A PDF (iTextSharp.LGPLv2.Core) with one paragraph a line of the given sample.
+    Private Shared Function Pdf(text As String) As Byte()
+        Using ms As New MemoryStream()
+            Dim doc As New iTextSharp.text.Document()
+            iTextSharp.text.pdf.PdfWriter.GetInstance(doc, ms)
+            doc.Open()
+            For Each line In text.Split({vbLf}, StringSplitOptions.None)
+                doc.Add(New iTextSharp.text.Paragraph(line))
+            Next
+            doc.Close()
+            Return ms.ToArray()
+        End Using
+    End Function
+
     Private Shared Function Sample(name As String) As String
         Return File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(ImporterTests).Assembly.Location), "data", name))
     End Function
@@ -125,6 +139,115 @@ Public Class ImporterTests
         Dim c = Import(Of Data_Demon.frmErie_CHARMS_Importer)("E1", "", Message(Sample("erie_charms.txt")))
         Assert.Equal("24012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||AMHERST", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub GalnolixPdf()
+        Dim c = Import(Of Data_Demon.frmGalnolix_Importer)("E1", "", Message("See attached", attachment:="incident.pdf", attachmentData:=Pdf(Sample("galnolix.txt"))))
+        Assert.Equal("24-012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||HILLTOWN", Location(c))
+        Assert.Equal("E1|2024-06-08 09:16|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub WyomingPdf()
+        Dim c = Import(Of Data_Demon.frmWyoming_Importer)("E1", "", Message("See attached", attachment:="incident.pdf", attachmentData:=Pdf(Sample("wyoming.txt"))))
+        Assert.Equal("24-0012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||ARCADE", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Ixsatra()
+        Dim c = Import(Of Data_Demon.frmIxsatra_Importer)("E1", ", CountyID = 'FD'", Message(Sample("ixsatra.txt")))
+        Assert.Equal("24FD-00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'The on-scene search looks for "EN" as the enroute search does, so a unit arrives when it goes enroute.
+    <Fact>
+    Public Sub Jefferson()
+        Dim c = Import(Of Data_Demon.frmJefferson_Importer)("E1", "", Message(Sample("jefferson.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||WATERTOWN", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:17|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Meldetec()
+        Dim c = Import(Of Data_Demon.frmMeldetec_Importer)("E1", ", CountyID = 'FD'", Message(Sample("meldetec.txt")))
+        Assert.Equal("24FD-0123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OnondagaTextAttachment()
+        Dim c = Import(Of Data_Demon.frmOnondaga_Importer)("E1", "", Message("See attached", attachment:="report.txt", attachmentData:=System.Text.Encoding.ASCII.GetBytes(Sample("onondaga.txt"))))
+        Assert.Equal("F2024-0001234|STRUCTURE FIRE,  RESIDENTIAL|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||LYSANDER", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Oswego()
+        Dim c = Import(Of Data_Demon.frmOswego_Importer)("E1", ", CountyID = 'FD'", Message(Sample("oswego.txt")))
+        Assert.Equal("24FD00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Pelrinor()
+        Dim c = Import(Of Data_Demon.frmPelrinor_Importer)("E1", ", CountyID = 'FD'", Message(Sample("pelrinor.txt")))
+        Assert.Equal("24FD-00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Solnolor()
+        Dim c = Import(Of Data_Demon.frmSolnolor_Importer)("E1", ", CountyID = 'SFD'", Message(Sample("solnolor.txt")))
+        Assert.Equal("24SFD0123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub StLawrence()
+        Dim c = Import(Of Data_Demon.frmStLawrence_Importer)("E1", "", Message(Sample("stlawrence.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|ST|||", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Tioga()
+        Dim c = Import(Of Data_Demon.frmTioga_Importer)("E1", ", CountyID = 'T'", Message(Sample("tioga.txt")))
+        Assert.Equal("F24-T00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|ST|||", Location(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Torlavex()
+        Dim c = Import(Of Data_Demon.frmTorlavex_Importer)("E1", "", Message(Sample("torlavex.txt")))
+        Assert.Equal("FD24-TOR00123 12345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
+        Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
