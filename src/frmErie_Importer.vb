@@ -684,7 +684,7 @@ Public Class frmErie_Importer
                 ' empty dispatch time in that case.
                 If MailReceivedDate > #1/1/2010# Then
                     DispatchDate = Format(MailReceivedDate, "MM/dd/yyyy")
-                    DispatchTime = Format(MailReceivedDate, "hh:mm")
+                    DispatchTime = Format(MailReceivedDate, "HH:mm")
                 End If
             End If
             ' Enroute, onscene and close all take the dispatch date; their times stay empty.

@@ -1,0 +1,62 @@
+Imports System.IO
+Imports MimeKit
+
+'Dispatch importers that write NFIRS incidents (issue 13): each importer form, behind the licence check, reads a
+'dispatch message (body, PDF or text attachment) from the local dovecot mailbox of ImporterTests and writes an
+'Incidents row with its address, type and times; times come from the units listed in FireStation.ApparatusList.
+Public Class NfirsImporterTests
+    Implements IClassFixture(Of Mailbox)
+
+    Private ReadOnly importer As ImporterTests
+    Private ReadOnly box As Mailbox
+
+    Public Sub New(box As Mailbox)
+        Me.box = box
+        importer = New ImporterTests(box)
+    End Sub
+
+    'The message with the given send time (the importers without times in the text take the mail's date).
+    Private Shared Function Sent(m As MimeMessage, Optional time As String = "2024-06-08 09:15") As MimeMessage
+        m.Date = New DateTimeOffset(Date.Parse(time))
+        Return m
+    End Function
+
+    'Number, nature, address and city, then dispatch, enroute, on scene and close as date and time.
+    Private Shared Function Incident(customer As Integer) As String
+        Return ImporterTests.Rows("SELECT LocalIncidentNumber, IncidentDescription, LocNumberPost, LocPrefix, LocStreetName, LocStreetType, City, " &
+            "CONCAT(DispatchDateNFIRS, ' ', DispatchTimeNFIRS), CONCAT(EnrouteDateNFIRS, ' ', EnrouteTimeNFIRS), CONCAT(OnSceneDateNFIRS, ' ', OnsceneTimeNFIRS), " &
+            "CONCAT(CloseDateNFIRS, ' ', CloseTimeNFIRS) FROM Incidents WHERE Customers_CustomerID = @p0", customer)
+    End Function
+
+    <Fact>
+    Public Sub Erie()
+        Dim c = importer.Run(Of Data_Demon.frmErie_Importer)("E1", "", Sent(ImporterTests.Mail(ImporterTests.Text("nfirs_erie.txt")), "2024-06-08 14:30"),
+                                                             ImporterTests.Mail("Lunch at noon", from:="chief@county.example"))
+        Assert.Equal("|STRUCTURE FIRE|123||MAIN|ST|AMHERST|2024-06-08 14:30|2024-06-08 |2024-06-08 |2024-06-08 ", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+End Class
+
+'The NERIS importer tests' helpers, for the NFIRS importer tests.
+Partial Public Class ImporterTests
+    Friend Function Run(Of T As {Form, New})(apparatus As String, settings As String, ParamArray messages() As MimeMessage) As Integer
+        Return Import(Of T)(apparatus, settings, messages)
+    End Function
+
+    Friend Shared Function Mail(body As String, Optional subject As String = "CAD Dispatch", Optional from As String = "dispatch@county.example",
+                                Optional attachment As String = Nothing, Optional attachmentData As Byte() = Nothing) As MimeMessage
+        Return Message(body, subject, from, attachment, attachmentData)
+    End Function
+
+    Friend Shared Function PdfOf(text As String) As Byte()
+        Return Pdf(text)
+    End Function
+
+    Friend Shared Function Text(name As String) As String
+        Return Sample(name)
+    End Function
+
+    Friend Shared Function Rows(sql As String, customer As Integer) As String
+        Return Row(sql, customer)
+    End Function
+End Class
