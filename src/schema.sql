@@ -613,7 +613,7 @@ CREATE TABLE IF NOT EXISTS `Incidents` (
   `ErrorChecked` bit(1) DEFAULT NULL,
   `SentToNFIRS` bit(1) DEFAULT NULL,
   `Narrative` varchar(255) DEFAULT NULL,
-  `RipAndRun` varchar(255) DEFAULT NULL,
+  `RipAndRun` longtext DEFAULT NULL,
   `CauseOfIgnition` varchar(255) DEFAULT NULL,
   `HumanFactors` varchar(255) DEFAULT NULL,
   `EquipmentPortability` varchar(255) DEFAULT NULL,

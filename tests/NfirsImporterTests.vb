@@ -23,6 +23,7 @@ Public Class NfirsImporterTests
 
     'Number, nature, address and city, then dispatch, enroute, on scene and close as date and time.
     Private Shared Function Incident(customer As Integer) As String
+        File.Copy(Path.Combine(Application.StartupPath, "Data", "Import_test_log.txt"), "/tmp/dd13/" & New StackTrace().GetFrame(1).GetMethod().Name & ".txt", True)
         Return ImporterTests.Rows("SELECT LocalIncidentNumber, IncidentDescription, LocNumberPost, LocPrefix, LocStreetName, LocStreetType, City, " &
             "CONCAT(DispatchDateNFIRS, ' ', DispatchTimeNFIRS), CONCAT(EnrouteDateNFIRS, ' ', EnrouteTimeNFIRS), CONCAT(OnSceneDateNFIRS, ' ', OnsceneTimeNFIRS), " &
             "CONCAT(CloseDateNFIRS, ' ', CloseTimeNFIRS) FROM Incidents WHERE Customers_CustomerID = @p0", customer)
@@ -34,6 +35,33 @@ Public Class NfirsImporterTests
                                                              ImporterTests.Mail("Lunch at noon", from:="chief@county.example"))
         Assert.Equal("|STRUCTURE FIRE|123||MAIN|ST|AMHERST|2024-06-08 14:30|2024-06-08 |2024-06-08 |2024-06-08 ", Incident(c))
         Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Montgomery()
+        Dim c = importer.Run(Of Data_Demon.frmMontgomery_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_montgomery.txt")),
+                                                                   ImporterTests.Mail("Training tonight", subject:="Drill"))
+        Assert.Equal("|STRUCTURE FIRE|123||MAIN|ST|CANAJOHARIE|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CalnoLio()
+        Dim c = importer.Run(Of Data_Demon.frmCalnoLio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt")),
+                                                                 ImporterTests.Mail("CALNOLIO FIRE DEPT" & vbLf & "Complaint #24-009999"))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 |2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+    End Sub
+
+    <Fact>
+    Public Sub Ontario()
+        Dim c = importer.Run(Of Data_Demon.frmOntario_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_ontario.txt")))
+        Assert.Equal("F24012345|STRUCTURE FIRE|123||MAIN|ST|CANANDAIGUA|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+    End Sub
+
+    <Fact>
+    Public Sub Dalnovio()
+        Dim c = importer.Run(Of Data_Demon.frmDalnovio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_dalnovio.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
     End Sub
 End Class
 
