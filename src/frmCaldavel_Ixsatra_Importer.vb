@@ -211,6 +211,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                         Catch ex As Exception
                             LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                         End Try
+                        ReadIncident()
 
                         ' POP3 only marks the message here. Numbers stay stable for the session,
                         ' so X keeps addressing the right message, and deletion is committed at

@@ -82,6 +82,13 @@ Public Class NfirsImporterTests
         End Using
         Assert.Equal("20240608_09:15|STRUCTURE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
     End Sub
+
+    <Fact>
+    Public Sub CaldavelClearReport()
+        Dim c = importer.Run(Of Data_Demon.frmCaldavel_Ixsatra_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_caldavel_ixsatra.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
 End Class
 
 'The NERIS importer tests' helpers, for the NFIRS importer tests.
