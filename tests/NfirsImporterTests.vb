@@ -23,7 +23,6 @@ Public Class NfirsImporterTests
 
     'Number, nature, address and city, then dispatch, enroute, on scene and close as date and time.
     Private Shared Function Incident(customer As Integer) As String
-        File.Copy(Path.Combine(Application.StartupPath, "Data", "Import_test_log.txt"), "/tmp/dd13/" & New StackTrace().GetFrame(1).GetMethod().Name & ".txt", True)
         Return ImporterTests.Rows("SELECT LocalIncidentNumber, IncidentDescription, LocNumberPost, LocPrefix, LocStreetName, LocStreetType, City, " &
             "CONCAT(DispatchDateNFIRS, ' ', DispatchTimeNFIRS), CONCAT(EnrouteDateNFIRS, ' ', EnrouteTimeNFIRS), CONCAT(OnSceneDateNFIRS, ' ', OnsceneTimeNFIRS), " &
             "CONCAT(CloseDateNFIRS, ' ', CloseTimeNFIRS) FROM Incidents WHERE Customers_CustomerID = @p0", customer)
