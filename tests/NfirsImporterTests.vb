@@ -1,0 +1,115 @@
+Imports System.IO
+Imports MimeKit
+
+'Dispatch importers that write NFIRS incidents (issue 13): each importer form, behind the licence check, reads a
+'dispatch message (body, PDF or text attachment) from the local dovecot mailbox of ImporterTests and writes an
+'Incidents row with its address, type and times; times come from the units listed in FireStation.ApparatusList.
+Public Class NfirsImporterTests
+    Implements IClassFixture(Of Mailbox)
+
+    Private ReadOnly importer As ImporterTests
+    Private ReadOnly box As Mailbox
+
+    Public Sub New(box As Mailbox)
+        Me.box = box
+        importer = New ImporterTests(box)
+    End Sub
+
+    'The message with the given send time (the importers without times in the text take the mail's date).
+    Private Shared Function Sent(m As MimeMessage, Optional time As String = "2024-06-08 09:15") As MimeMessage
+        m.Date = New DateTimeOffset(Date.Parse(time))
+        Return m
+    End Function
+
+    'Number, nature, address and city, then dispatch, enroute, on scene and close as date and time.
+    Private Shared Function Incident(customer As Integer) As String
+        Return ImporterTests.Rows("SELECT LocalIncidentNumber, IncidentDescription, LocNumberPost, LocPrefix, LocStreetName, LocStreetType, City, " &
+            "CONCAT(DispatchDateNFIRS, ' ', DispatchTimeNFIRS), CONCAT(EnrouteDateNFIRS, ' ', EnrouteTimeNFIRS), CONCAT(OnSceneDateNFIRS, ' ', OnsceneTimeNFIRS), " &
+            "CONCAT(CloseDateNFIRS, ' ', CloseTimeNFIRS) FROM Incidents WHERE Customers_CustomerID = @p0", customer)
+    End Function
+
+    <Fact>
+    Public Sub Erie()
+        Dim c = importer.Run(Of Data_Demon.frmErie_Importer)("E1", "", Sent(ImporterTests.Mail(ImporterTests.Text("nfirs_erie.txt")), "2024-06-08 14:30"),
+                                                             ImporterTests.Mail("Lunch at noon", from:="chief@county.example"))
+        Assert.Equal("|STRUCTURE FIRE|123||MAIN|ST|AMHERST|2024-06-08 14:30|2024-06-08 |2024-06-08 |2024-06-08 ", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Montgomery()
+        Dim c = importer.Run(Of Data_Demon.frmMontgomery_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_montgomery.txt")),
+                                                                   ImporterTests.Mail("Training tonight", subject:="Drill"))
+        Assert.Equal("|STRUCTURE FIRE|123||MAIN|ST|CANAJOHARIE|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CalnoLio()
+        Dim c = importer.Run(Of Data_Demon.frmCalnoLio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt")),
+                                                                 ImporterTests.Mail("CALNOLIO FIRE DEPT" & vbLf & "Complaint #24-009999"))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 |2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+    End Sub
+
+    <Fact>
+    Public Sub Ontario()
+        Dim c = importer.Run(Of Data_Demon.frmOntario_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_ontario.txt")))
+        Assert.Equal("F24012345|STRUCTURE FIRE|123||MAIN|ST|CANANDAIGUA|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+    End Sub
+
+    <Fact>
+    Public Sub Dalnovio()
+        Dim c = importer.Run(Of Data_Demon.frmDalnovio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_dalnovio.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+    End Sub
+
+    'The summary PDF is picked in the importer's file dialog.
+    <Fact>
+    Public Sub IxtatecPdf()
+        Dim pdf = Path.Combine(Path.GetTempPath(), "ixtatec_summary.pdf")
+        File.WriteAllBytes(pdf, ImporterTests.PdfOf(ImporterTests.Text("nfirs_ixtatec.txt")))
+        Dim c As Integer
+        Using picker As New DialogWatcher()
+            'Mono's file dialog: the name typed in its file name box, then its Open button.
+            picker.OnShown("DialogForm") = Sub(d)
+                                               Dim dialog = Application.OpenForms.OfType(Of Data_Demon.frmIxtatec_Importer)().First().OpenIncidentFileDialog
+                                               Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
+                                               CType(field("fileNameComboBox"), ComboBox).Text = pdf
+                                               CType(field("openSaveButton"), Button).PerformClick()
+                                           End Sub
+            c = importer.Run(Of Data_Demon.frmIxtatec_Importer)("E1", "")
+        End Using
+        Assert.Equal("20240608_09:15|STRUCTURE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+    End Sub
+
+    <Fact>
+    Public Sub CaldavelClearReport()
+        Dim c = importer.Run(Of Data_Demon.frmCaldavel_Ixsatra_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_caldavel_ixsatra.txt")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+End Class
+
+'The NERIS importer tests' helpers, for the NFIRS importer tests.
+Partial Public Class ImporterTests
+    Friend Function Run(Of T As {Form, New})(apparatus As String, settings As String, ParamArray messages() As MimeMessage) As Integer
+        Return Import(Of T)(apparatus, settings, messages)
+    End Function
+
+    Friend Shared Function Mail(body As String, Optional subject As String = "CAD Dispatch", Optional from As String = "dispatch@county.example",
+                                Optional attachment As String = Nothing, Optional attachmentData As Byte() = Nothing) As MimeMessage
+        Return Message(body, subject, from, attachment, attachmentData)
+    End Function
+
+    Friend Shared Function PdfOf(text As String) As Byte()
+        Return Pdf(text)
+    End Function
+
+    Friend Shared Function Text(name As String) As String
+        Return Sample(name)
+    End Function
+
+    Friend Shared Function Rows(sql As String, customer As Integer) As String
+        Return Row(sql, customer)
+    End Function
+End Class
