@@ -1382,7 +1382,7 @@ Partial Class frmMembers
         '
         'DateOfBirth
         '
-        Me.DateOfBirth.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "DateOfBirth", True))
+        Me.DateOfBirth.DataBindings.Add("Value", Me.MemberInformationBindingSource, "DateOfBirth", True)
         Me.DateOfBirth.CustomFormat = "MM/dd/yyyy"
         Me.DateOfBirth.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateOfBirth.Location = New System.Drawing.Point(125, 496)
@@ -1400,7 +1400,7 @@ Partial Class frmMembers
         '
         'HireDate
         '
-        Me.HireDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "HireDate", True))
+        Me.HireDate.DataBindings.Add("Value", Me.MemberInformationBindingSource, "HireDate", True)
         Me.HireDate.CustomFormat = "MM/dd/yyyy"
         Me.HireDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.HireDate.Location = New System.Drawing.Point(125, 523)
@@ -1418,7 +1418,7 @@ Partial Class frmMembers
         '
         'RetireDate
         '
-        Me.RetireDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "RetireDate", True))
+        Me.RetireDate.DataBindings.Add("Value", Me.MemberInformationBindingSource, "RetireDate", True)
         Me.RetireDate.CustomFormat = "MM/dd/yyyy"
         Me.RetireDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.RetireDate.Location = New System.Drawing.Point(125, 550)
@@ -1676,7 +1676,7 @@ Partial Class frmMembers
         '
         'DriversLicenceExpDate
         '
-        Me.DriversLicenceExpDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "DriversLicenceExpDate", True))
+        Me.DriversLicenceExpDate.DataBindings.Add("Value", Me.MemberInformationBindingSource, "DriversLicenceExpDate", True)
         Me.DriversLicenceExpDate.CustomFormat = "MM/dd/yyyy"
         Me.DriversLicenceExpDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DriversLicenceExpDate.Location = New System.Drawing.Point(450, 307)
@@ -1758,7 +1758,7 @@ Partial Class frmMembers
         '
         'EMSExpDate
         '
-        Me.EMSExpDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "EMSExpDate", True))
+        Me.EMSExpDate.DataBindings.Add("Value", Me.MemberInformationBindingSource, "EMSExpDate", True)
         Me.EMSExpDate.CustomFormat = "MM/dd/yyyy"
         Me.EMSExpDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.EMSExpDate.Location = New System.Drawing.Point(450, 442)
@@ -1787,7 +1787,7 @@ Partial Class frmMembers
         '
         'CPRExpDate
         '
-        Me.CPRExpDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "CPRExpDate", True))
+        Me.CPRExpDate.DataBindings.Add("Value", Me.MemberInformationBindingSource, "CPRExpDate", True)
         Me.CPRExpDate.CustomFormat = "MM/dd/yyyy"
         Me.CPRExpDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.CPRExpDate.Location = New System.Drawing.Point(450, 469)
@@ -1816,7 +1816,7 @@ Partial Class frmMembers
         '
         'FirstAidExpDate
         '
-        Me.FirstAidExpDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "FirstAidExpDate", True))
+        Me.FirstAidExpDate.DataBindings.Add("Value", Me.MemberInformationBindingSource, "FirstAidExpDate", True)
         Me.FirstAidExpDate.CustomFormat = "MM/dd/yyyy"
         Me.FirstAidExpDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.FirstAidExpDate.Location = New System.Drawing.Point(450, 496)
@@ -1845,7 +1845,7 @@ Partial Class frmMembers
         '
         'InteriorStartDate
         '
-        Me.InteriorStartDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "InteriorDutyStartDate", True))
+        Me.InteriorStartDate.DataBindings.Add("Value", Me.MemberInformationBindingSource, "InteriorDutyStartDate", True)
         Me.InteriorStartDate.CustomFormat = "MM/dd/yyyy"
         Me.InteriorStartDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.InteriorStartDate.Location = New System.Drawing.Point(450, 523)
@@ -1874,7 +1874,7 @@ Partial Class frmMembers
         '
         'InteriorEndDate
         '
-        Me.InteriorEndDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "InteriorDutyStopDate", True))
+        Me.InteriorEndDate.DataBindings.Add("Value", Me.MemberInformationBindingSource, "InteriorDutyStopDate", True)
         Me.InteriorEndDate.CustomFormat = "MM/dd/yyyy"
         Me.InteriorEndDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.InteriorEndDate.Location = New System.Drawing.Point(450, 550)
@@ -1903,7 +1903,7 @@ Partial Class frmMembers
         '
         'LastMaskFitTestDate2
         '
-        Me.LastMaskFitTestDate2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "LastMaskFitTest", True))
+        Me.LastMaskFitTestDate2.DataBindings.Add("Value", Me.MemberInformationBindingSource, "LastMaskFitTest", True)
         Me.LastMaskFitTestDate2.CustomFormat = "MM/dd/yyyy"
         Me.LastMaskFitTestDate2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.LastMaskFitTestDate2.Location = New System.Drawing.Point(450, 577)
@@ -1988,7 +1988,7 @@ Partial Class frmMembers
         '
         'FirefighterCheckBox
         '
-        Me.FirefighterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "Firefighter", True))
+        Me.FirefighterCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "Firefighter", True)
         Me.FirefighterCheckBox.Text = "Firefighter"
         Me.FirefighterCheckBox.UseVisualStyleBackColor = True
         Me.FirefighterCheckBox.Location = New System.Drawing.Point(640, 265)
@@ -1998,7 +1998,7 @@ Partial Class frmMembers
         '
         'Interior_FirefighterCheckBox
         '
-        Me.Interior_FirefighterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "InteriorFirefighter", True))
+        Me.Interior_FirefighterCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "InteriorFirefighter", True)
         Me.Interior_FirefighterCheckBox.Text = "Interior Firefighter"
         Me.Interior_FirefighterCheckBox.UseVisualStyleBackColor = True
         Me.Interior_FirefighterCheckBox.Location = New System.Drawing.Point(640, 289)
@@ -2008,7 +2008,7 @@ Partial Class frmMembers
         '
         'CFRCheckBox
         '
-        Me.CFRCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "CFR", True))
+        Me.CFRCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "CFR", True)
         Me.CFRCheckBox.Text = "CFR"
         Me.CFRCheckBox.UseVisualStyleBackColor = True
         Me.CFRCheckBox.Location = New System.Drawing.Point(640, 313)
@@ -2018,7 +2018,7 @@ Partial Class frmMembers
         '
         'EMTCheckBox
         '
-        Me.EMTCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "EMT", True))
+        Me.EMTCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "EMT", True)
         Me.EMTCheckBox.Text = "EMT"
         Me.EMTCheckBox.UseVisualStyleBackColor = True
         Me.EMTCheckBox.Location = New System.Drawing.Point(640, 337)
@@ -2028,7 +2028,7 @@ Partial Class frmMembers
         '
         'ParamedicCheckBox
         '
-        Me.ParamedicCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "Paramedic", True))
+        Me.ParamedicCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "Paramedic", True)
         Me.ParamedicCheckBox.Text = "Paramedic"
         Me.ParamedicCheckBox.UseVisualStyleBackColor = True
         Me.ParamedicCheckBox.Location = New System.Drawing.Point(640, 361)
@@ -2038,7 +2038,7 @@ Partial Class frmMembers
         '
         'DriverCheckBox
         '
-        Me.DriverCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "Driver", True))
+        Me.DriverCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "Driver", True)
         Me.DriverCheckBox.Text = "Driver"
         Me.DriverCheckBox.UseVisualStyleBackColor = True
         Me.DriverCheckBox.Location = New System.Drawing.Point(640, 385)
@@ -2048,7 +2048,7 @@ Partial Class frmMembers
         '
         'Fire_PoliceCheckBox
         '
-        Me.Fire_PoliceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "FirePolice", True))
+        Me.Fire_PoliceCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "FirePolice", True)
         Me.Fire_PoliceCheckBox.Text = "Fire Police"
         Me.Fire_PoliceCheckBox.UseVisualStyleBackColor = True
         Me.Fire_PoliceCheckBox.Location = New System.Drawing.Point(640, 409)
@@ -2058,7 +2058,7 @@ Partial Class frmMembers
         '
         'Life_MemberCheckBox
         '
-        Me.Life_MemberCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "LifeMember", True))
+        Me.Life_MemberCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "LifeMember", True)
         Me.Life_MemberCheckBox.Text = "Life Member"
         Me.Life_MemberCheckBox.UseVisualStyleBackColor = True
         Me.Life_MemberCheckBox.Location = New System.Drawing.Point(640, 433)
@@ -2068,7 +2068,7 @@ Partial Class frmMembers
         '
         'Support_StaffCheckBox
         '
-        Me.Support_StaffCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "SupportStaff", True))
+        Me.Support_StaffCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "SupportStaff", True)
         Me.Support_StaffCheckBox.Text = "Support Staff"
         Me.Support_StaffCheckBox.UseVisualStyleBackColor = True
         Me.Support_StaffCheckBox.Location = New System.Drawing.Point(640, 457)
@@ -2078,7 +2078,7 @@ Partial Class frmMembers
         '
         'Junior_ExplorerCheckBox
         '
-        Me.Junior_ExplorerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "JuniorExplorer", True))
+        Me.Junior_ExplorerCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "JuniorExplorer", True)
         Me.Junior_ExplorerCheckBox.Text = "Junior Explorer"
         Me.Junior_ExplorerCheckBox.UseVisualStyleBackColor = True
         Me.Junior_ExplorerCheckBox.Location = New System.Drawing.Point(640, 481)
@@ -2088,7 +2088,7 @@ Partial Class frmMembers
         '
         'Student_Bunk_inCheckBox
         '
-        Me.Student_Bunk_inCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "StudentBunkIn", True))
+        Me.Student_Bunk_inCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "StudentBunkIn", True)
         Me.Student_Bunk_inCheckBox.Text = "Student Bunk-in"
         Me.Student_Bunk_inCheckBox.UseVisualStyleBackColor = True
         Me.Student_Bunk_inCheckBox.Location = New System.Drawing.Point(780, 265)
@@ -2098,7 +2098,7 @@ Partial Class frmMembers
         '
         'Training_OfficerCheckBox
         '
-        Me.Training_OfficerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "TrainingOfficer", True))
+        Me.Training_OfficerCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "TrainingOfficer", True)
         Me.Training_OfficerCheckBox.Text = "Training Officer"
         Me.Training_OfficerCheckBox.UseVisualStyleBackColor = True
         Me.Training_OfficerCheckBox.Location = New System.Drawing.Point(780, 289)
@@ -2108,7 +2108,7 @@ Partial Class frmMembers
         '
         'Safety_OfficerCheckBox
         '
-        Me.Safety_OfficerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "SafetyOfficer", True))
+        Me.Safety_OfficerCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "SafetyOfficer", True)
         Me.Safety_OfficerCheckBox.Text = "Safety Officer"
         Me.Safety_OfficerCheckBox.UseVisualStyleBackColor = True
         Me.Safety_OfficerCheckBox.Location = New System.Drawing.Point(780, 313)
@@ -2118,7 +2118,7 @@ Partial Class frmMembers
         '
         'FireCoordinatorsCheckBox
         '
-        Me.FireCoordinatorsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "FireCoordinator", True))
+        Me.FireCoordinatorsCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "FireCoordinator", True)
         Me.FireCoordinatorsCheckBox.Text = "Fire Coordinator"
         Me.FireCoordinatorsCheckBox.UseVisualStyleBackColor = True
         Me.FireCoordinatorsCheckBox.Location = New System.Drawing.Point(780, 337)
@@ -2128,7 +2128,7 @@ Partial Class frmMembers
         '
         'FireInvestigationTeamCheckBox
         '
-        Me.FireInvestigationTeamCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "FireInvestigationTeam", True))
+        Me.FireInvestigationTeamCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "FireInvestigationTeam", True)
         Me.FireInvestigationTeamCheckBox.Text = "Fire Investigation Team"
         Me.FireInvestigationTeamCheckBox.UseVisualStyleBackColor = True
         Me.FireInvestigationTeamCheckBox.Location = New System.Drawing.Point(780, 361)
@@ -2138,7 +2138,7 @@ Partial Class frmMembers
         '
         'HazMatTeamCheckBox
         '
-        Me.HazMatTeamCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "HazMatTeam", True))
+        Me.HazMatTeamCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "HazMatTeam", True)
         Me.HazMatTeamCheckBox.Text = "Haz-Mat Team"
         Me.HazMatTeamCheckBox.UseVisualStyleBackColor = True
         Me.HazMatTeamCheckBox.Location = New System.Drawing.Point(780, 385)
@@ -2148,7 +2148,7 @@ Partial Class frmMembers
         '
         'RopeTeamCheckBox
         '
-        Me.RopeTeamCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "RopeTeam", True))
+        Me.RopeTeamCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "RopeTeam", True)
         Me.RopeTeamCheckBox.Text = "Technical Rescue Team"
         Me.RopeTeamCheckBox.UseVisualStyleBackColor = True
         Me.RopeTeamCheckBox.Location = New System.Drawing.Point(780, 409)
@@ -2158,7 +2158,7 @@ Partial Class frmMembers
         '
         'DiveTeamCheckbox
         '
-        Me.DiveTeamCheckbox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "Diver", True))
+        Me.DiveTeamCheckbox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "Diver", True)
         Me.DiveTeamCheckbox.Text = "Dive Team"
         Me.DiveTeamCheckbox.UseVisualStyleBackColor = True
         Me.DiveTeamCheckbox.Location = New System.Drawing.Point(780, 433)
@@ -2168,7 +2168,7 @@ Partial Class frmMembers
         '
         'RamsCheckBox
         '
-        Me.RamsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "Rams", True))
+        Me.RamsCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "Rams", True)
         Me.RamsCheckBox.Text = "RAMS"
         Me.RamsCheckBox.UseVisualStyleBackColor = True
         Me.RamsCheckBox.Location = New System.Drawing.Point(780, 457)
@@ -2178,7 +2178,7 @@ Partial Class frmMembers
         '
         'BlueLightApprovedCheckBox
         '
-        Me.BlueLightApprovedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "BlueLightApproved", True))
+        Me.BlueLightApprovedCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "BlueLightApproved", True)
         Me.BlueLightApprovedCheckBox.Text = "Blue Light Approved"
         Me.BlueLightApprovedCheckBox.UseVisualStyleBackColor = True
         Me.BlueLightApprovedCheckBox.Location = New System.Drawing.Point(780, 481)
@@ -2220,7 +2220,7 @@ Partial Class frmMembers
         '
         'Organ_DonorCheckBox
         '
-        Me.Organ_DonorCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "OrganDonor", True))
+        Me.Organ_DonorCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "OrganDonor", True)
         Me.Organ_DonorCheckBox.Text = "Organ Donor"
         Me.Organ_DonorCheckBox.UseVisualStyleBackColor = True
         Me.Organ_DonorCheckBox.Location = New System.Drawing.Point(200, 37)
@@ -2792,7 +2792,7 @@ Partial Class frmMembers
         '
         'PhysicalFrequencyNumericUpDown
         '
-        Me.PhysicalFrequencyNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "PhysicalFrequency", True))
+        Me.PhysicalFrequencyNumericUpDown.DataBindings.Add("Value", Me.MemberInformationBindingSource, "PhysicalFrequency", True)
         Me.PhysicalFrequencyNumericUpDown.Location = New System.Drawing.Point(275, 42)
         Me.PhysicalFrequencyNumericUpDown.Name = "PhysicalFrequencyNumericUpDown"
         Me.PhysicalFrequencyNumericUpDown.Size = New System.Drawing.Size(60, 23)
@@ -2800,7 +2800,7 @@ Partial Class frmMembers
         '
         'DisablePhysicalAlertsCheckBox
         '
-        Me.DisablePhysicalAlertsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "DisablePhysicalAlert", True))
+        Me.DisablePhysicalAlertsCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "DisablePhysicalAlert", True)
         Me.DisablePhysicalAlertsCheckBox.Text = "Disable physical alerts"
         Me.DisablePhysicalAlertsCheckBox.UseVisualStyleBackColor = True
         Me.DisablePhysicalAlertsCheckBox.Location = New System.Drawing.Point(370, 43)
@@ -2965,7 +2965,7 @@ Partial Class frmMembers
         '
         'FitTestFrequencyNumericUpDown
         '
-        Me.FitTestFrequencyNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberInformationBindingSource, "FitTestFrequency", True))
+        Me.FitTestFrequencyNumericUpDown.DataBindings.Add("Value", Me.MemberInformationBindingSource, "FitTestFrequency", True)
         Me.FitTestFrequencyNumericUpDown.Location = New System.Drawing.Point(275, 42)
         Me.FitTestFrequencyNumericUpDown.Name = "FitTestFrequencyNumericUpDown"
         Me.FitTestFrequencyNumericUpDown.Size = New System.Drawing.Size(60, 23)
@@ -2973,7 +2973,7 @@ Partial Class frmMembers
         '
         'DisableMaskFitTestAlertsCheckBox
         '
-        Me.DisableMaskFitTestAlertsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MemberInformationBindingSource, "DisableMaskFitTestAlert", True))
+        Me.DisableMaskFitTestAlertsCheckBox.DataBindings.Add("Checked", Me.MemberInformationBindingSource, "DisableMaskFitTestAlert", True)
         Me.DisableMaskFitTestAlertsCheckBox.Text = "Disable mask fit test alerts"
         Me.DisableMaskFitTestAlertsCheckBox.UseVisualStyleBackColor = True
         Me.DisableMaskFitTestAlertsCheckBox.Location = New System.Drawing.Point(370, 43)
@@ -3634,7 +3634,7 @@ Partial Class frmMembers
         '
         'PersonalInventoryCheckBox
         '
-        Me.PersonalInventoryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "PersonalInventory", True))
+        Me.PersonalInventoryCheckBox.DataBindings.Add("Checked", Me.InventoryBindingSource, "PersonalInventory", True)
         Me.PersonalInventoryCheckBox.Visible = False
         Me.PersonalInventoryCheckBox.TabStop = False
         Me.PersonalInventoryCheckBox.Location = New System.Drawing.Point(1227, 790)

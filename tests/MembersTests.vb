@@ -54,7 +54,7 @@ Public Class MembersTests
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDelete)
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer)))
-            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND Description LIKE 'Deleted Member 202%'", customer)))
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND DeletedRecord LIKE 'Deleted Member 202%'", customer)))
             f.Close()
         End Using
     End Sub
