@@ -9,6 +9,21 @@ Public Class MembersTests
         Application.DoEvents()
     End Sub
 
+    'A user's typing: the text, then what leaving the field writes into the row (Mono's Validate does nothing).
+    Private Shared Sub Type(c As Control, value As String)
+        c.Text = value
+        Pull(c)
+    End Sub
+
+    'What .NET's EndEdit takes from fields whose text the form set itself; Mono's takes nothing.
+    Private Shared Sub Pull(ParamArray controls() As Control)
+        For Each c In controls
+            For Each b As Binding In c.DataBindings
+                b.WriteValue()
+            Next
+        Next
+    End Sub
+
     Private Shared Sub Pump(ms As Integer)
         Dim t = Date.Now.AddMilliseconds(ms)
         While Date.Now < t
@@ -39,15 +54,16 @@ Public Class MembersTests
         Using watcher As New DialogWatcher()
             Dim f = OpenMembers(customer)
             ClickOn(f.PicAdd)
-            f.txtIDNumber.Text = "202"
-            f.txtLastName.Text = "Jones"
-            f.txtFirstName.Text = "Bob"
+            Pull(f.Customers_CustomerIDTextBox, f.MemberStatusComboBox)
+            Type(f.txtIDNumber, "202")
+            Type(f.txtLastName, "Jones")
+            Type(f.txtFirstName, "Bob")
             ClickOn(f.PicSave)
             Assert.Equal("Jones", Db.Scalar("SELECT LastName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
             Assert.Equal("Active", Db.Scalar("SELECT Status FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
 
             f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "202").Cells(0)
-            f.txtFirstName.Text = "Robert"
+            Type(f.txtFirstName, "Robert")
             ClickOn(f.PicSave)
             Assert.Equal("Robert", Db.Scalar("SELECT FirstName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
 
