@@ -24,6 +24,22 @@ Public Class MembersTests
         Next
     End Sub
 
+    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
+    Private Shared Sub PullInto(bs As BindingSource, root As Control)
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As Exception
+                        'a value the column can't take (an empty number box) is left out, as .NET's pull does
+                    End Try
+                End If
+            Next
+            PullInto(bs, c)
+        Next
+    End Sub
+
     Private Shared Sub Pump(ms As Integer)
         Dim t = Date.Now.AddMilliseconds(ms)
         While Date.Now < t
@@ -59,6 +75,7 @@ Public Class MembersTests
             Type(f.txtLastName, "Jones")
             Type(f.txtFirstName, "Bob")
             ClickOn(f.PicSave)
+            Assert.Empty(watcher.Seen)
             Assert.Equal("Jones", Db.Scalar("SELECT LastName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
             Assert.Equal("Active", Db.Scalar("SELECT Status FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
 
@@ -71,6 +88,57 @@ Public Class MembersTests
             ClickOn(f.PicDelete)
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer)))
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND DeletedRecord LIKE 'Deleted Member 202%'", customer)))
+            f.Close()
+        End Using
+    End Sub
+
+
+    Private Shared ReadOnly Property Forms As Data_Demon.My.MyProject.MyForms
+        Get
+            Return Data_Demon.My.MyProject.Forms
+        End Get
+    End Property
+
+    'Runs a job that opens a modal report viewer, and hands back its report lines when it shows.
+    Private Shared Function ReportOf(formName As String, job As Action) As String()
+        Dim lines As String() = Nothing
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.GetType().Name = formName AndAlso f.Visible AndAlso lines Is Nothing Then
+                                           Dim viewer = CType(f.Controls.Find("ReportViewer1", True)(0), Microsoft.Reporting.WinForms.ReportViewer)
+                                           lines = viewer.RenderedLines
+                                           f.DialogResult = DialogResult.Cancel
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            job()
+        End Using
+        Return lines
+    End Function
+
+    <Fact>
+    Public Sub RecordTrainingAndPrintIt()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            ClickOn(f.PicAddTraining)
+            Pump(500)
+            Dim t = Forms.frmEditTraining
+            Type(t.Course_NameComboBox, "Hose Handling")
+            Type(t.InstructorComboBox, "Chief Brown")
+            t.Hours_of_TrainingNumericUpDown.Value = 4
+            PullInto(t.TrainingBindingSource, t)
+            ClickOn(t.PicSaveInventory)
+            Dim member = MemberId(customer, "101")
+            Assert.Equal(4D, CDec(Db.Scalar("SELECT HoursOfTraining FROM Training WHERE MemberInformation_MemberID = @p0 AND CourseName = 'Hose Handling'", member)))
+            Assert.Equal(Today, CDate(Db.Scalar("SELECT CompletionDate FROM Training WHERE MemberInformation_MemberID = @p0", member)))
+            Assert.Equal(1, f.TblTrainingDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+            Dim lines = ReportOf("frmMemberTrainingReportViewer", Sub() ClickOn(f.PicPrintTraining))
+            Assert.Contains(lines, Function(l) l.Contains("Hose Handling"))
+            Assert.Empty(watcher.Seen)
             f.Close()
         End Using
     End Sub
