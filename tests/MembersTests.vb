@@ -143,4 +143,94 @@ Public Class MembersTests
         End Using
     End Sub
 
+
+    'Opens a record editor from its tab, fills it, pulls its fields (Mono's EndEdit doesn't) and saves.
+    Private Shared Sub AddRecord(Of T As Form)(openPic As Control, editor As Func(Of T), bs As Func(Of T, BindingSource), fill As Action(Of T), savePic As Func(Of T, Control))
+        ClickOn(openPic)
+        Pump(500)
+        Dim form = editor()
+        fill(form)
+        PullInto(bs(form), form)
+        ClickOn(savePic(form))
+        Pump(300)
+    End Sub
+
+    <Fact>
+    Public Sub RecordAPhysicalAndAMaskFitTest()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            Dim member = MemberId(customer, "101")
+            AddRecord(f.PicAddPhysical, Function() Forms.frmEditPhysicals, Function(p) p.PhysicalsBindingSource,
+                      Sub(p) p.PhysicianComboBox.Text = "Dr. Kay", Function(p) p.PicSavePhysical)
+            Assert.Equal(Today, CDate(Db.Scalar("SELECT PhysicalDate FROM Physicals WHERE MemberInformation_MemberID = @p0 AND Physician = 'Dr. Kay'", member)))
+            Assert.Equal(1, f.TblMemberPhysicalsDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+            AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest, Function(m) m.MaskFitTestBindingSource,
+                      Sub(m)
+                          m.TestResultComboBox.Text = "Pass"
+                          m.MaskSizeComboBox.Text = "Large"
+                      End Sub, Function(m) m.PicSaveFitTest)
+            Assert.Equal("Large", Db.Scalar("SELECT MaskSize FROM MaskFitTest WHERE MemberInformation_MemberID = @p0 AND TestResult = 'Pass'", member))
+            Assert.Equal(Today, CDate(Db.Scalar("SELECT TestDate FROM MaskFitTest WHERE MemberInformation_MemberID = @p0", member)))
+            Assert.Equal(1, f.TblMemberMaskFitTestDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordAJournalEntryAndPrintIt()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            AddRecord(f.PicAddJournal, Function() Forms.frmEditJournal, Function(j) j.JournalBindingSource,
+                      Sub(j)
+                          j.EventComboBox.Text = "Commendation"
+                          j.CommentsTextBox.Text = "Rescue on Main St"
+                      End Sub, Function(j) j.PicSaveInventory)
+            Assert.Equal("Rescue on Main St", Db.Scalar("SELECT Comments FROM Journal WHERE MemberInformation_MemberID = @p0 AND Event = 'Commendation'", MemberId(customer, "101")))
+            Dim lines = ReportOf("frmMemberJournalReportViewer", Sub() ClickOn(f.PicPrintJournal))
+            Assert.Contains(lines, Function(l) l.Contains("Rescue on Main St"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordAQualificationAndPrintIt()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            AddRecord(f.PicAddQualified, Function() Forms.frmEditQualifications, Function(q) q.MemberQualificationsBindingSource,
+                      Sub(q)
+                          q.Qualified_to_OperateComboBox.Text = "Engine 1"
+                          q.Approved_ByComboBox.Text = "Chief Brown"
+                      End Sub, Function(q) q.PicSaveInventory)
+            Assert.Equal("Chief Brown", Db.Scalar("SELECT ApprovedBy FROM MemberQualifications WHERE MemberInformation_MemberID = @p0 AND QualifiedToOperate = 'Engine 1'", MemberId(customer, "101")))
+            Dim lines = ReportOf("frmMembersQualificationsReportViewer", Sub() ClickOn(f.PicPrintQualified))
+            Assert.Contains(lines, Function(l) l.Contains("Engine 1"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordDrivingHoursAndPrintThem()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            AddRecord(f.PicAddCme, Function() Forms.frmEditDrivingHours, Function(d) d.DrivingHoursBindingSource,
+                      Sub(d)
+                          d.ApparatusComboBox.Text = "Ladder 2"
+                          d.HoursOfTrainingNumericUpDown.Value = 3
+                      End Sub, Function(d) d.PicSaveDrivingHours)
+            Assert.Equal(3D, CDec(Db.Scalar("SELECT DrivingHours FROM DrivingHours WHERE MemberInformation_MemberID = @p0 AND Apparatus = 'Ladder 2'", MemberId(customer, "101"))))
+            Dim lines = ReportOf("frmDriverTrainingReportViewer", Sub() ClickOn(f.PicPrintCme))
+            Assert.Contains(lines, Function(l) l.Contains("Ladder 2"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
 End Class
