@@ -49,11 +49,16 @@ Public Class MembersTests
     End Sub
 
     'Behind the licence check with edit rights, a department with one member; frmMembers open on it.
-    Private Shared Function OpenMembers(ByRef customer As Integer, Optional idNumber As String = "101") As frmMembers
+    Private Shared Function OpenMembers(ByRef customer As Integer, Optional idNumber As String = "101", Optional setup As Action(Of Integer) = Nothing) As frmMembers
+        'a test that failed may have left its forms open
+        For Each open As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType().Assembly Is GetType(frmMembers).Assembly AndAlso o.GetType() IsNot GetType(frmLogin)).ToList()
+            open.Close()
+        Next
         customer = Db.NewCustomer()
         Db.BehindLicence(customer)
         Data_Demon.My.MyProject.Forms.frmLogin.MembersButtonEdit = True
         Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, @p1, 'Smith', 'Ann', 'Active')", customer, idNumber)
+        If setup IsNot Nothing Then setup(customer)
         Dim f = Data_Demon.My.MyProject.Forms.frmMembers
         f.Show()
         Pump(2600)
@@ -69,6 +74,9 @@ Public Class MembersTests
         Dim customer As Integer
         Using watcher As New DialogWatcher()
             Dim f = OpenMembers(customer)
+            'the member's flags and dates are NULL: the form opens on it all the same
+            Assert.Equal("Smith", f.txtLastName.Text)
+            Assert.False(f.FirefighterCheckBox.Checked)
             ClickOn(f.PicAdd)
             Pull(f.Customers_CustomerIDTextBox, f.MemberStatusComboBox)
             Type(f.txtIDNumber, "202")
@@ -229,6 +237,76 @@ Public Class MembersTests
             Dim lines = ReportOf("frmDriverTrainingReportViewer", Sub() ClickOn(f.PicPrintCme))
             Assert.Contains(lines, Function(l) l.Contains("Ladder 2"))
             Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+
+    <Fact>
+    Public Sub EnrolAnRfidCardRefusingOneGivenToAnotherMember()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            'this computer has a reader; member 102 already holds the card 0000012007 (bytes 0,0,0,0,0,1,200,7)
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    Forms.frmLogin.myMachineName = Environment.MachineName
+                                                    Db.Exec("INSERT INTO RegisteredComputers (Customers_CustomerID, MachineName, RFIDinstalled) VALUES (@p0, @p1, 1)", c, Environment.MachineName)
+                                                    Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status, CardNumber) VALUES (@p0, '102', 'Jones', 'Bob', 'Active', '0000012007')", c)
+                                                End Sub)
+            Assert.True(f.EnroleButton.Visible)
+            f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "101").Cells(0)
+            Pump(300)
+            pcProxDLLAPI.CardOnReader = {0, 0, 0, 0, 0, 1, 200, 7}
+            'the enrol form puts the card in the member's field and saves through EndEdit, which pulls it in .NET only
+            AddHandler f.CardNumberTextBox.TextChanged, Sub() Pull(f.CardNumberTextBox)
+            'once the duplicate is refused, a new card is presented
+            Using swap As New Timer With {.Interval = 100}
+                AddHandler swap.Tick, Sub()
+                                          If watcher.Seen.Any(Function(m) m.StartsWith("Duplicate Credential")) Then pcProxDLLAPI.CardOnReader = {0, 0, 0, 0, 0, 0, 9, 9}
+                                      End Sub
+                swap.Start()
+                ClickOn(f.EnroleButton)
+            End Using
+            pcProxDLLAPI.CardOnReader = Nothing
+            Assert.Contains(watcher.Seen, Function(m) m = "Duplicate Credential: 102  Bob Jones is already enrolled with this ID")
+            Assert.Equal("00000099", Db.Scalar("SELECT CardNumber FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '101'", customer))
+            Assert.Equal("0000012007", Db.Scalar("SELECT CardNumber FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '102'", customer))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintAccountabilityTagsAndIdCards()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            'a tag needs the blue light flag and the hire date filled in
+            Dim f = OpenMembers(customer, setup:=Sub(c) Db.Exec("UPDATE MemberInformation SET BlueLightApproved = 0, HireDate = '2009-06-15', DateOfBirth = '1985-03-14', Rank = 'Captain' WHERE Customers_CustomerID = @p0", c))
+            Dim tags = ReportOf("frmAccountabilityTagsReportViewer", Sub() ClickOn(f.Print_Accountability_Tags_Pic))
+            Assert.Empty(watcher.Seen)
+            Assert.Contains(tags, Function(l) l.Contains("Smith"))
+            Dim cards = ReportOf("frmMemberID_CardReportViewer", Sub() ClickOn(f.Print_ID_Cards_Pic))
+            Assert.Contains(cards, Function(l) l.Contains("Smith"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditTheRankList()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            watcher.OnShown("frmRankList") = Sub(form)
+                                                 Dim r = CType(form, frmRankList)
+                                                 ClickOn(r.PicAdd)
+                                                 CType(r.RankListBindingSource.Current, DataRowView)("MemberRank") = "Captain"
+                                                 Pull(r.Customers_CustomerIDTextBox)
+                                                 ClickOn(r.PicSave)
+                                                 r.Close()
+                                             End Sub
+            ClickOn(f.RankListPic)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM RankList WHERE Customers_CustomerID = @p0 AND MemberRank = 'Captain'", customer)))
+            Assert.Contains("Captain", f.RankComboBox.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
             f.Close()
         End Using
     End Sub
