@@ -9,6 +9,37 @@ Public Class MembersTests
         Application.DoEvents()
     End Sub
 
+    'A user's typing: the text, then what leaving the field writes into the row (Mono's Validate does nothing).
+    Private Shared Sub Type(c As Control, value As String)
+        c.Text = value
+        Pull(c)
+    End Sub
+
+    'What .NET's EndEdit takes from fields whose text the form set itself; Mono's takes nothing.
+    Private Shared Sub Pull(ParamArray controls() As Control)
+        For Each c In controls
+            For Each b As Binding In c.DataBindings
+                b.WriteValue()
+            Next
+        Next
+    End Sub
+
+    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
+    Private Shared Sub PullInto(bs As BindingSource, root As Control)
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As Exception
+                        'a value the column can't take (an empty number box) is left out, as .NET's pull does
+                    End Try
+                End If
+            Next
+            PullInto(bs, c)
+        Next
+    End Sub
+
     Private Shared Sub Pump(ms As Integer)
         Dim t = Date.Now.AddMilliseconds(ms)
         While Date.Now < t
@@ -18,11 +49,16 @@ Public Class MembersTests
     End Sub
 
     'Behind the licence check with edit rights, a department with one member; frmMembers open on it.
-    Private Shared Function OpenMembers(ByRef customer As Integer, Optional idNumber As String = "101") As frmMembers
+    Private Shared Function OpenMembers(ByRef customer As Integer, Optional idNumber As String = "101", Optional setup As Action(Of Integer) = Nothing) As frmMembers
+        'a test that failed may have left its forms open
+        For Each open As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType().Assembly Is GetType(frmMembers).Assembly AndAlso o.GetType() IsNot GetType(frmLogin)).ToList()
+            open.Close()
+        Next
         customer = Db.NewCustomer()
         Db.BehindLicence(customer)
         Data_Demon.My.MyProject.Forms.frmLogin.MembersButtonEdit = True
         Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, @p1, 'Smith', 'Ann', 'Active')", customer, idNumber)
+        If setup IsNot Nothing Then setup(customer)
         Dim f = Data_Demon.My.MyProject.Forms.frmMembers
         f.Show()
         Pump(2600)
@@ -38,23 +74,239 @@ Public Class MembersTests
         Dim customer As Integer
         Using watcher As New DialogWatcher()
             Dim f = OpenMembers(customer)
+            'the member's flags and dates are NULL: the form opens on it all the same
+            Assert.Equal("Smith", f.txtLastName.Text)
+            Assert.False(f.FirefighterCheckBox.Checked)
             ClickOn(f.PicAdd)
-            f.txtIDNumber.Text = "202"
-            f.txtLastName.Text = "Jones"
-            f.txtFirstName.Text = "Bob"
+            Pull(f.Customers_CustomerIDTextBox, f.MemberStatusComboBox)
+            Type(f.txtIDNumber, "202")
+            Type(f.txtLastName, "Jones")
+            Type(f.txtFirstName, "Bob")
             ClickOn(f.PicSave)
+            Assert.Empty(watcher.Seen)
             Assert.Equal("Jones", Db.Scalar("SELECT LastName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
             Assert.Equal("Active", Db.Scalar("SELECT Status FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
 
             f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "202").Cells(0)
-            f.txtFirstName.Text = "Robert"
+            Type(f.txtFirstName, "Robert")
             ClickOn(f.PicSave)
             Assert.Equal("Robert", Db.Scalar("SELECT FirstName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
 
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDelete)
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer)))
-            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND Description LIKE 'Deleted Member 202%'", customer)))
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND DeletedRecord LIKE 'Deleted Member 202%'", customer)))
+            f.Close()
+        End Using
+    End Sub
+
+
+    Private Shared ReadOnly Property Forms As Data_Demon.My.MyProject.MyForms
+        Get
+            Return Data_Demon.My.MyProject.Forms
+        End Get
+    End Property
+
+    'Runs a job that opens a modal report viewer, and hands back its report lines when it shows.
+    Private Shared Function ReportOf(formName As String, job As Action) As String()
+        Dim lines As String() = Nothing
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.GetType().Name = formName AndAlso f.Visible AndAlso lines Is Nothing Then
+                                           Dim viewer = CType(f.Controls.Find("ReportViewer1", True)(0), Microsoft.Reporting.WinForms.ReportViewer)
+                                           lines = viewer.RenderedLines
+                                           f.DialogResult = DialogResult.Cancel
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            job()
+        End Using
+        Return lines
+    End Function
+
+    <Fact>
+    Public Sub RecordTrainingAndPrintIt()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            ClickOn(f.PicAddTraining)
+            Pump(500)
+            Dim t = Forms.frmEditTraining
+            Type(t.Course_NameComboBox, "Hose Handling")
+            Type(t.InstructorComboBox, "Chief Brown")
+            t.Hours_of_TrainingNumericUpDown.Value = 4
+            PullInto(t.TrainingBindingSource, t)
+            ClickOn(t.PicSaveInventory)
+            Dim member = MemberId(customer, "101")
+            Assert.Equal(4D, CDec(Db.Scalar("SELECT HoursOfTraining FROM Training WHERE MemberInformation_MemberID = @p0 AND CourseName = 'Hose Handling'", member)))
+            Assert.Equal(Today, CDate(Db.Scalar("SELECT CompletionDate FROM Training WHERE MemberInformation_MemberID = @p0", member)))
+            Assert.Equal(1, f.TblTrainingDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+            Dim lines = ReportOf("frmMemberTrainingReportViewer", Sub() ClickOn(f.PicPrintTraining))
+            Assert.Contains(lines, Function(l) l.Contains("Hose Handling"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+
+    'Opens a record editor from its tab, fills it, pulls its fields (Mono's EndEdit doesn't) and saves.
+    Private Shared Sub AddRecord(Of T As Form)(openPic As Control, editor As Func(Of T), bs As Func(Of T, BindingSource), fill As Action(Of T), savePic As Func(Of T, Control))
+        ClickOn(openPic)
+        Pump(500)
+        Dim form = editor()
+        fill(form)
+        PullInto(bs(form), form)
+        ClickOn(savePic(form))
+        Pump(300)
+    End Sub
+
+    <Fact>
+    Public Sub RecordAPhysicalAndAMaskFitTest()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            Dim member = MemberId(customer, "101")
+            AddRecord(f.PicAddPhysical, Function() Forms.frmEditPhysicals, Function(p) p.PhysicalsBindingSource,
+                      Sub(p) p.PhysicianComboBox.Text = "Dr. Kay", Function(p) p.PicSavePhysical)
+            Assert.Equal(Today, CDate(Db.Scalar("SELECT PhysicalDate FROM Physicals WHERE MemberInformation_MemberID = @p0 AND Physician = 'Dr. Kay'", member)))
+            Assert.Equal(1, f.TblMemberPhysicalsDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+            AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest, Function(m) m.MaskFitTestBindingSource,
+                      Sub(m)
+                          m.TestResultComboBox.Text = "Pass"
+                          m.MaskSizeComboBox.Text = "Large"
+                      End Sub, Function(m) m.PicSaveFitTest)
+            Assert.Equal("Large", Db.Scalar("SELECT MaskSize FROM MaskFitTest WHERE MemberInformation_MemberID = @p0 AND TestResult = 'Pass'", member))
+            Assert.Equal(Today, CDate(Db.Scalar("SELECT TestDate FROM MaskFitTest WHERE MemberInformation_MemberID = @p0", member)))
+            Assert.Equal(1, f.TblMemberMaskFitTestDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordAJournalEntryAndPrintIt()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            AddRecord(f.PicAddJournal, Function() Forms.frmEditJournal, Function(j) j.JournalBindingSource,
+                      Sub(j)
+                          j.EventComboBox.Text = "Commendation"
+                          j.CommentsTextBox.Text = "Rescue on Main St"
+                      End Sub, Function(j) j.PicSaveInventory)
+            Assert.Equal("Rescue on Main St", Db.Scalar("SELECT Comments FROM Journal WHERE MemberInformation_MemberID = @p0 AND Event = 'Commendation'", MemberId(customer, "101")))
+            Dim lines = ReportOf("frmMemberJournalReportViewer", Sub() ClickOn(f.PicPrintJournal))
+            Assert.Contains(lines, Function(l) l.Contains("Rescue on Main St"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordAQualificationAndPrintIt()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            AddRecord(f.PicAddQualified, Function() Forms.frmEditQualifications, Function(q) q.MemberQualificationsBindingSource,
+                      Sub(q)
+                          q.Qualified_to_OperateComboBox.Text = "Engine 1"
+                          q.Approved_ByComboBox.Text = "Chief Brown"
+                      End Sub, Function(q) q.PicSaveInventory)
+            Assert.Equal("Chief Brown", Db.Scalar("SELECT ApprovedBy FROM MemberQualifications WHERE MemberInformation_MemberID = @p0 AND QualifiedToOperate = 'Engine 1'", MemberId(customer, "101")))
+            Dim lines = ReportOf("frmMembersQualificationsReportViewer", Sub() ClickOn(f.PicPrintQualified))
+            Assert.Contains(lines, Function(l) l.Contains("Engine 1"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RecordDrivingHoursAndPrintThem()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            AddRecord(f.PicAddCme, Function() Forms.frmEditDrivingHours, Function(d) d.DrivingHoursBindingSource,
+                      Sub(d)
+                          d.ApparatusComboBox.Text = "Ladder 2"
+                          d.HoursOfTrainingNumericUpDown.Value = 3
+                      End Sub, Function(d) d.PicSaveDrivingHours)
+            Assert.Equal(3D, CDec(Db.Scalar("SELECT DrivingHours FROM DrivingHours WHERE MemberInformation_MemberID = @p0 AND Apparatus = 'Ladder 2'", MemberId(customer, "101"))))
+            Dim lines = ReportOf("frmDriverTrainingReportViewer", Sub() ClickOn(f.PicPrintCme))
+            Assert.Contains(lines, Function(l) l.Contains("Ladder 2"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+
+    <Fact>
+    Public Sub EnrolAnRfidCardRefusingOneGivenToAnotherMember()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            'this computer has a reader; member 102 already holds the card 0000012007 (bytes 0,0,0,0,0,1,200,7)
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    Forms.frmLogin.myMachineName = Environment.MachineName
+                                                    Db.Exec("INSERT INTO RegisteredComputers (Customers_CustomerID, MachineName, RFIDinstalled) VALUES (@p0, @p1, 1)", c, Environment.MachineName)
+                                                    Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status, CardNumber) VALUES (@p0, '102', 'Jones', 'Bob', 'Active', '0000012007')", c)
+                                                End Sub)
+            Assert.True(f.EnroleButton.Visible)
+            f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "101").Cells(0)
+            Pump(300)
+            pcProxDLLAPI.CardOnReader = {0, 0, 0, 0, 0, 1, 200, 7}
+            'the enrol form puts the card in the member's field and saves through EndEdit, which pulls it in .NET only
+            AddHandler f.CardNumberTextBox.TextChanged, Sub() Pull(f.CardNumberTextBox)
+            'once the duplicate is refused, a new card is presented
+            Using swap As New Timer With {.Interval = 100}
+                AddHandler swap.Tick, Sub()
+                                          If watcher.Seen.Any(Function(m) m.StartsWith("Duplicate Credential")) Then pcProxDLLAPI.CardOnReader = {0, 0, 0, 0, 0, 0, 9, 9}
+                                      End Sub
+                swap.Start()
+                ClickOn(f.EnroleButton)
+            End Using
+            pcProxDLLAPI.CardOnReader = Nothing
+            Assert.Contains(watcher.Seen, Function(m) m = "Duplicate Credential: 102  Bob Jones is already enrolled with this ID")
+            Assert.Equal("00000099", Db.Scalar("SELECT CardNumber FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '101'", customer))
+            Assert.Equal("0000012007", Db.Scalar("SELECT CardNumber FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '102'", customer))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintAccountabilityTagsAndIdCards()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            'a tag needs the blue light flag and the hire date filled in
+            Dim f = OpenMembers(customer, setup:=Sub(c) Db.Exec("UPDATE MemberInformation SET BlueLightApproved = 0, HireDate = '2009-06-15', DateOfBirth = '1985-03-14', Rank = 'Captain' WHERE Customers_CustomerID = @p0", c))
+            Dim tags = ReportOf("frmAccountabilityTagsReportViewer", Sub() ClickOn(f.Print_Accountability_Tags_Pic))
+            Assert.Empty(watcher.Seen)
+            Assert.Contains(tags, Function(l) l.Contains("Smith"))
+            Dim cards = ReportOf("frmMemberID_CardReportViewer", Sub() ClickOn(f.Print_ID_Cards_Pic))
+            Assert.Contains(cards, Function(l) l.Contains("Smith"))
+            Assert.Empty(watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EditTheRankList()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            watcher.OnShown("frmRankList") = Sub(form)
+                                                 Dim r = CType(form, frmRankList)
+                                                 ClickOn(r.PicAdd)
+                                                 CType(r.RankListBindingSource.Current, DataRowView)("MemberRank") = "Captain"
+                                                 Pull(r.Customers_CustomerIDTextBox)
+                                                 ClickOn(r.PicSave)
+                                                 r.Close()
+                                             End Sub
+            ClickOn(f.RankListPic)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM RankList WHERE Customers_CustomerID = @p0 AND MemberRank = 'Captain'", customer)))
+            Assert.Contains("Captain", f.RankComboBox.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
             f.Close()
         End Using
     End Sub
