@@ -562,7 +562,7 @@ Partial Class frmApparatus
         '
         'Inservice_DateDateTimePicker
         '
-        Me.Inservice_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ApparatusBindingSource, "InserviceDate", True))
+        Me.Inservice_DateDateTimePicker.DataBindings.Add("Value", Me.ApparatusBindingSource, "InserviceDate", True)
         Me.Inservice_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Inservice_DateDateTimePicker.Location = New System.Drawing.Point(1302, 95)
         Me.Inservice_DateDateTimePicker.Name = "Inservice_DateDateTimePicker"

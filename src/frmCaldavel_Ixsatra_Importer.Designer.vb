@@ -336,7 +336,7 @@ Partial Class frmCaldavel_Ixsatra_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(471, 208)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -440,7 +440,7 @@ Partial Class frmCaldavel_Ixsatra_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(257, 110)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

@@ -171,7 +171,7 @@ Partial Class frmCalnoLio_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(494, 252)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -368,7 +368,7 @@ Partial Class frmCalnoLio_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(821, 211)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

@@ -445,7 +445,7 @@ Partial Class frmCivilianCasualties
         '
         'C_AgeNumericUpDown
         '
-        Me.C_AgeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CivillianFireCasualtyBindingSource, "Age", True))
+        Me.C_AgeNumericUpDown.DataBindings.Add("Value", Me.CivillianFireCasualtyBindingSource, "Age", True)
         Me.C_AgeNumericUpDown.Location = New System.Drawing.Point(910, 334)
         Me.C_AgeNumericUpDown.Name = "C_AgeNumericUpDown"
         Me.C_AgeNumericUpDown.Size = New System.Drawing.Size(59, 23)
@@ -603,7 +603,7 @@ Partial Class frmCivilianCasualties
         '
         'C_Story_of_IncidentNumericUpDown
         '
-        Me.C_Story_of_IncidentNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CivillianFireCasualtyBindingSource, "StoryOfIncident", True))
+        Me.C_Story_of_IncidentNumericUpDown.DataBindings.Add("Value", Me.CivillianFireCasualtyBindingSource, "StoryOfIncident", True)
         Me.C_Story_of_IncidentNumericUpDown.Location = New System.Drawing.Point(170, 539)
         Me.C_Story_of_IncidentNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
         Me.C_Story_of_IncidentNumericUpDown.Minimum = New Decimal(New Integer() {10, 0, 0, -2147483648})
@@ -613,7 +613,7 @@ Partial Class frmCivilianCasualties
         '
         'C_Story_of_InjuryNumericUpDown
         '
-        Me.C_Story_of_InjuryNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.CivillianFireCasualtyBindingSource, "StoryOfInjury", True))
+        Me.C_Story_of_InjuryNumericUpDown.DataBindings.Add("Value", Me.CivillianFireCasualtyBindingSource, "StoryOfInjury", True)
         Me.C_Story_of_InjuryNumericUpDown.Location = New System.Drawing.Point(170, 568)
         Me.C_Story_of_InjuryNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
         Me.C_Story_of_InjuryNumericUpDown.Minimum = New Decimal(New Integer() {10, 0, 0, -2147483648})

@@ -178,7 +178,7 @@ Partial Class frmEditApparatusMaintenance
         '
         'ScheduledDateDateTimePicker
         '
-        Me.ScheduledDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ApparatusMaintBindingSource, "ScheduledDate", True))
+        Me.ScheduledDateDateTimePicker.DataBindings.Add("Value", Me.ApparatusMaintBindingSource, "ScheduledDate", True)
         Me.ScheduledDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ScheduledDateDateTimePicker.Location = New System.Drawing.Point(144, 87)
         Me.ScheduledDateDateTimePicker.Name = "ScheduledDateDateTimePicker"
@@ -197,7 +197,7 @@ Partial Class frmEditApparatusMaintenance
         '
         'CompletedDateDateTimePicker
         '
-        Me.CompletedDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ApparatusMaintBindingSource, "CompletedDate", True))
+        Me.CompletedDateDateTimePicker.DataBindings.Add("Value", Me.ApparatusMaintBindingSource, "CompletedDate", True)
         Me.CompletedDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.CompletedDateDateTimePicker.Location = New System.Drawing.Point(144, 116)
         Me.CompletedDateDateTimePicker.Name = "CompletedDateDateTimePicker"
@@ -295,7 +295,7 @@ Partial Class frmEditApparatusMaintenance
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ApparatusMaintBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.ApparatusMaintBindingSource, "Cost", True)
         Me.CostNumericUpDown.DecimalPlaces = 2
         Me.CostNumericUpDown.Location = New System.Drawing.Point(144, 233)
         Me.CostNumericUpDown.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})

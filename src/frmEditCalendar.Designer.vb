@@ -229,7 +229,7 @@ Partial Class frmEditCalendar
         '
         'DateDateTimePicker
         '
-        Me.DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "EventDate", True))
+        Me.DateDateTimePicker.DataBindings.Add("Value", Me.AttendanceBindingSource, "EventDate", True)
         Me.DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateDateTimePicker.Location = New System.Drawing.Point(121, 53)
         Me.DateDateTimePicker.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -272,7 +272,7 @@ Partial Class frmEditCalendar
         '
         'Display_on_CalendarCheckBox
         '
-        Me.Display_on_CalendarCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AttendanceBindingSource, "DisplayOnCalendar", True))
+        Me.Display_on_CalendarCheckBox.DataBindings.Add("Checked", Me.AttendanceBindingSource, "DisplayOnCalendar", True)
         Me.Display_on_CalendarCheckBox.Location = New System.Drawing.Point(542, 124)
         Me.Display_on_CalendarCheckBox.Name = "Display_on_CalendarCheckBox"
         Me.Display_on_CalendarCheckBox.Size = New System.Drawing.Size(141, 24)
@@ -367,7 +367,7 @@ Partial Class frmEditCalendar
         'LOSAP_PointsNumericUpDown
         '
         Me.LOSAP_PointsNumericUpDown.BackColor = System.Drawing.SystemColors.Window
-        Me.LOSAP_PointsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "LosapPoints", True))
+        Me.LOSAP_PointsNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "LosapPoints", True)
         Me.LOSAP_PointsNumericUpDown.ForeColor = System.Drawing.SystemColors.WindowText
         Me.LOSAP_PointsNumericUpDown.Location = New System.Drawing.Point(544, 728)
         Me.LOSAP_PointsNumericUpDown.Name = "LOSAP_PointsNumericUpDown"
@@ -427,7 +427,7 @@ Partial Class frmEditCalendar
         '
         'Drill_Length__hrs_NumericUpDown
         '
-        Me.Drill_Length__hrs_NumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "DrillLength", True))
+        Me.Drill_Length__hrs_NumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "DrillLength", True)
         Me.Drill_Length__hrs_NumericUpDown.DecimalPlaces = 1
         Me.Drill_Length__hrs_NumericUpDown.Location = New System.Drawing.Point(121, 120)
         Me.Drill_Length__hrs_NumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
@@ -545,7 +545,7 @@ Partial Class frmEditCalendar
         '
         'LocalTrainingCheckBox
         '
-        Me.LocalTrainingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AttendanceBindingSource, "LocalTraining", True))
+        Me.LocalTrainingCheckBox.DataBindings.Add("Checked", Me.AttendanceBindingSource, "LocalTraining", True)
         Me.LocalTrainingCheckBox.Location = New System.Drawing.Point(334, 747)
         Me.LocalTrainingCheckBox.Name = "LocalTrainingCheckBox"
         Me.LocalTrainingCheckBox.Size = New System.Drawing.Size(109, 29)
@@ -555,7 +555,7 @@ Partial Class frmEditCalendar
         '
         'Fundraiser_CreditCheckBox
         '
-        Me.Fundraiser_CreditCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AttendanceBindingSource, "FundraiserCredit", True))
+        Me.Fundraiser_CreditCheckBox.DataBindings.Add("Checked", Me.AttendanceBindingSource, "FundraiserCredit", True)
         Me.Fundraiser_CreditCheckBox.Location = New System.Drawing.Point(511, 747)
         Me.Fundraiser_CreditCheckBox.Name = "Fundraiser_CreditCheckBox"
         Me.Fundraiser_CreditCheckBox.Size = New System.Drawing.Size(133, 29)
@@ -565,7 +565,7 @@ Partial Class frmEditCalendar
         '
         'ISO_CreditCheckBox
         '
-        Me.ISO_CreditCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AttendanceBindingSource, "ISOCredit", True))
+        Me.ISO_CreditCheckBox.DataBindings.Add("Checked", Me.AttendanceBindingSource, "ISOCredit", True)
         Me.ISO_CreditCheckBox.Location = New System.Drawing.Point(334, 727)
         Me.ISO_CreditCheckBox.Name = "ISO_CreditCheckBox"
         Me.ISO_CreditCheckBox.Size = New System.Drawing.Size(95, 28)
@@ -672,7 +672,7 @@ Partial Class frmEditCalendar
         '
         'TotalAttendanceNumericUpDown
         '
-        Me.TotalAttendanceNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "TotalAttendance", True))
+        Me.TotalAttendanceNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "TotalAttendance", True)
         Me.TotalAttendanceNumericUpDown.Location = New System.Drawing.Point(551, 782)
         Me.TotalAttendanceNumericUpDown.Name = "TotalAttendanceNumericUpDown"
         Me.TotalAttendanceNumericUpDown.Size = New System.Drawing.Size(93, 23)

@@ -179,7 +179,7 @@ Partial Class frmEditDrivingHours
         'TrainingDateDateTimePicker
         '
         Me.TrainingDateDateTimePicker.CustomFormat = ""
-        Me.TrainingDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DrivingHoursBindingSource, "DrivingDate", True))
+        Me.TrainingDateDateTimePicker.DataBindings.Add("Value", Me.DrivingHoursBindingSource, "DrivingDate", True)
         Me.TrainingDateDateTimePicker.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TrainingDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.TrainingDateDateTimePicker.Location = New System.Drawing.Point(146, 63)
@@ -200,7 +200,7 @@ Partial Class frmEditDrivingHours
         '
         'HoursOfTrainingNumericUpDown
         '
-        Me.HoursOfTrainingNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DrivingHoursBindingSource, "DrivingHours", True))
+        Me.HoursOfTrainingNumericUpDown.DataBindings.Add("Value", Me.DrivingHoursBindingSource, "DrivingHours", True)
         Me.HoursOfTrainingNumericUpDown.DecimalPlaces = 2
         Me.HoursOfTrainingNumericUpDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HoursOfTrainingNumericUpDown.Location = New System.Drawing.Point(146, 94)

@@ -167,7 +167,7 @@ Partial Class frmEditEquipmentMaintenance
         '
         'DateDateTimePicker
         '
-        Me.DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.EquipmentMaintBindingSource, "CompletedDate", True))
+        Me.DateDateTimePicker.DataBindings.Add("Value", Me.EquipmentMaintBindingSource, "CompletedDate", True)
         Me.DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateDateTimePicker.Location = New System.Drawing.Point(140, 62)
         Me.DateDateTimePicker.Name = "DateDateTimePicker"
@@ -219,7 +219,7 @@ Partial Class frmEditEquipmentMaintenance
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.EquipmentMaintBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.EquipmentMaintBindingSource, "Cost", True)
         Me.CostNumericUpDown.DecimalPlaces = 2
         Me.CostNumericUpDown.Location = New System.Drawing.Point(140, 181)
         Me.CostNumericUpDown.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})

@@ -146,7 +146,7 @@ Partial Class frmEditIncidentAttendance
         '
         'OmitFromLosapCheckBox
         '
-        Me.OmitFromLosapCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.IncidentAttendanceBindingSource, "OmitFromLosap", True))
+        Me.OmitFromLosapCheckBox.DataBindings.Add("CheckState", Me.IncidentAttendanceBindingSource, "OmitFromLosap", True)
         Me.OmitFromLosapCheckBox.Location = New System.Drawing.Point(85, 168)
         Me.OmitFromLosapCheckBox.Name = "OmitFromLosapCheckBox"
         Me.OmitFromLosapCheckBox.Size = New System.Drawing.Size(152, 24)

@@ -136,7 +136,7 @@ Partial Class frmEditJournal
         '
         'Event_DateDateTimePicker
         '
-        Me.Event_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.JournalBindingSource, "JournalDate", True))
+        Me.Event_DateDateTimePicker.DataBindings.Add("Value", Me.JournalBindingSource, "JournalDate", True)
         Me.Event_DateDateTimePicker.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Event_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Event_DateDateTimePicker.Location = New System.Drawing.Point(104, 68)

@@ -187,7 +187,7 @@ Partial Class frmEditMaskFitTest
         '
         'FitTestDateTimePicker
         '
-        Me.FitTestDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaskFitTestBindingSource, "TestDate", True))
+        Me.FitTestDateTimePicker.DataBindings.Add("Value", Me.MaskFitTestBindingSource, "TestDate", True)
         Me.FitTestDateTimePicker.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FitTestDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.FitTestDateTimePicker.Location = New System.Drawing.Point(173, 50)

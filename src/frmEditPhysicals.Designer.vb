@@ -154,7 +154,7 @@ Partial Class frmEditPhysicals
         '
         'PhysicalDateTimePicker
         '
-        Me.PhysicalDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.PhysicalsBindingSource, "PhysicalDate", True))
+        Me.PhysicalDateTimePicker.DataBindings.Add("Value", Me.PhysicalsBindingSource, "PhysicalDate", True)
         Me.PhysicalDateTimePicker.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PhysicalDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.PhysicalDateTimePicker.Location = New System.Drawing.Point(171, 71)

@@ -155,7 +155,7 @@ Partial Class frmEditQualifications
         '
         'Qualified_DateDateTimePicker
         '
-        Me.Qualified_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberQualificationsBindingSource, "QualifiedDate", True))
+        Me.Qualified_DateDateTimePicker.DataBindings.Add("Value", Me.MemberQualificationsBindingSource, "QualifiedDate", True)
         Me.Qualified_DateDateTimePicker.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Qualified_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Qualified_DateDateTimePicker.Location = New System.Drawing.Point(147, 148)
@@ -243,7 +243,7 @@ Partial Class frmEditQualifications
         '
         'ExpirationDateTimePicker
         '
-        Me.ExpirationDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MemberQualificationsBindingSource, "ExpirationDate", True))
+        Me.ExpirationDateTimePicker.DataBindings.Add("Value", Me.MemberQualificationsBindingSource, "ExpirationDate", True)
         Me.ExpirationDateTimePicker.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExpirationDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ExpirationDateTimePicker.Location = New System.Drawing.Point(147, 177)

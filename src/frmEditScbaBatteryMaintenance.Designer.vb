@@ -179,7 +179,7 @@ Partial Class frmEditScbaBatteryMaintenance
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaBatteryMaintBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.ScbaBatteryMaintBindingSource, "Cost", True)
         Me.CostNumericUpDown.DecimalPlaces = 2
         Me.CostNumericUpDown.Location = New System.Drawing.Point(152, 185)
         Me.CostNumericUpDown.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
@@ -232,7 +232,7 @@ Partial Class frmEditScbaBatteryMaintenance
         '
         'DateDateTimePicker
         '
-        Me.DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaBatteryMaintBindingSource, "LogDate", True))
+        Me.DateDateTimePicker.DataBindings.Add("Value", Me.ScbaBatteryMaintBindingSource, "LogDate", True)
         Me.DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateDateTimePicker.Location = New System.Drawing.Point(152, 66)
         Me.DateDateTimePicker.Name = "DateDateTimePicker"

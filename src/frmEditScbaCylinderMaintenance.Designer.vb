@@ -184,7 +184,7 @@ Partial Class frmEditScbaCylinderMaintenance
         '
         'DateDateTimePicker
         '
-        Me.DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaCylinderMaintBindingSource, "LogDate", True))
+        Me.DateDateTimePicker.DataBindings.Add("Value", Me.ScbaCylinderMaintBindingSource, "LogDate", True)
         Me.DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateDateTimePicker.Location = New System.Drawing.Point(142, 60)
         Me.DateDateTimePicker.Name = "DateDateTimePicker"
@@ -236,7 +236,7 @@ Partial Class frmEditScbaCylinderMaintenance
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaCylinderMaintBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.ScbaCylinderMaintBindingSource, "Cost", True)
         Me.CostNumericUpDown.DecimalPlaces = 2
         Me.CostNumericUpDown.Location = New System.Drawing.Point(142, 179)
         Me.CostNumericUpDown.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

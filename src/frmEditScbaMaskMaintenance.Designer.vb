@@ -184,7 +184,7 @@ Partial Class frmEditScbaMaskMaintenance
         '
         'DateDateTimePicker
         '
-        Me.DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaMaskMaintBindingSource, "LogDate", True))
+        Me.DateDateTimePicker.DataBindings.Add("Value", Me.ScbaMaskMaintBindingSource, "LogDate", True)
         Me.DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateDateTimePicker.Location = New System.Drawing.Point(144, 58)
         Me.DateDateTimePicker.Name = "DateDateTimePicker"
@@ -236,7 +236,7 @@ Partial Class frmEditScbaMaskMaintenance
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaMaskMaintBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.ScbaMaskMaintBindingSource, "Cost", True)
         Me.CostNumericUpDown.DecimalPlaces = 2
         Me.CostNumericUpDown.Location = New System.Drawing.Point(144, 178)
         Me.CostNumericUpDown.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

@@ -113,7 +113,7 @@ Partial Class frmEditScbaPackMaintenance
         '
         'DateDateTimePicker
         '
-        Me.DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaPackMaintBindingSource, "LogDate", True))
+        Me.DateDateTimePicker.DataBindings.Add("Value", Me.ScbaPackMaintBindingSource, "LogDate", True)
         Me.DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateDateTimePicker.Location = New System.Drawing.Point(142, 59)
         Me.DateDateTimePicker.Name = "DateDateTimePicker"
@@ -155,7 +155,7 @@ Partial Class frmEditScbaPackMaintenance
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaPackMaintBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.ScbaPackMaintBindingSource, "Cost", True)
         Me.CostNumericUpDown.DecimalPlaces = 2
         Me.CostNumericUpDown.Location = New System.Drawing.Point(142, 178)
         Me.CostNumericUpDown.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})

@@ -184,7 +184,7 @@ Partial Class frmEditTraining
         '
         'Completion_DateDateTimePicker
         '
-        Me.Completion_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TrainingBindingSource, "CompletionDate", True))
+        Me.Completion_DateDateTimePicker.DataBindings.Add("Value", Me.TrainingBindingSource, "CompletionDate", True)
         Me.Completion_DateDateTimePicker.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Completion_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Completion_DateDateTimePicker.Location = New System.Drawing.Point(142, 76)
@@ -397,7 +397,7 @@ Partial Class frmEditTraining
         '
         'LocalTrainingCheckBox
         '
-        Me.LocalTrainingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TrainingBindingSource, "LocalTraining", True))
+        Me.LocalTrainingCheckBox.DataBindings.Add("Checked", Me.TrainingBindingSource, "LocalTraining", True)
         Me.LocalTrainingCheckBox.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LocalTrainingCheckBox.Location = New System.Drawing.Point(841, 179)
         Me.LocalTrainingCheckBox.Name = "LocalTrainingCheckBox"
@@ -409,7 +409,7 @@ Partial Class frmEditTraining
         '
         'Hours_of_TrainingNumericUpDown
         '
-        Me.Hours_of_TrainingNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TrainingBindingSource, "HoursOfTraining", True))
+        Me.Hours_of_TrainingNumericUpDown.DataBindings.Add("Value", Me.TrainingBindingSource, "HoursOfTraining", True)
         Me.Hours_of_TrainingNumericUpDown.DecimalPlaces = 1
         Me.Hours_of_TrainingNumericUpDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Hours_of_TrainingNumericUpDown.Location = New System.Drawing.Point(142, 134)

@@ -860,7 +860,7 @@ Partial Class frmEventAttendance
         '
         'DateDateTimePicker
         '
-        Me.DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "EventDate", True))
+        Me.DateDateTimePicker.DataBindings.Add("Value", Me.AttendanceBindingSource, "EventDate", True)
         Me.DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateDateTimePicker.Location = New System.Drawing.Point(616, 63)
         Me.DateDateTimePicker.Name = "DateDateTimePicker"
@@ -911,7 +911,7 @@ Partial Class frmEventAttendance
         '
         'Display_on_CalendarCheckBox
         '
-        Me.Display_on_CalendarCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AttendanceBindingSource, "DisplayOnCalendar", True))
+        Me.Display_on_CalendarCheckBox.DataBindings.Add("Checked", Me.AttendanceBindingSource, "DisplayOnCalendar", True)
         Me.Display_on_CalendarCheckBox.Location = New System.Drawing.Point(630, 262)
         Me.Display_on_CalendarCheckBox.Name = "Display_on_CalendarCheckBox"
         Me.Display_on_CalendarCheckBox.Size = New System.Drawing.Size(156, 24)
@@ -921,7 +921,7 @@ Partial Class frmEventAttendance
         '
         'ISO_CreditCheckBox
         '
-        Me.ISO_CreditCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AttendanceBindingSource, "ISOCredit", True))
+        Me.ISO_CreditCheckBox.DataBindings.Add("Checked", Me.AttendanceBindingSource, "ISOCredit", True)
         Me.ISO_CreditCheckBox.Location = New System.Drawing.Point(1059, 262)
         Me.ISO_CreditCheckBox.Name = "ISO_CreditCheckBox"
         Me.ISO_CreditCheckBox.Size = New System.Drawing.Size(95, 24)
@@ -931,7 +931,7 @@ Partial Class frmEventAttendance
         '
         'Fundraiser_CreditCheckBox
         '
-        Me.Fundraiser_CreditCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AttendanceBindingSource, "FundraiserCredit", True))
+        Me.Fundraiser_CreditCheckBox.DataBindings.Add("Checked", Me.AttendanceBindingSource, "FundraiserCredit", True)
         Me.Fundraiser_CreditCheckBox.Location = New System.Drawing.Point(838, 262)
         Me.Fundraiser_CreditCheckBox.Name = "Fundraiser_CreditCheckBox"
         Me.Fundraiser_CreditCheckBox.Size = New System.Drawing.Size(133, 24)
@@ -941,7 +941,7 @@ Partial Class frmEventAttendance
         '
         'LocalTrainingCheckBox
         '
-        Me.LocalTrainingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.AttendanceBindingSource, "LocalTraining", True))
+        Me.LocalTrainingCheckBox.DataBindings.Add("Checked", Me.AttendanceBindingSource, "LocalTraining", True)
         Me.LocalTrainingCheckBox.Location = New System.Drawing.Point(1229, 262)
         Me.LocalTrainingCheckBox.Name = "LocalTrainingCheckBox"
         Me.LocalTrainingCheckBox.Size = New System.Drawing.Size(109, 24)
@@ -951,7 +951,7 @@ Partial Class frmEventAttendance
         '
         'LOSAP_PointsNumericUpDown
         '
-        Me.LOSAP_PointsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "LosapPoints", True))
+        Me.LOSAP_PointsNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "LosapPoints", True)
         Me.LOSAP_PointsNumericUpDown.DecimalPlaces = 1
         Me.LOSAP_PointsNumericUpDown.Location = New System.Drawing.Point(809, 100)
         Me.LOSAP_PointsNumericUpDown.Name = "LOSAP_PointsNumericUpDown"
@@ -1328,7 +1328,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_BailoutNumericUpDown
         '
-        Me.OSHA_BailoutNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHABailout", True))
+        Me.OSHA_BailoutNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHABailout", True)
         Me.OSHA_BailoutNumericUpDown.DecimalPlaces = 2
         Me.OSHA_BailoutNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_BailoutNumericUpDown.Location = New System.Drawing.Point(287, 216)
@@ -1338,7 +1338,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Fire_ExtinguishersNumericUpDown
         '
-        Me.OSHA_Fire_ExtinguishersNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAFireExtinguishers", True))
+        Me.OSHA_Fire_ExtinguishersNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAFireExtinguishers", True)
         Me.OSHA_Fire_ExtinguishersNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Fire_ExtinguishersNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Fire_ExtinguishersNumericUpDown.Location = New System.Drawing.Point(287, 187)
@@ -1348,7 +1348,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Work_Place_ViolenceNumericUpDown
         '
-        Me.OSHA_Work_Place_ViolenceNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAWorkPlaceViolence", True))
+        Me.OSHA_Work_Place_ViolenceNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAWorkPlaceViolence", True)
         Me.OSHA_Work_Place_ViolenceNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Work_Place_ViolenceNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Work_Place_ViolenceNumericUpDown.Location = New System.Drawing.Point(287, 158)
@@ -1358,7 +1358,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Right_To_KnowNumericUpDown
         '
-        Me.OSHA_Right_To_KnowNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHARightToKnow", True))
+        Me.OSHA_Right_To_KnowNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHARightToKnow", True)
         Me.OSHA_Right_To_KnowNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Right_To_KnowNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Right_To_KnowNumericUpDown.Location = New System.Drawing.Point(287, 129)
@@ -1368,7 +1368,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_HAZMAT_ResponseNumericUpDown
         '
-        Me.OSHA_HAZMAT_ResponseNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAHAZMATResponse", True))
+        Me.OSHA_HAZMAT_ResponseNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAHAZMATResponse", True)
         Me.OSHA_HAZMAT_ResponseNumericUpDown.DecimalPlaces = 2
         Me.OSHA_HAZMAT_ResponseNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_HAZMAT_ResponseNumericUpDown.Location = New System.Drawing.Point(287, 100)
@@ -1378,7 +1378,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_BloodBorn_PathogenNumericUpDown
         '
-        Me.OSHA_BloodBorn_PathogenNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHABloodBornPathogen", True))
+        Me.OSHA_BloodBorn_PathogenNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHABloodBornPathogen", True)
         Me.OSHA_BloodBorn_PathogenNumericUpDown.DecimalPlaces = 2
         Me.OSHA_BloodBorn_PathogenNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_BloodBorn_PathogenNumericUpDown.Location = New System.Drawing.Point(287, 71)
@@ -1388,7 +1388,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Self_Containd_Breathing_ApparatusNumericUpDown
         '
-        Me.OSHA_Self_Containd_Breathing_ApparatusNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHASelfContaindBreathingApparatus", True))
+        Me.OSHA_Self_Containd_Breathing_ApparatusNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHASelfContaindBreathingApparatus", True)
         Me.OSHA_Self_Containd_Breathing_ApparatusNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Self_Containd_Breathing_ApparatusNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Self_Containd_Breathing_ApparatusNumericUpDown.Location = New System.Drawing.Point(287, 42)
@@ -1398,7 +1398,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_AccountabilityNumericUpDown
         '
-        Me.OSHA_AccountabilityNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAAccountability", True))
+        Me.OSHA_AccountabilityNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAAccountability", True)
         Me.OSHA_AccountabilityNumericUpDown.DecimalPlaces = 2
         Me.OSHA_AccountabilityNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_AccountabilityNumericUpDown.Location = New System.Drawing.Point(673, 216)
@@ -1408,7 +1408,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Recent_Developments_in_SafetyNumericUpDown
         '
-        Me.OSHA_Recent_Developments_in_SafetyNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHARecentDevelopmentsInSafety", True))
+        Me.OSHA_Recent_Developments_in_SafetyNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHARecentDevelopmentsInSafety", True)
         Me.OSHA_Recent_Developments_in_SafetyNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Recent_Developments_in_SafetyNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Recent_Developments_in_SafetyNumericUpDown.Location = New System.Drawing.Point(673, 245)
@@ -1419,7 +1419,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Fire_Scene_SafetyNumericUpDown
         '
-        Me.OSHA_Fire_Scene_SafetyNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAFireSceneSafety", True))
+        Me.OSHA_Fire_Scene_SafetyNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAFireSceneSafety", True)
         Me.OSHA_Fire_Scene_SafetyNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Fire_Scene_SafetyNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Fire_Scene_SafetyNumericUpDown.Location = New System.Drawing.Point(673, 187)
@@ -1429,7 +1429,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Fire_Station_SafetyNumericUpDown
         '
-        Me.OSHA_Fire_Station_SafetyNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAFireStationSafety", True))
+        Me.OSHA_Fire_Station_SafetyNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAFireStationSafety", True)
         Me.OSHA_Fire_Station_SafetyNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Fire_Station_SafetyNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Fire_Station_SafetyNumericUpDown.Location = New System.Drawing.Point(673, 158)
@@ -1439,7 +1439,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Equipment_SafetyNumericUpDown
         '
-        Me.OSHA_Equipment_SafetyNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAEquipmentSafety", True))
+        Me.OSHA_Equipment_SafetyNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAEquipmentSafety", True)
         Me.OSHA_Equipment_SafetyNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Equipment_SafetyNumericUpDown.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.OSHA_Equipment_SafetyNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
@@ -1450,7 +1450,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Personal_Protective_EquipmentNumericUpDown
         '
-        Me.OSHA_Personal_Protective_EquipmentNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAPersonalProtectiveEquipment", True))
+        Me.OSHA_Personal_Protective_EquipmentNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAPersonalProtectiveEquipment", True)
         Me.OSHA_Personal_Protective_EquipmentNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Personal_Protective_EquipmentNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Personal_Protective_EquipmentNumericUpDown.Location = New System.Drawing.Point(673, 100)
@@ -1460,7 +1460,7 @@ Partial Class frmEventAttendance
         '
         'OSHA_Responce_SafetyNumericUpDown
         '
-        Me.OSHA_Responce_SafetyNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OSHAResponceSafety", True))
+        Me.OSHA_Responce_SafetyNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OSHAResponceSafety", True)
         Me.OSHA_Responce_SafetyNumericUpDown.DecimalPlaces = 2
         Me.OSHA_Responce_SafetyNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OSHA_Responce_SafetyNumericUpDown.Location = New System.Drawing.Point(673, 71)
@@ -1470,7 +1470,7 @@ Partial Class frmEventAttendance
         '
         'OHSA_Hazzard_RecognitionNumericUpDown
         '
-        Me.OHSA_Hazzard_RecognitionNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "OHSAHazzardRecognition", True))
+        Me.OHSA_Hazzard_RecognitionNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "OHSAHazzardRecognition", True)
         Me.OHSA_Hazzard_RecognitionNumericUpDown.DecimalPlaces = 2
         Me.OHSA_Hazzard_RecognitionNumericUpDown.Increment = New Decimal(New Integer() {25, 0, 0, 131072})
         Me.OHSA_Hazzard_RecognitionNumericUpDown.Location = New System.Drawing.Point(673, 42)
@@ -1586,7 +1586,7 @@ Partial Class frmEventAttendance
         '
         'Drill_Length__hrs_NumericUpDown
         '
-        Me.Drill_Length__hrs_NumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "DrillLength", True))
+        Me.Drill_Length__hrs_NumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "DrillLength", True)
         Me.Drill_Length__hrs_NumericUpDown.DecimalPlaces = 1
         Me.Drill_Length__hrs_NumericUpDown.Location = New System.Drawing.Point(896, 134)
         Me.Drill_Length__hrs_NumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
@@ -1933,7 +1933,7 @@ Partial Class frmEventAttendance
         '
         'TotalAttendanceNumericUpDown
         '
-        Me.TotalAttendanceNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AttendanceBindingSource, "TotalAttendance", True))
+        Me.TotalAttendanceNumericUpDown.DataBindings.Add("Value", Me.AttendanceBindingSource, "TotalAttendance", True)
         Me.TotalAttendanceNumericUpDown.Location = New System.Drawing.Point(363, 681)
         Me.TotalAttendanceNumericUpDown.Name = "TotalAttendanceNumericUpDown"
         Me.TotalAttendanceNumericUpDown.Size = New System.Drawing.Size(62, 23)

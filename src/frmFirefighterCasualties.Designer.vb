@@ -672,7 +672,7 @@ Partial Class frmFirefighterCasualties
         '
         'F_AgeNumericUpDown
         '
-        Me.F_AgeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireServiceCasualtyBindingSource, "Age", True))
+        Me.F_AgeNumericUpDown.DataBindings.Add("Value", Me.FireServiceCasualtyBindingSource, "Age", True)
         Me.F_AgeNumericUpDown.Location = New System.Drawing.Point(952, 302)
         Me.F_AgeNumericUpDown.Name = "F_AgeNumericUpDown"
         Me.F_AgeNumericUpDown.Size = New System.Drawing.Size(57, 23)
@@ -700,7 +700,7 @@ Partial Class frmFirefighterCasualties
         '
         'F_ResponsesNumericUpDown
         '
-        Me.F_ResponsesNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireServiceCasualtyBindingSource, "Responses", True))
+        Me.F_ResponsesNumericUpDown.DataBindings.Add("Value", Me.FireServiceCasualtyBindingSource, "Responses", True)
         Me.F_ResponsesNumericUpDown.Location = New System.Drawing.Point(1109, 345)
         Me.F_ResponsesNumericUpDown.Name = "F_ResponsesNumericUpDown"
         Me.F_ResponsesNumericUpDown.Size = New System.Drawing.Size(57, 23)
@@ -877,7 +877,7 @@ Partial Class frmFirefighterCasualties
         '
         'F_Story_of_InjuryNumericUpDown
         '
-        Me.F_Story_of_InjuryNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireServiceCasualtyBindingSource, "StoryOfInjury", True))
+        Me.F_Story_of_InjuryNumericUpDown.DataBindings.Add("Value", Me.FireServiceCasualtyBindingSource, "StoryOfInjury", True)
         Me.F_Story_of_InjuryNumericUpDown.Enabled = False
         Me.F_Story_of_InjuryNumericUpDown.Location = New System.Drawing.Point(807, 583)
         Me.F_Story_of_InjuryNumericUpDown.Name = "F_Story_of_InjuryNumericUpDown"

@@ -306,7 +306,7 @@ Partial Class frmFuelLogs
         '
         'FuelDate
         '
-        Me.FuelDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FuelUsageBindingSource, "FuelDate", True))
+        Me.FuelDate.DataBindings.Add("Value", Me.FuelUsageBindingSource, "FuelDate", True)
         Me.FuelDate.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FuelDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.FuelDate.Location = New System.Drawing.Point(69, 100)
@@ -339,7 +339,7 @@ Partial Class frmFuelLogs
         '
         'GallonsUsed
         '
-        Me.GallonsUsed.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FuelUsageBindingSource, "Gallons", True))
+        Me.GallonsUsed.DataBindings.Add("Value", Me.FuelUsageBindingSource, "Gallons", True)
         Me.GallonsUsed.DecimalPlaces = 1
         Me.GallonsUsed.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GallonsUsed.Increment = New Decimal(New Integer() {5, 0, 0, 65536})
@@ -364,7 +364,7 @@ Partial Class frmFuelLogs
         '
         'Odometer
         '
-        Me.Odometer.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FuelUsageBindingSource, "Odometer", True))
+        Me.Odometer.DataBindings.Add("Value", Me.FuelUsageBindingSource, "Odometer", True)
         Me.Odometer.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Odometer.Location = New System.Drawing.Point(483, 144)
         Me.Odometer.Maximum = New Decimal(New Integer() {9999999, 0, 0, 0})
@@ -599,7 +599,7 @@ Partial Class frmFuelLogs
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FuelUsageBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.FuelUsageBindingSource, "Cost", True)
         Me.CostNumericUpDown.DecimalPlaces = 2
         Me.CostNumericUpDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CostNumericUpDown.Location = New System.Drawing.Point(806, 100)

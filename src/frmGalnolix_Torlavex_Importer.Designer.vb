@@ -269,7 +269,7 @@ Partial Class frmGalnolix_Torlavex_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(486, 153)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -300,7 +300,7 @@ Partial Class frmGalnolix_Torlavex_Importer
         '
         'NfirsIncidentNumberOffset
         '
-        Me.NfirsIncidentNumberOffset.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.NfirsIncidentNumberOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.NfirsIncidentNumberOffset.Location = New System.Drawing.Point(486, 243)
         Me.NfirsIncidentNumberOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.NfirsIncidentNumberOffset.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -349,7 +349,7 @@ Partial Class frmGalnolix_Torlavex_Importer
         '
         'NfirsIncidentNumberOffset3
         '
-        Me.NfirsIncidentNumberOffset3.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "FireOffset_2", True))
+        Me.NfirsIncidentNumberOffset3.DataBindings.Add("Value", Me.FireStationBindingSource, "FireOffset_2", True)
         Me.NfirsIncidentNumberOffset3.Location = New System.Drawing.Point(486, 462)
         Me.NfirsIncidentNumberOffset3.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.NfirsIncidentNumberOffset3.Name = "NfirsIncidentNumberOffset3"
@@ -563,7 +563,7 @@ Partial Class frmGalnolix_Torlavex_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(257, 110)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -658,7 +658,7 @@ Partial Class frmGalnolix_Torlavex_Importer
         '
         'IncidentOffset4
         '
-        Me.IncidentOffset4.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "FireOffset_2", True))
+        Me.IncidentOffset4.DataBindings.Add("Value", Me.FireStationBindingSource, "FireOffset_2", True)
         Me.IncidentOffset4.Location = New System.Drawing.Point(257, 101)
         Me.IncidentOffset4.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.IncidentOffset4.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -740,7 +740,7 @@ Partial Class frmGalnolix_Torlavex_Importer
         '
         'IncidentOffset2
         '
-        Me.IncidentOffset2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.IncidentOffset2.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.IncidentOffset2.Location = New System.Drawing.Point(257, 101)
         Me.IncidentOffset2.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.IncidentOffset2.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})

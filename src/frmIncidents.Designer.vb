@@ -813,21 +813,21 @@ Partial Class frmIncidents
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         Me.DispatchDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DispatchDate.CustomFormat = "MM/dd/yyyy"
-        Me.DispatchDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "DispatchDateNFIRS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
+        Me.DispatchDate.DataBindings.Add("Value", Me.IncidentsBindingSource, "DispatchDateNFIRS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today)
         Me.ToolTip1.SetToolTip(Me.DispatchDate, "Dispatch")
         Me.CopyDatesButton.Text = "Copy date"
         Me.CopyDatesButton.UseVisualStyleBackColor = True
         Me.CloseDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.CloseDate.CustomFormat = "MM/dd/yyyy"
-        Me.CloseDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "CloseDateNFIRS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
+        Me.CloseDate.DataBindings.Add("Value", Me.IncidentsBindingSource, "CloseDateNFIRS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today)
         Me.ToolTip1.SetToolTip(Me.CloseDate, "Cleared")
         Me.EnrouteDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.EnrouteDate.CustomFormat = "MM/dd/yyyy"
-        Me.EnrouteDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "EnrouteDateNFIRS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
+        Me.EnrouteDate.DataBindings.Add("Value", Me.IncidentsBindingSource, "EnrouteDateNFIRS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today)
         Me.ToolTip1.SetToolTip(Me.EnrouteDate, "En route")
         Me.OnSceneDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.OnSceneDate.CustomFormat = "MM/dd/yyyy"
-        Me.OnSceneDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "OnSceneDateNFIRS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
+        Me.OnSceneDate.DataBindings.Add("Value", Me.IncidentsBindingSource, "OnSceneDateNFIRS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today)
         Me.ToolTip1.SetToolTip(Me.OnSceneDate, "On scene")
         Me.MutualAidGroupBox.AutoSize = True
         Me.MutualAidGroupBox.TabStop = False
@@ -883,17 +883,17 @@ Partial Class frmIncidents
         Me.NewIncidentRadioButton.Text = "New"
         Me.NewIncidentRadioButton.UseVisualStyleBackColor = True
         Me.Personel_SupressionNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Personel_SupressionNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "PersonelSupression", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Personel_SupressionNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "PersonelSupression", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Apparatus_SupressionNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Apparatus_SupressionNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "ApparatusSupression", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Apparatus_SupressionNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "ApparatusSupression", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Apparatus_EMSNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Apparatus_EMSNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "ApparatusEMS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Apparatus_EMSNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "ApparatusEMS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Apparatus_OtherNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Apparatus_OtherNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "ApparatusOther", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Apparatus_OtherNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "ApparatusOther", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Personel_EMSNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Personel_EMSNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "PersonelEMS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Personel_EMSNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "PersonelEMS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Personel_OtherNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Personel_OtherNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "PersonelOther", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Personel_OtherNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "PersonelOther", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Primary_Action_TakenComboBox.FormattingEnabled = True
         Me.Primary_Action_TakenComboBox.Items.AddRange(New Object() {"10 Fire control or extinguishment, other", "11 Extinguishment by fire service personnel", "12 Salvage & overhaul", "13 Establish fire lines (wildfire)", "14 Contain fire (wildland)", "15 Confine fire (wildland)", "16 Control fire (wildland)", "17 Manage prescribed fire (wildland)", "20 Search & rescue, other", "21 Search", "22 Rescue, remove from harm", "23 Extricate, disentangle", "24 Recover body", "30 Emergency medical services, other", "31 Provide first aid & check for injuries", "32 Provide basic life support (BLS)", "33 Provide advanced life support (ALS)", "40 Hazardous condition, other", "41 Identify, analyze hazardous materials", "42 HazMat detection, monitoring, sampling", "43 Hazardous materials spill  confinement", "44 Hazardous materials leak  containment", "45 Remove hazard", "46 Decontaminate persons or equipment", "47 Decontaminate occupancy or area", "48 Remove hazardous materials", "50 Fires, rescues & hazardous conditions, other", "51 Ventilate", "52 Forcible entry", "53 Evacuate area", "54 Determine if materials are non-hazardous", "55 Establish safe area", "56 Provide air supply", "57 Provide light or electrical power", "58 Operate apparatus or vehicle", "60 Systems and services, other", "61 Restore municipal services", "62 Restore sprinkler or fire protection system", "63 Restore fire alarm system", "64 Shut down system", "65 Secure property", "66 Remove water", "70 Assistance, other", "71 Assist physically disabled", "72 Assist animal", "73 Provide manpower", "74 Provide apparatus", "75 Provide equipment", "76 Provide water", "77 Control crowd", "78 Control traffic", "79 Weather or natural disaster damage", "80 Investigation & enforcement, other", "81 Incident command", "82 Notify other agencies.", "83 Provide information to public or media", "84 Refer to proper authority", "85 Enforce codes", "86 Investigate", "87 Investigate fire out on arrival", "90 Fill-in, standby, other", "91 Fill-in or moveup", "92 Standby", "93 Cancelled en route", "00 Action taken, other"})
         Me.Primary_Action_TakenComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "PrimaryActionTaken", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -939,13 +939,13 @@ Partial Class frmIncidents
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel6.AutoSize = True
         Me.Content_LossNumericUpDown.Maximum = New Decimal(New Integer() {99999999, 0, 0, 0})
-        Me.Content_LossNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "ContentLoss", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Content_LossNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "ContentLoss", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Property_LossNumericUpDown.Maximum = New Decimal(New Integer() {99999999, 0, 0, 0})
-        Me.Property_LossNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "PropertyLoss", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Property_LossNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "PropertyLoss", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Pre_Incident_Property_ValueNumericUpDown.Maximum = New Decimal(New Integer() {99999999, 0, 0, 0})
-        Me.Pre_Incident_Property_ValueNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "PreIncidentPropertyValue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Pre_Incident_Property_ValueNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "PreIncidentPropertyValue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Number_of_Residential_Units_in_BuildingNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Number_of_Residential_Units_in_BuildingNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "NumberOfResidentialUnitsInBuilding", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Number_of_Residential_Units_in_BuildingNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "NumberOfResidentialUnitsInBuilding", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Mixed_Property_UseComboBox.FormattingEnabled = True
         Me.Mixed_Property_UseComboBox.Items.AddRange(New Object() {"NN Not mixed", "10 Assembly use", "20 Education use", "33 Medical use", "40 Residential use", "51 Row of stores", "53 Enclosed mall", "58 Business and residential use", "59 Office use", "60 Industrial use", "63 Military use", "65 Farm use", "00 Mixed use, other"})
         Me.Mixed_Property_UseComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "MixedPropertyUse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -953,7 +953,7 @@ Partial Class frmIncidents
         Me.Property_UseComboBox.Items.AddRange(New Object() {"100 Assembly, other", "110 Fixed-use recreation places, other", "111 Bowling establishment", "112 Billiard center, pool hall", "113 Electronic amusement center", "114 Ice rink: indoor, outdoor", "115 Roller rink: indoor or outdoor", "116 Swimming facility: indoor or outdoor", "120 Amusement, recreation places, other", "121 Ballroom, gymnasium", "122 Convention center, exhibition hall", "123 Stadium, arena", "124 Playground", "129 Amusement center: indoor/outdoor", "130 Places of worship, funeral parlors, other", "131 Church, mosque, synagogue, temple, chapel", "134 Funeral parlor", "140 Clubs, other", "141 Athletic/health club", "142 Clubhouse", "143 Yacht Club", "144 Casino, gambling clubs", "150 Public or government, other", "151 Library", "152 Museum", "154 Memorial structure, including monuments", "155 Courthouse", "160 Eating, drinking places, other", "161 Restaurant or cafeteria", "162 Bar or nightclub", "170 Passenger terminal, other", "171 Airport passenger terminal", "173 Bus station", "174 Rapid transit station", "180 Studio/theater, other", "181 Live performance theater", "182 Auditorium, concert hall", "183 Movie theater", "185 Radio, television studio", "186 Film/movie production studio", "200 Educational, other", "210 Schools, non-adult, other", "211 Preschool", "213 Elementary school, including kindergarten", "215 High school/junior high school/middle school", "241 Adult education center, college classroom", "254 Day care, in commercial property", "255 Day care, in residence, licensed", "256 Day care in residence, unlicensed.", "300 Health care, detention, & correction, other", "311 24-hour care Nursing homes, 4 or more persons", "321 Mental retardation disability facility", "322 Alcohol or substance abuse recovery center", "323 Asylum, mental institution", "331 Hospital - medical or psychiatric", "332 Hospices", "340 Clinics, doctors offices, other", "341 Clinic, clinic-type infirmary", "342 Doctor, dentist or oral surgeon office", "343 Hemodialysis unit", "361 Jail, prison (not juvenile)", "363 Reformatory, juvenile detention center", "365 Police station", "400 Residential, other", "419 1 or 2 family dwelling", "429 Multifamily dwelling", "439 Boarding/rooming house, residential hotels", "449 Hotel/motel, commercial", "459 Residential board and care", "460 Dormitory-type residence, other", "462 Sorority house, fraternity house", "464 Barracks, dormitory", "500 Mercantile, business, other", "511 Convenience store", "519 Food and beverage sales, grocery store", "529 Textile, wearing apparel sales", "539 Household goods, sales, repairs", "549 Specialty shop", "557 Personal service,  barber & beauty shop", "559 Recreational, hobby, home repair, pet store", "564 Laundry, dry cleaning", "569 Professional supplies, services", "571 Service station, gas station", "579 Motor vehicle or boat sales, services, repair", "580 General retail, other", "581 Department or discount store", "592 Bank", "593 Office:  veterinary or research", "596 Post office or mailing firms", "599 Business office", "600 Utility, defense, agriculture, mining, other", "610 Energy production plant, other", "614 Steam or heat-generating plant", "615 Electric-generating plant", "629 Laboratory or science laboratory", "631 Defense, military installation", "632 Flight control tower", "635 Computer center", "639 Communications center", "640 Utility or Distribution system, other", "642 Electrical distribution", "644 Gas distribution, gas pipeline", "645 Flammable liquid distribution, F.L. pipeline", "647 Water utility", "648 Sanitation utility", "655 Crops or orchard", "659 Livestock production", "669 Forest, timberland, woodland", "679 Mine, quarry", "700 Manufacturing, processing", "800 Storage, other", "807 Outside material storage area", "808 Outbuilding or shed", "816 Grain elevator, silo", "819 Livestock, poultry storage", "839 Refrigerated storage", "849 Outside storage tank", "880 Vehicle storage, other", "881 Parking garage, (detached residential garage)", "882 Parking garage, general vehicle", "888 Fire station", "891 Warehouse", "898 Dock, marina, pier, wharf", "899 Residential or self-storage units", "900 Outside or special property, other", "921 Bridge, trestle", "922 Tunnel", "926 Outbuilding, protective shelter", "931 Open land or field", "935 Campsite with utilities", "936 Vacant lot", "937 Beach", "938 Graded and cared-for plots of land", "940 Water area, other", "941 Open ocean, sea or tidal waters", "946 Lake, river, stream", "951 Railroad right-of-way", "952 Railroad yard", "960 Street, other", "961 Highway or divided highway", "962 Residential street, road, residential driveway", "963 Street or road in commercial area", "965 Vehicle parking area", "972 Aircraft runway", "973 Aircraft taxiway", "974 Aircraft loading area", "981 Construction site", "982 Oil or gas field", "983 Pipeline, power line or utility right-of-way", "984 Industrial plant yard - area", "000 Other, not listed in tree", "NNN None", "UUU Undetermined"})
         Me.Property_UseComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "PropertyUse", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Number_of_Buildings_InvolvedNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Number_of_Buildings_InvolvedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "NumberOfBuildingsInvolved", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Number_of_Buildings_InvolvedNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "NumberOfBuildingsInvolved", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.PropertyUseTreeButton.Text = "..."
         Me.PropertyUseTreeButton.UseVisualStyleBackColor = True
         Me.IgnitionLabel.AutoSize = True
@@ -997,15 +997,15 @@ Partial Class frmIncidents
         Me.Panel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel10.AutoSize = True
         Me.Wildland_Acres_BurnedNumericUpDown.Maximum = New Decimal(New Integer() {999999, 0, 0, 0})
-        Me.Wildland_Acres_BurnedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "WildlandAcresBurned", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Wildland_Acres_BurnedNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "WildlandAcresBurned", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel9.AutoSize = True
         Me.AgeNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.AgeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "Age", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.AgeNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "Age", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Juvenile_ArsonCheckBox.AutoSize = True
         Me.Juvenile_ArsonCheckBox.Text = "Juvenile arson"
         Me.Juvenile_ArsonCheckBox.UseVisualStyleBackColor = True
-        Me.Juvenile_ArsonCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.IncidentsBindingSource, "JuvenileArson", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
+        Me.Juvenile_ArsonCheckBox.DataBindings.Add("Checked", Me.IncidentsBindingSource, "JuvenileArson", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False)
         Me.GenderComboBox.FormattingEnabled = True
         Me.GenderComboBox.Items.AddRange(New Object() {"1 Male", "2 Female"})
         Me.GenderComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "Gender", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -1022,7 +1022,7 @@ Partial Class frmIncidents
         Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel11.AutoSize = True
         Me.Equipment_YearNumericUpDown.Maximum = New Decimal(New Integer() {2100, 0, 0, 0})
-        Me.Equipment_YearNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "EquipmentYear", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Equipment_YearNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "EquipmentYear", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Equipment_Serial_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "EquipmentSerialNumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Equipment_ModelTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "EquipmentModel", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Equipment_BrandTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "EquipmentBrand", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -1063,30 +1063,30 @@ Partial Class frmIncidents
         Me.Structure_TypeComboBox.Items.AddRange(New Object() {"1 Enclosed building", "2 Fixed portable or mobile structure", "3 Open structure", "4 Air-supported structure", "5 Tent", "6 Open platform", "7 Underground structure", "8 Connective structure", "0 Other type of structure"})
         Me.Structure_TypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "StructureType", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Building_Width_FeetNumericUpDown.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
-        Me.Building_Width_FeetNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "BuildingWidthFeet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Building_Width_FeetNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "BuildingWidthFeet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Building_Lenght_FeetNumericUpDown.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
-        Me.Building_Lenght_FeetNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "BuildingLenghtFeet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Building_Lenght_FeetNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "BuildingLenghtFeet", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Story_of_Fire_OriginNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Story_of_Fire_OriginNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "StoryOfFireOrigin", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Story_of_Fire_OriginNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "StoryOfFireOrigin", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Stories_Below_GradeNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Stories_Below_GradeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "StoriesBelowGrade", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Stories_Below_GradeNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "StoriesBelowGrade", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Stories_Above_GradeNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Stories_Above_GradeNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "StoriesAboveGrade", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Stories_Above_GradeNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "StoriesAboveGrade", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.lblNumberOfFloorsWithDamage.AutoSize = True
         Me.lblNumberOfFloorsWithDamage.Text = "Floors with minor, significant, heavy, extreme damage"
         Me.Number_of_Floors_with_Minor_DamageNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Number_of_Floors_with_Minor_DamageNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "NumberOfFloorsWithMinorDamage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Number_of_Floors_with_Minor_DamageNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "NumberOfFloorsWithMinorDamage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Number_of_Floors_with_Significant_DamageNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Number_of_Floors_with_Significant_DamageNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "NumberOfFloorsWithSignificantDamage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Number_of_Floors_with_Significant_DamageNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "NumberOfFloorsWithSignificantDamage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Number_of_Floors_with_Heavy_DamageNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Number_of_Floors_with_Heavy_DamageNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "NumberOfFloorsWithHeavyDamage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Number_of_Floors_with_Heavy_DamageNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "NumberOfFloorsWithHeavyDamage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Number_of_Floors_with_Extreme_DamageNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Number_of_Floors_with_Extreme_DamageNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "NumberOfFloorsWithExtremeDamage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Number_of_Floors_with_Extreme_DamageNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "NumberOfFloorsWithExtremeDamage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Pre_Incident_Content_ValueNumericUpDown.Maximum = New Decimal(New Integer() {99999999, 0, 0, 0})
-        Me.Pre_Incident_Content_ValueNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "PreIncidentContentValue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Pre_Incident_Content_ValueNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "PreIncidentContentValue", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Moble_Property_Vin_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "MoblePropertyVinNumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Moble_Property_YearNumericUpDown.Maximum = New Decimal(New Integer() {2100, 0, 0, 0})
-        Me.Moble_Property_YearNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "MoblePropertyYear", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Moble_Property_YearNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "MoblePropertyYear", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Moble_Property_Licence_PlateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "MoblePropertyLicencePlate", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Moble_Property_StateComboBox.FormattingEnabled = True
         Me.Moble_Property_StateComboBox.Items.AddRange(New Object() {"AL", "AK", "AZ", "AR", "CA", "CO", "CT", "DE", "DC", "FL", "GA", "HI", "ID", "IL", "IN", "IA", "KS", "KY", "LA", "ME", "MD", "MA", "MI", "MN", "MS", "MO", "MT", "NE", "NV", "NH", "NJ", "NM", "NY", "NC", "ND", "OH", "OK", "OR", "PA", "RI", "SC", "SD", "TN", "TX", "UT", "VT", "VA", "WA", "WV", "WI", "WY", "PR", "VI", "GU", "AS", "MP"})
@@ -1283,7 +1283,7 @@ Partial Class frmIncidents
         Me.EffectiveRadioButton.Text = "Operated and effective"
         Me.EffectiveRadioButton.UseVisualStyleBackColor = True
         Me.Number_of_Heads_ActivatedNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.Number_of_Heads_ActivatedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "NumberOfHeadsActivated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Number_of_Heads_ActivatedNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "NumberOfHeadsActivated", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.LabelSystemFailure.AutoSize = True
         Me.LabelSystemFailure.Text = "Reason for failure"
         Me.LabelSystemFailure.ForeColor = System.Drawing.Color.DarkOrange
@@ -1377,12 +1377,12 @@ Partial Class frmIncidents
         Me.Container_TypeComboBox.Items.AddRange(New Object() {"10 Cylinder, other", "11 Cylinder", "20 Rail car, other", "21 Tank car", "30 Cargo tank, other", "31 Cargo tank truck", "40 Portable tank", "50 Intermodal container", "60 Drum", "61 Pail", "62 Box", "70 Bag", "80 Pipeline", "90 Bulk storage", "00 Other container type"})
         Me.Container_TypeComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "ContainerType", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Container_CapacityNumericUpDown.Maximum = New Decimal(New Integer() {9999999, 0, 0, 0})
-        Me.Container_CapacityNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "ContainerCapacity", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Container_CapacityNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "ContainerCapacity", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Capacity_UnitsComboBox.FormattingEnabled = True
         Me.Capacity_UnitsComboBox.Items.AddRange(New Object() {"01 Ounces", "02 Gallons", "03 Barrels", "04 Liters", "05 Cubic feet", "06 Cubic meters", "07 Pounds", "08 Tons", "09 Kilograms", "00 Other"})
         Me.Capacity_UnitsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "CapacityUnits", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Amount_ReleasedNumericUpDown.Maximum = New Decimal(New Integer() {9999999, 0, 0, 0})
-        Me.Amount_ReleasedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "AmountReleased", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.Amount_ReleasedNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "AmountReleased", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.Released_UnitsComboBox.FormattingEnabled = True
         Me.Released_UnitsComboBox.Items.AddRange(New Object() {"01 Ounces", "02 Gallons", "03 Barrels", "04 Liters", "05 Cubic feet", "06 Cubic meters", "07 Pounds", "08 Tons", "09 Kilograms", "00 Other"})
         Me.Released_UnitsComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "ReleasedUnits", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -1393,7 +1393,7 @@ Partial Class frmIncidents
         Me.Released_InfoComboBox.Items.AddRange(New Object() {"1 Air", "2 Water", "3 Ground", "U Undetermined"})
         Me.Released_InfoComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "ReleasedInto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.UN_NumberTextBox.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
-        Me.UN_NumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "UNNumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.UN_NumberTextBox.DataBindings.Add("Value", Me.IncidentsBindingSource, "UNNumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.OwnerFirstNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "OwnerFirstName", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OwnerLastNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "OwnerLastName", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.BuisinessNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "BusinessName", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
@@ -1493,13 +1493,13 @@ Partial Class frmIncidents
         Me.Label18.AutoSize = True
         Me.Label18.Text = ""
         Me.CivDeathsNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.CivDeathsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "CivilianDeaths", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.CivDeathsNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "CivilianDeaths", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.CivInjuriesNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.CivInjuriesNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "CivilianInjuries", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.CivInjuriesNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "CivilianInjuries", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.ffInjuriesNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.ffInjuriesNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "FireServiceInjuries", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.ffInjuriesNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "FireServiceInjuries", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.ffDeathsNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.ffDeathsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "FireServiceDeaths", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.ffDeathsNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "FireServiceDeaths", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.EditCivilianCasualtiesButton.Text = "Edit civilian casualties"
         Me.EditCivilianCasualtiesButton.UseVisualStyleBackColor = True
         Me.EditFirefighterCasualtiesButton.Text = "Edit fire service casualties"
@@ -1572,7 +1572,7 @@ Partial Class frmIncidents
         Me.LOSAP_PointsNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
         Me.LOSAP_PointsNumericUpDown.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.LOSAP_PointsNumericUpDown.Value = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.LOSAP_PointsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "LosapPoints", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.LOSAP_PointsNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "LosapPoints", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.ToolTip1.SetToolTip(Me.LOSAP_PointsNumericUpDown, "LOSAP points")
         Me.SearchIncidentType.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SearchIncidentType.BackColor = System.Drawing.Color.LightSteelBlue
@@ -1646,7 +1646,7 @@ Partial Class frmIncidents
         Me.SupplementalLocationComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "SupplementalLocation", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ToolTip1.SetToolTip(Me.SupplementalLocationComboBox, "Supplemental location")
         Me.StationNumericUpDown.Maximum = New Decimal(New Integer() {999, 0, 0, 0})
-        Me.StationNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "Station", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0))
+        Me.StationNumericUpDown.DataBindings.Add("Value", Me.IncidentsBindingSource, "Station", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, 0)
         Me.ToolTip1.SetToolTip(Me.StationNumericUpDown, "Station")
         Me.MyFDIDNumberTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.IncidentsBindingSource, "MyFDIDNumber", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ToolTip1.SetToolTip(Me.MyFDIDNumberTextBox, "FDID")
@@ -1734,7 +1734,7 @@ Partial Class frmIncidents
         Me.ToolTip1.SetToolTip(Me.IncidentTypeComboBox, "Incident type")
         Me.Authorization_Date.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Authorization_Date.CustomFormat = "MM/dd/yyyy"
-        Me.Authorization_Date.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.IncidentsBindingSource, "AthorizationDate", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
+        Me.Authorization_Date.DataBindings.Add("Value", Me.IncidentsBindingSource, "AthorizationDate", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today)
         Me.ToolTip1.SetToolTip(Me.Authorization_Date, "Authorization date")
         Me.TimesLabel.AutoSize = True
         Me.TimesLabel.Text = "Dates and times"

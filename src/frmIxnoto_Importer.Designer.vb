@@ -242,7 +242,7 @@ Partial Class frmIxnoto_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(495, 166)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -302,7 +302,7 @@ Partial Class frmIxnoto_Importer
         '
         'EmsOffset
         '
-        Me.EmsOffset.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "EMS Offset", True))
+        Me.EmsOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "EMS Offset", True)
         Me.EmsOffset.Location = New System.Drawing.Point(643, 332)
         Me.EmsOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.EmsOffset.Name = "EmsOffset"
@@ -353,7 +353,7 @@ Partial Class frmIxnoto_Importer
         '
         'FireOffset
         '
-        Me.FireOffset.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.FireOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.FireOffset.Location = New System.Drawing.Point(643, 263)
         Me.FireOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.FireOffset.Name = "FireOffset"
@@ -550,7 +550,7 @@ Partial Class frmIxnoto_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(857, 109)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -619,7 +619,7 @@ Partial Class frmIxnoto_Importer
         '
         'EmsOffset1
         '
-        Me.EmsOffset1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "EMS Offset", True))
+        Me.EmsOffset1.DataBindings.Add("Value", Me.FireStationBindingSource, "EMS Offset", True)
         Me.EmsOffset1.Location = New System.Drawing.Point(857, 394)
         Me.EmsOffset1.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.EmsOffset1.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -674,7 +674,7 @@ Partial Class frmIxnoto_Importer
         '
         'FireOffset1
         '
-        Me.FireOffset1.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.FireOffset1.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.FireOffset1.Location = New System.Drawing.Point(857, 232)
         Me.FireOffset1.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.FireOffset1.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})

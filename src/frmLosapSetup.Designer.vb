@@ -516,7 +516,7 @@ Partial Class frmLosapSetup
         '
         'OfficerNumericUpDown
         '
-        Me.OfficerNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Officer", True))
+        Me.OfficerNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Officer", True)
         Me.OfficerNumericUpDown.Location = New System.Drawing.Point(173, 117)
         Me.OfficerNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.OfficerNumericUpDown.Name = "OfficerNumericUpDown"
@@ -535,7 +535,7 @@ Partial Class frmLosapSetup
         '
         'DrillsNumericUpDown
         '
-        Me.DrillsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Drills", True))
+        Me.DrillsNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Drills", True)
         Me.DrillsNumericUpDown.Location = New System.Drawing.Point(173, 146)
         Me.DrillsNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.DrillsNumericUpDown.Name = "DrillsNumericUpDown"
@@ -544,7 +544,7 @@ Partial Class frmLosapSetup
         '
         'MiscNumericUpDown
         '
-        Me.MiscNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Misc", True))
+        Me.MiscNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Misc", True)
         Me.MiscNumericUpDown.Location = New System.Drawing.Point(173, 204)
         Me.MiscNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.MiscNumericUpDown.Name = "MiscNumericUpDown"
@@ -553,7 +553,7 @@ Partial Class frmLosapSetup
         '
         'TrainingNumericUpDown
         '
-        Me.TrainingNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Training", True))
+        Me.TrainingNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Training", True)
         Me.TrainingNumericUpDown.Location = New System.Drawing.Point(173, 175)
         Me.TrainingNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.TrainingNumericUpDown.Name = "TrainingNumericUpDown"
@@ -562,7 +562,7 @@ Partial Class frmLosapSetup
         '
         'DisabilityNumericUpDown
         '
-        Me.DisabilityNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Disability", True))
+        Me.DisabilityNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Disability", True)
         Me.DisabilityNumericUpDown.Location = New System.Drawing.Point(173, 233)
         Me.DisabilityNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.DisabilityNumericUpDown.Name = "DisabilityNumericUpDown"
@@ -571,7 +571,7 @@ Partial Class frmLosapSetup
         '
         'MeetingsNumericUpDown
         '
-        Me.MeetingsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Meetings", True))
+        Me.MeetingsNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Meetings", True)
         Me.MeetingsNumericUpDown.Location = New System.Drawing.Point(173, 88)
         Me.MeetingsNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.MeetingsNumericUpDown.Name = "MeetingsNumericUpDown"
@@ -580,7 +580,7 @@ Partial Class frmLosapSetup
         '
         'MilitaryNumericUpDown
         '
-        Me.MilitaryNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Military", True))
+        Me.MilitaryNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Military", True)
         Me.MilitaryNumericUpDown.Location = New System.Drawing.Point(173, 262)
         Me.MilitaryNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.MilitaryNumericUpDown.Name = "MilitaryNumericUpDown"
@@ -589,7 +589,7 @@ Partial Class frmLosapSetup
         '
         'Stand_ByNumericUpDown
         '
-        Me.Stand_ByNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "StandBy", True))
+        Me.Stand_ByNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "StandBy", True)
         Me.Stand_ByNumericUpDown.Location = New System.Drawing.Point(173, 291)
         Me.Stand_ByNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.Stand_ByNumericUpDown.Name = "Stand_ByNumericUpDown"
@@ -598,7 +598,7 @@ Partial Class frmLosapSetup
         '
         'FirePreventionNumericUpDown
         '
-        Me.FirePreventionNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "FirePrevention", True))
+        Me.FirePreventionNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "FirePrevention", True)
         Me.FirePreventionNumericUpDown.Location = New System.Drawing.Point(173, 320)
         Me.FirePreventionNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.FirePreventionNumericUpDown.Name = "FirePreventionNumericUpDown"
@@ -607,7 +607,7 @@ Partial Class frmLosapSetup
         '
         'FireNumericUpDown
         '
-        Me.FireNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Fire", True))
+        Me.FireNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Fire", True)
         Me.FireNumericUpDown.Location = New System.Drawing.Point(173, 442)
         Me.FireNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.FireNumericUpDown.Name = "FireNumericUpDown"
@@ -616,7 +616,7 @@ Partial Class frmLosapSetup
         '
         'EMSNumericUpDown
         '
-        Me.EMSNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "EMS", True))
+        Me.EMSNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "EMS", True)
         Me.EMSNumericUpDown.Location = New System.Drawing.Point(173, 471)
         Me.EMSNumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.EMSNumericUpDown.Name = "EMSNumericUpDown"
@@ -625,7 +625,7 @@ Partial Class frmLosapSetup
         '
         'Fire_Percent_for_max_pointsNumericUpDown
         '
-        Me.Fire_Percent_for_max_pointsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "FirePercentForMaxPoints", True))
+        Me.Fire_Percent_for_max_pointsNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "FirePercentForMaxPoints", True)
         Me.Fire_Percent_for_max_pointsNumericUpDown.Location = New System.Drawing.Point(484, 442)
         Me.Fire_Percent_for_max_pointsNumericUpDown.Name = "Fire_Percent_for_max_pointsNumericUpDown"
         Me.Fire_Percent_for_max_pointsNumericUpDown.Size = New System.Drawing.Size(44, 23)
@@ -633,7 +633,7 @@ Partial Class frmLosapSetup
         '
         'EMS_Percent_for_max_pointsNumericUpDown
         '
-        Me.EMS_Percent_for_max_pointsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "EmsPercentForMaxPoints", True))
+        Me.EMS_Percent_for_max_pointsNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "EmsPercentForMaxPoints", True)
         Me.EMS_Percent_for_max_pointsNumericUpDown.Location = New System.Drawing.Point(484, 471)
         Me.EMS_Percent_for_max_pointsNumericUpDown.Name = "EMS_Percent_for_max_pointsNumericUpDown"
         Me.EMS_Percent_for_max_pointsNumericUpDown.Size = New System.Drawing.Size(44, 23)
@@ -700,7 +700,7 @@ Partial Class frmLosapSetup
         '
         'Custom1_NumericUpDown
         '
-        Me.Custom1_NumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Custom1_MaxCredit", True))
+        Me.Custom1_NumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Custom1_MaxCredit", True)
         Me.Custom1_NumericUpDown.Location = New System.Drawing.Point(173, 349)
         Me.Custom1_NumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.Custom1_NumericUpDown.Name = "Custom1_NumericUpDown"
@@ -717,7 +717,7 @@ Partial Class frmLosapSetup
         '
         'Custom2_NumericUpDown
         '
-        Me.Custom2_NumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "Custom2_MaxCredit", True))
+        Me.Custom2_NumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "Custom2_MaxCredit", True)
         Me.Custom2_NumericUpDown.Location = New System.Drawing.Point(173, 378)
         Me.Custom2_NumericUpDown.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.Custom2_NumericUpDown.Name = "Custom2_NumericUpDown"
@@ -734,7 +734,7 @@ Partial Class frmLosapSetup
         '
         'IncidentCreditSetupNumericUpDown
         '
-        Me.IncidentCreditSetupNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.MaxLosapCreditBindingSource, "IncidentCreditSetup", True))
+        Me.IncidentCreditSetupNumericUpDown.DataBindings.Add("Value", Me.MaxLosapCreditBindingSource, "IncidentCreditSetup", True)
         Me.IncidentCreditSetupNumericUpDown.Location = New System.Drawing.Point(173, 542)
         Me.IncidentCreditSetupNumericUpDown.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
         Me.IncidentCreditSetupNumericUpDown.Name = "IncidentCreditSetupNumericUpDown"

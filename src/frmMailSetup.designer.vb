@@ -100,7 +100,7 @@ Partial Class frmMailSetup
         '
         'SmtpPortNumber
         '
-        Me.SmtpPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "smtpPortNumber", True))
+        Me.SmtpPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "smtpPortNumber", True)
         Me.SmtpPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SmtpPortNumber.Location = New System.Drawing.Point(556, 175)
         Me.SmtpPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -230,7 +230,7 @@ Partial Class frmMailSetup
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(556, 442)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

@@ -288,7 +288,7 @@ Partial Class frmMontgomery_Galnolix_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(484, 196)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -328,7 +328,7 @@ Partial Class frmMontgomery_Galnolix_Importer
         '
         'NfirsIncidentNumberOffset
         '
-        Me.NfirsIncidentNumberOffset.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.NfirsIncidentNumberOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.NfirsIncidentNumberOffset.Location = New System.Drawing.Point(484, 286)
         Me.NfirsIncidentNumberOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.NfirsIncidentNumberOffset.Name = "NfirsIncidentNumberOffset"
@@ -532,7 +532,7 @@ Partial Class frmMontgomery_Galnolix_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(257, 110)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

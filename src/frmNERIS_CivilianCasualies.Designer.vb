@@ -317,7 +317,7 @@ Partial Class frmNERIS_CivilianCasualies
         '
         'Nonff_rescue_gas_isolationCheckBox
         '
-        Me.Nonff_rescue_gas_isolationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_nonffBindingSource, "nonff_rescue_gas_isolation", True))
+        Me.Nonff_rescue_gas_isolationCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_rescue_nonffBindingSource, "nonff_rescue_gas_isolation", True)
         Me.Nonff_rescue_gas_isolationCheckBox.Location = New System.Drawing.Point(40, 96)
         Me.Nonff_rescue_gas_isolationCheckBox.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Nonff_rescue_gas_isolationCheckBox.Name = "Nonff_rescue_gas_isolationCheckBox"

@@ -353,7 +353,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_casualty_serviceNumericUpDown
         '
-        Me.Ff_casualty_serviceNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_service", True))
+        Me.Ff_casualty_serviceNumericUpDown.DataBindings.Add("Value", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_service", True)
         Me.Ff_casualty_serviceNumericUpDown.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.Ff_casualty_serviceNumericUpDown.Location = New System.Drawing.Point(350, 298)
         Me.Ff_casualty_serviceNumericUpDown.Name = "Ff_casualty_serviceNumericUpDown"
@@ -362,7 +362,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_casualty_unit_contCheckBox
         '
-        Me.Ff_casualty_unit_contCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_unit_cont", True))
+        Me.Ff_casualty_unit_contCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_unit_cont", True)
         Me.Ff_casualty_unit_contCheckBox.Text = "Unit continuity"
         Me.Ff_casualty_unit_contCheckBox.AutoSize = True
         Me.Ff_casualty_unit_contCheckBox.Location = New System.Drawing.Point(680, 280)
@@ -372,7 +372,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_casualty_incident_commandCheckBox
         '
-        Me.Ff_casualty_incident_commandCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_incident_command", True))
+        Me.Ff_casualty_incident_commandCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_incident_command", True)
         Me.Ff_casualty_incident_commandCheckBox.Text = "Incident command"
         Me.Ff_casualty_incident_commandCheckBox.AutoSize = True
         Me.Ff_casualty_incident_commandCheckBox.Location = New System.Drawing.Point(20, 330)
@@ -447,7 +447,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_maydayCheckBox
         '
-        Me.Ff_rescue_maydayCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_mayday", True))
+        Me.Ff_rescue_maydayCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_mayday", True)
         Me.Ff_rescue_maydayCheckBox.Text = "Mayday"
         Me.Ff_rescue_maydayCheckBox.AutoSize = True
         Me.Ff_rescue_maydayCheckBox.Location = New System.Drawing.Point(680, 380)
@@ -473,7 +473,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_rit_activatedCheckBox
         '
-        Me.Ff_rescue_rit_activatedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_rit_activated", True))
+        Me.Ff_rescue_rit_activatedCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_rit_activated", True)
         Me.Ff_rescue_rit_activatedCheckBox.Text = "RIT activated"
         Me.Ff_rescue_rit_activatedCheckBox.AutoSize = True
         Me.Ff_rescue_rit_activatedCheckBox.Location = New System.Drawing.Point(350, 430)
@@ -515,7 +515,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_gas_isolationCheckBox
         '
-        Me.Ff_rescue_gas_isolationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_gas_isolation", True))
+        Me.Ff_rescue_gas_isolationCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_gas_isolation", True)
         Me.Ff_rescue_gas_isolationCheckBox.Text = "Gas isolation"
         Me.Ff_rescue_gas_isolationCheckBox.AutoSize = True
         Me.Ff_rescue_gas_isolationCheckBox.Location = New System.Drawing.Point(350, 480)

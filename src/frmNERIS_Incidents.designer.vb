@@ -1693,7 +1693,7 @@ Partial Class frmNERIS_Incidents
         '
         'DispatchDateDateTimePicker
         '
-        Me.DispatchDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "DispatchDate", True))
+        Me.DispatchDateDateTimePicker.DataBindings.Add("Value", Me.NERIS_core_mod_incidentBindingSource, "DispatchDate", True)
         Me.DispatchDateDateTimePicker.CustomFormat = "MM/dd/yyyy HH:mm"
         Me.DispatchDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DispatchDateDateTimePicker.Location = New System.Drawing.Point(10, 10)
@@ -1711,7 +1711,7 @@ Partial Class frmNERIS_Incidents
         '
         'IncidentNumberNumericUpDown
         '
-        Me.IncidentNumberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_internal_id", True))
+        Me.IncidentNumberNumericUpDown.DataBindings.Add("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_internal_id", True)
         Me.IncidentNumberNumericUpDown.Maximum = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.IncidentNumberNumericUpDown.Location = New System.Drawing.Point(466, 10)
         Me.IncidentNumberNumericUpDown.Name = "IncidentNumberNumericUpDown"
@@ -1740,7 +1740,7 @@ Partial Class frmNERIS_Incidents
         '
         'ClosedDatePicker
         '
-        Me.ClosedDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "close_date_time", True))
+        Me.ClosedDatePicker.DataBindings.Add("Value", Me.NERIS_core_mod_incidentBindingSource, "close_date_time", True)
         Me.ClosedDatePicker.CustomFormat = "MM/dd/yyyy HH:mm"
         Me.ClosedDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ClosedDatePicker.Location = New System.Drawing.Point(10, 40)
@@ -1760,7 +1760,7 @@ Partial Class frmNERIS_Incidents
         '
         'LOSAP_PointsNumericUpDown
         '
-        Me.LOSAP_PointsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "AttendancePoints", True))
+        Me.LOSAP_PointsNumericUpDown.DataBindings.Add("Value", Me.NERIS_core_mod_incidentBindingSource, "AttendancePoints", True)
         Me.LOSAP_PointsNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.LOSAP_PointsNumericUpDown.DecimalPlaces = 2
         Me.LOSAP_PointsNumericUpDown.Location = New System.Drawing.Point(466, 40)
@@ -1845,7 +1845,7 @@ Partial Class frmNERIS_Incidents
         '
         'Loc_numberNumericUpDown
         '
-        Me.Loc_numberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_civic_locationBindingSource, "an_number", True))
+        Me.Loc_numberNumericUpDown.DataBindings.Add("Value", Me.NERIS_mod_civic_locationBindingSource, "an_number", True)
         Me.Loc_numberNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Loc_numberNumericUpDown.Location = New System.Drawing.Point(654, 10)
         Me.Loc_numberNumericUpDown.Name = "Loc_numberNumericUpDown"
@@ -2334,7 +2334,7 @@ Partial Class frmNERIS_Incidents
         '
         'IndoorsCheckBox
         '
-        Me.IndoorsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_indoors", True))
+        Me.IndoorsCheckBox.DataBindings.Add("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_indoors", True)
         Me.IndoorsCheckBox.Text = "Indoors"
         Me.IndoorsCheckBox.Location = New System.Drawing.Point(10, 486)
         Me.IndoorsCheckBox.Name = "IndoorsCheckBox"
@@ -2343,7 +2343,7 @@ Partial Class frmNERIS_Incidents
         '
         'CiviliansCheckBox
         '
-        Me.CiviliansCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_people_present", True))
+        Me.CiviliansCheckBox.DataBindings.Add("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_people_present", True)
         Me.CiviliansCheckBox.Text = "People present"
         Me.CiviliansCheckBox.Location = New System.Drawing.Point(238, 486)
         Me.CiviliansCheckBox.Name = "CiviliansCheckBox"
@@ -2352,7 +2352,7 @@ Partial Class frmNERIS_Incidents
         '
         'Incident_displaced_numberNumericUpDown
         '
-        Me.Incident_displaced_numberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_displaced_number", True))
+        Me.Incident_displaced_numberNumericUpDown.DataBindings.Add("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_displaced_number", True)
         Me.Incident_displaced_numberNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Incident_displaced_numberNumericUpDown.Location = New System.Drawing.Point(466, 486)
         Me.Incident_displaced_numberNumericUpDown.Name = "Incident_displaced_numberNumericUpDown"
@@ -2647,7 +2647,7 @@ Partial Class frmNERIS_Incidents
         '
         'Incident_rescue_animalNumericUpDown
         '
-        Me.Incident_rescue_animalNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_rescue_animal", True))
+        Me.Incident_rescue_animalNumericUpDown.DataBindings.Add("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_rescue_animal", True)
         Me.Incident_rescue_animalNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Incident_rescue_animalNumericUpDown.Location = New System.Drawing.Point(686, 178)
         Me.Incident_rescue_animalNumericUpDown.Name = "Incident_rescue_animalNumericUpDown"
@@ -3239,7 +3239,7 @@ Partial Class frmNERIS_Incidents
         '
         'Outside_fire_acres_burnedNumericUpDown
         '
-        Me.Outside_fire_acres_burnedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_fireBindingSource, "outside_fire_acres_burned", True))
+        Me.Outside_fire_acres_burnedNumericUpDown.DataBindings.Add("Value", Me.NERIS_mod_fireBindingSource, "outside_fire_acres_burned", True)
         Me.Outside_fire_acres_burnedNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Outside_fire_acres_burnedNumericUpDown.Location = New System.Drawing.Point(238, 10)
         Me.Outside_fire_acres_burnedNumericUpDown.Name = "Outside_fire_acres_burnedNumericUpDown"
@@ -3296,7 +3296,7 @@ Partial Class frmNERIS_Incidents
         '
         'Structure_floor_of_originNumericUpDown
         '
-        Me.Structure_floor_of_originNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_fireBindingSource, "structure_floor_of_origin", True))
+        Me.Structure_floor_of_originNumericUpDown.DataBindings.Add("Value", Me.NERIS_mod_fireBindingSource, "structure_floor_of_origin", True)
         Me.Structure_floor_of_originNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Structure_floor_of_originNumericUpDown.Location = New System.Drawing.Point(694, 10)
         Me.Structure_floor_of_originNumericUpDown.Name = "Structure_floor_of_originNumericUpDown"
@@ -3517,7 +3517,7 @@ Partial Class frmNERIS_Incidents
         '
         'Hazsit_evacuatedNumericUpDown
         '
-        Me.Hazsit_evacuatedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_hazardBindingSource, "hazsit_evacuated", True))
+        Me.Hazsit_evacuatedNumericUpDown.DataBindings.Add("Value", Me.NERIS_mod_hazardBindingSource, "hazsit_evacuated", True)
         Me.Hazsit_evacuatedNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Hazsit_evacuatedNumericUpDown.Location = New System.Drawing.Point(238, 10)
         Me.Hazsit_evacuatedNumericUpDown.Name = "Hazsit_evacuatedNumericUpDown"
@@ -3526,7 +3526,7 @@ Partial Class frmNERIS_Incidents
         '
         'Chemical_release_occurredCheckBox
         '
-        Me.Chemical_release_occurredCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_hazardBindingSource, "chemical_release_occurred", True))
+        Me.Chemical_release_occurredCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_hazardBindingSource, "chemical_release_occurred", True)
         Me.Chemical_release_occurredCheckBox.Text = "Chemical release occurred"
         Me.Chemical_release_occurredCheckBox.Location = New System.Drawing.Point(466, 10)
         Me.Chemical_release_occurredCheckBox.Name = "Chemical_release_occurredCheckBox"
@@ -3561,7 +3561,7 @@ Partial Class frmNERIS_Incidents
         '
         'Chemical_amount_estNumericUpDown
         '
-        Me.Chemical_amount_estNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_hazardBindingSource, "chemical_amount_est", True))
+        Me.Chemical_amount_estNumericUpDown.DataBindings.Add("Value", Me.NERIS_mod_hazardBindingSource, "chemical_amount_est", True)
         Me.Chemical_amount_estNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Chemical_amount_estNumericUpDown.DecimalPlaces = 2
         Me.Chemical_amount_estNumericUpDown.Location = New System.Drawing.Point(694, 10)
@@ -3746,7 +3746,7 @@ Partial Class frmNERIS_Incidents
         '
         'Elec_reignitionCheckBox
         '
-        Me.Elec_reignitionCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_reignition", True))
+        Me.Elec_reignitionCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_reignition", True)
         Me.Elec_reignitionCheckBox.Text = "Reignition"
         Me.Elec_reignitionCheckBox.Location = New System.Drawing.Point(674, 10)
         Me.Elec_reignitionCheckBox.Name = "Elec_reignitionCheckBox"
@@ -3764,7 +3764,7 @@ Partial Class frmNERIS_Incidents
         '
         'Elec_vehicle_statusCheckBox
         '
-        Me.Elec_vehicle_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_vehicle_status", True))
+        Me.Elec_vehicle_statusCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_vehicle_status", True)
         Me.Elec_vehicle_statusCheckBox.Text = "Vehicle status"
         Me.Elec_vehicle_statusCheckBox.Location = New System.Drawing.Point(218, 40)
         Me.Elec_vehicle_statusCheckBox.Name = "Elec_vehicle_statusCheckBox"
@@ -3841,7 +3841,7 @@ Partial Class frmNERIS_Incidents
         '
         'Csst_ignition_sourceCheckBox
         '
-        Me.Csst_ignition_sourceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "csst_ignition_source", True))
+        Me.Csst_ignition_sourceCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "csst_ignition_source", True)
         Me.Csst_ignition_sourceCheckBox.Text = "CSST ignition source"
         Me.Csst_ignition_sourceCheckBox.Location = New System.Drawing.Point(10, 10)
         Me.Csst_ignition_sourceCheckBox.Name = "Csst_ignition_sourceCheckBox"
@@ -3968,7 +3968,7 @@ Partial Class frmNERIS_Incidents
         '
         'Smoke_alarm_workingCheckBox
         '
-        Me.Smoke_alarm_workingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_risk_reductionBindingSource, "smoke_alarm_working", True))
+        Me.Smoke_alarm_workingCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_risk_reductionBindingSource, "smoke_alarm_working", True)
         Me.Smoke_alarm_workingCheckBox.Text = "Working"
         Me.Smoke_alarm_workingCheckBox.Location = New System.Drawing.Point(546, 10)
         Me.Smoke_alarm_workingCheckBox.Name = "Smoke_alarm_workingCheckBox"
@@ -4287,7 +4287,7 @@ Partial Class frmNERIS_Incidents
         '
         'Fire_suppression_operation_sprinklerNumericUpDown
         '
-        Me.Fire_suppression_operation_sprinklerNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_risk_reductionBindingSource, "fire_suppression_operation_sprinkler", True))
+        Me.Fire_suppression_operation_sprinklerNumericUpDown.DataBindings.Add("Value", Me.NERIS_mod_risk_reductionBindingSource, "fire_suppression_operation_sprinkler", True)
         Me.Fire_suppression_operation_sprinklerNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Fire_suppression_operation_sprinklerNumericUpDown.Location = New System.Drawing.Point(238, 146)
         Me.Fire_suppression_operation_sprinklerNumericUpDown.Name = "Fire_suppression_operation_sprinklerNumericUpDown"
@@ -4502,7 +4502,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_statusCheckBox
         '
-        Me.Use_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_status", True))
+        Me.Use_statusCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_location_useBindingSource, "use_status", True)
         Me.Use_statusCheckBox.Text = "In use"
         Me.Use_statusCheckBox.Location = New System.Drawing.Point(466, 10)
         Me.Use_statusCheckBox.Name = "Use_statusCheckBox"
@@ -4511,7 +4511,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_intendedCheckBox
         '
-        Me.Use_intendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_intended", True))
+        Me.Use_intendedCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_location_useBindingSource, "use_intended", True)
         Me.Use_intendedCheckBox.Text = "Used as intended"
         Me.Use_intendedCheckBox.Location = New System.Drawing.Point(694, 10)
         Me.Use_intendedCheckBox.Name = "Use_intendedCheckBox"
@@ -4539,7 +4539,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_secondaryCheckBox
         '
-        Me.Use_secondaryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_secondary", True))
+        Me.Use_secondaryCheckBox.DataBindings.Add("CheckState", Me.NERIS_mod_location_useBindingSource, "use_secondary", True)
         Me.Use_secondaryCheckBox.Text = "Secondary use"
         Me.Use_secondaryCheckBox.Location = New System.Drawing.Point(446, 40)
         Me.Use_secondaryCheckBox.Name = "Use_secondaryCheckBox"

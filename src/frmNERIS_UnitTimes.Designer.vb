@@ -266,7 +266,7 @@ Partial Class frmNERIS_UnitTimes
         'DispatchedDatePicker
         '
         Me.DispatchedDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.DispatchedDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_dispatch", True))
+        Me.DispatchedDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_dispatch", True)
         Me.DispatchedDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DispatchedDatePicker.Location = New System.Drawing.Point(128, 32)
         Me.DispatchedDatePicker.Name = "DispatchedDatePicker"
@@ -286,7 +286,7 @@ Partial Class frmNERIS_UnitTimes
         'EnrouteDatePicker
         '
         Me.EnrouteDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.EnrouteDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_enroute_to_scene", True))
+        Me.EnrouteDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_enroute_to_scene", True)
         Me.EnrouteDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.EnrouteDatePicker.Location = New System.Drawing.Point(128, 61)
         Me.EnrouteDatePicker.Name = "EnrouteDatePicker"
@@ -296,7 +296,7 @@ Partial Class frmNERIS_UnitTimes
         'ArrivedDatePicker
         '
         Me.ArrivedDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.ArrivedDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_on_scene", True))
+        Me.ArrivedDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_on_scene", True)
         Me.ArrivedDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ArrivedDatePicker.Location = New System.Drawing.Point(128, 90)
         Me.ArrivedDatePicker.Name = "ArrivedDatePicker"
@@ -306,7 +306,7 @@ Partial Class frmNERIS_UnitTimes
         'StagedDatePicker
         '
         Me.StagedDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.StagedDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_staging", True))
+        Me.StagedDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_staging", True)
         Me.StagedDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.StagedDatePicker.Location = New System.Drawing.Point(128, 119)
         Me.StagedDatePicker.Name = "StagedDatePicker"
@@ -316,7 +316,7 @@ Partial Class frmNERIS_UnitTimes
         'CanceledDatePicker
         '
         Me.CanceledDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.CanceledDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_canceled_enroute", True))
+        Me.CanceledDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_canceled_enroute", True)
         Me.CanceledDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.CanceledDatePicker.Location = New System.Drawing.Point(128, 148)
         Me.CanceledDatePicker.Name = "CanceledDatePicker"
@@ -326,7 +326,7 @@ Partial Class frmNERIS_UnitTimes
         'ClearedDatePicker
         '
         Me.ClearedDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.ClearedDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_unit_clear", True))
+        Me.ClearedDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_unit_clear", True)
         Me.ClearedDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ClearedDatePicker.Location = New System.Drawing.Point(128, 177)
         Me.ClearedDatePicker.Name = "ClearedDatePicker"
@@ -539,7 +539,7 @@ Partial Class frmNERIS_UnitTimes
         'TransferToFacilityDatePicker
         '
         Me.TransferToFacilityDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.TransferToFacilityDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_transfer_to_facility", True))
+        Me.TransferToFacilityDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_transfer_to_facility", True)
         Me.TransferToFacilityDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.TransferToFacilityDatePicker.Location = New System.Drawing.Point(178, 121)
         Me.TransferToFacilityDatePicker.Name = "TransferToFacilityDatePicker"
@@ -549,7 +549,7 @@ Partial Class frmNERIS_UnitTimes
         'PatientDatePicker
         '
         Me.PatientDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.PatientDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_at_patient", True))
+        Me.PatientDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_at_patient", True)
         Me.PatientDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.PatientDatePicker.Location = New System.Drawing.Point(178, 34)
         Me.PatientDatePicker.Name = "PatientDatePicker"
@@ -559,7 +559,7 @@ Partial Class frmNERIS_UnitTimes
         'EnrouteToHospitalDatePicker
         '
         Me.EnrouteToHospitalDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.EnrouteToHospitalDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_enroute_hospital", True))
+        Me.EnrouteToHospitalDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_enroute_hospital", True)
         Me.EnrouteToHospitalDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.EnrouteToHospitalDatePicker.Location = New System.Drawing.Point(178, 63)
         Me.EnrouteToHospitalDatePicker.Name = "EnrouteToHospitalDatePicker"
@@ -569,7 +569,7 @@ Partial Class frmNERIS_UnitTimes
         'ArrivedAtHospitalDatePicker
         '
         Me.ArrivedAtHospitalDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.ArrivedAtHospitalDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_arrived_hospital", True))
+        Me.ArrivedAtHospitalDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_arrived_hospital", True)
         Me.ArrivedAtHospitalDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ArrivedAtHospitalDatePicker.Location = New System.Drawing.Point(178, 92)
         Me.ArrivedAtHospitalDatePicker.Name = "ArrivedAtHospitalDatePicker"
@@ -579,7 +579,7 @@ Partial Class frmNERIS_UnitTimes
         'TransferToAgencyDatePicker
         '
         Me.TransferToAgencyDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.TransferToAgencyDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_transfer_to_agency", True))
+        Me.TransferToAgencyDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_transfer_to_agency", True)
         Me.TransferToAgencyDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.TransferToAgencyDatePicker.Location = New System.Drawing.Point(178, 149)
         Me.TransferToAgencyDatePicker.Name = "TransferToAgencyDatePicker"
@@ -589,7 +589,7 @@ Partial Class frmNERIS_UnitTimes
         'ClearedFromHospitalDatePicker
         '
         Me.ClearedFromHospitalDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
-        Me.ClearedFromHospitalDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_unit_responseBindingSource, "time_hospital_clear", True))
+        Me.ClearedFromHospitalDatePicker.DataBindings.Add("Value", Me.NERIS_mod_unit_responseBindingSource, "time_hospital_clear", True)
         Me.ClearedFromHospitalDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ClearedFromHospitalDatePicker.Location = New System.Drawing.Point(178, 179)
         Me.ClearedFromHospitalDatePicker.Name = "ClearedFromHospitalDatePicker"

@@ -643,7 +643,7 @@ Partial Class frmOfficers
         '
         'ElectedDateDateTimePicker
         '
-        Me.ElectedDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.OfficerCreditBindingSource, "ElectedDate", True))
+        Me.ElectedDateDateTimePicker.DataBindings.Add("Value", Me.OfficerCreditBindingSource, "ElectedDate", True)
         Me.ElectedDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.ElectedDateDateTimePicker.Location = New System.Drawing.Point(839, 577)
         Me.ElectedDateDateTimePicker.Name = "ElectedDateDateTimePicker"

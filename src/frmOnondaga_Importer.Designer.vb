@@ -292,7 +292,7 @@ Partial Class frmOnondaga_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(491, 191)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -323,7 +323,7 @@ Partial Class frmOnondaga_Importer
         '
         'IncidentOffset
         '
-        Me.IncidentOffset.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.IncidentOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.IncidentOffset.Location = New System.Drawing.Point(491, 281)
         Me.IncidentOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.IncidentOffset.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -431,7 +431,7 @@ Partial Class frmOnondaga_Importer
         '
         'IncidentOffset2
         '
-        Me.IncidentOffset2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.IncidentOffset2.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.IncidentOffset2.Location = New System.Drawing.Point(851, 318)
         Me.IncidentOffset2.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.IncidentOffset2.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -516,7 +516,7 @@ Partial Class frmOnondaga_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(851, 145)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

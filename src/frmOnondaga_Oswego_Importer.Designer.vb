@@ -253,7 +253,7 @@ Partial Class frmOnondaga_Oswego_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(488, 182)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -284,7 +284,7 @@ Partial Class frmOnondaga_Oswego_Importer
         '
         'NfirsIncidentNumberOffset
         '
-        Me.NfirsIncidentNumberOffset.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.NfirsIncidentNumberOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.NfirsIncidentNumberOffset.Location = New System.Drawing.Point(488, 272)
         Me.NfirsIncidentNumberOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.NfirsIncidentNumberOffset.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -333,7 +333,7 @@ Partial Class frmOnondaga_Oswego_Importer
         '
         'NfirsIncidentNumberOffset3
         '
-        Me.NfirsIncidentNumberOffset3.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "FireOffset_2", True))
+        Me.NfirsIncidentNumberOffset3.DataBindings.Add("Value", Me.FireStationBindingSource, "FireOffset_2", True)
         Me.NfirsIncidentNumberOffset3.Location = New System.Drawing.Point(497, 436)
         Me.NfirsIncidentNumberOffset3.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.NfirsIncidentNumberOffset3.Name = "NfirsIncidentNumberOffset3"
@@ -574,7 +574,7 @@ Partial Class frmOnondaga_Oswego_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(257, 110)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -668,7 +668,7 @@ Partial Class frmOnondaga_Oswego_Importer
         '
         'IncidentOffset4
         '
-        Me.IncidentOffset4.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "FireOffset_2", True))
+        Me.IncidentOffset4.DataBindings.Add("Value", Me.FireStationBindingSource, "FireOffset_2", True)
         Me.IncidentOffset4.Location = New System.Drawing.Point(257, 101)
         Me.IncidentOffset4.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.IncidentOffset4.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -767,7 +767,7 @@ Partial Class frmOnondaga_Oswego_Importer
         '
         'IncidentOffset2
         '
-        Me.IncidentOffset2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.IncidentOffset2.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.IncidentOffset2.Location = New System.Drawing.Point(257, 101)
         Me.IncidentOffset2.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.IncidentOffset2.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})

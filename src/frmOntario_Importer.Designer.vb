@@ -233,7 +233,7 @@ Partial Class frmOntario_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(498, 207)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -264,7 +264,7 @@ Partial Class frmOntario_Importer
         '
         'NfirsIncidentNumberOffset
         '
-        Me.NfirsIncidentNumberOffset.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.NfirsIncidentNumberOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.NfirsIncidentNumberOffset.Location = New System.Drawing.Point(498, 297)
         Me.NfirsIncidentNumberOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.NfirsIncidentNumberOffset.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -434,7 +434,7 @@ Partial Class frmOntario_Importer
         '
         'IncidentOffset2
         '
-        Me.IncidentOffset2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.IncidentOffset2.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.IncidentOffset2.Location = New System.Drawing.Point(851, 297)
         Me.IncidentOffset2.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.IncidentOffset2.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -520,7 +520,7 @@ Partial Class frmOntario_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(851, 145)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

@@ -549,7 +549,7 @@ Partial Class frmScbaBattery
         '
         'Scheduled_Retire_DateDateTimePicker
         '
-        Me.Scheduled_Retire_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaBatteryInventoryBindingSource, "ScheduledRetireDate", True))
+        Me.Scheduled_Retire_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaBatteryInventoryBindingSource, "ScheduledRetireDate", True)
         Me.Scheduled_Retire_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Scheduled_Retire_DateDateTimePicker.Location = New System.Drawing.Point(1029, 111)
         Me.Scheduled_Retire_DateDateTimePicker.Name = "Scheduled_Retire_DateDateTimePicker"
@@ -558,7 +558,7 @@ Partial Class frmScbaBattery
         '
         'Inservice_DateDateTimePicker
         '
-        Me.Inservice_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaBatteryInventoryBindingSource, "InserviceDate", True))
+        Me.Inservice_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaBatteryInventoryBindingSource, "InserviceDate", True)
         Me.Inservice_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Inservice_DateDateTimePicker.Location = New System.Drawing.Point(1029, 78)
         Me.Inservice_DateDateTimePicker.Name = "Inservice_DateDateTimePicker"

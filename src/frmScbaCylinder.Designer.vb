@@ -709,7 +709,7 @@ Partial Class frmScbaCylinder
         '
         'Inservice_DateDateTimePicker
         '
-        Me.Inservice_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaCylinderInventoryBindingSource, "InserviceDate", True))
+        Me.Inservice_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaCylinderInventoryBindingSource, "InserviceDate", True)
         Me.Inservice_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Inservice_DateDateTimePicker.Location = New System.Drawing.Point(974, 121)
         Me.Inservice_DateDateTimePicker.Name = "Inservice_DateDateTimePicker"
@@ -718,7 +718,7 @@ Partial Class frmScbaCylinder
         '
         'Scheduled_Retire_DateDateTimePicker
         '
-        Me.Scheduled_Retire_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaCylinderInventoryBindingSource, "ScheduledRetireDate", True))
+        Me.Scheduled_Retire_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaCylinderInventoryBindingSource, "ScheduledRetireDate", True)
         Me.Scheduled_Retire_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Scheduled_Retire_DateDateTimePicker.Location = New System.Drawing.Point(974, 179)
         Me.Scheduled_Retire_DateDateTimePicker.Name = "Scheduled_Retire_DateDateTimePicker"
@@ -727,7 +727,7 @@ Partial Class frmScbaCylinder
         '
         'Hydro_Due_DateDateTimePicker
         '
-        Me.Hydro_Due_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaCylinderInventoryBindingSource, "HydroDueDate", True))
+        Me.Hydro_Due_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaCylinderInventoryBindingSource, "HydroDueDate", True)
         Me.Hydro_Due_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Hydro_Due_DateDateTimePicker.Location = New System.Drawing.Point(974, 150)
         Me.Hydro_Due_DateDateTimePicker.Name = "Hydro_Due_DateDateTimePicker"

@@ -655,7 +655,7 @@ Partial Class frmScbaMask
         '
         'Inservice_DateDateTimePicker
         '
-        Me.Inservice_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaMaskInventoryBindingSource, "InserviceDate", True))
+        Me.Inservice_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaMaskInventoryBindingSource, "InserviceDate", True)
         Me.Inservice_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Inservice_DateDateTimePicker.Location = New System.Drawing.Point(983, 84)
         Me.Inservice_DateDateTimePicker.Name = "Inservice_DateDateTimePicker"
@@ -664,7 +664,7 @@ Partial Class frmScbaMask
         '
         'Scheduled_Retire_DateDateTimePicker
         '
-        Me.Scheduled_Retire_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaMaskInventoryBindingSource, "ScheduledRetireDate", True))
+        Me.Scheduled_Retire_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaMaskInventoryBindingSource, "ScheduledRetireDate", True)
         Me.Scheduled_Retire_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Scheduled_Retire_DateDateTimePicker.Location = New System.Drawing.Point(983, 113)
         Me.Scheduled_Retire_DateDateTimePicker.Name = "Scheduled_Retire_DateDateTimePicker"

@@ -535,7 +535,7 @@ Partial Class frmScbaPack
         '
         'Inservice_DateDateTimePicker
         '
-        Me.Inservice_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaPackInventoryBindingSource, "InserviceDate", True))
+        Me.Inservice_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaPackInventoryBindingSource, "InserviceDate", True)
         Me.Inservice_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Inservice_DateDateTimePicker.Location = New System.Drawing.Point(1009, 63)
         Me.Inservice_DateDateTimePicker.Name = "Inservice_DateDateTimePicker"
@@ -544,7 +544,7 @@ Partial Class frmScbaPack
         '
         'Scheduled_Retire_DateDateTimePicker
         '
-        Me.Scheduled_Retire_DateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.ScbaPackInventoryBindingSource, "ScheduledRetireDate", True))
+        Me.Scheduled_Retire_DateDateTimePicker.DataBindings.Add("Value", Me.ScbaPackInventoryBindingSource, "ScheduledRetireDate", True)
         Me.Scheduled_Retire_DateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.Scheduled_Retire_DateDateTimePicker.Location = New System.Drawing.Point(1009, 96)
         Me.Scheduled_Retire_DateDateTimePicker.Name = "Scheduled_Retire_DateDateTimePicker"

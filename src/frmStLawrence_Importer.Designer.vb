@@ -223,7 +223,7 @@ Partial Class frmStLawrence_Importer
         '
         'popPortNumber
         '
-        Me.popPortNumber.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.popPortNumber.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.popPortNumber.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.popPortNumber.Location = New System.Drawing.Point(518, 188)
         Me.popPortNumber.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
@@ -254,7 +254,7 @@ Partial Class frmStLawrence_Importer
         '
         'NfirsIncidentNumberOffset
         '
-        Me.NfirsIncidentNumberOffset.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.NfirsIncidentNumberOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.NfirsIncidentNumberOffset.Location = New System.Drawing.Point(518, 278)
         Me.NfirsIncidentNumberOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.NfirsIncidentNumberOffset.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -426,7 +426,7 @@ Partial Class frmStLawrence_Importer
         '
         'IncidentOffset2
         '
-        Me.IncidentOffset2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "Fire Offset", True))
+        Me.IncidentOffset2.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.IncidentOffset2.Location = New System.Drawing.Point(851, 269)
         Me.IncidentOffset2.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.IncidentOffset2.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
@@ -512,7 +512,7 @@ Partial Class frmStLawrence_Importer
         '
         'PortNumber2
         '
-        Me.PortNumber2.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.FireStationBindingSource, "popPortNumber", True))
+        Me.PortNumber2.DataBindings.Add("Value", Me.FireStationBindingSource, "popPortNumber", True)
         Me.PortNumber2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PortNumber2.Location = New System.Drawing.Point(851, 123)
         Me.PortNumber2.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})

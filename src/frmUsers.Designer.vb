@@ -244,7 +244,7 @@ Partial Class frmUsers
         'AdminButtonEnabled
         '
         Me.AdminButtonEnabled.AutoSize = True
-        Me.AdminButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "AdminButtonEnabled", True))
+        Me.AdminButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "AdminButtonEnabled", True)
         Me.AdminButtonEnabled.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AdminButtonEnabled.Location = New System.Drawing.Point(622, 98)
         Me.AdminButtonEnabled.Name = "AdminButtonEnabled"
@@ -268,7 +268,7 @@ Partial Class frmUsers
         'StationButtonEnabled
         '
         Me.StationButtonEnabled.AutoSize = True
-        Me.StationButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "StationButtonEnabled", True))
+        Me.StationButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "StationButtonEnabled", True)
         Me.StationButtonEnabled.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.StationButtonEnabled.Location = New System.Drawing.Point(622, 124)
         Me.StationButtonEnabled.Name = "StationButtonEnabled"
@@ -281,7 +281,7 @@ Partial Class frmUsers
         'MembersButtonEnabled
         '
         Me.MembersButtonEnabled.AutoSize = True
-        Me.MembersButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "MembersButtonEnabled", True))
+        Me.MembersButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "MembersButtonEnabled", True)
         Me.MembersButtonEnabled.Location = New System.Drawing.Point(583, 154)
         Me.MembersButtonEnabled.Name = "MembersButtonEnabled"
         Me.MembersButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -292,7 +292,7 @@ Partial Class frmUsers
         'MembersButtonEdit
         '
         Me.MembersButtonEdit.AutoSize = True
-        Me.MembersButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "MembersButtonEdit", True))
+        Me.MembersButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "MembersButtonEdit", True)
         Me.MembersButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MembersButtonEdit.Location = New System.Drawing.Point(622, 150)
         Me.MembersButtonEdit.Name = "MembersButtonEdit"
@@ -305,7 +305,7 @@ Partial Class frmUsers
         'OfficersButtonEnabled
         '
         Me.OfficersButtonEnabled.AutoSize = True
-        Me.OfficersButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "OfficersButtonEnabled", True))
+        Me.OfficersButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "OfficersButtonEnabled", True)
         Me.OfficersButtonEnabled.Location = New System.Drawing.Point(583, 180)
         Me.OfficersButtonEnabled.Name = "OfficersButtonEnabled"
         Me.OfficersButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -316,7 +316,7 @@ Partial Class frmUsers
         'OfficersButtonEdit
         '
         Me.OfficersButtonEdit.AutoSize = True
-        Me.OfficersButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "OfficersButtonEdit", True))
+        Me.OfficersButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "OfficersButtonEdit", True)
         Me.OfficersButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OfficersButtonEdit.Location = New System.Drawing.Point(622, 176)
         Me.OfficersButtonEdit.Name = "OfficersButtonEdit"
@@ -329,7 +329,7 @@ Partial Class frmUsers
         'CalendarButtonEnabled
         '
         Me.CalendarButtonEnabled.AutoSize = True
-        Me.CalendarButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "CalendarButtonEnabled", True))
+        Me.CalendarButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "CalendarButtonEnabled", True)
         Me.CalendarButtonEnabled.Location = New System.Drawing.Point(583, 206)
         Me.CalendarButtonEnabled.Name = "CalendarButtonEnabled"
         Me.CalendarButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -340,7 +340,7 @@ Partial Class frmUsers
         'CalendarButtonEdit
         '
         Me.CalendarButtonEdit.AutoSize = True
-        Me.CalendarButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "CalendarButtonEdit", True))
+        Me.CalendarButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "CalendarButtonEdit", True)
         Me.CalendarButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CalendarButtonEdit.Location = New System.Drawing.Point(622, 202)
         Me.CalendarButtonEdit.Name = "CalendarButtonEdit"
@@ -353,7 +353,7 @@ Partial Class frmUsers
         'AttendanceButtonEnabled
         '
         Me.AttendanceButtonEnabled.AutoSize = True
-        Me.AttendanceButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "AttendanceButtonEnabled", True))
+        Me.AttendanceButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "AttendanceButtonEnabled", True)
         Me.AttendanceButtonEnabled.Location = New System.Drawing.Point(583, 232)
         Me.AttendanceButtonEnabled.Name = "AttendanceButtonEnabled"
         Me.AttendanceButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -364,7 +364,7 @@ Partial Class frmUsers
         'AttendanceButtonEdit
         '
         Me.AttendanceButtonEdit.AutoSize = True
-        Me.AttendanceButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "AttendanceButtonEdit", True))
+        Me.AttendanceButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "AttendanceButtonEdit", True)
         Me.AttendanceButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AttendanceButtonEdit.Location = New System.Drawing.Point(622, 228)
         Me.AttendanceButtonEdit.Name = "AttendanceButtonEdit"
@@ -377,7 +377,7 @@ Partial Class frmUsers
         'IncidentsButtonEnabled
         '
         Me.IncidentsButtonEnabled.AutoSize = True
-        Me.IncidentsButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "IncidentsButtonEnabled", True))
+        Me.IncidentsButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "IncidentsButtonEnabled", True)
         Me.IncidentsButtonEnabled.Location = New System.Drawing.Point(583, 284)
         Me.IncidentsButtonEnabled.Name = "IncidentsButtonEnabled"
         Me.IncidentsButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -388,7 +388,7 @@ Partial Class frmUsers
         'IncidentsButtonEdit
         '
         Me.IncidentsButtonEdit.AutoSize = True
-        Me.IncidentsButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "IncidentsButtonEdit", True))
+        Me.IncidentsButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "IncidentsButtonEdit", True)
         Me.IncidentsButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IncidentsButtonEdit.Location = New System.Drawing.Point(622, 280)
         Me.IncidentsButtonEdit.Name = "IncidentsButtonEdit"
@@ -401,7 +401,7 @@ Partial Class frmUsers
         'SendIncidentReports
         '
         Me.SendIncidentReports.AutoSize = True
-        Me.SendIncidentReports.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "SendIncidentReports", True))
+        Me.SendIncidentReports.DataBindings.Add("Checked", Me.UsersBindingSource, "SendIncidentReports", True)
         Me.SendIncidentReports.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SendIncidentReports.Location = New System.Drawing.Point(622, 306)
         Me.SendIncidentReports.Name = "SendIncidentReports"
@@ -414,7 +414,7 @@ Partial Class frmUsers
         'InventoryButtonEnabled
         '
         Me.InventoryButtonEnabled.AutoSize = True
-        Me.InventoryButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "InventoryButtonEnabled", True))
+        Me.InventoryButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "InventoryButtonEnabled", True)
         Me.InventoryButtonEnabled.Location = New System.Drawing.Point(583, 336)
         Me.InventoryButtonEnabled.Name = "InventoryButtonEnabled"
         Me.InventoryButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -425,7 +425,7 @@ Partial Class frmUsers
         'InventoryButtonEdit
         '
         Me.InventoryButtonEdit.AutoSize = True
-        Me.InventoryButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "InventoryButtonEdit", True))
+        Me.InventoryButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "InventoryButtonEdit", True)
         Me.InventoryButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InventoryButtonEdit.Location = New System.Drawing.Point(622, 332)
         Me.InventoryButtonEdit.Name = "InventoryButtonEdit"
@@ -438,7 +438,7 @@ Partial Class frmUsers
         'EquipmentMaintButtonEnabled
         '
         Me.EquipmentMaintButtonEnabled.AutoSize = True
-        Me.EquipmentMaintButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "EquipmentMaintButtonEnabled", True))
+        Me.EquipmentMaintButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "EquipmentMaintButtonEnabled", True)
         Me.EquipmentMaintButtonEnabled.Location = New System.Drawing.Point(583, 361)
         Me.EquipmentMaintButtonEnabled.Name = "EquipmentMaintButtonEnabled"
         Me.EquipmentMaintButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -449,7 +449,7 @@ Partial Class frmUsers
         'ScbaButtonEdit
         '
         Me.ScbaButtonEdit.AutoSize = True
-        Me.ScbaButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "ScbaButtonEdit", True))
+        Me.ScbaButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "ScbaButtonEdit", True)
         Me.ScbaButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScbaButtonEdit.Location = New System.Drawing.Point(622, 381)
         Me.ScbaButtonEdit.Name = "ScbaButtonEdit"
@@ -462,7 +462,7 @@ Partial Class frmUsers
         'ScbaButtonEnabled
         '
         Me.ScbaButtonEnabled.AutoSize = True
-        Me.ScbaButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "ScbaButtonEnabled", True))
+        Me.ScbaButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "ScbaButtonEnabled", True)
         Me.ScbaButtonEnabled.Location = New System.Drawing.Point(583, 386)
         Me.ScbaButtonEnabled.Name = "ScbaButtonEnabled"
         Me.ScbaButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -473,7 +473,7 @@ Partial Class frmUsers
         'ApparatusButtonEdit
         '
         Me.ApparatusButtonEdit.AutoSize = True
-        Me.ApparatusButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "ApparatusButtonEdit", True))
+        Me.ApparatusButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "ApparatusButtonEdit", True)
         Me.ApparatusButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ApparatusButtonEdit.Location = New System.Drawing.Point(622, 410)
         Me.ApparatusButtonEdit.Name = "ApparatusButtonEdit"
@@ -486,7 +486,7 @@ Partial Class frmUsers
         'ApparatusButtonEnabled
         '
         Me.ApparatusButtonEnabled.AutoSize = True
-        Me.ApparatusButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "ApparatusButtonEnabled", True))
+        Me.ApparatusButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "ApparatusButtonEnabled", True)
         Me.ApparatusButtonEnabled.Location = New System.Drawing.Point(583, 414)
         Me.ApparatusButtonEnabled.Name = "ApparatusButtonEnabled"
         Me.ApparatusButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -497,7 +497,7 @@ Partial Class frmUsers
         'EquipmentMaintButtonEdit
         '
         Me.EquipmentMaintButtonEdit.AutoSize = True
-        Me.EquipmentMaintButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "EquipmentMaintButtonEdit", True))
+        Me.EquipmentMaintButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "EquipmentMaintButtonEdit", True)
         Me.EquipmentMaintButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EquipmentMaintButtonEdit.Location = New System.Drawing.Point(622, 355)
         Me.EquipmentMaintButtonEdit.Name = "EquipmentMaintButtonEdit"
@@ -510,7 +510,7 @@ Partial Class frmUsers
         'ContactsButtonEnabled
         '
         Me.ContactsButtonEnabled.AutoSize = True
-        Me.ContactsButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "ContactsButtonEnabled", True))
+        Me.ContactsButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "ContactsButtonEnabled", True)
         Me.ContactsButtonEnabled.Location = New System.Drawing.Point(583, 440)
         Me.ContactsButtonEnabled.Name = "ContactsButtonEnabled"
         Me.ContactsButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -521,7 +521,7 @@ Partial Class frmUsers
         'ContactsButtonEdit
         '
         Me.ContactsButtonEdit.AutoSize = True
-        Me.ContactsButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "ContactsButtonEdit", True))
+        Me.ContactsButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "ContactsButtonEdit", True)
         Me.ContactsButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ContactsButtonEdit.Location = New System.Drawing.Point(622, 436)
         Me.ContactsButtonEdit.Name = "ContactsButtonEdit"
@@ -534,7 +534,7 @@ Partial Class frmUsers
         'LogsButtonEnabled
         '
         Me.LogsButtonEnabled.AutoSize = True
-        Me.LogsButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "FuelUseageLogButtonEnabled", True))
+        Me.LogsButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "FuelUseageLogButtonEnabled", True)
         Me.LogsButtonEnabled.Location = New System.Drawing.Point(583, 466)
         Me.LogsButtonEnabled.Name = "LogsButtonEnabled"
         Me.LogsButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -545,7 +545,7 @@ Partial Class frmUsers
         'LogsButtonEdit
         '
         Me.LogsButtonEdit.AutoSize = True
-        Me.LogsButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "FuelUseageLogButtonEdit", True))
+        Me.LogsButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "FuelUseageLogButtonEdit", True)
         Me.LogsButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LogsButtonEdit.Location = New System.Drawing.Point(622, 462)
         Me.LogsButtonEdit.Name = "LogsButtonEdit"
@@ -558,7 +558,7 @@ Partial Class frmUsers
         'ReportWizardButtonEnabled
         '
         Me.ReportWizardButtonEnabled.AutoSize = True
-        Me.ReportWizardButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "ReportWizardButtonEnabled", True))
+        Me.ReportWizardButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "ReportWizardButtonEnabled", True)
         Me.ReportWizardButtonEnabled.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReportWizardButtonEnabled.Location = New System.Drawing.Point(622, 488)
         Me.ReportWizardButtonEnabled.Name = "ReportWizardButtonEnabled"
@@ -571,7 +571,7 @@ Partial Class frmUsers
         'UpdateSoftwareButtonEnabled
         '
         Me.UpdateSoftwareButtonEnabled.AutoSize = True
-        Me.UpdateSoftwareButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "UpdateSoftwareButtonEnabled", True))
+        Me.UpdateSoftwareButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "UpdateSoftwareButtonEnabled", True)
         Me.UpdateSoftwareButtonEnabled.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpdateSoftwareButtonEnabled.Location = New System.Drawing.Point(622, 514)
         Me.UpdateSoftwareButtonEnabled.Name = "UpdateSoftwareButtonEnabled"
@@ -711,7 +711,7 @@ Partial Class frmUsers
         '
         'LastUpdatedDateTimePicker
         '
-        Me.LastUpdatedDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.UsersBindingSource, "LastUpdated", True))
+        Me.LastUpdatedDateTimePicker.DataBindings.Add("Value", Me.UsersBindingSource, "LastUpdated", True)
         Me.LastUpdatedDateTimePicker.Location = New System.Drawing.Point(101, 494)
         Me.LastUpdatedDateTimePicker.Name = "LastUpdatedDateTimePicker"
         Me.LastUpdatedDateTimePicker.Size = New System.Drawing.Size(100, 20)
@@ -720,7 +720,7 @@ Partial Class frmUsers
         'EducationButtonEdit
         '
         Me.EducationButtonEdit.AutoSize = True
-        Me.EducationButtonEdit.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "EducationButtonEdit", True))
+        Me.EducationButtonEdit.DataBindings.Add("Checked", Me.UsersBindingSource, "EducationButtonEdit", True)
         Me.EducationButtonEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EducationButtonEdit.Location = New System.Drawing.Point(622, 254)
         Me.EducationButtonEdit.Name = "EducationButtonEdit"
@@ -733,7 +733,7 @@ Partial Class frmUsers
         'EducationButtonEnabled
         '
         Me.EducationButtonEnabled.AutoSize = True
-        Me.EducationButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "EducationButtonEnabled", True))
+        Me.EducationButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "EducationButtonEnabled", True)
         Me.EducationButtonEnabled.Location = New System.Drawing.Point(583, 258)
         Me.EducationButtonEnabled.Name = "EducationButtonEnabled"
         Me.EducationButtonEnabled.Size = New System.Drawing.Size(15, 14)
@@ -744,7 +744,7 @@ Partial Class frmUsers
         'BackUpButtonEnabled
         '
         Me.BackUpButtonEnabled.AutoSize = True
-        Me.BackUpButtonEnabled.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.UsersBindingSource, "BackupButtonEnabled", True))
+        Me.BackUpButtonEnabled.DataBindings.Add("Checked", Me.UsersBindingSource, "BackupButtonEnabled", True)
         Me.BackUpButtonEnabled.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BackUpButtonEnabled.Location = New System.Drawing.Point(622, 540)
         Me.BackUpButtonEnabled.Name = "BackUpButtonEnabled"

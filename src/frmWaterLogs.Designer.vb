@@ -248,7 +248,7 @@ Partial Class frmWaterLogs
         '
         'GallonsUsed
         '
-        Me.GallonsUsed.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WaterUsageBindingSource, "Gallons", True))
+        Me.GallonsUsed.DataBindings.Add("Value", Me.WaterUsageBindingSource, "Gallons", True)
         Me.GallonsUsed.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GallonsUsed.Increment = New Decimal(New Integer() {100, 0, 0, 0})
         Me.GallonsUsed.Location = New System.Drawing.Point(756, 104)
@@ -272,7 +272,7 @@ Partial Class frmWaterLogs
         '
         'WaterDate
         '
-        Me.WaterDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.WaterUsageBindingSource, "DateUsed", True))
+        Me.WaterDate.DataBindings.Add("Value", Me.WaterUsageBindingSource, "DateUsed", True)
         Me.WaterDate.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.WaterDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.WaterDate.Location = New System.Drawing.Point(69, 100)
