@@ -50,6 +50,7 @@ Public Class ReportsTests
         Dim tree = Data_Demon.My.MyProject.Forms.frmReportSelectorTree
         Dim lines As String() = Nothing
         Dim viewerSeen As String = Nothing
+        Dim tickError As String = Nothing
         Dim pending As Boolean = True
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick,
@@ -74,6 +75,8 @@ Public Class ReportsTests
                                 button.PerformClick()
                             Next
                             lines = Viewer(f).RenderedLines
+                        Catch ex As Exception
+                            tickError = ex.Message
                         Finally
                             f.Close()
                         End Try
@@ -87,7 +90,7 @@ Public Class ReportsTests
         tree.ReportSeletorTreeView.SelectedNode = leaf
         t.Stop()
         tree.Close()
-        Assert.True(lines IsNot Nothing, "no viewer opened for " & leafText)
+        Assert.True(lines IsNot Nothing, If(tickError IsNot Nothing, viewerSeen & ": " & tickError, "no viewer opened for " & leafText))
         Return lines
     End Function
 
@@ -135,7 +138,29 @@ Public Class ReportsTests
                 End Try
             End Using
         Next
-        Assert.Empty(failures)
+        Assert.True(failures.Count = 0, String.Join(vbLf, failures))
+    End Sub
+
+    'The Reports tile refuses the demo department with its warning and opens the report selector for any other.
+    <Fact>
+    Public Sub ReportsTileRefusesTheDemoDepartment()
+        For Each fdid In {"Demo", "12345"}
+            Db.BehindLicence(Db.NewCustomer(fdid))
+            Using watcher As New DialogWatcher("frmReportSelectorTree")
+                'A menu made earlier (frmMembers reads its fields) holds the customer of its time: start a new one, as the login does.
+                Data_Demon.My.MyProject.Forms.frmMainMenu = Nothing
+                Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
+                menu.Show()
+                Assert.True(DialogWatcher.PumpUntil(Function() menu.Thread2 IsNot Nothing AndAlso Not menu.Thread2.IsAlive))
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu.PicReports, {EventArgs.Empty})
+                menu.Close()
+                If fdid = "Demo" Then
+                    Assert.Equal({"DATA DEMON: Reports are not available in DEMO mode."}, watcher.Seen)
+                Else
+                    Assert.Equal({"frmReportSelectorTree"}, watcher.Seen)
+                End If
+            End Using
+        Next
     End Sub
 
     ' ---- Members (issue 17)
