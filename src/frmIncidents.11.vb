@@ -1366,4 +1366,93 @@ Partial Public Class frmIncidents
     Private Sub PicFind_MouseEnter(sender As Object, e As EventArgs) Handles PicFind.MouseEnter
         PicFind.BorderStyle = BorderStyle.Fixed3D
     End Sub
+
+#Region "Importer, print and lists"
+
+    ''' <summary>
+    ''' The importers that write NFIRS incidents (table Incidents) and close back into this form.
+    ''' Customers.ImporterName holds the importer's form name. The Incidents tile opens this form
+    ''' for these customers and for "Connector" ones, which keep the Rip and Run tab here; every
+    ''' other customer gets frmNERIS_Incidents.
+    ''' </summary>
+    Friend Shared ReadOnly NfirsImporters As String() = {"frmCaldavel_Ixsatra_Importer", "frmCalnoLio_Importer", "frmDalnovio_Importer", "frmErie_Importer",
+        "frmGalnolix_Torlavex_Importer", "frmMontgomery_Galnolix_Importer", "frmMontgomery_Importer", "frmOnondaga_Oswego_Importer", "frmOntario_Importer", "frmIxtatec_Importer"}
+
+    Friend Shared Function NfirsCustomer(ConnectionString As String, CustomerID As String) As Boolean
+        Dim connection As New MySqlConnection(ConnectionString)
+        connection.Open()
+        Dim command As New MySqlCommand("SELECT ImporterName FROM Customers WHERE CustomerID = @CustomerID", connection)
+        command.Parameters.AddWithValue("@CustomerID", CustomerID)
+        Dim ImporterName As String = Convert.ToString(command.ExecuteScalar())
+        command.Dispose()
+        connection.Close()
+        connection.Dispose()
+        Return NfirsImporters.Contains(ImporterName) Or ImporterName.Contains("Connector")
+    End Function
+
+    ''' <summary>
+    ''' Saves, then opens the importer form that Customers.ImporterName (PriDispatchCounty) names.
+    ''' This form stays disabled until the importer closes; the importer's closing re-enables it.
+    ''' </summary>
+    Private Sub PicIncidentImporter1_Click(sender As Object, e As EventArgs) Handles PicIncidentImporter1.Click
+        Try
+            Dim Importer As Form = Nothing
+            Select Case PriDispatchCounty
+                Case "frmCaldavel_Ixsatra_Importer" : Importer = frmCaldavel_Ixsatra_Importer
+                Case "frmCalnoLio_Importer" : Importer = frmCalnoLio_Importer
+                Case "frmDalnovio_Importer" : Importer = frmDalnovio_Importer
+                Case "frmErie_Importer" : Importer = frmErie_Importer
+                Case "frmGalnolix_Torlavex_Importer" : Importer = frmGalnolix_Torlavex_Importer
+                Case "frmMontgomery_Galnolix_Importer" : Importer = frmMontgomery_Galnolix_Importer
+                Case "frmMontgomery_Importer" : Importer = frmMontgomery_Importer
+                Case "frmOnondaga_Oswego_Importer" : Importer = frmOnondaga_Oswego_Importer
+                Case "frmOntario_Importer" : Importer = frmOntario_Importer
+                Case "frmIxtatec_Importer" : Importer = frmIxtatec_Importer
+            End Select
+            If Importer Is Nothing Then Exit Sub
+            If DataDemonDataSet.Incidents.Rows.Count > 0 Then
+                Me.Validate()
+                Me.IncidentsBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
+            Me.Enabled = False
+            Importer.Show()
+        Catch ex As Exception
+            Me.Enabled = True
+            MessageBox.Show(ex.Message, "Importer Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves, then opens the incident report; the viewer sets this form's cursor back when it closes.
+    ''' The attendance list prints with the incident report.
+    ''' </summary>
+    Private Sub PicPrint_Click(sender As Object, e As EventArgs) Handles PicPrint.Click, PicPrintAttendance.Click
+        Try
+            If DataDemonDataSet.Incidents.Rows.Count > 0 Then
+                Me.Validate()
+                Me.IncidentsBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
+            Cursor = Cursors.WaitCursor
+            frmIncidentReportViewer.ShowDialog()
+            Cursor = Cursors.Default
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Error Printing Incident", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub PicEditTownList_Click(sender As Object, e As EventArgs) Handles PicEditTownList.Click, PicEditZipCodeList.Click
+        ' The town and zip code list editor (frmCity_ZipCodeList) has no file in this project.
+        MessageBox.Show("The town / zip code list is edited from the station settings.", "TOWN LIST", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub PicMutualAidList_Click(sender As Object, e As EventArgs) Handles PicMutualAidList.Click
+        ' The mutual aid department list (MutualAidList) is kept with the station settings.
+        MessageBox.Show("The mutual aid department list is edited from the station settings.", "MUTUAL AID LIST", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+#End Region
+
 End Class

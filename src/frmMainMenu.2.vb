@@ -272,7 +272,12 @@ Partial Public Class frmMainMenu
             Me.Cursor = Cursors.WaitCursor
             lblIncidents.Text = "Loading..."
             Refresh()
-            frmNERIS_Incidents.ShowDialog()
+            ' Customers whose importer writes NFIRS incidents get the NFIRS incident form.
+            If frmIncidents.NfirsCustomer(MySqlDatabaseConnectionString, GlobalCustomerID) Then
+                frmIncidents.ShowDialog()
+            Else
+                frmNERIS_Incidents.ShowDialog()
+            End If
             lblIncidents.Text = "Incidents"
             Me.Cursor = Cursors.Default
         Catch
