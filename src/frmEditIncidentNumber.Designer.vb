@@ -86,7 +86,7 @@ Partial Class frmEditIncidentNumber
         '
         Me.IncidentNumberNumericUpDown.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IncidentNumberNumericUpDown.Location = New System.Drawing.Point(201, 24)
-        Me.IncidentNumberNumericUpDown.Maximum = New Decimal(New Integer() {2599999, 0, 0, 0})
+        Me.IncidentNumberNumericUpDown.Maximum = New Decimal(New Integer() {3599999, 0, 0, 0})
         Me.IncidentNumberNumericUpDown.Minimum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.IncidentNumberNumericUpDown.Name = "IncidentNumberNumericUpDown"
         Me.IncidentNumberNumericUpDown.Size = New System.Drawing.Size(95, 26)

@@ -61,7 +61,7 @@ Public Class frmEditIncidentNumber
             SaveButton.Visible = True
             Dim intValue As Integer
             If Integer.TryParse(IncidentNumber, intValue) Then
-                ' The control only accepts 1000000 to 2599999, so a stored number outside that
+                ' The control only accepts 1000000 to 3599999, so a stored number outside that
                 ' range throws here and ends up in the message box below.
                 IncidentNumberNumericUpDown.Value = CInt(IncidentNumber)
                 IncidentNumberNumericUpDown.Select()

@@ -1,9 +1,18 @@
-'NFIRS incident reports (issue 11): frmIncidents and the forms it opens, behind the licence check.
+Imports System.IO
+Imports System.Reflection
+
+'NFIRS incident reports (issue 11): frmIncidents as the Incidents tile opens it for an NFIRS department, and
+'the forms it opens, behind the licence check.
 Public Class NfirsTests
+    Implements IDisposable
+
+    Private Shared ReadOnly AreaForms As String() = {"frmIncidents", "frmNFIRSExporter", "frmEditIncidentNumber", "frmFirefighterCasualties", "frmCivilianCasualties",
+        "frmAddIncidentAttendanceOldSchool", "frmIncidentReportViewer", "frmErie_Importer", "frmNERIS_Incidents"}
 
     Private Function OpenIncidents(customer As Integer) As Data_Demon.frmIncidents
         Db.BehindLicence(customer)
         Data_Demon.My.MyProject.Forms.frmLogin.IncidentsButtonEdit = True
+        Data_Demon.My.MyProject.Forms.frmLogin.SendIncidentReports = True
         Dim f = Data_Demon.My.MyProject.Forms.frmIncidents
         f.Show()
         Application.DoEvents()
@@ -13,13 +22,32 @@ Public Class NfirsTests
         Return f
     End Function
 
+    Private Shared Sub Invoke(target As Object, method As String)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {target, EventArgs.Empty})
+    End Sub
+
+    'A new incident through the Add picture; returns its IncidentID.
+    Private Shared Function AddIncident(f As Data_Demon.frmIncidents, customer As Integer) As Integer
+        StationUi.Click(f.PicAdd)
+        Application.DoEvents()
+        Return CInt(Db.Scalar("SELECT MAX(IncidentID) FROM Incidents WHERE Customers_CustomerID = @p0", customer))
+    End Function
+
+    'Closes what a failed test may have left open, so the next test gets new forms.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If AreaForms.Contains(f.GetType().Name) Then f.Close()
+        Next
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub AddPickCodesSaveReopenAndDelete()
         Dim customer = Db.NewCustomer()
         Dim f = OpenIncidents(customer)
         Using watcher As New DialogWatcher()
             watcher.Answer = DialogResult.Yes
-            f.GetType().GetMethod("PicAdd_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+            Invoke(f, "PicAdd_Click")
             Application.DoEvents()
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
             Assert.Equal(Now.ToString("yy") & "00001", f.IncidentNFIRSTextBox.Text)
@@ -38,20 +66,244 @@ Public Class NfirsTests
             Dim find = Data_Demon.My.MyProject.Forms.frmFindNfirs
             find.Show()
             find.SearchCriteriaTextBox.Text = "candle"
-            find.GetType().GetMethod("SearchCriteriaTextBox_keyup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(find, {find, EventArgs.Empty})
+            Invoke(find, "SearchCriteriaTextBox_keyup")
             find.ResultListBox.SelectedIndex = 0
             Application.DoEvents()
             Assert.StartsWith("66", f.Heat_SourceComboBox.Text)
 
             f.Street_NameComboBox.Text = "MAIN"
             f.SmokeRadioButton.Checked = True
-            f.GetType().GetMethod("PicSave_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+            Invoke(f, "PicSave_Click")
             Assert.Equal("111 Structure fire", CStr(Db.Scalar("SELECT IncidentTypeNFIRS FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
             Assert.Equal("MAIN", CStr(Db.Scalar("SELECT LocStreetName FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
 
-            f.GetType().GetMethod("PicDelete_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+            Invoke(f, "PicDelete_Click")
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
         End Using
         f.Close()
+    End Sub
+
+    'The Incidents tile opens frmIncidents for a department whose importer writes NFIRS incidents, and its
+    'importer picture opens that importer; the incident form waits, disabled, until the importer closes.
+    <Fact>
+    Public Sub TheTileOpensTheNfirsFormAndItsImporterPictureOpensTheNamedImporter()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE Customers SET ImporterName = 'frmErie_Importer' WHERE CustomerID = @p0", customer)
+        Db.BehindLicence(customer)
+        Data_Demon.My.MyProject.Forms.frmLogin.IncidentsButtonEdit = True
+        Data_Demon.My.MyProject.Forms.frmMainMenu = Nothing
+        Dim pictureShown = False, importerShown = False, disabledMeanwhile = False, enabledAfter = False
+        Using watcher As New DialogWatcher(), shown As New WhenShown("frmIncidents",
+                Sub(f)
+                    Dim incidents = CType(f, Data_Demon.frmIncidents)
+                    pictureShown = DialogWatcher.PumpUntil(Function() incidents.PicIncidentImporter1.Visible, 10)
+                    StationUi.Click(incidents.PicIncidentImporter1)
+                    Dim importer = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) TypeOf x Is Data_Demon.frmErie_Importer)
+                    importerShown = importer IsNot Nothing AndAlso importer.Visible
+                    disabledMeanwhile = Not incidents.Enabled
+                    If importer IsNot Nothing Then importer.Close()
+                    enabledAfter = incidents.Enabled
+                    incidents.Close()
+                End Sub)
+            StationUi.Click(Data_Demon.My.MyProject.Forms.frmMainMenu.PicIncidents)
+            Assert.True(shown.Done)
+            Assert.Null(shown.Failure)
+        End Using
+        Assert.True(pictureShown)
+        Assert.True(importerShown)
+        Assert.True(disabledMeanwhile)
+        Assert.True(enabledAfter)
+    End Sub
+
+    'The importer name decides the form: a NERIS importer or none gives frmNERIS_Incidents, a Connector frmIncidents.
+    <Theory>
+    <InlineData("", "frmNERIS_Incidents")>
+    <InlineData("frmBryx_Importer", "frmNERIS_Incidents")>
+    <InlineData("County Connector", "frmIncidents")>
+    Public Sub TheTileChoosesTheIncidentFormByTheImporterName(importerName As String, expected As String)
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE Customers SET ImporterName = @p0 WHERE CustomerID = @p1", importerName, customer)
+        Db.BehindLicence(customer)
+        Data_Demon.My.MyProject.Forms.frmMainMenu = Nothing
+        Using watcher As New DialogWatcher("frmIncidents", "frmNERIS_Incidents")
+            StationUi.Click(Data_Demon.My.MyProject.Forms.frmMainMenu.PicIncidents)
+            Assert.Contains(expected, watcher.Seen)
+            Assert.DoesNotContain(If(expected = "frmIncidents", "frmNERIS_Incidents", "frmIncidents"), watcher.Seen)
+        End Using
+    End Sub
+
+    'Renumber: the offered next number, then a number typed in by hand (a year-26 number too).
+    <Fact>
+    Public Sub RenumberTakesTheOfferedNumberOrOneTypedIn()
+        Dim customer = Db.NewCustomer()
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher()
+            Dim id = AddIncident(f, customer)
+            Dim yy = Now.ToString("yy")
+            Using shown As New WhenShown("frmEditIncidentNumber", Sub(d) StationUi.Click(CType(d, Data_Demon.frmEditIncidentNumber).YesButton))
+                StationUi.Click(f.PicEditIncidentNumber)
+            End Using
+            Assert.Equal(CInt(yy & "00002"), CInt(Db.Scalar("SELECT IncidentNFIRS FROM Incidents WHERE IncidentID = @p0", id)))
+            Using shown As New WhenShown("frmEditIncidentNumber",
+                    Sub(d)
+                        Dim edit = CType(d, Data_Demon.frmEditIncidentNumber)
+                        StationUi.Click(edit.NoButton)
+                        edit.IncidentNumberNumericUpDown.Value = CInt(yy & "00042")
+                        StationUi.Click(edit.SaveButton)
+                    End Sub)
+                StationUi.Click(f.PicEditIncidentNumber)
+                Assert.Null(shown.Failure)
+            End Using
+            Assert.Equal(CInt(yy & "00042"), CInt(Db.Scalar("SELECT IncidentNFIRS FROM Incidents WHERE IncidentID = @p0", id)))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    'Error check of an incomplete incident: the form marks the missing fields, the exporter lists the errors and
+    'does not mark the incident checked.
+    <Fact>
+    Public Sub ErrorCheckOfAnIncompleteIncidentMarksTheMissingFields()
+        StationUi.InstallMailBee()
+        Dim customer = Db.NewCustomer()
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher()
+            Dim id = AddIncident(f, customer)
+            StationUi.Click(f.PicCheckErrors)
+            Assert.Equal("Street name can not be blank", f.ErrorProvider1.GetError(f.Street_NameComboBox))
+            Assert.Equal("Incident type can not be blank", f.ErrorProvider1.GetError(f.IncidentTypeComboBox))
+            Assert.Equal("", f.ErrorProvider1.GetError(f.IncidentNFIRSTextBox))
+            Dim exporter = Data_Demon.My.MyProject.Forms.frmNFIRSExporter
+            StationUi.Click(exporter.PicCheckErrors)
+            Dim errors = StationUi.Items(exporter.ErrorListBox)
+            Assert.Contains("ERROR...INVALID INCIDENT TYPE", errors)
+            Assert.Contains("ERROR...STREET NAME CAN NOT BE BLANK", errors)
+            Assert.Contains("ERROR...INVALID OFFICER IN CHARGE", errors)
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT ErrorChecked + 0 FROM Incidents WHERE IncidentID = @p0", id)))
+            exporter.Close()
+        End Using
+    End Sub
+
+    'A complete incident is checked (its flat file stored), then the month's file is written and mailed to the
+    'state's address through the local SMTP server; the incident is marked sent.
+    <Fact>
+    Public Sub ExportWritesTheFlatFileAndMailsItToTheState()
+        StationUi.InstallMailBee()
+        Dim nfirsDir = Path.Combine(Application.StartupPath, "NFIRS")
+        Directory.CreateDirectory(nfirsDir)
+        For Each old In Directory.GetFiles(nfirsDir)
+            File.Delete(old)
+        Next
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE FireStation SET smtpServerName = '127.0.0.1', smtpPortNumber = @p0, MyEmailAddress = 'chief@station.example', MyEmailPassword = 'pw' WHERE Customers_CustomerID = @p1", MailServers.SmtpPort, customer)
+        Dim number = CInt(Now.ToString("yy") & "00007")
+        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, State, TransactionType, MutualAidType, DispatchDateNFIRS, DispatchTimeNFIRS, EnrouteDateNFIRS, EnrouteTimeNFIRS, " &
+                "OnSceneDateNFIRS, OnsceneTimeNFIRS, CloseDateNFIRS, CloseTimeNFIRS, AthorizationDate, OfficerInCharge, OfficerFilingReport, IncidentTypeNFIRS, PrimaryActionTaken, " &
+                "Direction, LocNumberPost, LocStreetName, LocStreetType, City, ZipCode, ErrorChecked, SentToNFIRS) VALUES (@p0, @p1, 'NY', 0, 0, @p2, '1400', @p2, '1402', @p2, '1410', @p2, '1500', @p2, " &
+                "'SMITH', 'JONES', '311 Medical assist, assist EMS crew', '32 Provide basic life support (BLS)', 1, '12', 'MAIN', 'ST', 'TOWN', '12345', 0, 0)", customer, number, Today)
+        Dim f = OpenIncidents(customer)
+        Using servers As New MailServers(), watcher As New DialogWatcher()
+            Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentNFIRSTextBox.Text = CStr(number), 10))
+            StationUi.Click(f.PicCheckErrors)
+            Dim exporter = Data_Demon.My.MyProject.Forms.frmNFIRSExporter
+            Assert.Equal("ofpc.nfirs5@dhses.ny.gov", exporter.lblEmailAddress.Text)
+            StationUi.Click(exporter.PicCheckErrors)
+            Assert.Equal("", StationUi.Items(exporter.ErrorListBox))
+            Dim flat = CStr(Db.Scalar("SELECT FlatFileNFIRS FROM Incidents WHERE Customers_CustomerID = @p0", customer))
+            Assert.Contains("12345^NY^" & Today.ToString("yyyyMMdd") & "^" & number & "^000^1000^", flat)
+            Assert.Contains("^1010^^1^12^^MAIN^ST^^^TOWN^NY^12345^", flat)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT ErrorChecked + 0 FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
+
+            StationUi.Click(exporter.PicSend)
+            Dim written = Directory.GetFiles(nfirsDir)
+            Assert.Single(written)
+            Assert.StartsWith("NY12345 ", Path.GetFileName(written(0)))
+            Assert.Equal("^" & vbLf & "QQUPMWVHWY^WQSTA^" & vbLf & flat.ToUpper().Replace(vbCrLf, vbLf) & vbLf, File.ReadAllText(written(0)).Replace(vbCrLf, vbLf))
+            Assert.True(DialogWatcher.PumpUntil(Function() servers.Delivered() = 2, 10))
+            Dim mail = Directory.GetFiles(Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(m) MimeKit.MimeMessage.Load(m)).First(Function(m) m.Subject = "NFIRS")
+            Assert.Equal("ofpc.nfirs5@dhses.ny.gov", mail.To.Mailboxes.Single().Address)
+            Dim attachment = CType(mail.Attachments.Single(), MimeKit.MimePart)
+            Assert.Equal(Path.GetFileName(written(0)), attachment.FileName)
+            Using content As New MemoryStream()
+                attachment.Content.DecodeTo(content)
+                Assert.Contains(flat.ToUpper().Split({vbCrLf}, StringSplitOptions.None)(0), Text.Encoding.ASCII.GetString(content.ToArray()))
+            End Using
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT SentToNFIRS + 0 FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
+            exporter.Close()
+        End Using
+    End Sub
+    'Firefighter and civilian casualties of the incident, from the casualties tab's buttons.
+    <Fact>
+    Public Sub CasualtiesAreAddedToTheIncident()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE')", customer)
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher()
+            Dim id = AddIncident(f, customer)
+            StationUi.Click(f.EditFirefighterCasualtiesButton)
+            Dim ff = Data_Demon.My.MyProject.Forms.frmFirefighterCasualties
+            ff.IDNumberComboBox.Text = "7"
+            ff.F_GenderComboBox.Text = "1 Male"
+            ff.F_SeverityComboBox.Text = "2 Minor"
+            StationUi.Commit(ff)
+            'Mono's grid does not show the row that AddNew left pending until its list is reset; .NET's shows it.
+            ff.FireServiceCasualtyBindingSource.ResetBindings(False)
+            Assert.True(DialogWatcher.PumpUntil(Function() ff.tblFireServiceCasualtyDataGridView.CurrentRow IsNot Nothing, 5))
+            StationUi.Click(ff.PicSave)
+            ff.Close()
+            StationUi.Click(f.EditCivilianCasualtiesButton)
+            Dim civ = Data_Demon.My.MyProject.Forms.frmCivilianCasualties
+            civ.C_Last_NameTextBox.Text = "DOE"
+            civ.C_First_NameTextBox.Text = "JOHN"
+            StationUi.Commit(civ)
+            civ.CivillianFireCasualtyBindingSource.ResetBindings(False)
+            Assert.True(DialogWatcher.PumpUntil(Function() civ.tblCivillianFireCasualtyDataGridView.CurrentRow IsNot Nothing, 5))
+            StationUi.Click(civ.PicSAve)
+            civ.Close()
+            Assert.Equal("", String.Join(" / ", watcher.Seen))
+            Assert.Equal("7|1 Male|2 Minor|1|" & f.IncidentNFIRSTextBox.Text, CStr(Db.Scalar("SELECT CONCAT_WS('|', IDNumber, Gender, Severity, CasualtyNumber, IncidentNFIRS) FROM FireServiceCasualty WHERE Customers_CustomerID = @p0 AND Incidents_IncidentID = @p1", customer, id)))
+            Assert.Equal("DOE|JOHN|1", CStr(Db.Scalar("SELECT CONCAT_WS('|', LastName, FirstName, CasualtyNumber) FROM CivillianFireCasualty WHERE Customers_CustomerID = @p0 AND Incidents_IncidentID = @p1", customer, id)))
+        End Using
+    End Sub
+
+    'Attendance: a listed member is added to the incident (once), and an ID that is not listed is refused.
+    <Fact>
+    Public Sub AttendanceIsRecordedForListedMembersOnly()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE')", customer)
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher()
+            Dim id = AddIncident(f, customer)
+            Using shown As New WhenShown("frmAddIncidentAttendanceOldSchool",
+                    Sub(d)
+                        Dim add = CType(d, Data_Demon.frmAddIncidentAttendanceOldSchool)
+                        For Each member In {"7", "7", "99"}
+                            add.ID_NumberComboBox.Text = member
+                            add.ApparatusComboBox.Text = "E1"
+                            StationUi.Click(add.AddMoreButton)
+                        Next
+                        add.Close()
+                    End Sub)
+                StationUi.Click(f.PicAddAttendance1)
+                Assert.Null(shown.Failure)
+            End Using
+            Assert.Equal("7|E1", CStr(Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', IdNumber, ApparatusName)) FROM IncidentAttendance WHERE Customers_CustomerID = @p0 AND Incidents_IncidentID = @p1", customer, id)))
+            Assert.Equal("1", f.TotalAttendanceValueLabel.Text)
+            Assert.Single(watcher.Seen, Function(m) m.Contains("limited to the members listed"))
+        End Using
+    End Sub
+
+    'Print saves the incident and opens the incident report; the form's cursor is back afterwards.
+    <Fact>
+    Public Sub PrintSavesAndOpensTheIncidentReport()
+        Dim customer = Db.NewCustomer()
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher("frmIncidentReportViewer")
+            Dim id = AddIncident(f, customer)
+            f.Street_NameComboBox.Text = "ELM"
+            StationUi.Click(f.PicPrint)
+            Assert.Contains("frmIncidentReportViewer", watcher.Seen)
+            Assert.Equal("ELM", CStr(Db.Scalar("SELECT LocStreetName FROM Incidents WHERE IncidentID = @p0", id)))
+            Assert.Equal(Cursors.Default, f.Cursor)
+        End Using
     End Sub
 End Class
