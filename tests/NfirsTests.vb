@@ -87,6 +87,7 @@ Public Class NfirsTests
     'importer picture opens that importer; the incident form waits, disabled, until the importer closes.
     <Fact>
     Public Sub TheTileOpensTheNfirsFormAndItsImporterPictureOpensTheNamedImporter()
+        StationUi.InstallMailBee()
         Dim customer = Db.NewCustomer()
         Db.Exec("UPDATE Customers SET ImporterName = 'frmErie_Importer' WHERE CustomerID = @p0", customer)
         Db.BehindLicence(customer)
@@ -96,7 +97,8 @@ Public Class NfirsTests
         Using watcher As New DialogWatcher(), shown As New WhenShown("frmIncidents",
                 Sub(f)
                     Dim incidents = CType(f, Data_Demon.frmIncidents)
-                    pictureShown = DialogWatcher.PumpUntil(Function() incidents.PicIncidentImporter1.Visible, 10)
+                    'The form's load timer reads the importer name and shows the picture.
+                    pictureShown = DialogWatcher.PumpUntil(Function() incidents.PriDispatchCounty <> "", 10) AndAlso incidents.PicIncidentImporter1.Visible
                     StationUi.Click(incidents.PicIncidentImporter1)
                     Dim importer = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) TypeOf x Is Data_Demon.frmErie_Importer)
                     importerShown = importer IsNot Nothing AndAlso importer.Visible
@@ -108,11 +110,10 @@ Public Class NfirsTests
             StationUi.Click(Data_Demon.My.MyProject.Forms.frmMainMenu.PicIncidents)
             Assert.True(shown.Done)
             Assert.Null(shown.Failure)
+            Assert.Empty(watcher.Seen)
         End Using
-        Assert.True(pictureShown)
-        Assert.True(importerShown)
-        Assert.True(disabledMeanwhile)
-        Assert.True(enabledAfter)
+        Assert.Equal("shown True, importer True, disabled True, enabled after True",
+                     String.Format("shown {0}, importer {1}, disabled {2}, enabled after {3}", pictureShown, importerShown, disabledMeanwhile, enabledAfter))
     End Sub
 
     'The importer name decides the form: a NERIS importer or none gives frmNERIS_Incidents, a Connector frmIncidents.
