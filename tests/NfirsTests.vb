@@ -199,10 +199,14 @@ Public Class NfirsTests
         Dim number = CInt(Now.ToString("yy") & "00007")
         Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, State, TransactionType, MutualAidType, DispatchDateNFIRS, DispatchTimeNFIRS, EnrouteDateNFIRS, EnrouteTimeNFIRS, " &
                 "OnSceneDateNFIRS, OnsceneTimeNFIRS, CloseDateNFIRS, CloseTimeNFIRS, AthorizationDate, OfficerInCharge, OfficerFilingReport, IncidentTypeNFIRS, PrimaryActionTaken, " &
-                "Direction, LocNumberPost, LocStreetName, LocStreetType, City, ZipCode, ErrorChecked, SentToNFIRS) VALUES (@p0, @p1, 'NY', 0, 0, @p2, '1400', @p2, '1402', @p2, '1410', @p2, '1500', @p2, " &
-                "'SMITH', 'JONES', '311 Medical assist, assist EMS crew', '32 Provide basic life support (BLS)', 1, '12', 'MAIN', 'ST', 'TOWN', '12345', 0, 0)", customer, number, Today)
+                "Direction, LocNumberPost, LocStreetName, LocStreetType, City, ZipCode, MyFDIDNumber, MyState, LosapPoints, ErrorChecked, SentToNFIRS) VALUES (@p0, @p1, 'NY', 0, 0, @p2, '1400', @p2, '1402', @p2, '1410', @p2, '1500', @p2, " &
+                "'SMITH', 'JONES', '311 Medical assist, assist EMS crew', '32 Provide basic life support (BLS)', 1, '12', 'MAIN', 'ST', 'TOWN', '12345', '12345', 'NY', 1, 0, 0)", customer, number, Today)
         Dim f = OpenIncidents(customer)
         Using servers As New MailServers(), watcher As New DialogWatcher()
+            'The user picks the incident in the list.
+            Dim grid = f.IncidentListDataGridView
+            Assert.True(DialogWatcher.PumpUntil(Function() grid.Rows.Count = 1 AndAlso grid.Enabled, 10))
+            grid.CurrentCell = grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
             Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentNFIRSTextBox.Text = CStr(number), 10))
             StationUi.Click(f.PicCheckErrors)
             Dim exporter = Data_Demon.My.MyProject.Forms.frmNFIRSExporter
@@ -211,7 +215,7 @@ Public Class NfirsTests
             Assert.Equal("", StationUi.Items(exporter.ErrorListBox))
             Dim flat = CStr(Db.Scalar("SELECT FlatFileNFIRS FROM Incidents WHERE Customers_CustomerID = @p0", customer))
             Assert.Contains("12345^NY^" & Today.ToString("yyyyMMdd") & "^" & number & "^000^1000^", flat)
-            Assert.Contains("^1010^^1^12^^MAIN^ST^^^TOWN^NY^12345^", flat)
+            Assert.Contains("^000^1010^^^1^12^^MAIN^ST^^^TOWN^NY^12345^", flat)
             Assert.Equal(1L, CLng(Db.Scalar("SELECT ErrorChecked + 0 FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
 
             StationUi.Click(exporter.PicSend)
