@@ -353,7 +353,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_casualty_serviceNumericUpDown
         '
-        Me.Ff_casualty_serviceNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_service", True))
+        Me.Ff_casualty_serviceNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_service", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Ff_casualty_serviceNumericUpDown.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
         Me.Ff_casualty_serviceNumericUpDown.Location = New System.Drawing.Point(350, 298)
         Me.Ff_casualty_serviceNumericUpDown.Name = "Ff_casualty_serviceNumericUpDown"
@@ -362,7 +362,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_casualty_unit_contCheckBox
         '
-        Me.Ff_casualty_unit_contCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_unit_cont", True))
+        Me.Ff_casualty_unit_contCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_unit_cont", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Ff_casualty_unit_contCheckBox.Text = "Unit continuity"
         Me.Ff_casualty_unit_contCheckBox.AutoSize = True
         Me.Ff_casualty_unit_contCheckBox.Location = New System.Drawing.Point(680, 280)
@@ -372,7 +372,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_casualty_incident_commandCheckBox
         '
-        Me.Ff_casualty_incident_commandCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_incident_command", True))
+        Me.Ff_casualty_incident_commandCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_incident_command", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Ff_casualty_incident_commandCheckBox.Text = "Incident command"
         Me.Ff_casualty_incident_commandCheckBox.AutoSize = True
         Me.Ff_casualty_incident_commandCheckBox.Location = New System.Drawing.Point(20, 330)
@@ -447,7 +447,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_maydayCheckBox
         '
-        Me.Ff_rescue_maydayCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_mayday", True))
+        Me.Ff_rescue_maydayCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_mayday", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Ff_rescue_maydayCheckBox.Text = "Mayday"
         Me.Ff_rescue_maydayCheckBox.AutoSize = True
         Me.Ff_rescue_maydayCheckBox.Location = New System.Drawing.Point(680, 380)
@@ -473,7 +473,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_rit_activatedCheckBox
         '
-        Me.Ff_rescue_rit_activatedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_rit_activated", True))
+        Me.Ff_rescue_rit_activatedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_rit_activated", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Ff_rescue_rit_activatedCheckBox.Text = "RIT activated"
         Me.Ff_rescue_rit_activatedCheckBox.AutoSize = True
         Me.Ff_rescue_rit_activatedCheckBox.Location = New System.Drawing.Point(350, 430)
@@ -515,7 +515,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_gas_isolationCheckBox
         '
-        Me.Ff_rescue_gas_isolationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_gas_isolation", True))
+        Me.Ff_rescue_gas_isolationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_gas_isolation", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Ff_rescue_gas_isolationCheckBox.Text = "Gas isolation"
         Me.Ff_rescue_gas_isolationCheckBox.AutoSize = True
         Me.Ff_rescue_gas_isolationCheckBox.Location = New System.Drawing.Point(350, 480)
@@ -558,26 +558,23 @@ Partial Class frmNERIS_FirefighterCasualies
         'Rescue_FF_IDTextBox
         '
         Me.Rescue_FF_IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_rescue_ffBindingSource, "Rescue_FF_ID", True))
-        Me.Rescue_FF_IDTextBox.Location = New System.Drawing.Point(20, 600)
+        Me.Rescue_FF_IDTextBox.Location = New System.Drawing.Point(20, 695)
         Me.Rescue_FF_IDTextBox.Name = "Rescue_FF_IDTextBox"
         Me.Rescue_FF_IDTextBox.Size = New System.Drawing.Size(100, 20)
-        Me.Rescue_FF_IDTextBox.Visible = False
         '
         'Customers_CustomerIDTextBox
         '
         Me.Customers_CustomerIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_rescue_ffBindingSource, "Customers_CustomerID", True))
-        Me.Customers_CustomerIDTextBox.Location = New System.Drawing.Point(140, 600)
+        Me.Customers_CustomerIDTextBox.Location = New System.Drawing.Point(140, 695)
         Me.Customers_CustomerIDTextBox.Name = "Customers_CustomerIDTextBox"
         Me.Customers_CustomerIDTextBox.Size = New System.Drawing.Size(100, 20)
-        Me.Customers_CustomerIDTextBox.Visible = False
         '
         'Incident_IncidentIDTextBox
         '
         Me.Incident_IncidentIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_rescue_ffBindingSource, "Incident_IncidentID", True))
-        Me.Incident_IncidentIDTextBox.Location = New System.Drawing.Point(260, 600)
+        Me.Incident_IncidentIDTextBox.Location = New System.Drawing.Point(260, 695)
         Me.Incident_IncidentIDTextBox.Name = "Incident_IncidentIDTextBox"
         Me.Incident_IncidentIDTextBox.Size = New System.Drawing.Size(100, 20)
-        Me.Incident_IncidentIDTextBox.Visible = False
         '
         'PicSave
         '

@@ -349,6 +349,9 @@ Partial Public Class frmNERIS_Incidents
 
             Else
 
+                AddFireModuleButton.Visible = True
+                AddMedicalModuleButton.Visible = True
+                AddLocationUseModuleButton.Visible = True
 
                 ' Column 0 holds IncidentID, as set by the Rows.Add order in LoadIncidentList.
                 Dim SelectedIncidentRow As Integer = IncidentListDataGridView.CurrentRow.Index

@@ -1640,7 +1640,6 @@ Partial Class frmNERIS_Incidents
         'IncidentIDTextBox
         '
         Me.IncidentIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_core_mod_incidentBindingSource, "IncidentID", True))
-        Me.IncidentIDTextBox.Visible = False
         Me.IncidentIDTextBox.Location = New System.Drawing.Point(218, 10)
         Me.IncidentIDTextBox.Name = "IncidentIDTextBox"
         Me.IncidentIDTextBox.Size = New System.Drawing.Size(220, 24)
@@ -1693,7 +1692,7 @@ Partial Class frmNERIS_Incidents
         '
         'DispatchDateDateTimePicker
         '
-        Me.DispatchDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "DispatchDate", True))
+        Me.DispatchDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "DispatchDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.DispatchDateDateTimePicker.CustomFormat = "MM/dd/yyyy HH:mm"
         Me.DispatchDateDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DispatchDateDateTimePicker.Location = New System.Drawing.Point(10, 10)
@@ -1711,7 +1710,7 @@ Partial Class frmNERIS_Incidents
         '
         'IncidentNumberNumericUpDown
         '
-        Me.IncidentNumberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_internal_id", True))
+        Me.IncidentNumberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_internal_id", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.IncidentNumberNumericUpDown.Maximum = New Decimal(New Integer() {99999999, 0, 0, 0})
         Me.IncidentNumberNumericUpDown.Location = New System.Drawing.Point(466, 10)
         Me.IncidentNumberNumericUpDown.Name = "IncidentNumberNumericUpDown"
@@ -1740,7 +1739,7 @@ Partial Class frmNERIS_Incidents
         '
         'ClosedDatePicker
         '
-        Me.ClosedDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "close_date_time", True))
+        Me.ClosedDatePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "close_date_time", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.ClosedDatePicker.CustomFormat = "MM/dd/yyyy HH:mm"
         Me.ClosedDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ClosedDatePicker.Location = New System.Drawing.Point(10, 40)
@@ -1760,7 +1759,7 @@ Partial Class frmNERIS_Incidents
         '
         'LOSAP_PointsNumericUpDown
         '
-        Me.LOSAP_PointsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "AttendancePoints", True))
+        Me.LOSAP_PointsNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "AttendancePoints", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.LOSAP_PointsNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.LOSAP_PointsNumericUpDown.DecimalPlaces = 2
         Me.LOSAP_PointsNumericUpDown.Location = New System.Drawing.Point(466, 40)
@@ -1845,7 +1844,7 @@ Partial Class frmNERIS_Incidents
         '
         'Loc_numberNumericUpDown
         '
-        Me.Loc_numberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_civic_locationBindingSource, "an_number", True))
+        Me.Loc_numberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_civic_locationBindingSource, "an_number", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Loc_numberNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Loc_numberNumericUpDown.Location = New System.Drawing.Point(654, 10)
         Me.Loc_numberNumericUpDown.Name = "Loc_numberNumericUpDown"
@@ -2334,7 +2333,7 @@ Partial Class frmNERIS_Incidents
         '
         'IndoorsCheckBox
         '
-        Me.IndoorsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_indoors", True))
+        Me.IndoorsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_indoors", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.IndoorsCheckBox.Text = "Indoors"
         Me.IndoorsCheckBox.Location = New System.Drawing.Point(10, 486)
         Me.IndoorsCheckBox.Name = "IndoorsCheckBox"
@@ -2343,7 +2342,7 @@ Partial Class frmNERIS_Incidents
         '
         'CiviliansCheckBox
         '
-        Me.CiviliansCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_people_present", True))
+        Me.CiviliansCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_people_present", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.CiviliansCheckBox.Text = "People present"
         Me.CiviliansCheckBox.Location = New System.Drawing.Point(238, 486)
         Me.CiviliansCheckBox.Name = "CiviliansCheckBox"
@@ -2352,7 +2351,7 @@ Partial Class frmNERIS_Incidents
         '
         'Incident_displaced_numberNumericUpDown
         '
-        Me.Incident_displaced_numberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_displaced_number", True))
+        Me.Incident_displaced_numberNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_displaced_number", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Incident_displaced_numberNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Incident_displaced_numberNumericUpDown.Location = New System.Drawing.Point(466, 486)
         Me.Incident_displaced_numberNumericUpDown.Name = "Incident_displaced_numberNumericUpDown"
@@ -2429,7 +2428,6 @@ Partial Class frmNERIS_Incidents
         'Incident_aid_directionTextBox
         '
         Me.Incident_aid_directionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_core_mod_incidentBindingSource, "incident_aid_direction", True))
-        Me.Incident_aid_directionTextBox.Visible = False
         Me.Incident_aid_directionTextBox.Location = New System.Drawing.Point(446, 40)
         Me.Incident_aid_directionTextBox.Name = "Incident_aid_directionTextBox"
         Me.Incident_aid_directionTextBox.Size = New System.Drawing.Size(220, 24)
@@ -2438,7 +2436,6 @@ Partial Class frmNERIS_Incidents
         'Incident_aid_typeTextBox
         '
         Me.Incident_aid_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_core_mod_incidentBindingSource, "incident_aid_type", True))
-        Me.Incident_aid_typeTextBox.Visible = False
         Me.Incident_aid_typeTextBox.Location = New System.Drawing.Point(674, 40)
         Me.Incident_aid_typeTextBox.Name = "Incident_aid_typeTextBox"
         Me.Incident_aid_typeTextBox.Size = New System.Drawing.Size(220, 24)
@@ -2467,7 +2464,6 @@ Partial Class frmNERIS_Incidents
         'Incident_aid_department_nameTextBox
         '
         Me.Incident_aid_department_nameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_core_mod_incidentBindingSource, "incident_aid_department_name", True))
-        Me.Incident_aid_department_nameTextBox.Visible = False
         Me.Incident_aid_department_nameTextBox.Location = New System.Drawing.Point(490, 70)
         Me.Incident_aid_department_nameTextBox.Name = "Incident_aid_department_nameTextBox"
         Me.Incident_aid_department_nameTextBox.Size = New System.Drawing.Size(220, 24)
@@ -2603,7 +2599,6 @@ Partial Class frmNERIS_Incidents
         'Incident_final_typeTextBox
         '
         Me.Incident_final_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_core_mod_incidentBindingSource, "incident_final_type", True))
-        Me.Incident_final_typeTextBox.Visible = False
         Me.Incident_final_typeTextBox.Location = New System.Drawing.Point(458, 46)
         Me.Incident_final_typeTextBox.Name = "Incident_final_typeTextBox"
         Me.Incident_final_typeTextBox.Size = New System.Drawing.Size(220, 24)
@@ -2639,7 +2634,6 @@ Partial Class frmNERIS_Incidents
         'Incident_actions_takenTextBox
         '
         Me.Incident_actions_takenTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_core_mod_incidentBindingSource, "incident_actions_taken", True))
-        Me.Incident_actions_takenTextBox.Visible = False
         Me.Incident_actions_takenTextBox.Location = New System.Drawing.Point(458, 178)
         Me.Incident_actions_takenTextBox.Name = "Incident_actions_takenTextBox"
         Me.Incident_actions_takenTextBox.Size = New System.Drawing.Size(220, 24)
@@ -2647,7 +2641,7 @@ Partial Class frmNERIS_Incidents
         '
         'Incident_rescue_animalNumericUpDown
         '
-        Me.Incident_rescue_animalNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_rescue_animal", True))
+        Me.Incident_rescue_animalNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_core_mod_incidentBindingSource, "incident_rescue_animal", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Incident_rescue_animalNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Incident_rescue_animalNumericUpDown.Location = New System.Drawing.Point(686, 178)
         Me.Incident_rescue_animalNumericUpDown.Name = "Incident_rescue_animalNumericUpDown"
@@ -2675,7 +2669,6 @@ Partial Class frmNERIS_Incidents
         'TacticTimestampIDTextBox
         '
         Me.TacticTimestampIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_tactic_timestampsBindingSource, "TacticTimestampID", True))
-        Me.TacticTimestampIDTextBox.Visible = False
         Me.TacticTimestampIDTextBox.Location = New System.Drawing.Point(10, 10)
         Me.TacticTimestampIDTextBox.Name = "TacticTimestampIDTextBox"
         Me.TacticTimestampIDTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3108,7 +3101,6 @@ Partial Class frmNERIS_Incidents
         'FireIDTextBox
         '
         Me.FireIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_fireBindingSource, "FireID", True))
-        Me.FireIDTextBox.Visible = False
         Me.FireIDTextBox.Location = New System.Drawing.Point(138, 40)
         Me.FireIDTextBox.Name = "FireIDTextBox"
         Me.FireIDTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3146,7 +3138,6 @@ Partial Class frmNERIS_Incidents
         'Fire_suppression_applianceTextBox
         '
         Me.Fire_suppression_applianceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_fireBindingSource, "fire_suppression_appliance", True))
-        Me.Fire_suppression_applianceTextBox.Visible = False
         Me.Fire_suppression_applianceTextBox.Location = New System.Drawing.Point(318, 10)
         Me.Fire_suppression_applianceTextBox.Name = "Fire_suppression_applianceTextBox"
         Me.Fire_suppression_applianceTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3202,7 +3193,6 @@ Partial Class frmNERIS_Incidents
         'Fire_investigation_typeTextBox
         '
         Me.Fire_investigation_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_fireBindingSource, "fire_investigation_type", True))
-        Me.Fire_investigation_typeTextBox.Visible = False
         Me.Fire_investigation_typeTextBox.Location = New System.Drawing.Point(526, 10)
         Me.Fire_investigation_typeTextBox.Name = "Fire_investigation_typeTextBox"
         Me.Fire_investigation_typeTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3239,7 +3229,7 @@ Partial Class frmNERIS_Incidents
         '
         'Outside_fire_acres_burnedNumericUpDown
         '
-        Me.Outside_fire_acres_burnedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_fireBindingSource, "outside_fire_acres_burned", True))
+        Me.Outside_fire_acres_burnedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_fireBindingSource, "outside_fire_acres_burned", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Outside_fire_acres_burnedNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Outside_fire_acres_burnedNumericUpDown.Location = New System.Drawing.Point(238, 10)
         Me.Outside_fire_acres_burnedNumericUpDown.Name = "Outside_fire_acres_burnedNumericUpDown"
@@ -3296,7 +3286,7 @@ Partial Class frmNERIS_Incidents
         '
         'Structure_floor_of_originNumericUpDown
         '
-        Me.Structure_floor_of_originNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_fireBindingSource, "structure_floor_of_origin", True))
+        Me.Structure_floor_of_originNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_fireBindingSource, "structure_floor_of_origin", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Structure_floor_of_originNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Structure_floor_of_originNumericUpDown.Location = New System.Drawing.Point(694, 10)
         Me.Structure_floor_of_originNumericUpDown.Name = "Structure_floor_of_originNumericUpDown"
@@ -3397,7 +3387,6 @@ Partial Class frmNERIS_Incidents
         'MedicalIDTextBox
         '
         Me.MedicalIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_medicalBindingSource, "MedicalID", True))
-        Me.MedicalIDTextBox.Visible = False
         Me.MedicalIDTextBox.Location = New System.Drawing.Point(138, 40)
         Me.MedicalIDTextBox.Name = "MedicalIDTextBox"
         Me.MedicalIDTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3499,7 +3488,6 @@ Partial Class frmNERIS_Incidents
         'HazardIDTextBox
         '
         Me.HazardIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_hazardBindingSource, "HazardID", True))
-        Me.HazardIDTextBox.Visible = False
         Me.HazardIDTextBox.Location = New System.Drawing.Point(138, 40)
         Me.HazardIDTextBox.Name = "HazardIDTextBox"
         Me.HazardIDTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3517,7 +3505,7 @@ Partial Class frmNERIS_Incidents
         '
         'Hazsit_evacuatedNumericUpDown
         '
-        Me.Hazsit_evacuatedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_hazardBindingSource, "hazsit_evacuated", True))
+        Me.Hazsit_evacuatedNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_hazardBindingSource, "hazsit_evacuated", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Hazsit_evacuatedNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Hazsit_evacuatedNumericUpDown.Location = New System.Drawing.Point(238, 10)
         Me.Hazsit_evacuatedNumericUpDown.Name = "Hazsit_evacuatedNumericUpDown"
@@ -3526,7 +3514,7 @@ Partial Class frmNERIS_Incidents
         '
         'Chemical_release_occurredCheckBox
         '
-        Me.Chemical_release_occurredCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_hazardBindingSource, "chemical_release_occurred", True))
+        Me.Chemical_release_occurredCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_hazardBindingSource, "chemical_release_occurred", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Chemical_release_occurredCheckBox.Text = "Chemical release occurred"
         Me.Chemical_release_occurredCheckBox.Location = New System.Drawing.Point(466, 10)
         Me.Chemical_release_occurredCheckBox.Name = "Chemical_release_occurredCheckBox"
@@ -3561,7 +3549,7 @@ Partial Class frmNERIS_Incidents
         '
         'Chemical_amount_estNumericUpDown
         '
-        Me.Chemical_amount_estNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_hazardBindingSource, "chemical_amount_est", True))
+        Me.Chemical_amount_estNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_hazardBindingSource, "chemical_amount_est", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Chemical_amount_estNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Chemical_amount_estNumericUpDown.DecimalPlaces = 2
         Me.Chemical_amount_estNumericUpDown.Location = New System.Drawing.Point(694, 10)
@@ -3666,7 +3654,6 @@ Partial Class frmNERIS_Incidents
         'EmergingHazardIDTextBox
         '
         Me.EmergingHazardIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_emerging_hazardBindingSource, "EmergingHazzardID", True))
-        Me.EmergingHazardIDTextBox.Visible = False
         Me.EmergingHazardIDTextBox.Location = New System.Drawing.Point(138, 40)
         Me.EmergingHazardIDTextBox.Name = "EmergingHazardIDTextBox"
         Me.EmergingHazardIDTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3746,7 +3733,7 @@ Partial Class frmNERIS_Incidents
         '
         'Elec_reignitionCheckBox
         '
-        Me.Elec_reignitionCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_reignition", True))
+        Me.Elec_reignitionCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_reignition", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Elec_reignitionCheckBox.Text = "Reignition"
         Me.Elec_reignitionCheckBox.Location = New System.Drawing.Point(674, 10)
         Me.Elec_reignitionCheckBox.Name = "Elec_reignitionCheckBox"
@@ -3764,7 +3751,7 @@ Partial Class frmNERIS_Incidents
         '
         'Elec_vehicle_statusCheckBox
         '
-        Me.Elec_vehicle_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_vehicle_status", True))
+        Me.Elec_vehicle_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_vehicle_status", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Elec_vehicle_statusCheckBox.Text = "Vehicle status"
         Me.Elec_vehicle_statusCheckBox.Location = New System.Drawing.Point(218, 40)
         Me.Elec_vehicle_statusCheckBox.Name = "Elec_vehicle_statusCheckBox"
@@ -3841,7 +3828,7 @@ Partial Class frmNERIS_Incidents
         '
         'Csst_ignition_sourceCheckBox
         '
-        Me.Csst_ignition_sourceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "csst_ignition_source", True))
+        Me.Csst_ignition_sourceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "csst_ignition_source", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Csst_ignition_sourceCheckBox.Text = "CSST ignition source"
         Me.Csst_ignition_sourceCheckBox.Location = New System.Drawing.Point(10, 10)
         Me.Csst_ignition_sourceCheckBox.Name = "Csst_ignition_sourceCheckBox"
@@ -3913,7 +3900,6 @@ Partial Class frmNERIS_Incidents
         'RiskIDTextBox
         '
         Me.RiskIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_risk_reductionBindingSource, "RiskID", True))
-        Me.RiskIDTextBox.Visible = False
         Me.RiskIDTextBox.Location = New System.Drawing.Point(138, 10)
         Me.RiskIDTextBox.Name = "RiskIDTextBox"
         Me.RiskIDTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3960,7 +3946,6 @@ Partial Class frmNERIS_Incidents
         'Smoke_alarm_typeTextBox
         '
         Me.Smoke_alarm_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_risk_reductionBindingSource, "smoke_alarm_type", True))
-        Me.Smoke_alarm_typeTextBox.Visible = False
         Me.Smoke_alarm_typeTextBox.Location = New System.Drawing.Point(318, 10)
         Me.Smoke_alarm_typeTextBox.Name = "Smoke_alarm_typeTextBox"
         Me.Smoke_alarm_typeTextBox.Size = New System.Drawing.Size(220, 24)
@@ -3968,7 +3953,7 @@ Partial Class frmNERIS_Incidents
         '
         'Smoke_alarm_workingCheckBox
         '
-        Me.Smoke_alarm_workingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_risk_reductionBindingSource, "smoke_alarm_working", True))
+        Me.Smoke_alarm_workingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_risk_reductionBindingSource, "smoke_alarm_working", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Smoke_alarm_workingCheckBox.Text = "Working"
         Me.Smoke_alarm_workingCheckBox.Location = New System.Drawing.Point(546, 10)
         Me.Smoke_alarm_workingCheckBox.Name = "Smoke_alarm_workingCheckBox"
@@ -4158,7 +4143,6 @@ Partial Class frmNERIS_Incidents
         'Other_alarm_typeTextBox
         '
         Me.Other_alarm_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_risk_reductionBindingSource, "other_alarm_type", True))
-        Me.Other_alarm_typeTextBox.Visible = False
         Me.Other_alarm_typeTextBox.Location = New System.Drawing.Point(526, 10)
         Me.Other_alarm_typeTextBox.Name = "Other_alarm_typeTextBox"
         Me.Other_alarm_typeTextBox.Size = New System.Drawing.Size(220, 24)
@@ -4261,7 +4245,6 @@ Partial Class frmNERIS_Incidents
         'Fire_suppression_typeTextBox
         '
         Me.Fire_suppression_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_risk_reductionBindingSource, "fire_suppression_type", True))
-        Me.Fire_suppression_typeTextBox.Visible = False
         Me.Fire_suppression_typeTextBox.Location = New System.Drawing.Point(318, 10)
         Me.Fire_suppression_typeTextBox.Name = "Fire_suppression_typeTextBox"
         Me.Fire_suppression_typeTextBox.Size = New System.Drawing.Size(220, 24)
@@ -4287,7 +4270,7 @@ Partial Class frmNERIS_Incidents
         '
         'Fire_suppression_operation_sprinklerNumericUpDown
         '
-        Me.Fire_suppression_operation_sprinklerNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_risk_reductionBindingSource, "fire_suppression_operation_sprinkler", True))
+        Me.Fire_suppression_operation_sprinklerNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.NERIS_mod_risk_reductionBindingSource, "fire_suppression_operation_sprinkler", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.Fire_suppression_operation_sprinklerNumericUpDown.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.Fire_suppression_operation_sprinklerNumericUpDown.Location = New System.Drawing.Point(238, 146)
         Me.Fire_suppression_operation_sprinklerNumericUpDown.Name = "Fire_suppression_operation_sprinklerNumericUpDown"
@@ -4358,7 +4341,6 @@ Partial Class frmNERIS_Incidents
         'Cooking_fire_suppression_typeTextBox
         '
         Me.Cooking_fire_suppression_typeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_risk_reductionBindingSource, "cooking_fire_suppression_type", True))
-        Me.Cooking_fire_suppression_typeTextBox.Visible = False
         Me.Cooking_fire_suppression_typeTextBox.Location = New System.Drawing.Point(526, 10)
         Me.Cooking_fire_suppression_typeTextBox.Name = "Cooking_fire_suppression_typeTextBox"
         Me.Cooking_fire_suppression_typeTextBox.Size = New System.Drawing.Size(220, 24)
@@ -4478,7 +4460,6 @@ Partial Class frmNERIS_Incidents
         'LocationUseIDTextBox
         '
         Me.LocationUseIDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.NERIS_mod_location_useBindingSource, "LocationUseID", True))
-        Me.LocationUseIDTextBox.Visible = False
         Me.LocationUseIDTextBox.Location = New System.Drawing.Point(138, 40)
         Me.LocationUseIDTextBox.Name = "LocationUseIDTextBox"
         Me.LocationUseIDTextBox.Size = New System.Drawing.Size(220, 24)
@@ -4502,7 +4483,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_statusCheckBox
         '
-        Me.Use_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_status", True))
+        Me.Use_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_status", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Use_statusCheckBox.Text = "In use"
         Me.Use_statusCheckBox.Location = New System.Drawing.Point(466, 10)
         Me.Use_statusCheckBox.Name = "Use_statusCheckBox"
@@ -4511,7 +4492,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_intendedCheckBox
         '
-        Me.Use_intendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_intended", True))
+        Me.Use_intendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_intended", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Use_intendedCheckBox.Text = "Used as intended"
         Me.Use_intendedCheckBox.Location = New System.Drawing.Point(694, 10)
         Me.Use_intendedCheckBox.Name = "Use_intendedCheckBox"
@@ -4539,7 +4520,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_secondaryCheckBox
         '
-        Me.Use_secondaryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_secondary", True))
+        Me.Use_secondaryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_secondary", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
         Me.Use_secondaryCheckBox.Text = "Secondary use"
         Me.Use_secondaryCheckBox.Location = New System.Drawing.Point(446, 40)
         Me.Use_secondaryCheckBox.Name = "Use_secondaryCheckBox"

@@ -14,15 +14,68 @@ Public Class NerisIncidentTests
         form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {form, EventArgs.Empty})
     End Sub
 
+    'What a user's leaving the field does: the typed value goes into the bound row.
+    Private Shared Sub Type(c As Control, value As String)
+        c.Text = value
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
+    Private Shared Sub PullInto(bs As BindingSource, root As Control)
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As ArgumentException
+                        'a value the column can't take is left out, as .NET's pull does
+                    End Try
+                End If
+            Next
+            PullInto(bs, c)
+        Next
+    End Sub
+
+    'What .NET's binding does on a new row and Mono's stops at its first null check box: the bound controls the
+    'program left empty show the current row's value (the new row's key, which Mono's close would refuse as blank).
+    Private Shared Sub ShowRow(bs As BindingSource, root As Control)
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs AndAlso c.Text = "" Then
+                    Try
+                        b.ReadValue()
+                    Catch ex As InvalidCastException
+                        'a null the control can't show stays as it is
+                    End Try
+                End If
+            Next
+            ShowRow(bs, c)
+        Next
+    End Sub
+
     Private Shared Function OpenIncidents(customer As Integer) As Data_Demon.frmNERIS_Incidents
         Db.BehindLicence(customer)
         Data_Demon.My.MyProject.Forms.frmLogin.IncidentsButtonEdit = True
+        'The main menu stays open behind the incident screen: its year is set, as its Load does (a save reloads its charts on close).
+        Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
+        menu.GetType().GetMethod("SetCurrentYear", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, Nothing)
         Dim form = Data_Demon.My.MyProject.Forms.frmNERIS_Incidents
         form.Show()
         form.LoadIncidentList()
         Application.DoEvents()
         Return form
     End Function
+
+    'A module button is clicked on its own tab, which the user opens first.
+    Private Shared Sub ShowTabOf(form As Data_Demon.frmNERIS_Incidents, c As Control)
+        While Not TypeOf c Is TabPage
+            c = c.Parent
+        End While
+        form.IncidentsTabControl.SelectedTab = CType(c, TabPage)
+        Application.DoEvents()
+    End Sub
 
     Private Function AddIncident(form As Data_Demon.frmNERIS_Incidents) As Integer
         Click(form, "PicAdd_Click")
@@ -36,12 +89,13 @@ Public Class NerisIncidentTests
         Try
             Dim id = AddIncident(form)
             Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer)))
-            form.NatureComboBox.Text = "STRUCTURE FIRE"
-            form.LocationComboBox.Text = "ADDRESS"
+            Type(form.NatureComboBox, "STRUCTURE FIRE")
+            Type(form.LocationComboBox, "ADDRESS")
             form.Loc_numberNumericUpDown.Value = 12
-            form.Street_NameComboBox.Text = "MAIN"
-            form.CityComboBox.Text = "SPRINGFIELD"
-            form.CommandDateTextBox.Text = "2025-03-01 10:15"
+            form.Loc_numberNumericUpDown.DataBindings(0).WriteValue()
+            Type(form.Street_NameComboBox, "MAIN")
+            Type(form.CityComboBox, "SPRINGFIELD")
+            Type(form.CommandDateTextBox, "2025-03-01 10:15")
             form.SaveIncident()
             Assert.Equal("STRUCTURE FIRE", Db.Scalar("SELECT Nature FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
             Assert.Equal("MAIN", Db.Scalar("SELECT sn_street_name FROM NERIS_mod_civic_location WHERE Incident_IncidentID = @p0", id))
@@ -70,6 +124,7 @@ Public Class NerisIncidentTests
                 (form.AddHazMatModuleButton, "NERIS_mod_hazard"), (form.AddEmergingHazardsButton, "NERIS_mod_emerging_hazard"),
                 (form.AddFireAlarmModuleButton, "NERIS_mod_risk_reduction"), (form.AddLocationUseModuleButton, "NERIS_mod_location_use")}
             For Each m In modules
+                ShowTabOf(form, m.Button)
                 m.Button.PerformClick()
                 Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM " & m.Table & " WHERE Incident_IncidentID = @p0", id)))
                 Assert.Equal("Remove Module", m.Button.Text)
@@ -77,6 +132,7 @@ Public Class NerisIncidentTests
             'Suppression shares the risk-reduction row with the alarms.
             Assert.Equal("Remove Module", form.AddFireSuppressionButton.Text)
             For Each m In modules
+                ShowTabOf(form, m.Button)
                 m.Button.PerformClick()
                 Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM " & m.Table & " WHERE Incident_IncidentID = @p0", id)))
             Next
@@ -117,12 +173,15 @@ Public Class NerisIncidentTests
             form.AddNewCasualty = True
             Dim civ = Data_Demon.My.MyProject.Forms.frmNERIS_CivilianCasualies
             civ.Show()
+            ShowRow(civ.NERIS_mod_rescue_nonffBindingSource, civ)
             civ.Nonff_rescue_genderComboBox1.Text = "FEMALE"
+            PullInto(civ.NERIS_mod_rescue_nonffBindingSource, civ)
             Click(civ, "PicSave_Click")
             Dim ff = Data_Demon.My.MyProject.Forms.frmNERIS_FirefighterCasualies
             ff.Show()
             ff.Ff_casualty_typeComboBox.Text = "INJURY"
             ff.Ff_rescue_maydayCheckBox.Checked = True
+            PullInto(ff.NERIS_mod_rescue_ffBindingSource, ff)
             Click(ff, "PicSave_Click")
             Assert.Equal("FEMALE", Db.Scalar("SELECT nonff_rescue_gender FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
             Assert.Equal("INJURY", Db.Scalar("SELECT ff_casualty_type FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0", id))
