@@ -362,7 +362,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_casualty_unit_contCheckBox
         '
-        Me.Ff_casualty_unit_contCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_unit_cont", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Ff_casualty_unit_contCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_unit_cont", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Ff_casualty_unit_contCheckBox.Text = "Unit continuity"
         Me.Ff_casualty_unit_contCheckBox.AutoSize = True
         Me.Ff_casualty_unit_contCheckBox.Location = New System.Drawing.Point(680, 280)
@@ -372,7 +372,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_casualty_incident_commandCheckBox
         '
-        Me.Ff_casualty_incident_commandCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_incident_command", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Ff_casualty_incident_commandCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_rescue_ffBindingSource, "ff_casualty_incident_command", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Ff_casualty_incident_commandCheckBox.Text = "Incident command"
         Me.Ff_casualty_incident_commandCheckBox.AutoSize = True
         Me.Ff_casualty_incident_commandCheckBox.Location = New System.Drawing.Point(20, 330)
@@ -447,7 +447,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_maydayCheckBox
         '
-        Me.Ff_rescue_maydayCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_mayday", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Ff_rescue_maydayCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_mayday", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Ff_rescue_maydayCheckBox.Text = "Mayday"
         Me.Ff_rescue_maydayCheckBox.AutoSize = True
         Me.Ff_rescue_maydayCheckBox.Location = New System.Drawing.Point(680, 380)
@@ -473,7 +473,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_rit_activatedCheckBox
         '
-        Me.Ff_rescue_rit_activatedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_rit_activated", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Ff_rescue_rit_activatedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_rit_activated", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Ff_rescue_rit_activatedCheckBox.Text = "RIT activated"
         Me.Ff_rescue_rit_activatedCheckBox.AutoSize = True
         Me.Ff_rescue_rit_activatedCheckBox.Location = New System.Drawing.Point(350, 430)
@@ -515,7 +515,7 @@ Partial Class frmNERIS_FirefighterCasualies
         '
         'Ff_rescue_gas_isolationCheckBox
         '
-        Me.Ff_rescue_gas_isolationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_gas_isolation", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Ff_rescue_gas_isolationCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_rescue_ffBindingSource, "ff_rescue_gas_isolation", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Ff_rescue_gas_isolationCheckBox.Text = "Gas isolation"
         Me.Ff_rescue_gas_isolationCheckBox.AutoSize = True
         Me.Ff_rescue_gas_isolationCheckBox.Location = New System.Drawing.Point(350, 480)

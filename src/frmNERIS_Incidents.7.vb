@@ -49,7 +49,14 @@ Partial Public Class frmNERIS_Incidents
     End Sub
 
     Private Sub PicCheckErrors_Click(sender As Object, e As EventArgs) Handles PicCheckErrors.Click
-        RunErrorCheck()
+        Try
+            If CurrentSelectedIncident = "" Then Exit Sub
+            SaveIncident()
+            RunErrorCheck()
+            frmNERIS_Exporter.Show()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Checking Incident", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
 #End Region

@@ -2333,7 +2333,7 @@ Partial Class frmNERIS_Incidents
         '
         'IndoorsCheckBox
         '
-        Me.IndoorsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_indoors", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.IndoorsCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_core_mod_incidentBindingSource, "incident_indoors", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.IndoorsCheckBox.Text = "Indoors"
         Me.IndoorsCheckBox.Location = New System.Drawing.Point(10, 486)
         Me.IndoorsCheckBox.Name = "IndoorsCheckBox"
@@ -2342,7 +2342,7 @@ Partial Class frmNERIS_Incidents
         '
         'CiviliansCheckBox
         '
-        Me.CiviliansCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_core_mod_incidentBindingSource, "incident_people_present", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.CiviliansCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_core_mod_incidentBindingSource, "incident_people_present", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.CiviliansCheckBox.Text = "People present"
         Me.CiviliansCheckBox.Location = New System.Drawing.Point(238, 486)
         Me.CiviliansCheckBox.Name = "CiviliansCheckBox"
@@ -3514,7 +3514,7 @@ Partial Class frmNERIS_Incidents
         '
         'Chemical_release_occurredCheckBox
         '
-        Me.Chemical_release_occurredCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_hazardBindingSource, "chemical_release_occurred", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Chemical_release_occurredCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_hazardBindingSource, "chemical_release_occurred", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Chemical_release_occurredCheckBox.Text = "Chemical release occurred"
         Me.Chemical_release_occurredCheckBox.Location = New System.Drawing.Point(466, 10)
         Me.Chemical_release_occurredCheckBox.Name = "Chemical_release_occurredCheckBox"
@@ -3733,7 +3733,7 @@ Partial Class frmNERIS_Incidents
         '
         'Elec_reignitionCheckBox
         '
-        Me.Elec_reignitionCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_reignition", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Elec_reignitionCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_emerging_hazardBindingSource, "elec_reignition", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Elec_reignitionCheckBox.Text = "Reignition"
         Me.Elec_reignitionCheckBox.Location = New System.Drawing.Point(674, 10)
         Me.Elec_reignitionCheckBox.Name = "Elec_reignitionCheckBox"
@@ -3751,7 +3751,7 @@ Partial Class frmNERIS_Incidents
         '
         'Elec_vehicle_statusCheckBox
         '
-        Me.Elec_vehicle_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "elec_vehicle_status", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Elec_vehicle_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_emerging_hazardBindingSource, "elec_vehicle_status", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Elec_vehicle_statusCheckBox.Text = "Vehicle status"
         Me.Elec_vehicle_statusCheckBox.Location = New System.Drawing.Point(218, 40)
         Me.Elec_vehicle_statusCheckBox.Name = "Elec_vehicle_statusCheckBox"
@@ -3828,7 +3828,7 @@ Partial Class frmNERIS_Incidents
         '
         'Csst_ignition_sourceCheckBox
         '
-        Me.Csst_ignition_sourceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_emerging_hazardBindingSource, "csst_ignition_source", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Csst_ignition_sourceCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_emerging_hazardBindingSource, "csst_ignition_source", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Csst_ignition_sourceCheckBox.Text = "CSST ignition source"
         Me.Csst_ignition_sourceCheckBox.Location = New System.Drawing.Point(10, 10)
         Me.Csst_ignition_sourceCheckBox.Name = "Csst_ignition_sourceCheckBox"
@@ -3953,7 +3953,7 @@ Partial Class frmNERIS_Incidents
         '
         'Smoke_alarm_workingCheckBox
         '
-        Me.Smoke_alarm_workingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_risk_reductionBindingSource, "smoke_alarm_working", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Smoke_alarm_workingCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_risk_reductionBindingSource, "smoke_alarm_working", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Smoke_alarm_workingCheckBox.Text = "Working"
         Me.Smoke_alarm_workingCheckBox.Location = New System.Drawing.Point(546, 10)
         Me.Smoke_alarm_workingCheckBox.Name = "Smoke_alarm_workingCheckBox"
@@ -4483,7 +4483,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_statusCheckBox
         '
-        Me.Use_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_status", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Use_statusCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_location_useBindingSource, "use_status", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Use_statusCheckBox.Text = "In use"
         Me.Use_statusCheckBox.Location = New System.Drawing.Point(466, 10)
         Me.Use_statusCheckBox.Name = "Use_statusCheckBox"
@@ -4492,7 +4492,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_intendedCheckBox
         '
-        Me.Use_intendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_intended", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Use_intendedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_location_useBindingSource, "use_intended", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Use_intendedCheckBox.Text = "Used as intended"
         Me.Use_intendedCheckBox.Location = New System.Drawing.Point(694, 10)
         Me.Use_intendedCheckBox.Name = "Use_intendedCheckBox"
@@ -4520,7 +4520,7 @@ Partial Class frmNERIS_Incidents
         '
         'Use_secondaryCheckBox
         '
-        Me.Use_secondaryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.NERIS_mod_location_useBindingSource, "use_secondary", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Unchecked))
+        Me.Use_secondaryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.NERIS_mod_location_useBindingSource, "use_secondary", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Use_secondaryCheckBox.Text = "Secondary use"
         Me.Use_secondaryCheckBox.Location = New System.Drawing.Point(446, 40)
         Me.Use_secondaryCheckBox.Name = "Use_secondaryCheckBox"

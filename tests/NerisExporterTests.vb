@@ -33,6 +33,8 @@ Public Class NerisExporterTests
         Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
         menu.neris_client_id = "test-client"
         menu.neris_secret = "test-secret"
+        'The main menu stays open behind the incident screen: its year is set, as its Load does (a save reloads its charts on close).
+        menu.GetType().GetMethod("SetCurrentYear", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu, Nothing)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -49,7 +51,7 @@ Public Class NerisExporterTests
     Private Function CompleteIncident() As Integer
         Dim t As Date = Date.Today.AddHours(10)
         Db.Exec("INSERT INTO NERIS_core_mod_incident (Customers_CustomerID, incident_internal_id, Nature, DispatchDate, close_date_time, incident_final_type, incident_actions_taken, incident_aid_direction, incident_people_present, incident_rescue_animal, incident_displaced_number, IncidentChecked, SubmitIncident) " &
-                "VALUES (@p0, '26-0001', 'Lift assist', @p1, @p2, 'PUBSERV|CITIZEN_ASSIST|PERSON_ASSIST', 'PROVIDE_SERVICES|ASSIST_PERSON', 'NONE', 1, 0, 0, 0, 0)", customer, t, t.AddHours(1))
+                "VALUES (@p0, '2600001', 'Lift assist', @p1, @p2, 'PUBSERV|CITIZEN_ASSIST|PERSON_ASSIST', 'PROVIDE_SERVICES|ASSIST_PERSON', 'NONE', 1, 0, 0, 0, 0)", customer, t, t.AddHours(1))
         Dim id As Integer = CInt(Db.Scalar("SELECT MAX(IncidentID) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer))
         Db.Exec("INSERT INTO NERIS_mod_civic_location (Customers_CustomerID, Incident_incidentID, nl_site, nl_additional_info, an_number, sn_street_name, csop_postal_comm, csop_county, csop_state, csop_postal_code, csop_country) " &
                 "VALUES (@p0, @p1, 'Home', 'ADDRESS', 12, 'Main Street', 'Springfield', 'Clark', 'NY', '12345', 'US')", customer, id)

@@ -151,6 +151,8 @@ Public Class NerisIncidentTests
             form.LocationComboBox.Text = "HIGHWAY"
             form.IncidentTypeListBox.Items.Add("|FIRE, STRUCTURE_FIRE, ROOM_AND_CONTENTS_FIRE|")
             form.BuildIncidentTypeStringArray()
+            'Check Errors also opens the NERIS exporter on the incident (its own tests); here it is closed as it shows.
+            watcher.CloseForms.Add("frmNERIS_Exporter")
             Click(form, "PicCheckErrors_Click")
             Assert.Equal("Highway can not be blank", form.ErrorProvider1.GetError(form.HighwayComboBox))
             Assert.Equal("You must select at 1 to 5 actions taken", form.ErrorProvider1.GetError(form.ActionTakenListBox))
