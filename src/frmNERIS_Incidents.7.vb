@@ -995,10 +995,59 @@ Partial Public Class frmNERIS_Incidents
 
 #Region "Importer and tool tips"
 
+    ''' <summary>
+    ''' Opens the importer that Customers.ImporterName (PriDispatchCounty, read by IncidentImporterName)
+    ''' names: the importer form's name, with or without its "frm" prefix. A name holding "ADI" opens the
+    ''' ADI log importer. The importers reload this form's incident list after an import.
+    ''' </summary>
     Private Sub PicIncidentImporter1_Click(sender As Object, e As EventArgs) Handles PicIncidentImporter1.Click
-        ' The importer forms that Customers.ImporterName names (PriDispatchCounty) are their own
-        ' issue (dispatch importers); this opener is joined when they come into the build.
-        SaveIncident()
+        Try
+            SaveIncident()
+            Dim ImporterForm As String = PriDispatchCounty.Trim
+            If Not ImporterForm.StartsWith("frm") Then ImporterForm = "frm" & ImporterForm
+            Select Case ImporterForm
+                Case "frmBryx_Importer"
+                    frmBryx_Importer.Show()
+                Case "frmCaldavel_Importer"
+                    frmCaldavel_Importer.Show()
+                Case "frmDutches_Importer"
+                    frmDutches_Importer.Show()
+                Case "frmErie_CHARMS_Importer"
+                    frmErie_CHARMS_Importer.Show()
+                Case "frmGalnolix_Importer"
+                    frmGalnolix_Importer.Show()
+                Case "frmIxnoto_Importer"
+                    frmIxnoto_Importer.Show()
+                Case "frmIxsatra_Importer"
+                    frmIxsatra_Importer.Show()
+                Case "frmJefferson_Importer"
+                    frmJefferson_Importer.Show()
+                Case "frmMeldetec_Importer"
+                    frmMeldetec_Importer.Show()
+                Case "frmOnondaga_Importer"
+                    frmOnondaga_Importer.Show()
+                Case "frmOswego_Importer"
+                    frmOswego_Importer.Show()
+                Case "frmPelrinor_Importer"
+                    frmPelrinor_Importer.Show()
+                Case "frmSolnolor_Importer"
+                    frmSolnolor_Importer.Show()
+                Case "frmStLawrence_Importer"
+                    frmStLawrence_Importer.Show()
+                Case "frmTioga_Importer"
+                    frmTioga_Importer.Show()
+                Case "frmTorlavex_Importer"
+                    frmTorlavex_Importer.Show()
+                Case "frmWelvivia_Importer"
+                    frmWelvivia_Importer.Show()
+                Case "frmWyoming_Importer"
+                    frmWyoming_Importer.Show()
+                Case Else
+                    If PriDispatchCounty.Contains("ADI") Then frmIncidentImporter_ADI.Show()
+            End Select
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Opening Incident Importer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Pic_MouseEnter(sender As Object, e As EventArgs) Handles PicAdd.MouseEnter, PicDelete.MouseEnter, PicSave.MouseEnter, PicCheckErrors.MouseEnter, PicFind.MouseEnter,

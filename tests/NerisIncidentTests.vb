@@ -209,4 +209,20 @@ Public Class NerisIncidentTests
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
         End Try
     End Sub
+    <Fact>
+    Public Sub TheImporterButtonOpensTheImporterThatTheCustomerNames()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE Customers SET ImporterName = 'Bryx_Importer' WHERE CustomerID = @p0", customer)
+        Dim form = OpenIncidents(customer)
+        Try
+            form.IncidentImporterName()
+            Assert.True(form.PicIncidentImporter1.Visible)
+            watcher.CloseForms.Add("frmBryx_Importer")
+            Click(form, "PicIncidentImporter1_Click")
+            Assert.True(DialogWatcher.PumpUntil(Function() watcher.Seen.Contains("frmBryx_Importer"), 10))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
 End Class
