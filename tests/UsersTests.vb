@@ -193,6 +193,7 @@ Public Class UsersTests
                     f.txtPassword.Text = "Abcdefg1!"
                     ClickOn(f.PicSave)
                 End Sub)
+            Assert.True(1L = Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer), String.Join(" / ", watcher.Seen))
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe' AND MembersButtonEnabled AND OfficersButtonEnabled AND OfficersButtonEdit AND ContactsButtonEnabled AND NOT IncidentsButtonEnabled AND NOT ScbaButtonEnabled AND UpdatedBy = 'admin'", customer))
             Dim stored = CStr(Db.Scalar("SELECT Password FROM Users WHERE UserName = 'jdoe'"))
             Assert.NotEqual("Abcdefg1!", stored)
@@ -304,12 +305,17 @@ Public Class UsersTests
         Return customer
     End Function
 
+    'A member in a position, as the officers form stores it.
+    Private Shared Sub Officer(customer As Integer, idNumber As String, position As String, elected As Date)
+        Db.Exec("INSERT INTO OfficerCredit (Customers_CustomerID, MemberInformation_MemberID, OfficerList_PositionID, IDNumber, Position, ElectedDate) " &
+                "SELECT @p0, (SELECT MemberID FROM MemberInformation WHERE IDNumber = @p1 AND Customers_CustomerID = @p0), (SELECT PositionID FROM OfficerList WHERE Position = @p2 AND Customers_CustomerID = @p0), @p1, @p2, @p3", customer, idNumber, position, elected)
+    End Sub
+
     <Fact>
     Public Sub PickAYearAssignAMemberToAPositionAndCopyLastYearsOfficers()
         Dim customer = Members(NewDepartment())
         Dim year = Today.Year
-        Db.Exec("INSERT INTO OfficerCredit (Customers_CustomerID, MemberInformation_MemberID, OfficerList_PositionID, IDNumber, Position, ElectedDate) " &
-                "SELECT @p0, (SELECT MemberID FROM MemberInformation WHERE IDNumber = '102' AND Customers_CustomerID = @p0), (SELECT PositionID FROM OfficerList WHERE Position = 'Captain' AND Customers_CustomerID = @p0), '102', 'Captain', @p1", customer, New Date(year - 1, 1, 5))
+        Officer(customer, "102", "Captain", New Date(year - 1, 1, 5))
         Using watcher As New DialogWatcher()
             watcher.Answer = DialogResult.Yes
             Dim menu = ShowMenu()
@@ -355,7 +361,7 @@ Public Class UsersTests
     <Fact>
     Public Sub EditAnOfficerAndDeleteOne()
         Dim customer = Members(NewDepartment())
-        Db.Exec("INSERT INTO OfficerCredit (Customers_CustomerID, IDNumber, Position, ElectedDate) VALUES (@p0, '102', 'Captain', CURDATE())", customer)
+        Officer(customer, "102", "Captain", Today)
         Using watcher As New DialogWatcher()
             watcher.Answer = DialogResult.Yes
             Dim menu = ShowMenu()
@@ -405,7 +411,8 @@ Public Class UsersTests
     <Fact>
     Public Sub PrintTheSelectedYearsOfficerList()
         Dim customer = Members(NewDepartment())
-        Db.Exec("INSERT INTO OfficerCredit (Customers_CustomerID, IDNumber, Position, ElectedDate) VALUES (@p0, '102', 'Captain', @p1), (@p0, '101', 'Chief', @p2)", customer, New Date(Today.Year - 1, 3, 1), Today)
+        Officer(customer, "102", "Captain", New Date(Today.Year - 1, 3, 1))
+        Officer(customer, "101", "Chief", Today)
         Dim printed As String() = Nothing
         Using watcher As New DialogWatcher()
             Dim menu = ShowMenu()
@@ -460,12 +467,16 @@ Public Class UsersTests
     Public Sub TheWebAndMailLinksHandTheAddressToTheDesktop()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO Contacts (Customers_CustomerID, ContactLastName, ContactEmailAddress, CompanyWebsite) VALUES (@p0, 'Lee', 'ann@example.org', 'https://example.org/hose')", customer)
-        'Mono hands a URL to xdg-open (Windows to the default browser/mail program); this one writes down what it got.
+        'Mono's Process.Start runs a program named like the address if one is on the PATH (before it looks for a desktop
+        'handler, which this machine lacks); these write down the name they were started by. Windows opens the default
+        'browser and mail program with the same string.
         Dim bin = IO.Path.Combine(IO.Path.GetTempPath(), "dd-open-" & Guid.NewGuid().ToString("N"))
         Dim opened = IO.Path.Combine(bin, "opened.txt")
-        IO.Directory.CreateDirectory(bin)
-        IO.File.WriteAllText(IO.Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & opened & """" & vbLf)
-        Process.Start("chmod", "+x """ & IO.Path.Combine(bin, "xdg-open") & """").WaitForExit()
+        IO.Directory.CreateDirectory(IO.Path.Combine(bin, "https:", "example.org"))
+        For Each name In {"https:/example.org/hose", "mailto:ann@example.org"}
+            IO.File.WriteAllText(IO.Path.Combine(bin, name), "#!/bin/sh" & vbLf & "echo ""$0"" >> """ & opened & """" & vbLf)
+            Process.Start("chmod", "+x """ & IO.Path.Combine(bin, name) & """").WaitForExit()
+        Next
         Dim path = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", bin & ":" & path)
         Try
@@ -483,7 +494,7 @@ Public Class UsersTests
                         DoubleClickOn(f.txtEmailAddress)
                         f.ContactsBindingSource.CancelEdit()
                     End Sub)
-                Assert.Equal({"https://example.org/hose", "mailto:ann@example.org"}, IO.File.ReadAllLines(opened))
+                Assert.Equal({bin & "/https://example.org/hose", bin & "/mailto:ann@example.org"}, IO.File.ReadAllLines(opened))
                 Assert.Equal(2, watcher.Seen.Count)
                 Assert.Equal("Error: Not a valid URL address", watcher.Seen(0))
                 Assert.StartsWith("Email Error: ", watcher.Seen(1))
