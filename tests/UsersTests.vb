@@ -130,6 +130,22 @@ Public MustInherit Class UsersScbaScreens
         Next
     End Sub
 
+    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
+    Protected Shared Sub PullInto(bs As BindingSource, root As Control)
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As ArgumentException
+                        'a value the column can't take (an empty key box) is left out, as .NET's pull does
+                    End Try
+                End If
+            Next
+            PullInto(bs, c)
+        Next
+    End Sub
+
     Protected Shared Function Count(sql As String, ParamArray args() As Object) As Long
         Return CLng(Db.Scalar(sql, args))
     End Function
@@ -158,13 +174,16 @@ Public Class UsersTests
     Private Shared Sub Prepare(f As frmUsers)
         DialogWatcher.PumpUntil(Function() f.UsersDataGridView.Rows.Count > 0)
         ShowNullsAsDotNetDoes(f)
-        'SaveUser writes the encrypted password into PasswordTextBox and then ends the edit; .NET's EndEdit
-        'pulls the box's value into the row, Mono's doesn't, so the binding writes it as the program sets it.
-        AddHandler f.PasswordTextBox.TextChanged,
-            Sub()
-                Dim row = TryCast(f.UsersBindingSource.Current, DataRowView)
-                If row IsNot Nothing AndAlso f.PasswordTextBox.Text <> "" AndAlso f.PasswordTextBox.Text <> Convert.ToString(row("Password")) Then f.PasswordTextBox.DataBindings(0).WriteValue()
-            End Sub
+        'SaveUser writes the encrypted password and who saved into their boxes and then ends the edit; .NET's EndEdit
+        'pulls the boxes' values into the row, Mono's doesn't, so their bindings write them as the program sets them.
+        For Each box In {f.PasswordTextBox, f.UpdatedByTextBox}
+            Dim b = box
+            AddHandler b.TextChanged,
+                Sub()
+                    Dim row = TryCast(f.UsersBindingSource.Current, DataRowView)
+                    If row IsNot Nothing AndAlso b.Text <> "" AndAlso b.Text <> Convert.ToString(row(b.DataBindings(0).BindingMemberInfo.BindingField)) Then b.DataBindings(0).WriteValue()
+                End Sub
+        Next
     End Sub
 
     'Add: a row, its name, rights, customer.
