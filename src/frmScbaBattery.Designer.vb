@@ -825,7 +825,7 @@ Partial Class frmScbaBattery
         Me.TableAdapterManager.RegisteredComputersTableAdapter = Nothing
         Me.TableAdapterManager.ScannedInventoryTableAdapter = Nothing
         Me.TableAdapterManager.ScbaBatteryInventoryTableAdapter = Me.ScbaBatteryInventoryTableAdapter
-        Me.TableAdapterManager.ScbaBatteryMaintTableAdapter = Nothing
+        Me.TableAdapterManager.ScbaBatteryMaintTableAdapter = Me.ScbaBatteryMaintTableAdapter
         Me.TableAdapterManager.ScbaCylinderInventoryTableAdapter = Nothing
         Me.TableAdapterManager.ScbaCylinderMaintTableAdapter = Nothing
         Me.TableAdapterManager.ScbaMaskInventoryTableAdapter = Nothing

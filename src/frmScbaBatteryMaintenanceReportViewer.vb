@@ -12,10 +12,10 @@ Public Class frmScbaBatteryMaintenanceReportViewer
     Private Sub frmScbaBatteryMaintenanceReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.lblSelect.Visible = True
-            ' Prefill only when the pack screen has a window handle, so its text box holds a
+            ' Prefill only when the battery screen has a window handle, so its text box holds a
             ' battery number.
-            If frmScbaPack.IsHandleCreated Then
-                IdNumberComboBox.Text = frmScbaPack.ID_NumberTextBox.Text
+            If frmScbaBattery.IsHandleCreated Then
+                IdNumberComboBox.Text = frmScbaBattery.ID_NumberTextBox.Text
             End If
             Call SetDefaultDates()
             Call Load_Batteries()
