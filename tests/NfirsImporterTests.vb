@@ -88,6 +88,15 @@ Public Class NfirsImporterTests
         Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
         Assert.Equal(0, box.Count)
     End Sub
+
+    'The Onondaga County text attachment, from the second sender (PopEmailFilter_2).
+    <Fact>
+    Public Sub OnondagaOswegoTextAttachment()
+        Dim c = importer.Run(Of Data_Demon.frmOnondaga_Oswego_Importer)("E1", ", popEmailFilter = 'oswego@county.example', PopEmailFilter_2 = 'dispatch@county.example', PopSubjectFilter_2 = '', ApparatusList_2 = 'E1', FireOffset_2 = 0",
+                                                                         ImporterTests.Mail("See attached", subject:="Clear", attachment:="report.txt", attachmentData:=System.Text.Encoding.ASCII.GetBytes(ImporterTests.Text("onondaga.txt"))))
+        Assert.Equal("F2024-0001234|STRUCTURE FIRE|123||MAIN|ST|TLY|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
 End Class
 
 'The NERIS importer tests' helpers, for the NFIRS importer tests.
