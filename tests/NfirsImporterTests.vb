@@ -97,6 +97,24 @@ Public Class NfirsImporterTests
         Assert.Equal("F2024-0001234|STRUCTURE FIRE|123||MAIN|ST|TLY|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
         Assert.Equal(0, box.Count)
     End Sub
+
+    'The Galnolix PDF report, from the first sender (popEmailFilter).
+    <Fact>
+    Public Sub GalnolixTorlavexPdf()
+        Dim c = importer.Run(Of Data_Demon.frmGalnolix_Torlavex_Importer)("E1", ", PopEmailFilter_2 = 'torlavex@county.example'",
+                                                                          ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=ImporterTests.PdfOf(ImporterTests.Text("nfirs_galnolix.txt"))))
+        Assert.Equal("24-012345|STRUCTURE FIRE|123||MAIN|ST|HILLTOWN|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'The Galnolix PDF report, from the first sender (popEmailFilter).
+    <Fact>
+    Public Sub MontgomeryGalnolixPdf()
+        Dim c = importer.Run(Of Data_Demon.frmMontgomery_Galnolix_Importer)("E1", ", PopEmailFilter_2 = 'montgomery@county.example'",
+                                                                            ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=ImporterTests.PdfOf(ImporterTests.Text("nfirs_galnolix.txt"))))
+        Assert.Equal("24-012345|STRUCTURE FIRE|123||MAIN|ST|HILLTOWN|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
 End Class
 
 'The NERIS importer tests' helpers, for the NFIRS importer tests.
