@@ -22,6 +22,45 @@ Public Class InventoryTests
         End While
     End Sub
 
+    'What a user's leaving the field does: the typed value goes into the bound row.
+    Private Shared Sub Type(c As Control, value As String)
+        c.Text = value
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    'What .NET's EndEdit does and Mono's doesn't: every bound control writes its value into the row.
+    Private Shared Sub PullInto(bs As BindingSource, root As Control)
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As ArgumentException
+                        'a value the column can't take (an empty key box) is left out, as .NET's pull does
+                    End Try
+                End If
+            Next
+            PullInto(bs, c)
+        Next
+    End Sub
+
+    'What .NET does and Mono doesn't, for code that adds a row and fills its boxes in one step before it saves:
+    'AddNew makes the new row current, and EndEdit pulls the bound boxes' text into the row. Here a row becomes
+    'current as it is added, and each box bound to the source writes its value as it changes.
+    Private Shared Sub AsOnDotNet(bs As BindingSource, root As Control)
+        AddHandler bs.ListChanged, Sub(sender, e)
+                                       If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
+                                   End Sub
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            Next
+            AsOnDotNet(bs, c)
+        Next
+    End Sub
+
     'Answers the program's InputBoxes (a plain Form with a TextBox and OK) in turn, and runs an action on a
     'modal form of the program once it shows.
     Private Class Answers
@@ -29,6 +68,8 @@ Public Class InventoryTests
         Private WithEvents tick As New Timer With {.Interval = 100}
         Public ReadOnly Inputs As New Queue(Of String)
         Private ReadOnly actions As New Dictionary(Of String, Action(Of Form))
+        'What an action threw (an assertion included); raised again when the answers end.
+        Public ReadOnly Errors As New List(Of Exception)
 
         Public Sub New(ParamArray inputs() As String)
             For Each s In inputs
@@ -43,6 +84,7 @@ Public Class InventoryTests
 
         Private Sub Poll(sender As Object, e As EventArgs) Handles tick.Tick
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                Console.WriteLine("DBG poll " & f.GetType().Name & " visible=" & f.Visible & " modal=" & f.Modal)
                 If Not f.Visible Then Continue For
                 If f.GetType() Is GetType(Form) AndAlso Inputs.Count > 0 Then
                     Dim box = f.Controls.OfType(Of TextBox).FirstOrDefault()
@@ -53,7 +95,27 @@ Public Class InventoryTests
                 ElseIf actions.ContainsKey(f.GetType().Name) Then
                     Dim a = actions(f.GetType().Name)
                     actions.Remove(f.GetType().Name)
-                    a(f)
+                    Dim wasModal = f.Modal
+                    Try
+                        a(f)
+                    Catch ex As Exception
+                        Console.WriteLine("DBG action failed " & ex.ToString())
+                        Errors.Add(ex)
+                    Finally
+                        'A dialog the action left open is closed, so that a failing job ends the test instead of hanging it.
+                        If f.Visible Then f.Close()
+                        'A dialog that disposes itself as it closes (as the program's dialogs do) leaves Mono's modal loop
+                        'waiting for a quit message that .NET doesn't need; it gets one, so that ShowDialog returns.
+                        Console.WriteLine("DBG after " & wasModal & " disposed=" & f.IsDisposed & " handle=" & f.IsHandleCreated & " visible=" & f.Visible)
+                        If wasModal AndAlso f.IsDisposed Then
+                            Dim thread = GetType(Application).GetNestedType("MWFThread", BindingFlags.NonPublic).GetProperty("Current", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+                            Dim context = CType(thread.GetType().GetProperty("Context", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(thread), ApplicationContext)
+                            If context IsNot Nothing AndAlso context.MainForm Is f Then
+                                context.MainForm = Nothing
+                                GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostQuitMessage", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {0})
+                            End If
+                        End If
+                    End Try
                 End If
             Next
         End Sub
@@ -61,6 +123,7 @@ Public Class InventoryTests
         Public Sub Dispose() Implements IDisposable.Dispose
             tick.Stop()
             tick.Dispose()
+            If Errors.Count > 0 Then Throw New Exception("A dialog's action failed", Errors(0))
         End Sub
     End Class
 
@@ -127,6 +190,7 @@ Public Class InventoryTests
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers("Rescue 5")
             Dim f = OpenInventory()
+            AsOnDotNet(f.EquipmentLocationsBindingSource, f)
             ClickOn(f.PicAddLocation)
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation = 'Rescue 5'", customer)))
             f.Close()
@@ -134,6 +198,7 @@ Public Class InventoryTests
             Dim c = Data_Demon.My.MyProject.Forms.frmCompartmentList
             c.Show()
             Application.DoEvents()
+            AsOnDotNet(c.CompartmentListBindingSource, c)
             ClickOn(c.PicAdd)
             c.TblCompartmentListDataGridView.CurrentRow.Cells(c.CompartmentDataGridViewTextBoxColumn.Index).Value = "Driver Side 1"
             ClickOn(c.PicSave)
@@ -176,7 +241,9 @@ Public Class InventoryTests
             SelectLocation(f, "Engine 2")
             SelectItem(f.TblInventoryDataGridView, "BC100")
             watcher.Answer = DialogResult.Yes
+            Console.WriteLine("DBG selected " & f.TblInventoryDataGridView.SelectedRows.Count & " mode=" & f.TblInventoryDataGridView.SelectionMode.ToString)
             ClickOn(f.PicDeleteInventory)
+            Console.WriteLine("DBG seen " & String.Join(" | ", watcher.Seen))
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0", customer)))
             f.Close()
         End Using
@@ -322,8 +389,9 @@ Public Class InventoryTests
             setup.SelectGroupComboBox.SelectedItem = "Apparatus"
             input.WhenShown("frmEditEquipmentInspections", Sub(d)
                                                                Dim i = CType(d, frmEditEquipmentInspections)
-                                                               i.EquipmentDescriptionTextBox.Text = "Engine 1"
-                                                               i.TemplateTextBox.Text = "Engine Daily"
+                                                               Type(i.EquipmentDescriptionTextBox, "Engine 1")
+                                                               Type(i.TemplateTextBox, "Engine Daily")
+                                                               PullInto(i.EquipmentInspectionListBindingSource, i)
                                                                ClickOn(i.PicSave)
                                                            End Sub)
             ClickOn(setup.PicAddLocation)
@@ -333,12 +401,17 @@ Public Class InventoryTests
             Raise(setup.EquipmentInspectionListDataGridView, "OnCellClick", 1, 0)
             input.WhenShown("frmEditInspectionList", Sub(d)
                                                          Dim l = CType(d, frmEditInspectionList)
-                                                         l.InspectionItemTextBox.Text = "Lights"
+                                                         PullInto(l.EquipmentInspectionTemplateListBindingSource, l)
+                                                         AsOnDotNet(l.EquipmentInspectionTemplateListBindingSource, l)
+                                                         Type(l.InspectionItemTextBox, "Lights")
                                                          ClickOn(l.PicAdd)
-                                                         l.InspectionItemTextBox.Text = "Tires"
+                                                         Console.WriteLine("DBG bs pos=" & l.EquipmentInspectionTemplateListBindingSource.Position & " count=" & l.EquipmentInspectionTemplateListBindingSource.Count & " rows=" & String.Join(";", l.DataDemonDataSet.EquipmentInspectionTemplateList.Rows.Cast(Of DataRow).Select(Function(r) r.RowState.ToString & ":" & String.Join(",", r.ItemArray))))
+                                                         Type(l.InspectionItemTextBox, "Tires")
                                                          ClickOn(l.PicSave)
                                                      End Sub)
             ClickOn(setup.PicAddListItem)
+            Console.WriteLine("DBG seen " & String.Join(" | ", watcher.Seen))
+            Console.WriteLine("DBG rows " & CStr(Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS(',',InspectionID,Customers_CustomerID,Template,InspectionItem) SEPARATOR ';') FROM EquipmentInspectionTemplateList")))
             Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentInspectionTemplateList WHERE Customers_CustomerID = @p0 AND Template = 'Engine Daily'", customer)))
             setup.Close()
 
