@@ -358,7 +358,7 @@ Partial Class frmEditInventory
         '
         'InserviceDate
         '
-        Me.InserviceDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "InserviceDate", True))
+        Me.InserviceDate.DataBindings.Add("Value", Me.InventoryBindingSource, "InserviceDate", True)
         Me.InserviceDate.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InserviceDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.InserviceDate.Location = New System.Drawing.Point(190, 369)
@@ -380,7 +380,7 @@ Partial Class frmEditInventory
         '
         'DateManufactured
         '
-        Me.DateManufactured.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "DateManufactured", True))
+        Me.DateManufactured.DataBindings.Add("Value", Me.InventoryBindingSource, "DateManufactured", True)
         Me.DateManufactured.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DateManufactured.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateManufactured.Location = New System.Drawing.Point(190, 398)
@@ -390,7 +390,7 @@ Partial Class frmEditInventory
         '
         'ExpirationDate
         '
-        Me.ExpirationDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "ExpirationDate", True))
+        Me.ExpirationDate.DataBindings.Add("Value", Me.InventoryBindingSource, "ExpirationDate", True)
         Me.ExpirationDate.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExpirationDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.ExpirationDate.Location = New System.Drawing.Point(190, 427)
@@ -536,7 +536,7 @@ Partial Class frmEditInventory
         '
         'QuantityNumericUpDown
         '
-        Me.QuantityNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "Quantity", True))
+        Me.QuantityNumericUpDown.DataBindings.Add("Value", Me.InventoryBindingSource, "Quantity", True)
         Me.QuantityNumericUpDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QuantityNumericUpDown.Location = New System.Drawing.Point(190, 322)
         Me.QuantityNumericUpDown.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
@@ -546,7 +546,7 @@ Partial Class frmEditInventory
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.InventoryBindingSource, "Cost", True)
         Me.CostNumericUpDown.DecimalPlaces = 2
         Me.CostNumericUpDown.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CostNumericUpDown.Location = New System.Drawing.Point(190, 294)
@@ -610,7 +610,7 @@ Partial Class frmEditInventory
         '
         'DisableAlarmCheckBox
         '
-        Me.DisableAlarmCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "DisableAlarm", True))
+        Me.DisableAlarmCheckBox.DataBindings.Add("Checked", Me.InventoryBindingSource, "DisableAlarm", True)
         Me.DisableAlarmCheckBox.Location = New System.Drawing.Point(188, 543)
         Me.DisableAlarmCheckBox.Name = "DisableAlarmCheckBox"
         Me.DisableAlarmCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -643,7 +643,7 @@ Partial Class frmEditInventory
         '
         'PersonalInventoryCheckBox
         '
-        Me.PersonalInventoryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "PersonalInventory", True))
+        Me.PersonalInventoryCheckBox.DataBindings.Add("Checked", Me.InventoryBindingSource, "PersonalInventory", True)
         Me.PersonalInventoryCheckBox.Location = New System.Drawing.Point(194, 723)
         Me.PersonalInventoryCheckBox.Name = "PersonalInventoryCheckBox"
         Me.PersonalInventoryCheckBox.Size = New System.Drawing.Size(104, 24)

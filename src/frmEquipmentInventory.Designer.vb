@@ -998,7 +998,7 @@ Partial Class frmEquipmentInventory
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.InventoryBindingSource, "Cost", True)
         Me.CostNumericUpDown.Location = New System.Drawing.Point(762, 597)
         Me.CostNumericUpDown.Name = "CostNumericUpDown"
         Me.CostNumericUpDown.Size = New System.Drawing.Size(100, 23)
@@ -1007,7 +1007,7 @@ Partial Class frmEquipmentInventory
         'PersonalInventoryCheckBox
         '
         Me.PersonalInventoryCheckBox.AutoSize = True
-        Me.PersonalInventoryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "PersonalInventory", True))
+        Me.PersonalInventoryCheckBox.DataBindings.Add("Checked", Me.InventoryBindingSource, "PersonalInventory", True)
         Me.PersonalInventoryCheckBox.Location = New System.Drawing.Point(762, 623)
         Me.PersonalInventoryCheckBox.Name = "PersonalInventoryCheckBox"
         Me.PersonalInventoryCheckBox.Size = New System.Drawing.Size(133, 20)
@@ -1081,7 +1081,7 @@ Partial Class frmEquipmentInventory
         '
         'ExpirationDateDateTimePicker
         '
-        Me.ExpirationDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "ExpirationDate", True))
+        Me.ExpirationDateDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "ExpirationDate", True)
         Me.ExpirationDateDateTimePicker.Location = New System.Drawing.Point(762, 515)
         Me.ExpirationDateDateTimePicker.Name = "ExpirationDateDateTimePicker"
         Me.ExpirationDateDateTimePicker.Size = New System.Drawing.Size(200, 23)
@@ -1089,7 +1089,7 @@ Partial Class frmEquipmentInventory
         '
         'DateManufacturedDateTimePicker
         '
-        Me.DateManufacturedDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "DateManufactured", True))
+        Me.DateManufacturedDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "DateManufactured", True)
         Me.DateManufacturedDateTimePicker.Location = New System.Drawing.Point(762, 490)
         Me.DateManufacturedDateTimePicker.Name = "DateManufacturedDateTimePicker"
         Me.DateManufacturedDateTimePicker.Size = New System.Drawing.Size(200, 23)
@@ -1097,7 +1097,7 @@ Partial Class frmEquipmentInventory
         '
         'InserviceDateDateTimePicker
         '
-        Me.InserviceDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "InserviceDate", True))
+        Me.InserviceDateDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "InserviceDate", True)
         Me.InserviceDateDateTimePicker.Location = New System.Drawing.Point(762, 464)
         Me.InserviceDateDateTimePicker.Name = "InserviceDateDateTimePicker"
         Me.InserviceDateDateTimePicker.Size = New System.Drawing.Size(200, 23)
@@ -1105,7 +1105,7 @@ Partial Class frmEquipmentInventory
         '
         'Quantity
         '
-        Me.Quantity.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "Quantity", True))
+        Me.Quantity.DataBindings.Add("Value", Me.InventoryBindingSource, "Quantity", True)
         Me.Quantity.Location = New System.Drawing.Point(762, 544)
         Me.Quantity.Name = "Quantity"
         Me.Quantity.Size = New System.Drawing.Size(100, 23)

@@ -802,7 +802,7 @@ Partial Class frmMemberInventory
         '
         'InserviceDateDateTimePicker
         '
-        Me.InserviceDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "InserviceDate", True))
+        Me.InserviceDateDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "InserviceDate", True)
         Me.InserviceDateDateTimePicker.Location = New System.Drawing.Point(1166, 436)
         Me.InserviceDateDateTimePicker.Name = "InserviceDateDateTimePicker"
         Me.InserviceDateDateTimePicker.Size = New System.Drawing.Size(116, 23)
@@ -810,7 +810,7 @@ Partial Class frmMemberInventory
         '
         'Quantity
         '
-        Me.Quantity.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "Quantity", True))
+        Me.Quantity.DataBindings.Add("Value", Me.InventoryBindingSource, "Quantity", True)
         Me.Quantity.Location = New System.Drawing.Point(917, 584)
         Me.Quantity.Name = "Quantity"
         Me.Quantity.Size = New System.Drawing.Size(101, 23)
@@ -826,7 +826,7 @@ Partial Class frmMemberInventory
         '
         'DateManufacturedDateTimePicker
         '
-        Me.DateManufacturedDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "DateManufactured", True))
+        Me.DateManufacturedDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "DateManufactured", True)
         Me.DateManufacturedDateTimePicker.Location = New System.Drawing.Point(1166, 465)
         Me.DateManufacturedDateTimePicker.Name = "DateManufacturedDateTimePicker"
         Me.DateManufacturedDateTimePicker.Size = New System.Drawing.Size(116, 23)
@@ -834,7 +834,7 @@ Partial Class frmMemberInventory
         '
         'ExpirationDateDateTimePicker
         '
-        Me.ExpirationDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "ExpirationDate", True))
+        Me.ExpirationDateDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "ExpirationDate", True)
         Me.ExpirationDateDateTimePicker.Location = New System.Drawing.Point(1166, 496)
         Me.ExpirationDateDateTimePicker.Name = "ExpirationDateDateTimePicker"
         Me.ExpirationDateDateTimePicker.Size = New System.Drawing.Size(116, 23)
@@ -1024,7 +1024,7 @@ Partial Class frmMemberInventory
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.InventoryBindingSource, "Cost", True)
         Me.CostNumericUpDown.Location = New System.Drawing.Point(1166, 531)
         Me.CostNumericUpDown.Name = "CostNumericUpDown"
         Me.CostNumericUpDown.Size = New System.Drawing.Size(100, 23)

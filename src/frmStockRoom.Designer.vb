@@ -478,7 +478,7 @@ Partial Class frmStockRoom
         '
         'Quantity
         '
-        Me.Quantity.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "Quantity", True))
+        Me.Quantity.DataBindings.Add("Value", Me.InventoryBindingSource, "Quantity", True)
         Me.Quantity.Location = New System.Drawing.Point(494, 562)
         Me.Quantity.Name = "Quantity"
         Me.Quantity.Size = New System.Drawing.Size(100, 20)
@@ -486,7 +486,7 @@ Partial Class frmStockRoom
         '
         'InserviceDateDateTimePicker
         '
-        Me.InserviceDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "InserviceDate", True))
+        Me.InserviceDateDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "InserviceDate", True)
         Me.InserviceDateDateTimePicker.Location = New System.Drawing.Point(456, 484)
         Me.InserviceDateDateTimePicker.Name = "InserviceDateDateTimePicker"
         Me.InserviceDateDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -494,7 +494,7 @@ Partial Class frmStockRoom
         '
         'DateManufacturedDateTimePicker
         '
-        Me.DateManufacturedDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "DateManufactured", True))
+        Me.DateManufacturedDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "DateManufactured", True)
         Me.DateManufacturedDateTimePicker.Location = New System.Drawing.Point(456, 510)
         Me.DateManufacturedDateTimePicker.Name = "DateManufacturedDateTimePicker"
         Me.DateManufacturedDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -502,7 +502,7 @@ Partial Class frmStockRoom
         '
         'ExpirationDateDateTimePicker
         '
-        Me.ExpirationDateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "ExpirationDate", True))
+        Me.ExpirationDateDateTimePicker.DataBindings.Add("Value", Me.InventoryBindingSource, "ExpirationDate", True)
         Me.ExpirationDateDateTimePicker.Location = New System.Drawing.Point(456, 535)
         Me.ExpirationDateDateTimePicker.Name = "ExpirationDateDateTimePicker"
         Me.ExpirationDateDateTimePicker.Size = New System.Drawing.Size(200, 20)
@@ -575,7 +575,7 @@ Partial Class frmStockRoom
         'PersonalInventoryCheckBox
         '
         Me.PersonalInventoryCheckBox.AutoSize = True
-        Me.PersonalInventoryCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.InventoryBindingSource, "PersonalInventory", True))
+        Me.PersonalInventoryCheckBox.DataBindings.Add("Checked", Me.InventoryBindingSource, "PersonalInventory", True)
         Me.PersonalInventoryCheckBox.Location = New System.Drawing.Point(494, 641)
         Me.PersonalInventoryCheckBox.Name = "PersonalInventoryCheckBox"
         Me.PersonalInventoryCheckBox.Size = New System.Drawing.Size(114, 17)
@@ -585,7 +585,7 @@ Partial Class frmStockRoom
         '
         'CostNumericUpDown
         '
-        Me.CostNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.InventoryBindingSource, "Cost", True))
+        Me.CostNumericUpDown.DataBindings.Add("Value", Me.InventoryBindingSource, "Cost", True)
         Me.CostNumericUpDown.Location = New System.Drawing.Point(494, 615)
         Me.CostNumericUpDown.Name = "CostNumericUpDown"
         Me.CostNumericUpDown.Size = New System.Drawing.Size(100, 20)

@@ -61,6 +61,25 @@ Public Class InventoryTests
         Next
     End Sub
 
+    'What .NET's Rows.Remove does on a bound grid and Mono's doesn't: the row's data row is deleted with it
+    '(quietly, as the grid has already let go of the row). Only while the given job runs.
+    Private Shared Sub RemovingDeletes(grid As DataGridView, bs As BindingSource, job As Action)
+        Dim handler As DataGridViewRowsRemovedEventHandler =
+            Sub(sender, e)
+                If e.RowCount = 1 AndAlso bs.Count = grid.Rows.Count + 1 Then
+                    bs.RaiseListChangedEvents = False
+                    CType(bs(e.RowIndex), DataRowView).Row.Delete()
+                    bs.RaiseListChangedEvents = True
+                End If
+            End Sub
+        AddHandler grid.RowsRemoved, handler
+        Try
+            job()
+        Finally
+            RemoveHandler grid.RowsRemoved, handler
+        End Try
+    End Sub
+
     'Answers the program's InputBoxes (a plain Form with a TextBox and OK) in turn, and runs an action on a
     'modal form of the program once it shows.
     Private Class Answers
@@ -169,6 +188,10 @@ Public Class InventoryTests
     Private Shared Sub SelectRow(grid As DataGridView, column As Integer, value As String)
         Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(column).Value) = value)
         grid.CurrentCell = row.Cells(column)
+        'Mono raises SelectionChanged before the grid's source moves to the row; the row is selected again once it
+        'has, so that handlers reading the bound boxes see it, as after a click on .NET.
+        Application.DoEvents()
+        grid.ClearSelection()
         row.Selected = True
         Application.DoEvents()
     End Sub
@@ -182,13 +205,17 @@ Public Class InventoryTests
 
     Private Shared Sub SelectItem(grid As DataGridView, barcode As String)
         Dim column = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "InventoryNumber").Index
+        Console.WriteLine("DBG grid rows=" & grid.Rows.Count & " col=" & column & " values=" & String.Join(",", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(column).Value))) & " seen=" & String.Join(" | ", LastWatcher.Seen))
         SelectRow(grid, column, barcode)
     End Sub
+
+    Shared LastWatcher As DialogWatcher
 
     <Fact>
     Public Sub AddLocationsAndCompartments()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers("Rescue 5")
+            LastWatcher = watcher
             Dim f = OpenInventory()
             AsOnDotNet(f.EquipmentLocationsBindingSource, f)
             ClickOn(f.PicAddLocation)
@@ -200,7 +227,7 @@ Public Class InventoryTests
             Application.DoEvents()
             AsOnDotNet(c.CompartmentListBindingSource, c)
             ClickOn(c.PicAdd)
-            c.TblCompartmentListDataGridView.CurrentRow.Cells(c.CompartmentDataGridViewTextBoxColumn.Index).Value = "Driver Side 1"
+            c.TblCompartmentListDataGridView.Rows(c.CompartmentListBindingSource.Position).Cells(c.CompartmentDataGridViewTextBoxColumn.Index).Value = "Driver Side 1"
             ClickOn(c.PicSave)
             c.Close()
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM CompartmentList WHERE Customers_CustomerID = @p0 AND Compartment = 'Driver Side 1'", customer)))
@@ -211,6 +238,7 @@ Public Class InventoryTests
     Public Sub AddEditMoveAndDeleteAnItem()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers()
+            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             ClickOn(f.PicAddInventory)
@@ -242,7 +270,7 @@ Public Class InventoryTests
             SelectItem(f.TblInventoryDataGridView, "BC100")
             watcher.Answer = DialogResult.Yes
             Console.WriteLine("DBG selected " & f.TblInventoryDataGridView.SelectedRows.Count & " mode=" & f.TblInventoryDataGridView.SelectionMode.ToString)
-            ClickOn(f.PicDeleteInventory)
+            RemovingDeletes(f.TblInventoryDataGridView, f.InventoryBindingSource, Sub() ClickOn(f.PicDeleteInventory))
             Console.WriteLine("DBG seen " & String.Join(" | ", watcher.Seen))
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0", customer)))
             f.Close()
@@ -254,6 +282,7 @@ Public Class InventoryTests
         Dim customer = NewDepartment()
         AddItem(customer, "Engine 1", "BC200", "Helmet")
         Using watcher As New DialogWatcher(), input As New Answers()
+            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             SelectItem(f.TblInventoryDataGridView, "BC200")
@@ -286,6 +315,7 @@ Public Class InventoryTests
     Public Sub KeepTheStockRoomFromTheMembersForm()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers()
+            LastWatcher = watcher
             Dim members = Data_Demon.My.MyProject.Forms.frmMembers
             members.Show()
             Pump(2600)
@@ -324,6 +354,7 @@ Public Class InventoryTests
         AddItem(customer, "Engine 1", "BC400", "Hose")
         AddItem(customer, "Engine 1", "BC401", "Nozzle")
         Using watcher As New DialogWatcher(), input As New Answers()
+            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             Dim checklistRows As Integer = -1, inventoryRows As Integer = -1
@@ -350,6 +381,7 @@ Public Class InventoryTests
         AddItem(customer, "Engine 1", "BC501", "Flashlight")
         AddItem(customer, "Engine 2", "BC600", "Pike Pole")
         Using watcher As New DialogWatcher()
+            LastWatcher = watcher
             Dim f = Data_Demon.My.MyProject.Forms.frmInventoryChecklist
             f.Show()
             Application.DoEvents()
@@ -383,6 +415,7 @@ Public Class InventoryTests
     Public Sub SetUpATemplateAndRecordAnInspection()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers()
+            LastWatcher = watcher
             Dim setup = Data_Demon.My.MyProject.Forms.frmEquipmentTemplateSetup
             setup.Show()
             Application.DoEvents()
@@ -440,6 +473,7 @@ Public Class InventoryTests
         Dim customer = NewDepartment()
         AddItem(customer, "Engine 2", "BC700", "Thermal Camera", serial:="TIC-42", compartment:="Cab")
         Using watcher As New DialogWatcher()
+            LastWatcher = watcher
             Dim f = Data_Demon.My.MyProject.Forms.frmFindInventoryItem
             f.Show()
             Application.DoEvents()
@@ -462,6 +496,7 @@ Public Class InventoryTests
     Public Sub TheStockRoomCanBeNeitherDeletedNorRenamed()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers("Garage")
+            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Stock Room")
             ClickOn(f.PicDeleteLocation)
@@ -478,6 +513,7 @@ Public Class InventoryTests
         Dim customer = NewDepartment()
         AddItem(customer, "Engine 1", "BC800", "Road Flare", quantity:=5)
         Using watcher As New DialogWatcher(), input As New Answers("2")
+            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             SelectItem(f.TblInventoryDataGridView, "BC800")
@@ -496,6 +532,7 @@ Public Class InventoryTests
         AddItem(customer, "Engine 1", "BC900", "Spanner")
         AddItem(customer, "Engine 1", "BC901", "Wedge", quantity:=4)
         Using watcher As New DialogWatcher(), input As New Answers()
+            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             For Each r As DataGridViewRow In f.TblInventoryDataGridView.Rows
