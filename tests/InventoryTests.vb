@@ -62,14 +62,17 @@ Public Class InventoryTests
     End Sub
 
     'What .NET's Rows.Remove does on a bound grid and Mono's doesn't: the row's data row is deleted with it
-    '(quietly, as the grid has already let go of the row). Only while the given job runs.
+    '(quietly, as the grid has already let go of the row, then the grid and its source are set afresh). Only
+    'while the given job runs.
     Private Shared Sub RemovingDeletes(grid As DataGridView, bs As BindingSource, job As Action)
         Dim handler As DataGridViewRowsRemovedEventHandler =
             Sub(sender, e)
+                Console.WriteLine("DBG removed idx=" & e.RowIndex & " n=" & e.RowCount & " bs=" & bs.Count & " grid=" & grid.Rows.Count)
                 If e.RowCount = 1 AndAlso bs.Count = grid.Rows.Count + 1 Then
                     bs.RaiseListChangedEvents = False
                     CType(bs(e.RowIndex), DataRowView).Row.Delete()
                     bs.RaiseListChangedEvents = True
+                    bs.ResetBindings(False)
                 End If
             End Sub
         AddHandler grid.RowsRemoved, handler
@@ -127,11 +130,11 @@ Public Class InventoryTests
                         'waiting for a quit message that .NET doesn't need; it gets one, so that ShowDialog returns.
                         Console.WriteLine("DBG after " & wasModal & " disposed=" & f.IsDisposed & " handle=" & f.IsHandleCreated & " visible=" & f.Visible)
                         If wasModal AndAlso f.IsDisposed Then
-                            Dim thread = GetType(Application).GetNestedType("MWFThread", BindingFlags.NonPublic).GetProperty("Current", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-                            Dim context = CType(thread.GetType().GetProperty("Context", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(thread), ApplicationContext)
-                            If context IsNot Nothing AndAlso context.MainForm Is f Then
-                                context.MainForm = Nothing
-                                GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostQuitMessage", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {0})
+                            Dim other = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.IsHandleCreated AndAlso Not o.IsDisposed)
+                            If other IsNot Nothing Then
+                                Dim forms = GetType(Form).Assembly
+                                Dim msg = forms.GetType("System.Windows.Forms.Msg")
+                                forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {other.Handle, [Enum].ToObject(msg, &H12), IntPtr.Zero, IntPtr.Zero})
                             End If
                         End If
                     End Try
