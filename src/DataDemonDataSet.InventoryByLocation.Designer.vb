@@ -303,7 +303,7 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddInventoryByLocationRow(ByVal EquipmentID As Integer, ByVal parentCustomersRowByfk_EquipmentLocations_Customers2 As CustomersRow, ByVal MemberInformation_MemberID As Integer, ByVal EquipmentLocation_LocationID As String, ByVal InventoryNumber As String, ByVal InventoryItem As String, ByVal Compartment As String, ByVal Manufacturer As String, ByVal ModelNumber As String, ByVal SerialNumber As String, ByVal InserviceDate As Date, ByVal Quantity As Integer, ByVal Size As String, ByVal Cost As Decimal, ByVal DateManufactured As Date, ByVal ExpirationDate As Date, ByVal PersonalInventory As ULong, ByVal DisableAlarm As ULong, ByVal EquipmentLocation As String, ByVal FireStation As String) As InventoryByLocationRow
+        Public Overloads Function AddInventoryByLocationRow(ByVal EquipmentID As Integer, ByVal parentCustomersRowByfk_EquipmentLocations_Customers2 As CustomersRow, ByVal MemberInformation_MemberID As String, ByVal EquipmentLocation_LocationID As String, ByVal InventoryNumber As String, ByVal InventoryItem As String, ByVal Compartment As String, ByVal Manufacturer As String, ByVal ModelNumber As String, ByVal SerialNumber As String, ByVal InserviceDate As Date, ByVal Quantity As Integer, ByVal Size As String, ByVal Cost As Decimal, ByVal DateManufactured As Date, ByVal ExpirationDate As Date, ByVal PersonalInventory As ULong, ByVal DisableAlarm As ULong, ByVal EquipmentLocation As String, ByVal FireStation As String) As InventoryByLocationRow
             Dim rowInventoryByLocationRow As InventoryByLocationRow = CType(Me.NewRow,InventoryByLocationRow)
             Dim columnValuesArray() As Object = New Object() {EquipmentID, Nothing, MemberInformation_MemberID, EquipmentLocation_LocationID, InventoryNumber, InventoryItem, Compartment, Manufacturer, ModelNumber, SerialNumber, InserviceDate, Quantity, Size, Cost, DateManufactured, ExpirationDate, PersonalInventory, DisableAlarm, EquipmentLocation, FireStation}
             If (Not (parentCustomersRowByfk_EquipmentLocations_Customers2) Is Nothing) Then
@@ -360,7 +360,7 @@ Partial Public Class DataDemonDataSet
             MyBase.Columns.Add(Me.columnEquipmentID)
             Me.columnCustomers_CustomerID = New Global.System.Data.DataColumn("Customers_CustomerID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCustomers_CustomerID)
-            Me.columnMemberInformation_MemberID = New Global.System.Data.DataColumn("MemberInformation_MemberID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMemberInformation_MemberID = New Global.System.Data.DataColumn("MemberInformation_MemberID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMemberInformation_MemberID)
             Me.columnEquipmentLocation_LocationID = New Global.System.Data.DataColumn("EquipmentLocation_LocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEquipmentLocation_LocationID)
@@ -397,6 +397,7 @@ Partial Public Class DataDemonDataSet
             Me.columnFireStation = New Global.System.Data.DataColumn("FireStation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFireStation)
             Me.columnCustomers_CustomerID.AllowDBNull = false
+            Me.columnMemberInformation_MemberID.MaxLength = 255
             Me.columnEquipmentLocation_LocationID.MaxLength = 255
             Me.columnInventoryNumber.MaxLength = 255
             Me.columnInventoryItem.MaxLength = 255
@@ -579,10 +580,10 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MemberInformation_MemberID() As Integer
+        Public Property MemberInformation_MemberID() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableInventoryByLocation.MemberInformation_MemberIDColumn),Integer)
+                    Return CType(Me(Me.tableInventoryByLocation.MemberInformation_MemberIDColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'MemberInformation_MemberID' in table 'InventoryByLocation' is DBNull.", e)
                 End Try
