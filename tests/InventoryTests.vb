@@ -3,6 +3,27 @@ Imports Data_Demon
 
 'Equipment inventory, stock room and checklists (issue 15): the forms driven as the program joins them.
 Public Class InventoryTests
+    Implements IDisposable
+
+    'Each test starts with fresh forms: the open ones are closed and the default instances dropped (the forms
+    'copy the login's customer and stock room when they are made).
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.DialogResult = DialogResult.Cancel
+            f.Close()
+        Next
+        Application.DoEvents()
+        Dim forms = Data_Demon.My.MyProject.Forms
+        For Each field In GetType(Data_Demon.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+            If GetType(Form).IsAssignableFrom(field.FieldType) AndAlso field.Name <> "m_frmLogin" AndAlso field.Name <> "m_frmMainMenu" Then
+                Dim f = CType(field.GetValue(forms), Form)
+                If f IsNot Nothing Then
+                    f.Dispose()
+                    field.SetValue(forms, Nothing)
+                End If
+            End If
+        Next
+    End Sub
 
     Private Shared Sub ClickOn(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
@@ -67,7 +88,6 @@ Public Class InventoryTests
     Private Shared Sub RemovingDeletes(grid As DataGridView, bs As BindingSource, job As Action)
         Dim handler As DataGridViewRowsRemovedEventHandler =
             Sub(sender, e)
-                Console.WriteLine("DBG removed idx=" & e.RowIndex & " n=" & e.RowCount & " bs=" & bs.Count & " grid=" & grid.Rows.Count)
                 If e.RowCount = 1 AndAlso bs.Count = grid.Rows.Count + 1 Then
                     bs.RaiseListChangedEvents = False
                     CType(bs(e.RowIndex), DataRowView).Row.Delete()
@@ -106,7 +126,6 @@ Public Class InventoryTests
 
         Private Sub Poll(sender As Object, e As EventArgs) Handles tick.Tick
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                Console.WriteLine("DBG poll " & f.GetType().Name & " visible=" & f.Visible & " modal=" & f.Modal)
                 If Not f.Visible Then Continue For
                 If f.GetType() Is GetType(Form) AndAlso Inputs.Count > 0 Then
                     Dim box = f.Controls.OfType(Of TextBox).FirstOrDefault()
@@ -121,14 +140,12 @@ Public Class InventoryTests
                     Try
                         a(f)
                     Catch ex As Exception
-                        Console.WriteLine("DBG action failed " & ex.ToString())
                         Errors.Add(ex)
                     Finally
                         'A dialog the action left open is closed, so that a failing job ends the test instead of hanging it.
                         If f.Visible Then f.Close()
                         'A dialog that disposes itself as it closes (as the program's dialogs do) leaves Mono's modal loop
                         'waiting for a quit message that .NET doesn't need; it gets one, so that ShowDialog returns.
-                        Console.WriteLine("DBG after " & wasModal & " disposed=" & f.IsDisposed & " handle=" & f.IsHandleCreated & " visible=" & f.Visible)
                         If wasModal AndAlso f.IsDisposed Then
                             Dim other = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.IsHandleCreated AndAlso Not o.IsDisposed)
                             If other IsNot Nothing Then
@@ -208,17 +225,14 @@ Public Class InventoryTests
 
     Private Shared Sub SelectItem(grid As DataGridView, barcode As String)
         Dim column = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "InventoryNumber").Index
-        Console.WriteLine("DBG grid rows=" & grid.Rows.Count & " col=" & column & " values=" & String.Join(",", grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(column).Value))) & " seen=" & String.Join(" | ", LastWatcher.Seen))
         SelectRow(grid, column, barcode)
     End Sub
 
-    Shared LastWatcher As DialogWatcher
 
     <Fact>
     Public Sub AddLocationsAndCompartments()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers("Rescue 5")
-            LastWatcher = watcher
             Dim f = OpenInventory()
             AsOnDotNet(f.EquipmentLocationsBindingSource, f)
             ClickOn(f.PicAddLocation)
@@ -241,7 +255,6 @@ Public Class InventoryTests
     Public Sub AddEditMoveAndDeleteAnItem()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers()
-            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             ClickOn(f.PicAddInventory)
@@ -272,9 +285,7 @@ Public Class InventoryTests
             SelectLocation(f, "Engine 2")
             SelectItem(f.TblInventoryDataGridView, "BC100")
             watcher.Answer = DialogResult.Yes
-            Console.WriteLine("DBG selected " & f.TblInventoryDataGridView.SelectedRows.Count & " mode=" & f.TblInventoryDataGridView.SelectionMode.ToString)
             RemovingDeletes(f.TblInventoryDataGridView, f.InventoryBindingSource, Sub() ClickOn(f.PicDeleteInventory))
-            Console.WriteLine("DBG seen " & String.Join(" | ", watcher.Seen))
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0", customer)))
             f.Close()
         End Using
@@ -285,7 +296,6 @@ Public Class InventoryTests
         Dim customer = NewDepartment()
         AddItem(customer, "Engine 1", "BC200", "Helmet")
         Using watcher As New DialogWatcher(), input As New Answers()
-            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             SelectItem(f.TblInventoryDataGridView, "BC200")
@@ -318,7 +328,6 @@ Public Class InventoryTests
     Public Sub KeepTheStockRoomFromTheMembersForm()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers()
-            LastWatcher = watcher
             Dim members = Data_Demon.My.MyProject.Forms.frmMembers
             members.Show()
             Pump(2600)
@@ -357,7 +366,6 @@ Public Class InventoryTests
         AddItem(customer, "Engine 1", "BC400", "Hose")
         AddItem(customer, "Engine 1", "BC401", "Nozzle")
         Using watcher As New DialogWatcher(), input As New Answers()
-            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             Dim checklistRows As Integer = -1, inventoryRows As Integer = -1
@@ -384,7 +392,6 @@ Public Class InventoryTests
         AddItem(customer, "Engine 1", "BC501", "Flashlight")
         AddItem(customer, "Engine 2", "BC600", "Pike Pole")
         Using watcher As New DialogWatcher()
-            LastWatcher = watcher
             Dim f = Data_Demon.My.MyProject.Forms.frmInventoryChecklist
             f.Show()
             Application.DoEvents()
@@ -418,7 +425,6 @@ Public Class InventoryTests
     Public Sub SetUpATemplateAndRecordAnInspection()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers()
-            LastWatcher = watcher
             Dim setup = Data_Demon.My.MyProject.Forms.frmEquipmentTemplateSetup
             setup.Show()
             Application.DoEvents()
@@ -441,13 +447,10 @@ Public Class InventoryTests
                                                          AsOnDotNet(l.EquipmentInspectionTemplateListBindingSource, l)
                                                          Type(l.InspectionItemTextBox, "Lights")
                                                          ClickOn(l.PicAdd)
-                                                         Console.WriteLine("DBG bs pos=" & l.EquipmentInspectionTemplateListBindingSource.Position & " count=" & l.EquipmentInspectionTemplateListBindingSource.Count & " rows=" & String.Join(";", l.DataDemonDataSet.EquipmentInspectionTemplateList.Rows.Cast(Of DataRow).Select(Function(r) r.RowState.ToString & ":" & String.Join(",", r.ItemArray))))
                                                          Type(l.InspectionItemTextBox, "Tires")
                                                          ClickOn(l.PicSave)
                                                      End Sub)
             ClickOn(setup.PicAddListItem)
-            Console.WriteLine("DBG seen " & String.Join(" | ", watcher.Seen))
-            Console.WriteLine("DBG rows " & CStr(Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS(',',InspectionID,Customers_CustomerID,Template,InspectionItem) SEPARATOR ';') FROM EquipmentInspectionTemplateList")))
             Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentInspectionTemplateList WHERE Customers_CustomerID = @p0 AND Template = 'Engine Daily'", customer)))
             setup.Close()
 
@@ -476,7 +479,6 @@ Public Class InventoryTests
         Dim customer = NewDepartment()
         AddItem(customer, "Engine 2", "BC700", "Thermal Camera", serial:="TIC-42", compartment:="Cab")
         Using watcher As New DialogWatcher()
-            LastWatcher = watcher
             Dim f = Data_Demon.My.MyProject.Forms.frmFindInventoryItem
             f.Show()
             Application.DoEvents()
@@ -499,7 +501,6 @@ Public Class InventoryTests
     Public Sub TheStockRoomCanBeNeitherDeletedNorRenamed()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers("Garage")
-            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Stock Room")
             ClickOn(f.PicDeleteLocation)
@@ -516,7 +517,6 @@ Public Class InventoryTests
         Dim customer = NewDepartment()
         AddItem(customer, "Engine 1", "BC800", "Road Flare", quantity:=5)
         Using watcher As New DialogWatcher(), input As New Answers("2")
-            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             SelectItem(f.TblInventoryDataGridView, "BC800")
@@ -535,7 +535,6 @@ Public Class InventoryTests
         AddItem(customer, "Engine 1", "BC900", "Spanner")
         AddItem(customer, "Engine 1", "BC901", "Wedge", quantity:=4)
         Using watcher As New DialogWatcher(), input As New Answers()
-            LastWatcher = watcher
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
             For Each r As DataGridViewRow In f.TblInventoryDataGridView.Rows
