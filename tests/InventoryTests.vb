@@ -8,11 +8,14 @@ Public Class InventoryTests
     'Each test starts with fresh forms: the open ones are closed and the default instances dropped (the forms
     'copy the login's customer and stock room when they are made).
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.DialogResult = DialogResult.Cancel
-            f.Close()
-        Next
-        Application.DoEvents()
+        'a form's closing code may show a message of its own
+        Using watcher As New DialogWatcher()
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                f.DialogResult = DialogResult.Cancel
+                f.Close()
+            Next
+            Application.DoEvents()
+        End Using
         Dim forms = Data_Demon.My.MyProject.Forms
         For Each field In GetType(Data_Demon.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
             If GetType(Form).IsAssignableFrom(field.FieldType) AndAlso field.Name <> "m_frmLogin" AndAlso field.Name <> "m_frmMainMenu" Then
