@@ -3,6 +3,30 @@ Imports Data_Demon
 
 'Equipment inventory, stock room and checklists (issue 15): the forms driven as the program joins them.
 Public Class InventoryTests
+    Implements IDisposable
+
+    'Each test starts with fresh forms: the open ones are closed and the default instances dropped (the forms
+    'copy the login's customer and stock room when they are made).
+    Public Sub Dispose() Implements IDisposable.Dispose
+        'a form's closing code may show a message of its own
+        Using watcher As New DialogWatcher()
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                f.DialogResult = DialogResult.Cancel
+                f.Close()
+            Next
+            Application.DoEvents()
+        End Using
+        Dim forms = Data_Demon.My.MyProject.Forms
+        For Each field In GetType(Data_Demon.My.MyProject.MyForms).GetFields(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
+            If GetType(Form).IsAssignableFrom(field.FieldType) AndAlso field.Name <> "m_frmLogin" AndAlso field.Name <> "m_frmMainMenu" Then
+                Dim f = CType(field.GetValue(forms), Form)
+                If f IsNot Nothing Then
+                    f.Dispose()
+                    field.SetValue(forms, Nothing)
+                End If
+            End If
+        Next
+    End Sub
 
     Private Shared Sub ClickOn(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
@@ -22,6 +46,66 @@ Public Class InventoryTests
         End While
     End Sub
 
+    'What a user's leaving the field does: the typed value goes into the bound row.
+    Private Shared Sub Type(c As Control, value As String)
+        c.Text = value
+        For Each b As Binding In c.DataBindings
+            b.WriteValue()
+        Next
+    End Sub
+
+    'What .NET's EndEdit does and Mono's doesn't: every bound control writes its value into the row.
+    Private Shared Sub PullInto(bs As BindingSource, root As Control)
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then
+                    Try
+                        b.WriteValue()
+                    Catch ex As ArgumentException
+                        'a value the column can't take (an empty key box) is left out, as .NET's pull does
+                    End Try
+                End If
+            Next
+            PullInto(bs, c)
+        Next
+    End Sub
+
+    'What .NET does and Mono doesn't, for code that adds a row and fills its boxes in one step before it saves:
+    'AddNew makes the new row current, and EndEdit pulls the bound boxes' text into the row. Here a row becomes
+    'current as it is added, and each box bound to the source writes its value as it changes.
+    Private Shared Sub AsOnDotNet(bs As BindingSource, root As Control)
+        AddHandler bs.ListChanged, Sub(sender, e)
+                                       If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
+                                   End Sub
+        For Each c As Control In root.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is bs Then b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+            Next
+            AsOnDotNet(bs, c)
+        Next
+    End Sub
+
+    'What .NET's Rows.Remove does on a bound grid and Mono's doesn't: the row's data row is deleted with it
+    '(quietly, as the grid has already let go of the row, then the grid and its source are set afresh). Only
+    'while the given job runs.
+    Private Shared Sub RemovingDeletes(grid As DataGridView, bs As BindingSource, job As Action)
+        Dim handler As DataGridViewRowsRemovedEventHandler =
+            Sub(sender, e)
+                If e.RowCount = 1 AndAlso bs.Count = grid.Rows.Count + 1 Then
+                    bs.RaiseListChangedEvents = False
+                    CType(bs(e.RowIndex), DataRowView).Row.Delete()
+                    bs.RaiseListChangedEvents = True
+                    bs.ResetBindings(False)
+                End If
+            End Sub
+        AddHandler grid.RowsRemoved, handler
+        Try
+            job()
+        Finally
+            RemoveHandler grid.RowsRemoved, handler
+        End Try
+    End Sub
+
     'Answers the program's InputBoxes (a plain Form with a TextBox and OK) in turn, and runs an action on a
     'modal form of the program once it shows.
     Private Class Answers
@@ -29,6 +113,8 @@ Public Class InventoryTests
         Private WithEvents tick As New Timer With {.Interval = 100}
         Public ReadOnly Inputs As New Queue(Of String)
         Private ReadOnly actions As New Dictionary(Of String, Action(Of Form))
+        'What an action threw (an assertion included); raised again when the answers end.
+        Public ReadOnly Errors As New List(Of Exception)
 
         Public Sub New(ParamArray inputs() As String)
             For Each s In inputs
@@ -53,7 +139,25 @@ Public Class InventoryTests
                 ElseIf actions.ContainsKey(f.GetType().Name) Then
                     Dim a = actions(f.GetType().Name)
                     actions.Remove(f.GetType().Name)
-                    a(f)
+                    Dim wasModal = f.Modal
+                    Try
+                        a(f)
+                    Catch ex As Exception
+                        Errors.Add(ex)
+                    Finally
+                        'A dialog the action left open is closed, so that a failing job ends the test instead of hanging it.
+                        If f.Visible Then f.Close()
+                        'A dialog that disposes itself as it closes (as the program's dialogs do) leaves Mono's modal loop
+                        'waiting for a quit message that .NET doesn't need; it gets one, so that ShowDialog returns.
+                        If wasModal AndAlso f.IsDisposed Then
+                            Dim other = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.IsHandleCreated AndAlso Not o.IsDisposed)
+                            If other IsNot Nothing Then
+                                Dim forms = GetType(Form).Assembly
+                                Dim msg = forms.GetType("System.Windows.Forms.Msg")
+                                forms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {other.Handle, [Enum].ToObject(msg, &H12), IntPtr.Zero, IntPtr.Zero})
+                            End If
+                        End If
+                    End Try
                 End If
             Next
         End Sub
@@ -61,6 +165,7 @@ Public Class InventoryTests
         Public Sub Dispose() Implements IDisposable.Dispose
             tick.Stop()
             tick.Dispose()
+            If Errors.Count > 0 Then Throw New Exception("A dialog's action failed", Errors(0))
         End Sub
     End Class
 
@@ -106,6 +211,10 @@ Public Class InventoryTests
     Private Shared Sub SelectRow(grid As DataGridView, column As Integer, value As String)
         Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(column).Value) = value)
         grid.CurrentCell = row.Cells(column)
+        'Mono raises SelectionChanged before the grid's source moves to the row; the row is selected again once it
+        'has, so that handlers reading the bound boxes see it, as after a click on .NET.
+        Application.DoEvents()
+        grid.ClearSelection()
         row.Selected = True
         Application.DoEvents()
     End Sub
@@ -122,11 +231,13 @@ Public Class InventoryTests
         SelectRow(grid, column, barcode)
     End Sub
 
+
     <Fact>
     Public Sub AddLocationsAndCompartments()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher(), input As New Answers("Rescue 5")
             Dim f = OpenInventory()
+            AsOnDotNet(f.EquipmentLocationsBindingSource, f)
             ClickOn(f.PicAddLocation)
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation = 'Rescue 5'", customer)))
             f.Close()
@@ -134,8 +245,9 @@ Public Class InventoryTests
             Dim c = Data_Demon.My.MyProject.Forms.frmCompartmentList
             c.Show()
             Application.DoEvents()
+            AsOnDotNet(c.CompartmentListBindingSource, c)
             ClickOn(c.PicAdd)
-            c.TblCompartmentListDataGridView.CurrentRow.Cells(c.CompartmentDataGridViewTextBoxColumn.Index).Value = "Driver Side 1"
+            c.TblCompartmentListDataGridView.Rows(c.CompartmentListBindingSource.Position).Cells(c.CompartmentDataGridViewTextBoxColumn.Index).Value = "Driver Side 1"
             ClickOn(c.PicSave)
             c.Close()
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM CompartmentList WHERE Customers_CustomerID = @p0 AND Compartment = 'Driver Side 1'", customer)))
@@ -176,7 +288,7 @@ Public Class InventoryTests
             SelectLocation(f, "Engine 2")
             SelectItem(f.TblInventoryDataGridView, "BC100")
             watcher.Answer = DialogResult.Yes
-            ClickOn(f.PicDeleteInventory)
+            RemovingDeletes(f.TblInventoryDataGridView, f.InventoryBindingSource, Sub() ClickOn(f.PicDeleteInventory))
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0", customer)))
             f.Close()
         End Using
@@ -322,8 +434,9 @@ Public Class InventoryTests
             setup.SelectGroupComboBox.SelectedItem = "Apparatus"
             input.WhenShown("frmEditEquipmentInspections", Sub(d)
                                                                Dim i = CType(d, frmEditEquipmentInspections)
-                                                               i.EquipmentDescriptionTextBox.Text = "Engine 1"
-                                                               i.TemplateTextBox.Text = "Engine Daily"
+                                                               Type(i.EquipmentDescriptionTextBox, "Engine 1")
+                                                               Type(i.TemplateTextBox, "Engine Daily")
+                                                               PullInto(i.EquipmentInspectionListBindingSource, i)
                                                                ClickOn(i.PicSave)
                                                            End Sub)
             ClickOn(setup.PicAddLocation)
@@ -333,9 +446,11 @@ Public Class InventoryTests
             Raise(setup.EquipmentInspectionListDataGridView, "OnCellClick", 1, 0)
             input.WhenShown("frmEditInspectionList", Sub(d)
                                                          Dim l = CType(d, frmEditInspectionList)
-                                                         l.InspectionItemTextBox.Text = "Lights"
+                                                         PullInto(l.EquipmentInspectionTemplateListBindingSource, l)
+                                                         AsOnDotNet(l.EquipmentInspectionTemplateListBindingSource, l)
+                                                         Type(l.InspectionItemTextBox, "Lights")
                                                          ClickOn(l.PicAdd)
-                                                         l.InspectionItemTextBox.Text = "Tires"
+                                                         Type(l.InspectionItemTextBox, "Tires")
                                                          ClickOn(l.PicSave)
                                                      End Sub)
             ClickOn(setup.PicAddListItem)
