@@ -225,4 +225,66 @@ Public Class NerisIncidentTests
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
         End Try
     End Sub
+
+    'Print and Print Rip and Run save the incident and show its rows in the report viewer.
+    <Fact>
+    Public Sub TheIncidentAndTheRipAndRunSheetArePrinted()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            AddIncident(form)
+            Type(form.NatureComboBox, "STRUCTURE FIRE")
+            Dim number = CStr(form.IncidentNumberNumericUpDown.Value)
+            Dim printed As New Dictionary(Of String, String)
+            For Each viewer In {"frmIncidentReportViewer", "frmRipAndRunReportViewer"}
+                watcher.OnShown(viewer) = Sub(f)
+                                              Dim rv = CType(f.Controls.Find("ReportViewer1", True)(0), Microsoft.Reporting.WinForms.ReportViewer)
+                                              printed(f.GetType().Name) = String.Join(vbLf, rv.RenderedLines)
+                                              f.Close()
+                                          End Sub
+            Next
+            Click(form, "PicPrint_Click")
+            Click(form, "PicPrintRipAndRun_Click")
+            For Each viewer In {"frmIncidentReportViewer", "frmRipAndRunReportViewer"}
+                Assert.Contains("STRUCTURE FIRE", printed(viewer))
+                Assert.Contains(number, printed(viewer))
+            Next
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    'An entry added and saved in a list editor is in the incident screen's list when the editor closes.
+    <Fact>
+    Public Sub TheLookupListsAreEditedFromTheIncidentScreen()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            AddIncident(form)
+            Dim lists = New (Handler As String, Editor As Form, Source As String, Column As String, Box As ComboBox)() {
+                ("PicEditDispatchInformationList_Click", Data_Demon.My.MyProject.Forms.frmDispatchInformationList, "IncidentDescriptionListBindingSource", "IncidentDescription", form.NatureComboBox),
+                ("PicEditSupplementalLocationList_Click", Data_Demon.My.MyProject.Forms.frmSupplementalLocationList, "SupplementalLocationListBindingSource", "SupplementalLocation", form.SupplementalLocationComboBox),
+                ("PicEditStreetList_Click", Data_Demon.My.MyProject.Forms.frmStreetNameList, "StreetNameListBindingSource", "StreetName", form.Street_NameComboBox)}
+            For Each l In lists
+                Click(form, l.Handler)
+                Dim editor = l.Editor
+                Assert.True(editor.Visible)
+                Click(editor, "PicAdd_Click")
+                Dim bs = CType(editor.GetType().GetProperty(l.Source, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(editor), BindingSource)
+                Dim idBox = CType(editor.Controls.Find("Customers_CustomerIDTextBox", True)(0), TextBox)
+                Type(idBox, idBox.Text)
+                CType(bs.Current, DataRowView)(l.Column) = "NEW " & l.Column
+                Click(editor, "PicSave_Click")
+                Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM " & l.Source.Replace("BindingSource", "") & " WHERE Customers_CustomerID = @p0 AND " & l.Column & " = @p1", customer, "NEW " & l.Column)))
+                editor.Close()
+                Application.DoEvents()
+                Assert.Contains("NEW " & l.Column, l.Box.Items.Cast(Of Object).Select(Function(i) CStr(i)))
+                Assert.True(form.Enabled)
+            Next
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
 End Class
