@@ -430,6 +430,9 @@ Partial Public Class frmCalendar
                 ' The PDF is only complete once Close has run; opening it before this would show a
                 ' truncated file.
                 objNewDoc.Close()
+                ' iTextSharp.LGPLv2.Core leaves the stream open after Close, which kept Calendar.pdf
+                ' locked and made the next print fail.
+                objNewStream.Close()
 
             Catch ex As Exception
 

@@ -80,4 +80,81 @@ Public Class CalendarTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PrintWritesTheMonthToCalendarPdf()
+        NewDepartment()
+        Dim pdf = IO.Path.Combine(Application.StartupPath, "Calendar.pdf")
+        If IO.File.Exists(pdf) Then IO.File.Delete(pdf)
+        Using watcher As New DialogWatcher()
+            Dim f = OpenCalendar()
+            ClickOn(f.PicPrint)
+            Pump(300)
+            ClickOn(f.PicPrint)
+            Pump(300)
+            f.Close()
+            'The second print overwrites the first; no PDF viewer is here, so opening the file ends in "Print Error".
+            Assert.DoesNotContain(watcher.Seen, Function(s) s.StartsWith("Save Error"))
+        End Using
+        Using reader As New iTextSharp.text.pdf.PdfReader(pdf)
+            Assert.Equal(1, reader.NumberOfPages)
+        End Using
+    End Sub
+
+    Private Shared Function OpenShare(customer As Integer, day As Date) As frmShareCalendar
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status, EmailAddress) VALUES (@p0, '7', 'ADAMS', 'AMY', 'Active', 'amy.adams@example.org')", customer)
+        InstallMailBee()
+        Dim share As New frmShareCalendar()
+        share.Show()
+        Application.DoEvents()
+        share.MonthCalendar.SetDate(day)
+        Invoke(share, "MonthCalendar_mouseup", share.MonthCalendar, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Return share
+    End Function
+
+    Private Shared Sub Send(share As frmShareCalendar)
+        share.ShareCalendarButton.PerformClick()
+        Dim until = Date.Now.AddSeconds(30)
+        While share.Thread3.IsAlive AndAlso Date.Now < until
+            Pump(100)
+        End While
+        Pump(300)
+    End Sub
+
+    <Fact>
+    Public Sub ShareSendsTheChosenEventsAsInvitationsToTheChosenMembers()
+        Dim customer = NewDepartment()
+        Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(4)
+        NewEvent(customer, day, "Ladder drill")
+        Db.Exec("UPDATE FireStation SET smtpServerName = '127.0.0.1', smtpPortNumber = @p0, MyEmailAddress = 'chief@station.example', MyEmailPassword = 'pw' WHERE Customers_CustomerID = @p1", MailServers.SmtpPort, customer)
+        Using servers As New MailServers(), watcher As New DialogWatcher()
+            Dim share = OpenShare(customer, day)
+            Assert.Single(share.EventListBox.Items)
+            Assert.Single(share.RecipiantListBox.Items)
+            Send(share)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("1 event(s) were shared successfully with 1 member(s)"))
+            Assert.Equal(2, servers.Delivered())
+            Dim mail = IO.Directory.GetFiles(IO.Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) IO.File.ReadAllText(n)).Single(Function(t) t.Contains("Ladder drill"))
+            Assert.Contains("amy.adams@example.org", mail)
+            Assert.Contains("text/calendar", mail)
+            share.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShareRefusesHotmailAndOutlookAndNeedsAChosenMember()
+        Dim customer = NewDepartment()
+        Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(4)
+        NewEvent(customer, day, "Ladder drill")
+        Db.Exec("UPDATE FireStation SET smtpServerName = 'smtp.live.com', smtpPortNumber = 587 WHERE Customers_CustomerID = @p0", customer)
+        Using watcher As New DialogWatcher()
+            Dim share = OpenShare(customer, day)
+            Send(share)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("not compatible with Hotmail or Outlook"))
+            ClickOn(share.SelectNoneButton)
+            Send(share)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("One or more MEMBERS need to be selected"))
+            share.Close()
+        End Using
+    End Sub
+
 End Class
