@@ -115,7 +115,11 @@ Public Class CalendarTests
         share.ShareCalendarButton.PerformClick()
         Dim until = Date.Now.AddSeconds(30)
         While share.Thread3.IsAlive AndAlso Date.Now < until
-            Pump(100)
+            Try
+                Pump(100)
+            Catch ex As ArgumentNullException
+                'Mono's timer table races with the message box the send thread shows; the loop goes on.
+            End Try
         End While
         Pump(300)
     End Sub
@@ -154,6 +158,66 @@ Public Class CalendarTests
             Send(share)
             Assert.Contains(watcher.Seen, Function(s) s.Contains("One or more MEMBERS need to be selected"))
             share.Close()
+        End Using
+    End Sub
+
+    Private Shared Function OpenAttendance(customer As Integer) As frmEventAttendance
+        Dim f = Data_Demon.My.MyProject.Forms.frmEventAttendance
+        f.Show()
+        Pump(1500)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub LosapPointsFollowTheDrillLength()
+        Dim customer = NewDepartment()
+        Using watcher As New DialogWatcher()
+            Dim f = OpenAttendance(customer)
+            Dim hours = {0.5D, 2.5D, 19.9D, 45D, 45.5D, 100.5D}
+            Dim points = {0D, 2D, 5D, 10D, 15D, 25D}
+            For i = 0 To hours.Length - 1
+                f.Drill_Length__hrs_NumericUpDown.Value = hours(i)
+                ClickOn(f.CalculateLosapPointsButton)
+                Assert.Equal(points(i), f.LOSAP_PointsNumericUpDown.Value)
+            Next
+            f.Close()
+            Pump(300)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttendeesAreAddedFromTheMemberListAndByIdNumber()
+        Dim customer = NewDepartment()
+        Dim eventId = NewEvent(customer, Today, "Pump drill")
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '9', 'BAKER', 'BOB', 'ACTIVE')", customer)
+        Using watcher As New DialogWatcher()
+            Dim f = OpenAttendance(customer)
+            Assert.Equal(CStr(eventId), f.EventIDTextBox.Text)
+
+            Dim byList As New frmAddEventAttendance()
+            byList.Show()
+            Pump(300)
+            byList.MemberListBox.SelectedIndex = byList.MemberListBox.FindString("7  ADAMS")
+            Invoke(byList, "MemberListBox_DoubleClick", byList.MemberListBox, EventArgs.Empty)
+            byList.Close()
+            Pump(300)
+
+            Dim byId As New frmAddEventAttendanceOldSchool()
+            byId.Show()
+            Pump(300)
+            byId.ID_NumberComboBox.Text = "9"
+            ClickOn(byId.AddMoreButton)
+            byId.ID_NumberComboBox.Text = "9"
+            ClickOn(byId.AddMoreButton)
+            byId.ID_NumberComboBox.Text = "12"
+            ClickOn(byId.AddMoreButton)
+            byId.Close()
+            Pump(300)
+
+            Assert.Equal("7,9", CStr(Db.Scalar("SELECT GROUP_CONCAT(m.IDNumber ORDER BY m.IDNumber) FROM AttendanceLink a JOIN MemberInformation m ON m.MemberID = a.MemberInformation_MemberID WHERE a.Attendance_EventID = @p0", eventId)))
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Your selection is limited to the members listed"))
+            f.Close()
+            Pump(300)
         End Using
     End Sub
 
