@@ -111,16 +111,10 @@ Public Class CalendarTests
         Return share
     End Function
 
+    'The send button runs SendMessage on a thread of its own, whose message boxes race Mono's UI thread;
+    'the test runs SendMessage on the UI thread instead.
     Private Shared Sub Send(share As frmShareCalendar)
-        share.ShareCalendarButton.PerformClick()
-        Dim until = Date.Now.AddSeconds(30)
-        While share.Thread3.IsAlive AndAlso Date.Now < until
-            Try
-                Pump(100)
-            Catch ex As ArgumentNullException
-                'Mono's timer table races with the message box the send thread shows; the loop goes on.
-            End Try
-        End While
+        Invoke(share, "SendMessage")
         Pump(300)
     End Sub
 
@@ -186,7 +180,7 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
-    Public Sub AttendeesAreAddedFromTheMemberListAndByIdNumber()
+    Public Sub AttendeesAreAddedBothWaysAndCopiedIntoTheirEducation()
         Dim customer = NewDepartment()
         Dim eventId = NewEvent(customer, Today, "Pump drill")
         Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '9', 'BAKER', 'BOB', 'ACTIVE')", customer)
@@ -214,8 +208,18 @@ Public Class CalendarTests
             byId.Close()
             Pump(300)
 
+            Assert.True(watcher.Seen.Count = 1, String.Join("|", watcher.Seen))
             Assert.Equal("7,9", CStr(Db.Scalar("SELECT GROUP_CONCAT(m.IDNumber ORDER BY m.IDNumber) FROM AttendanceLink a JOIN MemberInformation m ON m.MemberID = a.MemberInformation_MemberID WHERE a.Attendance_EventID = @p0", eventId)))
             Assert.Contains(watcher.Seen, Function(s) s.Contains("Your selection is limited to the members listed"))
+
+            'The attendees are copied into their education once; a second copy finds them there.
+            Assert.Equal(2, f.TblAttendanceLinkDataGridView.Rows.Count)
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicUpdateEducation)
+            ClickOn(f.PicUpdateEducation)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("2 Member(s) Updated"))
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("0 Member(s) Updated"))
+            Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Training WHERE Customers_CustomerID = @p0 AND CourseName = 'Pump drill' AND CompletionDate = @p1", customer, Today)))
             f.Close()
             Pump(300)
         End Using
