@@ -225,4 +225,26 @@ Public Class CalendarTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub InstructorListEditedFromAttendanceFillsTheInstructorChoices()
+        Dim customer = NewDepartment()
+        Using watcher As New DialogWatcher()
+            watcher.OnShown("frmInstructorList") = Sub(d)
+                                                       Dim list = CType(d, frmInstructorList)
+                                                       ClickOn(list.PicAdd)
+                                                       list.Customers_CustomerIDTextBox.DataBindings(0).WriteValue()
+                                                       CType(list.InstructorListBindingSource.Current, DataRowView)("InstructorName") = "Capt. Lee"
+                                                       list.Close()
+                                                   End Sub
+            Dim f = OpenAttendance(customer)
+            ClickOn(f.PicEditInstructorList)
+            Pump(300)
+            Assert.Contains("frmInstructorList", watcher.Seen)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM InstructorList WHERE Customers_CustomerID = @p0 AND InstructorName = 'Capt. Lee'", customer)))
+            Assert.Contains("Capt. Lee", f.InstructorComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
+            f.Close()
+            Pump(300)
+        End Using
+    End Sub
+
 End Class
