@@ -80,4 +80,171 @@ Public Class CalendarTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PrintWritesTheMonthToCalendarPdf()
+        NewDepartment()
+        Dim pdf = IO.Path.Combine(Application.StartupPath, "Calendar.pdf")
+        If IO.File.Exists(pdf) Then IO.File.Delete(pdf)
+        Using watcher As New DialogWatcher()
+            Dim f = OpenCalendar()
+            ClickOn(f.PicPrint)
+            Pump(300)
+            ClickOn(f.PicPrint)
+            Pump(300)
+            f.Close()
+            'The second print overwrites the first; no PDF viewer is here, so opening the file ends in "Print Error".
+            Assert.DoesNotContain(watcher.Seen, Function(s) s.StartsWith("Save Error"))
+        End Using
+        Using reader As New iTextSharp.text.pdf.PdfReader(pdf)
+            Assert.Equal(1, reader.NumberOfPages)
+        End Using
+    End Sub
+
+    Private Shared Function OpenShare(customer As Integer, day As Date) As frmShareCalendar
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status, EmailAddress) VALUES (@p0, '7', 'ADAMS', 'AMY', 'Active', 'amy.adams@example.org')", customer)
+        InstallMailBee()
+        Dim share As New frmShareCalendar()
+        share.Show()
+        Application.DoEvents()
+        share.MonthCalendar.SetDate(day)
+        Invoke(share, "MonthCalendar_mouseup", share.MonthCalendar, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Return share
+    End Function
+
+    'The send button runs SendMessage on a thread of its own, whose message boxes race Mono's UI thread;
+    'the test runs SendMessage on the UI thread instead.
+    Private Shared Sub Send(share As frmShareCalendar)
+        Invoke(share, "SendMessage")
+        Pump(300)
+    End Sub
+
+    <Fact>
+    Public Sub ShareSendsTheChosenEventsAsInvitationsToTheChosenMembers()
+        Dim customer = NewDepartment()
+        Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(4)
+        NewEvent(customer, day, "Ladder drill")
+        Db.Exec("UPDATE FireStation SET smtpServerName = '127.0.0.1', smtpPortNumber = @p0, MyEmailAddress = 'chief@station.example', MyEmailPassword = 'pw' WHERE Customers_CustomerID = @p1", MailServers.SmtpPort, customer)
+        Using servers As New MailServers(), watcher As New DialogWatcher()
+            Dim share = OpenShare(customer, day)
+            Assert.Single(share.EventListBox.Items)
+            Assert.Single(share.RecipiantListBox.Items)
+            Send(share)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("1 event(s) were shared successfully with 1 member(s)"))
+            Assert.Equal(2, servers.Delivered())
+            Dim mail = IO.Directory.GetFiles(IO.Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) IO.File.ReadAllText(n)).Single(Function(t) t.Contains("Ladder drill"))
+            Assert.Contains("amy.adams@example.org", mail)
+            Assert.Contains("text/calendar", mail)
+            share.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShareRefusesHotmailAndOutlookAndNeedsAChosenMember()
+        Dim customer = NewDepartment()
+        Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(4)
+        NewEvent(customer, day, "Ladder drill")
+        Db.Exec("UPDATE FireStation SET smtpServerName = 'smtp.live.com', smtpPortNumber = 587 WHERE Customers_CustomerID = @p0", customer)
+        Using watcher As New DialogWatcher()
+            Dim share = OpenShare(customer, day)
+            Send(share)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("not compatible with Hotmail or Outlook"))
+            ClickOn(share.SelectNoneButton)
+            Send(share)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("One or more MEMBERS need to be selected"))
+            share.Close()
+        End Using
+    End Sub
+
+    Private Shared Function OpenAttendance(customer As Integer) As frmEventAttendance
+        Dim f = Data_Demon.My.MyProject.Forms.frmEventAttendance
+        f.Show()
+        Pump(1500)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub LosapPointsFollowTheDrillLength()
+        Dim customer = NewDepartment()
+        Using watcher As New DialogWatcher()
+            Dim f = OpenAttendance(customer)
+            Dim hours = {0.5D, 2.5D, 19.9D, 45D, 45.5D, 100.5D}
+            Dim points = {0D, 2D, 5D, 10D, 15D, 25D}
+            For i = 0 To hours.Length - 1
+                f.Drill_Length__hrs_NumericUpDown.Value = hours(i)
+                ClickOn(f.CalculateLosapPointsButton)
+                Assert.Equal(points(i), f.LOSAP_PointsNumericUpDown.Value)
+            Next
+            f.Close()
+            Pump(300)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttendeesAreAddedBothWaysAndCopiedIntoTheirEducation()
+        Dim customer = NewDepartment()
+        Dim eventId = NewEvent(customer, Today, "Pump drill")
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '9', 'BAKER', 'BOB', 'ACTIVE')", customer)
+        Using watcher As New DialogWatcher()
+            Dim f = OpenAttendance(customer)
+            Assert.Equal(CStr(eventId), f.EventIDTextBox.Text)
+
+            Dim byList As New frmAddEventAttendance()
+            byList.Show()
+            Pump(300)
+            byList.MemberListBox.SelectedIndex = byList.MemberListBox.FindString("7  ADAMS")
+            Invoke(byList, "MemberListBox_DoubleClick", byList.MemberListBox, EventArgs.Empty)
+            byList.Close()
+            Pump(300)
+
+            Dim byId As New frmAddEventAttendanceOldSchool()
+            byId.Show()
+            Pump(300)
+            byId.ID_NumberComboBox.Text = "9"
+            ClickOn(byId.AddMoreButton)
+            byId.ID_NumberComboBox.Text = "9"
+            ClickOn(byId.AddMoreButton)
+            byId.ID_NumberComboBox.Text = "12"
+            ClickOn(byId.AddMoreButton)
+            byId.Close()
+            Pump(300)
+
+            Assert.True(watcher.Seen.Count = 1, String.Join("|", watcher.Seen))
+            Assert.Equal("7,9", CStr(Db.Scalar("SELECT GROUP_CONCAT(m.IDNumber ORDER BY m.IDNumber) FROM AttendanceLink a JOIN MemberInformation m ON m.MemberID = a.MemberInformation_MemberID WHERE a.Attendance_EventID = @p0", eventId)))
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Your selection is limited to the members listed"))
+
+            'The attendees are copied into their education once; a second copy finds them there.
+            Assert.Equal(2, f.TblAttendanceLinkDataGridView.Rows.Count)
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicUpdateEducation)
+            ClickOn(f.PicUpdateEducation)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("2 Member(s) Updated"))
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("0 Member(s) Updated"))
+            Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Training WHERE Customers_CustomerID = @p0 AND CourseName = 'Pump drill' AND CompletionDate = @p1", customer, Today)))
+            f.Close()
+            Pump(300)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InstructorListEditedFromAttendanceFillsTheInstructorChoices()
+        Dim customer = NewDepartment()
+        Using watcher As New DialogWatcher()
+            watcher.OnShown("frmInstructorList") = Sub(d)
+                                                       Dim list = CType(d, frmInstructorList)
+                                                       ClickOn(list.PicAdd)
+                                                       list.Customers_CustomerIDTextBox.DataBindings(0).WriteValue()
+                                                       CType(list.InstructorListBindingSource.Current, DataRowView)("InstructorName") = "Capt. Lee"
+                                                       list.Close()
+                                                   End Sub
+            Dim f = OpenAttendance(customer)
+            ClickOn(f.PicEditInstructorList)
+            Pump(300)
+            Assert.Contains("frmInstructorList", watcher.Seen)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM InstructorList WHERE Customers_CustomerID = @p0 AND InstructorName = 'Capt. Lee'", customer)))
+            Assert.Contains("Capt. Lee", f.InstructorComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
+            f.Close()
+            Pump(300)
+        End Using
+    End Sub
+
 End Class
