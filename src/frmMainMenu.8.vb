@@ -11,7 +11,7 @@ Partial Public Class frmMainMenu
         Try
             Me.Cursor = Cursors.WaitCursor
             lblCurrentUser.Text = frmLogin.CurrentUser
-            lblSoftwareVersion.Text = "Version " & Application.ProductVersion
+            lblSoftwareVersion.Text = "Version " & My.Application.Info.Version.ToString
             lblCopyright.Text = My.Application.Info.Copyright
             PicExpressText.Visible = frmLogin.ExpressTextButtonEnabled
             lblExpressText.Visible = frmLogin.ExpressTextButtonEnabled

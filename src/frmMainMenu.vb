@@ -356,7 +356,7 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Dispose()
 
             Dim ServedVersion As Version = Nothing
-            If Version.TryParse(SoftwareVersionDD3, ServedVersion) AndAlso ServedVersion > New Version(Application.ProductVersion) Then
+            If Version.TryParse(SoftwareVersionDD3, ServedVersion) AndAlso ServedVersion > My.Application.Info.Version Then
                 NotifyIconUpdateAvailable.Visible = True
                 NotifyIconUpdateAvailable.ShowBalloonTip(10000)
             End If
