@@ -80,4 +80,33 @@ Public Class CalendarTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DoubleClickingAnEmptyDayAddsAnEventThroughTheEditor()
+        Dim customer = NewDepartment()
+        Using watcher As New DialogWatcher(), shown As New WhenShown("frmEditCalendar",
+                Sub(f)
+                    Dim edit = CType(f, frmEditCalendar)
+                    edit.DescriptionComboBox.Text = "Ladder drill"
+                    edit.StartTime.Text = "18:30"
+                    For Each c As Control In {edit.DescriptionComboBox, edit.StartTime, edit.Customers_CustomerIDTextBox}
+                        For Each b As Binding In c.DataBindings
+                            b.WriteValue()
+                        Next
+                    Next
+                    StationUi.Click(edit.PicSave)
+                    'A failed save leaves the editor open; closing it keeps the test from hanging.
+                    If Not edit.IsDisposed AndAlso edit.Visible Then edit.Close()
+                End Sub)
+            Dim cal = OpenCalendar()
+            Dim list = DayList(cal, cal.FirstDay)
+            list.ClearSelected()
+            Invoke(list, "OnDoubleClick", EventArgs.Empty)
+            Assert.True(shown.Done)
+            Assert.Null(shown.Failure)
+            Assert.Empty(watcher.Seen)
+            Assert.True(cal.Enabled)
+            Assert.Equal(cal.FirstDay.Date, CDate(Db.Scalar("SELECT EventDate FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Ladder drill'", customer)).Date)
+            cal.Close()
+        End Using
+    End Sub
 End Class

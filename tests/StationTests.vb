@@ -247,6 +247,28 @@ Public Class StationTests
         Assert.False(station.MailSetupButton.Visible)
         station.Close()
     End Sub
+
+    <Fact>
+    Public Sub StationOpensTheMailSetupAndGetsControlBackWhenItCloses()
+        Dim customer = Login()
+        InstallMailBee()
+        Dim station = Data_Demon.My.MyProject.Forms.frmStation
+        Dim server As String = Nothing
+        Using watcher As New DialogWatcher(), shown As New WhenShown("frmMailSetup",
+                Sub(f)
+                    server = CType(f, Data_Demon.frmMailSetup).FireStationBindingSource.Count.ToString
+                    f.Close()
+                End Sub)
+            station.Show()
+            Application.DoEvents()
+            station.MailSetupButton.PerformClick()
+            Assert.True(shown.Done)
+            Assert.Null(shown.Failure)
+            Assert.Equal("1", server)
+            Assert.Empty(watcher.Seen)
+            station.Close()
+        End Using
+    End Sub
 End Class
 
 Public Class MailSetupTests
