@@ -88,7 +88,7 @@ Public Class CalendarTests
                     Dim edit = CType(f, frmEditCalendar)
                     edit.DescriptionComboBox.Text = "Ladder drill"
                     edit.StartTime.Text = "18:30"
-                    For Each c As Control In {edit.DescriptionComboBox, edit.StartTime, edit.Customers_CustomerIDTextBox}
+                    For Each c As Control In {edit.DescriptionComboBox, edit.StartTime, edit.Customers_CustomerIDTextBox, edit.DateDateTimePicker}
                         For Each b As Binding In c.DataBindings
                             b.WriteValue()
                         Next
