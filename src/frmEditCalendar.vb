@@ -302,13 +302,7 @@ Public Class frmEditCalendar
     Private Sub Form_Closed(sender As Object, e As EventArgs) Handles Me.FormClosed
         ' Disposing the default instance means the next use of frmEditCalendar builds a new form
         ' with fresh field values.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            ' Mono's ShowDialog loop ends only while the form still has its window, so there the
-            ' dispose waits until the loop has ended.
-            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
-        Else
-            Me.Dispose()
-        End If
+        Me.Dispose()
     End Sub
 
     Private Sub RecurringPic_Click(sender As Object, e As EventArgs) Handles RecurringPic.Click

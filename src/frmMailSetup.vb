@@ -386,13 +386,7 @@ Public Class frmMailSetup
 
     Private Sub frm_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosed
         ' The form is disposed once closed, so showing it again needs a new instance.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
-            ' Mono's ShowDialog loop ends only while the form still has its window, so there the
-            ' dispose waits until the loop has ended.
-            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
-        Else
-            Me.Dispose()
-        End If
+        Me.Dispose()
     End Sub
 
 End Class

@@ -93,6 +93,8 @@ Public Class CalendarTests
                             b.WriteValue()
                         Next
                     Next
+                    'Clicked without pumping messages: the editor disposes itself in FormClosed, and a pump
+                    'before ShowDialog's loop looks again leaves Mono's loop waiting on a form without a window.
                     StationUi.Click(edit.PicSave)
                     'A failed save leaves the editor open; closing it keeps the test from hanging.
                     If Not edit.IsDisposed AndAlso edit.Visible Then edit.Close()
