@@ -311,4 +311,117 @@ Public Class MembersTests
         End Using
     End Sub
 
+    'Each list editor opened from its icon: a new entry, saved, lands in the department's list.
+    <Fact>
+    Public Sub EditTheHazMatStreetAndStationLists()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            For Each l In {({"frmHazMatList", "HazMatLevelListBindingSource", "HazMatLevel", "Technician", "HazMatLevelList"}, CType(f.HazmatListPic, Control)),
+                           ({"frmStreetNameList", "StreetNameListBindingSource", "StreetName", "Main St", "StreetNameList"}, CType(f.PicEditStreetList, Control)),
+                           ({"frmStationNameList", "StationListBindingSource", "StationName", "Station 1", "StationList"}, CType(f.PicEditStationList, Control))}
+                Dim n = l.Item1
+                watcher.OnShown(n(0)) = Sub(form)
+                                            ClickOn(form.Controls.Find("PicAdd", True)(0))
+                                            Dim bs = CType(form.GetType().GetProperty(n(1), BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form), BindingSource)
+                                            CType(bs.Current, DataRowView)(n(2)) = n(3)
+                                            Pull(form.Controls.Find("Customers_CustomerIDTextBox", True)(0))
+                                            ClickOn(form.Controls.Find("PicSave", True)(0))
+                                            form.Close()
+                                        End Sub
+                ClickOn(l.Item2)
+                Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM " & n(4) & " WHERE Customers_CustomerID = @p0 AND " & n(2) & " = @p1", customer, n(3))))
+            Next
+            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UploadOpenAndDeleteMemberAttachmentsOverFtps()
+        Dim customer As Integer
+        Using server As New FtpsServer("member_attachments"), watcher As New DialogWatcher()
+            'what the main menu reads from Global_Messages, and the folder the login makes; the form copies them when made
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    Forms.frmMainMenu.ftpUrl = "127.0.0.1"
+                                                    Forms.frmMainMenu.ftpPort = server.Port.ToString
+                                                    Forms.frmMainMenu.ftpUser = "anonymous"
+                                                    Forms.frmMainMenu.ftpPW = "datademon"
+                                                End Sub)
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
+            Dim member = MemberId(customer, "101")
+            Dim cert = IO.Path.Combine(server.Folder, "first aid.txt")
+            IO.File.WriteAllText(cert, "First aid 2026")
+
+            'upload: a file dropped on the Attachments tab's list
+            Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {cert}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {drop})
+            Dim stored = "doc" & customer & "_MID" & member & "! first aid.txt"
+            Assert.Equal("First aid 2026", IO.File.ReadAllText(server.PathOf(stored)))
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberAttachments WHERE Customers_CustomerID = @p0 AND MemberInformation_MemberID = @p1 AND AttachmentFileName = @p2", customer, member, stored)))
+            Assert.Equal({stored}, f.AttachmentsListBox.Items.Cast(Of String).ToArray())
+
+            'open: a double-click downloads it into the Attachments folder
+            Dim local = IO.Path.Combine(Application.StartupPath, "Attachments", stored)
+            IO.File.Delete(local)
+            f.AttachmentsListBox.SelectedIndex = 0
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {EventArgs.Empty})
+            Dim until = Date.Now.AddSeconds(10)
+            While Not IO.File.Exists(local) AndAlso Date.Now < until
+                Pump(100)
+            End While
+            Pump(500)
+            Assert.Equal("First aid 2026", IO.File.ReadAllText(local))
+            IO.File.Delete(local)
+
+            'delete: after the question, gone from the table, the list and the server
+            f.AttachmentsListBox.SelectedIndex = 0
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDeleteAttachment)
+            until = Date.Now.AddSeconds(10)
+            While IO.File.Exists(server.PathOf(stored)) AndAlso Date.Now < until
+                Pump(100)
+            End While
+            Pump(300)
+            Assert.False(IO.File.Exists(server.PathOf(stored)))
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberAttachments WHERE Customers_CustomerID = @p0", customer)))
+            Assert.Empty(f.AttachmentsListBox.Items)
+            f.Close()
+            'Under Mono, Process.Start of a data file finds no desktop handler and says "Access denied"; on Windows the default program opens it.
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error") AndAlso Not m.StartsWith("Error Opening Attachemts")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SetTheMemberPhotoOverFtps()
+        Dim customer As Integer
+        Using server As New FtpsServer("images"), watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    Forms.frmMainMenu.ftpUrl = "127.0.0.1"
+                                                    Forms.frmMainMenu.ftpPort = server.Port.ToString
+                                                    Forms.frmMainMenu.ftpUser = "anonymous"
+                                                    Forms.frmMainMenu.ftpPW = "datademon"
+                                                End Sub)
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Photos"))
+            Dim picture = IO.Path.Combine(server.Folder, "ann.jpg")
+            Using b As New Drawing.Bitmap(300, 400)
+                b.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
+            'the picture the file dialog hands over, then the crop form it opens saved as it is
+            watcher.OnShown("frmCropMemberPhoto") = Sub(c) ClickOn(CType(c, frmCropMemberPhoto).SaveButton)
+            watcher.OnShown("frmUpdateImage") = Sub(u)
+                                                    CType(u, frmUpdateImage).SelectedImage = picture
+                                                    u.BeginInvoke(New Action(Sub() Forms.frmCropMemberPhoto.ShowDialog()))
+                                                End Sub
+            ClickOn(f.PhotoButton)
+            Dim stored = server.PathOf("pic" & customer & "_MID" & MemberId(customer, "101") & ".jpg")
+            Assert.True(IO.File.Exists(stored))
+            Using photo = Drawing.Image.FromFile(stored)
+                Assert.Equal(New Drawing.Size(255, 225), photo.Size)
+            End Using
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+            f.Close()
+        End Using
+    End Sub
+
 End Class
