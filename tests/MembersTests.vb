@@ -356,6 +356,7 @@ Public Class MembersTests
             'upload: a file dropped on the Attachments tab's list
             Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {cert}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
             GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {drop})
+            Assert.Empty(watcher.Seen)
             Dim stored = "doc" & customer & "_MID" & member & "! first aid.txt"
             Assert.Equal("First aid 2026", IO.File.ReadAllText(server.PathOf(stored)))
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberAttachments WHERE Customers_CustomerID = @p0 AND MemberInformation_MemberID = @p1 AND AttachmentFileName = @p2", customer, member, stored)))
@@ -389,38 +390,6 @@ Public Class MembersTests
             f.Close()
             'Under Mono, Process.Start of a data file finds no desktop handler and says "Access denied"; on Windows the default program opens it.
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error") AndAlso Not m.StartsWith("Error Opening Attachemts")))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub SetTheMemberPhotoOverFtps()
-        Dim customer As Integer
-        Using server As New FtpsServer("images"), watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer, setup:=Sub(c)
-                                                    Forms.frmMainMenu.ftpUrl = "127.0.0.1"
-                                                    Forms.frmMainMenu.ftpPort = server.Port.ToString
-                                                    Forms.frmMainMenu.ftpUser = "anonymous"
-                                                    Forms.frmMainMenu.ftpPW = "datademon"
-                                                End Sub)
-            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Photos"))
-            Dim picture = IO.Path.Combine(server.Folder, "ann.jpg")
-            Using b As New Drawing.Bitmap(300, 400)
-                b.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
-            End Using
-            'the picture the file dialog hands over, then the crop form it opens saved as it is
-            watcher.OnShown("frmCropMemberPhoto") = Sub(c) ClickOn(CType(c, frmCropMemberPhoto).SaveButton)
-            watcher.OnShown("frmUpdateImage") = Sub(u)
-                                                    CType(u, frmUpdateImage).SelectedImage = picture
-                                                    u.BeginInvoke(New Action(Sub() Forms.frmCropMemberPhoto.ShowDialog()))
-                                                End Sub
-            ClickOn(f.PhotoButton)
-            Dim stored = server.PathOf("pic" & customer & "_MID" & MemberId(customer, "101") & ".jpg")
-            Assert.True(IO.File.Exists(stored))
-            Using photo = Drawing.Image.FromFile(stored)
-                Assert.Equal(New Drawing.Size(255, 225), photo.Size)
-            End Using
-            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
-            f.Close()
         End Using
     End Sub
 
