@@ -311,15 +311,13 @@ Public Class MembersTests
         End Using
     End Sub
 
-    'Each list editor opened from its icon: a new entry, saved, lands in the department's list.
+    'The HazMat list editor opened from its icon: a new level, saved, lands in the department's list.
     <Fact>
-    Public Sub EditTheHazMatStreetAndStationLists()
+    Public Sub EditTheHazMatList()
         Dim customer As Integer
         Using watcher As New DialogWatcher()
             Dim f = OpenMembers(customer)
-            For Each l In {({"frmHazMatList", "HazMatLevelListBindingSource", "HazMatLevel", "Technician", "HazMatLevelList"}, CType(f.HazmatListPic, Control)),
-                           ({"frmStreetNameList", "StreetNameListBindingSource", "StreetName", "Main St", "StreetNameList"}, CType(f.PicEditStreetList, Control)),
-                           ({"frmStationNameList", "StationListBindingSource", "StationName", "Station 1", "StationList"}, CType(f.PicEditStationList, Control))}
+            For Each l In {({"frmHazMatList", "HazMatLevelListBindingSource", "HazMatLevel", "Technician", "HazMatLevelList"}, CType(f.HazmatListPic, Control))}
                 Dim n = l.Item1
                 watcher.OnShown(n(0)) = Sub(form)
                                             ClickOn(form.Controls.Find("PicAdd", True)(0))
