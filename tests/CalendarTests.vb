@@ -130,6 +130,7 @@ Public Class CalendarTests
             Assert.Single(share.RecipiantListBox.Items)
             Send(share)
             Assert.Contains(watcher.Seen, Function(s) s.Contains("1 event(s) were shared successfully with 1 member(s)"))
+            DialogWatcher.PumpUntil(Function() servers.Delivered() >= 2, 10) 'the server delivers each message on its own time
             Assert.Equal(2, servers.Delivered())
             Dim mail = IO.Directory.GetFiles(IO.Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) IO.File.ReadAllText(n)).Single(Function(t) t.Contains("Ladder drill"))
             Assert.Contains("amy.adams@example.org", mail)
