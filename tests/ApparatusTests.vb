@@ -44,21 +44,6 @@ Public Class ApparatusTests
         Next
     End Sub
 
-    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
-    Private Shared Sub PullInto(bs As BindingSource, root As Control)
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is bs Then
-                    Try
-                        b.WriteValue()
-                    Catch ex As ArgumentException
-                        'a value the column can't take (an empty key box) is left out, as .NET's pull does
-                    End Try
-                End If
-            Next
-            PullInto(bs, c)
-        Next
-    End Sub
 
     'Runs a job that opens a modal form, and hands back that form's report lines when it shows.
     Private Shared Function ReportOf(formName As String, job As Action) As String()

@@ -54,21 +54,6 @@ Public Class InventoryTests
         Next
     End Sub
 
-    'What .NET's EndEdit does and Mono's doesn't: every bound control writes its value into the row.
-    Private Shared Sub PullInto(bs As BindingSource, root As Control)
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is bs Then
-                    Try
-                        b.WriteValue()
-                    Catch ex As ArgumentException
-                        'a value the column can't take (an empty key box) is left out, as .NET's pull does
-                    End Try
-                End If
-            Next
-            PullInto(bs, c)
-        Next
-    End Sub
 
     'What .NET does and Mono doesn't, for code that adds a row and fills its boxes in one step before it saves:
     'AddNew makes the new row current, and EndEdit pulls the bound boxes' text into the row. Here a row becomes

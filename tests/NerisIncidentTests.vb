@@ -22,21 +22,6 @@ Public Class NerisIncidentTests
         Next
     End Sub
 
-    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
-    Private Shared Sub PullInto(bs As BindingSource, root As Control)
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is bs Then
-                    Try
-                        b.WriteValue()
-                    Catch ex As ArgumentException
-                        'a value the column can't take is left out, as .NET's pull does
-                    End Try
-                End If
-            Next
-            PullInto(bs, c)
-        Next
-    End Sub
 
     'What .NET's binding does on a new row and Mono's stops at its first null check box: the bound controls the
     'program left empty show the current row's value (the new row's key, which Mono's close would refuse as blank).

@@ -130,21 +130,6 @@ Public MustInherit Class UsersScbaScreens
         Next
     End Sub
 
-    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
-    Protected Shared Sub PullInto(bs As BindingSource, root As Control)
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is bs Then
-                    Try
-                        b.WriteValue()
-                    Catch ex As ArgumentException
-                        'a value the column can't take (an empty key box) is left out, as .NET's pull does
-                    End Try
-                End If
-            Next
-            PullInto(bs, c)
-        Next
-    End Sub
 
     Protected Shared Function Count(sql As String, ParamArray args() As Object) As Long
         Return CLng(Db.Scalar(sql, args))
