@@ -7,7 +7,7 @@ Public Class ReportsTests
     Private Shared ReadOnly Y As Integer = 2024
 
     'Three members, three 2024 drills/meetings/training and one 2023 drill, two 2024 incidents (a structure fire and an EMS call).
-    Private Shared Function Seed() As Integer
+    Friend Shared Function Seed() As Integer
         Dim c = Db.NewCustomer()
         Db.BehindLicence(c)
         For Each m In {({"101", "Adams", "Amy"}), ({"102", "Baker", "Bob"}), ({"103", "Clark", "Cy"})}
@@ -23,11 +23,11 @@ Public Class ReportsTests
         Return c
     End Function
 
-    Private Shared Function MemberId(c As Integer, idNumber As String) As Integer
+    Friend Shared Function MemberId(c As Integer, idNumber As String) As Integer
         Return CInt(Db.Scalar("SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = @p1", c, idNumber))
     End Function
 
-    Private Shared Sub AddEvent(c As Integer, type As String, day As String, description As String, points As Decimal, iso As Boolean, members As String(), hours As Decimal)
+    Friend Shared Sub AddEvent(c As Integer, type As String, day As String, description As String, points As Decimal, iso As Boolean, members As String(), hours As Decimal)
         Db.Exec("INSERT INTO Attendance (Customers_CustomerID, EventType, EventDate, Description, LosapPoints, ISOCredit, FundraiserCredit, DrillLength, OSHAFireSceneSafety) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0, @p6, 1)", c, type, day, description, points, iso, hours)
         Dim eventId = CInt(Db.Scalar("SELECT MAX(EventID) FROM Attendance"))
         For Each m In members
@@ -35,7 +35,7 @@ Public Class ReportsTests
         Next
     End Sub
 
-    Private Shared Sub AddIncident(c As Integer, dispatched As String, nature As String, type As String, crew As String()())
+    Friend Shared Sub AddIncident(c As Integer, dispatched As String, nature As String, type As String, crew As String()())
         Db.Exec("INSERT INTO NERIS_core_mod_incident (Customers_CustomerID, DispatchDate, Nature, incident_final_type, incident_internal_id, AttendancePoints) VALUES (@p0, @p1, @p2, @p3, @p2, 1)", c, dispatched, nature, type)
         Dim incidentId = CInt(Db.Scalar("SELECT MAX(IncidentID) FROM NERIS_core_mod_incident"))
         Db.Exec("INSERT INTO NERIS_mod_civic_location (Customers_CustomerID, Incident_IncidentID, sn_street_name) VALUES (@p0, @p1, 'Main')", c, incidentId)
@@ -46,7 +46,7 @@ Public Class ReportsTests
 
     'Clicks the leaf in the report selector; while the viewer's dialog is up, sets the dates (and the member or
     'other choice when the viewer asks for one), presses Get Report and keeps what the report shows.
-    Private Shared Function Report(leafText As String, Optional year As Integer = 2024, Optional member As String = Nothing, Optional choice As String = Nothing) As String()
+    Friend Shared Function Report(leafText As String, Optional year As Integer = 2024, Optional member As String = Nothing, Optional choice As String = Nothing) As String()
         Dim tree = Data_Demon.My.MyProject.Forms.frmReportSelectorTree
         Dim lines As String() = Nothing
         Dim viewerSeen As String = Nothing
@@ -94,7 +94,7 @@ Public Class ReportsTests
         Return lines
     End Function
 
-    Private Shared Function Viewer(f As Control) As Microsoft.Reporting.WinForms.ReportViewer
+    Friend Shared Function Viewer(f As Control) As Microsoft.Reporting.WinForms.ReportViewer
         For Each child As Control In f.Controls
             If TypeOf child Is Microsoft.Reporting.WinForms.ReportViewer Then Return CType(child, Microsoft.Reporting.WinForms.ReportViewer)
             Dim inner = Viewer(child)
@@ -103,18 +103,18 @@ Public Class ReportsTests
         Return Nothing
     End Function
 
-    Private Shared Function AllNodes(nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
+    Friend Shared Function AllNodes(nodes As TreeNodeCollection) As IEnumerable(Of TreeNode)
         Return nodes.Cast(Of TreeNode).SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes)))
     End Function
 
     'The data rows listed under the first data source (the stand-in prints a header line, the column names, then the rows).
-    Private Shared Function DataRows(lines As String()) As String()
+    Friend Shared Function DataRows(lines As String()) As String()
         Dim first = Array.FindIndex(lines, Function(l) l.StartsWith("Data source "))
         Dim count = CInt(System.Text.RegularExpressions.Regex.Match(lines(first), "\((\d+) rows\)").Groups(1).Value)
         Return lines.Skip(first + 2).Take(count).ToArray()
     End Function
 
-    Private Shared Function Cell(lines As String(), row As String, column As String) As String
+    Friend Shared Function Cell(lines As String(), row As String, column As String) As String
         Dim header = lines(Array.FindIndex(lines, Function(l) l.StartsWith("Data source ")) + 1).Split({" | "}, StringSplitOptions.None)
         Return row.Split({" | "}, StringSplitOptions.None)(Array.IndexOf(header, column))
     End Function
