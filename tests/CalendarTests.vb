@@ -42,6 +42,9 @@ Public Class CalendarTests
     End Function
 
     Private Shared Function OpenCalendar() As frmCalendar
+        'A calendar another test's forms made without showing it (frmEditCalendar reads its values) holds that
+        'test's customer; the program's one login never changes it, so it is let go here.
+        Data_Demon.My.MyProject.Forms.frmCalendar = Nothing
         Dim f = Data_Demon.My.MyProject.Forms.frmCalendar
         f.Show()
         Pump(800)
@@ -248,35 +251,159 @@ Public Class CalendarTests
         End Using
     End Sub
 
-
-    Public Sub DoubleClickingAnEmptyDayAddsAnEventThroughTheEditor()
+    'Double-clicking an empty day opens the editor for a new event on that day; its recurrence part writes the
+    'event again in the next months (same weekday of the same week), and double-clicking the event edits it.
+    <Fact>
+    Public Sub RecurringEventIsAddedAndEditedThroughTheEditor()
         Dim customer = NewDepartment()
-        Using watcher As New DialogWatcher(), shown As New WhenShown("frmEditCalendar",
-                Sub(f)
-                    Dim edit = CType(f, frmEditCalendar)
-                    edit.DescriptionComboBox.Text = "Ladder drill"
-                    edit.StartTime.Text = "18:30"
-                    For Each c As Control In {edit.DescriptionComboBox, edit.StartTime, edit.Customers_CustomerIDTextBox, edit.DateDateTimePicker}
-                        For Each b As Binding In c.DataBindings
-                            b.WriteValue()
-                        Next
-                    Next
-                    'Clicked without pumping messages: the editor disposes itself in FormClosed, and a pump
-                    'before ShowDialog's loop looks again leaves Mono's loop waiting on a form without a window.
-                    StationUi.Click(edit.PicSave)
-                    'A failed save leaves the editor open; closing it keeps the test from hanging.
-                    If Not edit.IsDisposed AndAlso edit.Visible Then edit.Close()
-                End Sub)
+        Dim dates As New List(Of String)
+        Using watcher As New DialogWatcher()
             Dim cal = OpenCalendar()
-            Dim list = DayList(cal, cal.FirstDay)
-            list.ClearSelected()
-            Invoke(list, "OnDoubleClick", EventArgs.Empty)
-            Assert.True(shown.Done)
-            Assert.Null(shown.Failure)
-            Assert.Empty(watcher.Seen)
+            Dim day = cal.FirstDay.AddDays(14)
+            Using shown As New WhenShown("frmEditCalendar",
+                    Sub(f)
+                        Dim edit = CType(f, frmEditCalendar)
+                        edit.DescriptionComboBox.Text = "Hose drill"
+                        edit.StartTime.Text = "18:30"
+                        StationUi.Click(edit.RecurringPic)
+                        edit.OccurancesNumericUpDown.Value = 3
+                        dates.AddRange(edit.OccurenceCheckedListBox.Items.Cast(Of String))
+                        Bound.PullInto(edit.AttendanceBindingSource, edit)
+                        'Clicked without pumping messages: the editor disposes itself in FormClosed, and a pump
+                        'before ShowDialog's loop looks again leaves Mono's loop waiting on a form without a window.
+                        StationUi.Click(edit.okButton)
+                        If Not edit.IsDisposed AndAlso edit.Visible Then edit.Close()
+                    End Sub)
+                Dim list = DayList(cal, day)
+                list.ClearSelected()
+                Invoke(list, "OnDoubleClick", EventArgs.Empty)
+                Assert.True(shown.Done)
+                Assert.Null(shown.Failure)
+            End Using
+            Dim written = CStr(Db.Scalar("SELECT GROUP_CONCAT(DATE_FORMAT(EventDate, '%Y-%m-%d') ORDER BY EventDate) FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Hose drill' AND StartTime = '18:30'", customer))
+            Dim expected = {day}.Concat(dates.Select(Function(d) Date.Parse(d))).ToList()
+            Assert.Equal(String.Join(",", expected.Select(Function(d) d.ToString("yyyy-MM-dd"))), written)
+            For i = 1 To 3
+                Assert.Equal(day.DayOfWeek, expected(i).DayOfWeek)
+                Assert.Equal((day.Day - 1) \ 7, (expected(i).Day - 1) \ 7)
+                Assert.Equal(day.AddMonths(i).Month, expected(i).Month)
+            Next
+            Assert.StartsWith("18:30 Hose drill", DayList(cal, day).Items(0).ToString)
+
+            Using shown As New WhenShown("frmEditCalendar",
+                    Sub(f)
+                        Dim edit = CType(f, frmEditCalendar)
+                        edit.DescriptionComboBox.Text = "Hose lay drill"
+                        Bound.PullInto(edit.AttendanceBindingSource, edit)
+                        StationUi.Click(edit.PicSave)
+                        If Not edit.IsDisposed AndAlso edit.Visible Then edit.Close()
+                    End Sub)
+                Dim list = DayList(cal, day)
+                list.SelectedIndex = 0
+                Invoke(list, "OnDoubleClick", EventArgs.Empty)
+                Assert.Null(shown.Failure)
+            End Using
+            Assert.Equal("Hose lay drill", CStr(Db.Scalar("SELECT Description FROM Attendance WHERE Customers_CustomerID = @p0 AND EventDate = @p1", customer, day)))
+            Assert.Equal(3L, CLng(Db.Scalar("SELECT COUNT(*) FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Hose drill'", customer)))
+            Assert.StartsWith("18:30 Hose lay drill", DayList(cal, day).Items(0).ToString)
+
+            'the month after shows its occurrence
+            ClickOn(cal.NextMonthButton)
+            Pump(500)
+            Assert.StartsWith("18:30 Hose drill", DayList(cal, expected(1)).Items(0).ToString)
             Assert.True(cal.Enabled)
-            Assert.Equal(cal.FirstDay.Date, CDate(Db.Scalar("SELECT EventDate FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Ladder drill'", customer)).Date)
+            Assert.Empty(watcher.Seen)
             cal.Close()
+        End Using
+    End Sub
+
+    'The description, training and station lists, each opened from event attendance, save what is added
+    'and refill the attendance form's choices when they close.
+    <Fact>
+    Public Sub LookupListsEditedFromAttendanceFillItsChoices()
+        Dim customer = NewDepartment()
+        NewEvent(customer, Today, "Pump drill")
+        Using watcher As New DialogWatcher()
+            Dim lists = {({"frmTrainingList", "TrainingListBindingSource", "TrainingDescription", "Ventilation", "TrainingList"}),
+                         ({"frmEventDescriptionList", "EventDescriptionListBindingSource", "EventDescription", "Fund drive", "EventDescriptionList"}),
+                         ({"frmStationNameList", "StationListBindingSource", "StationName", "Station 2", "StationList"})}
+            For Each n In lists
+                Dim l = n
+                watcher.OnShown(l(0)) = Sub(d)
+                                            ClickOn(d.Controls.Find("PicAdd", True)(0))
+                                            d.Controls.Find("Customers_CustomerIDTextBox", True)(0).DataBindings(0).WriteValue()
+                                            Dim bs = CType(d.GetType().GetProperty(l(1), BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(d), BindingSource)
+                                            CType(bs.Current, DataRowView)(l(2)) = l(3)
+                                            d.Close()
+                                        End Sub
+            Next
+            Dim f = OpenAttendance(customer)
+            f.Event_TypeComboBox.Text = "Training"
+            ClickOn(f.PicEditDescriptionList)
+            Assert.Contains("Ventilation", f.DescriptionComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
+            f.Event_TypeComboBox.Text = "Drills"
+            ClickOn(f.PicEditDescriptionList)
+            Assert.Contains("Fund drive", f.DescriptionComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
+            ClickOn(f.PicEditStationList)
+            Assert.Contains("Station 2", f.LocationComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
+            For Each l In lists
+                Assert.Contains(l(0), watcher.Seen)
+                Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM " & l(4) & " WHERE Customers_CustomerID = @p0 AND " & l(2) & " = @p1", customer, l(3))))
+            Next
+            f.Close()
+            Pump(300)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttachmentsAreUploadedOpenedAndDeletedOverFtps()
+        Dim customer = NewDepartment()
+        Dim eventId = NewEvent(customer, Today, "Roof drill")
+        Using server As New FtpsServer("event_attachments"), watcher As New DialogWatcher()
+            'what the main menu reads from Global_Messages; the form copies them when made
+            Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
+            menu.ftpUrl = "127.0.0.1"
+            menu.ftpPort = server.Port.ToString
+            menu.ftpUser = "anonymous"
+            menu.ftpPW = "datademon"
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
+            Dim f = OpenAttendance(customer)
+            f.EventsTabControl.SelectedIndex = 2
+            Dim roster = IO.Path.Combine(server.Folder, "roster.txt")
+            IO.File.WriteAllText(roster, "Roof drill roster")
+
+            'upload: a file dropped on the Attachments tab's list
+            Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {roster}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+            Invoke(f.AttachmentsListBox, "OnDragDrop", drop)
+            Dim stored = "doc" & customer & "_VID" & eventId & "! roster.txt"
+            Assert.Empty(watcher.Seen)
+            Assert.Equal("Roof drill roster", IO.File.ReadAllText(server.PathOf(stored)))
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM EventAttachments WHERE Customers_CustomerID = @p0 AND Attendance_EventID = @p1 AND AttachmentFileName = @p2", customer, eventId, stored)))
+            Assert.Equal({stored}, f.AttachmentsListBox.Items.Cast(Of String).ToArray())
+
+            'open: a double-click downloads it into the Attachments folder
+            Dim local = IO.Path.Combine(Application.StartupPath, "Attachments", stored)
+            IO.File.Delete(local)
+            f.AttachmentsListBox.SelectedIndex = 0
+            Invoke(f.AttachmentsListBox, "OnDoubleClick", EventArgs.Empty)
+            DialogWatcher.PumpUntil(Function() IO.File.Exists(local), 10)
+            Pump(500)
+            Assert.Equal("Roof drill roster", IO.File.ReadAllText(local))
+            IO.File.Delete(local)
+
+            'delete: after the question, gone from the table, the list and the server
+            f.AttachmentsListBox.SelectedIndex = 0
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDeleteAttachment)
+            DialogWatcher.PumpUntil(Function() Not IO.File.Exists(server.PathOf(stored)), 10)
+            Pump(300)
+            Assert.False(IO.File.Exists(server.PathOf(stored)))
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM EventAttachments WHERE Customers_CustomerID = @p0", customer)))
+            Assert.Empty(f.AttachmentsListBox.Items)
+            f.Close()
+            Pump(300)
+            'Under Mono, Process.Start of a data file finds no desktop handler and says "Access denied"; on Windows the default program opens it.
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error") AndAlso Not m.StartsWith("Error Opening Attachemts")))
         End Using
     End Sub
 End Class
