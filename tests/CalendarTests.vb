@@ -160,6 +160,7 @@ Public Class CalendarTests
     End Sub
 
     Private Shared Function OpenAttendance(customer As Integer) As frmEventAttendance
+        Data_Demon.My.MyProject.Forms.frmEventAttendance = Nothing 'one a failed test left open
         Dim f = Data_Demon.My.MyProject.Forms.frmEventAttendance
         f.Show()
         Pump(1500)
@@ -169,8 +170,11 @@ Public Class CalendarTests
     <Fact>
     Public Sub LosapPointsFollowTheDrillLength()
         Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO MaxLosapCredit (Customers_CustomerID, Custom1_Name, Custom2_Name) VALUES (@p0, 'Parade', '')", customer)
         Using watcher As New DialogWatcher()
             Dim f = OpenAttendance(customer)
+            'the custom activities of the LOSAP setup follow the fixed event types
+            Assert.Equal("Fire Prevention|Parade", String.Join("|", f.Event_TypeComboBox.Items.Cast(Of String).Skip(7)))
             Dim hours = {0.5D, 2.5D, 19.9D, 45D, 45.5D, 100.5D}
             Dim points = {0D, 2D, 5D, 10D, 15D, 25D}
             For i = 0 To hours.Length - 1
@@ -184,12 +188,22 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
-    Public Sub AttendeesAreAddedBothWaysAndCopiedIntoTheirEducation()
+    Public Sub EventIsCreatedAndAttendeesAreAddedBothWaysAndCopiedIntoTheirEducation()
         Dim customer = NewDepartment()
-        Dim eventId = NewEvent(customer, Today, "Pump drill")
         Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '9', 'BAKER', 'BOB', 'ACTIVE')", customer)
         Using watcher As New DialogWatcher()
             Dim f = OpenAttendance(customer)
+            ClickOn(f.PicAdd)
+            'Mono's grid makes no row current when the first row comes into an empty list (.NET's follows the
+            'position); the new event's row is made current as a click on it does.
+            Dim grid = f.TblAttendanceDataGridView
+            grid.CurrentCell = grid.Item(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index, f.AttendanceBindingSource.Position)
+            f.Event_TypeComboBox.Text = "Drills"
+            f.DescriptionComboBox.Text = "Pump drill"
+            f.EventStartTime.Text = "19:00"
+            Bound.PullInto(f.AttendanceBindingSource, f)
+            ClickOn(f.PicSave)
+            Dim eventId = CInt(Db.Scalar("SELECT EventID FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Pump drill' AND EventType = 'Drills' AND EventDate = @p1", customer, Today))
             Assert.Equal(CStr(eventId), f.EventIDTextBox.Text)
 
             Dim byList As New frmAddEventAttendance()
@@ -386,8 +400,7 @@ Public Class CalendarTests
             IO.File.Delete(local)
             f.AttachmentsListBox.SelectedIndex = 0
             Invoke(f.AttachmentsListBox, "OnDoubleClick", EventArgs.Empty)
-            DialogWatcher.PumpUntil(Function() IO.File.Exists(local), 10)
-            Pump(500)
+            DialogWatcher.PumpUntil(Function() f.Thread4 IsNot Nothing AndAlso Not f.Thread4.IsAlive, 10)
             Assert.Equal("Roof drill roster", IO.File.ReadAllText(local))
             IO.File.Delete(local)
 
@@ -395,9 +408,8 @@ Public Class CalendarTests
             f.AttachmentsListBox.SelectedIndex = 0
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDeleteAttachment)
-            DialogWatcher.PumpUntil(Function() Not IO.File.Exists(server.PathOf(stored)), 10)
-            Pump(300)
-            Assert.False(IO.File.Exists(server.PathOf(stored)))
+            DialogWatcher.PumpUntil(Function() f.Thread3 IsNot Nothing AndAlso Not f.Thread3.IsAlive, 10)
+            Assert.False(IO.File.Exists(server.PathOf(stored)), String.Join("|", watcher.Seen))
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM EventAttachments WHERE Customers_CustomerID = @p0", customer)))
             Assert.Empty(f.AttachmentsListBox.Items)
             f.Close()
