@@ -84,6 +84,23 @@ Public Class CalendarTests
     End Sub
 
     <Fact>
+    Public Sub CalendarAndAttendanceTilesOpenTheirForms()
+        NewDepartment()
+        Using watcher As New DialogWatcher("frmCalendar", "frmEventAttendance")
+            Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
+            menu.Show()
+            DialogWatcher.PumpUntil(Function() menu.Thread2 IsNot Nothing AndAlso Not menu.Thread2.IsAlive)
+            ClickOn(menu.PicCalendar)
+            ClickOn(menu.PicAttendance)
+            'no network here: the tiles' connection check says so and opens the form all the same
+            Assert.Equal({"frmCalendar", "frmEventAttendance"}, watcher.Seen.Where(Function(s) s.StartsWith("frm")).ToArray())
+            Assert.Equal("Calendar", menu.lblCalendar.Text)
+            Assert.Equal("Attendance", menu.lblAttendance.Text)
+            menu.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PrintWritesTheMonthToCalendarPdf()
         NewDepartment()
         Dim pdf = IO.Path.Combine(Application.StartupPath, "Calendar.pdf")
