@@ -120,16 +120,16 @@ Public Class CalendarTests
         End Using
     End Sub
 
-    Private Shared Function OpenShare(customer As Integer, day As Date) As frmShareCalendar
+    'A member with an e-mail address, and the mail replacement where the program looks for it.
+    Private Shared Sub AddRecipient(customer As Integer)
         Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status, EmailAddress) VALUES (@p0, '7', 'ADAMS', 'AMY', 'Active', 'amy.adams@example.org')", customer)
         InstallMailBee()
-        Dim share As New frmShareCalendar()
-        share.Show()
-        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub PickDay(share As frmShareCalendar, day As Date)
         share.MonthCalendar.SetDate(day)
         Invoke(share, "MonthCalendar_mouseup", share.MonthCalendar, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        Return share
-    End Function
+    End Sub
 
     'The send button runs SendMessage on a thread of its own, whose message boxes race Mono's UI thread;
     'the test runs SendMessage on the UI thread instead.
@@ -138,41 +138,62 @@ Public Class CalendarTests
         Pump(300)
     End Sub
 
+    'Opened by the event attendance's send button.
     <Fact>
     Public Sub ShareSendsTheChosenEventsAsInvitationsToTheChosenMembers()
         Dim customer = NewDepartment()
         Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(4)
         NewEvent(customer, day, "Ladder drill")
         Db.Exec("UPDATE FireStation SET smtpServerName = '127.0.0.1', smtpPortNumber = @p0, MyEmailAddress = 'chief@station.example', MyEmailPassword = 'pw' WHERE Customers_CustomerID = @p1", MailServers.SmtpPort, customer)
-        Using servers As New MailServers(), watcher As New DialogWatcher()
-            Dim share = OpenShare(customer, day)
-            Assert.Single(share.EventListBox.Items)
-            Assert.Single(share.RecipiantListBox.Items)
-            Send(share)
+        AddRecipient(customer)
+        Using servers As New MailServers(), watcher As New DialogWatcher(), shown As New WhenShown("frmShareCalendar",
+                Sub(f)
+                    Dim share = CType(f, frmShareCalendar)
+                    PickDay(share, day)
+                    Assert.Single(share.EventListBox.Items)
+                    Assert.Single(share.RecipiantListBox.Items)
+                    Send(share)
+                    DialogWatcher.PumpUntil(Function() servers.Delivered() >= 2, 10) 'the server delivers each message on its own time
+                    share.Close()
+                End Sub)
+            Dim attendance = OpenAttendance(customer)
+            ClickOn(attendance.PicSend)
+            Assert.True(shown.Done)
+            Assert.Null(shown.Failure)
             Assert.Contains(watcher.Seen, Function(s) s.Contains("1 event(s) were shared successfully with 1 member(s)"))
-            DialogWatcher.PumpUntil(Function() servers.Delivered() >= 2, 10) 'the server delivers each message on its own time
             Assert.Equal(2, servers.Delivered())
             Dim mail = IO.Directory.GetFiles(IO.Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) IO.File.ReadAllText(n)).Single(Function(t) t.Contains("Ladder drill"))
             Assert.Contains("amy.adams@example.org", mail)
             Assert.Contains("text/calendar", mail)
-            share.Close()
+            attendance.Close()
+            Pump(300)
         End Using
     End Sub
 
+    'Opened by the calendar's send button.
     <Fact>
     Public Sub ShareRefusesHotmailAndOutlookAndNeedsAChosenMember()
         Dim customer = NewDepartment()
         Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(4)
         NewEvent(customer, day, "Ladder drill")
         Db.Exec("UPDATE FireStation SET smtpServerName = 'smtp.live.com', smtpPortNumber = 587 WHERE Customers_CustomerID = @p0", customer)
-        Using watcher As New DialogWatcher()
-            Dim share = OpenShare(customer, day)
-            Send(share)
+        AddRecipient(customer)
+        Using watcher As New DialogWatcher(), shown As New WhenShown("frmShareCalendar",
+                Sub(f)
+                    Dim share = CType(f, frmShareCalendar)
+                    PickDay(share, day)
+                    Send(share)
+                    ClickOn(share.SelectNoneButton)
+                    Send(share)
+                    share.Close()
+                End Sub)
+            Dim cal = OpenCalendar()
+            ClickOn(cal.PicSend)
+            Assert.True(shown.Done)
+            Assert.Null(shown.Failure)
             Assert.Contains(watcher.Seen, Function(s) s.Contains("not compatible with Hotmail or Outlook"))
-            ClickOn(share.SelectNoneButton)
-            Send(share)
             Assert.Contains(watcher.Seen, Function(s) s.Contains("One or more MEMBERS need to be selected"))
-            share.Close()
+            cal.Close()
         End Using
     End Sub
 
