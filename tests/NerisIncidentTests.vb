@@ -49,7 +49,9 @@ Public Class NerisIncidentTests
         Dim form = Data_Demon.My.MyProject.Forms.frmNERIS_Incidents
         form.Show()
         form.LoadIncidentList()
-        Application.DoEvents()
+        'The screen finishes loading on its own timers (list, dropdowns and the incident); a user starts after that,
+        'else the timed load puts the stored incident back over what was typed.
+        Assert.True(DialogWatcher.PumpUntil(Function() Not form.LoadTimer.Enabled AndAlso Not form.LoadTimer1.Enabled, 10))
         Return form
     End Function
 
@@ -121,6 +123,13 @@ Public Class NerisIncidentTests
                 m.Button.PerformClick()
                 Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM " & m.Table & " WHERE Incident_IncidentID = @p0", id)))
             Next
+            'The suppression tab's own button adds and removes that row too.
+            ShowTabOf(form, form.AddFireSuppressionButton)
+            form.AddFireSuppressionButton.PerformClick()
+            Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_mod_risk_reduction WHERE Incident_IncidentID = @p0", id)))
+            Assert.Equal("Remove Module", form.AddFireAlarmModuleButton.Text)
+            form.AddFireSuppressionButton.PerformClick()
+            Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_mod_risk_reduction WHERE Incident_IncidentID = @p0", id)))
         Finally
             form.Close()
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
@@ -152,7 +161,7 @@ Public Class NerisIncidentTests
     End Sub
 
     <Fact>
-    Public Sub CivilianAndFirefighterCasualtiesAreAdded()
+    Public Sub CivilianAndFirefighterCasualtiesAreAddedAndDeleted()
         Dim customer = Db.NewCustomer()
         Dim form = OpenIncidents(customer)
         Try
@@ -173,6 +182,52 @@ Public Class NerisIncidentTests
             Assert.Equal("FEMALE", Db.Scalar("SELECT nonff_rescue_gender FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
             Assert.Equal("INJURY", Db.Scalar("SELECT ff_casualty_type FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0", id))
             Assert.Equal(1, form.NERIS_mod_rescue_ffDataGridView.RowCount)
+            'The rescue rows go again with the casualty grids' Delete.
+            form.NERIS_mod_rescue_ffDataGridView.Rows(0).Selected = True
+            Click(form, "Delete_FF_CasualtyToolStripMenuItem_Click")
+            form.NERIS_mod_rescue_nonffDataGridView.Rows(0).Selected = True
+            Click(form, "Delete_Civ_CasualtyToolStripMenuItem_Click")
+            Assert.Equal(0, CInt(Db.Scalar("SELECT (SELECT COUNT(*) FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0) + (SELECT COUNT(*) FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0)", id)))
+            Assert.Equal(0, form.NERIS_mod_rescue_ffDataGridView.RowCount)
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    'Attendance: the unit and then a member are double-clicked into the tree (Auto makes the first one Driver),
+    'and the edit dialog changes the member's duty; the incident screen's grid and units follow.
+    <Fact>
+    Public Sub AttendanceIsRecordedAndEditedThroughTheAttendanceForms()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '101', 'ADAMS', 'AMY', 'ACTIVE')", customer)
+        Db.Exec("INSERT INTO NERIS_Unit (Customers_CustomerID, unit_name) VALUES (@p0, 'E1')", customer)
+        Dim form = OpenIncidents(customer)
+        Try
+            Dim id = AddIncident(form)
+            watcher.OnShown("frmIncidentAttendance") = Sub(f)
+                                                          Dim a = CType(f, Data_Demon.frmIncidentAttendance)
+                                                          a.ApparatusListBox.SelectedItem = "E1"
+                                                          GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a.ApparatusListBox, {EventArgs.Empty})
+                                                          a.MemberListBox.SelectedIndex = 0
+                                                          GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a.MemberListBox, {EventArgs.Empty})
+                                                          StationUi.Click(a.PicSave)
+                                                      End Sub
+            Click(form, "AddAttendance_ToolStripMenuItem_Click")
+            Assert.Contains("frmIncidentAttendance", watcher.Seen)
+            Assert.Equal("E1|Driver|101", CStr(Db.Scalar("SELECT CONCAT_WS('|', ApparatusName, Position, IdNumber) FROM IncidentAttendance WHERE Customers_CustomerID = @p0 AND NERIS_core_mod_incident_IncidentID = @p1", customer, id)))
+            Assert.Equal("1", form.TotalAttendanceValueLabel.Text)
+            Assert.Equal(1, CInt(Db.Scalar("SELECT unit_staffing_reported FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0 AND unit_id_reported = 'E1'", id)))
+
+            watcher.OnShown("frmEditIncidentAttendance") = Sub(f)
+                                                              Dim edit = CType(f, Data_Demon.frmEditIncidentAttendance)
+                                                              edit.PossitionComboBox.Text = "Officer"
+                                                              StationUi.Click(edit.PicSaveInventory)
+                                                          End Sub
+            form.IncidentAttendanceDataGridView.CurrentCell = form.IncidentAttendanceDataGridView.Rows(0).Cells(0)
+            Click(form, "EditAttendance_ToolStripMenuItem_Click")
+            Assert.Equal("Officer", CStr(Db.Scalar("SELECT Position FROM IncidentAttendance WHERE NERIS_core_mod_incident_IncidentID = @p0", id)))
+            Assert.True(form.Enabled)
         Finally
             form.Close()
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
@@ -271,5 +326,94 @@ Public Class NerisIncidentTests
             form.Close()
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
         End Try
+    End Sub
+
+    'The NERIS code trees: a leaf picked in the incident-type tree goes into the incident's types, one picked in the
+    'location-use tree into the location use module; both are saved with the incident.
+    <Fact>
+    Public Sub TheNerisTreesFillTheIncidentTypeAndLocationUse()
+        Db.Exec("INSERT INTO type_incident_List (active, description_1, description_2, description_3, value_1, value_2, value_3) VALUES ('true', 'Fire', 'Structure fire', 'Room and contents fire', 'FIRE', 'STRUCTURE_FIRE', 'ROOM_AND_CONTENTS_FIRE')")
+        Db.Exec("INSERT INTO type_location_use_List (active, description_1, description_2, value_1, value_2) VALUES ('true', 'Residential', 'Single family', 'RESIDENTIAL', 'DETACHED_SINGLE_FAMILY_DWELLING')")
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            Dim id = AddIncident(form)
+            watcher.OnShown("frmNERIS_TreeView_3") = Sub(f)
+                                                        Dim tree = CType(f, Data_Demon.frmNERIS_TreeView_3).NERIS_TreeView_3
+                                                        tree.SelectedNode = tree.Nodes("Fire").Nodes("Structure fire").Nodes("Room and contents fire")
+                                                    End Sub
+            ShowTabOf(form, form.IncidentTypeListBox)
+            Click(form, "AddIncidentType_Click")
+            Assert.Equal("|FIRE, STRUCTURE_FIRE, ROOM_AND_CONTENTS_FIRE|", form.Incident_final_typeTextBox.Text)
+
+            ShowTabOf(form, form.AddLocationUseModuleButton)
+            form.AddLocationUseModuleButton.PerformClick()
+            watcher.OnShown("frmNERIS_TreeView_2") = Sub(f)
+                                                        Dim tree = CType(f, Data_Demon.frmNERIS_TreeView_2).NERIS_TreeView_2
+                                                        tree.SelectedNode = tree.Nodes("Residential").Nodes("Single family")
+                                                    End Sub
+            form.GetType().GetMethod("Use_typeTextBox_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form.Use_typeTextBox, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+            Assert.Equal("DETACHED_SINGLE_FAMILY_DWELLING", form.Use_subtypeTextBox.Text)
+
+            'what .NET's EndEdit in SaveIncident takes from the three picked fields (Mono's takes nothing)
+            For Each c As Control In {form.Incident_final_typeTextBox, form.Use_typeTextBox, form.Use_subtypeTextBox}
+                c.DataBindings(0).WriteValue()
+            Next
+            form.SaveIncident()
+            Assert.Equal("|FIRE, STRUCTURE_FIRE, ROOM_AND_CONTENTS_FIRE|", Db.Scalar("SELECT incident_final_type FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+            Assert.Equal("RESIDENTIAL", Db.Scalar("SELECT use_type FROM NERIS_mod_location_use WHERE Incident_IncidentID = @p0", id))
+            Assert.True(form.Enabled)
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    'Attachments are the incident's files in the FTPS folder incident_attachments: a dropped file is uploaded and
+    'listed, a double-click downloads it into the Attachments folder, Delete removes it from the server.
+    <Fact>
+    Public Sub AttachmentsAreAddedOpenedAndDeletedOverFtps()
+        Dim customer = Db.NewCustomer()
+        Using server As New FtpsServer("incident_attachments")
+            'what the main menu reads from Global_Messages, copied by the incident screen when it is made
+            Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
+            menu.ftpUrl = "127.0.0.1"
+            menu.ftpPort = server.Port.ToString
+            menu.ftpUser = "anonymous"
+            menu.ftpPW = "datademon"
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
+            Dim form = OpenIncidents(customer)
+            Try
+                Dim id = AddIncident(form)
+                Dim photo = IO.Path.Combine(server.Folder, "scene photo.txt")
+                IO.File.WriteAllText(photo, "Side A")
+                form.IncidentsTabControl.SelectedTab = form.Attachments
+                Application.DoEvents()
+
+                Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, {photo}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+                GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.AttachmentsListBox, {drop})
+                Dim stored = "doc" & customer & "_NID" & id & "! scene photo.txt"
+                Assert.Equal("Side A", IO.File.ReadAllText(server.PathOf(stored)))
+                Assert.Equal({stored}, form.AttachmentsListBox.Items.Cast(Of String).ToArray())
+
+                Dim local = IO.Path.Combine(Application.StartupPath, "Attachments", stored)
+                IO.File.Delete(local)
+                form.AttachmentsListBox.SelectedIndex = 0
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.AttachmentsListBox, {EventArgs.Empty})
+                Assert.True(DialogWatcher.PumpUntil(Function() IO.File.Exists(local), 10))
+                DialogWatcher.PumpUntil(Function() False, 1)
+                Assert.Equal("Side A", IO.File.ReadAllText(local))
+                IO.File.Delete(local)
+
+                form.AttachmentsListBox.SelectedIndex = 0
+                Click(form, "DeleteToolStripMenuItem_Click")
+                Assert.False(IO.File.Exists(server.PathOf(stored)))
+                Assert.Empty(form.AttachmentsListBox.Items)
+            Finally
+                form.Close()
+                'Under Mono, Process.Start of a data file finds no desktop handler ("Access denied"); on Windows the default program opens it.
+                Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error") AndAlso Not m.StartsWith("Error Opening Attachment: Access denied")))
+            End Try
+        End Using
     End Sub
 End Class
