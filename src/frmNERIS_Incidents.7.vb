@@ -770,8 +770,7 @@ Partial Public Class frmNERIS_Incidents
             If IncidentsButtonEdit = False Then Exit Sub
             If NERIS_mod_unit_responseDataGridView.CurrentRow Is Nothing Then Exit Sub
             SaveIncident()
-            frmNERIS_UnitTimes.Show()
-            Me.Enabled = False
+            frmNERIS_UnitTimes.ShowDialog()
         Catch
         End Try
     End Sub

@@ -235,7 +235,7 @@ Public Class NerisIncidentTests
     End Sub
 
     <Fact>
-    Public Sub UnitsComeFromTheIncidentAttendance()
+    Public Sub UnitsComeFromTheIncidentAttendanceAndTheirTimesAreEdited()
         Dim customer = Db.NewCustomer()
         Dim form = OpenIncidents(customer)
         Try
@@ -244,6 +244,25 @@ Public Class NerisIncidentTests
             form.UpdateUnitTimes()
             Assert.Equal(2, form.NERIS_mod_unit_responseDataGridView.RowCount)
             Assert.Equal(2, CInt(Db.Scalar("SELECT unit_staffing_reported FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0 AND unit_id_reported = 'E1'", id)))
+
+            'A unit's times are set in the unit times window (a blank time takes the dispatch time when its calendar opens).
+            watcher.OnShown("frmNERIS_UnitTimes") = Sub(f)
+                                                       Dim t = CType(f, Data_Demon.frmNERIS_UnitTimes)
+                                                       t.Response_modeComboBox.SelectedItem = "EMERGENT"
+                                                       For Each p In {t.DispatchedDatePicker, t.EnrouteDatePicker, t.ArrivedDatePicker}
+                                                           GetType(DateTimePicker).GetMethod("OnDropDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(p, {EventArgs.Empty})
+                                                       Next
+                                                       t.DispatchedDatePicker.Value = #2025-03-01 10:00:00#
+                                                       t.EnrouteDatePicker.Value = #2025-03-01 10:02:00#
+                                                       t.ArrivedDatePicker.Value = #2025-03-01 10:09:30#
+                                                       t.SaveUnitResponseTimesButton.PerformClick()
+                                                   End Sub
+            Dim grid = form.NERIS_mod_unit_responseDataGridView
+            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "L2").Cells(0)
+            Click(form, "EditUnit_Click")
+            Assert.Contains("frmNERIS_UnitTimes", watcher.Seen)
+            Assert.Equal("EMERGENT|00:02:00|00:07:30", CStr(Db.Scalar("SELECT CONCAT_WS('|', response_mode, time_turnout, time_travel) FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0 AND unit_id_reported = 'L2'", id)))
+            Assert.True(form.Enabled)
         Finally
             form.Close()
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
