@@ -166,19 +166,26 @@ Public Class NerisIncidentTests
         Dim form = OpenIncidents(customer)
         Try
             Dim id = AddIncident(form)
-            form.AddNewCasualty = True
-            Dim civ = Data_Demon.My.MyProject.Forms.frmNERIS_CivilianCasualies
-            civ.Show()
-            ShowRow(civ.NERIS_mod_rescue_nonffBindingSource, civ)
-            civ.Nonff_rescue_genderComboBox1.Text = "FEMALE"
-            PullInto(civ.NERIS_mod_rescue_nonffBindingSource, civ)
-            Click(civ, "PicSave_Click")
-            Dim ff = Data_Demon.My.MyProject.Forms.frmNERIS_FirefighterCasualies
-            ff.Show()
-            ff.Ff_casualty_typeComboBox.Text = "INJURY"
-            ff.Ff_rescue_maydayCheckBox.Checked = True
-            PullInto(ff.NERIS_mod_rescue_ffBindingSource, ff)
-            Click(ff, "PicSave_Click")
+            'Each dialog comes from the casualty grids' Add menu; its Save stores the row and closes it.
+            watcher.OnShown("frmNERIS_CivilianCasualies") = Sub(f)
+                                                               Dim civ = CType(f, Data_Demon.frmNERIS_CivilianCasualies)
+                                                               ShowRow(civ.NERIS_mod_rescue_nonffBindingSource, civ)
+                                                               civ.Nonff_rescue_genderComboBox1.Text = "FEMALE"
+                                                               PullInto(civ.NERIS_mod_rescue_nonffBindingSource, civ)
+                                                               Click(civ, "PicSave_Click")
+                                                               If f.Visible Then f.Close() 'a failed save or pick leaves it open: closed, so the test can't hang
+                                                           End Sub
+            Click(form, "Add_Civ_CasualtyToolStripMenuItem_Click")
+            watcher.OnShown("frmNERIS_FirefighterCasualies") = Sub(f)
+                                                                  Dim ff = CType(f, Data_Demon.frmNERIS_FirefighterCasualies)
+                                                                  ff.Ff_casualty_typeComboBox.Text = "INJURY"
+                                                                  ff.Ff_rescue_maydayCheckBox.Checked = True
+                                                                  PullInto(ff.NERIS_mod_rescue_ffBindingSource, ff)
+                                                                  Click(ff, "PicSave_Click")
+                                                                  If f.Visible Then f.Close()
+                                                              End Sub
+            Click(form, "Add_FF_CasualtyToolStripMenuItem_Click")
+            Assert.True(form.Enabled)
             Assert.Equal("FEMALE", Db.Scalar("SELECT nonff_rescue_gender FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
             Assert.Equal("INJURY", Db.Scalar("SELECT ff_casualty_type FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0", id))
             Assert.Equal(1, form.NERIS_mod_rescue_ffDataGridView.RowCount)
@@ -223,6 +230,7 @@ Public Class NerisIncidentTests
                                                               Dim edit = CType(f, Data_Demon.frmEditIncidentAttendance)
                                                               edit.PossitionComboBox.Text = "Officer"
                                                               StationUi.Click(edit.PicSaveInventory)
+                                                              If f.Visible Then f.Close()
                                                           End Sub
             form.IncidentAttendanceDataGridView.CurrentCell = form.IncidentAttendanceDataGridView.Rows(0).Cells(0)
             Click(form, "EditAttendance_ToolStripMenuItem_Click")
@@ -256,6 +264,7 @@ Public Class NerisIncidentTests
                                                        t.EnrouteDatePicker.Value = #2025-03-01 10:02:00#
                                                        t.ArrivedDatePicker.Value = #2025-03-01 10:09:30#
                                                        t.SaveUnitResponseTimesButton.PerformClick()
+                                                       If f.Visible Then f.Close()
                                                    End Sub
             Dim grid = form.NERIS_mod_unit_responseDataGridView
             grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "L2").Cells(0)
@@ -360,6 +369,7 @@ Public Class NerisIncidentTests
             watcher.OnShown("frmNERIS_TreeView_3") = Sub(f)
                                                         Dim tree = CType(f, Data_Demon.frmNERIS_TreeView_3).NERIS_TreeView_3
                                                         tree.SelectedNode = tree.Nodes("Fire").Nodes("Structure fire").Nodes("Room and contents fire")
+                                                        If f.Visible Then f.Close()
                                                     End Sub
             ShowTabOf(form, form.IncidentTypeListBox)
             Click(form, "AddIncidentType_Click")
@@ -370,6 +380,7 @@ Public Class NerisIncidentTests
             watcher.OnShown("frmNERIS_TreeView_2") = Sub(f)
                                                         Dim tree = CType(f, Data_Demon.frmNERIS_TreeView_2).NERIS_TreeView_2
                                                         tree.SelectedNode = tree.Nodes("Residential").Nodes("Single family")
+                                                        If f.Visible Then f.Close()
                                                     End Sub
             form.GetType().GetMethod("Use_typeTextBox_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form.Use_typeTextBox, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
             Assert.Equal("DETACHED_SINGLE_FAMILY_DWELLING", form.Use_subtypeTextBox.Text)
