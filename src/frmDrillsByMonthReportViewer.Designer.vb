@@ -128,6 +128,7 @@ Partial Class frmDrillsByMonthReportViewer
         '
         Me.EventAttendanceReportBindingSource.DataMember = "EventAttendanceReport"
         Me.EventAttendanceReportBindingSource.DataSource = Me.DataDemonDataSet
+        Me.EventAttendanceReportBindingSource.Filter = "EventType = 'Drills'"
         '
         'EventAttendanceReportTableAdapter
         '

@@ -81,6 +81,8 @@ Public Class frmEventAttendanceReportViewer
                 ' ClearBeforeFill is True, so this replaces the previous member's rows rather than
                 ' adding to them.
                 EventAttendanceByMemberReportTableAdapter.Fill(DataDemonDataSet.EventAttendanceByMemberReport, GlobalCustomerID, GlobalMemberID, StartDateTimePicker.Value, EndDateTimePicker.Value)
+                ' Only the event type the selector entry chose.
+                EventAttendanceByMemberReportBindingSource.Filter = "EventType = '" & frmReportSelectorTree.EventType & "'"
 
                 ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
                 ReportViewer1.ZoomMode = ZoomMode.Percent
