@@ -56,7 +56,7 @@ Public Class frmCompletedEquipmentChecklistReportViewer
 
             ' CInt throws if the customer ID is not numeric, and the Catch below shows that error.
             ' The table is cleared before each fill, so a second run replaces the earlier rows.
-            Me.CompletedEquipmentCkecklistReportTableAdapter.Fill(Me.DataDemonDataSet.CompletedEquipmentCkecklistReport, CInt(GlobalCustomerID), StartDateTimePicker.Value, EndDateTimePicker.Value)
+            Me.CompletedEquipmentCkecklistReportTableAdapter.Fill(Me.DataDemonDataSet.CompletedEquipmentCkecklistReport, CInt(GlobalCustomerID), StartDateTimePicker.Value, CDate(EndDateTimePicker.Value.ToString("yyyy-MM-dd") & " 23:59:59"))
 
             ReportViewer2.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
             ReportViewer2.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent

@@ -41,7 +41,7 @@ Public Class frmCompletedInventoryChecklistReportViewer
             Dim StartDateConverted As New ReportParameter("StartDateParameter", StartDateTimePicker.Value)
             Dim EndDateConverted As New ReportParameter("EndDateParameter", EndDateTimePicker.Value)
             Dim StartDate As Date = StartDateTimePicker.Value
-            Dim EndDate As Date = EndDateTimePicker.Value
+            Dim EndDate As Date = CDate(EndDateTimePicker.Value.ToString("yyyy-MM-dd") & " 23:59:59")
             ' Each name must match a parameter declared in the embedded report, or SetParameters
             ' throws.
             ReportViewer1.LocalReport.SetParameters(New ReportParameter() {Station})

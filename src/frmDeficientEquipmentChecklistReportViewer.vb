@@ -52,7 +52,7 @@ Public Class frmDeficientEquipmentChecklistReportViewer
             Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {EndDateTimePickerParam})
             ' CInt throws if the customer ID is not numeric, and the Catch below shows it. The
             ' adapter clears the table first, so earlier results are replaced.
-            Me.DeficientEquipmentChecklistReportTableAdapter.Fill(Me.DataDemonDataSet.DeficientEquipmentChecklistReport, CInt(GlobalCustomerID), StartDateTimePicker.Value, EndDateTimePicker.Value)
+            Me.DeficientEquipmentChecklistReportTableAdapter.Fill(Me.DataDemonDataSet.DeficientEquipmentChecklistReport, CInt(GlobalCustomerID), StartDateTimePicker.Value, CDate(EndDateTimePicker.Value.ToString("yyyy-MM-dd") & " 23:59:59"))
 
             Me.ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
             Me.ReportViewer1.ZoomMode = ZoomMode.Percent

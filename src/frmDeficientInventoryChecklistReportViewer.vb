@@ -55,7 +55,7 @@ Public Class frmDeficientInventoryChecklistReportViewer
 
             ' CInt throws if GlobalCustomerID is not numeric, which ends up in the error box
             ' below. ClearBeforeFill is set, so each click replaces the previous rows.
-            DeficientChecklistReportTableAdapter.Fill(DataDemonDataSet.DeficientChecklistReport, CInt(GlobalCustomerID), StartDateTimePicker.Value, EndDateTimePicker.Value)
+            DeficientChecklistReportTableAdapter.Fill(DataDemonDataSet.DeficientChecklistReport, CInt(GlobalCustomerID), StartDateTimePicker.Value, CDate(EndDateTimePicker.Value.ToString("yyyy-MM-dd") & " 23:59:59"))
             ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
             ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
             ReportViewer1.ZoomPercent = 100
