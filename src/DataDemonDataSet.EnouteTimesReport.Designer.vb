@@ -213,7 +213,7 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Overloads Function AddEnouteTimesReportRow(ByVal parentCustomersRowByfk_NERIS_core_mod_incident_Customers2 As CustomersRow, ByVal incident_neris_id As String, ByVal incident_internal_id As String, ByVal time_turnout As Date, ByVal LosapCredit As String, ByVal TurnoutTimeSpan As String, ByVal IncidentID As Integer, ByVal DispatchDate As Date, ByVal time_dispatch As Date, ByVal time_enroute_to_scene As Date, ByVal Nature As String) As EnouteTimesReportRow
+        Public Overloads Function AddEnouteTimesReportRow(ByVal parentCustomersRowByfk_NERIS_core_mod_incident_Customers2 As CustomersRow, ByVal incident_neris_id As String, ByVal incident_internal_id As String, ByVal time_turnout As Global.System.TimeSpan, ByVal LosapCredit As String, ByVal TurnoutTimeSpan As String, ByVal IncidentID As Integer, ByVal DispatchDate As Date, ByVal time_dispatch As Date, ByVal time_enroute_to_scene As Date, ByVal Nature As String) As EnouteTimesReportRow
             Dim rowEnouteTimesReportRow As EnouteTimesReportRow = CType(Me.NewRow,EnouteTimesReportRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, incident_neris_id, incident_internal_id, time_turnout, LosapCredit, TurnoutTimeSpan, IncidentID, DispatchDate, time_dispatch, time_enroute_to_scene, Nature}
             If (Not (parentCustomersRowByfk_NERIS_core_mod_incident_Customers2) Is Nothing) Then
@@ -263,7 +263,7 @@ Partial Public Class DataDemonDataSet
             MyBase.Columns.Add(Me.columnincident_neris_id)
             Me.columnincident_internal_id = New Global.System.Data.DataColumn("incident_internal_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnincident_internal_id)
-            Me.columntime_turnout = New Global.System.Data.DataColumn("time_turnout", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columntime_turnout = New Global.System.Data.DataColumn("time_turnout", GetType(Global.System.TimeSpan), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntime_turnout)
             Me.columnLosapCredit = New Global.System.Data.DataColumn("LosapCredit", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLosapCredit)
@@ -472,10 +472,10 @@ Partial Public Class DataDemonDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property time_turnout() As Date
+        Public Property time_turnout() As Global.System.TimeSpan
             Get
                 Try 
-                    Return CType(Me(Me.tableEnouteTimesReport.time_turnoutColumn),Date)
+                    Return CType(Me(Me.tableEnouteTimesReport.time_turnoutColumn),Global.System.TimeSpan)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'time_turnout' in table 'EnouteTimesReport' is DBNull.", e)
                 End Try

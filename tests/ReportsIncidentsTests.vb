@@ -14,11 +14,9 @@ Public Class ReportsIncidentsTests
             ReportsTests.AddIncident(c, dispatch(0), dispatch(1), "PUBSERV||OTHER", {})
         Next
         Dim neris = Function(nature As String) CInt(Db.Scalar("SELECT MIN(IncidentID) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0 AND Nature = @p1", c, nature))
-        'The alarm's unit went enroute before its dispatch time, so it has no enroute time to count. time_turnout stays
-        'empty: the EnouteTimesReport DataTable types it Date while the column is TIME, and a TIME value stops the fill
-        '("Specified cast is not valid"; asked for in /work/gen/requests-dataset.txt).
+        'The alarm's unit went enroute before its dispatch time, so it has no enroute time to count.
         Db.Exec("INSERT INTO NERIS_mod_unit_response (Customers_CustomerID, Incident_IncidentID, unit_id_reported, time_dispatch, time_enroute_to_scene, time_turnout) VALUES " &
-                "(@p0, @p1, 'E1', '2024-03-07 14:00:00', '2024-03-07 14:03:00', NULL), (@p0, @p1, 'T1', '2024-03-07 14:00:00', '2024-03-07 14:05:00', NULL), " &
+                "(@p0, @p1, 'E1', '2024-03-07 14:00:00', '2024-03-07 14:03:00', '00:01:30'), (@p0, @p1, 'T1', '2024-03-07 14:00:00', '2024-03-07 14:05:00', '00:02:00'), " &
                 "(@p0, @p2, 'E1', '2024-06-01 09:00:00', '2024-06-01 09:02:00', NULL), (@p0, @p3, 'E1', '2024-09-09 20:00:00', '2024-09-09 19:59:00', NULL)", c, neris("STRUCTURE FIRE"), neris("EMS CALL"), neris("ALARM"))
 
         Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, DispatchDateNFIRS, DispatchTimeNFIRS, OnSceneDateNFIRS, OnSceneTimeNFIRS, IncidentTypeNFIRS, PrimaryActionTaken, MutualAidType, ThierFDIDNumber) VALUES " &
@@ -69,7 +67,7 @@ Public Class ReportsIncidentsTests
     <InlineData("Incidents/Incident List", Nothing, 4, True, "Nature=STRUCTURE FIRE;Nature=LIFT ASSIST")>
     <InlineData("Incidents/Incident No Response", Nothing, 4, True, "StaffCount=2;StaffCount=0")>
     <InlineData("Incidents/Incident Summary by Dispatch Information", Nothing, 4, False, "Nature=ALARM;Nature=EMS CALL")>
-    <InlineData("Incidents/Average Enroute Times", Nothing, 2, True, "Nature=STRUCTURE FIRE;Nature=EMS CALL")>
+    <InlineData("Incidents/Average Enroute Times", Nothing, 2, True, "Nature=STRUCTURE FIRE|TurnoutTimeSpan=00:01:30;Nature=EMS CALL")>
     <InlineData("Incidents/Call Volume Totals by Weekday", Nothing, 4, False, "Nature=LIFT ASSIST")>
     <InlineData("Incidents/Call Volume Totals by Month", Nothing, 4, False, "Nature=LIFT ASSIST")>
     <InlineData("Incidents/Personal Vehicle Usage", Nothing, 2, True, "LastName=Adams|ApparatusName=POV;LastName=Clark|ApparatusName=Personal Vehicle")>
