@@ -83,6 +83,82 @@ Public Class NfirsTests
         f.Close()
     End Sub
 
+    'Picks the first code of a code tree that the button opens (a blue node; headers are black) and returns it.
+    'The tree closes and disposes itself on the pick, so the pick is made without pumping.
+    Private Shared Function PickFromTree(button As Control, treeForm As String) As String
+        Dim picked As String = Nothing
+        Using shown As New WhenShown(treeForm,
+                Sub(d)
+                    Dim tree = d.Controls.Cast(Of Control).OfType(Of TreeView).Single()
+                    Dim nodes = tree.Nodes
+                    Dim node As TreeNode = Nothing
+                    While node Is Nothing OrElse node.ForeColor <> Drawing.Color.Blue
+                        node = nodes(0)
+                        nodes = node.Nodes
+                    End While
+                    picked = node.Text
+                    tree.SelectedNode = node
+                End Sub)
+            StationUi.Click(button)
+            Assert.Null(shown.Failure)
+        End Using
+        Return picked
+    End Function
+
+    'The fire, structure, equipment and mobile-property parts, filled from the code trees and the option buttons,
+    'are saved and come back when the incident is reopened.
+    <Fact>
+    Public Sub FireStructureEquipmentAndMobilePropertyPartsSaveAndReopen()
+        Dim customer = Db.NewCustomer()
+        Dim f = OpenIncidents(customer)
+        Dim picked As New Dictionary(Of String, String)
+        Using watcher As New DialogWatcher()
+            Dim id = AddIncident(f, customer)
+            'The user opens the parts' tabs.
+            For Each page As TabPage In f.IncidentsTabControl.TabPages
+                f.IncidentsTabControl.SelectedTab = page
+                Application.DoEvents()
+            Next
+            'Detector present, heat, hardwired, failed to operate because the battery was dead; mobile property
+            'involved in ignition and burned (which shows the mobile property details).
+            Dim options = Function(g As Data_Demon.frmIncidents) {g.DetectorPresentRadioButton, g.HeatRadioButton, g.HardwiredRadioButton, g.FailedtoOperateRadioButton, g.BattDeadRadioButton, g.CausedIgnitionRadioButton}
+            For Each choice In options(f)
+                choice.Checked = True
+                Application.DoEvents()
+            Next
+            picked("AreaOfFireOrigin") = PickFromTree(f.FireOriginTreeViewButton, "frmFireOriginTree")
+            picked("HeatSource") = PickFromTree(f.HeatSourceTreeViewButton, "frmHeatSourceTree")
+            picked("ItemFirstIgnited") = PickFromTree(f.ItemFirstIgnitedTreeViewButton, "frmItemFirstIgnitedTree")
+            picked("TypeOfMateialFirstIgnited") = PickFromTree(f.TypeOfMatFirstIgnitedTreeViewButton, "frmTypeOfMaterialFirstIgnitedTree")
+            picked("ContributingFactors") = PickFromTree(f.ContubutingFactorsTreeViewButton, "frmContributingFactorsTree")
+            picked("FireSuppressionFactors") = PickFromTree(f.FireSuppressionFactorsTreeViewButton, "frmFireSuppressionFactorsTree")
+            picked("EquipmentInvolved") = PickFromTree(f.EquipmentInvolvedTreeButton, "frmEquipmentInvolvedTree")
+            picked("PropertyUse") = PickFromTree(f.PropertyUseTreeButton, "frmPropertyUseTree")
+            picked("MobilePropertyType") = PickFromTree(f.MobilePropertyTypeTreeButton, "frmMobilePropertyTypeTree")
+            f.Structure_TypeComboBox.Text = "1 Enclosed building"
+            f.Equipment_Power_SourceComboBox.Text = "21 Natural gas"
+            f.Mobile_Property_MakeComboBox.Text = "FO Ford"
+            StationUi.Click(f.PicSave)
+            Dim columns = String.Join(", ", picked.Keys)
+            Assert.Equal(String.Join("|", picked.Values) & "|1 Enclosed building|21 Natural gas|FO Ford|1|2|2|3|6|3",
+                         CStr(Db.Scalar("SELECT CONCAT_WS('|', " & columns & ", StructureType, EquipmentPowerSource, MobilePropertyMake, DetectorPresent, DetectorType, DetectorPower, DetectorOperation, DetectorFailure, MobilePropertyInvolved) FROM Incidents WHERE IncidentID = @p0", id)))
+            f.Close()
+            Application.DoEvents()
+
+            f = OpenIncidents(customer)
+            Dim grid = f.IncidentListDataGridView
+            Assert.True(DialogWatcher.PumpUntil(Function() grid.Rows.Count = 1 AndAlso grid.Enabled, 10))
+            grid.CurrentCell = grid.Rows(0).Cells(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
+            Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentIDTextBox.Text = CStr(id), 10))
+            Assert.Equal(String.Join("|", picked.Values) & "|1 Enclosed building|21 Natural gas|FO Ford",
+                         String.Join("|", {f.Area_of_Fire_OriginComboBox, f.Heat_SourceComboBox, f.Item_First_IgnitedComboBox, f.Type_of_Material_First_IgnitedComboBox,
+                                           f.Contributing_FactorsComboBox, f.Fire_Suppression_FactorsComboBox, f.Equipment_InvolvedComboBox, f.Property_UseComboBox,
+                                           f.Mobile_Property_TypeComboBox, f.Structure_TypeComboBox, f.Equipment_Power_SourceComboBox, f.Mobile_Property_MakeComboBox}.Select(Function(c) c.Text)))
+            Assert.All(options(f), Sub(r) Assert.True(r.Checked, r.Name))
+        End Using
+        f.Close()
+    End Sub
+
     'The Incidents tile opens frmIncidents for a department whose importer writes NFIRS incidents, and its
     'importer picture opens that importer; the incident form waits, disabled, until the importer closes.
     <Fact>
