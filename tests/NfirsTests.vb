@@ -42,7 +42,7 @@ Public Class NfirsTests
     End Sub
 
     <Fact>
-    Public Sub AddPickCodesSaveReopenAndDelete()
+    Public Sub AddPickCodesSaveAndDelete()
         Dim customer = Db.NewCustomer()
         Dim f = OpenIncidents(customer)
         Using watcher As New DialogWatcher()
@@ -53,22 +53,19 @@ Public Class NfirsTests
             Assert.Equal(Now.ToString("yy") & "00001", f.IncidentNFIRSTextBox.Text)
 
             'Code from the tree and from the code search.
-            Dim tree = Data_Demon.My.MyProject.Forms.frmIncidentTypeTree
-            tree.Show()
-            Dim node = tree.IncidentTypeTreeView.Nodes.Find("Node0", False)(0)
-            While node.ForeColor <> Drawing.Color.Blue
-                node = node.Nodes(0)
-            End While
-            tree.IncidentTypeTreeView.SelectedNode = node
-            Application.DoEvents()
+            Assert.Equal("111 Structure fire", PickFromTree(f.IncidentTypeTreeViewButton, "frmIncidentTypeTree"))
             Assert.Equal("111 Structure fire", f.IncidentTypeComboBox.Text)
-            f.SelectedComboBox = "HeatSource"
-            Dim find = Data_Demon.My.MyProject.Forms.frmFindNfirs
-            find.Show()
-            find.SearchCriteriaTextBox.Text = "candle"
-            Invoke(find, "SearchCriteriaTextBox_keyup")
-            find.ResultListBox.SelectedIndex = 0
-            Application.DoEvents()
+            'The heat source's search button opens the code search; the pick closes it (without pumping: it disposes itself).
+            Using shown As New WhenShown("frmFindNfirs",
+                    Sub(d)
+                        Dim find = CType(d, Data_Demon.frmFindNfirs)
+                        find.SearchCriteriaTextBox.Text = "candle"
+                        Invoke(find, "SearchCriteriaTextBox_keyup")
+                        find.ResultListBox.SelectedIndex = 0
+                    End Sub)
+                StationUi.Click(f.SearchHeatSource)
+                Assert.Null(shown.Failure)
+            End Using
             Assert.StartsWith("66", f.Heat_SourceComboBox.Text)
 
             f.Street_NameComboBox.Text = "MAIN"
