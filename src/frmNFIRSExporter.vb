@@ -547,7 +547,7 @@ Public Class frmNFIRSExporter
             If IncidentType = "112" Then StructureType = "0"
             ' Detector presence must be mapped to "N" or "U" before the dependent fields below are
             ' cleared, because each clearing test reads the mapped value.
-            If DetPresence = "2" Then DetPresence = "N"
+            If DetPresence = "0" Or DetPresence = "2" Then DetPresence = "N"
             If DetPresence = "9" Then DetPresence = "U"
 
             If DetType = "9" Then DetType = "U"

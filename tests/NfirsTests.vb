@@ -116,9 +116,9 @@ Public Class NfirsTests
                 f.IncidentsTabControl.SelectedTab = page
                 Application.DoEvents()
             Next
-            'Detector present, heat, hardwired, failed to operate because the battery was dead; mobile property
+            'Detector present, heat, battery powered, failed to operate because the battery was dead; mobile property
             'involved in ignition and burned (which shows the mobile property details).
-            Dim options = Function(g As Data_Demon.frmIncidents) {g.DetectorPresentRadioButton, g.HeatRadioButton, g.HardwiredRadioButton, g.FailedtoOperateRadioButton, g.BattDeadRadioButton, g.CausedIgnitionRadioButton}
+            Dim options = Function(g As Data_Demon.frmIncidents) {g.DetectorPresentRadioButton, g.HeatRadioButton, g.BatteryRadioButton, g.FailedtoOperateRadioButton, g.BattDeadRadioButton, g.CausedIgnitionRadioButton}
             For Each choice In options(f)
                 choice.Checked = True
                 Application.DoEvents()
@@ -137,7 +137,7 @@ Public Class NfirsTests
             f.Mobile_Property_MakeComboBox.Text = "FO Ford"
             StationUi.Click(f.PicSave)
             Dim columns = String.Join(", ", picked.Keys)
-            Assert.Equal(String.Join("|", picked.Values) & "|1 Enclosed building|21 Natural gas|FO Ford|1|2|2|3|6|3",
+            Assert.Equal(String.Join("|", picked.Values) & "|1 Enclosed building|21 Natural gas|FO Ford|1|2|1|3|6|3",
                          CStr(Db.Scalar("SELECT CONCAT_WS('|', " & columns & ", StructureType, EquipmentPowerSource, MobilePropertyMake, DetectorPresent, DetectorType, DetectorPower, DetectorOperation, DetectorFailure, MobilePropertyInvolved) FROM Incidents WHERE IncidentID = @p0", id)))
             f.Close()
             Application.DoEvents()
