@@ -1444,13 +1444,11 @@ Partial Public Class frmIncidents
     End Sub
 
     Private Sub PicEditTownList_Click(sender As Object, e As EventArgs) Handles PicEditTownList.Click, PicEditZipCodeList.Click
-        ' The town and zip code list editor (frmCity_ZipCodeList) has no file in this project.
-        MessageBox.Show("The town / zip code list is edited from the station settings.", "TOWN LIST", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        frmCity_ZipCodeList.ShowDialog()
     End Sub
 
     Private Sub PicMutualAidList_Click(sender As Object, e As EventArgs) Handles PicMutualAidList.Click
-        ' The mutual aid department list (MutualAidList) is kept with the station settings.
-        MessageBox.Show("The mutual aid department list is edited from the station settings.", "MUTUAL AID LIST", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        frmMutualAidList.ShowDialog()
     End Sub
 
 #End Region

@@ -165,6 +165,10 @@ Partial Public Class frmMembers
         frmStreetNameList.ShowDialog()
     End Sub
 
+    Private Sub PicEditTownList_Click(sender As Object, e As EventArgs) Handles PicEditTownList.Click, PicEditZipCodeList.Click
+        frmCity_ZipCodeList.ShowDialog()
+    End Sub
+
     Private Sub PicEditStationList_Click(sender As Object, e As EventArgs) Handles PicEditStationList.Click
         frmStationNameList.ShowDialog()
     End Sub

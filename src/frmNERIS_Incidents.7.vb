@@ -227,8 +227,12 @@ Partial Public Class frmNERIS_Incidents
     End Sub
 
     Private Sub PicEditTownList_Click(sender As Object, e As EventArgs) Handles PicEditTownList.Click, PicEditZipCodeList.Click
-        ' The town and zip code list editor (frmCity_ZipCodeList) has no file in this project.
-        MessageBox.Show("The town / zip code list is edited from the station settings.", "TOWN LIST", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            SaveIncident()
+            frmCity_ZipCodeList.Show()
+            Me.Enabled = False
+        Catch
+        End Try
     End Sub
 
     Private Sub PicEditSupplementalLocationList_Click(sender As Object, e As EventArgs) Handles PicEditSupplementalLocationList.Click
@@ -250,8 +254,12 @@ Partial Public Class frmNERIS_Incidents
     End Sub
 
     Private Sub PicEditMutualAidDepartmentList_Click(sender As Object, e As EventArgs) Handles PicEditMutualAidDepartmentList.Click
-        ' The mutual aid department list (MutualAidList) is kept with the station settings.
-        MessageBox.Show("The mutual aid department list is edited from the station settings.", "MUTUAL AID LIST", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            SaveIncident()
+            frmMutualAidList.Show()
+            Me.Enabled = False
+        Catch
+        End Try
     End Sub
 
 #End Region

@@ -1,0 +1,155 @@
+Public Class frmCity_ZipCodeList
+    Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
+    'This form allows the user to maintain a list
+    'of valid towns with their state and zip code the user
+    'can choose from when entering address data.
+    '====================================
+    'This procedure load the towns into the datagrid from the sql server table City_ZipCodeList
+    Private Sub Town_List_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Try ' the colors
+            Me.TblCity_ZipCodeListDataGridView.EnableHeadersVisualStyles = False
+            Me.TblCity_ZipCodeListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange
+            Me.TblCity_ZipCodeListDataGridView.RowHeadersDefaultCellStyle.BackColor = Color.LightBlue
+
+            Me.City_ZipCodeListTableAdapter.Fill(Me.DataDemonDataSet.City_ZipCodeList, GlobalCustomerID)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    '====================================
+    Private Sub Town_List_Close(sender As Object, e As EventArgs) Handles Me.FormClosing
+        Try
+            Me.Validate()
+            Me.City_ZipCodeListBindingSource.EndEdit()
+            Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
+
+            ' The town and zip code lists of the forms already open are reloaded.
+            If frmMembers.IsHandleCreated Then
+                frmMembers.DatabaseConnection_Towns_ZipCodes()
+                frmMembers.Enabled = True
+                frmMembers.Show()
+            End If
+            If frmIncidents.IsHandleCreated Then
+                frmIncidents.DatabaseConnection_Towns_ZipCodes()
+                frmIncidents.Enabled = True
+                frmIncidents.Show()
+            End If
+            If frmNERIS_Incidents.IsHandleCreated Then
+                frmNERIS_Incidents.Load_Towns_ZipCodes()
+                frmNERIS_Incidents.Enabled = True
+                frmNERIS_Incidents.Show()
+            End If
+        Catch
+
+        End Try
+    End Sub
+    '====================================
+    'SAVE RECORD BUTTON
+    Private Sub PicSave_Click(sender As Object, e As EventArgs) Handles PicSave.Click
+        Try
+            Me.Validate()
+            Me.City_ZipCodeListBindingSource.EndEdit()
+            Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
+            Me.City_ZipCodeListTableAdapter.Fill(Me.DataDemonDataSet.City_ZipCodeList, GlobalCustomerID)
+            Beep()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    '====================================
+    'ADD RECORD BUTTON
+    Private Sub PicAdd_Click(sender As Object, e As EventArgs) Handles PicAdd.Click
+        Try
+            Me.Validate()
+            Me.City_ZipCodeListBindingSource.EndEdit()
+
+            Me.City_ZipCodeListBindingSource.AddNew()
+            'CUSTOMER GLOBAL ID SET
+            Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
+        Catch
+        End Try
+    End Sub
+    '====================================
+    'DELETE TOWN BUTTON
+    Private Sub PicDelete_Click(sender As Object, e As EventArgs) Handles PicDelete.Click
+        Try
+            Dim result As Integer = MessageBox.Show("Are you sure you want to delete the selected record?", "DELETE", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            If result = DialogResult.Yes Then
+                City_ZipCodeListBindingSource.RemoveCurrent()
+                Me.Refresh()
+            Else : Exit Sub
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    '====================================
+    Private Sub DataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles TblCity_ZipCodeListDataGridView.DataError
+        ' Prevent the default error dialog
+        MessageBox.Show("Text is too long.", "Ooops", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+    '====================================
+    'BORDER AROUND PICTURE
+    '====================================
+    'SAVE RECORD BUTTON HIGHLIGHT
+    Private Sub PicSave_Mouse_Enter(sender As Object, e As EventArgs) Handles PicSave.MouseEnter
+        Try
+            PicSave.BorderStyle = BorderStyle.FixedSingle
+            PicAdd.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    'ADD RECORD BUTTON HIGHLIGHT
+    Private Sub PicAdd_Mouse_Enter(sender As Object, e As EventArgs) Handles PicAdd.MouseEnter
+        Try
+            PicAdd.BorderStyle = BorderStyle.FixedSingle
+            PicSave.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    'DELETE RECORD BUTTON HIGHLIGHT
+    Private Sub PicDElete_Mouse_Enter(sender As Object, e As EventArgs) Handles PicDelete.MouseEnter
+        Try
+            PicDelete.BorderStyle = BorderStyle.FixedSingle
+            PicSave.BorderStyle = BorderStyle.None
+            PicAdd.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    Private Sub PicSave_Mouse_Leave(sender As Object, e As EventArgs) Handles PicSave.MouseLeave
+        Try
+            PicAdd.BorderStyle = BorderStyle.None
+            PicSave.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    Private Sub PicAdd_Mouse_Leave(sender As Object, e As EventArgs) Handles PicAdd.MouseLeave
+        Try
+            PicAdd.BorderStyle = BorderStyle.None
+            PicSave.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    Private Sub PicDelete_Mouse_Leave(sender As Object, e As EventArgs) Handles PicDelete.MouseLeave
+        Try
+            PicAdd.BorderStyle = BorderStyle.None
+            PicSave.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    Private Sub frm_Close(sender As Object, e As EventArgs) Handles Me.FormClosed
+        Me.Dispose()
+    End Sub
+    '====================================
+End Class
