@@ -242,7 +242,9 @@ Public Class frmCropMemberPhoto
             newBitmap.Save(NewImageFilePath, imageEncoder, myEncoderParameters)
 
             newBitmap.Dispose()
-            newImage.Dispose()
+            ' newImage is the image the preview (and, after a rotate, the crop box) still shows until
+            ' the form closes; disposing it here made any repaint before the close fail, e.g. behind
+            ' the upload error message below.
 
             '  SET FTP URL ****************************************************************************************************
 

@@ -391,4 +391,44 @@ Public Class MembersTests
         End Using
     End Sub
 
+    'The photo: a picture chosen in frmUpdateImage, saved by the crop form as it is, goes to the server's images folder and shows on the member.
+    <Fact>
+    Public Sub SetTheMemberPhotoOverFtps()
+        Dim customer As Integer
+        Using server As New FtpsServer("images"), watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    Forms.frmMainMenu.ftpUrl = "127.0.0.1"
+                                                    Forms.frmMainMenu.ftpPort = server.Port.ToString
+                                                    Forms.frmMainMenu.ftpUser = "anonymous"
+                                                    Forms.frmMainMenu.ftpPW = "datademon"
+                                                End Sub)
+            Dim name = "pic" & customer & "_MID" & MemberId(customer, "101") & ".jpg"
+            'Mono's GDI+ writes the photo under the literal name "...\Photos\pic...jpg", while Mono's file calls read "\" as "/": a link joins the two
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Photos"))
+            Dim literal = Application.StartupPath & "\Photos\" & name
+            Process.Start("ln", "-sf """ & IO.Path.Combine(Application.StartupPath, "Photos", name) & """ """ & literal & """").WaitForExit()
+            Dim picture = IO.Path.Combine(server.Folder, "ann.jpg")
+            Using b As New Drawing.Bitmap(300, 400)
+                b.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
+            'the picture the file dialog hands to the crop form (PicChooseNewImage), which is saved as it is
+            watcher.OnShown("frmCropMemberPhoto") = Sub(c) c.BeginInvoke(New Action(Sub() StationUi.Click(CType(c, frmCropMemberPhoto).SaveButton)))
+            watcher.OnShown("frmUpdateImage") = Sub(u)
+                                                    CType(u, frmUpdateImage).SelectedImage = picture
+                                                    u.BeginInvoke(New Action(Sub()
+                                                                                 Forms.frmCropMemberPhoto.ShowDialog()
+                                                                                 'the crop form's Save closes this form too; Mono ignores Close on a form disabled under a modal dialog
+                                                                                 If u.Visible Then u.Close()
+                                                                             End Sub))
+                                                End Sub
+            ClickOn(f.PhotoButton)
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+            Using photo = Drawing.Image.FromFile(server.PathOf(name))
+                Assert.Equal(New Drawing.Size(255, 225), photo.Size)
+            End Using
+            Assert.EndsWith(name, f.PicMember.ImageLocation)
+            f.Close()
+        End Using
+    End Sub
+
 End Class
