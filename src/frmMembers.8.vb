@@ -169,6 +169,11 @@ Partial Public Class frmMembers
         frmStationNameList.ShowDialog()
     End Sub
 
+    Private Sub PicEditTownList_Click(sender As Object, e As EventArgs) Handles PicEditTownList.Click, PicEditZipCodeList.Click
+        ' Towns and zip codes are one list (City_ZipCodeList): both pictures open its editor.
+        frmCity_ZipCodeList.ShowDialog()
+    End Sub
+
     Private Sub RankListPic_Click(sender As Object, e As EventArgs) Handles RankListPic.Click
         frmRankList.ShowDialog()
     End Sub

@@ -52,72 +52,73 @@ Public Class frmStationNameList
             Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
 
             '*** UPDATE FORM MEMBER ***
-            If frmMembers.IsHandleCreated Then
-                ' IsHandleCreated is false for a form that was never shown. Only forms already
-                ' opened are reloaded, re-enabled and shown again.
+            If Application.OpenForms.OfType(Of frmMembers)().Any() Then
+                ' Only forms already opened are reloaded, re-enabled and shown again. They are
+                ' looked up among the open forms: naming a form's default instance would create it,
+                ' holding the customer and member of this moment for its later use.
                 frmMembers.DatabaseConnection_StationNames()
                 frmMembers.Enabled = True
                 frmMembers.Show()
             End If
 
             '*** UPDATE FORM APPARATUS ***
-            If frmApparatus.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmApparatus)().Any() Then
                 frmApparatus.DatabaseConnection_StationNames()
                 frmApparatus.Enabled = True
                 frmApparatus.Show()
             End If
 
             '*** UPDATE FORM SCBA PACK ***
-            If frmScbaPack.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmScbaPack)().Any() Then
                 frmScbaPack.DatabaseConnection_StationNames()
                 frmScbaPack.Enabled = True
                 frmScbaPack.Show()
             End If
 
             '*** UPDATE FORM SCBA CYLINDER ***
-            If frmScbaCylinder.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmScbaCylinder)().Any() Then
                 frmScbaCylinder.DatabaseConnection_StationNames()
                 frmScbaCylinder.Enabled = True
                 frmScbaCylinder.Show()
             End If
 
             '*** UPDATE FORM SCBA MASK ***
-            If frmScbaMask.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmScbaMask)().Any() Then
                 frmScbaMask.DatabaseConnection_StationNames()
                 frmScbaMask.Enabled = True
                 frmScbaMask.Show()
             End If
 
             '*** UPDATE FORM SCBA BATTERY ***
-            If frmScbaBattery.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmScbaBattery)().Any() Then
                 frmScbaBattery.DatabaseConnection_StationNames()
                 frmScbaBattery.Enabled = True
                 frmScbaBattery.Show()
             End If
 
             '*** UPDATE FORM EQUIPMENT INVENTORY ***
-            If frmEquipmentInventory.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmEquipmentInventory)().Any() Then
                 frmEquipmentInventory.DatabaseConnection_StationNames()
                 frmEquipmentInventory.Enabled = True
                 frmEquipmentInventory.Show()
             End If
 
             '*** UPDATE FORM EDIT TRAINING CALENDAR ***
-            If frmEditCalendar.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmEditCalendar)().Any() Then
                 frmEditCalendar.LoadStationList()
                 frmEditCalendar.Enabled = True
                 frmEditCalendar.Show()
             End If
 
             '*** UPDATE FORM EVENT ATTENDANCE ***
-            If frmEventAttendance.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmEventAttendance)().Any() Then
                 frmEventAttendance.LoadStationList()
                 frmEventAttendance.Enabled = True
                 frmEventAttendance.Show()
             End If
 
             '*** UPDATE FORM EDIT TRAINING ROSTER ***
-            If frmEditTraining.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmEditTraining)().Any() Then
                 frmEditTraining.LoadStationList()
                 frmEditTraining.Enabled = True
                 frmEditTraining.Show()

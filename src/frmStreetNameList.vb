@@ -30,18 +30,19 @@ Public Class frmStreetNameList
             Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
 
             ' Only forms whose window already exists get their street lists reloaded. A form that
-            ' was never opened is not loaded just to refresh it.
-            If frmMembers.IsHandleCreated Then
+            ' was never opened is not loaded just to refresh it (naming its default instance would
+            ' create it), so the open forms are looked at.
+            If Application.OpenForms.OfType(Of frmMembers)().Any() Then
                 frmMembers.DatabaseConnection_Streets()
                 frmMembers.Enabled = True
                 frmMembers.Show()
             End If
-            If frmIncidents.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmIncidents)().Any() Then
                 frmIncidents.DatabaseConnection_Streets()
                 frmIncidents.Enabled = True
                 frmIncidents.Show()
             End If
-            If frmNERIS_Incidents.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmNERIS_Incidents)().Any() Then
                 frmNERIS_Incidents.Load_Streets()
                 frmNERIS_Incidents.Enabled = True
                 frmNERIS_Incidents.Show()

@@ -335,6 +335,37 @@ Public Class MembersTests
         End Using
     End Sub
 
+    'The street, station and town / zip code editors opened from their icons: a new entry, saved, reaches the member form's choices.
+    <Fact>
+    Public Sub EditTheStreetStationTownAndZipCodeLists()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            'the zip code icon adds a town, the town icon then renames it
+            For Each l In {(f.PicEditStreetList, "frmStreetNameList", "StreetNameListBindingSource", True, {"StreetName", "Main St"}, f.Street_NameComboBox, "Main St"),
+                           (f.PicEditStationList, "frmStationNameList", "StationListBindingSource", True, {"StationName", "Station 1"}, f.StationComboBox, "Station 1"),
+                           (f.PicEditZipCodeList, "frmCity_ZipCodeList", "City_ZipCodeListBindingSource", True, {"City", "Springfield", "State", "NY", "ZipCode", "12345"}, f.ZipCodeComboBox, "12345"),
+                           (f.PicEditTownList, "frmCity_ZipCodeList", "City_ZipCodeListBindingSource", False, {"City", "Shelbyville"}, f.CityComboBox, "Shelbyville")}
+                watcher.OnShown(l.Item2) = Sub(form)
+                                               If l.Item4 Then ClickOn(form.Controls.Find("PicAdd", True)(0))
+                                               Dim bs = CType(form.GetType().GetProperty(l.Item3, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form), BindingSource)
+                                               For i = 0 To l.Item5.Length - 1 Step 2
+                                                   CType(bs.Current, DataRowView)(l.Item5(i)) = l.Item5(i + 1)
+                                               Next
+                                               Pull(form.Controls.Find("Customers_CustomerIDTextBox", True)(0))
+                                               ClickOn(form.Controls.Find("PicSave", True)(0))
+                                               form.Close()
+                                           End Sub
+                ClickOn(l.Item1)
+                Assert.Contains(l.Item7, l.Item6.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+            Next
+            Assert.Equal({"Shelbyville"}, f.CityComboBox.Items.Cast(Of String).ToArray())
+            Assert.Equal("NY", Db.Scalar("SELECT State FROM City_ZipCodeList WHERE Customers_CustomerID = @p0 AND City = 'Shelbyville' AND ZipCode = '12345'", customer))
+            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UploadOpenAndDeleteMemberAttachmentsOverFtps()
         Dim customer As Integer

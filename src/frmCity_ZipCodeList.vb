@@ -1,0 +1,155 @@
+Public Class frmCity_ZipCodeList
+    Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
+    'This form allows the user to maintain a list
+    'of towns with their state and zip code the user can choose from
+    'when entering address data.
+    '====================================
+    'This procedure load the towns into the datagrid from the sql server table City_ZipCodeList
+    Private Sub Town_List_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Try ' the colors
+            ' Header visual styles must be off, or the header BackColor settings below are
+            ' ignored.
+            Me.City_ZipCodeListDataGridView.EnableHeadersVisualStyles = False
+            Me.City_ZipCodeListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange
+            Me.City_ZipCodeListDataGridView.RowHeadersDefaultCellStyle.BackColor = Color.LightBlue
+
+            ' Only rows for the signed-in customer are loaded. GlobalCustomerID is read once, when
+            ' the form is created.
+            Me.City_ZipCodeListTableAdapter.Fill(Me.DataDemonDataSet.City_ZipCodeList, GlobalCustomerID)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    '====================================
+    Private Sub Town_List_Close(sender As Object, e As EventArgs) Handles Me.FormClosing
+        Try
+            ' Validate and EndEdit push any cell or textbox still being edited into the DataSet.
+            ' Without them, the last edit would be missing when UpdateAll runs.
+            Me.Validate()
+            Me.City_ZipCodeListBindingSource.EndEdit()
+            Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
+
+            ' The members form opens this list; its town and zip code choices are reloaded.
+            If Application.OpenForms.OfType(Of frmMembers)().Any() Then
+                frmMembers.DatabaseConnection_Towns_ZipCodes()
+            End If
+        Catch
+
+        End Try
+    End Sub
+    '====================================
+    'SAVE RECORD BUTTON
+    Private Sub PicSave_Click(sender As Object, e As EventArgs) Handles PicSave.Click
+        Try
+            Me.Validate()
+            Me.City_ZipCodeListBindingSource.EndEdit()
+            Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
+            ' Refill after saving so the grid shows the rows as stored. ClearBeforeFill is True,
+            ' so the table is emptied first and rows are not duplicated.
+            Me.City_ZipCodeListTableAdapter.Fill(Me.DataDemonDataSet.City_ZipCodeList, GlobalCustomerID)
+            Beep()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    '====================================
+    'ADD RECORD BUTTON
+    Private Sub PicAdd_Click(sender As Object, e As EventArgs) Handles PicAdd.Click
+        Try
+            Me.Validate()
+            Me.City_ZipCodeListBindingSource.EndEdit()
+
+            Me.City_ZipCodeListBindingSource.AddNew()
+            'CUSTOMER GLOBAL ID SET
+            Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
+        Catch
+        End Try
+    End Sub
+    '====================================
+    'DELETE TOWN BUTTON
+    Private Sub PicDelete_Click(sender As Object, e As EventArgs) Handles PicDelete.Click
+        Try
+            Dim result As Integer = MessageBox.Show("Are you sure you want to delete the selected record?", "DELETE", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            If result = DialogResult.Yes Then
+                ' This only marks the row deleted in the DataSet. The database changes on Save or
+                ' when the form closes. With an empty list, RemoveCurrent throws, and the message
+                ' shows in the error box.
+                City_ZipCodeListBindingSource.RemoveCurrent()
+                Me.Refresh()
+            Else : Exit Sub
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    '====================================
+    Private Sub DataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles City_ZipCodeListDataGridView.DataError
+        ' Prevent the default error dialog
+        MessageBox.Show("Text is too long.", "Ooops", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+    '====================================
+    'BORDER AROUND PICTURE
+    '====================================
+    'SAVE RECORD BUTTON HIGHLIGHT
+    Private Sub PicSave_Mouse_Enter(sender As Object, e As EventArgs) Handles PicSave.MouseEnter
+        Try
+            PicSave.BorderStyle = BorderStyle.FixedSingle
+            ' Each button clears the other two borders, so only one is highlighted at a time.
+            PicAdd.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    'ADD RECORD BUTTON HIGHLIGHT
+    Private Sub PicAdd_Mouse_Enter(sender As Object, e As EventArgs) Handles PicAdd.MouseEnter
+        Try
+            PicAdd.BorderStyle = BorderStyle.FixedSingle
+            PicSave.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    'DELETE RECORD BUTTON HIGHLIGHT
+    Private Sub PicDElete_Mouse_Enter(sender As Object, e As EventArgs) Handles PicDelete.MouseEnter
+        Try
+            PicDelete.BorderStyle = BorderStyle.FixedSingle
+            PicSave.BorderStyle = BorderStyle.None
+            PicAdd.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    Private Sub PicSave_Mouse_Leave(sender As Object, e As EventArgs) Handles PicSave.MouseLeave
+        Try
+            PicAdd.BorderStyle = BorderStyle.None
+            PicSave.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    Private Sub PicAdd_Mouse_Leave(sender As Object, e As EventArgs) Handles PicAdd.MouseLeave
+        Try
+            PicAdd.BorderStyle = BorderStyle.None
+            PicSave.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    Private Sub PicDelete_Mouse_Leave(sender As Object, e As EventArgs) Handles PicDelete.MouseLeave
+        Try
+            PicAdd.BorderStyle = BorderStyle.None
+            PicSave.BorderStyle = BorderStyle.None
+            PicDelete.BorderStyle = BorderStyle.None
+        Catch
+        End Try
+    End Sub
+    '====================================
+    Private Sub frm_Close(sender As Object, e As EventArgs) Handles Me.FormClosed
+        Me.Dispose()
+    End Sub
+    '====================================
+End Class
