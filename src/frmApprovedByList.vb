@@ -40,9 +40,10 @@ Public Class frmApprovedByList
             'The end user goes where he fancies and where required in whatever order he likes.
             'So currently I need to know where he is to refresh the relevant dropdown or check listbox.
             'With the IsHandleCreated call the events do know what form the end user is currently on
-            If frmEditMaskFitTest.IsHandleCreated = True Then
-                ' Only forms that already have a window handle are reloaded, so a form the user
-                ' has not opened is not reloaded or shown from here.
+            If Application.OpenForms.OfType(Of frmEditMaskFitTest)().Any() Then
+                ' Only forms already open are reloaded, so a form the user has not opened is not
+                ' reloaded or shown from here. Naming its default instance would create it, holding
+                ' the member of this moment for the next record added.
                 frmEditMaskFitTest.LoadFormData_ApprovedByList()
                 frmEditMaskFitTest.Enabled = True
                 frmEditMaskFitTest.Show()
@@ -50,7 +51,7 @@ Public Class frmApprovedByList
             End If
             ' Both forms can be open at once, and each one that has a handle gets its own list
             ' reloaded.
-            If frmEditQualifications.IsHandleCreated = True Then
+            If Application.OpenForms.OfType(Of frmEditQualifications)().Any() Then
                 frmEditQualifications.DatabaseConnection_ApprovedByList()
                 frmEditQualifications.Show()
                 frmEditQualifications.Enabled = True

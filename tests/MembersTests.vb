@@ -366,6 +366,46 @@ Public Class MembersTests
         End Using
     End Sub
 
+    'The record editors' own lists (physician, journal entry, qualification, approved by): a new entry, saved in the list
+    'editor the record editor opens, reaches that editor's choices. Then a mask fit test goes to the member selected then.
+    <Fact>
+    Public Sub EditTheRecordEditorsLookupLists()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer, setup:=Sub(c) Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '102', 'Jones', 'Bob', 'Active')", c))
+            Dim pick = Sub(id As String)
+                           f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = id).Cells(0)
+                           Pump(300)
+                       End Sub
+            pick("101")
+            For Each l In {(f.PicAddPhysical, "frmEditPhysicals", "PicEditPhysicianList", "frmPhysicianList", "PhysicianListBindingSource", "Physician", "Dr. Kay", "PhysicianComboBox"),
+                           (f.PicAddJournal, "frmEditJournal", "PicEditJournalEntryList", "frmJournalEntryList", "JournalListBindingSource", "JournalEvent", "Commendation", "EventComboBox"),
+                           (f.PicAddQualified, "frmEditQualifications", "PicEditQualifiedList", "frmQualificationList", "QualifiedToOperateListBindingSource", "QualifiedToOperate", "Engine 1", "Qualified_to_OperateComboBox"),
+                           (f.PicAddQualified, "frmEditQualifications", "PicEditAprovedByList", "frmApprovedByList", "ApprovedByListBindingSource", "ApprovedBy", "Chief Brown", "Approved_ByComboBox")}
+                watcher.OnShown(l.Item4) = Sub(form)
+                                               ClickOn(form.Controls.Find("PicAdd", True)(0))
+                                               Dim bs = CType(form.GetType().GetProperty(l.Item5, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form), BindingSource)
+                                               CType(bs.Current, DataRowView)(l.Item6) = l.Item7
+                                               Pull(form.Controls.Find("Customers_CustomerIDTextBox", True)(0))
+                                               ClickOn(form.Controls.Find("PicSave", True)(0))
+                                               form.Close()
+                                           End Sub
+                ClickOn(l.Item1)
+                Pump(500)
+                Dim editor = Application.OpenForms.Cast(Of Form).First(Function(o) o.GetType().Name = l.Item2)
+                ClickOn(editor.Controls.Find(l.Item3, True)(0))
+                Assert.Contains(l.Item7, CType(editor.Controls.Find(l.Item8, True)(0), ComboBox).Items.Cast(Of Object).Select(Function(i) i.ToString()))
+                editor.Close()
+                Pump(300)
+            Next
+            pick("102")
+            AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest, Function(m) m.MaskFitTestBindingSource, Sub(m) m.TestResultComboBox.Text = "Pass", Function(m) m.PicSaveFitTest)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM MaskFitTest WHERE MemberInformation_MemberID = @p0", MemberId(customer, "102"))))
+            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UploadOpenAndDeleteMemberAttachmentsOverFtps()
         Dim customer As Integer
