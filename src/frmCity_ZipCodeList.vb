@@ -24,17 +24,17 @@ Public Class frmCity_ZipCodeList
             Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
 
             ' The town and zip code lists of the forms already open are reloaded.
-            If frmMembers.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmMembers)().Any() Then
                 frmMembers.DatabaseConnection_Towns_ZipCodes()
                 frmMembers.Enabled = True
                 frmMembers.Show()
             End If
-            If frmIncidents.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmIncidents)().Any() Then
                 frmIncidents.DatabaseConnection_Towns_ZipCodes()
                 frmIncidents.Enabled = True
                 frmIncidents.Show()
             End If
-            If frmNERIS_Incidents.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmNERIS_Incidents)().Any() Then
                 frmNERIS_Incidents.Load_Towns_ZipCodes()
                 frmNERIS_Incidents.Enabled = True
                 frmNERIS_Incidents.Show()

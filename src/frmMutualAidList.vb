@@ -24,12 +24,12 @@ Public Class frmMutualAidList
             Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
 
             ' The mutual aid lists of the forms already open are reloaded.
-            If frmIncidents.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmIncidents)().Any() Then
                 frmIncidents.DatabaseConnection_MutualAid()
                 frmIncidents.Enabled = True
                 frmIncidents.Show()
             End If
-            If frmNERIS_Incidents.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmNERIS_Incidents)().Any() Then
                 frmNERIS_Incidents.Load_MutualAid()
                 frmNERIS_Incidents.Enabled = True
                 frmNERIS_Incidents.Show()

@@ -335,6 +335,77 @@ Public Class MembersTests
         End Using
     End Sub
 
+    'The street, station and town / zip code editors opened from their icons: a new entry, saved, reaches the member form's choices.
+    <Fact>
+    Public Sub EditTheStreetStationTownAndZipCodeLists()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            'the zip code icon adds a town, the town icon then renames it
+            For Each l In {(f.PicEditStreetList, "frmStreetNameList", "StreetNameListBindingSource", True, {"StreetName", "Main St"}, f.Street_NameComboBox, "Main St"),
+                           (f.PicEditStationList, "frmStationNameList", "StationListBindingSource", True, {"StationName", "Station 1"}, f.StationComboBox, "Station 1"),
+                           (f.PicEditZipCodeList, "frmCity_ZipCodeList", "City_ZipCodeListBindingSource", True, {"City", "Springfield", "State", "NY", "ZipCode", "12345"}, f.ZipCodeComboBox, "12345"),
+                           (f.PicEditTownList, "frmCity_ZipCodeList", "City_ZipCodeListBindingSource", False, {"City", "Shelbyville"}, f.CityComboBox, "Shelbyville")}
+                watcher.OnShown(l.Item2) = Sub(form)
+                                               If l.Item4 Then ClickOn(form.Controls.Find("PicAdd", True)(0))
+                                               Dim bs = CType(form.GetType().GetProperty(l.Item3, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form), BindingSource)
+                                               For i = 0 To l.Item5.Length - 1 Step 2
+                                                   CType(bs.Current, DataRowView)(l.Item5(i)) = l.Item5(i + 1)
+                                               Next
+                                               Pull(form.Controls.Find("Customers_CustomerIDTextBox", True)(0))
+                                               ClickOn(form.Controls.Find("PicSave", True)(0))
+                                               form.Close()
+                                           End Sub
+                ClickOn(l.Item1)
+                Assert.Contains(l.Item7, l.Item6.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+            Next
+            Assert.Equal({"Shelbyville"}, f.CityComboBox.Items.Cast(Of String).ToArray())
+            Assert.Equal("NY", Db.Scalar("SELECT State FROM City_ZipCodeList WHERE Customers_CustomerID = @p0 AND City = 'Shelbyville' AND ZipCode = '12345'", customer))
+            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
+            f.Close()
+        End Using
+    End Sub
+
+    'The record editors' own lists (physician, journal entry, qualification, approved by): a new entry, saved in the list
+    'editor the record editor opens, reaches that editor's choices. Then a mask fit test goes to the member selected then.
+    <Fact>
+    Public Sub EditTheRecordEditorsLookupLists()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer, setup:=Sub(c) Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '102', 'Jones', 'Bob', 'Active')", c))
+            Dim pick = Sub(id As String)
+                           f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = id).Cells(0)
+                           Pump(300)
+                       End Sub
+            pick("101")
+            For Each l In {(f.PicAddPhysical, "frmEditPhysicals", "PicEditPhysicianList", "frmPhysicianList", "PhysicianListBindingSource", "Physician", "Dr. Kay", "PhysicianComboBox"),
+                           (f.PicAddJournal, "frmEditJournal", "PicEditJournalEntryList", "frmJournalEntryList", "JournalListBindingSource", "JournalEvent", "Commendation", "EventComboBox"),
+                           (f.PicAddQualified, "frmEditQualifications", "PicEditQualifiedList", "frmQualificationList", "QualifiedToOperateListBindingSource", "QualifiedToOperate", "Engine 1", "Qualified_to_OperateComboBox"),
+                           (f.PicAddQualified, "frmEditQualifications", "PicEditAprovedByList", "frmApprovedByList", "ApprovedByListBindingSource", "ApprovedBy", "Chief Brown", "Approved_ByComboBox")}
+                watcher.OnShown(l.Item4) = Sub(form)
+                                               ClickOn(form.Controls.Find("PicAdd", True)(0))
+                                               Dim bs = CType(form.GetType().GetProperty(l.Item5, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form), BindingSource)
+                                               CType(bs.Current, DataRowView)(l.Item6) = l.Item7
+                                               Pull(form.Controls.Find("Customers_CustomerIDTextBox", True)(0))
+                                               ClickOn(form.Controls.Find("PicSave", True)(0))
+                                               form.Close()
+                                           End Sub
+                ClickOn(l.Item1)
+                Pump(500)
+                Dim editor = Application.OpenForms.Cast(Of Form).First(Function(o) o.GetType().Name = l.Item2)
+                ClickOn(editor.Controls.Find(l.Item3, True)(0))
+                Assert.Contains(l.Item7, CType(editor.Controls.Find(l.Item8, True)(0), ComboBox).Items.Cast(Of Object).Select(Function(i) i.ToString()))
+                editor.Close()
+                Pump(300)
+            Next
+            pick("102")
+            AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest, Function(m) m.MaskFitTestBindingSource, Sub(m) m.TestResultComboBox.Text = "Pass", Function(m) m.PicSaveFitTest)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM MaskFitTest WHERE MemberInformation_MemberID = @p0", MemberId(customer, "102"))))
+            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UploadOpenAndDeleteMemberAttachmentsOverFtps()
         Dim customer As Integer
@@ -388,6 +459,46 @@ Public Class MembersTests
             f.Close()
             'Under Mono, Process.Start of a data file finds no desktop handler and says "Access denied"; on Windows the default program opens it.
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error") AndAlso Not m.StartsWith("Error Opening Attachemts")))
+        End Using
+    End Sub
+
+    'The photo: a picture chosen in frmUpdateImage, saved by the crop form as it is, goes to the server's images folder and shows on the member.
+    <Fact>
+    Public Sub SetTheMemberPhotoOverFtps()
+        Dim customer As Integer
+        Using server As New FtpsServer("images"), watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    Forms.frmMainMenu.ftpUrl = "127.0.0.1"
+                                                    Forms.frmMainMenu.ftpPort = server.Port.ToString
+                                                    Forms.frmMainMenu.ftpUser = "anonymous"
+                                                    Forms.frmMainMenu.ftpPW = "datademon"
+                                                End Sub)
+            Dim name = "pic" & customer & "_MID" & MemberId(customer, "101") & ".jpg"
+            'Mono's GDI+ writes the photo under the literal name "...\Photos\pic...jpg", while Mono's file calls read "\" as "/": a link joins the two
+            IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Photos"))
+            Dim literal = Application.StartupPath & "\Photos\" & name
+            Process.Start("ln", "-sf """ & IO.Path.Combine(Application.StartupPath, "Photos", name) & """ """ & literal & """").WaitForExit()
+            Dim picture = IO.Path.Combine(server.Folder, "ann.jpg")
+            Using b As New Drawing.Bitmap(300, 400)
+                b.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
+            'the picture the file dialog hands to the crop form (PicChooseNewImage), which is saved as it is
+            watcher.OnShown("frmCropMemberPhoto") = Sub(c) c.BeginInvoke(New Action(Sub() StationUi.Click(CType(c, frmCropMemberPhoto).SaveButton)))
+            watcher.OnShown("frmUpdateImage") = Sub(u)
+                                                    CType(u, frmUpdateImage).SelectedImage = picture
+                                                    u.BeginInvoke(New Action(Sub()
+                                                                                 Forms.frmCropMemberPhoto.ShowDialog()
+                                                                                 'the crop form's Save closes this form too; Mono ignores Close on a form disabled under a modal dialog
+                                                                                 If u.Visible Then u.Close()
+                                                                             End Sub))
+                                                End Sub
+            ClickOn(f.PhotoButton)
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+            Using photo = Drawing.Image.FromFile(server.PathOf(name))
+                Assert.Equal(New Drawing.Size(255, 225), photo.Size)
+            End Using
+            Assert.EndsWith(name, f.PicMember.ImageLocation)
+            f.Close()
         End Using
     End Sub
 
