@@ -514,7 +514,9 @@ Public Class FtpsServer
         Run("chmod", "755 """ & Folder & """ """ & Root & """")
         Run("chmod", "777 """ & IO.Path.Combine(Root, subFolder) & """")
         Dim cert = IO.Path.Combine(Folder, "cert.pem"), key = IO.Path.Combine(Folder, "key.pem")
-        Run("openssl", "req -x509 -newkey rsa:2048 -nodes -days 1 -subj /CN=127.0.0.1 -addext subjectAltName=IP:127.0.0.1 -keyout """ & key & """ -out """ & cert & """")
+        'a subject of its own: Mono finds a trusted certificate by its subject's hash, so servers with one subject (other
+        'test processes') would overwrite and delete each other's trust file while they run
+        Run("openssl", "req -x509 -newkey rsa:2048 -nodes -days 1 -subj /CN=127.0.0.1/OU=" & IO.Path.GetFileName(Folder) & " -addext subjectAltName=IP:127.0.0.1 -keyout """ & key & """ -out """ & cert & """")
 
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()

@@ -333,7 +333,7 @@ Public Class ScbaTests
         Next
     End Sub
 
-    <Fact(Skip:="Fails in the full run (the upload does not reach the server in time); passes alone. To be looked into.")>
+    <Fact>
     Public Sub UploadOpenAndDeleteAPackAttachmentOverFtps()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ScbaPackInventory (Customers_CustomerID, PackNumber, InserviceDate, ScheduledRetireDate) VALUES (@p0, '5', '2020-01-01', '2035-01-01')", customer)
@@ -396,10 +396,9 @@ Public Class ScbaTests
         End Using
     End Sub
 
-    'The adapters don't read back the id the database gives a new row, and Save refills only the maintenance list,
-    'so a pack just added keeps its temporary id (-1) until the form is opened again: its maintenance is stored
-    'under -1 and an edit saved before then finds no row. See the report.
-    <Fact(Skip:="a just-added pack keeps id -1 until the form is reopened (adapters don't refresh the new id)")>
+    'Save refills only the maintenance list, by the id the new pack row holds: the id the database gave it must come
+    'back into the row, or the maintenance recorded before the form is reopened is stored under the temporary id (-1).
+    <Fact>
     Public Sub MaintenanceOfAJustAddedPackIsKeptWithThatPack()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher()
@@ -408,9 +407,12 @@ Public Class ScbaTests
                     AddItem(f.PicAdd, f.ScbaPackInventoryBindingSource, New Dictionary(Of Control, Object) From {{f.ID_NumberTextBox, "9"}, {f.Customers_CustomerIDTextBox, customer}})
                     ClickOn(f.PicSave)
                     Dim packId = IdOf("SELECT ScbaPackID FROM ScbaPackInventory WHERE Customers_CustomerID = @p0 AND PackNumber = '9'", customer)
+                    'the id comes back into the row; .NET's binding then shows it in the pack's id box, Mono's only on a reset
+                    f.ScbaPackInventoryBindingSource.ResetBindings(False)
                     Maintenance(Sub() ClickOn(f.PicAddMaintenance), "Flow test", "Shop", 1D)
                     Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaPackMaint WHERE ScbaPackInventory_ScbaPackID = @p0", packId))
                 End Sub)
+            Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
         End Using
     End Sub
 End Class

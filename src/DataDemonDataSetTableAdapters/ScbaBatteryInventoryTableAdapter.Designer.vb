@@ -165,8 +165,9 @@ Namespace DataDemonDataSetTableAdapters
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `ScbaBatteryInventory` (`Customers_CustomerID`, `Barcode`, `BatteryN"& _ 
                 "umber`, `InserviceDate`, `Loacation`, `Manufacturer`, `Model`, `ScheduledRetireD"& _ 
                 "ate`, `SerialNumber`, `Station`) VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8,"& _ 
-                " @p9, @p10)"
+                " @p9, @p10);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ScbaBatteryID FROM ScbaBatteryInventory WHERE (ScbaBatteryID = LAST_INSERT_ID())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@p1"
             param.DbType = Global.System.Data.DbType.Int32

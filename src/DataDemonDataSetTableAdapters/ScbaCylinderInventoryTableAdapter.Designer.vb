@@ -173,8 +173,9 @@ Namespace DataDemonDataSetTableAdapters
                 "anufacturer`, `Model`, `SerialNumber`, `CylinderType`, `RatedPressure`, `Statio"& _ 
                 "n`, `Loacation`, `InserviceDate`, `ScheduledRetireDate`, `HydroDueDate`, `Cost`,"& _ 
                 " `Barcode`) VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p1"& _ 
-                "2, @p13, @p14)"
+                "2, @p13, @p14);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ScbaCylinderID FROM ScbaCylinderInventory WHERE (ScbaCylinderID = LAST_INSERT_ID())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@p1"
             param.DbType = Global.System.Data.DbType.Int32

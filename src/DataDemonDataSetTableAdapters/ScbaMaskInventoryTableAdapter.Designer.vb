@@ -172,8 +172,9 @@ Namespace DataDemonDataSetTableAdapters
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `ScbaMaskInventory` (`Customers_CustomerID`, `MaskNumber`, `Manufactu"& _ 
                 "rer`, `Model`, `SerialNumber`, `Station`, `Loacation`, `InserviceDate`, `Scheduled"& _ 
                 "RetireDate`, `Size`, `Amplifier`, `HeadsUpDisplay`, `cost`, `Barcode`) VALUES (@p"& _ 
-                "1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14)"
+                "1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ScbaMaskID FROM ScbaMaskInventory WHERE (ScbaMaskID = LAST_INSERT_ID())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@p1"
             param.DbType = Global.System.Data.DbType.Int32

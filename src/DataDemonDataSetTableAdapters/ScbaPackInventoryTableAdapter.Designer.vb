@@ -166,8 +166,9 @@ Namespace DataDemonDataSetTableAdapters
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `ScbaPackInventory` (`Customers_CustomerID`, `PackNumber`, `Manufactu"& _ 
                 "rer`, `Model`, `SerialNumber`, `Station`, `Loacation`, `InserviceDate`, `Schedule"& _ 
                 "dRetireDate`, `Cost`, `Barcode`) VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8,"& _ 
-                " @p9, @p10, @p11)"
+                " @p9, @p10, @p11);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ScbaPackID FROM ScbaPackInventory WHERE (ScbaPackID = LAST_INSERT_ID())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@p1"
             param.DbType = Global.System.Data.DbType.Int32
