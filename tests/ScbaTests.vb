@@ -71,19 +71,24 @@ Public Class ScbaTests
         DialogWatcher.PumpUntil(Function() editor.IsDisposed OrElse Not editor.Visible, 5)
     End Sub
 
-    'The cylinder and mask forms list maintenance through the inventory's relation (a BindingSource whose DataSource is
-    'the inventory BindingSource). On .NET that list's current row is the maintenance row picked in the grid; on Mono it
-    'is the cylinder's (mask's) own row, so the log-id box the editor reads shows "System.Data.DataRowView" and
-    'RemoveCurrent would remove the cylinder. Edit and delete of their entries can't be driven here; adding can.
-    Private Const MonoListsItsOwnRow = True
+    'The cylinder and mask forms list maintenance through the inventory's relation (a BindingSource whose DataMember is
+    'the relation and whose DataSource is the inventory BindingSource, set in that order). .NET's lists the shown item's
+    'maintenance rows; Mono's drops the DataMember and lists the inventory rows themselves (the grid shows cylinders, the
+    'log-id box the editor reads shows the cylinder). This gives the grid the shown item's maintenance rows, as .NET does.
+    Private Shared Sub ListsRelatedRowsAsDotNetDoes(grid As DataGridView, bs As BindingSource, relationName As String)
+        grid.DataSource = Nothing
+        Dim item = CType(CType(bs.DataSource, BindingSource).Current, DataRowView).Row
+        Dim relation = item.Table.ChildRelations(relationName)
+        bs.DataSource = New DataView(relation.ChildTable, relation.ChildColumns(0).ColumnName & " = " & CStr(item(relation.ParentColumns(0))), "", DataViewRowState.CurrentRows)
+        grid.DataSource = bs
+    End Sub
 
     'Add, edit (double-click) and delete a maintenance entry of the item shown.
-    Private Shared Sub MaintenanceJob(f As Form, grid As DataGridView, table As String, itemColumn As String, itemId As Object, watcher As DialogWatcher, Optional addOnly As Boolean = False)
+    Private Shared Sub MaintenanceJob(f As Form, grid As DataGridView, table As String, itemColumn As String, itemId As Object, watcher As DialogWatcher)
         Dim add = f.Controls.Find("PicAddMaintenance", True)(0)
         Maintenance(Sub() ClickOn(add), "Flow test", "Shop", 45.5D)
         Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0 AND MaintItem = 'Flow test' AND WorkCompletedBy = 'Shop' AND Cost = 45.5 AND LogDate = CURDATE()", itemId))
         Assert.Equal(1, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-        If addOnly Then Return
 
         Maintenance(Sub() DoubleClickRow(grid, 0), "Hydro test", "Shop", 60D)
         Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0 AND MaintItem = 'Hydro test' AND Cost = 60", itemId))
@@ -181,7 +186,8 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaCylinder)(Function(p) p.OpenCylindersButton,
                 Sub(f)
-                    MaintenanceJob(f, f.TblScbaCylinderMaintDataGridView, "ScbaCylinderMaint", "ScbaCylinderInventory_ScbaCylinderID", id, watcher, MonoListsItsOwnRow)
+                    ListsRelatedRowsAsDotNetDoes(f.TblScbaCylinderMaintDataGridView, f.ScbaCylinderMaintBindingSource, "fk_ScbaCylinderInventory_ScbaCylinderID")
+                    MaintenanceJob(f, f.TblScbaCylinderMaintDataGridView, "ScbaCylinderMaint", "ScbaCylinderInventory_ScbaCylinderID", id, watcher)
                 End Sub)
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
         End Using
@@ -220,7 +226,8 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaMask)(Function(p) p.OpenFaceMaskButton,
                 Sub(f)
-                    MaintenanceJob(f, f.TblScbaMaskMaintDataGridView, "ScbaMaskMaint", "ScbaMaskInventory_ScbaMaskID", id, watcher, MonoListsItsOwnRow)
+                    ListsRelatedRowsAsDotNetDoes(f.TblScbaMaskMaintDataGridView, f.ScbaMaskMaintBindingSource, "fk_ScbaMaskInventory_ScbaMaskID")
+                    MaintenanceJob(f, f.TblScbaMaskMaintDataGridView, "ScbaMaskMaint", "ScbaMaskInventory_ScbaMaskID", id, watcher)
                 End Sub)
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
         End Using
