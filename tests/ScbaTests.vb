@@ -71,19 +71,24 @@ Public Class ScbaTests
         DialogWatcher.PumpUntil(Function() editor.IsDisposed OrElse Not editor.Visible, 5)
     End Sub
 
-    'The cylinder and mask forms list maintenance through the inventory's relation (a BindingSource whose DataSource is
-    'the inventory BindingSource). On .NET that list's current row is the maintenance row picked in the grid; on Mono it
-    'is the cylinder's (mask's) own row, so the log-id box the editor reads shows "System.Data.DataRowView" and
-    'RemoveCurrent would remove the cylinder. Edit and delete of their entries can't be driven here; adding can.
-    Private Const MonoListsItsOwnRow = True
+    'The cylinder and mask forms list maintenance through the inventory's relation (a BindingSource whose DataMember is
+    'the relation and whose DataSource is the inventory BindingSource, set in that order). .NET's lists the shown item's
+    'maintenance rows; Mono's drops the DataMember and lists the inventory rows themselves (the grid shows cylinders, the
+    'log-id box the editor reads shows the cylinder). This gives the grid the shown item's maintenance rows, as .NET does.
+    Private Shared Sub ListsRelatedRowsAsDotNetDoes(grid As DataGridView, bs As BindingSource, relationName As String)
+        grid.DataSource = Nothing
+        Dim item = CType(CType(bs.DataSource, BindingSource).Current, DataRowView).Row
+        Dim relation = item.Table.ChildRelations(relationName)
+        bs.DataSource = New DataView(relation.ChildTable, relation.ChildColumns(0).ColumnName & " = " & CStr(item(relation.ParentColumns(0))), "", DataViewRowState.CurrentRows)
+        grid.DataSource = bs
+    End Sub
 
     'Add, edit (double-click) and delete a maintenance entry of the item shown.
-    Private Shared Sub MaintenanceJob(f As Form, grid As DataGridView, table As String, itemColumn As String, itemId As Object, watcher As DialogWatcher, Optional addOnly As Boolean = False)
+    Private Shared Sub MaintenanceJob(f As Form, grid As DataGridView, table As String, itemColumn As String, itemId As Object, watcher As DialogWatcher)
         Dim add = f.Controls.Find("PicAddMaintenance", True)(0)
         Maintenance(Sub() ClickOn(add), "Flow test", "Shop", 45.5D)
         Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0 AND MaintItem = 'Flow test' AND WorkCompletedBy = 'Shop' AND Cost = 45.5 AND LogDate = CURDATE()", itemId))
         Assert.Equal(1, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-        If addOnly Then Return
 
         Maintenance(Sub() DoubleClickRow(grid, 0), "Hydro test", "Shop", 60D)
         Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0 AND MaintItem = 'Hydro test' AND Cost = 60", itemId))
@@ -181,7 +186,8 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaCylinder)(Function(p) p.OpenCylindersButton,
                 Sub(f)
-                    MaintenanceJob(f, f.TblScbaCylinderMaintDataGridView, "ScbaCylinderMaint", "ScbaCylinderInventory_ScbaCylinderID", id, watcher, MonoListsItsOwnRow)
+                    ListsRelatedRowsAsDotNetDoes(f.TblScbaCylinderMaintDataGridView, f.ScbaCylinderMaintBindingSource, "fk_ScbaCylinderInventory_ScbaCylinderID")
+                    MaintenanceJob(f, f.TblScbaCylinderMaintDataGridView, "ScbaCylinderMaint", "ScbaCylinderInventory_ScbaCylinderID", id, watcher)
                 End Sub)
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
         End Using
@@ -220,7 +226,8 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaMask)(Function(p) p.OpenFaceMaskButton,
                 Sub(f)
-                    MaintenanceJob(f, f.TblScbaMaskMaintDataGridView, "ScbaMaskMaint", "ScbaMaskInventory_ScbaMaskID", id, watcher, MonoListsItsOwnRow)
+                    ListsRelatedRowsAsDotNetDoes(f.TblScbaMaskMaintDataGridView, f.ScbaMaskMaintBindingSource, "fk_ScbaMaskInventory_ScbaMaskID")
+                    MaintenanceJob(f, f.TblScbaMaskMaintDataGridView, "ScbaMaskMaint", "ScbaMaskInventory_ScbaMaskID", id, watcher)
                 End Sub)
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
         End Using
@@ -333,7 +340,7 @@ Public Class ScbaTests
         Next
     End Sub
 
-    <Fact(Skip:="Fails in the full run (the upload does not reach the server in time); passes alone. To be looked into.")>
+    <Fact>
     Public Sub UploadOpenAndDeleteAPackAttachmentOverFtps()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ScbaPackInventory (Customers_CustomerID, PackNumber, InserviceDate, ScheduledRetireDate) VALUES (@p0, '5', '2020-01-01', '2035-01-01')", customer)
@@ -396,10 +403,9 @@ Public Class ScbaTests
         End Using
     End Sub
 
-    'The adapters don't read back the id the database gives a new row, and Save refills only the maintenance list,
-    'so a pack just added keeps its temporary id (-1) until the form is opened again: its maintenance is stored
-    'under -1 and an edit saved before then finds no row. See the report.
-    <Fact(Skip:="a just-added pack keeps id -1 until the form is reopened (adapters don't refresh the new id)")>
+    'Save refills only the maintenance list, by the id the new pack row holds: the id the database gave it must come
+    'back into the row, or the maintenance recorded before the form is reopened is stored under the temporary id (-1).
+    <Fact>
     Public Sub MaintenanceOfAJustAddedPackIsKeptWithThatPack()
         Dim customer = NewDepartment()
         Using watcher As New DialogWatcher()
@@ -408,9 +414,12 @@ Public Class ScbaTests
                     AddItem(f.PicAdd, f.ScbaPackInventoryBindingSource, New Dictionary(Of Control, Object) From {{f.ID_NumberTextBox, "9"}, {f.Customers_CustomerIDTextBox, customer}})
                     ClickOn(f.PicSave)
                     Dim packId = IdOf("SELECT ScbaPackID FROM ScbaPackInventory WHERE Customers_CustomerID = @p0 AND PackNumber = '9'", customer)
+                    'the id comes back into the row; .NET's binding then shows it in the pack's id box, Mono's only on a reset
+                    f.ScbaPackInventoryBindingSource.ResetBindings(False)
                     Maintenance(Sub() ClickOn(f.PicAddMaintenance), "Flow test", "Shop", 1D)
                     Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaPackMaint WHERE ScbaPackInventory_ScbaPackID = @p0", packId))
                 End Sub)
+            Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
         End Using
     End Sub
 End Class
