@@ -346,7 +346,8 @@ Public Class ScbaTests
         Db.Exec("INSERT INTO ScbaPackInventory (Customers_CustomerID, PackNumber, InserviceDate, ScheduledRetireDate) VALUES (@p0, '5', '2020-01-01', '2035-01-01')", customer)
         Dim packId = IdOf("SELECT ScbaPackID FROM ScbaPackInventory WHERE Customers_CustomerID = @p0", customer)
         Using server As New FtpsServer("scba_attachments"), watcher As New DialogWatcher()
-            'what the main menu reads from Global_Messages, and the folder the login makes
+            'what the main menu reads from Global_Messages (its load reads the newest row), and the folder the login makes
+            Db.Exec("INSERT INTO Global_Messages (ftpUrl, ftpPort, ftpUser, ftpPW) VALUES ('127.0.0.1', @p0, 'anonymous', 'datademon')", server.Port)
             Forms.frmMainMenu.ftpUrl = "127.0.0.1"
             Forms.frmMainMenu.ftpPort = server.Port.ToString
             Forms.frmMainMenu.ftpUser = "anonymous"
