@@ -109,54 +109,17 @@ Public Class ReportsIncidentsTests
         End Using
     End Sub
 
-    'ReportsTests.Report, with the leaf found under its branch (some leaf texts repeat across branches) and any
-    'choice combo of the viewer set: clicks the leaf, sets the dates and the choice, presses Get Report and keeps
-    'what the report shows.
+    'The leaf under its branch (some leaf texts repeat across branches) for the dates of the year, with the viewer's
+    'choice combo, if any, set to the item that starts with the picked text ("ComboName=text").
     Private Shared Function Show(path As String, year As Integer, pick As String) As String()
-        Dim names = path.Split("/"c)
-        Dim tree = Data_Demon.My.MyProject.Forms.frmReportSelectorTree
-        Dim lines As String() = Nothing
-        Dim problem As String = Nothing
-        Dim pending = True
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                If Not pending Then Return
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f IsNot tree AndAlso f.Visible AndAlso f.Modal AndAlso ReportsTests.Viewer(f) IsNot Nothing Then
-                        pending = False
-                        Try
-                            For Each picker In f.Controls.Find("StartDateTimePicker", True)
-                                CType(picker, DateTimePicker).Value = New Date(year, 1, 1)
-                            Next
-                            For Each picker In f.Controls.Find("EndDateTimePicker", True)
-                                CType(picker, DateTimePicker).Value = New Date(year, 12, 31)
-                            Next
-                            If pick IsNot Nothing Then
-                                Dim choice = pick.Split("="c)
-                                Dim combo = CType(f.Controls.Find(choice(0), True)(0), ComboBox)
-                                combo.SelectedItem = combo.Items.Cast(Of Object).First(Function(i) i.ToString().StartsWith(choice(1)))
-                            End If
-                            For Each button As Button In f.Controls.Find("RefreshButton", True)
-                                button.PerformClick()
-                            Next
-                            lines = ReportsTests.Viewer(f).RenderedLines
-                        Catch ex As Exception
-                            problem = f.GetType().Name & ": " & ex.Message
-                        Finally
-                            f.Close()
-                        End Try
-                        Exit For
-                    End If
-                Next
-            End Sub
-        t.Start()
-        tree.Show()
-        Dim branch = tree.ReportSeletorTreeView.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = names(0))
-        tree.ReportSeletorTreeView.SelectedNode = branch.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = names(1))
-        t.Stop()
-        tree.Close()
-        Assert.True(lines IsNot Nothing, If(problem, "no viewer opened for " & path))
-        Return lines
+        Return ReportsTests.Shown(path,
+            Sub(f)
+                ReportsTests.SetDates(f, year)
+                If pick IsNot Nothing Then
+                    Dim choice = pick.Split("="c)
+                    Dim combo = CType(f.Controls.Find(choice(0), True)(0), ComboBox)
+                    combo.SelectedItem = combo.Items.Cast(Of Object).First(Function(i) i.ToString().StartsWith(choice(1)))
+                End If
+            End Sub)
     End Function
 End Class

@@ -14,40 +14,6 @@ Public Class ReportsMembersTests
         Return ReportsTests.Cell(lines, row, column)
     End Function
 
-    'Opens the leaf like ReportsTests.Report, for viewers whose choices have other names: setup sets them in the open dialog.
-    Private Shared Function Shown(leafText As String, setup As Action(Of Form)) As String()
-        Dim tree = Data_Demon.My.MyProject.Forms.frmReportSelectorTree
-        Dim lines As String() = Nothing
-        Dim tickError As String = Nothing
-        Dim pending As Boolean = True
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                If Not pending Then Return
-                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o IsNot tree AndAlso o.Visible AndAlso o.Modal AndAlso ReportsTests.Viewer(o) IsNot Nothing)
-                If f Is Nothing Then Return
-                pending = False
-                Try
-                    setup(f)
-                    For Each button As Button In f.Controls.Find("RefreshButton", True)
-                        button.PerformClick()
-                    Next
-                    lines = ReportsTests.Viewer(f).RenderedLines
-                Catch ex As Exception
-                    tickError = ex.Message
-                Finally
-                    f.Close()
-                End Try
-            End Sub
-        t.Start()
-        tree.Show()
-        tree.ReportSeletorTreeView.SelectedNode = ReportsTests.AllNodes(tree.ReportSeletorTreeView.Nodes).First(Function(n) n.Text = leafText)
-        t.Stop()
-        tree.Close()
-        Assert.True(lines IsNot Nothing, If(tickError, "no viewer opened for " & leafText))
-        Return lines
-    End Function
-
     Private Shared Function Parameter(lines As String(), name As String) As String
         Return lines.Single(Function(l) l.StartsWith(name & " = ")).Substring(name.Length + 3)
     End Function
@@ -158,9 +124,9 @@ Public Class ReportsMembersTests
         Db.Exec("UPDATE MemberInformation SET Status = 'RESIGNED' WHERE Customers_CustomerID = @p0 AND IDNumber = '103'", c)
         Db.Exec("INSERT INTO Training (Customers_CustomerID, MemberInformation_MemberID, IDNumber, CourseName, HoursOfTraining, CompletionDate) VALUES (@p0, @p1, '101', 'EMT', 120, '2023-09-01'), (@p0, @p2, '102', 'EMT', 120, '2024-09-01'), (@p0, @p2, '102', 'CPR', 4, '2024-09-01'), (@p0, @p3, '103', 'Rope Rescue', 16, '2024-04-01')", c, ReportsTests.MemberId(c, "101"), ReportsTests.MemberId(c, "102"), ReportsTests.MemberId(c, "103"))
         Using watcher As New DialogWatcher()
-            Dim emt = Shown("List of members by course completion", Sub(f) CType(f.Controls.Find("CourseComboBox", True)(0), ComboBox).Text = "EMT")
+            Dim emt = ReportsTests.Shown("List of members by course completion", Sub(f) CType(f.Controls.Find("CourseComboBox", True)(0), ComboBox).Text = "EMT")
             Assert.Equal({"Baker", "Adams"}, Rows(emt).Select(Function(r) Cell(emt, r, "LastName")))
-            Assert.Empty(Rows(Shown("List of members by course completion", Sub(f) CType(f.Controls.Find("CourseComboBox", True)(0), ComboBox).Text = "Rope Rescue")))
+            Assert.Empty(Rows(ReportsTests.Shown("List of members by course completion", Sub(f) CType(f.Controls.Find("CourseComboBox", True)(0), ComboBox).Text = "Rope Rescue")))
             Assert.Empty(watcher.Seen)
         End Using
     End Sub
@@ -196,9 +162,9 @@ Public Class ReportsMembersTests
                                   End Sub
                        End Function
             Dim names = {"MCallsParameter", "YCallsParameter", "YStructureParameter", "YEmsParameter", "MDrillsParameter", "YDrillsParameter", "YMeetingsParameter", "YTrainingParameter", "YAvgPersonnelParameter", "ActiveParameter"}
-            Dim lines = Shown("Chief's Report", pick(3, 2024))
+            Dim lines = ReportsTests.Shown("Chief's Report", pick(3, 2024))
             Assert.Equal({"1", "2", "1", "1", "1", "2", "1", "1", "3", "3"}, names.Select(Function(n) Parameter(lines, n)))
-            lines = Shown("Chief's Report", pick(3, 2022))
+            lines = ReportsTests.Shown("Chief's Report", pick(3, 2022))
             Assert.Equal({"0", "0", "0", "0", "0", "0", "0", "0", "0", "3"}, names.Select(Function(n) Parameter(lines, n)))
             Assert.Empty(watcher.Seen)
         End Using

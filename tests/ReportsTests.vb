@@ -47,50 +47,59 @@ Public Class ReportsTests
     'Clicks the leaf in the report selector; while the viewer's dialog is up, sets the dates (and the member or
     'other choice when the viewer asks for one), presses Get Report and keeps what the report shows.
     Friend Shared Function Report(leafText As String, Optional year As Integer = 2024, Optional member As String = Nothing, Optional choice As String = Nothing) As String()
+        Return Shown(leafText,
+            Sub(f)
+                SetDates(f, year)
+                For Each combo As ComboBox In f.Controls.Find("MemberComboBox", True)
+                    combo.Text = combo.Items.Cast(Of String).First(Function(s) s.StartsWith(If(member, "101") & " "))
+                Next
+                If choice IsNot Nothing Then CType(f.Controls.Find("ChoiceComboBox", True)(0), ComboBox).Text = choice
+            End Sub)
+    End Function
+
+    'The viewer's dates: the whole of the year.
+    Friend Shared Sub SetDates(f As Form, year As Integer)
+        For Each picker In f.Controls.Find("StartDateTimePicker", True)
+            CType(picker, DateTimePicker).Value = New Date(year, 1, 1)
+        Next
+        For Each picker In f.Controls.Find("EndDateTimePicker", True)
+            CType(picker, DateTimePicker).Value = New Date(year, 12, 31)
+        Next
+    End Sub
+
+    'Clicks the leaf ("Leaf", or "Branch/Leaf" where a leaf text repeats across branches) in the report selector;
+    'while the viewer's dialog is up, setup sets its choices, then Get Report is pressed and what the report shows is kept.
+    Friend Shared Function Shown(leaf As String, setup As Action(Of Form)) As String()
+        Dim names = leaf.Split("/"c)
         Dim tree = Data_Demon.My.MyProject.Forms.frmReportSelectorTree
         Dim lines As String() = Nothing
-        Dim viewerSeen As String = Nothing
-        Dim tickError As String = Nothing
+        Dim problem As String = Nothing
         Dim pending As Boolean = True
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick,
             Sub()
                 If Not pending Then Return
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f IsNot tree AndAlso f.Visible AndAlso f.Modal AndAlso Viewer(f) IsNot Nothing Then
-                        pending = False
-                        viewerSeen = f.GetType().Name
-                        Try
-                            For Each picker In f.Controls.Find("StartDateTimePicker", True)
-                                CType(picker, DateTimePicker).Value = New Date(year, 1, 1)
-                            Next
-                            For Each picker In f.Controls.Find("EndDateTimePicker", True)
-                                CType(picker, DateTimePicker).Value = New Date(year, 12, 31)
-                            Next
-                            For Each combo As ComboBox In f.Controls.Find("MemberComboBox", True)
-                                combo.Text = combo.Items.Cast(Of String).First(Function(s) s.StartsWith(If(member, "101") & " "))
-                            Next
-                            If choice IsNot Nothing Then CType(f.Controls.Find("ChoiceComboBox", True)(0), ComboBox).Text = choice
-                            For Each button As Button In f.Controls.Find("RefreshButton", True)
-                                button.PerformClick()
-                            Next
-                            lines = Viewer(f).RenderedLines
-                        Catch ex As Exception
-                            tickError = ex.Message
-                        Finally
-                            f.Close()
-                        End Try
-                        Exit For
-                    End If
-                Next
+                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o IsNot tree AndAlso o.Visible AndAlso o.Modal AndAlso Viewer(o) IsNot Nothing)
+                If f Is Nothing Then Return
+                pending = False
+                Try
+                    setup(f)
+                    For Each button As Button In f.Controls.Find("RefreshButton", True)
+                        button.PerformClick()
+                    Next
+                    lines = Viewer(f).RenderedLines
+                Catch ex As Exception
+                    problem = f.GetType().Name & ": " & ex.Message
+                Finally
+                    f.Close()
+                End Try
             End Sub
         t.Start()
         tree.Show()
-        Dim leaf = AllNodes(tree.ReportSeletorTreeView.Nodes).First(Function(n) n.Text = leafText)
-        tree.ReportSeletorTreeView.SelectedNode = leaf
+        tree.ReportSeletorTreeView.SelectedNode = AllNodes(tree.ReportSeletorTreeView.Nodes).First(Function(n) n.Text = names.Last() AndAlso (names.Length = 1 OrElse n.Parent IsNot Nothing AndAlso n.Parent.Text = names(0)))
         t.Stop()
         tree.Close()
-        Assert.True(lines IsNot Nothing, If(tickError IsNot Nothing, viewerSeen & ": " & tickError, "no viewer opened for " & leafText))
+        Assert.True(lines IsNot Nothing, If(problem, "no viewer opened for " & leaf))
         Return lines
     End Function
 
