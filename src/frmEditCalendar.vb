@@ -16,14 +16,6 @@ Public Class frmEditCalendar
 #Region "Load Event"
     Private Sub frmEditCalendar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' The default instance can be made before this opening (the list forms' closing checks
-            ' frmEditCalendar.IsHandleCreated, which creates it), so the values are read again here.
-            MysqlDatabaseConnectionString = frmLogin.MySqlDatabaseConnectionString
-            GlobalCustomerID = frmLogin.GlobalCustomerID
-            CalendarButtonEdit = frmLogin.CalendarButtonEdit
-            AddNewEvent = frmCalendar.AddNewEvent
-            SelectedEventNumber = frmCalendar.SelectedEventNumber
-            SelectedDate = frmCalendar.SelectedDate
             ' A height of 355 hides the recurrence controls placed lower on the form, and 710
             ' shows them.
             Me.Size = New Size(781, 355)

@@ -139,14 +139,14 @@ Public Class frmEventDescriptionList
             Me.Validate()
             Me.EventDescriptionListBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-            ' Only refreshes the calendar and attendance screens whose handles already exist, so
-            ' closed ones are not opened.
-            If frmEditCalendar.IsHandleCreated Then
+            ' Only refreshes the calendar and attendance screens already open, so closed ones are not
+            ' opened (naming a default instance would create it, holding the values of this moment).
+            If Application.OpenForms.OfType(Of frmEditCalendar)().Any() Then
                 frmEditCalendar.LoadEventsList()
                 frmEditCalendar.Show()
             End If
 
-            If frmEventAttendance.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmEventAttendance)().Any() Then
                 frmEventAttendance.LoadEventsList()
                 frmEventAttendance.Show()
             End If
