@@ -8,31 +8,13 @@ Public Class ListEditorTests
         watcher.Dispose()
     End Sub
 
-    'Runs a form's own (private) handler, as the click on its control does.
-    Private Shared Sub Click(form As Form, handler As String)
-        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {form, EventArgs.Empty})
-    End Sub
-
-    'The incident screen as the Incidents tile leaves it, after its timed load (as NerisIncidentTests opens it).
-    Private Shared Function OpenIncidents(customer As Integer) As Data_Demon.frmNERIS_Incidents
-        Db.BehindLicence(customer)
-        Data_Demon.My.MyProject.Forms.frmLogin.IncidentsButtonEdit = True
-        Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
-        menu.GetType().GetMethod("SetCurrentYear", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, Nothing)
-        Dim form = Data_Demon.My.MyProject.Forms.frmNERIS_Incidents
-        form.Show()
-        form.LoadIncidentList()
-        Assert.True(DialogWatcher.PumpUntil(Function() Not form.LoadTimer.Enabled AndAlso Not form.LoadTimer1.Enabled, 10))
-        Return form
-    End Function
-
     'The screen's picture opens the editor and disables the screen; a row added there (the customer id set by the add,
     'pushed as leaving its box does) is saved when the editor closes, and the screen is enabled with the reloaded list.
     Private Shared Sub AddThroughEditor(form As Data_Demon.frmNERIS_Incidents, handler As String, editor As Form, source As String, values As Dictionary(Of String, String))
-        Click(form, handler)
+        NerisIncidentTests.Click(form, handler)
         Assert.True(editor.Visible)
         Assert.False(form.Enabled)
-        Click(editor, "PicAdd_Click")
+        NerisIncidentTests.Click(editor, "PicAdd_Click")
         Dim idBox = CType(editor.Controls.Find("Customers_CustomerIDTextBox", True)(0), TextBox)
         For Each b As Binding In idBox.DataBindings
             b.WriteValue()
@@ -48,7 +30,7 @@ Public Class ListEditorTests
     <Fact>
     Public Sub ATownWithItsZipCodeIsAddedFromTheIncidentScreen()
         Dim customer = Db.NewCustomer()
-        Dim form = OpenIncidents(customer)
+        Dim form = NerisIncidentTests.OpenIncidents(customer)
         Try
             AddThroughEditor(form, "PicEditTownList_Click", Data_Demon.My.MyProject.Forms.frmCity_ZipCodeList, "City_ZipCodeListBindingSource",
                              New Dictionary(Of String, String) From {{"City", "Lakeville"}, {"State", "NY"}, {"ZipCode", "14480"}})
@@ -65,7 +47,7 @@ Public Class ListEditorTests
     <Fact>
     Public Sub AMutualAidDepartmentIsAddedFromTheIncidentScreen()
         Dim customer = Db.NewCustomer()
-        Dim form = OpenIncidents(customer)
+        Dim form = NerisIncidentTests.OpenIncidents(customer)
         Try
             AddThroughEditor(form, "PicEditMutualAidDepartmentList_Click", Data_Demon.My.MyProject.Forms.frmMutualAidList, "MutualAidListBindingSource",
                              New Dictionary(Of String, String) From {{"FDIDNumber", "54321"}, {"Department", "Lakeville Fire"}})

@@ -10,7 +10,7 @@ Public Class NerisIncidentTests
     End Sub
 
     'Runs a form's own (private) handler, as the click on its control does.
-    Private Shared Sub Click(form As Form, handler As String)
+    Friend Shared Sub Click(form As Form, handler As String)
         form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {form, EventArgs.Empty})
     End Sub
 
@@ -40,7 +40,7 @@ Public Class NerisIncidentTests
         Next
     End Sub
 
-    Private Shared Function OpenIncidents(customer As Integer) As Data_Demon.frmNERIS_Incidents
+    Friend Shared Function OpenIncidents(customer As Integer) As Data_Demon.frmNERIS_Incidents
         Db.BehindLicence(customer)
         Data_Demon.My.MyProject.Forms.frmLogin.IncidentsButtonEdit = True
         'The main menu stays open behind the incident screen: its year is set, as its Load does (a save reloads its charts on close).
