@@ -364,10 +364,7 @@ Public Class ApparatusTests
         Dim apparatusId = CInt(Db.Scalar("SELECT ApparatusID FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
         Using server As New FtpsServer("apparatus_attachments"), watcher As New DialogWatcher()
             'what the main menu reads from Global_Messages, and the folder the login makes
-            Forms.frmMainMenu.ftpUrl = "127.0.0.1"
-            Forms.frmMainMenu.ftpPort = server.Port.ToString
-            Forms.frmMainMenu.ftpUser = "anonymous"
-            Forms.frmMainMenu.ftpPW = "datademon"
+            server.ServeTheMainMenu()
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
             Dim manual = IO.Path.Combine(server.Folder, "pump manual.txt")
             IO.File.WriteAllText(manual, "Pump test every year")
@@ -550,6 +547,16 @@ Public Class FtpsServer
         IO.Directory.CreateDirectory(trust)
         TrustFile = IO.Path.Combine(trust, hash & ".0")
         IO.File.Copy(cert, TrustFile, True)
+    End Sub
+
+    'What the main menu reads from Global_Messages (ftpUrl, ftpPort, ftpUser, ftpPW), pointed at this server; the
+    'attachment forms copy them when they are made.
+    Public Sub ServeTheMainMenu()
+        Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
+        menu.ftpUrl = "127.0.0.1"
+        menu.ftpPort = Port.ToString
+        menu.ftpUser = "anonymous"
+        menu.ftpPW = "datademon"
     End Sub
 
     Public Function PathOf(fileName As String) As String

@@ -413,11 +413,7 @@ Public Class CalendarTests
         Dim eventId = NewEvent(customer, Today, "Roof drill")
         Using server As New FtpsServer("event_attachments"), watcher As New DialogWatcher()
             'what the main menu reads from Global_Messages; the form copies them when made
-            Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
-            menu.ftpUrl = "127.0.0.1"
-            menu.ftpPort = server.Port.ToString
-            menu.ftpUser = "anonymous"
-            menu.ftpPW = "datademon"
+            server.ServeTheMainMenu()
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
             Dim f = OpenAttendance(customer)
             f.EventsTabControl.SelectedIndex = 2

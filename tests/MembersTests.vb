@@ -412,10 +412,7 @@ Public Class MembersTests
         Using server As New FtpsServer("member_attachments"), watcher As New DialogWatcher()
             'what the main menu reads from Global_Messages, and the folder the login makes; the form copies them when made
             Dim f = OpenMembers(customer, setup:=Sub(c)
-                                                    Forms.frmMainMenu.ftpUrl = "127.0.0.1"
-                                                    Forms.frmMainMenu.ftpPort = server.Port.ToString
-                                                    Forms.frmMainMenu.ftpUser = "anonymous"
-                                                    Forms.frmMainMenu.ftpPW = "datademon"
+                                                    server.ServeTheMainMenu()
                                                 End Sub)
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
             Dim member = MemberId(customer, "101")
@@ -468,10 +465,7 @@ Public Class MembersTests
         Dim customer As Integer
         Using server As New FtpsServer("images"), watcher As New DialogWatcher()
             Dim f = OpenMembers(customer, setup:=Sub(c)
-                                                    Forms.frmMainMenu.ftpUrl = "127.0.0.1"
-                                                    Forms.frmMainMenu.ftpPort = server.Port.ToString
-                                                    Forms.frmMainMenu.ftpUser = "anonymous"
-                                                    Forms.frmMainMenu.ftpPW = "datademon"
+                                                    server.ServeTheMainMenu()
                                                 End Sub)
             Dim name = "pic" & customer & "_MID" & MemberId(customer, "101") & ".jpg"
             'Mono's GDI+ writes the photo under the literal name "...\Photos\pic...jpg", while Mono's file calls read "\" as "/": a link joins the two

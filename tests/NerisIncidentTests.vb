@@ -406,11 +406,7 @@ Public Class NerisIncidentTests
         Dim customer = Db.NewCustomer()
         Using server As New FtpsServer("incident_attachments")
             'what the main menu reads from Global_Messages, copied by the incident screen when it is made
-            Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
-            menu.ftpUrl = "127.0.0.1"
-            menu.ftpPort = server.Port.ToString
-            menu.ftpUser = "anonymous"
-            menu.ftpPW = "datademon"
+            server.ServeTheMainMenu()
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
             Dim form = OpenIncidents(customer)
             Try

@@ -348,10 +348,7 @@ Public Class ScbaTests
         Using server As New FtpsServer("scba_attachments"), watcher As New DialogWatcher()
             'what the main menu reads from Global_Messages (its load reads the newest row), and the folder the login makes
             Db.Exec("INSERT INTO Global_Messages (ftpUrl, ftpPort, ftpUser, ftpPW) VALUES ('127.0.0.1', @p0, 'anonymous', 'datademon')", server.Port)
-            Forms.frmMainMenu.ftpUrl = "127.0.0.1"
-            Forms.frmMainMenu.ftpPort = server.Port.ToString
-            Forms.frmMainMenu.ftpUser = "anonymous"
-            Forms.frmMainMenu.ftpPW = "datademon"
+            server.ServeTheMainMenu()
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Attachments"))
             Dim sheet = IO.Path.Combine(server.Folder, "flow test.txt")
             IO.File.WriteAllText(sheet, "Passed 2024")
