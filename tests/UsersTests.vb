@@ -199,7 +199,7 @@ Public Class UsersTests
                 End Sub)
             Assert.True(1L = Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer), String.Join(" / ", watcher.Seen))
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe' AND MembersButtonEnabled AND OfficersButtonEnabled AND OfficersButtonEdit AND ContactsButtonEnabled AND NOT IncidentsButtonEnabled AND NOT ScbaButtonEnabled AND UpdatedBy = 'admin'", customer))
-            Dim stored = CStr(Db.Scalar("SELECT Password FROM Users WHERE UserName = 'jdoe'"))
+            Dim stored = CStr(Db.Scalar("SELECT Password FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer))
             Assert.NotEqual("Abcdefg1!", stored)
 
             'the login screen: the name and the password as typed
@@ -211,7 +211,7 @@ Public Class UsersTests
             Assert.Equal(stored, login.Password)
             Assert.True(login.MembersButtonEnabled AndAlso login.OfficersButtonEdit AndAlso login.ContactsButtonEnabled)
             Assert.False(login.IncidentsButtonEnabled OrElse login.ScbaButtonEnabled OrElse login.AdminButtonEnabled)
-            Assert.NotNull(Db.Scalar("SELECT LastLogin FROM Users WHERE UserName = 'jdoe'"))
+            Assert.NotNull(Db.Scalar("SELECT LastLogin FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer))
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Incorrect") OrElse s.Contains("Error"))
 
             'a wrong password is refused
@@ -240,8 +240,8 @@ Public Class UsersTests
                     ClickOn(f.PicDelete)
                 End Sub)
             Assert.Contains("DELETE USER: Would you like to delete jdoe?", watcher.Seen)
-            Assert.Equal(0L, Count("SELECT COUNT(*) FROM Users WHERE UserName = 'jdoe'"))
-            Assert.Equal(1L, Count("SELECT COUNT(*) FROM Users WHERE UserName = 'admin'"))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'admin'", customer))
         End Using
     End Sub
 
@@ -264,7 +264,7 @@ Public Class UsersTests
                                   "PASSWORD: The password must contain a minimum of 1 upper case letter",
                                   "PASSWORD: The password must contain a minimum of 1 lower case letter",
                                   "PASSWORD: The password must contain a minimum of 1 special character"}, watcher.Seen.ToArray())
-                    Assert.Equal(0L, Count("SELECT COUNT(*) FROM Users WHERE UserName = 'jdoe' AND Password IS NOT NULL"))
+                    Assert.Equal(0L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe' AND Password IS NOT NULL", customer))
                     watcher.Seen.Clear()
                     Type(f.txtUser, "")
                     f.txtPassword.Text = "Abcdefg1!"
