@@ -467,11 +467,23 @@ Public Class MembersTests
             Dim f = OpenMembers(customer, setup:=Sub(c)
                                                     server.ServeTheMainMenu()
                                                 End Sub)
+            'Mono starts loading an ImageLocation at once and refuses a second start while the first still runs (on a slow
+            'machine: "WebClient does not support concurrent I/O operations"); .NET loads it at the next paint. The crop
+            'form's Save and frmUpdateImage's close each call LoadPhoto, so the picture box loads as it is set.
+            f.PicMember.WaitOnLoad = True
             Dim name = "pic" & customer & "_MID" & MemberId(customer, "101") & ".jpg"
-            'Mono's GDI+ writes the photo under the literal name "...\Photos\pic...jpg", while Mono's file calls read "\" as "/": a link joins the two
+            'Mono's GDI+ writes and reads the photo under the literal names "...\Photos\pic...jpg" (the crop form) and
+            '"...\Photos\\pic...jpg" (LoadPhoto), while Mono's file calls read "\" as "/": links join them
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Photos"))
-            Dim literal = Application.StartupPath & "\Photos\" & name
-            Process.Start("ln", "-sf """ & IO.Path.Combine(Application.StartupPath, "Photos", name) & """ """ & literal & """").WaitForExit()
+            Dim saved = IO.Path.Combine(Application.StartupPath, "Photos", name)
+            Dim literals = {Application.StartupPath & "\Photos\" & name, Application.StartupPath & "\Photos\\" & name}
+            For Each literal In literals
+                'Mono's argument parsing would fold "\\" into "\": the names go through the environment
+                Dim link As New ProcessStartInfo("sh", "-c 'ln -sf ""$SAVED"" ""$LITERAL""'") With {.UseShellExecute = False}
+                link.EnvironmentVariables("SAVED") = saved
+                link.EnvironmentVariables("LITERAL") = literal
+                Process.Start(link).WaitForExit()
+            Next
             Dim picture = IO.Path.Combine(server.Folder, "ann.jpg")
             Using b As New Drawing.Bitmap(300, 400)
                 b.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
@@ -493,6 +505,8 @@ Public Class MembersTests
             End Using
             Assert.EndsWith(name, f.PicMember.ImageLocation)
             f.Close()
+            'customer ids start again in a new database: a later run's member must not find this photo
+            IO.File.Delete(saved)
         End Using
     End Sub
 

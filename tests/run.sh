@@ -7,7 +7,7 @@ cd "$(dirname "$0")/.."
 dotnet build tests/DataDemon.Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
 out=tests/bin/Debug/net48
-passed=0; failed=0; skipped=0
+passed=0; failed=0; skipped=0; notes=()
 for file in tests/*Tests.vb; do
   name=$(basename "$file" .vb)
   classes=$(python3 - "$file" <<'PY'
@@ -18,8 +18,23 @@ for m in re.finditer(r'^Public Class (\w+)(.*?)^End Class', text, re.S | re.M):
 PY
 )
   [ -z "$classes" ] && continue
-  MONO_IOMAP=all xvfb-run -a timeout -k 10 "${TEST_FILE_TIMEOUT:-300}" mono "$runner" "$out/DataDemon.Tests.dll" -noshadow $classes -xml "$out/$name.xml"
-  code=$?
+  for attempt in 1 2; do
+    rm -f "$out/$name.xml"
+    MONO_IOMAP=all xvfb-run -a timeout -k 10 "${TEST_FILE_TIMEOUT:-300}" mono "$runner" "$out/DataDemon.Tests.dll" -noshadow $classes -xml "$out/$name.xml" -verbose \
+      | tee "$out/$name.log" | grep -v '\[STARTING\]\|\[FINISHED\]'
+    code=${PIPESTATUS[0]}
+    # Mono's WinForms driver now and then crashes in native code (libgdiplus/cairo) or stalls in a modal loop: a file
+    # whose process ends without its results (no xml) runs once more, and the run names the test that was running.
+    [ -s "$out/$name.xml" ] || [ $code -eq 0 ] && break
+    last=$(python3 - "$out/$name.log" <<'PY'
+import re, sys
+started = re.findall(r'^\s+(\S+) \[STARTING\]', open(sys.argv[1], errors='replace').read(), re.M)
+finished = re.findall(r'^\s+(\S+) \[FINISHED\]', open(sys.argv[1], errors='replace').read(), re.M)
+print(' '.join(t for t in started if t not in finished) or '-')
+PY
+)
+    notes+=("$name: attempt $attempt ended with code $code, no results; running: $last")
+  done
   counts=$(python3 - "$out/$name.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 try:
@@ -31,8 +46,9 @@ PY
 )
   read p f s <<< "$counts"
   [ $code -ne 0 ] && [ "$f" = 0 ] && { echo "$name: ended with code $code"; f=1; }
-  rm -f "$out/$name.xml"
+  rm -f "$out/$name.xml" "$out/$name.log"
   passed=$((passed + p)); failed=$((failed + f)); skipped=$((skipped + s))
 done
+for n in "${notes[@]}"; do echo "$n"; done
 echo "$passed passed, $failed failed, $skipped skipped"
 [ $failed -eq 0 ]
