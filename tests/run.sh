@@ -28,8 +28,9 @@ PY
     [ -s "$out/$name.xml" ] || [ $code -eq 0 ] && break
     last=$(python3 - "$out/$name.log" <<'PY'
 import re, sys
-started = re.findall(r'^\s+(\S+) \[STARTING\]', open(sys.argv[1], errors='replace').read(), re.M)
-finished = re.findall(r'^\s+(\S+) \[FINISHED\]', open(sys.argv[1], errors='replace').read(), re.M)
+log = open(sys.argv[1], errors='replace').read()
+started = re.findall(r'^\s+(\S+) \[STARTING\]', log, re.M)
+finished = re.findall(r'^\s+(\S+) \[FINISHED\]', log, re.M)
 print(' '.join(t for t in started if t not in finished) or '-')
 PY
 )
