@@ -36,6 +36,7 @@ Partial Public Class frmApparatus
     ''' defers the data load to LoadTimer.
     ''' </summary>
     Private Sub Street_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Me.Cursor = Cursors.WaitCursor
             ' OpenAttachments and DeleteAttachment run on background threads and set the cursor

@@ -5,6 +5,7 @@ Public Class frmApparatusList
     ''' </summary>
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Private Sub frmApparatusListEdit_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Me.TblApparatusListDataGridView.EnableHeadersVisualStyles = False
             TblApparatusListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

@@ -11,6 +11,7 @@ Public Class frmApprovedByList
     'FORM LOADED ACTIVITIES
     '=====================================================================
     Private Sub frmQualifiedByList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Without this, visual styles override the header colours set below.
             TblMemberQualificationAprovedByListDataGridView.EnableHeadersVisualStyles = False

@@ -100,6 +100,7 @@ Public Class frmBryx_Importer
     Dim hospital_destination As String = String.Empty
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

@@ -108,6 +108,7 @@ Public Class frmCaldavel_Importer
 #Region "Import Methods"
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

@@ -50,6 +50,7 @@ Public Class frmCaldavel_Ixsatra_Importer
     Friend DuplicateIncident As Boolean = False
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

@@ -43,6 +43,7 @@ Public Class frmCalnoLio_Importer
     Friend DuplicateIncident As Boolean = False
 
     Private Sub frmCalnoLio_Importer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             LogListBox.Items.Clear()

@@ -6,6 +6,7 @@ Public Class frmCity_ZipCodeList
     '====================================
     'This procedure load the towns into the datagrid from the sql server table City_ZipCodeList
     Private Sub Town_List_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try ' the colors
             Me.TblCity_ZipCodeListDataGridView.EnableHeadersVisualStyles = False
             Me.TblCity_ZipCodeListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

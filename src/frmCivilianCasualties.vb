@@ -14,6 +14,7 @@ Public Class frmCivilianCasualties
     '   Load the form.
     '----------------------------------------------------------
     Private Sub frmCivilianCasualties_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Me.Cursor = Cursors.WaitCursor
             tblCivillianFireCasualtyDataGridView.EnableHeadersVisualStyles = False

@@ -6,6 +6,7 @@ Public Class frmCommentsList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub Street_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Me.TblScbaCommentsListDataGridView.EnableHeadersVisualStyles = False
             Me.TblScbaCommentsListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

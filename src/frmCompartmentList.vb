@@ -10,6 +10,7 @@ Public Class frmCompartmentList
 
 
     Private Sub frmComartmentList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
 
             TblCompartmentListDataGridView.EnableHeadersVisualStyles = False

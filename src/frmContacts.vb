@@ -13,6 +13,7 @@ Public Class frmContacts
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Friend CurrentContactsIndex As Int32 = 0
     Private Sub frmContacts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Read-only mode hides Save, Add and Delete. Closing checks the same flag, so edits
             ' typed here are never written.

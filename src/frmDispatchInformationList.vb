@@ -7,6 +7,7 @@ Public Class frmDispatchInformationList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub Street_List_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             TblIncidentDescriptionListDataGridView.EnableHeadersVisualStyles = False
             TblIncidentDescriptionListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

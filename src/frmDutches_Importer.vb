@@ -142,6 +142,7 @@ Public Class frmDutches_Importer
 #Region " Form Load & Close "
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
 
             LogListBox.Items.Clear()

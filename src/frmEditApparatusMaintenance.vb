@@ -11,6 +11,7 @@ Public Class frmEditApparatusMaintenance
     Friend ApparatusMaintID As String = ""
 
     Private Sub frmEditApparatusMaintenance_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' The calling form stays disabled until this form closes.
             frmApparatus.Enabled = False

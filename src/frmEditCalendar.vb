@@ -15,6 +15,7 @@ Public Class frmEditCalendar
 
 #Region "Load Event"
     Private Sub frmEditCalendar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' A height of 355 hides the recurrence controls placed lower on the form, and 710
             ' shows them.

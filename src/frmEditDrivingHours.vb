@@ -11,6 +11,7 @@ Public Class frmEditDrivingHours
     Friend GlobalMemberId As String = frmMembers.GlobalMemberID
 
     Private Sub frmEditDrivingHours_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             ' The member screen stays disabled until this form saves or closes, and both paths

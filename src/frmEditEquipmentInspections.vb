@@ -11,6 +11,7 @@ Public Class frmEditEquipmentInspections
     Friend AddNewItem As Boolean = False
     Friend SelectedGroup As String = frmEquipmentTemplateSetup.SelectedGroup
     Private Sub frmEditEquipmentInspections_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Cursor = Cursors.WaitCursor
             ' The setup form stays disabled until FormClosed re-enables it.

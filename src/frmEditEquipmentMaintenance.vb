@@ -14,6 +14,7 @@ Public Class frmEditEquipmentMaintenance
     Friend AddNewMaintenance As Boolean = frmMaintenance.AddNewMaintenance
     Friend CurrentItemIndex As Integer
     Private Sub frmEditEquipmentMaintenance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' The calling screen stays disabled until this form closes; the closing handler turns
             ' it back on.

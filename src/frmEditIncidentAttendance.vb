@@ -10,6 +10,7 @@ Public Class frmEditIncidentAttendance
     Friend UserName As String = frmLogin.UserNameComboBox.Text
     Friend GlobalIncidentID As String = String.Empty
     Private Sub frmEditIncidentAttendance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Disables the open incident screen so it cannot change its selection while this
             ' dialog edits a row; the closing handler re-enables it.

@@ -9,6 +9,7 @@ Public Class frmEditInspectionList
     Friend SelectedInspection As String = frmEquipmentTemplateSetup.SelectedInspection
     Friend SelectedInspectionItemID As Integer = frmEquipmentTemplateSetup.SelectedInspectionID
     Private Sub frmEditInspectionList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Me.Cursor = Cursors.WaitCursor
             ' The setup form stays disabled until frm_Close enables it again.

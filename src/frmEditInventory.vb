@@ -32,6 +32,7 @@ Public Class frmEditInventory
     Friend BarcodeChanged As Boolean = False
 
     Private Sub frmEditInventory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Which parent opened this form is decided by which parent form has a window handle.
             ' frmStockRoom wins over frmMembers. The frmEquipmentInventory and frmMemberInventory

@@ -7,6 +7,7 @@ Public Class frmEditJournal
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Friend GlobalMemberId As String = frmMembers.GlobalMemberID
     Private Sub frmEditTraining_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' The members form stays disabled until this dialog saves or closes.
             frmMembers.Enabled = False

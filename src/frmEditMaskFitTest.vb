@@ -14,6 +14,7 @@ Public Class frmEditMaskFitTest
     Friend GlobalMemberId As String = frmMembers.GlobalMemberID
 
     Private Sub frmEditMaskFitTest_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' The member screen stays disabled while this dialog is open and is enabled again on
             ' save and on close.

@@ -8,6 +8,7 @@ Public Class frmEditPhysicals
     Friend GlobalMemberId As String = frmMembers.GlobalMemberID
 
     Private Sub frmEditPhysicals_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             frmMembers.Enabled = False
 

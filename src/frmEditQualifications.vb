@@ -24,6 +24,7 @@ Public Class frmEditQualifications
 
 #Region "Load Functions"
     Private Sub frmEditQualifications_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
 
             'Disable the Members form

@@ -13,6 +13,7 @@ Public Class frmEditScbaBatteryMaintenance
     Friend CurrentItemIndex As Integer
 
     Private Sub frmEditScbaBattertyMaintenance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' The pack form stays disabled while this dialog is open and is re-enabled when it
             ' closes.

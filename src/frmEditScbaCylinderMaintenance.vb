@@ -17,6 +17,7 @@ Public Class frmEditScbaCylinderMaintenance
     Friend MaintLogID As String = frmScbaCylinder.CylincerMaintLogIDTextBox.Text
     Friend ScbaPackMaintID As String = ""
     Private Sub frmEditScbaCylinderMaintenance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             frmScbaCylinder.Enabled = False

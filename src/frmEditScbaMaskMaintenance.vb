@@ -12,6 +12,7 @@ Public Class frmEditScbaMaskMaintenance
 
 
     Private Sub frmEditScbaMaskMaintenance_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Re-enabled in the FormClosed handler.
             frmScbaMask.Enabled = False

@@ -20,6 +20,7 @@ Public Class frmEditScbaPackMaintenance
     Friend CurrentItemIndex As Integer
 
     Private Sub frmEditScbaPackMaintenance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' The pack form stays disabled until the closing handler turns it back on.
             frmScbaPack.Enabled = False

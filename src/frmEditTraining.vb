@@ -10,6 +10,7 @@ Public Class frmEditTraining
     Friend GlobalMemberId As String = frmMembers.GlobalMemberID
 
     Private Sub frmEditTraining_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             ' frmMembers stays disabled while this dialog is open. It is enabled again on close

@@ -16,6 +16,7 @@ Public Class frmEnrollRFID
     Friend RFIDreaderConnected As Boolean = frmMainMenu.RFIDreaderConnected
 
     Private Sub frmEnroleRFID_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             RFIDreadTimer.Enabled = True
             RFIDreadTimer.Interval = 250

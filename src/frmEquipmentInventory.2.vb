@@ -2,6 +2,7 @@ Partial Public Class frmEquipmentInventory
     Inherits System.Windows.Forms.Form
 
     Private Sub frmEquipmentInventory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             MoveInventoryPanel.Visible = False
 

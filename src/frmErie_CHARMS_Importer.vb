@@ -90,6 +90,7 @@ Public Class frmErie_CHARMS_Importer
     Dim hospital_destination As String = String.Empty
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

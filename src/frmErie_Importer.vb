@@ -59,6 +59,7 @@ Public Class frmErie_Importer
     Friend DuplicateIncident As Boolean = False
 
     Private Sub frmErie_Importer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
 
             LogListBox.Items.Clear()

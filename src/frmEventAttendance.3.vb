@@ -6,6 +6,7 @@ Partial Public Class frmEventAttendance
     Public WithEvents OpenFileDialog As OpenFileDialog
 
     Private Sub frmEventAttendance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
 

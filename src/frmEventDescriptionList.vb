@@ -7,6 +7,7 @@ Public Class frmEventDescriptionList
 
     'sets the data grid colors at setup
     Private Sub frmEventDescriptionList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             'formats the header of the datagridview
             TblEventDescriptionListDataGridView.EnableHeadersVisualStyles = False

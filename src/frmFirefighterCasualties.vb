@@ -10,6 +10,7 @@ Public Class frmFirefighterCasualties
     Friend CurrentSelectedIncident As String = frmIncidents.CurrentSelectedIncident
     Friend IncidentNFIRS As String = frmIncidents.IncidentNFIRSTextBox.Text
     Private Sub frmFirefighterCasualties_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Cursor = Cursors.WaitCursor
             ' Owner drawing is what makes the DrawItem handler run and show ID and name side by

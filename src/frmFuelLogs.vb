@@ -6,6 +6,7 @@ Public Class frmFuelLogs
     Friend MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Private Sub frmLogs_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Without edit rights only the buttons are hidden. Save on closing is also skipped by
             ' the same flag.

@@ -105,6 +105,7 @@ Public Class frmGalnolix_Importer
     ''' mail button for the parse-only test button.
     ''' </summary>
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
 
         Try

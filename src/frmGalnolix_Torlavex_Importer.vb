@@ -48,6 +48,7 @@ Public Class frmGalnolix_Torlavex_Importer
     Friend DuplicateIncident As Boolean = False
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

@@ -5,6 +5,7 @@ Public Class frmHazMatList
     ''' </summary>
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Private Sub frmHazMatList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
 
             ' Header colours set below are ignored while visual styles are on.

@@ -86,6 +86,7 @@ Public Class frmIncidentImporter_ADI
 #Region "Form Events"
 
     Private Sub frmOnondaga_ADI_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ImportIncidentDataGridView.EnableHeadersVisualStyles = False
             ImportIncidentDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

@@ -4,6 +4,7 @@ Partial Public Class frmIncidents
     Inherits System.Windows.Forms.Form
 
     Private Sub frmIncidents_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Cursor = Cursors.WaitCursor 'Change mouse cursor to Windows Busy cursor
 

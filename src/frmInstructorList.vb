@@ -7,6 +7,7 @@ Public Class frmInstructorList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub frmInstructorList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
 

@@ -20,6 +20,7 @@ Public Class frmInventoryCheck
     Friend MemberInventory As Boolean = False
 
     Private Sub frmInventoryCheck_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Me.Cursor = Cursors.Default
 

@@ -11,6 +11,7 @@ Public Class frmInventoryList
 
 
     Private Sub frmInventoryList_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             TblInventoryListDataGridView.EnableHeadersVisualStyles = False

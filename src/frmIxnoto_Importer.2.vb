@@ -11,6 +11,7 @@ Partial Public Class frmIxnoto_Importer
     Inherits System.Windows.Forms.Form
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             LogListBox.Items.Clear()

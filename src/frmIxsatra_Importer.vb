@@ -100,6 +100,7 @@ Public Class frmIxsatra_Importer
     ''' test reads SubjectFilterTextBox.
     ''' </summary>
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             LogListBox.Items.Clear()

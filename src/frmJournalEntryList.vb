@@ -10,6 +10,7 @@ Public Class frmJournalEntryList
     ''' </summary>
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Private Sub frmJournalEntryList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Header colours only show once visual styles are turned off for the headers.
             TblMemberEventListDataGridView.EnableHeadersVisualStyles = False

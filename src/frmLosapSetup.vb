@@ -21,6 +21,7 @@ Public Class frmLosapSetup
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub frmLosapSetup_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             MySqlDatabaseConnectionString = frmLogin.MySqlDatabaseConnectionString
 

@@ -29,6 +29,7 @@ Public Class frmMailSetup
     Friend Thread2 As Thread
 
     Private Sub frmMailSetup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Control.CheckForIllegalCrossThreadCalls = False
             ' Settings load only when the MailBee DLL sits beside the executable. Otherwise the

@@ -15,6 +15,7 @@ Public Class frmMaintenance
     ''' </summary>
     Friend CurrentSelectedEquipmentID As Object = String.Empty
     Private Sub frmMaintenance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
 
 

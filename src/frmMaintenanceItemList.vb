@@ -13,6 +13,7 @@ Public Class frmMaintenanceItemList
 #Region " PAGE LOAD "
 
     Private Sub Street_List_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
 

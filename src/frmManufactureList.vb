@@ -5,6 +5,7 @@ Public Class frmManufactureList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub frmInventoryList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Header colours are ignored unless visual styles are turned off first.
             TblManufacturerListDataGridView.EnableHeadersVisualStyles = False

@@ -91,6 +91,7 @@ Public Class frmMeldetec_Importer
     Dim hospital_destination As String = String.Empty
 
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

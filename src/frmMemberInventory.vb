@@ -28,6 +28,7 @@ Public Class frmMemberInventory
     Friend AddNewInventory As Boolean = False
 
     Private Sub MemberInventory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             MoveInventoryPanel.Visible = False
             ' DrawItem fires only in an owner-draw mode. Without it the list would show only the

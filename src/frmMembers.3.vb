@@ -22,6 +22,7 @@ Partial Public Class frmMembers
     Inherits System.Windows.Forms.Form
 
     Private Sub frmMembers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' frmMembers here is the Visual Basic default instance of the form, not necessarily
             ' Me, so this setting and the other frmMembers.X lines only reach the window on screen

@@ -7,6 +7,7 @@ Public Class frmModelList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub frmInventoryList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
 
             Me.TblModelNumberListDataGridView.EnableHeadersVisualStyles = False

@@ -45,6 +45,7 @@ Public Class frmMontgomery_Galnolix_Importer
     Friend DuplicateIncident As Boolean = False
 
     Private Sub frmMontgomery_Galnolix_Importer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             LogListBox.Items.Clear()

@@ -41,6 +41,7 @@ Public Class frmMontgomery_Importer
     Friend FDID As String = frmLogin.DepartmentFDID
 
     Private Sub frmMontgomery_Importer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

@@ -6,6 +6,7 @@ Public Class frmMutualAidList
     '====================================
     'This procedure load the mutual aid departments into the datagrid from the sql server table MutualAidList
     Private Sub MutualAid_List_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try ' the colors
             Me.TblMutualAidListDataGridView.EnableHeadersVisualStyles = False
             Me.TblMutualAidListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

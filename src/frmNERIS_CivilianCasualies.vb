@@ -10,6 +10,7 @@ Public Class frmNERIS_CivilianCasualies
     Friend AddNewCasualty As Boolean = False
 
     Private Sub frmNERIS_CivilianCasualies_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             If My.Forms.frmNERIS_Incidents.IsHandleCreated = True Then
 

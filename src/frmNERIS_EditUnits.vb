@@ -9,6 +9,7 @@ Public Class frmNERIS_EditUnits
     Friend ControlsTag As String = "Unit"
 
     Private Sub frmNERIS_EditUnits_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Cursor = Cursors.WaitCursor
             ' frmNERIS_Entity must set StationId, AddUnit and UnitId before this dialog is shown.

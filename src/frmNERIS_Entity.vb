@@ -22,6 +22,7 @@ Public Class frmNERIS_Entity
     Friend ControlsTag As String = String.Empty
 
     Private Sub frmNERIS_Entity_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Cursor = Cursors.WaitCursor
             Me.NERIS_core_mod_entity_fdTableAdapter.Fill(Me.DataDemonDataSet.NERIS_core_mod_entity_fd, CInt(GlobalCustomerID))

@@ -12,6 +12,7 @@ Public Class frmNERIS_FirefighterCasualies
     Friend AddNewCasualty As Boolean = False
 
     Private Sub frmNERIS_FirefighterCasualies_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LoadRank()
             LoadApparatus()

@@ -4,6 +4,7 @@ Partial Public Class frmNERIS_Incidents
     Inherits System.Windows.Forms.Form
 
     Private Sub frmNERIS_Incidents_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Cursor = Cursors.WaitCursor
             Control.CheckForIllegalCrossThreadCalls = False

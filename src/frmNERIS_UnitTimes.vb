@@ -34,6 +34,7 @@ Public Class frmNERIS_UnitTimes
     Dim ClearHospitalNull As Boolean = False
 
     Private Sub frmNERIS_UnitTimes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             CurrentSelectedIncident = frmNERIS_Incidents.CurrentSelectedIncident
             Dim RowIndex = frmNERIS_Incidents.NERIS_mod_unit_responseDataGridView.CurrentRow.Index

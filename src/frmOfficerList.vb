@@ -2,6 +2,7 @@ Public Class frmOfficerList
     Inherits System.Windows.Forms.Form
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
  Private Sub Street_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+     BindingsAsOnDotNet.Join(Me)
         Try
             TblOfficersDataGridView.EnableHeadersVisualStyles = False
             TblOfficersDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

@@ -16,6 +16,7 @@ Public Class frmOfficers
     Friend IncDecYear As Int32 = 0
     Friend AddNewOfficer As Boolean = False
     Private Sub Street_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             If OfficersButtonEdit = False Then
                 OfficersLabel.Text = "Elected Officers (Read Only)"

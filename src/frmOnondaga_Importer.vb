@@ -89,6 +89,7 @@ Public Class frmOnondaga_Importer
     Dim hospital_destination As String = String.Empty
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             LogListBox.Items.Clear()

@@ -40,6 +40,7 @@ Public Class frmOnondaga_Oswego_Importer
     Friend DuplicateIncident As Boolean = False
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

@@ -145,6 +145,7 @@ Public Class frmPelrinor_Importer
     ''' "Admin" test has to come after Fill because it reads a bound text box.
     ''' </summary>
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             '-------------------------------------------------------------------------------------------------------------------------
 

@@ -7,6 +7,7 @@ Public Class frmPhysicianList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub frmPhysicianList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             PhysicianListDataGridView.EnableHeadersVisualStyles = False
             PhysicianListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

@@ -7,6 +7,7 @@ Public Class frmPossitionList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub PossitionList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Visual styles must be off, or the header back colours set below are ignored.
             TblPossitionListDataGridView.EnableHeadersVisualStyles = False

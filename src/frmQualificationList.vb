@@ -7,6 +7,7 @@ Public Class frmQualificationList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID  'Pull from frmLogin
 
     Private Sub frmQualificationList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             TblMemberQualificationListDataGridView.EnableHeadersVisualStyles = False
             TblMemberQualificationListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

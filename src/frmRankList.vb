@@ -6,6 +6,7 @@ Public Class frmRankList
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub RankList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             'Always Color the column Headers of the Grids to match the screen.
             TblPossitionListDataGridView.EnableHeadersVisualStyles = False

@@ -34,6 +34,7 @@ Public Class frmScbaBattery
     ''' hidden for users without edit rights.
     ''' </summary>
     Private Sub frmScbaBattery_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
 

@@ -36,6 +36,7 @@ Public Class frmScbaCylinder
     ''' </summary>
     Friend SourcePath As String = String.Empty
     Private Sub frmScbaCylinder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Me.Controls holds only top-level controls. Controls inside the tab pages, such as
             ' the attachment list, are not enabled or disabled by this loop.

@@ -26,6 +26,7 @@ Public Class frmScbaMask
 
     'load entire table
     Private Sub frmScbaMask_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Dim ctrls As System.Collections.IEnumerator
             ctrls = Me.Controls.GetEnumerator

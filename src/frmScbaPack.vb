@@ -26,6 +26,7 @@ Public Class frmScbaPack
     Friend Thread4 As System.Threading.Thread
     Friend SourcePath As String = String.Empty
     Private Sub frmScbaPack_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         ' Data controls start disabled; the first grid selection that has rows enables them.
         Try
             'TURN CONTROLS OFF

@@ -7,6 +7,7 @@ Public Class frmSizeList
     'Set User Authorizations
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Private Sub frmSiseList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             'Set the column header style
             TblSizeListDataGridView.EnableHeadersVisualStyles = False

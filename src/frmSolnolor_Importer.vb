@@ -92,6 +92,7 @@ Public Class frmSolnolor_Importer
     Private hospital_destination As String = String.Empty
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
 
         Try
             Me.LogListBox.Items.Clear()

@@ -9,6 +9,7 @@ Public Class frmStation
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     Private Sub frmStation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             ' Read-only mode hides Save and the setup forms, which save on their own.
             If StationButtonEdit = False Then

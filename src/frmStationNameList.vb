@@ -16,6 +16,7 @@ Public Class frmStationNameList
         '*** BEGIN LOAD STATION LIST FORM ***
 
     Private Sub frmStaionNameList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         ' If the fill fails, the message is shown and the form still opens, with an empty grid.
         Try
             '*** NAME DATAGRID HEADER COLOR ***

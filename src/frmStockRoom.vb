@@ -17,6 +17,7 @@ Public Class frmStockRoom
     Friend EqipmentLocationID As String = ""
 
     Private Sub frmStockRoom_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Cursor = Cursors.WaitCursor
             ' IsHandleCreated keeps this from acting on a members form that has not been shown.

@@ -6,6 +6,7 @@ Public Class frmStreetNameList
     '====================================
     'This procedure load the streets into the datagrid from the sql server table StreetNameList
     Private Sub Street_List_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try ' the colors
             ' Header visual styles must be off, or the header BackColor settings below are
             ' ignored.

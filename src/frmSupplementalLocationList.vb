@@ -6,6 +6,7 @@ Public Class frmSupplementalLocationList
     '---------------------------------------------------------------------------------------------------------------------------
     'This sub load the supplemental information 
     Private Sub Locatiion_List_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             Me.AdditionalInformationListDataGridView.EnableHeadersVisualStyles = False
             Me.AdditionalInformationListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

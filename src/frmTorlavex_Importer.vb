@@ -17,6 +17,7 @@ Public Class frmTorlavex_Importer
     Dim NERISFilePath As String = ApplicationPath & "\NERIS"
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

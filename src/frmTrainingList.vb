@@ -5,6 +5,7 @@ Public Class frmTrainingList
     ''' </summary>
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Private Sub frmTrainingList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             TblTrainingListDataGridView.EnableHeadersVisualStyles = False
             TblTrainingListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

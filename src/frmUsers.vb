@@ -9,6 +9,7 @@ Public Class frmUsers
     Friend CurrentUserIndex As Integer = 0
 
     Private Sub frmUsers_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
 
             UsersDataGridView.EnableHeadersVisualStyles = False 'must be false or the color changes do not work!'

@@ -12,6 +12,7 @@ Public Class frmWaterLogs
 
 
     Private Sub frmWaterLogs_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             'Configures the look of the form
             If WaterUseageButtonEdit = False Then

@@ -88,6 +88,7 @@ Public Class frmWelvivia_Importer
     Dim hospital_destination As String = String.Empty
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()

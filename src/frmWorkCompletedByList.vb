@@ -5,6 +5,7 @@ Public Class frmWorkCompletedByList
     ''' </summary>
     Friend GlobalCustomerID As String = My.Forms.frmLogin.GlobalCustomerID
     Private Sub Street_List_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             TblWorkCompByListDataGridView.EnableHeadersVisualStyles = False
             TblWorkCompByListDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange

@@ -96,6 +96,7 @@ Public Class frmWyoming_Importer
     Dim hospital_destination As String = String.Empty
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        BindingsAsOnDotNet.Join(Me)
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
