@@ -292,7 +292,7 @@ Public Class frmIncidentImporter_ADI
             ADI_Connection.ConnectionString = ADI_ConnectionString
             ADI_Connection.Open()
 
-            Dim ADISQLstring As String = "SELECT* FROM tblIncidents WHERE XmissionType = 'Closed' AND ProcessedByNFIRS = false AND Incident <> NULL AND LEN(IncidentNFIRS) = 7"
+            Dim ADISQLstring As String = "SELECT* FROM tblIncidents WHERE XmissionType = 'Closed' AND ProcessedByNFIRS = false AND Incident IS NOT NULL AND LEN(IncidentNFIRS) = 7"
             Dim AdiSqlCommand As New OleDbCommand(ADISQLstring, ADI_Connection)
             Dim drA As OleDbDataReader
             drA = AdiSqlCommand.ExecuteReader(CommandBehavior.CloseConnection)

@@ -259,9 +259,7 @@ Public Class MainMenuTilesTests
         End Using
     End Sub
 
-    'Express Text reads its mail settings and members from an Access file through OLE DB, which Mono does not
-    'implement: a created OleDbConnection throws from its finalizer and ends the process, so only the tile and the
-    'form's own check for the mail library are driven here (README).
+    'The tile shows with the right; without the mail library the form says so and closes.
     <Fact>
     Public Sub ExpressTextTileShowsForUsersWithTheRightAndOpensExpressText()
         Dim c = Db.NewCustomer()
@@ -281,6 +279,49 @@ Public Class MainMenuTilesTests
             ClickOn(menu.PicExpressText)
             Assert.Contains(watcher.Seen, Function(s) s.StartsWith("Load Error: File MailBee.NET.dll is missing"))
             Assert.Equal("Express Text", menu.lblExpressText.Text)
+            menu.Close()
+            Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = False
+        End Using
+    End Sub
+
+    'Express Text reads its mail settings and members from the Access file Data\DataDemon.mdb (the test writes it for
+    'the program's OLE DB stand-in) and sends one message: a member by text message through the carrier's SMS
+    'gateway, a member by e-mail.
+    <Fact>
+    Public Sub ExpressTextSendsTheMessageToEachMembersPhoneGatewayOrMailAddress()
+        Dim c = Db.NewCustomer()
+        Db.BehindLicence(c)
+        StationUi.InstallMailBee()
+        AccessFile.Write(Path.Combine(Application.StartupPath, "Data", "DataDemon.mdb"),
+            "CREATE TABLE tblFireStation (smtpServerName TEXT, MyEmailAddress TEXT, MyEmailPassword TEXT, smtpPortNumber INTEGER)",
+            "INSERT INTO tblFireStation VALUES ('127.0.0.1', 'chief@station.example', 'pw', " & MailServers.SmtpPort & ")",
+            "CREATE TABLE tblCarrierList (Carrier TEXT, SMS TEXT)",
+            "INSERT INTO tblCarrierList VALUES ('Verizon', '@vtext.example')",
+            "CREATE TABLE tblEmployeeInformation ([ID Number] TEXT, [Last Name] TEXT, [First Name] TEXT, MI TEXT, Suffix TEXT, [Paging Group] TEXT, " &
+            "[Cell Phone] TEXT, [Email Address] TEXT, Notification TEXT, Carrier TEXT)",
+            "INSERT INTO tblEmployeeInformation VALUES ('7', 'ADAMS', 'Amy', '', '', 'Chief', '(555) 123-4567', '', 'Text Message', 'Verizon'), " &
+            "('8', 'BAKER', 'Bob', '', '', 'EMS', '', 'bob.baker@example.org', 'Email', 'Verizon')")
+        Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = True
+        Using servers As New MailServers(), watcher As New DialogWatcher()
+            Dim menu = ShowMenu()
+            Dim listed As String() = Nothing
+            WhenShown("frmExpressText", Function(f) CType(f, Data_Demon.frmExpressText).RecipiantListBox.Items.Count > 0,
+                Sub(f)
+                    Dim express = CType(f, Data_Demon.frmExpressText)
+                    listed = express.RecipiantListBox.CheckedItems.Cast(Of Object).Select(Function(o) o.ToString().Split("#"c)(1)).ToArray()
+                    express.HeaderTextBox.Text = "Drill"
+                    express.BodyTextBox.Text = "Tonight at 7"
+                    ClickOn(express.SendTextButton)
+                    DialogWatcher.PumpUntil(Function() watcher.Seen.Contains("Express Text: Text message sent") AndAlso servers.Delivered() >= 2)
+                    express.Close()
+                End Sub)
+            ClickOn(menu.PicExpressText)
+            Assert.Equal({"5551234567@vtext.example", "bob.baker@example.org"}, listed)
+            Assert.Contains("Express Text: Text message sent", watcher.Seen)
+            Dim mail = Directory.GetFiles(Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) File.ReadAllText(n)).Single(Function(t) t.Contains("Subject: Drill"))
+            Assert.Matches("X-RcptTo: .*5551234567@vtext.example", mail)
+            Assert.Matches("X-RcptTo: .*bob.baker@example.org", mail)
+            Assert.Contains("Tonight at 7", mail)
             menu.Close()
             Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = False
         End Using
