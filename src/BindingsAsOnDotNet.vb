@@ -3,19 +3,23 @@ Imports System.ComponentModel
 ''' <summary>
 ''' Mono's WinForms binds otherwise than .NET's. Each form that binds calls Join(Me) first in its Load, so that its
 ''' bindings and binding sources act as on .NET: a bound control that is not visible gets its handle (Mono's Binding
-''' neither reads nor writes a control without one); each binding writes on property change (Mono's EndEdit and
-''' Validate take nothing from the bound controls); a row that AddNew adds becomes current (Mono's stays on the row
-''' shown before when a grid shares the source); a DBNull shows as .NET shows it (a check box unchecked, other
-''' values left as they are).
+''' writes nothing from a control without one); each binding writes on property change (Mono's EndEdit and Validate
+''' take nothing from the bound controls), but not while it shows its row's value (Mono's would write it back);
+''' formatting is on as the designer asks (Mono's Binding constructor drops it, and a value a control can't show then
+''' stops the other bindings); a row that AddNew adds becomes current (Mono's stays on the row shown before when a
+''' grid shares the source); a DBNull shows as .NET shows it (a check box unchecked, other values left as they are).
 ''' </summary>
 Module BindingsAsOnDotNet
     Public Sub Join(root As Control)
         For Each c As Control In root.Controls
             For Each b As Binding In c.DataBindings
                 Dim handle = c.Handle
+                b.FormattingEnabled = True
                 b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
-                RemoveHandler b.Format, AddressOf ShowNull
-                AddHandler b.Format, AddressOf ShowNull
+                RemoveHandler b.Format, AddressOf Showing
+                AddHandler b.Format, AddressOf Showing
+                RemoveHandler b.BindingComplete, AddressOf Shown
+                AddHandler b.BindingComplete, AddressOf Shown
                 Dim bs = TryCast(b.DataSource, BindingSource)
                 If bs IsNot Nothing Then
                     RemoveHandler bs.ListChanged, AddressOf NewRowCurrent
@@ -31,10 +35,16 @@ Module BindingsAsOnDotNet
         If e.ListChangedType = ListChangedType.ItemAdded AndAlso TypeOf bs(e.NewIndex) Is DataRowView AndAlso CType(bs(e.NewIndex), DataRowView).IsNew Then bs.Position = e.NewIndex
     End Sub
 
-    Private Sub ShowNull(sender As Object, e As ConvertEventArgs)
+    'The binding is about to show its row's value: it writes nothing until that is done.
+    Private Sub Showing(sender As Object, e As ConvertEventArgs)
         Dim b = CType(sender, Binding)
+        b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
         If IsDBNull(e.Value) AndAlso b.NullValue Is Nothing AndAlso e.DesiredType.IsValueType Then
             e.Value = If(e.DesiredType Is GetType(Boolean), False, CallByName(b.Control, b.PropertyName, CallType.Get))
         End If
+    End Sub
+
+    Private Sub Shown(sender As Object, e As BindingCompleteEventArgs)
+        If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then e.Binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
     End Sub
 End Module
