@@ -6,14 +6,21 @@ Imports System.ComponentModel
 ''' neither reads nor writes a control without one); each binding writes on property change (Mono's EndEdit and
 ''' Validate take nothing from the bound controls); a row that AddNew adds becomes current (Mono's stays on the row
 ''' shown before when a grid shares the source); a DBNull shows as .NET shows it (a check box unchecked, other
-''' values left as they are).
+''' values left as they are). Mono's Binding also drops the formattingEnabled argument of its constructor, so a value
+''' it can't parse (an empty key box) threw instead of being left out; and a value typed into a grid cell reaches its
+''' row as it is typed (.NET's Validate ends the grid's edit, Mono's does nothing).
 ''' </summary>
 Module BindingsAsOnDotNet
     Public Sub Join(root As Control)
         For Each c As Control In root.Controls
+            If TypeOf c Is DataGridView Then
+                RemoveHandler CType(c, DataGridView).EditingControlShowing, AddressOf CommitTyping
+                AddHandler CType(c, DataGridView).EditingControlShowing, AddressOf CommitTyping
+            End If
             For Each b As Binding In c.DataBindings
                 Dim handle = c.Handle
                 b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                b.FormattingEnabled = True
                 RemoveHandler b.Format, AddressOf ShowNull
                 AddHandler b.Format, AddressOf ShowNull
                 Dim bs = TryCast(b.DataSource, BindingSource)
@@ -24,6 +31,16 @@ Module BindingsAsOnDotNet
             Next
             Join(c)
         Next
+    End Sub
+
+    Private Sub CommitTyping(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+        RemoveHandler e.Control.TextChanged, AddressOf CommitCell
+        AddHandler e.Control.TextChanged, AddressOf CommitCell
+    End Sub
+
+    Private Sub CommitCell(sender As Object, e As EventArgs)
+        Dim grid = CType(sender, IDataGridViewEditingControl).EditingControlDataGridView
+        If grid IsNot Nothing AndAlso grid.IsCurrentCellInEditMode Then grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub
 
     Private Sub NewRowCurrent(sender As Object, e As ListChangedEventArgs)

@@ -193,9 +193,8 @@ Partial Public Class frmApparatus
                     Me.ApparatusBindingSource.CancelEdit()
                     Exit Sub
                 Else
-                    ' Remembered so the same row can be reselected after the refill. If there is
-                    ' no current row this throws into the catch.
-                    CurrentApparatusIndex = TblApparatusDataGridView.CurrentRow.Index
+                    ' Remembered so the same row can be reselected after the refill.
+                    CurrentApparatusIndex = Me.ApparatusBindingSource.Position
                     Me.Cursor = Cursors.WaitCursor
                     Me.Validate()
                     Me.ApparatusBindingSource.EndEdit()
@@ -233,19 +232,22 @@ Partial Public Class frmApparatus
         Try
             ' Pending edits are saved and the list is refilled before AddNew, because the refill
             ' would drop any unsaved row.
-            If ApparatusNameTextBox.Text = "" Then
+            If ApparatusNameTextBox.Text = "" AndAlso Me.ApparatusBindingSource.Count > 0 Then
                 Me.ApparatusBindingSource.CancelEdit()
                 Exit Sub
             Else
                 Me.Cursor = Cursors.WaitCursor
-                Me.Validate()
-                Me.ApparatusBindingSource.EndEdit()
-                Me.ApparatusMaintBindingSource.EndEdit()
-                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-                CopyApparatus()
-                CopyApparatusToQualificationList()
-                CopyApparatusToInventoryLocations()
-                Me.ApparatusTableAdapter.Fill(Me.DataDemonDataSet.Apparatus, GlobalCustomerID)
+                ' An empty list has no record to save first.
+                If Me.ApparatusBindingSource.Count > 0 Then
+                    Me.Validate()
+                    Me.ApparatusBindingSource.EndEdit()
+                    Me.ApparatusMaintBindingSource.EndEdit()
+                    Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+                    CopyApparatus()
+                    CopyApparatusToQualificationList()
+                    CopyApparatusToInventoryLocations()
+                    Me.ApparatusTableAdapter.Fill(Me.DataDemonDataSet.Apparatus, GlobalCustomerID)
+                End If
                 Me.ApparatusBindingSource.AddNew()
                 Inservice_DateDateTimePicker.Value = Date.Now.Date
                 ApparatusNameTextBox.Text = ""

@@ -201,9 +201,9 @@ Partial Public Class frmEquipmentInventory
             If MessageBox.Show("Would you Like To delete selected item(s) ?", "DELETE INVENTORY", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' remove all the selected rows
                 For Each row As DataGridViewRow In TblInventoryDataGridView.SelectedRows
-                    ' Removing a row from a bound grid deletes the bound item. SaveData below then
+                    ' Deleting the row's bound item takes it out of the grid too. SaveData below then
                     ' sends that deletion to the database.
-                    TblInventoryDataGridView.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                 Next
 
                 SaveData()

@@ -158,11 +158,11 @@ Public Class frmEquipmentTemplateSetup
         Try
             If MessageBox.Show("Would you Like To delete selected item(s) ?", "DELETE INSPECTION", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
 
-                ' Removing a bound row only marks its DataRow deleted. The database row goes only
+                ' Deleting a row's bound item only marks its DataRow deleted. The database row goes only
                 ' when the save below runs UpdateAll. This grid has MultiSelect off, so at most
                 ' one row is removed.
                 For Each row As DataGridViewRow In EquipmentInspectionListDataGridView.SelectedRows
-                    EquipmentInspectionListDataGridView.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                 Next
 
                 SaveInspection()
@@ -241,7 +241,7 @@ Public Class frmEquipmentTemplateSetup
                 ' MultiSelect is on for this grid, so several items can be marked deleted before
                 ' the single save.
                 For Each row As DataGridViewRow In EquipmentInspectionTemplateListDataGridView.SelectedRows
-                    EquipmentInspectionTemplateListDataGridView.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                 Next
 
                 SaveItemData()

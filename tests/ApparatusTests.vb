@@ -36,12 +36,18 @@ Public Class ApparatusTests
         End While
     End Sub
 
-    'What a user's focus change does: the typed value goes into the bound row.
-    Private Shared Sub Type(c As Control, value As String)
-        c.Text = value
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
+    'A click on the grid row that shows the given text.
+    Private Shared Sub ClickRow(grid As DataGridView, text As String)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.FormattedValue) = text))
+        grid.CurrentCell = row.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        Application.DoEvents()
+    End Sub
+
+    'Typing into the grid's current cell.
+    Private Shared Sub TypeInCell(grid As DataGridView, text As String)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        Application.DoEvents()
     End Sub
 
 
@@ -94,22 +100,28 @@ Public Class ApparatusTests
             f.Show()
             Pump(800)
             ClickOn(f.PicAdd)
-            Type(f.ApparatusNameTextBox, "Rescue 7")
-            Type(f.DescriptionTextBox, "Heavy rescue")
+            f.ApparatusNameTextBox.Text = "Rescue 7"
+            f.DescriptionTextBox.Text = "Heavy rescue"
             ClickOn(f.PicSave)
             Assert.Equal("Heavy rescue", Db.Scalar("SELECT Description FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Rescue 7'", customer))
+            Assert.Equal("Pumper", Db.Scalar("SELECT Description FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Engine 1'", customer))
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusList WHERE Customers_CustomerID = @p0 AND Apparatus = 'Rescue 7'", customer))
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM QualifiedToOperateList WHERE Customers_CustomerID = @p0 AND QualifiedToOperate = 'Rescue 7'", customer))
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation = 'Rescue 7'", customer))
 
-            Type(f.DescriptionTextBox, "Rescue truck")
+            ClickRow(f.TblApparatusDataGridView, "Rescue 7")
+            f.DescriptionTextBox.Text = "Rescue truck"
             ClickOn(f.PicSave)
             Assert.Equal("Rescue truck", Db.Scalar("SELECT Description FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Rescue 7'", customer))
+            Assert.Equal("Pumper", Db.Scalar("SELECT Description FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Engine 1'", customer))
             'saving again adds nothing to the lists
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusList WHERE Customers_CustomerID = @p0 AND Apparatus = 'Rescue 7'", customer))
 
+            ClickRow(f.TblApparatusDataGridView, "Rescue 7")
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDelete)
+            Assert.Equal({"Engine 1"}, f.TblApparatusDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Engine 1'", customer))
             Assert.Equal(0L, Count("SELECT COUNT(*) FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Rescue 7'", customer))
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND DeletedRecord = 'Deleted Apparatus Rescue 7' AND DeletedBy = 'tester'", customer))
             f.Close()
@@ -118,10 +130,28 @@ Public Class ApparatusTests
     End Sub
 
     <Fact>
+    Public Sub AddTheFirstApparatusOfADepartment()
+        Dim customer = NewDepartment()
+        Using watcher As New DialogWatcher()
+            Dim f = Forms.frmApparatus
+            f.Show()
+            Pump(800)
+            ClickOn(f.PicAdd)
+            f.ApparatusNameTextBox.Text = "Engine 1"
+            ClickOn(f.PicSave)
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM Apparatus WHERE Customers_CustomerID = @p0 AND ApparatusName = 'Engine 1'", customer))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusList WHERE Customers_CustomerID = @p0 AND Apparatus = ''", customer))
+            f.Close()
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RecordApparatusMaintenance()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
         Dim apparatusId = CInt(Db.Scalar("SELECT ApparatusID FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
+        Db.Exec("INSERT INTO ApparatusMaint (Customers_CustomerID, Apparatus_ApparatusID, MaintItem, Comments, ScheduledDate) VALUES (@p0, @p1, 'Tire rotation', 'Done', '2024-01-01')", customer, apparatusId)
         Db.Exec("INSERT INTO MaintenanceList (Customers_CustomerID, MaintenanceItem) VALUES (@p0, 'Oil change')", customer)
         Using watcher As New DialogWatcher()
             Dim f = Forms.frmApparatus
@@ -135,24 +165,27 @@ Public Class ApparatusTests
             m.Work_Completed_ByComboBox.Text = "County shop"
             m.OdometerTextBox.Text = "12345"
             m.CostNumericUpDown.Value = 89.5D
-            PullInto(m.ApparatusMaintBindingSource, m)
             ClickOn(m.PicSaveInventory)
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusMaint WHERE Customers_CustomerID = @p0 AND Apparatus_ApparatusID = @p1 AND MaintItem = 'Oil change' AND Cost = 89.5 AND Odometer = '12345'", customer, apparatusId))
-            Assert.Equal(1, f.TblApparatusMaintDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0 AND MaintItem = 'Tire rotation' AND Comments = 'Done'", apparatusId))
+            Assert.Equal(2, f.TblApparatusMaintDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
 
             'edit the entry: double-click its row
-            f.TblApparatusMaintDataGridView.CurrentCell = f.TblApparatusMaintDataGridView.Rows(0).Cells(1)
-            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TblApparatusMaintDataGridView, {New DataGridViewCellEventArgs(1, 0)})
+            ClickRow(f.TblApparatusMaintDataGridView, "Oil change")
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TblApparatusMaintDataGridView, {New DataGridViewCellEventArgs(1, f.TblApparatusMaintDataGridView.CurrentRow.Index)})
             Pump(300)
             m = Forms.frmEditApparatusMaintenance
             Assert.Equal("Oil change", m.MaintItemComboBox.Text)
-            Type(m.CommentsComboBox, "Filter replaced too")
+            m.CommentsComboBox.Text = "Filter replaced too"
             ClickOn(m.PicSaveInventory)
-            Assert.Equal("Filter replaced too", Db.Scalar("SELECT Comments FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0", apparatusId))
+            Assert.Equal("Filter replaced too", Db.Scalar("SELECT Comments FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0 AND MaintItem = 'Oil change'", apparatusId))
+            Assert.Equal("Done", Db.Scalar("SELECT Comments FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0 AND MaintItem = 'Tire rotation'", apparatusId))
 
+            ClickRow(f.TblApparatusMaintDataGridView, "Oil change")
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDeleteMaintenance)
-            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0", apparatusId))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0 AND MaintItem = 'Oil change'", apparatusId))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM ApparatusMaint WHERE Apparatus_ApparatusID = @p0", apparatusId))
             f.Close()
             Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
         End Using
@@ -163,6 +196,7 @@ Public Class ApparatusTests
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ApparatusList (Customers_CustomerID, Apparatus) VALUES (@p0, 'Engine 1')", customer)
         Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '101', 'Smith', 'Ann', 'Active')", customer)
+        Db.Exec("INSERT INTO FuelUsage (Customers_CustomerID, Vehicle, Gallons, FuelType, Odometer, Cost, Notes, FuelDate) VALUES (@p0, 'Engine 1', 10, 'Gas', '9000', 0, 'Earlier', '2024-01-01')", customer)
         Using watcher As New DialogWatcher()
             Dim f = Forms.frmFuelLogs
             f.Show()
@@ -175,17 +209,21 @@ Public Class ApparatusTests
             f.txtMember.Text = "101  Smith, Ann    "
             f.GallonsUsed.Value = 40
             f.Odometer.Value = 12000
-            PullInto(f.FuelUsageBindingSource, f)
             ClickOn(f.PicSave)
             Assert.Equal(40D, CDec(Db.Scalar("SELECT Gallons FROM FuelUsage WHERE Customers_CustomerID = @p0 AND Vehicle = 'Engine 1' AND FuelType = 'Diesel' AND FuelDate = CURDATE()", customer)))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM FuelUsage WHERE Customers_CustomerID = @p0 AND FuelType = 'Gas' AND Gallons = 10 AND Notes = 'Earlier'", customer))
 
-            Type(f.txtNotes, "Topped off")
+            ClickRow(f.FuelDataGridView, "Diesel")
+            f.txtNotes.Text = "Topped off"
             ClickOn(f.PicSave)
-            Assert.Equal("Topped off", Db.Scalar("SELECT Notes FROM FuelUsage WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal("Topped off", Db.Scalar("SELECT Notes FROM FuelUsage WHERE Customers_CustomerID = @p0 AND FuelType = 'Diesel'", customer))
+            Assert.Equal("Earlier", Db.Scalar("SELECT Notes FROM FuelUsage WHERE Customers_CustomerID = @p0 AND FuelType = 'Gas'", customer))
 
+            ClickRow(f.FuelDataGridView, "Diesel")
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDelete)
-            Assert.Equal(0L, Count("SELECT COUNT(*) FROM FuelUsage WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM FuelUsage WHERE Customers_CustomerID = @p0 AND FuelType = 'Diesel'", customer))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM FuelUsage WHERE Customers_CustomerID = @p0", customer))
             f.Close()
             Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
         End Using
@@ -195,6 +233,7 @@ Public Class ApparatusTests
     Public Sub AddEditAndDeleteWaterLogEntriesFromTheFuelLog()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ApparatusList (Customers_CustomerID, Apparatus) VALUES (@p0, 'Tanker 3')", customer)
+        Db.Exec("INSERT INTO WaterUsage (Customers_CustomerID, Vehicle, Gallons, Notes, DateUsed) VALUES (@p0, 'Tanker 3', 1000, 'Drill', '2024-01-01')", customer)
         Using watcher As New DialogWatcher()
             Dim fuel = Forms.frmFuelLogs
             fuel.Show()
@@ -208,9 +247,9 @@ Public Class ApparatusTests
                                    ClickOn(f.PicAdd)
                                    f.txtVehicle.Text = "Tanker 3"
                                    f.GallonsUsed.Value = 2500
-                                   PullInto(f.WaterUsageBindingSource, f)
                                    ClickOn(f.PicSave)
-                                   Type(f.txtNotes, "Brush fire")
+                                   ClickRow(f.WaterDataGridView, "2500.00")
+                                   f.txtNotes.Text = "Brush fire"
                                    ClickOn(f.PicSave)
                                    f.DialogResult = DialogResult.OK
                                End Sub
@@ -218,13 +257,16 @@ Public Class ApparatusTests
             ClickOn(fuel.PicWater)
             t.Dispose()
             Assert.Equal("Brush fire", Db.Scalar("SELECT Notes FROM WaterUsage WHERE Customers_CustomerID = @p0 AND Vehicle = 'Tanker 3' AND Gallons = 2500", customer))
+            Assert.Equal("Drill", Db.Scalar("SELECT Notes FROM WaterUsage WHERE Customers_CustomerID = @p0 AND Gallons = 1000", customer))
 
             f = Forms.frmWaterLogs
             f.Show()
             Pump(300)
+            ClickRow(f.WaterDataGridView, "Brush fire")
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDelete)
-            Assert.Equal(0L, Count("SELECT COUNT(*) FROM WaterUsage WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM WaterUsage WHERE Customers_CustomerID = @p0 AND Gallons = 2500", customer))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM WaterUsage WHERE Customers_CustomerID = @p0", customer))
             f.Close()
             fuel.Close()
             Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
@@ -242,6 +284,7 @@ Public Class ApparatusTests
         Db.Exec("INSERT INTO Inventory (Customers_CustomerID, InventoryItem, InventoryNumber, PersonalInventory, MemberInformation_MemberID) VALUES (@p0, 'Turnout coat', 'P-9', 1, @p1)", customer, memberId)
         Dim spreader = CInt(Db.Scalar("SELECT EquipmentID FROM Inventory WHERE InventoryItem = 'Hydraulic spreader' AND Customers_CustomerID = @p0", customer))
         Dim coat = CInt(Db.Scalar("SELECT EquipmentID FROM Inventory WHERE InventoryItem = 'Turnout coat' AND Customers_CustomerID = @p0", customer))
+        Db.Exec("INSERT INTO EquipmentMaint (Customers_CustomerID, Inventory_EquipmentID, MaintItem, Comments, CompletedDate) VALUES (@p0, @p1, 'Pressure test', 'Passed', '2024-01-01')", customer, spreader)
         Using watcher As New DialogWatcher()
             Dim f = Forms.frmMaintenance
             f.Show()
@@ -257,9 +300,9 @@ Public Class ApparatusTests
             m.Maint_ItemComboBox.Text = "Annual service"
             m.Work_Completed_ByComboBox.Text = "Vendor"
             m.CostNumericUpDown.Value = 150
-            PullInto(m.EquipmentMaintBindingSource, m)
             ClickOn(m.PicSave)
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM EquipmentMaint WHERE Customers_CustomerID = @p0 AND Inventory_EquipmentID = @p1 AND MaintItem = 'Annual service' AND Cost = 150 AND CompletedDate = CURDATE()", customer, spreader))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM EquipmentMaint WHERE Inventory_EquipmentID = @p0 AND MaintItem = 'Pressure test' AND Comments = 'Passed' AND CompletedDate = '2024-01-01'", spreader))
 
             'a member's inventory item
             f.MemberInventoryCheckBox.Checked = True
@@ -269,17 +312,16 @@ Public Class ApparatusTests
             Pump(300)
             m = Forms.frmEditEquipmentMaintenance
             m.Maint_ItemComboBox.Text = "Cleaned"
-            PullInto(m.EquipmentMaintBindingSource, m)
             ClickOn(m.PicSave)
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM EquipmentMaint WHERE Inventory_EquipmentID = @p0 AND MaintItem = 'Cleaned'", coat))
 
             'edit the coat's entry from the log grid
-            f.TblEquipmentMaintLogDataGridView.CurrentCell = f.TblEquipmentMaintLogDataGridView.Rows(0).Cells(1)
-            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TblEquipmentMaintLogDataGridView, {New DataGridViewCellEventArgs(1, 0)})
+            ClickRow(f.TblEquipmentMaintLogDataGridView, "Cleaned")
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.TblEquipmentMaintLogDataGridView, {New DataGridViewCellEventArgs(1, f.TblEquipmentMaintLogDataGridView.CurrentRow.Index)})
             Pump(300)
             m = Forms.frmEditEquipmentMaintenance
             Assert.Equal("Cleaned", m.Maint_ItemComboBox.Text)
-            Type(m.CommentsComboBox, "Washed per NFPA 1851")
+            m.CommentsComboBox.Text = "Washed per NFPA 1851"
             ClickOn(m.PicSave)
             Assert.Equal("Washed per NFPA 1851", Db.Scalar("SELECT Comments FROM EquipmentMaint WHERE Inventory_EquipmentID = @p0", coat))
 
@@ -298,7 +340,9 @@ Public Class ApparatusTests
     Public Sub EditTheMaintenanceLookupLists()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Engine 1', '2020-01-01')", customer)
-        Db.Exec("INSERT INTO CommentsList (Customers_CustomerID, Comments) VALUES (@p0, 'Old comment')", customer)
+        Db.Exec("INSERT INTO MaintenanceList (Customers_CustomerID, MaintenanceItem) VALUES (@p0, 'Old MaintenanceItem')", customer)
+        Db.Exec("INSERT INTO WorkCompletedByList (Customers_CustomerID, WorkCompletedBy) VALUES (@p0, 'Old WorkCompletedBy')", customer)
+        Db.Exec("INSERT INTO CommentsList (Customers_CustomerID, Comments) VALUES (@p0, 'Old Comments')", customer)
         Using watcher As New DialogWatcher()
             Dim f = Forms.frmApparatus
             f.Show()
@@ -319,17 +363,15 @@ Public Class ApparatusTests
                                        If list Is Nothing Then Return
                                        t.Stop()
                                        ClickOn(CType(list.Controls.Find("PicAdd", True)(0), Control))
-                                       Dim grid = list.Controls.OfType(Of DataGridView).First()
-                                       Dim bs = CType(grid.DataSource, BindingSource)
-                                       CType(bs.Current, DataRowView)(c.Column) = "New " & c.Column
-                                       PullInto(bs, list)
-                                       CType(bs.Current, DataRowView).Row(c.Column) = "New " & c.Column
+                                       TypeInCell(list.Controls.OfType(Of DataGridView).First(), "New " & c.Column)
+                                       ClickOn(CType(list.Controls.Find("PicSave", True)(0), Control))
                                        list.DialogResult = DialogResult.OK
                                    End Sub
                 t.Start()
                 ClickOn(c.Pencil)
                 t.Dispose()
                 Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & c.Table & " WHERE Customers_CustomerID = @p0 AND " & c.Column & " = @p1", customer, "New " & c.Column))
+                Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & c.Table & " WHERE Customers_CustomerID = @p0 AND " & c.Column & " = @p1", customer, "Old " & c.Column))
                 Assert.Contains("New " & c.Column, c.Box.Items.Cast(Of String))
             Next
 
@@ -339,9 +381,7 @@ Public Class ApparatusTests
                                    Dim list = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "frmCommentsList" AndAlso x.Visible)
                                    If list Is Nothing Then Return
                                    d.Stop()
-                                   Dim grid = list.Controls.OfType(Of DataGridView).First()
-                                   Dim bs = CType(grid.DataSource, BindingSource)
-                                   bs.Position = bs.Find("Comments", "Old comment")
+                                   ClickRow(list.Controls.OfType(Of DataGridView).First(), "Old Comments")
                                    watcher.Answer = DialogResult.Yes
                                    ClickOn(CType(list.Controls.Find("PicDelete", True)(0), Control))
                                    ClickOn(CType(list.Controls.Find("PicSave", True)(0), Control))
@@ -350,7 +390,8 @@ Public Class ApparatusTests
             d.Start()
             ClickOn(m.PicEditCommentsList)
             d.Dispose()
-            Assert.Equal(0L, Count("SELECT COUNT(*) FROM CommentsList WHERE Customers_CustomerID = @p0 AND Comments = 'Old comment'", customer))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM CommentsList WHERE Customers_CustomerID = @p0 AND Comments = 'Old Comments'", customer))
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM CommentsList WHERE Customers_CustomerID = @p0", customer))
             m.Close()
             f.Close()
             Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))

@@ -46,51 +46,6 @@ Public Class InventoryTests
         End While
     End Sub
 
-    'What a user's leaving the field does: the typed value goes into the bound row.
-    Private Shared Sub Type(c As Control, value As String)
-        c.Text = value
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
-    End Sub
-
-
-    'What .NET does and Mono doesn't, for code that adds a row and fills its boxes in one step before it saves:
-    'AddNew makes the new row current, and EndEdit pulls the bound boxes' text into the row. Here a row becomes
-    'current as it is added, and each box bound to the source writes its value as it changes.
-    Private Shared Sub AsOnDotNet(bs As BindingSource, root As Control)
-        AddHandler bs.ListChanged, Sub(sender, e)
-                                       If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then bs.Position = e.NewIndex
-                                   End Sub
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is bs Then b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
-            Next
-            AsOnDotNet(bs, c)
-        Next
-    End Sub
-
-    'What .NET's Rows.Remove does on a bound grid and Mono's doesn't: the row's data row is deleted with it
-    '(quietly, as the grid has already let go of the row, then the grid and its source are set afresh). Only
-    'while the given job runs.
-    Private Shared Sub RemovingDeletes(grid As DataGridView, bs As BindingSource, job As Action)
-        Dim handler As DataGridViewRowsRemovedEventHandler =
-            Sub(sender, e)
-                If e.RowCount = 1 AndAlso bs.Count = grid.Rows.Count + 1 Then
-                    bs.RaiseListChangedEvents = False
-                    CType(bs(e.RowIndex), DataRowView).Row.Delete()
-                    bs.RaiseListChangedEvents = True
-                    bs.ResetBindings(False)
-                End If
-            End Sub
-        AddHandler grid.RowsRemoved, handler
-        Try
-            job()
-        Finally
-            RemoveHandler grid.RowsRemoved, handler
-        End Try
-    End Sub
-
     'Answers the program's InputBoxes (a plain Form with a TextBox and OK) in turn, and runs an action on a
     'modal form of the program once it shows.
     Private Class Answers
@@ -193,55 +148,67 @@ Public Class InventoryTests
         Return f
     End Function
 
-    Private Shared Sub SelectRow(grid As DataGridView, column As Integer, value As String)
-        Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(column).Value) = value)
-        grid.CurrentCell = row.Cells(column)
-        'Mono raises SelectionChanged before the grid's source moves to the row; the row is selected again once it
-        'has, so that handlers reading the bound boxes see it, as after a click on .NET.
-        Application.DoEvents()
-        grid.ClearSelection()
-        row.Selected = True
-        Application.DoEvents()
+    'A click on the row that shows the value in the column bound to the given field.
+    Private Shared Sub SelectRow(grid As DataGridView, field As String, value As String)
+        Dim column = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = field).Index
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(column).Value) = value).Cells(column)
+        Raise(grid, "OnCellClick", column, grid.CurrentCell.RowIndex)
     End Sub
 
     Private Shared Sub SelectLocation(f As frmEquipmentInventory, name As String)
         'A click on another location first, so that the chosen one raises SelectionChanged and loads its items.
-        Dim column = f.TblEquipmentLocationDataGridView.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "EquipmentLocation").Index
-        SelectRow(f.TblEquipmentLocationDataGridView, column, If(name = "Stock Room", "Engine 1", "Stock Room"))
-        SelectRow(f.TblEquipmentLocationDataGridView, column, name)
+        SelectRow(f.TblEquipmentLocationDataGridView, "EquipmentLocation", If(name = "Stock Room", "Engine 1", "Stock Room"))
+        SelectRow(f.TblEquipmentLocationDataGridView, "EquipmentLocation", name)
     End Sub
 
     Private Shared Sub SelectItem(grid As DataGridView, barcode As String)
-        Dim column = grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "InventoryNumber").Index
-        SelectRow(grid, column, barcode)
+        SelectRow(grid, "InventoryNumber", barcode)
     End Sub
 
 
     <Fact>
-    Public Sub AddLocationsAndCompartments()
+    Public Sub AddRenameAndDeleteLocationsAndAddCompartments()
         Dim customer = NewDepartment()
-        Using watcher As New DialogWatcher(), input As New Answers("Rescue 5")
+        Db.Exec("INSERT INTO CompartmentList (Customers_CustomerID, Compartment) VALUES (@p0, 'Cab')", customer)
+        Using watcher As New DialogWatcher(), input As New Answers("Rescue 5", "Rescue 6")
             Dim f = OpenInventory()
-            AsOnDotNet(f.EquipmentLocationsBindingSource, f)
             ClickOn(f.PicAddLocation)
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation = 'Rescue 5'", customer)))
+            Assert.Equal(4L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation IN ('Stock Room', 'Engine 1', 'Engine 2', 'Rescue 5')", customer)))
+
+            'rename: a double-click on the location
+            SelectLocation(f, "Rescue 5")
+            Raise(f.TblEquipmentLocationDataGridView, "OnCellDoubleClick", 0, f.TblEquipmentLocationDataGridView.CurrentRow.Index)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation = 'Rescue 6'", customer)))
+            Assert.Equal(4L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation IN ('Stock Room', 'Engine 1', 'Engine 2', 'Rescue 6')", customer)))
+
+            SelectLocation(f, "Rescue 6")
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDeleteLocation)
+            Assert.Equal(3L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0 AND EquipmentLocation IN ('Stock Room', 'Engine 1', 'Engine 2')", customer)))
+            Assert.Equal(3L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentLocations WHERE Customers_CustomerID = @p0", customer)))
             f.Close()
 
             Dim c = Data_Demon.My.MyProject.Forms.frmCompartmentList
             c.Show()
             Application.DoEvents()
-            AsOnDotNet(c.CompartmentListBindingSource, c)
             ClickOn(c.PicAdd)
-            c.TblCompartmentListDataGridView.Rows(c.CompartmentListBindingSource.Position).Cells(c.CompartmentDataGridViewTextBoxColumn.Index).Value = "Driver Side 1"
+            Dim grid = c.TblCompartmentListDataGridView
+            grid.CurrentCell = grid.CurrentRow.Cells(c.CompartmentDataGridViewTextBoxColumn.Index)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "Driver Side 1"
             ClickOn(c.PicSave)
             c.Close()
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM CompartmentList WHERE Customers_CustomerID = @p0 AND Compartment = 'Driver Side 1'", customer)))
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM CompartmentList WHERE Customers_CustomerID = @p0 AND Compartment = 'Cab'", customer)))
+            Assert.Empty(watcher.Seen.Where(Function(x) x.Contains("Error")))
         End Using
     End Sub
 
     <Fact>
     Public Sub AddEditMoveAndDeleteAnItem()
         Dim customer = NewDepartment()
+        AddItem(customer, "Engine 1", "BC099", "Hose", serial:="SN099", compartment:="Rear")
         Using watcher As New DialogWatcher(), input As New Answers()
             Dim f = OpenInventory()
             SelectLocation(f, "Engine 1")
@@ -255,6 +222,7 @@ Public Class InventoryTests
             ClickOn(edit.PicSaveInventory)
             Assert.Equal(Location(customer, "Engine 1").ToString, ItemField(customer, "BC100", "EquipmentLocation_LocationID"))
             Assert.Equal("Cab", ItemField(customer, "BC100", "Compartment"))
+            Assert.Equal("Hose SN099 Rear", Db.Scalar("SELECT CONCAT_WS(' ', InventoryItem, SerialNumber, Compartment) FROM Inventory WHERE Customers_CustomerID = @p0 AND InventoryNumber = 'BC099'", customer))
 
             input.WhenShown("frmEditInventory", Sub(d)
                                                     CType(d, frmEditInventory).ManufactureComboBox.Text = "Fiskars"
@@ -263,6 +231,7 @@ Public Class InventoryTests
             SelectItem(f.TblInventoryDataGridView, "BC100")
             Raise(f.TblInventoryDataGridView, "OnCellDoubleClick", 1, f.TblInventoryDataGridView.CurrentRow.Index)
             Assert.Equal("Fiskars", ItemField(customer, "BC100", "Manufacturer"))
+            Assert.Equal("", ItemField(customer, "BC099", "Manufacturer").ToString)
 
             SelectItem(f.TblInventoryDataGridView, "BC100")
             ClickOn(f.PicMoveInventory)
@@ -273,9 +242,12 @@ Public Class InventoryTests
             SelectLocation(f, "Engine 2")
             SelectItem(f.TblInventoryDataGridView, "BC100")
             watcher.Answer = DialogResult.Yes
-            RemovingDeletes(f.TblInventoryDataGridView, f.InventoryBindingSource, Sub() ClickOn(f.PicDeleteInventory))
-            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0", customer)))
+            ClickOn(f.PicDeleteInventory)
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0 AND InventoryNumber = 'BC100'", customer)))
+            Assert.Empty(f.TblInventoryDataGridView.Rows)
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0", customer)))
             f.Close()
+            Assert.Empty(watcher.Seen.Where(Function(x) x.Contains("Error")))
         End Using
     End Sub
 
@@ -412,6 +384,8 @@ Public Class InventoryTests
     <Fact>
     Public Sub SetUpATemplateAndRecordAnInspection()
         Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO EquipmentInspectionList (Customers_CustomerID, EquipmentDescription, EquipmentType, Template) VALUES (@p0, 'Engine 2', 'Apparatus', 'Engine Weekly')", customer)
+        Db.Exec("INSERT INTO EquipmentInspectionTemplateList (Customers_CustomerID, Template, InspectionItem) VALUES (@p0, 'Engine Weekly', 'Horn')", customer)
         Using watcher As New DialogWatcher(), input As New Answers()
             Dim setup = Data_Demon.My.MyProject.Forms.frmEquipmentTemplateSetup
             setup.Show()
@@ -419,27 +393,43 @@ Public Class InventoryTests
             setup.SelectGroupComboBox.SelectedItem = "Apparatus"
             input.WhenShown("frmEditEquipmentInspections", Sub(d)
                                                                Dim i = CType(d, frmEditEquipmentInspections)
-                                                               Type(i.EquipmentDescriptionTextBox, "Engine 1")
-                                                               Type(i.TemplateTextBox, "Engine Daily")
-                                                               PullInto(i.EquipmentInspectionListBindingSource, i)
+                                                               i.EquipmentDescriptionTextBox.Text = "Engine 1"
+                                                               i.TemplateTextBox.Text = "Engine Daily"
                                                                ClickOn(i.PicSave)
                                                            End Sub)
             ClickOn(setup.PicAddLocation)
-            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentInspectionList WHERE Customers_CustomerID = @p0 AND EquipmentType = 'Apparatus' AND Template = 'Engine Daily'", customer)))
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentInspectionList WHERE Customers_CustomerID = @p0 AND EquipmentType = 'Apparatus' AND Template = 'Engine Daily' AND EquipmentDescription = 'Engine 1'", customer)))
+            Assert.Equal("Engine 2", Db.Scalar("SELECT EquipmentDescription FROM EquipmentInspectionList WHERE Customers_CustomerID = @p0 AND Template = 'Engine Weekly'", customer))
 
-            setup.EquipmentInspectionListDataGridView.CurrentCell = setup.EquipmentInspectionListDataGridView.Rows(0).Cells(1)
-            Raise(setup.EquipmentInspectionListDataGridView, "OnCellClick", 1, 0)
+            SelectRow(setup.EquipmentInspectionListDataGridView, "Template", "Engine Daily")
             input.WhenShown("frmEditInspectionList", Sub(d)
                                                          Dim l = CType(d, frmEditInspectionList)
-                                                         PullInto(l.EquipmentInspectionTemplateListBindingSource, l)
-                                                         AsOnDotNet(l.EquipmentInspectionTemplateListBindingSource, l)
-                                                         Type(l.InspectionItemTextBox, "Lights")
+                                                         l.InspectionItemTextBox.Text = "Lights"
                                                          ClickOn(l.PicAdd)
-                                                         Type(l.InspectionItemTextBox, "Tires")
+                                                         l.InspectionItemTextBox.Text = "Tires"
                                                          ClickOn(l.PicSave)
                                                      End Sub)
             ClickOn(setup.PicAddListItem)
             Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentInspectionTemplateList WHERE Customers_CustomerID = @p0 AND Template = 'Engine Daily'", customer)))
+
+            'the other template: edited, then its item and itself deleted
+            SelectRow(setup.EquipmentInspectionListDataGridView, "Template", "Engine Weekly")
+            input.WhenShown("frmEditEquipmentInspections", Sub(d)
+                                                               CType(d, frmEditEquipmentInspections).EquipmentDescriptionTextBox.Text = "Engine 3"
+                                                               ClickOn(CType(d, frmEditEquipmentInspections).PicSave)
+                                                           End Sub)
+            Raise(setup.EquipmentInspectionListDataGridView, "OnCellDoubleClick", setup.EquipmentInspectionListDataGridView.CurrentCell.ColumnIndex, setup.EquipmentInspectionListDataGridView.CurrentRow.Index)
+            Assert.Equal("Engine 3", Db.Scalar("SELECT EquipmentDescription FROM EquipmentInspectionList WHERE Customers_CustomerID = @p0 AND Template = 'Engine Weekly'", customer))
+            Assert.Equal("Engine 1", Db.Scalar("SELECT EquipmentDescription FROM EquipmentInspectionList WHERE Customers_CustomerID = @p0 AND Template = 'Engine Daily'", customer))
+            SelectRow(setup.EquipmentInspectionListDataGridView, "Template", "Engine Weekly")
+            SelectRow(setup.EquipmentInspectionTemplateListDataGridView, "InspectionItem", "Horn")
+            watcher.Answer = DialogResult.Yes
+            ClickOn(setup.PicDeleteListItem)
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentInspectionTemplateList WHERE Customers_CustomerID = @p0 AND InspectionItem = 'Horn'", customer)))
+            SelectRow(setup.EquipmentInspectionListDataGridView, "Template", "Engine Weekly")
+            ClickOn(setup.PicDeleteLocation)
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentInspectionList WHERE Customers_CustomerID = @p0 AND Template = 'Engine Weekly'", customer)))
+            Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM EquipmentInspectionTemplateList WHERE Customers_CustomerID = @p0", customer)))
             setup.Close()
 
             Dim f = Data_Demon.My.MyProject.Forms.frmEquipmentChecklist

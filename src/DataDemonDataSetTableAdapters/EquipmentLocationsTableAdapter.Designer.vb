@@ -156,8 +156,9 @@ Namespace DataDemonDataSetTableAdapters
             Me._adapter.InsertCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `EquipmentLocations` (`Customers_CustomerID`, `EquipmentLocation`, `"& _ 
-                "FireStation`) VALUES (@p1, @p2, @p3)"
+                "FireStation`) VALUES (@p1, @p2, @p3);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT EquipmentLocationsID FROM EquipmentLocations WHERE (EquipmentLocationsID = LAST_INSERT_ID())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@p1"
             param.DbType = Global.System.Data.DbType.Int32
