@@ -287,6 +287,7 @@ Public Class InventoryTests
     <Fact>
     Public Sub KeepTheStockRoomFromTheMembersForm()
         Dim customer = NewDepartment()
+        AddItem(customer, "Stock Room", "BC299", "Boots")
         Using watcher As New DialogWatcher(), input As New Answers()
             Dim members = Data_Demon.My.MyProject.Forms.frmMembers
             members.Show()
@@ -303,6 +304,7 @@ Public Class InventoryTests
             edit.Inventory_NumberTextBox.Text = "BC300"
             ClickOn(edit.PicSaveInventory)
             Assert.Equal(Location(customer, "Stock Room").ToString, ItemField(customer, "BC300", "EquipmentLocation_LocationID"))
+            Assert.Equal("Boots", ItemField(customer, "BC299", "InventoryItem"))
 
             'Issued from the stock room to the member shown on the members form, then returned by the members form.
             SelectItem(stock.TblInventoryDataGridView, "BC300")
@@ -316,6 +318,7 @@ Public Class InventoryTests
             ClickOn(members.PicMoveInventory)
             Assert.Equal(Location(customer, "Stock Room").ToString, ItemField(customer, "BC300", "EquipmentLocation_LocationID"))
             Assert.Equal(0UL, CULng(ItemField(customer, "BC300", "PersonalInventory")))
+            Assert.Equal(Location(customer, "Stock Room").ToString, ItemField(customer, "BC299", "EquipmentLocation_LocationID"))
             members.Close()
         End Using
     End Sub
