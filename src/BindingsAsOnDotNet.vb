@@ -7,11 +7,17 @@ Imports System.ComponentModel
 ''' take nothing from the bound controls), but not while it shows its row's value (Mono's would write it back);
 ''' formatting is on as the designer asks (Mono's Binding constructor drops it, and a value a control can't show then
 ''' stops the other bindings); a row that AddNew adds becomes current (Mono's stays on the row shown before when a
-''' grid shares the source); a DBNull shows as .NET shows it (a check box unchecked, other values left as they are).
+''' grid shares the source); a DBNull shows as .NET shows it (a check box unchecked, other values left as they are);
+''' a value typed into a grid cell reaches its row as it is typed (.NET's Validate ends the grid's edit, Mono's does
+''' nothing).
 ''' </summary>
 Module BindingsAsOnDotNet
     Public Sub Join(root As Control)
         For Each c As Control In root.Controls
+            If TypeOf c Is DataGridView Then
+                RemoveHandler CType(c, DataGridView).EditingControlShowing, AddressOf CommitTyping
+                AddHandler CType(c, DataGridView).EditingControlShowing, AddressOf CommitTyping
+            End If
             For Each b As Binding In c.DataBindings
                 Dim handle = c.Handle
                 b.FormattingEnabled = True
@@ -46,5 +52,22 @@ Module BindingsAsOnDotNet
 
     Private Sub Shown(sender As Object, e As BindingCompleteEventArgs)
         If e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then e.Binding.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+    End Sub
+
+    Private Sub CommitTyping(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
+        RemoveHandler e.Control.TextChanged, AddressOf CommitCell
+        AddHandler e.Control.TextChanged, AddressOf CommitCell
+    End Sub
+
+    'A value not yet whole (half a date) waits for the next key, as .NET's waits for the cell's leaving.
+    Private Sub CommitCell(sender As Object, e As EventArgs)
+        Dim grid = CType(sender, IDataGridViewEditingControl).EditingControlDataGridView
+        If grid Is Nothing OrElse Not grid.IsCurrentCellInEditMode Then Exit Sub
+        Try
+            grid.CurrentCell.ParseFormattedValue(grid.CurrentCell.EditedFormattedValue, grid.CurrentCell.InheritedStyle, Nothing, Nothing)
+        Catch
+            Exit Sub
+        End Try
+        grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
     End Sub
 End Module
