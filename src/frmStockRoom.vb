@@ -115,11 +115,11 @@ Public Class frmStockRoom
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicDeleteInventory.Click
         Try
-            ' Removing grid rows deletes them from the bound Inventory table. UpdateAll then sends
+            ' Deleting the rows' bound items deletes them from the Inventory table. UpdateAll then sends
             ' those deletes, with any other pending edits, to the database.
             If MessageBox.Show("Would you like to delete selected item(s) ?", "DELETE INVENTORY", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 For Each row As DataGridViewRow In TblInventoryDataGridView.SelectedRows
-                    TblInventoryDataGridView.Rows.Remove(row)
+                    CType(row.DataBoundItem, DataRowView).Delete()
                 Next
                 ' Validate and EndEdit commit an edit still open in a bound control, so UpdateAll
                 ' sees it.

@@ -288,6 +288,7 @@ Public Class InventoryTests
     Public Sub KeepTheStockRoomFromTheMembersForm()
         Dim customer = NewDepartment()
         AddItem(customer, "Stock Room", "BC299", "Boots")
+        AddItem(customer, "Stock Room", "BC298", "Socks")
         Using watcher As New DialogWatcher(), input As New Answers()
             Dim members = Data_Demon.My.MyProject.Forms.frmMembers
             members.Show()
@@ -311,6 +312,9 @@ Public Class InventoryTests
             watcher.Answer = DialogResult.Yes
             ClickOn(stock.PicMoveInventory)
             Assert.Equal(Member(customer).ToString, ItemField(customer, "BC300", "MemberInformation_MemberID"))
+            SelectItem(stock.TblInventoryDataGridView, "BC298")
+            ClickOn(stock.PicDeleteInventory)
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0 AND InventoryNumber = 'BC298'", customer)))
             stock.Close()
             Pump(300)
 
