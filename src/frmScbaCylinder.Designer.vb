@@ -600,8 +600,8 @@ Partial Class frmScbaCylinder
         '
         'ScbaCylinderMaintBindingSource
         '
-        Me.ScbaCylinderMaintBindingSource.DataMember = "fk_ScbaCylinderInventory_ScbaCylinderID"
         Me.ScbaCylinderMaintBindingSource.DataSource = Me.ScbaCylinderInventoryBindingSource
+        Me.ScbaCylinderMaintBindingSource.DataMember = "fk_ScbaCylinderInventory_ScbaCylinderID"
         '
         'AttachmentsContextMenuStrip
         '

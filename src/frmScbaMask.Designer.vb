@@ -601,8 +601,8 @@ Partial Class frmScbaMask
         '
         'ScbaMaskMaintBindingSource
         '
-        Me.ScbaMaskMaintBindingSource.DataMember = "fk_ScbaMaskInventory_ScbaMaskID"
         Me.ScbaMaskMaintBindingSource.DataSource = Me.ScbaMaskInventoryBindingSource
+        Me.ScbaMaskMaintBindingSource.DataMember = "fk_ScbaMaskInventory_ScbaMaskID"
         '
         'ID_NumberTextBox
         '

@@ -35,10 +35,8 @@ Public Class ScbaTests
     End Sub
 
     'A new row as Add starts it, with the values typed in.
-    Private Shared Sub AddItem(add As Control, bs As BindingSource, values As Dictionary(Of Control, Object))
-        ShowNullsAsDotNetDoes(add.FindForm())
+    Private Shared Sub AddItem(add As Control, values As Dictionary(Of Control, Object))
         ClickOn(add)
-        bs.MoveLast()
         For Each v In values
             Type(v.Key, v.Value)
         Next
@@ -59,55 +57,57 @@ Public Class ScbaTests
         Assert.NotNull(editor)
         Type(editor.Controls.Find("Maint_ItemComboBox", True)(0), item)
         Type(editor.Controls.Find("Work_Completed_ByComboBox", True)(0), by)
-        Dim costBox = CType(editor.Controls.Find("CostNumericUpDown", True)(0), NumericUpDown)
-        costBox.Value = cost
-        costBox.Text = cost.ToString("0.00")
-        For Each b As Binding In costBox.DataBindings
-            b.WriteValue()
-        Next
-        Dim bs = CType(editor.GetType().GetProperty(editor.GetType().Name.Replace("frmEdit", "").Replace("enance", "") & "BindingSource", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(editor), BindingSource)
-        PullInto(bs, editor)
+        Type(editor.Controls.Find("CostNumericUpDown", True)(0), cost.ToString("0.00"))
         ClickOn(editor.Controls.Find("PicSave", True)(0))
         DialogWatcher.PumpUntil(Function() editor.IsDisposed OrElse Not editor.Visible, 5)
     End Sub
 
-    'The cylinder and mask forms list maintenance through the inventory's relation (a BindingSource whose DataMember is
-    'the relation and whose DataSource is the inventory BindingSource, set in that order). .NET's lists the shown item's
-    'maintenance rows; Mono's drops the DataMember and lists the inventory rows themselves (the grid shows cylinders, the
-    'log-id box the editor reads shows the cylinder). This gives the grid the shown item's maintenance rows, as .NET does.
-    Private Shared Sub ListsRelatedRowsAsDotNetDoes(grid As DataGridView, bs As BindingSource, relationName As String)
-        grid.DataSource = Nothing
-        Dim item = CType(CType(bs.DataSource, BindingSource).Current, DataRowView).Row
-        Dim relation = item.Table.ChildRelations(relationName)
-        bs.DataSource = New DataView(relation.ChildTable, relation.ChildColumns(0).ColumnName & " = " & CStr(item(relation.ParentColumns(0))), "", DataViewRowState.CurrentRows)
-        grid.DataSource = bs
-    End Sub
-
-    'Add, edit (double-click) and delete a maintenance entry of the item shown.
+    'Add, edit (double-click) and delete a maintenance entry of the item shown, beside the entry it already has.
     Private Shared Sub MaintenanceJob(f As Form, grid As DataGridView, table As String, itemColumn As String, itemId As Object, watcher As DialogWatcher)
+        Dim before = "SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0 AND MaintItem = 'Visual check' AND Cost = 10 AND LogDate = '2023-01-01'"
         Dim add = f.Controls.Find("PicAddMaintenance", True)(0)
         Maintenance(Sub() ClickOn(add), "Flow test", "Shop", 45.5D)
         Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0 AND MaintItem = 'Flow test' AND WorkCompletedBy = 'Shop' AND Cost = 45.5 AND LogDate = CURDATE()", itemId))
-        Assert.Equal(1, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal(1L, Count(before, itemId))
+        Assert.Equal({"Flow test", "Visual check"}, Listed(grid, "MaintItem"))
 
-        Maintenance(Sub() DoubleClickRow(grid, 0), "Hydro test", "Shop", 60D)
+        Maintenance(Sub() DoubleClickRow(grid, RowOf(grid, "Flow test")), "Hydro test", "Shop", 60D)
         Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0 AND MaintItem = 'Hydro test' AND Cost = 60", itemId))
-        Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0", itemId))
+        Assert.Equal(1L, Count(before, itemId))
+        Assert.Equal(2L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0", itemId))
 
         watcher.Answer = DialogResult.Yes
-        grid.CurrentCell = grid.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        Pick(grid, RowOf(grid, "Hydro test"))
         ClickOn(f.Controls.Find("PicDeleteMaintenance", True)(0))
-        Assert.Equal(0L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0", itemId))
+        Assert.Equal(1L, Count(before, itemId))
+        Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0", itemId))
     End Sub
 
-    'A row picked in the list.
-    Private Shared Sub Pick(bs As BindingSource, index As Integer)
-        bs.Position = index
+    'What the grid shows in a column, sorted.
+    Private Shared Function Listed(grid As DataGridView, column As String) As String()
+        Dim c = grid.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.DataPropertyName = column)
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(c.Index).FormattedValue)).OrderBy(Function(x) x).ToArray()
+    End Function
+
+    Private Shared Function RowOf(grid As DataGridView, text As String) As Integer
+        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.FormattedValue) = text)).Index
+    End Function
+
+    'A row picked in the list: a click on it.
+    Private Shared Sub Pick(grid As DataGridView, index As Integer)
+        grid.CurrentCell = grid.Rows(index).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
         Application.DoEvents()
     End Sub
 
     Private Shared Function IdOf(sql As String, customer As Integer) As Integer
         Return CInt(Db.Scalar(sql, customer))
+    End Function
+
+    'The item's id, once it holds one maintenance entry.
+    Private Shared Function WithAnEntry(sql As String, customer As Integer, table As String, itemColumn As String) As Integer
+        Dim id = IdOf(sql, customer)
+        Db.Exec("INSERT INTO " & table & " (Customers_CustomerID, " & itemColumn & ", LogDate, MaintItem, WorkCompletedBy, Cost) VALUES (@p0, @p1, '2023-01-01', 'Visual check', 'Crew', 10)", customer, id)
+        Return id
     End Function
 
     <Fact>
@@ -117,15 +117,15 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromTile(
                 Sub(f)
-                    AddItem(f.PicAdd, f.ScbaPackInventoryBindingSource, New Dictionary(Of Control, Object) From {
+                    AddItem(f.PicAdd, New Dictionary(Of Control, Object) From {
                         {f.ID_NumberTextBox, "7"}, {f.ManufacturerComboBox, "Scott"}, {f.ModelComboBox, "X3"}, {f.Serial_NumberTextBox, "SN-7"},
-                        {f.LoacationComboBox, "ENGINE 1"}, {f.Inservice_DateDateTimePicker, New Date(2021, 5, 1)}, {f.Scheduled_Retire_DateDateTimePicker, New Date(2036, 5, 1)},
-                        {f.Customers_CustomerIDTextBox, customer}})
+                        {f.LoacationComboBox, "ENGINE 1"}, {f.Inservice_DateDateTimePicker, New Date(2021, 5, 1)}, {f.Scheduled_Retire_DateDateTimePicker, New Date(2036, 5, 1)}})
                     ClickOn(f.PicSave)
                     Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaPackInventory WHERE Customers_CustomerID = @p0 AND PackNumber = '7' AND Manufacturer = 'Scott' AND Model = 'X3' AND SerialNumber = 'SN-7' AND Loacation = 'ENGINE 1' AND InserviceDate = '2021-05-01' AND ScheduledRetireDate = '2036-05-01'", customer))
+                    Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaPackInventory WHERE Customers_CustomerID = @p0 AND PackNumber = '1' AND Manufacturer = 'MSA' AND SerialNumber IS NULL AND InserviceDate = '2020-01-01' AND ScheduledRetireDate = '2035-01-01'", customer))
 
                     'edit and delete the pack that was there
-                    Pick(f.ScbaPackInventoryBindingSource, 0)
+                    Pick(f.TblScbaPackInventoryDataGridView, 0)
                     Type(f.Serial_NumberTextBox, "SN-1")
                     ClickOn(f.PicSave)
                     Assert.Equal("SN-1", Db.Scalar("SELECT SerialNumber FROM ScbaPackInventory WHERE Customers_CustomerID = @p0 AND PackNumber = '1'", customer))
@@ -142,7 +142,7 @@ Public Class ScbaTests
     Public Sub RecordAPacksMaintenance()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ScbaPackInventory (Customers_CustomerID, PackNumber, InserviceDate, ScheduledRetireDate) VALUES (@p0, '1', '2020-01-01', '2035-01-01')", customer)
-        Dim id = IdOf("SELECT ScbaPackID FROM ScbaPackInventory WHERE Customers_CustomerID = @p0", customer)
+        Dim id = WithAnEntry("SELECT ScbaPackID FROM ScbaPackInventory WHERE Customers_CustomerID = @p0", customer, "ScbaPackMaint", "ScbaPackInventory_ScbaPackID")
         Using watcher As New DialogWatcher()
             FromTile(Sub(f) MaintenanceJob(f, f.TblScbaPackMaintDataGridView, "ScbaPackMaint", "ScbaPackInventory_ScbaPackID", id, watcher))
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
@@ -156,15 +156,16 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaCylinder)(Function(p) p.OpenCylindersButton,
                 Sub(f)
-                    AddItem(f.PicAdd, f.ScbaCylinderInventoryBindingSource, New Dictionary(Of Control, Object) From {
+                    AddItem(f.PicAdd, New Dictionary(Of Control, Object) From {
                         {f.ID_NumberTextBox, "C12"}, {f.ManufacturerComboBox, "Luxfer"}, {f.Cylinder_TypeComboBox, "Carbon"}, {f.Rated_PressureComboBox, "4500"},
                         {f.Inservice_DateDateTimePicker, New Date(2019, 3, 1)}, {f.Scheduled_Retire_DateDateTimePicker, New Date(2034, 3, 1)},
-                        {f.Hydro_Due_DateDateTimePicker, New Date(2024, 3, 1)}, {f.Customers_CustomerIDTextBox, customer}})
+                        {f.Hydro_Due_DateDateTimePicker, New Date(2024, 3, 1)}})
                     ClickOn(f.PicSave)
                     Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaCylinderInventory WHERE Customers_CustomerID = @p0 AND CylinderNumber = 'C12' AND Manufacturer = 'Luxfer' AND CylinderType = 'Carbon' AND RatedPressure = '4500' AND InserviceDate = '2019-03-01' AND ScheduledRetireDate = '2034-03-01' AND HydroDueDate = '2024-03-01'", customer))
+                    Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaCylinderInventory WHERE Customers_CustomerID = @p0 AND CylinderNumber = 'C1' AND Manufacturer IS NULL AND InserviceDate = '2020-01-01' AND HydroDueDate = '2024-06-01'", customer))
 
                     'the cylinder that was there passed its hydro test: the next one is due in five years
-                    Pick(f.ScbaCylinderInventoryBindingSource, 0)
+                    Pick(f.TblScbaCylinderInventoryDataGridView, 0)
                     Type(f.Hydro_Due_DateDateTimePicker, New Date(2029, 6, 1))
                     ClickOn(f.PicSave)
                     Assert.Equal(New Date(2029, 6, 1), CDate(Db.Scalar("SELECT HydroDueDate FROM ScbaCylinderInventory WHERE Customers_CustomerID = @p0 AND CylinderNumber = 'C1'", customer)))
@@ -182,11 +183,10 @@ Public Class ScbaTests
     Public Sub RecordACylindersMaintenance()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ScbaCylinderInventory (Customers_CustomerID, CylinderNumber, InserviceDate, ScheduledRetireDate, HydroDueDate) VALUES (@p0, 'C1', '2020-01-01', '2035-01-01', '2025-01-01')", customer)
-        Dim id = IdOf("SELECT ScbaCylinderID FROM ScbaCylinderInventory WHERE Customers_CustomerID = @p0", customer)
+        Dim id = WithAnEntry("SELECT ScbaCylinderID FROM ScbaCylinderInventory WHERE Customers_CustomerID = @p0", customer, "ScbaCylinderMaint", "ScbaCylinderInventory_ScbaCylinderID")
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaCylinder)(Function(p) p.OpenCylindersButton,
                 Sub(f)
-                    ListsRelatedRowsAsDotNetDoes(f.TblScbaCylinderMaintDataGridView, f.ScbaCylinderMaintBindingSource, "fk_ScbaCylinderInventory_ScbaCylinderID")
                     MaintenanceJob(f, f.TblScbaCylinderMaintDataGridView, "ScbaCylinderMaint", "ScbaCylinderInventory_ScbaCylinderID", id, watcher)
                 End Sub)
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
@@ -200,12 +200,13 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaMask)(Function(p) p.OpenFaceMaskButton,
                 Sub(f)
-                    AddItem(f.PicAdd, f.ScbaMaskInventoryBindingSource, New Dictionary(Of Control, Object) From {
+                    AddItem(f.PicAdd, New Dictionary(Of Control, Object) From {
                         {f.ID_NumberTextBox, "M3"}, {f.ManufacturerComboBox, "MSA"}, {f.SizeComboBox, "Large"},
-                        {f.Inservice_DateDateTimePicker, New Date(2022, 1, 1)}, {f.Scheduled_Retire_DateDateTimePicker, New Date(2032, 1, 1)}, {f.Customers_CustomerIDTextBox, customer}})
+                        {f.Inservice_DateDateTimePicker, New Date(2022, 1, 1)}, {f.Scheduled_Retire_DateDateTimePicker, New Date(2032, 1, 1)}})
                     ClickOn(f.PicSave)
                     Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaMaskInventory WHERE Customers_CustomerID = @p0 AND MaskNumber = 'M3' AND Manufacturer = 'MSA' AND Size = 'Large' AND InserviceDate = '2022-01-01'", customer))
-                    Pick(f.ScbaMaskInventoryBindingSource, 0)
+                    Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaMaskInventory WHERE Customers_CustomerID = @p0 AND MaskNumber = 'M1' AND Size = 'Small' AND Manufacturer IS NULL AND InserviceDate = '2020-01-01'", customer))
+                    Pick(f.TblScbaMaskInventoryDataGridView, 0)
                     Type(f.SizeComboBox, "Medium")
                     ClickOn(f.PicSave)
                     Assert.Equal("Medium", Db.Scalar("SELECT Size FROM ScbaMaskInventory WHERE Customers_CustomerID = @p0 AND MaskNumber = 'M1'", customer))
@@ -222,11 +223,10 @@ Public Class ScbaTests
     Public Sub RecordAMasksMaintenance()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ScbaMaskInventory (Customers_CustomerID, MaskNumber, InserviceDate, ScheduledRetireDate) VALUES (@p0, 'M1', '2020-01-01', '2035-01-01')", customer)
-        Dim id = IdOf("SELECT ScbaMaskID FROM ScbaMaskInventory WHERE Customers_CustomerID = @p0", customer)
+        Dim id = WithAnEntry("SELECT ScbaMaskID FROM ScbaMaskInventory WHERE Customers_CustomerID = @p0", customer, "ScbaMaskMaint", "ScbaMaskInventory_ScbaMaskID")
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaMask)(Function(p) p.OpenFaceMaskButton,
                 Sub(f)
-                    ListsRelatedRowsAsDotNetDoes(f.TblScbaMaskMaintDataGridView, f.ScbaMaskMaintBindingSource, "fk_ScbaMaskInventory_ScbaMaskID")
                     MaintenanceJob(f, f.TblScbaMaskMaintDataGridView, "ScbaMaskMaint", "ScbaMaskInventory_ScbaMaskID", id, watcher)
                 End Sub)
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
@@ -240,12 +240,13 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaBattery)(Function(p) p.OpenBatteryButton,
                 Sub(f)
-                    AddItem(f.PicAdd, f.ScbaBatteryInventoryBindingSource, New Dictionary(Of Control, Object) From {
+                    AddItem(f.PicAdd, New Dictionary(Of Control, Object) From {
                         {f.ID_NumberTextBox, "B9"}, {f.ManufacturerComboBox, "MSA"}, {f.Serial_NumberTextBox, "BSN9"},
-                        {f.Inservice_DateDateTimePicker, New Date(2023, 2, 1)}, {f.Scheduled_Retire_DateDateTimePicker, New Date(2027, 2, 1)}, {f.Customers_CustomerIDTextBox, customer}})
+                        {f.Inservice_DateDateTimePicker, New Date(2023, 2, 1)}, {f.Scheduled_Retire_DateDateTimePicker, New Date(2027, 2, 1)}})
                     ClickOn(f.PicSave)
                     Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaBatteryInventory WHERE Customers_CustomerID = @p0 AND BatteryNumber = 'B9' AND Manufacturer = 'MSA' AND SerialNumber = 'BSN9' AND ScheduledRetireDate = '2027-02-01'", customer))
-                    Pick(f.ScbaBatteryInventoryBindingSource, 0)
+                    Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaBatteryInventory WHERE Customers_CustomerID = @p0 AND BatteryNumber = 'B1' AND SerialNumber = 'BSN1' AND Manufacturer IS NULL AND ScheduledRetireDate = '2035-01-01'", customer))
+                    Pick(f.ScbaBatteryInventoryDataGridView, 0)
                     Type(f.Serial_NumberTextBox, "BSN10")
                     ClickOn(f.PicSave)
                     Assert.Equal("BSN10", Db.Scalar("SELECT SerialNumber FROM ScbaBatteryInventory WHERE Customers_CustomerID = @p0 AND BatteryNumber = 'B1'", customer))
@@ -262,7 +263,7 @@ Public Class ScbaTests
     Public Sub RecordABatterysMaintenance()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ScbaBatteryInventory (Customers_CustomerID, BatteryNumber, InserviceDate, ScheduledRetireDate) VALUES (@p0, 'B1', '2020-01-01', '2035-01-01')", customer)
-        Dim id = IdOf("SELECT ScbaBatteryID FROM ScbaBatteryInventory WHERE Customers_CustomerID = @p0", customer)
+        Dim id = WithAnEntry("SELECT ScbaBatteryID FROM ScbaBatteryInventory WHERE Customers_CustomerID = @p0", customer, "ScbaBatteryMaint", "ScbaBatteryInventory_ScbaBatteryID")
         Using watcher As New DialogWatcher()
             FromPack(Of frmScbaBattery)(Function(p) p.OpenBatteryButton, Sub(f) MaintenanceJob(f, f.ScbaBatteryMaintDataGridView, "ScbaBatteryMaint", "ScbaBatteryInventory_ScbaBatteryID", id, watcher))
             Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
@@ -409,11 +410,9 @@ Public Class ScbaTests
         Using watcher As New DialogWatcher()
             FromTile(
                 Sub(f)
-                    AddItem(f.PicAdd, f.ScbaPackInventoryBindingSource, New Dictionary(Of Control, Object) From {{f.ID_NumberTextBox, "9"}, {f.Customers_CustomerIDTextBox, customer}})
+                    AddItem(f.PicAdd, New Dictionary(Of Control, Object) From {{f.ID_NumberTextBox, "9"}})
                     ClickOn(f.PicSave)
                     Dim packId = IdOf("SELECT ScbaPackID FROM ScbaPackInventory WHERE Customers_CustomerID = @p0 AND PackNumber = '9'", customer)
-                    'the id comes back into the row; .NET's binding then shows it in the pack's id box, Mono's only on a reset
-                    f.ScbaPackInventoryBindingSource.ResetBindings(False)
                     Maintenance(Sub() ClickOn(f.PicAddMaintenance), "Flow test", "Shop", 1D)
                     Assert.Equal(1L, Count("SELECT COUNT(*) FROM ScbaPackMaint WHERE ScbaPackInventory_ScbaPackID = @p0", packId))
                 End Sub)

@@ -52,9 +52,6 @@ Public MustInherit Class UsersScbaScreens
         Else
             c.Text = CStr(value)
         End If
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
         Application.DoEvents()
     End Sub
 
