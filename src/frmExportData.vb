@@ -265,7 +265,7 @@ Public Class frmExportData
             cn.Open()
 
             'Set SQL
-            Dim SQL As String = "Select column_name from information_schema.columns WHERE table_name = @TableName"
+            Dim SQL As String = "Select column_name from information_schema.columns WHERE table_schema = DATABASE() AND table_name = @TableName ORDER BY ordinal_position"
 
             'Setup Command
             Dim cmd As New MySqlCommand(SQL, cn)

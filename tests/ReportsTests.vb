@@ -155,6 +155,7 @@ Public Class ReportsTests
     Public Sub ReportsTileRefusesTheDemoDepartment()
         For Each fdid In {"Demo", "12345"}
             Db.BehindLicence(Db.NewCustomer(fdid))
+            Data_Demon.My.MyProject.Forms.frmLogin.ReportWizardButtonEnabled = True
             Using watcher As New DialogWatcher("frmReportSelectorTree")
                 'A menu made earlier (frmMembers reads its fields) holds the customer of its time: start a new one, as the login does.
                 Data_Demon.My.MyProject.Forms.frmMainMenu = Nothing
@@ -394,9 +395,11 @@ Public Class ReportsTests
 
     ' ---- Export to CSV (issue 19)
 
+    'A second database on the server holds the same tables (tests/database.sh loads datademon_other).
     <Fact>
     Public Sub ExportWritesTheCheckedColumnsAndTheRowsOfTheDates()
         Dim c = Seed()
+        Assert.True(CInt(Db.Scalar("SELECT COUNT(*) FROM information_schema.tables WHERE table_name = 'Attendance'")) > 1, "no second database holds the table")
         Dim file = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "Export Events.csv")
         If IO.File.Exists(file) Then IO.File.Delete(file)
         Using watcher As New DialogWatcher()
@@ -404,6 +407,7 @@ Public Class ReportsTests
             export.Show()
             export.SelectedTableComboBox.SelectedItem = "Events"
             export.Thread1.Join()
+            Assert.Equal({"EventID", "StartTime", "EventType", "Description"}, export.SelectedFieldsCheckedListBox.Items.Cast(Of String).Take(4))
             For Each column In {"EventType", "Description"}
                 export.SelectedFieldsCheckedListBox.SetItemChecked(export.SelectedFieldsCheckedListBox.Items.IndexOf(column), True)
             Next
@@ -415,10 +419,8 @@ Public Class ReportsTests
                 Threading.Thread.Sleep(20)
             End While
             export.Close()
-            'The column list comes from information_schema by table name, so on a server holding several
-            'Data Demon databases a column is listed (and exported) once per database; the values repeat with it.
             Dim lines = IO.File.ReadAllLines(file)
-            Assert.Equal({"EventType", "Description"}, lines(0).Split(","c).Distinct())
+            Assert.Equal("EventType,Description", lines(0))
             Assert.Equal(5, lines.Length)
             Assert.Contains(lines, Function(l) l.StartsWith("Monthly Meeting,March meeting"))
             Assert.DoesNotContain(lines, Function(l) l.Contains("Old drill"))
