@@ -15,6 +15,15 @@ Partial Public Class frmMainMenu
             lblCopyright.Text = My.Application.Info.Copyright
             PicExpressText.Visible = frmLogin.ExpressTextButtonEnabled
             lblExpressText.Visible = frmLogin.ExpressTextButtonEnabled
+            For Each tile In {(PicStation, lblStation, frmLogin.StationButtonEnabled), (PicMembers, lblMembers, frmLogin.MembersButtonEnabled), (PicUsers, lblUsers, frmLogin.AdminButtonEnabled),
+                              (PicOfficers, lblOfficers, frmLogin.OfficersButtonEnabled), (PicCalendar, lblCalendar, frmLogin.CalendarButtonEnabled), (PicAttendance, lblAttendance, frmLogin.AttendanceButtonEnabled),
+                              (PicIncidents, lblIncidents, frmLogin.IncidentsButtonEnabled), (PicApparatus, lblApparatus, frmLogin.ApparatusButtonEnabled), (PicMaintenance, lblMaintenance, frmLogin.EquipmentMaintButtonEnabled),
+                              (PicInventory, lblInventory, frmLogin.InventoryButtonEnabled), (PicCheckInventory, lblCheckInventory, frmLogin.InventoryButtonEnabled), (PicCheckEquipment, lblCheckEquipment, frmLogin.EquipmentMaintButtonEnabled),
+                              (PicSCBA, lblSCBA, frmLogin.ScbaButtonEnabled), (PicContacts, lblContacts, frmLogin.ContactsButtonEnabled), (PicLogs, lblLogs, frmLogin.FuelUsageButtonEnabled),
+                              (PicSearch, lblSearch, frmLogin.EducationButtonEnabled), (PicReports, lblReports, frmLogin.ReportWizardButtonEnabled), (PicDownloadUpdates, lblDownloadUpdates, frmLogin.UpdateSoftwareButtonEnabled)}
+                tile.Item1.Visible = tile.Item3
+                tile.Item2.Visible = tile.Item3
+            Next
 
             GetStationSettings()
             GetNerisCredentials()

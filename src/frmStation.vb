@@ -4,7 +4,7 @@
 ''' department setup forms.
 ''' </summary>
 Public Class frmStation
-    Friend StationButtonEdit As Boolean = frmLogin.StationButtonEdit
+    Friend StationButtonEdit As Boolean = frmLogin.StationButtonEnabled
     Friend MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
 

@@ -29,6 +29,8 @@ Public Class CalendarTests
         Db.BehindLicence(customer)
         Data_Demon.My.MyProject.Forms.frmLogin.CalendarButtonEdit = True
         Data_Demon.My.MyProject.Forms.frmLogin.AttendanceButtonEdit = True
+        Data_Demon.My.MyProject.Forms.frmLogin.CalendarButtonEnabled = True
+        Data_Demon.My.MyProject.Forms.frmLogin.AttendanceButtonEnabled = True
         Return customer
     End Function
 

@@ -99,6 +99,7 @@ Public Class MainMenuTilesTests
     Public Sub SearchTileFindsAnItemBySerialNumberOrScannedBarcodeAndShowsWhereItIs()
         Dim c = Db.NewCustomer()
         Db.BehindLicence(c)
+        Data_Demon.My.MyProject.Forms.frmLogin.EducationButtonEnabled = True
         Db.Exec("INSERT INTO ScbaPackInventory (Customers_CustomerID, PackNumber, Barcode, Manufacturer, Model, SerialNumber, Loacation, InserviceDate, ScheduledRetireDate) VALUES (@p0, '12', 'BC-0012', 'MSA', 'G1', 'SN-778', 'ENGINE 1', '2020-01-01', '2035-01-01')", c)
         Using watcher As New DialogWatcher()
             Dim menu = ShowMenu()
@@ -195,6 +196,7 @@ Public Class MainMenuTilesTests
     Public Sub DownloadUpdatesFetchesTheUpdateOverFtpsStartsItAndCloses()
         Dim c = Db.NewCustomer()
         Db.BehindLicence(c)
+        Data_Demon.My.MyProject.Forms.frmLogin.UpdateSoftwareButtonEnabled = True
         Using ftps As New FtpsServer()
             'The update: a small program that leaves started.txt beside itself when it runs.
             File.WriteAllText(ftps.Root & "/update.cs", "class U { static void Main() { System.IO.File.WriteAllText(System.AppDomain.CurrentDomain.BaseDirectory + ""started.txt"", ""started""); } }")
@@ -219,6 +221,7 @@ Public Class MainMenuTilesTests
     Public Sub AFailedDownloadShowsItsMessageAndKeepsTheMenu()
         Dim c = Db.NewCustomer()
         Db.BehindLicence(c)
+        Data_Demon.My.MyProject.Forms.frmLogin.UpdateSoftwareButtonEnabled = True
         Using ftps As New FtpsServer()
             ServedBy(ftps.Port)
             Using watcher As New DialogWatcher() With {.Answer = DialogResult.Yes}

@@ -11,6 +11,7 @@ Public Class ScbaTests
         Dim customer = Db.NewCustomer()
         Db.BehindLicence(customer)
         Forms.frmLogin.ScbaButtonEdit = True
+        Forms.frmLogin.ScbaButtonEnabled = True
         Forms.frmLogin.UserNameComboBox.Text = "tester"
         Return customer
     End Function

@@ -198,30 +198,42 @@ Public Class StationTests
     Private Shared Function Login(Optional edit As Boolean = True) As Integer
         Dim customer = Db.NewCustomer()
         Db.BehindLicence(customer)
-        Data_Demon.My.MyProject.Forms.frmLogin.StationButtonEdit = edit
+        Data_Demon.My.MyProject.Forms.frmLogin.StationButtonEnabled = edit
         Return customer
     End Function
 
+    'A user with the Station right opens the Station tile, types the settings and clicks Save at once.
     <Fact>
-    Public Sub StationSettingsAreEditedAndSaved()
-        Dim customer = Login()
-        Dim station = Data_Demon.My.MyProject.Forms.frmStation
+    Public Sub StationSettingsTypedAndSavedAreInFireStationAndComeBackWhenItOpensAgain()
+        Dim customer = Db.NewCustomer()
+        Dim shownAgain As String = Nothing
         Using watcher As New DialogWatcher()
-            station.Show()
-            Application.DoEvents()
-            Assert.Equal("12345", station.FDIDTextBox.Text)
-            Type(station.FDIDTextBox, "54321")
-            Type(station.StateTextBox, "TX")
-            Type(station.ApparatusListTextBox, "E1,E2,R5")
-            Type(station.AutoLogoutTimeTextBox, "15")
-            Click(station.PicSave)
-            station.Close()
-            Assert.Empty(watcher.Seen)
+            Dim menu = LoginTests.LogInAs(customer, "chief", "StationButtonEnabled")
+            Using shown As New WhenShown("frmStation",
+                    Sub(f)
+                        Dim station = CType(f, Data_Demon.frmStation)
+                        station.PhoneNumberTextBox.Text = "555-0142"
+                        station.TownTextBox.Text = "Elmira"
+                        station.AutoLogoutTimeTextBox.Text = "15"
+                        Click(station.PicSave)
+                        station.Close()
+                    End Sub)
+                Click(menu.PicStation)
+                Assert.Null(shown.Failure)
+            End Using
+            Using shown As New WhenShown("frmStation",
+                    Sub(f)
+                        Dim station = CType(f, Data_Demon.frmStation)
+                        shownAgain = station.PhoneNumberTextBox.Text & "|" & station.TownTextBox.Text & "|" & station.AutoLogoutTimeTextBox.Text
+                        station.Close()
+                    End Sub)
+                Click(menu.PicStation)
+            End Using
+            menu.Close()
+            Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
         End Using
-        Assert.Equal("54321", Db.Scalar("SELECT FDID FROM FireStation WHERE Customers_CustomerID = @p0", customer))
-        Assert.Equal("TX", Db.Scalar("SELECT State FROM FireStation WHERE Customers_CustomerID = @p0", customer))
-        Assert.Equal("E1,E2,R5", Db.Scalar("SELECT ApparatusList FROM FireStation WHERE Customers_CustomerID = @p0", customer))
-        Assert.Equal(15, CInt(Db.Scalar("SELECT AutoLogoutTime FROM FireStation WHERE Customers_CustomerID = @p0", customer)))
+        Assert.Equal("555-0142|Elmira|15", Db.Scalar("SELECT CONCAT_WS('|', PhoneNumber, Town, AutoLogoutTime) FROM FireStation WHERE Customers_CustomerID = @p0", customer))
+        Assert.Equal("555-0142|Elmira|15", shownAgain)
     End Sub
 
     <Fact>

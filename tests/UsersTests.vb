@@ -140,7 +140,7 @@ End Class
 Public Class UsersTests
     Inherits UsersScbaScreens
 
-    Private Const Rights = "StationButtonEnabled,MembersButtonEnabled,MembersButtonEdit,OfficersButtonEnabled,OfficersButtonEdit,AttendanceButtonEnabled,AttendanceButtonEdit,IncidentsButtonEnabled,IncidentsButtonEdit,InventoryButtonEnabled,InventoryButtonEdit,CalendarButtonEnabled,CalendarButtonEdit,ScbaButtonEnabled,ScbaButtonEdit,EquipmentMaintButtonEnabled,EquipmentMaintButtonEdit,FuelUseageLogButtonEnabled,FuelUseageLogButtonEdit,AdminButtonEnabled,UpdateSoftwareButtonEnabled,ReportWizardButtonEnabled,SendIncidentReports,ApparatusButtonEnabled,ApparatusButtonEdit,ContactsButtonEnabled,ContactsButtonEdit,EducationButtonEnabled,EducationButtonEdit,ExpressTextButtonEnabled,BackupButtonEnabled"
+    Friend Const Rights = "StationButtonEnabled,MembersButtonEnabled,MembersButtonEdit,OfficersButtonEnabled,OfficersButtonEdit,AttendanceButtonEnabled,AttendanceButtonEdit,IncidentsButtonEnabled,IncidentsButtonEdit,InventoryButtonEnabled,InventoryButtonEdit,CalendarButtonEnabled,CalendarButtonEdit,ScbaButtonEnabled,ScbaButtonEdit,EquipmentMaintButtonEnabled,EquipmentMaintButtonEdit,FuelUseageLogButtonEnabled,FuelUseageLogButtonEdit,AdminButtonEnabled,UpdateSoftwareButtonEnabled,ReportWizardButtonEnabled,SendIncidentReports,ApparatusButtonEnabled,ApparatusButtonEdit,ContactsButtonEnabled,ContactsButtonEdit,EducationButtonEnabled,EducationButtonEdit,ExpressTextButtonEnabled,BackupButtonEnabled"
 
     'Behind the licence check, logged in as "admin" with every right.
     Private Shared Function NewDepartment() As Integer
@@ -152,6 +152,9 @@ Public Class UsersTests
         login.UserNameComboBox.Text = "admin"
         login.OfficersButtonEdit = True
         login.ContactsButtonEdit = True
+        login.AdminButtonEnabled = True
+        login.OfficersButtonEnabled = True
+        login.ContactsButtonEnabled = True
         Return customer
     End Function
 
