@@ -3,21 +3,27 @@ Imports Microsoft.Reporting.WinForms
 Public Class frmIncidentReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim MouseScroll As Boolean = True
+    ' Set by the NFIRS screen's Print: its incident and attendance, which print in place of the NERIS report.
+    Friend NfirsIncident, NfirsAttendance As BindingSource
 
     Private Sub frmIncidentReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim IncidentNumber As String = frmNERIS_Incidents.CurrentSelectedIncident
-
             'Parameters Region
             Dim param1 As New ReportParameter("StationParameter", frmMainMenu.lblCurrentStation.Text)
             'Then set the report parameters for the report
             Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {param1})
-            ' ClearBeforeFill is on, so this replaces earlier rows with only this customer's rows
-            ' for the incident.
-            Me.NERIS_Printable_Incident_ReportTableAdapter.Fill(Me.DataDemonDataSet.NERIS_Printable_Incident_Report, GlobalCustomerID, IncidentNumber)
+            If NfirsIncident Is Nothing Then
+                Dim IncidentNumber As String = frmNERIS_Incidents.CurrentSelectedIncident
+                ' ClearBeforeFill is on, so this replaces earlier rows with only this customer's rows
+                ' for the incident.
+                Me.NERIS_Printable_Incident_ReportTableAdapter.Fill(Me.DataDemonDataSet.NERIS_Printable_Incident_Report, GlobalCustomerID, IncidentNumber)
+            Else
+                ReportViewer1.LocalReport.DataSources(0).Value = NfirsIncident
+                ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource() With {.Name = "DataSet2", .Value = NfirsAttendance})
+            End If
 
             ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
             ReportViewer1.ZoomMode = ZoomMode.Percent

@@ -1435,6 +1435,8 @@ Partial Public Class frmIncidents
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             End If
             Cursor = Cursors.WaitCursor
+            frmIncidentReportViewer.NfirsIncident = IncidentsBindingSource
+            frmIncidentReportViewer.NfirsAttendance = IncidentAttendanceBindingSource
             frmIncidentReportViewer.ShowDialog()
             Cursor = Cursors.Default
         Catch ex As Exception

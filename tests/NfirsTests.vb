@@ -370,17 +370,28 @@ Public Class NfirsTests
         End Using
     End Sub
 
-    'Print saves the incident and opens the incident report; the form's cursor is back afterwards.
+    'Print saves the incident shown and prints it from its own record, with its attendance; the form's cursor is back afterwards.
     <Fact>
-    Public Sub PrintSavesAndOpensTheIncidentReport()
+    Public Sub PrintSavesAndPrintsTheIncidentShown()
         Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, DispatchDateNFIRS, LocStreetName) VALUES (@p0, '2600042', CURDATE(), 'OAK')", customer)
+        Dim id = CInt(Db.Scalar("SELECT MAX(IncidentID) FROM Incidents WHERE Customers_CustomerID = @p0", customer))
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE')", customer)
+        Db.Exec("INSERT INTO IncidentAttendance (Customers_CustomerID, Incidents_IncidentID, MemberInformation_MemberID, IdNumber, ApparatusName) SELECT @p0, @p1, MAX(MemberID), '7', 'E9' FROM MemberInformation WHERE Customers_CustomerID = @p0", customer, id)
         Dim f = OpenIncidents(customer)
+        Assert.True(DialogWatcher.PumpUntil(Function() Not f.LoadTimer.Enabled AndAlso Not f.LoadTimer1.Enabled, 10))
+        Dim printed As String = Nothing
+        'The report viewer's lines are read when it shows; it is closed at the watcher's next look.
         Using watcher As New DialogWatcher("frmIncidentReportViewer")
-            Dim id = AddIncident(f, customer)
+            watcher.OnShown("frmIncidentReportViewer") = Sub(v) printed = String.Join(vbLf, CType(v, Data_Demon.frmIncidentReportViewer).ReportViewer1.RenderedLines)
+            f.IncidentsTabControl.SelectedTab = f.TabAllCalls
             f.Street_NameComboBox.Text = "ELM"
             StationUi.Click(f.PicPrint)
-            Assert.Contains("frmIncidentReportViewer", watcher.Seen)
             Assert.Equal("ELM", CStr(Db.Scalar("SELECT LocStreetName FROM Incidents WHERE IncidentID = @p0", id)))
+            For Each shown In {"| 2600042 |", "| ELM |", "| E9 | AMY | 7 |"}
+                Assert.Contains(shown, printed)
+            Next
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
             Assert.Equal(Cursors.Default, f.Cursor)
         End Using
     End Sub
