@@ -651,6 +651,9 @@ Public Class frmGalnolix_Torlavex_Importer
                         End If
                     ElseIf Mid(StreetName, ColLength - 3, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, ColLength - 2, 3).Trim
+                        If Not IsNumeric(StreetType) Then
+                            StreetName = Mid(StreetName, 1, ColLength - 4).Trim
+                        End If
                     ElseIf Mid(StreetName, ColLength - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, ColLength - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then

@@ -98,12 +98,12 @@ Public Class NfirsImporterTests
         Assert.Equal(0, box.Count)
     End Sub
 
-    'The Galnolix PDF report, from the first sender (popEmailFilter).
+    'The Galnolix PDF report, from the first sender (popEmailFilter); its street type of three letters leaves the street name.
     <Fact>
     Public Sub GalnolixTorlavexPdf()
         Dim c = importer.Run(Of Data_Demon.frmGalnolix_Torlavex_Importer)("E1", ", PopEmailFilter_2 = 'torlavex@county.example'",
-                                                                          ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=ImporterTests.PdfOf(ImporterTests.Text("nfirs_galnolix.txt"))))
-        Assert.Equal("24-012345|STRUCTURE FIRE|123||MAIN|ST|HILLTOWN|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+                                                                          ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=ImporterTests.PdfOf(ImporterTests.Text("nfirs_galnolix.txt").Replace("123 MAIN ST - HILLTOWN", "17 PINE AVE - LAKEVILLE"))))
+        Assert.Equal("24-012345|STRUCTURE FIRE|17||PINE|AVE|LAKEVILLE|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
         Assert.Equal(0, box.Count)
     End Sub
 
