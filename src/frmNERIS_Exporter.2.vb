@@ -307,9 +307,7 @@ Partial Public Class frmNERIS_Exporter
                         End If
                         Dim ChemcialRelease As String = reader("chemical_release_occurred").ToString
                         ' The string is converted to a number for this comparison, so "1" matches.
-                        ' A blank or NULL value cannot convert; it throws and ends in the error
-                        ' handler below, which sets ErrorsPresent and skips the rest of this
-                        ' module.
+                        ' The column defaults to 0, so a module added and left empty has a value.
                         If ChemcialRelease = 1 Then
                             Dim DotClass As String = reader("chemical_dot_class").ToString
                             If DotClass = "" Then

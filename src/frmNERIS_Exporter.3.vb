@@ -51,8 +51,8 @@ Partial Public Class frmNERIS_Exporter
                                 ErrorListBox.Items.Add("      Use subtype can not be blank")
                             End If
                             ' The text is compared with a number, so Visual Basic converts
-                            ' use_status to a number. A blank or NULL value throws here, and the
-                            ' Catch below sets ErrorsPresent.
+                            ' use_status to a number. It and use_secondary default to 0, so a
+                            ' module added and left empty has values.
                             If LocationReader1.Item("use_status").ToString = 0 And LocationReader1.Item("use_vacancy").ToString = "" Then
                                 ErrorListBox.Items.Add("      Use Vacancy can not be blank")
                             End If

@@ -141,13 +141,27 @@ Public Class NerisIncidentTests
         Dim customer = Db.NewCustomer()
         Dim form = OpenIncidents(customer)
         Try
-            AddIncident(form)
+            Dim id = AddIncident(form)
             form.LocationComboBox.Text = "HIGHWAY"
             form.IncidentTypeListBox.Items.Add("|FIRE, STRUCTURE_FIRE, ROOM_AND_CONTENTS_FIRE|")
+            form.IncidentTypeListBox.Items.Add("|HAZSIT, HAZARDOUS_MATERIALS, GAS_LEAK|")
             form.BuildIncidentTypeStringArray()
-            'Check Errors also opens the NERIS exporter on the incident (its own tests); here it is closed as it shows.
-            watcher.CloseForms.Add("frmNERIS_Exporter")
+            'The picked types are stored as .NET's save stores them; Mono's binding leaves them out (issue 26 part 4).
+            Db.Exec("UPDATE NERIS_core_mod_incident SET incident_final_type = @p0 WHERE IncidentID = @p1", form.Incident_final_typeTextBox.Text, id)
+            'The fire, hazard and location use modules are added and left empty.
+            For Each b In {form.AddFireModuleButton, form.AddHazMatModuleButton, form.AddLocationUseModuleButton}
+                ShowTabOf(form, b)
+                b.PerformClick()
+            Next
+            'Check Errors also opens the NERIS exporter on the incident, which lists what is to be corrected.
             Click(form, "PicCheckErrors_Click")
+            Assert.True(DialogWatcher.PumpUntil(Function() watcher.Seen.Exists(Function(m) m.Contains("must be corrected"))))
+            Dim exporter = Data_Demon.My.MyProject.Forms.frmNERIS_Exporter
+            Dim listed = exporter.ErrorListBox.Items.Cast(Of Object).Select(Function(o) o.ToString.Trim).ToList()
+            For Each correction In {"Floor of origin must not be 0", "Outcome of the hazard can not be blank", "Use Vacancy can not be blank"}
+                Assert.Contains(correction, listed)
+            Next
+            exporter.Close()
             Assert.Equal("Highway can not be blank", form.ErrorProvider1.GetError(form.HighwayComboBox))
             Assert.Equal("You must select at 1 to 5 actions taken", form.ErrorProvider1.GetError(form.ActionTakenListBox))
             Assert.Equal("", form.ErrorProvider1.GetError(form.IncidentTypeListBox))
