@@ -146,8 +146,6 @@ Public Class NerisIncidentTests
             form.IncidentTypeListBox.Items.Add("|FIRE, STRUCTURE_FIRE, ROOM_AND_CONTENTS_FIRE|")
             form.IncidentTypeListBox.Items.Add("|HAZSIT, HAZARDOUS_MATERIALS, GAS_LEAK|")
             form.BuildIncidentTypeStringArray()
-            'The picked types are stored as .NET's save stores them; Mono's binding leaves them out (issue 26 part 4).
-            Db.Exec("UPDATE NERIS_core_mod_incident SET incident_final_type = @p0 WHERE IncidentID = @p1", form.Incident_final_typeTextBox.Text, id)
             'The fire, hazard and location use modules are added and left empty.
             For Each b In {form.AddFireModuleButton, form.AddHazMatModuleButton, form.AddLocationUseModuleButton}
                 ShowTabOf(form, b)
@@ -158,7 +156,7 @@ Public Class NerisIncidentTests
             Assert.True(DialogWatcher.PumpUntil(Function() watcher.Seen.Exists(Function(m) m.Contains("must be corrected"))))
             Dim exporter = Data_Demon.My.MyProject.Forms.frmNERIS_Exporter
             Dim listed = exporter.ErrorListBox.Items.Cast(Of Object).Select(Function(o) o.ToString.Trim).ToList()
-            For Each correction In {"Floor of origin must not be 0", "Outcome of the hazard can not be blank", "Use Vacancy can not be blank"}
+            For Each correction In {"Floor of origin must not be 0", "Outcome of the hazard can not be blank", "Use type can not be blank"}
                 Assert.Contains(correction, listed)
             Next
             exporter.Close()
