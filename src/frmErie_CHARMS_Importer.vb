@@ -972,6 +972,9 @@ Public Class frmErie_CHARMS_Importer
                         End If
                     ElseIf Mid(StreetName, tmpLength - 3, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, tmpLength - 2, 3).Trim
+                        If IsNumeric(StreetType) = False Then
+                            StreetName = Mid(StreetName, 1, tmpLength - 4).Trim
+                        End If
                     ElseIf Mid(StreetName, tmpLength - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, tmpLength - 3, 4).Trim
                         If IsNumeric(StreetType) = False Then

@@ -661,6 +661,9 @@ Public Class frmMontgomery_Galnolix_Importer
                         End If
                     ElseIf Mid(StreetName, myLen - 3, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, myLen - 2, 3).Trim
+                        If Not IsNumeric(StreetType) Then
+                            StreetName = Mid(StreetName, 1, myLen - 4).Trim
+                        End If
                     ElseIf Mid(StreetName, myLen - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, myLen - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then

@@ -611,6 +611,9 @@ Public Class frmOntario_Importer
                             End If
                         ElseIf Mid(StreetName, LineLength - 3, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, LineLength - 2, 3).Trim
+                            If Not IsNumeric(StreetType) Then
+                                StreetName = Mid(StreetName, 1, LineLength - 4).Trim
+                            End If
                         ElseIf Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, LineLength - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then

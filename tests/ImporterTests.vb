@@ -136,9 +136,9 @@ Public Class ImporterTests
 
     <Fact>
     Public Sub ErieCharms()
-        Dim c = Import(Of Data_Demon.frmErie_CHARMS_Importer)("E1", "", Message(Sample("erie_charms.txt")))
+        Dim c = Import(Of Data_Demon.frmErie_CHARMS_Importer)("E1", "", Message(Sample("erie_charms.txt").Replace("123 MAIN ST", "123 MAIN AVE")))
         Assert.Equal("24012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
-        Assert.Equal("123||MAIN|Street|||AMHERST", Location(c))
+        Assert.Equal("123||MAIN|Avenue|||AMHERST", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub

@@ -53,8 +53,8 @@ Public Class NfirsImporterTests
 
     <Fact>
     Public Sub Ontario()
-        Dim c = importer.Run(Of Data_Demon.frmOntario_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_ontario.txt")))
-        Assert.Equal("F24012345|STRUCTURE FIRE|123||MAIN|ST|CANANDAIGUA|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Dim c = importer.Run(Of Data_Demon.frmOntario_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_ontario.txt").Replace("123 MAIN ST", "123 MAIN AVE")))
+        Assert.Equal("F24012345|STRUCTURE FIRE|123||MAIN|AVE|CANANDAIGUA|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
     End Sub
 
     <Fact>
@@ -107,12 +107,12 @@ Public Class NfirsImporterTests
         Assert.Equal(0, box.Count)
     End Sub
 
-    'The Galnolix PDF report, from the first sender (popEmailFilter).
+    'The Galnolix PDF report, from the first sender (popEmailFilter); its street type of three letters leaves the street name.
     <Fact>
     Public Sub MontgomeryGalnolixPdf()
         Dim c = importer.Run(Of Data_Demon.frmMontgomery_Galnolix_Importer)("E1", ", PopEmailFilter_2 = 'montgomery@county.example'",
-                                                                            ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=ImporterTests.PdfOf(ImporterTests.Text("nfirs_galnolix.txt"))))
-        Assert.Equal("24-012345|STRUCTURE FIRE|123||MAIN|ST|HILLTOWN|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+                                                                            ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=ImporterTests.PdfOf(ImporterTests.Text("nfirs_galnolix.txt").Replace("123 MAIN ST - HILLTOWN", "17 PINE AVE - LAKEVILLE"))))
+        Assert.Equal("24-012345|STRUCTURE FIRE|17||PINE|AVE|LAKEVILLE|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
         Assert.Equal(0, box.Count)
     End Sub
 End Class
