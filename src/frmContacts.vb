@@ -49,8 +49,9 @@ Public Class frmContacts
         Try
             If ContactsButtonEdit = True Then
                 ' Empty only when first name, last name and company are all blank. The pending row
-                ' is then dropped instead of saved, and no new row is added.
-                If txtFirstName.Text + txtLastName.Text + txtCompanyName.Text = "" Then
+                ' is then dropped instead of saved, and no new row is added. An empty list has no
+                ' row to drop: its first row is added.
+                If ContactsBindingSource.Count > 0 AndAlso txtFirstName.Text + txtLastName.Text + txtCompanyName.Text = "" Then
                     Me.ContactsBindingSource.CancelEdit()
                     Exit Sub
                 End If
@@ -102,10 +103,8 @@ Public Class frmContacts
     Private Sub PicSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicSave.Click
         Try
             Me.Cursor = Cursors.WaitCursor
-            ' CurrentRow is Nothing when the grid has no rows, so this throws and the Catch below
-            ' cancels the edit. The index is kept because Fill moves the selection back to the
-            ' first row.
-            CurrentContactsIndex = TblContactsDataGridView.CurrentRow.Index
+            ' The index is kept because Fill moves the selection back to the first row.
+            CurrentContactsIndex = ContactsBindingSource.Position
             If ContactsButtonEdit = True Then
                 If txtFirstName.Text + txtLastName.Text + txtCompanyName.Text = "" Then
                     Me.ContactsBindingSource.CancelEdit()

@@ -43,7 +43,7 @@ Public MustInherit Class UsersScbaScreens
         End While
     End Sub
 
-    'What a user's leaving the field does (Mono's Validate does nothing): the typed value goes into the bound row.
+    'What a user's typing or click does: the visible field takes the value.
     Protected Shared Sub Type(c As Control, value As Object)
         If TypeOf c Is CheckBox Then
             CType(c, CheckBox).Checked = CBool(value)
@@ -52,9 +52,6 @@ Public MustInherit Class UsersScbaScreens
         Else
             c.Text = CStr(value)
         End If
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
         Application.DoEvents()
     End Sub
 
@@ -155,30 +152,23 @@ Public Class UsersTests
         Return customer
     End Function
 
-    'The Users form as the tile opens it, ready for a new row.
-    Private Shared Sub Prepare(f As frmUsers)
-        DialogWatcher.PumpUntil(Function() f.UsersDataGridView.Rows.Count > 0)
-        ShowNullsAsDotNetDoes(f)
-        'SaveUser writes the encrypted password and who saved into their boxes and then ends the edit; .NET's EndEdit
-        'pulls the boxes' values into the row, Mono's doesn't, so their bindings write them as the program sets them.
-        For Each box In {f.PasswordTextBox, f.UpdatedByTextBox}
-            Dim b = box
-            AddHandler b.TextChanged,
-                Sub()
-                    Dim row = TryCast(f.UsersBindingSource.Current, DataRowView)
-                    If row IsNot Nothing AndAlso b.Text <> "" AndAlso b.Text <> Convert.ToString(row(b.DataBindings(0).BindingMemberInfo.BindingField)) Then b.DataBindings(0).WriteValue()
-                End Sub
-        Next
+    'A click on the grid row whose first column shows text.
+    Private Shared Sub ClickRow(grid As DataGridView, text As String)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(0).Value) = text).Cells(0)
+        Application.DoEvents()
     End Sub
 
-    'Add: a row, its name, rights, customer.
-    Private Shared Sub AddUser(f As frmUsers, name As String)
-        Type(f.txtUser, "admin") 'Add saves the shown user first
-        ClickOn(f.PicAdd)
-        f.UsersBindingSource.MoveLast()
+    'Keys typed into the grid's current cell.
+    Private Shared Sub TypeInCell(grid As DataGridView, text As String)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
         Application.DoEvents()
+    End Sub
+
+    'Add: the shown user is saved, a new row is started and its name typed.
+    Private Shared Sub AddUser(f As frmUsers, name As String)
+        ClickOn(f.PicAdd)
         Type(f.txtUser, name)
-        Type(f.Customers_CustomerIDTextBox, f.GlobalCustomerID)
     End Sub
 
     <Fact>
@@ -188,16 +178,17 @@ Public Class UsersTests
             Dim menu = ShowMenu()
             Opens(Of frmUsers)(menu.PicUsers,
                 Sub(f)
-                    Prepare(f)
                     AddUser(f, "jdoe")
                     Type(f.MembersButtonEnabled, True)
                     Type(f.OfficersButtonEdit, True)
-                    Type(f.OfficersButtonEnabled, f.OfficersButtonEnabled.Checked)
                     Type(f.ContactsButtonEnabled, True)
                     f.txtPassword.Text = "Abcdefg1!"
                     ClickOn(f.PicSave)
                 End Sub)
             Assert.True(1L = Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer), String.Join(" / ", watcher.Seen))
+            'the user shown before Add is as it was
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'admin' AND Password = 'x' AND UpdatedBy = 'seed' AND IncidentsButtonEnabled AND ScbaButtonEnabled", customer))
+            Assert.Equal(2L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0", customer))
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe' AND MembersButtonEnabled AND OfficersButtonEnabled AND OfficersButtonEdit AND ContactsButtonEnabled AND NOT IncidentsButtonEnabled AND NOT ScbaButtonEnabled AND UpdatedBy = 'admin'", customer))
             Dim stored = CStr(Db.Scalar("SELECT Password FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer))
             Assert.NotEqual("Abcdefg1!", stored)
@@ -232,10 +223,7 @@ Public Class UsersTests
             Dim menu = ShowMenu()
             Opens(Of frmUsers)(menu.PicUsers,
                 Sub(f)
-                    Prepare(f)
-                    Dim row = f.UsersDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(0).Value) = "jdoe")
-                    f.UsersDataGridView.CurrentCell = row.Cells(0)
-                    Application.DoEvents()
+                    ClickRow(f.UsersDataGridView, "jdoe")
                     Assert.Equal("jdoe", f.txtUser.Text)
                     ClickOn(f.PicDelete)
                 End Sub)
@@ -252,7 +240,6 @@ Public Class UsersTests
             Dim menu = ShowMenu()
             Opens(Of frmUsers)(menu.PicUsers,
                 Sub(f)
-                    Prepare(f)
                     AddUser(f, "jdoe")
                     watcher.Seen.Clear()
                     For Each pass In {"Abc1!de", "Abcdefg!!", "abcdefg1!", "ABCDEFG1!", "Abcdefg12"}
@@ -284,7 +271,6 @@ Public Class UsersTests
             Dim menu = ShowMenu()
             Opens(Of frmUsers)(menu.PicUsers,
                 Sub(f)
-                    Prepare(f)
                     ClickOn(f.CheckNoneButton)
                     f.ScbaButtonEdit.Checked = True
                     Assert.True(f.ScbaButtonEnabled.Checked)
@@ -296,7 +282,6 @@ Public Class UsersTests
                     Assert.False(f.ScbaButtonEdit.Checked)
                     ClickOn(f.CheckAllButton)
                     Assert.True(f.AdminButtonEnabled.Checked AndAlso f.ContactsButtonEdit.Checked AndAlso f.LogsButtonEdit.Checked)
-                    f.UsersBindingSource.CancelEdit()
                 End Sub)
         End Using
     End Sub
@@ -320,6 +305,7 @@ Public Class UsersTests
         Dim customer = Members(NewDepartment())
         Dim year = Today.Year
         Officer(customer, "102", "Captain", New Date(year - 1, 1, 5))
+        Officer(customer, "102", "Captain", New Date(year, 1, 5))
         Using watcher As New DialogWatcher()
             watcher.Answer = DialogResult.Yes
             Dim menu = ShowMenu()
@@ -327,16 +313,15 @@ Public Class UsersTests
                 Sub(f)
                     Assert.Equal({"Captain", "Chief"}, f.PositionComboBox.Items.Cast(Of String).ToArray())
                     Assert.Equal(year.ToString, f.lblOfficerYear.Text)
-                    Assert.Equal(0, f.TblOfficerLinkDataGridView.RowCount)
-                    Assert.True(f.CopyPreviousYearButton.Visible)
-                    Assert.Equal("Copy " & (year - 1) & " Officers to " & year, f.CopyPreviousYearButton.Text)
+                    Assert.Equal(1, f.TblOfficerLinkDataGridView.RowCount)
+                    Assert.False(f.CopyPreviousYearButton.Visible)
 
                     'assign Smith as Chief for this year
                     ClickOn(f.PicAdd)
-                    f.PositionComboBox.Text = "Chief"
-                    f.ID_NumberComboBox.Text = "101"
+                    Type(f.PositionComboBox, "Chief")
+                    Type(f.ID_NumberComboBox, "101")
                     ClickOn(f.PicSaveEdit)
-                    Assert.Equal(1, f.TblOfficerLinkDataGridView.RowCount)
+                    Assert.Equal(2, f.TblOfficerLinkDataGridView.RowCount)
 
                     'last year: Jones was Captain
                     ClickOn(f.PreviousYearButton)
@@ -349,15 +334,18 @@ Public Class UsersTests
                     ClickOn(f.NextYearButton)
                     Assert.Equal((year + 1).ToString, f.lblOfficerYear.Text)
                     Assert.True(f.CopyPreviousYearButton.Visible)
+                    Assert.Equal("Copy " & year & " Officers to " & (year + 1), f.CopyPreviousYearButton.Text)
                     ClickOn(f.CopyPreviousYearButton)
-                    Assert.Equal(1, f.TblOfficerLinkDataGridView.RowCount)
+                    Assert.Equal(2, f.TblOfficerLinkDataGridView.RowCount)
                     Assert.False(f.CopyPreviousYearButton.Visible)
                 End Sub)
             Dim memberId = Db.Scalar("SELECT MemberID FROM MemberInformation WHERE IDNumber = '101' AND Customers_CustomerID = @p0", customer)
             Dim chiefId = Db.Scalar("SELECT PositionID FROM OfficerList WHERE Position = 'Chief' AND Customers_CustomerID = @p0", customer)
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM OfficerCredit WHERE Customers_CustomerID = @p0 AND IDNumber = '101' AND Position = 'Chief' AND ElectedDate = CURDATE() AND MemberInformation_MemberID = @p1 AND OfficerList_PositionID = @p2", customer, memberId, chiefId))
+            'the officer shown before Add is as it was
+            Assert.Equal(1L, Count("SELECT COUNT(*) FROM OfficerCredit WHERE Customers_CustomerID = @p0 AND IDNumber = '102' AND Position = 'Captain' AND ElectedDate = @p1", customer, New Date(year, 1, 5)))
             Assert.Equal(1L, Count("SELECT COUNT(*) FROM OfficerCredit WHERE Customers_CustomerID = @p0 AND IDNumber = '101' AND Position = 'Chief' AND ElectedDate = DATE_ADD(CURDATE(), INTERVAL 1 YEAR)", customer))
-            Assert.Equal(3L, Count("SELECT COUNT(*) FROM OfficerCredit WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal(5L, Count("SELECT COUNT(*) FROM OfficerCredit WHERE Customers_CustomerID = @p0", customer))
             Assert.Contains("COPY: Are you sure you want to copy all the officers from last year?", watcher.Seen)
         End Using
     End Sub
@@ -395,14 +383,13 @@ Public Class UsersTests
                 Sub(f)
                     Opens(Of frmOfficerList)(f.PicEditOfficerList,
                         Sub(l)
-                            ShowNullsAsDotNetDoes(l)
+                            'the list's fields are its grid's cells: the new row's position is typed there
                             ClickOn(l.PicAdd)
-                            l.OfficerListBindingSource.MoveLast()
-                            Type(l.Customers_CustomerIDTextBox, customer)
-                            Type(l.PositionTextBox, "Lieutenant")
+                            TypeInCell(l.TblOfficersDataGridView, "Lieutenant")
                             ClickOn(l.PicSave)
                             Assert.Equal(1L, Count("SELECT COUNT(*) FROM OfficerList WHERE Customers_CustomerID = @p0 AND Position = 'Lieutenant'", customer))
-                            l.OfficerListBindingSource.Position = l.OfficerListBindingSource.Find("Position", "Captain")
+                            Assert.Equal(3L, Count("SELECT COUNT(*) FROM OfficerList WHERE Customers_CustomerID = @p0 AND Position IN ('Chief', 'Captain', 'Lieutenant')", customer))
+                            ClickRow(l.TblOfficersDataGridView, "Captain")
                             ClickOn(l.PicDelete)
                         End Sub)
                     'closing the list saves the delete and reloads the positions here
@@ -441,27 +428,33 @@ Public Class UsersTests
             Dim menu = ShowMenu()
             Opens(Of frmContacts)(menu.PicContacts,
                 Sub(f)
-                    ShowNullsAsDotNetDoes(f)
-                    'an empty list: a name typed into the blank form lets Add start a row
-                    f.txtLastName.Text = "Lee"
+                    'the first contact of an empty list
                     ClickOn(f.PicAdd)
-                    f.ContactsBindingSource.MoveLast()
-                    Type(f.Customers_CustomerIDTextBox, customer)
                     Type(f.txtFirstName, "Ann")
                     Type(f.txtLastName, "Lee")
                     Type(f.txtCompanyName, "Acme Hose")
                     Type(f.txtEmailAddress, "ann@example.org")
                     Type(f.txtCompanyWebsite, "https://example.org")
-                    f.TblContactsDataGridView.CurrentCell = f.TblContactsDataGridView.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
                     ClickOn(f.PicSave)
                     Assert.Equal(1L, Count("SELECT COUNT(*) FROM Contacts WHERE Customers_CustomerID = @p0 AND ContactFirstName = 'Ann' AND ContactLastName = 'Lee' AND CompanyName = 'Acme Hose' AND ContactEmailAddress = 'ann@example.org' AND CompanyWebsite = 'https://example.org'", customer))
 
+                    'a second one: the contact shown before Add is as it was
+                    ClickOn(f.PicAdd)
+                    Type(f.txtLastName, "Ross")
+                    Type(f.txtCompanyName, "Ross Pumps")
+                    ClickOn(f.PicSave)
+                    Assert.Equal(1L, Count("SELECT COUNT(*) FROM Contacts WHERE Customers_CustomerID = @p0 AND ContactLastName = 'Ross' AND CompanyName = 'Ross Pumps'", customer))
+                    Assert.Equal(1L, Count("SELECT COUNT(*) FROM Contacts WHERE Customers_CustomerID = @p0 AND ContactFirstName = 'Ann' AND ContactLastName = 'Lee' AND CompanyName = 'Acme Hose' AND Notes IS NULL", customer))
+
+                    ClickRow(f.TblContactsDataGridView, "Lee")
                     Type(f.txtNotes, "Hose testing")
                     ClickOn(f.PicSave)
-                    Assert.Equal("Hose testing", Db.Scalar("SELECT Notes FROM Contacts WHERE Customers_CustomerID = @p0", customer))
+                    Assert.Equal("Hose testing", Db.Scalar("SELECT Notes FROM Contacts WHERE Customers_CustomerID = @p0 AND ContactLastName = 'Lee'", customer))
 
+                    ClickRow(f.TblContactsDataGridView, "Lee")
                     ClickOn(f.PicDelete)
-                    Assert.Equal(0L, Count("SELECT COUNT(*) FROM Contacts WHERE Customers_CustomerID = @p0", customer))
+                    Assert.Equal(0L, Count("SELECT COUNT(*) FROM Contacts WHERE Customers_CustomerID = @p0 AND ContactLastName = 'Lee'", customer))
+                    Assert.Equal(1L, Count("SELECT COUNT(*) FROM Contacts WHERE Customers_CustomerID = @p0", customer))
                 End Sub)
             Assert.Contains("DELETE CONTACT: Would you like to delete Ann Lee?", watcher.Seen)
         End Using
@@ -496,7 +489,6 @@ Public Class UsersTests
                         DoubleClickOn(f.txtCompanyWebsite)
                         f.txtEmailAddress.Text = "ann at example"
                         DoubleClickOn(f.txtEmailAddress)
-                        f.ContactsBindingSource.CancelEdit()
                     End Sub)
                 Assert.Equal({bin & "/https://example.org/hose", bin & "/mailto:ann@example.org"}, IO.File.ReadAllLines(opened))
                 Assert.Equal(2, watcher.Seen.Count)
