@@ -55,18 +55,6 @@ Public MustInherit Class UsersScbaScreens
         Application.DoEvents()
     End Sub
 
-    'Mono's Binding can't show DBNull in CheckBox.Checked or DateTimePicker.Value, which .NET shows as unchecked /
-    'leaves as it is; a new row's empty columns would otherwise stop the binding.
-    Protected Shared Sub ShowNullsAsDotNetDoes(root As Control)
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If TypeOf c Is CheckBox Then b.NullValue = False
-                If TypeOf c Is DateTimePicker Then b.NullValue = Today
-            Next
-            ShowNullsAsDotNetDoes(c)
-        Next
-    End Sub
-
     'The main menu as the login shows it.
     Protected Shared Function ShowMenu() As Data_Demon.frmMainMenu
         Dim menu = Forms.frmMainMenu
