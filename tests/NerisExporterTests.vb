@@ -144,6 +144,94 @@ Public Class NerisExporterTests
         Assert.Contains("second floor", File.ReadAllText(Path.Combine(store, Received()(1))))
     End Sub
 
+    'A complete incident filled through the incident screen only, as a user does it: Check Errors passes it, it is
+    'posted to NERIS, and submitted again it is put.
+    <Fact>
+    Public Sub AnIncidentFilledOnTheScreenIsPostedAndThenPut()
+        Db.Exec("INSERT INTO type_incident_List (active, description_1, description_2, description_3, value_1, value_2, value_3) VALUES ('true', 'Public service', 'Citizen assist', 'Person assist', 'PUBSERV', 'CITIZEN_ASSIST', 'PERSON_ASSIST')")
+        Db.Exec("INSERT INTO type_action_tactic_List (active, description_1, description_2, value_1, value_2) VALUES ('true', 'Provide services', 'Assist person', 'PROVIDE_SERVICES', 'ASSIST_PERSON')")
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '107', 'BAKER', 'BEN', 'ACTIVE')", customer)
+        Db.Exec("INSERT INTO NERIS_Unit (Customers_CustomerID, unit_name) VALUES (@p0, 'E7')", customer)
+        Dim t As Date = Date.Today.AddHours(10)
+        Dim id As Integer
+        Using watcher As New DialogWatcher() With {.Answer = DialogResult.Yes}
+            Dim form = NerisIncidentTests.OpenIncidents(customer)
+            NerisIncidentTests.Click(form, "PicAdd_Click")
+            id = CInt(form.CurrentSelectedIncident)
+            Dim Type As Action(Of Control, Object) = AddressOf NerisIncidentTests.Type
+            Type(form.DispatchDateDateTimePicker, t)
+            Type(form.ClosedDatePicker, t.AddHours(1))
+            Type(form.NatureComboBox, "CO ALARM")
+            Type(form.LocationComboBox, "ADDRESS")
+            Type(form.Loc_numberNumericUpDown, 7)
+            Type(form.Street_NameComboBox, "BRIDGE")
+            Type(form.LocStreetTypeComboBox, "RD")
+            Type(form.CityComboBox, "CAIRO")
+            Type(form.StateComboBox, "NY")
+            Type(form.ZipCodeComboBox, "12413")
+            Type(form.Csop_countyComboBox, "GREENE")
+            Type(form.Csop_countryTextBox, "US")
+            Assert.Equal("NONE", form.Incident_aid_directionComboBox.Text)
+            'The type and the action are picked in their trees.
+            For Each pick In {(Button:="AddIncidentType_Click", Path:={"Public service", "Citizen assist", "Person assist"}), (Button:="AddActions_Click", Path:={"Provide services", "Assist person"})}
+                watcher.OnShown("frmNERIS_TreeView_3") = Sub(f)
+                                                            Dim tree = CType(f, Data_Demon.frmNERIS_TreeView_3).NERIS_TreeView_3
+                                                            Dim node = tree.Nodes(pick.Path(0))
+                                                            For Each level In pick.Path.Skip(1)
+                                                                node = node.Nodes(level)
+                                                            Next
+                                                            tree.SelectedNode = node
+                                                            If f.Visible Then f.Close()
+                                                        End Sub
+                NerisIncidentTests.ShowTabOf(form, form.IncidentTypeListBox)
+                NerisIncidentTests.Click(form, pick.Button)
+            Next
+            'E7 and its member from the attendance form; E7's times in the unit times window.
+            watcher.OnShown("frmIncidentAttendance") = Sub(f)
+                                                          Dim a = CType(f, Data_Demon.frmIncidentAttendance)
+                                                          a.ApparatusListBox.SelectedItem = "E7"
+                                                          GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a.ApparatusListBox, {EventArgs.Empty})
+                                                          a.MemberListBox.SelectedIndex = 0
+                                                          GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a.MemberListBox, {EventArgs.Empty})
+                                                          StationUi.Click(a.PicSave)
+                                                      End Sub
+            NerisIncidentTests.Click(form, "AddAttendance_ToolStripMenuItem_Click")
+            watcher.OnShown("frmNERIS_UnitTimes") = Sub(f)
+                                                       Dim u = CType(f, Data_Demon.frmNERIS_UnitTimes)
+                                                       u.Response_modeComboBox.SelectedItem = "EMERGENT"
+                                                       For Each p In {u.DispatchedDatePicker, u.EnrouteDatePicker, u.ArrivedDatePicker, u.ClearedDatePicker}
+                                                           GetType(DateTimePicker).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, {EventArgs.Empty})
+                                                       Next
+                                                       u.DispatchedDatePicker.Value = t.AddMinutes(1)
+                                                       u.EnrouteDatePicker.Value = t.AddMinutes(3)
+                                                       u.ArrivedDatePicker.Value = t.AddMinutes(9)
+                                                       u.ClearedDatePicker.Value = t.AddMinutes(50)
+                                                       u.SaveUnitResponseTimesButton.PerformClick()
+                                                       If f.Visible Then f.Close()
+                                                   End Sub
+            NerisIncidentTests.ShowTabOf(form, form.NERIS_mod_unit_responseDataGridView)
+            form.NERIS_mod_unit_responseDataGridView.CurrentCell = form.NERIS_mod_unit_responseDataGridView.Rows(0).Cells(0)
+            NerisIncidentTests.Click(form, "EditUnit_Click")
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+
+            Dim exporter = Submit(id, watcher, "Incident submitted to NERIS.")
+            Dim listed = String.Join(vbLf, exporter.ErrorListBox.Items.Cast(Of Object)) & vbLf & String.Join(vbLf, exporter.FileErrorListBox.Items.Cast(Of Object))
+            CloseAll(exporter)
+            Assert.True(watcher.Seen.Exists(Function(s) s.Contains("Incident submitted to NERIS.")), String.Join(vbLf, watcher.Seen) & vbLf & listed)
+        End Using
+        Assert.Equal("NONE", Db.Scalar("SELECT incident_aid_direction FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+        Dim nerisId = CStr(Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+        Assert.Matches("^FD12345678\|DD" & id & "-[0-9a-f]{8}\|\d{10}$", nerisId)
+        Using watcher As New DialogWatcher()
+            CloseAll(Submit(id, watcher, "Incident submitted to NERIS."))
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Incident submitted to NERIS."))
+        End Using
+        Assert.Equal(nerisId, Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
+        Assert.Equal(2, Received().Length)
+        Assert.StartsWith("002-PUT-", Received()(1))
+        Assert.Contains("BRIDGE", File.ReadAllText(Path.Combine(store, Received()(1))))
+    End Sub
+
     <Fact>
     Public Sub AnIncidentThatFailsTheModuleCheckIsNotSentAndItsFailuresAreListed()
         Dim id = CompleteIncident()

@@ -14,30 +14,17 @@ Public Class NerisIncidentTests
         form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {form, EventArgs.Empty})
     End Sub
 
-    'What a user's leaving the field does: the typed value goes into the bound row.
-    Private Shared Sub Type(c As Control, value As String)
-        c.Text = value
-        For Each b As Binding In c.DataBindings
-            b.WriteValue()
-        Next
-    End Sub
-
-
-    'What .NET's binding does on a new row and Mono's stops at its first null check box: the bound controls the
-    'program left empty show the current row's value (the new row's key, which Mono's close would refuse as blank).
-    Private Shared Sub ShowRow(bs As BindingSource, root As Control)
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is bs AndAlso c.Text = "" Then
-                    Try
-                        b.ReadValue()
-                    Catch ex As InvalidCastException
-                        'a null the control can't show stays as it is
-                    End Try
-                End If
-            Next
-            ShowRow(bs, c)
-        Next
+    'Types into a field as the user does, on the tab that holds it (which the user opens first).
+    Friend Shared Sub Type(c As Control, value As Object)
+        ShowTabOf(c.FindForm(), c)
+        Assert.True(c.Visible, c.Name & " is not visible")
+        If TypeOf c Is NumericUpDown Then
+            CType(c, NumericUpDown).Value = CDec(value)
+        ElseIf TypeOf c Is DateTimePicker Then
+            CType(c, DateTimePicker).Value = CDate(value)
+        Else
+            c.Text = CStr(value)
+        End If
     End Sub
 
     Friend Shared Function OpenIncidents(customer As Integer) As Data_Demon.frmNERIS_Incidents
@@ -55,12 +42,12 @@ Public Class NerisIncidentTests
         Return form
     End Function
 
-    'A module button is clicked on its own tab, which the user opens first.
-    Private Shared Sub ShowTabOf(form As Data_Demon.frmNERIS_Incidents, c As Control)
-        While Not TypeOf c Is TabPage
+    'A module button or a field is used on its own tab, which the user opens first.
+    Friend Shared Sub ShowTabOf(form As Form, c As Control)
+        While c IsNot form
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
             c = c.Parent
         End While
-        form.IncidentsTabControl.SelectedTab = CType(c, TabPage)
         Application.DoEvents()
     End Sub
 
@@ -73,27 +60,36 @@ Public Class NerisIncidentTests
     Public Sub AddFillSaveReopenAndDeleteAnIncident()
         Dim customer = Db.NewCustomer()
         Dim form = OpenIncidents(customer)
+        Dim shown = "SELECT CONCAT_WS('|', Nature, nl_additional_info, an_number, sn_street_name) FROM NERIS_core_mod_incident JOIN NERIS_mod_civic_location ON Incident_IncidentID = IncidentID WHERE IncidentID = @p0"
         Try
-            Dim id = AddIncident(form)
+            'The first incident of an empty list, then a second one.
+            Dim first = AddIncident(form)
             Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer)))
             Type(form.NatureComboBox, "STRUCTURE FIRE")
             Type(form.LocationComboBox, "ADDRESS")
-            form.Loc_numberNumericUpDown.Value = 12
-            form.Loc_numberNumericUpDown.DataBindings(0).WriteValue()
+            Type(form.Loc_numberNumericUpDown, 12)
             Type(form.Street_NameComboBox, "MAIN")
             Type(form.CityComboBox, "SPRINGFIELD")
             Type(form.CommandDateTextBox, "2025-03-01 10:15")
-            form.SaveIncident()
-            Assert.Equal("STRUCTURE FIRE", Db.Scalar("SELECT Nature FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
-            Assert.Equal("MAIN", Db.Scalar("SELECT sn_street_name FROM NERIS_mod_civic_location WHERE Incident_IncidentID = @p0", id))
-            Assert.NotNull(Db.Scalar("SELECT time_command_established FROM NERIS_mod_tactic_timestamps WHERE Incident_IncidentID = @p0", id))
+            Click(form, "PicSave_Click")
+            Assert.Equal("STRUCTURE FIRE|ADDRESS|12|MAIN", Db.Scalar(shown, first))
+            Assert.NotNull(Db.Scalar("SELECT time_command_established FROM NERIS_mod_tactic_timestamps WHERE Incident_IncidentID = @p0", first))
 
-            form.LoadIncidentList()
+            'Save reloads the list and the incident from the database.
             Assert.Equal("12 MAIN     SPRINGFIELD", CStr(form.IncidentListDataGridView.Rows(0).Cells(4).Value))
             Assert.Equal("MAIN", form.Street_NameComboBox.Text)
 
+            Dim second = AddIncident(form)
+            Type(form.NatureComboBox, "CO ALARM")
+            Type(form.LocationComboBox, "ADDRESS")
+            Type(form.Loc_numberNumericUpDown, 7)
+            Type(form.Street_NameComboBox, "BRIDGE")
+            Click(form, "PicSave_Click")
+            Assert.Equal("CO ALARM|ADDRESS|7|BRIDGE", Db.Scalar(shown, second))
+            Assert.Equal("STRUCTURE FIRE|ADDRESS|12|MAIN", Db.Scalar(shown, first))
+
             Click(form, "PicDelete_Click")
-            Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer)))
+            Assert.Equal(first, CInt(Db.Scalar("SELECT IncidentID FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0", customer)))
         Finally
             form.Close()
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
@@ -166,35 +162,40 @@ Public Class NerisIncidentTests
         Dim form = OpenIncidents(customer)
         Try
             Dim id = AddIncident(form)
-            'Each dialog comes from the casualty grids' Add menu; its Save stores the row and closes it.
+            'Each dialog comes from the casualty grids' Add or Edit menu; its Save stores the row and closes it.
+            Dim gender = ""
             watcher.OnShown("frmNERIS_CivilianCasualies") = Sub(f)
                                                                Dim civ = CType(f, Data_Demon.frmNERIS_CivilianCasualies)
-                                                               ShowRow(civ.NERIS_mod_rescue_nonffBindingSource, civ)
-                                                               civ.Nonff_rescue_genderComboBox1.Text = "FEMALE"
-                                                               PullInto(civ.NERIS_mod_rescue_nonffBindingSource, civ)
+                                                               Type(civ.Nonff_rescue_genderComboBox1, gender)
                                                                Click(civ, "PicSave_Click")
                                                                If f.Visible Then f.Close() 'a failed save or pick leaves it open: closed, so the test can't hang
                                                            End Sub
-            Click(form, "Add_Civ_CasualtyToolStripMenuItem_Click")
+            For Each gender In {"FEMALE", "MALE"}
+                Click(form, "Add_Civ_CasualtyToolStripMenuItem_Click")
+            Next
+            Dim civilians = form.NERIS_mod_rescue_nonffDataGridView
+            civilians.CurrentCell = civilians.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "FEMALE").Cells(2)
+            gender = "UNKNOWN"
+            Click(form, "Edit_Civ_CasualtyToolStripMenuItem_Click")
+            Assert.Equal("MALE,UNKNOWN", Db.Scalar("SELECT GROUP_CONCAT(nonff_rescue_gender ORDER BY nonff_rescue_gender) FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
             watcher.OnShown("frmNERIS_FirefighterCasualies") = Sub(f)
                                                                   Dim ff = CType(f, Data_Demon.frmNERIS_FirefighterCasualies)
-                                                                  ff.Ff_casualty_typeComboBox.Text = "INJURY"
+                                                                  Type(ff.Ff_casualty_typeComboBox, "INJURY")
                                                                   ff.Ff_rescue_maydayCheckBox.Checked = True
-                                                                  PullInto(ff.NERIS_mod_rescue_ffBindingSource, ff)
                                                                   Click(ff, "PicSave_Click")
                                                                   If f.Visible Then f.Close()
                                                               End Sub
             Click(form, "Add_FF_CasualtyToolStripMenuItem_Click")
             Assert.True(form.Enabled)
-            Assert.Equal("FEMALE", Db.Scalar("SELECT nonff_rescue_gender FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
             Assert.Equal("INJURY", Db.Scalar("SELECT ff_casualty_type FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0", id))
             Assert.Equal(1, form.NERIS_mod_rescue_ffDataGridView.RowCount)
             'The rescue rows go again with the casualty grids' Delete.
-            form.NERIS_mod_rescue_ffDataGridView.Rows(0).Selected = True
+            form.NERIS_mod_rescue_ffDataGridView.CurrentCell = form.NERIS_mod_rescue_ffDataGridView.Rows(0).Cells(1)
             Click(form, "Delete_FF_CasualtyToolStripMenuItem_Click")
-            form.NERIS_mod_rescue_nonffDataGridView.Rows(0).Selected = True
+            civilians.CurrentCell = civilians.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "MALE").Cells(2)
             Click(form, "Delete_Civ_CasualtyToolStripMenuItem_Click")
-            Assert.Equal(0, CInt(Db.Scalar("SELECT (SELECT COUNT(*) FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0) + (SELECT COUNT(*) FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0)", id)))
+            Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0", id)))
+            Assert.Equal("UNKNOWN", Db.Scalar("SELECT GROUP_CONCAT(nonff_rescue_gender) FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
             Assert.Equal(0, form.NERIS_mod_rescue_ffDataGridView.RowCount)
         Finally
             form.Close()
@@ -330,21 +331,23 @@ Public Class NerisIncidentTests
         Dim form = OpenIncidents(customer)
         Try
             AddIncident(form)
-            Dim lists = New (Handler As String, Editor As Form, Source As String, Column As String, Box As ComboBox)() {
-                ("PicEditDispatchInformationList_Click", Data_Demon.My.MyProject.Forms.frmDispatchInformationList, "IncidentDescriptionListBindingSource", "IncidentDescription", form.NatureComboBox),
-                ("PicEditSupplementalLocationList_Click", Data_Demon.My.MyProject.Forms.frmSupplementalLocationList, "SupplementalLocationListBindingSource", "SupplementalLocation", form.SupplementalLocationComboBox),
-                ("PicEditStreetList_Click", Data_Demon.My.MyProject.Forms.frmStreetNameList, "StreetNameListBindingSource", "StreetName", form.Street_NameComboBox)}
+            Dim lists = New (Handler As String, Editor As Form, Table As String, Column As String, Box As ComboBox)() {
+                ("PicEditDispatchInformationList_Click", Data_Demon.My.MyProject.Forms.frmDispatchInformationList, "IncidentDescriptionList", "IncidentDescription", form.NatureComboBox),
+                ("PicEditSupplementalLocationList_Click", Data_Demon.My.MyProject.Forms.frmSupplementalLocationList, "SupplementalLocationList", "SupplementalLocation", form.SupplementalLocationComboBox),
+                ("PicEditStreetList_Click", Data_Demon.My.MyProject.Forms.frmStreetNameList, "StreetNameList", "StreetName", form.Street_NameComboBox)}
             For Each l In lists
                 Click(form, l.Handler)
                 Dim editor = l.Editor
                 Assert.True(editor.Visible)
+                'Add, then the new row's cell is clicked, typed into and left with Enter.
                 Click(editor, "PicAdd_Click")
-                Dim bs = CType(editor.GetType().GetProperty(l.Source, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(editor), BindingSource)
-                Dim idBox = CType(editor.Controls.Find("Customers_CustomerIDTextBox", True)(0), TextBox)
-                Type(idBox, idBox.Text)
-                CType(bs.Current, DataRowView)(l.Column) = "NEW " & l.Column
+                Dim grid = editor.Controls.OfType(Of DataGridView).Single()
+                grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells(0)
+                grid.BeginEdit(True)
+                grid.EditingControl.Text = "NEW " & l.Column
+                GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Enter})
                 Click(editor, "PicSave_Click")
-                Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM " & l.Source.Replace("BindingSource", "") & " WHERE Customers_CustomerID = @p0 AND " & l.Column & " = @p1", customer, "NEW " & l.Column)))
+                Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM " & l.Table & " WHERE Customers_CustomerID = @p0 AND " & l.Column & " = @p1", customer, "NEW " & l.Column)))
                 editor.Close()
                 Application.DoEvents()
                 Assert.Contains("NEW " & l.Column, l.Box.Items.Cast(Of Object).Select(Function(i) CStr(i)))
@@ -385,11 +388,7 @@ Public Class NerisIncidentTests
             form.GetType().GetMethod("Use_typeTextBox_MouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form.Use_typeTextBox, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
             Assert.Equal("DETACHED_SINGLE_FAMILY_DWELLING", form.Use_subtypeTextBox.Text)
 
-            'what .NET's EndEdit in SaveIncident takes from the three picked fields (Mono's takes nothing)
-            For Each c As Control In {form.Incident_final_typeTextBox, form.Use_typeTextBox, form.Use_subtypeTextBox}
-                c.DataBindings(0).WriteValue()
-            Next
-            form.SaveIncident()
+            Click(form, "PicSave_Click")
             Assert.Equal("|FIRE, STRUCTURE_FIRE, ROOM_AND_CONTENTS_FIRE|", Db.Scalar("SELECT incident_final_type FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
             Assert.Equal("RESIDENTIAL", Db.Scalar("SELECT use_type FROM NERIS_mod_location_use WHERE Incident_IncidentID = @p0", id))
             Assert.True(form.Enabled)

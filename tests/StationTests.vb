@@ -10,11 +10,10 @@ Public Module StationUi
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    'Types into a bound field and leaves it: Mono's Form.Validate is not implemented, so the field's own
-    'Validating event is what writes the text into the row.
+    'Types into a field the user sees.
     Public Sub Type(c As Control, text As String)
+        Assert.True(c.Visible, c.Name & " is not visible")
         c.Text = text
-        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New System.ComponentModel.CancelEventArgs()})
     End Sub
 
     'What .NET's EndEdit takes from the bound fields that a form fills itself (the picked unit type,
@@ -27,8 +26,8 @@ Public Module StationUi
     End Sub
 
     Public Sub SetValue(c As NumericUpDown, value As Decimal)
+        Assert.True(c.Visible, c.Name & " is not visible")
         c.Value = value
-        GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New System.ComponentModel.CancelEventArgs()})
     End Sub
 
     Public Sub DoubleClickRow(grid As DataGridView, row As Integer)
@@ -401,9 +400,10 @@ Public Class NerisEntityTests
             Application.DoEvents()
 
             'The department and a station.
-            entity.EntityTabControl.SelectedTab = entity.StationsTabPage
+            entity.EntityTabControl.SelectedTab = entity.DepartmentTabPage
             Type(entity.Neris_idTextBox, "FD99999999")
             Type(entity.Fd_nameTextBox, "Test Fire Department")
+            entity.EntityTabControl.SelectedTab = entity.StationsTabPage
             entity.AddStationButton.PerformClick()
             Type(entity.Station_numberTextBox, "1")
             Type(entity.Station_nameTextBox, "Headquarters")
@@ -412,35 +412,36 @@ Public Class NerisEntityTests
             Dim stationId = CInt(Db.Scalar("SELECT station_nuid FROM NERIS_station WHERE Customers_CustomerID = @p0 AND station_name = 'Headquarters' AND dept_nuid = @p1 AND neris_id = 'FD99999999'", customer, entityId))
             Assert.Equal(CStr(stationId), entity.StationId)
 
-            'Add a unit, its type picked from the list.
-            Using unitForm As New WhenShown("frmNERIS_EditUnits",
-                    Sub(f)
-                        Dim units = DirectCast(f, Data_Demon.frmNERIS_EditUnits)
-                        Type(units.Unit_nameTextBox, "E1")
-                        Type(units.Cad_designation_1TextBox, "ENG1")
-                        Using pick As New WhenShown("frmNERIS_SelectionList", Sub(l) DoubleClickRow(DirectCast(l, Data_Demon.frmNERIS_SelectionList).NERIS_TypeListDataGridView, 0))
-                            units.SelectButton.PerformClick()
-                            If pick.Failure IsNot Nothing Then Throw New Exception("pick", pick.Failure)
-                        End Using
-                        Commit(units)
-                        Click(units.PicSave)
-                    End Sub)
-                entity.AddUnitButton.PerformClick()
-                Assert.Null(unitForm.Failure)
-            End Using
-            Assert.Equal("ENGINE_STRUCT", Db.Scalar("SELECT unit_type FROM NERIS_Unit WHERE Customers_CustomerID = @p0 AND station_nuid = @p1 AND unit_name = 'E1' AND cad_designation_1 = 'ENG1'", customer, stationId))
-            Assert.Equal(1, entity.NERIS_UnitDataGridView.Rows.Count)
+            'Add the station's first unit and a second one, each with its type picked from the list.
+            For Each unit In {"E1", "E2"}
+                Using unitForm As New WhenShown("frmNERIS_EditUnits",
+                        Sub(f)
+                            Dim units = DirectCast(f, Data_Demon.frmNERIS_EditUnits)
+                            Type(units.Unit_nameTextBox, unit)
+                            Type(units.Cad_designation_1TextBox, "CAD " & unit)
+                            Using pick As New WhenShown("frmNERIS_SelectionList", Sub(l) DoubleClickRow(DirectCast(l, Data_Demon.frmNERIS_SelectionList).NERIS_TypeListDataGridView, 0))
+                                units.SelectButton.PerformClick()
+                                If pick.Failure IsNot Nothing Then Throw New Exception("pick", pick.Failure)
+                            End Using
+                            Click(units.PicSave)
+                        End Sub)
+                    entity.AddUnitButton.PerformClick()
+                    Assert.Null(unitForm.Failure)
+                End Using
+            Next
+            Assert.Equal("E1|CAD E1|ENGINE_STRUCT,E2|CAD E2|ENGINE_STRUCT", Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', unit_name, cad_designation_1, unit_type) ORDER BY unit_name) FROM NERIS_Unit WHERE Customers_CustomerID = @p0 AND station_nuid = @p1", customer, stationId))
+            Assert.Equal(2, entity.NERIS_UnitDataGridView.Rows.Count)
 
-            'Edit it.
+            'Edit the first.
             Using unitForm As New WhenShown("frmNERIS_EditUnits",
                     Sub(f)
                         Dim units = DirectCast(f, Data_Demon.frmNERIS_EditUnits)
                         Type(units.Unit_nameTextBox, "Engine 1")
                         Click(units.PicSave)
                     End Sub)
-                entity.EditUnitButton.PerformClick()
+                DoubleClickRow(entity.NERIS_UnitDataGridView, entity.NERIS_UnitDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "E1").Index)
             End Using
-            Assert.Equal("Engine 1", Db.Scalar("SELECT unit_name FROM NERIS_Unit WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal("E2,Engine 1", Db.Scalar("SELECT GROUP_CONCAT(unit_name ORDER BY unit_name) FROM NERIS_Unit WHERE Customers_CustomerID = @p0", customer))
 
             'Services picked from the lists carry the department's ids.
             entity.EntityTabControl.SelectedTab = entity.ServicesTabPage
@@ -463,10 +464,19 @@ Public Class NerisEntityTests
             Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_rel_dept_fd_serv WHERE Customers_CustomerID = @p0", customer)))
             watcher.Answer = DialogResult.Yes
             entity.EntityTabControl.SelectedTab = entity.StationsTabPage
+            Dim grid = entity.NERIS_UnitDataGridView
+            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "Engine 1").Cells(1)
             entity.DeleteUnitButton.PerformClick()
-            Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_Unit WHERE Customers_CustomerID = @p0", customer)))
-            Assert.Equal(0, entity.NERIS_UnitDataGridView.Rows.Count)
+            Assert.Equal("E2", Db.Scalar("SELECT GROUP_CONCAT(unit_name) FROM NERIS_Unit WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal(1, entity.NERIS_UnitDataGridView.Rows.Count)
             Assert.Contains(watcher.Seen, Function(s) s.Contains("delete unit Engine 1"))
+
+            'A second station leaves the first as it was.
+            entity.AddStationButton.PerformClick()
+            Type(entity.Station_numberTextBox, "2")
+            Type(entity.Station_nameTextBox, "North")
+            Click(entity.PicSave)
+            Assert.Equal("1 Headquarters,2 North", Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS(' ', station_number, station_name) ORDER BY station_number) FROM NERIS_station WHERE Customers_CustomerID = @p0", customer))
             entity.Close()
         End Using
     End Sub
