@@ -11,7 +11,8 @@ Imports System.ComponentModel
 ''' a value typed into a grid cell reaches its row as it is typed (.NET's Validate ends the grid's edit, Mono's does
 ''' nothing); a value that code or a save puts into the current row (the id the database gave it) shows in its bound
 ''' controls (Mono's shows it only once the position moves); a grid on a relation's rows maps its columns once those
-''' rows are there (Mono's maps them only when it binds, before the parent has a current row).
+''' rows are there (Mono's maps them only when it binds, before the parent has a current row); a pick in a
+''' DropDownList raises TextChanged, and a DropDown whose text becomes no item drops its pick.
 ''' </summary>
 Module BindingsAsOnDotNet
     Public Sub Join(root As Control)
@@ -35,6 +36,12 @@ Module BindingsAsOnDotNet
                 AddHandler b.Format, AddressOf Showing
                 RemoveHandler b.BindingComplete, AddressOf Shown
                 AddHandler b.BindingComplete, AddressOf Shown
+                If TypeOf c Is ComboBox Then
+                    RemoveHandler CType(c, ComboBox).SelectedIndexChanged, AddressOf PickIsText
+                    AddHandler CType(c, ComboBox).SelectedIndexChanged, AddressOf PickIsText
+                    RemoveHandler c.TextChanged, AddressOf TextDropsPick
+                    AddHandler c.TextChanged, AddressOf TextDropsPick
+                End If
                 Dim bs = TryCast(b.DataSource, BindingSource)
                 If bs IsNot Nothing Then
                     RemoveHandler bs.ListChanged, AddressOf NewRowCurrent
@@ -84,5 +91,20 @@ Module BindingsAsOnDotNet
             Exit Sub
         End Try
         grid.CommitEdit(DataGridViewDataErrorContexts.Commit)
+    End Sub
+
+    'A pick in a DropDownList changes its text: .NET raises TextChanged (which a Text binding writes on), Mono doesn't.
+    Private Sub PickIsText(sender As Object, e As EventArgs)
+        If CType(sender, ComboBox).DropDownStyle = ComboBoxStyle.DropDownList Then GetType(Control).GetMethod("OnTextChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sender, {e})
+    End Sub
+
+    'A DropDown whose text becomes no item (a NULL record's "") drops its pick on .NET (Windows); Mono's keeps the pick
+    'and its former text, so picking or typing that item again raises neither SelectedIndexChanged nor TextChanged.
+    Private Sub TextDropsPick(sender As Object, e As EventArgs)
+        Dim cb = CType(sender, ComboBox)
+        If cb.DropDownStyle = ComboBoxStyle.DropDown AndAlso cb.FindStringExact(cb.Text) = -1 Then
+            GetType(ComboBox).GetField("selected_index", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(cb, -1)
+            GetType(Control).GetField("text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(cb, cb.Text)
+        End If
     End Sub
 End Module
