@@ -35,10 +35,8 @@ Public Class frmFirefighterCasualties
     End Sub
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles PicSave.Click
         Try
-            ' Captured before the reload because Fill clears the table and loses the selection. If
-            ' the grid has no current row this throws, and the save ends in the error message
-            ' without writing.
-            Dim currentIndex As Integer = tblFireServiceCasualtyDataGridView.CurrentRow.Index
+            ' Captured before the reload because Fill clears the table and loses the selection.
+            Dim currentIndex As Integer = FireServiceCasualtyBindingSource.Position
             ' Order matters: Validate pushes the focused control's edit into the binding, EndEdit
             ' commits the row, and only then does UpdateAll see the change.
             Validate()

@@ -322,19 +322,12 @@ Public Class NfirsTests
             ff.IDNumberComboBox.Text = "7"
             ff.F_GenderComboBox.Text = "1 Male"
             ff.F_SeverityComboBox.Text = "2 Minor"
-            StationUi.Commit(ff)
-            'Mono's grid does not show the row that AddNew left pending until its list is reset; .NET's shows it.
-            ff.FireServiceCasualtyBindingSource.ResetBindings(False)
-            Assert.True(DialogWatcher.PumpUntil(Function() ff.tblFireServiceCasualtyDataGridView.CurrentRow IsNot Nothing, 5))
             StationUi.Click(ff.PicSave)
             ff.Close()
             StationUi.Click(f.EditCivilianCasualtiesButton)
             Dim civ = Data_Demon.My.MyProject.Forms.frmCivilianCasualties
             civ.C_Last_NameTextBox.Text = "DOE"
             civ.C_First_NameTextBox.Text = "JOHN"
-            StationUi.Commit(civ)
-            civ.CivillianFireCasualtyBindingSource.ResetBindings(False)
-            Assert.True(DialogWatcher.PumpUntil(Function() civ.tblCivillianFireCasualtyDataGridView.CurrentRow IsNot Nothing, 5))
             StationUi.Click(civ.PicSAve)
             civ.Close()
             Assert.Equal("", String.Join(" / ", watcher.Seen))

@@ -16,15 +16,6 @@ Public Module StationUi
         c.Text = text
     End Sub
 
-    'What .NET's EndEdit takes from the bound fields that a form fills itself (the picked unit type,
-    'the customer and station ids); Mono's EndEdit takes nothing, so each field is validated.
-    Public Sub Commit(parent As Control)
-        For Each c As Control In parent.Controls
-            If c.DataBindings.Count > 0 Then GetType(Control).GetMethod("OnValidating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New System.ComponentModel.CancelEventArgs()})
-            Commit(c)
-        Next
-    End Sub
-
     Public Sub SetValue(c As NumericUpDown, value As Decimal)
         Assert.True(c.Visible, c.Name & " is not visible")
         c.Value = value
