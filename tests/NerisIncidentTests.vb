@@ -134,14 +134,21 @@ Public Class NerisIncidentTests
 
     <Fact>
     Public Sub ErrorCheckMarksTheMissingFieldsOfAnIncompleteIncident()
+        Db.Exec("INSERT INTO type_incident_List (active, description_1, description_2, description_3, value_1, value_2, value_3) VALUES ('true', 'Fire', 'Structure fire', 'Room and contents fire', 'FIRE', 'STRUCTURE_FIRE', 'ROOM_AND_CONTENTS_FIRE'), ('true', 'Hazardous situation', 'Hazardous materials', 'Gas leak', 'HAZSIT', 'HAZARDOUS_MATERIALS', 'GAS_LEAK')")
         Dim customer = Db.NewCustomer()
         Dim form = OpenIncidents(customer)
         Try
             Dim id = AddIncident(form)
             form.LocationComboBox.Text = "HIGHWAY"
-            form.IncidentTypeListBox.Items.Add("|FIRE, STRUCTURE_FIRE, ROOM_AND_CONTENTS_FIRE|")
-            form.IncidentTypeListBox.Items.Add("|HAZSIT, HAZARDOUS_MATERIALS, GAS_LEAK|")
-            form.BuildIncidentTypeStringArray()
+            For Each pick In {({"Fire", "Structure fire", "Room and contents fire"}), ({"Hazardous situation", "Hazardous materials", "Gas leak"})}
+                watcher.OnShown("frmNERIS_TreeView_3") = Sub(f)
+                                                            Dim tree = CType(f, Data_Demon.frmNERIS_TreeView_3).NERIS_TreeView_3
+                                                            tree.SelectedNode = tree.Nodes(pick(0)).Nodes(pick(1)).Nodes(pick(2))
+                                                            If f.Visible Then f.Close()
+                                                        End Sub
+                ShowTabOf(form, form.IncidentTypeListBox)
+                Click(form, "AddIncidentType_Click")
+            Next
             'The fire, hazard and location use modules are added and left empty.
             For Each b In {form.AddFireModuleButton, form.AddHazMatModuleButton, form.AddLocationUseModuleButton}
                 ShowTabOf(form, b)
