@@ -21,9 +21,8 @@ Partial Public Class frmEventAttendance
                 ' The EventID is captured before the refill because FillByDate rebinds the grid
                 ' and the text box. It is the key used afterwards to find the row again.
                 Dim temp As String = EventIDTextBox.Text
-                ' If the grid has no current row this throws, and the outer Catch cancels the
-                ' edit.
-                TempIndex = TblAttendanceDataGridView.CurrentRow.Index
+                ' With no current row (the first event of an empty list) the index stays 0.
+                TempIndex = If(TblAttendanceDataGridView.CurrentRow?.Index, 0)
                 '---------------------------------------------
 
                 TotalAttendanceNumericUpDown.Value = TblAttendanceLinkDataGridView.RowCount

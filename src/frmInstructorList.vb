@@ -34,14 +34,15 @@ Public Class frmInstructorList
             Me.Validate()
             Me.InstructorListBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
-            'If edit training is open, load updated list
-            If frmEditTraining.IsHandleCreated Then
+            'If edit training is open, load updated list (looked up among the open forms: naming a default instance would
+            'create it, holding the member of this moment)
+            If Application.OpenForms.OfType(Of frmEditTraining)().Any() Then
                 frmEditTraining.DatabaseConnection_InstructorList()
                 frmEditTraining.Enabled = True
                 frmEditTraining.Show()
             End If
             'If Event Attendance is open, load updated list
-            If frmEventAttendance.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmEventAttendance)().Any() Then
                 frmEventAttendance.DatabaseConnection_Instructor()
                 frmEventAttendance.Enabled = True
                 frmEventAttendance.Show()

@@ -209,9 +209,9 @@ Public Class frmMemberInventory
         Try
             If MessageBox.Show("Would you Like To delete selected item(s) ?", "DELETE INVENTORY", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 For Each item In Me.TblInventoryDataGridView.SelectedRows
-                    ' Removing a bound row deletes its DataRow in DataDemonDataSet.Inventory.
+                    ' Deleting the row's DataRowView deletes its DataRow in DataDemonDataSet.Inventory.
                     ' Nothing reaches the database until SaveData runs UpdateAll.
-                    Me.TblInventoryDataGridView.Rows.Remove(item)
+                    CType(item.DataBoundItem, DataRowView).Delete()
                 Next
                 SaveData()
             End If

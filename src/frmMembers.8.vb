@@ -14,7 +14,7 @@ Partial Public Class frmMembers
                     Me.MemberInformationBindingSource.CancelEdit()
                     Exit Sub
                 Else
-                    CurrentMemberIndex = tblEmployeeInformationDataGridView.CurrentRow.Index
+                    CurrentMemberIndex = If(tblEmployeeInformationDataGridView.CurrentRow?.Index, 0)
                     Me.Cursor = Cursors.WaitCursor
                     Me.Validate()
                     ' The user and time of the last change are kept with the member.
@@ -219,7 +219,7 @@ Partial Public Class frmMembers
             If MembersButtonEdit = False Then Exit Sub
             If MessageBox.Show("Would you like to delete selected item(s) ?", "DELETE INVENTORY", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 For Each item As DataGridViewRow In Me.TblInventoryDataGridView.SelectedRows
-                    Me.TblInventoryDataGridView.Rows.Remove(item)
+                    CType(item.DataBoundItem, DataRowView).Delete()
                 Next
                 Me.Validate()
                 Me.InventoryBindingSource.EndEdit()

@@ -29,13 +29,14 @@ Public Class frmRankList
             Me.Validate()
             Me.RankListBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-            ' The other screens reload their rank choices only if they have already been shown.
-            If frmMembers.IsHandleCreated Then
+            ' The other screens reload their rank choices only if they are open (naming a default instance
+            ' would create it, holding the values of this moment).
+            If Application.OpenForms.OfType(Of frmMembers)().Any() Then
                 frmMembers.DatabaseConnection_Rank()
                 frmMembers.Enabled = True
                 frmMembers.Show()
             End If
-            If frmNERIS_Incidents.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmNERIS_Incidents)().Any() Then
                 frmNERIS_FirefighterCasualies.LoadRank()
                 frmNERIS_Incidents.Show()
             End If

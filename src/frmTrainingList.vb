@@ -26,12 +26,13 @@ Public Class frmTrainingList
             Validate()
             TrainingListBindingSource.EndEdit()
             TableAdapterManager.UpdateAll(DataDemonDataSet)
-            ' Only forms whose window already exists are reloaded and shown again.
-            If frmEventAttendance.IsHandleCreated Then
+            ' Only forms already open are reloaded and shown again (naming a default instance would
+            ' create it, holding the member of this moment).
+            If Application.OpenForms.OfType(Of frmEventAttendance)().Any() Then
                 frmEventAttendance.LoadTrainingList()
                 frmEventAttendance.Show()
             End If
-            If frmEditTraining.IsHandleCreated Then
+            If Application.OpenForms.OfType(Of frmEditTraining)().Any() Then
                 frmEditTraining.LoadTrainingList()
                 frmEditTraining.Enabled = True
                 frmEditTraining.Show()
