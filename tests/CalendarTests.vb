@@ -225,48 +225,70 @@ Public Class CalendarTests
         End Using
     End Sub
 
+    'The first event of a department: Add, typed into and saved at once.
+    <Fact>
+    Public Sub TheFirstEventIsAdded()
+        Dim customer = NewDepartment()
+        Using watcher As New DialogWatcher()
+            Dim f = OpenAttendance(customer)
+            ClickOn(f.PicAdd)
+            MembersTests.Type(f.DescriptionComboBox, "Pump drill")
+            ClickOn(f.PicSave)
+            Assert.Empty(watcher.Seen)
+            Assert.Equal(CStr(Db.Scalar("SELECT EventID FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Pump drill' AND EventDate = @p1", customer, Today)), f.EventIDTextBox.Text)
+            f.Close()
+            Pump(300)
+        End Using
+    End Sub
+
+    'An event added beside one the department has, and attendees added to it both ways, leave the first event and
+    'its attendee as they were.
     <Fact>
     Public Sub EventIsCreatedAndAttendeesAreAddedBothWaysAndCopiedIntoTheirEducation()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '9', 'BAKER', 'BOB', 'ACTIVE')", customer)
+        Dim first = NewEvent(customer, Today, "Hose drill")
+        Db.Exec("INSERT INTO AttendanceLink (Attendance_EventID, Customers_CustomerID, MemberInformation_MemberID, IDNumber) SELECT @p0, @p1, MemberID, IDNumber FROM MemberInformation WHERE Customers_CustomerID = @p1 AND IDNumber = '9'", first, customer)
+        Dim firstEvent = Function() CStr(Db.Scalar("SELECT CONCAT_WS(' ', EventDate, StartTime, Description, IFNULL(EventType, '-'), (SELECT GROUP_CONCAT(IDNumber) FROM AttendanceLink WHERE Attendance_EventID = @p0)) FROM Attendance WHERE EventID = @p0", first))
+        Dim before = firstEvent()
         Using watcher As New DialogWatcher()
             Dim f = OpenAttendance(customer)
             ClickOn(f.PicAdd)
-            'Mono's grid makes no row current when the first row comes into an empty list (.NET's follows the
-            'position); the new event's row is made current as a click on it does.
-            Dim grid = f.TblAttendanceDataGridView
-            grid.CurrentCell = grid.Item(grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index, f.AttendanceBindingSource.Position)
-            f.Event_TypeComboBox.Text = "Drills"
-            f.DescriptionComboBox.Text = "Pump drill"
-            f.EventStartTime.Text = "19:00"
-            Bound.PullInto(f.AttendanceBindingSource, f)
+            MembersTests.Type(f.Event_TypeComboBox, "Drills")
+            MembersTests.Type(f.DescriptionComboBox, "Pump drill")
+            MembersTests.Type(f.EventStartTime, "19:00")
             ClickOn(f.PicSave)
-            Dim eventId = CInt(Db.Scalar("SELECT EventID FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Pump drill' AND EventType = 'Drills' AND EventDate = @p1", customer, Today))
+            Dim eventId = CInt(Db.Scalar("SELECT EventID FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Pump drill' AND EventType = 'Drills' AND StartTime = '19:00' AND EventDate = @p1", customer, Today))
             Assert.Equal(CStr(eventId), f.EventIDTextBox.Text)
 
-            Dim byList As New frmAddEventAttendance()
-            byList.Show()
-            Pump(300)
-            byList.MemberListBox.SelectedIndex = byList.MemberListBox.FindString("7  ADAMS")
-            Invoke(byList, "MemberListBox_DoubleClick", byList.MemberListBox, EventArgs.Empty)
-            byList.Close()
-            Pump(300)
-
-            Dim byId As New frmAddEventAttendanceOldSchool()
-            byId.Show()
-            Pump(300)
-            byId.ID_NumberComboBox.Text = "9"
-            ClickOn(byId.AddMoreButton)
-            byId.ID_NumberComboBox.Text = "9"
-            ClickOn(byId.AddMoreButton)
-            byId.ID_NumberComboBox.Text = "12"
-            ClickOn(byId.AddMoreButton)
-            byId.Close()
-            Pump(300)
+            Using byList As New WhenShown("frmAddEventAttendance",
+                    Sub(d)
+                        Dim add = CType(d, frmAddEventAttendance)
+                        add.MemberListBox.SelectedIndex = add.MemberListBox.FindString("7  ADAMS")
+                        Invoke(add.MemberListBox, "OnDoubleClick", EventArgs.Empty)
+                        'no pump after: the form disposes itself as it closes, and Mono's modal loop would wait on it
+                        StationUi.Click(add.PicSave)
+                    End Sub)
+                ClickOn(f.PicAddAttendance)
+                Assert.Null(byList.Failure)
+            End Using
+            Using byId As New WhenShown("frmAddEventAttendanceOldSchool",
+                    Sub(d)
+                        Dim add = CType(d, frmAddEventAttendanceOldSchool)
+                        For Each id In {"9", "9", "12"}
+                            MembersTests.Type(add.ID_NumberComboBox, id)
+                            ClickOn(add.AddMoreButton)
+                        Next
+                        add.Close()
+                    End Sub)
+                ClickOn(f.PicAddAttendance1)
+                Assert.Null(byId.Failure)
+            End Using
 
             Assert.True(watcher.Seen.Count = 1, String.Join("|", watcher.Seen))
-            Assert.Equal("7,9", CStr(Db.Scalar("SELECT GROUP_CONCAT(m.IDNumber ORDER BY m.IDNumber) FROM AttendanceLink a JOIN MemberInformation m ON m.MemberID = a.MemberInformation_MemberID WHERE a.Attendance_EventID = @p0", eventId)))
             Assert.Contains(watcher.Seen, Function(s) s.Contains("Your selection is limited to the members listed"))
+            Assert.Equal("7,9", CStr(Db.Scalar("SELECT GROUP_CONCAT(m.IDNumber ORDER BY m.IDNumber) FROM AttendanceLink a JOIN MemberInformation m ON m.MemberID = a.MemberInformation_MemberID WHERE a.Attendance_EventID = @p0", eventId)))
+            Assert.Equal(before, firstEvent())
 
             'The attendees are copied into their education once; a second copy finds them there.
             Assert.Equal(2, f.TblAttendanceLinkDataGridView.Rows.Count)
@@ -284,19 +306,17 @@ Public Class CalendarTests
     <Fact>
     Public Sub InstructorListEditedFromAttendanceFillsTheInstructorChoices()
         Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO InstructorList (Customers_CustomerID, InstructorName) VALUES (@p0, 'A first')", customer)
         Using watcher As New DialogWatcher()
             watcher.OnShown("frmInstructorList") = Sub(d)
-                                                       Dim list = CType(d, frmInstructorList)
-                                                       ClickOn(list.PicAdd)
-                                                       list.Customers_CustomerIDTextBox.DataBindings(0).WriteValue()
-                                                       CType(list.InstructorListBindingSource.Current, DataRowView)("InstructorName") = "Capt. Lee"
-                                                       list.Close()
+                                                       MembersTests.AddToList(d, "InstructorName", "Capt. Lee")
+                                                       d.Close()
                                                    End Sub
             Dim f = OpenAttendance(customer)
             ClickOn(f.PicEditInstructorList)
             Pump(300)
             Assert.Contains("frmInstructorList", watcher.Seen)
-            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM InstructorList WHERE Customers_CustomerID = @p0 AND InstructorName = 'Capt. Lee'", customer)))
+            Assert.Equal("A first|Capt. Lee", MembersTests.Listed(customer, "InstructorList", "InstructorName"))
             Assert.Contains("Capt. Lee", f.InstructorComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
             f.Close()
             Pump(300)
@@ -304,7 +324,8 @@ Public Class CalendarTests
     End Sub
 
     'Double-clicking an empty day opens the editor for a new event on that day; its recurrence part writes the
-    'event again in the next months (same weekday of the same week), and double-clicking the event edits it.
+    'event again in the next months (same weekday of the same week), and double-clicking the event edits it. The
+    'event the calendar held the day after stays as it was.
     <Fact>
     Public Sub RecurringEventIsAddedAndEditedThroughTheEditor()
         Dim customer = NewDepartment()
@@ -312,15 +333,17 @@ Public Class CalendarTests
         Using watcher As New DialogWatcher()
             Dim cal = OpenCalendar()
             Dim day = cal.FirstDay.AddDays(14)
+            Dim other = NewEvent(customer, day.AddDays(1), "Ladder drill")
+            Dim otherEvent = Function() CStr(Db.Scalar("SELECT CONCAT_WS(' ', EventDate, StartTime, Description, DrillLength) FROM Attendance WHERE EventID = @p0", other))
+            Dim before = otherEvent()
             Using shown As New WhenShown("frmEditCalendar",
                     Sub(f)
                         Dim edit = CType(f, frmEditCalendar)
-                        edit.DescriptionComboBox.Text = "Hose drill"
-                        edit.StartTime.Text = "18:30"
+                        MembersTests.Type(edit.DescriptionComboBox, "Hose drill")
+                        MembersTests.Type(edit.StartTime, "18:30")
                         StationUi.Click(edit.RecurringPic)
-                        edit.OccurancesNumericUpDown.Value = 3
+                        MembersTests.Type(edit.OccurancesNumericUpDown, 3)
                         dates.AddRange(edit.OccurenceCheckedListBox.Items.Cast(Of String))
-                        Bound.PullInto(edit.AttendanceBindingSource, edit)
                         'Clicked without pumping messages: the editor disposes itself in FormClosed, and a pump
                         'before ShowDialog's loop looks again leaves Mono's loop waiting on a form without a window.
                         StationUi.Click(edit.okButton)
@@ -345,8 +368,7 @@ Public Class CalendarTests
             Using shown As New WhenShown("frmEditCalendar",
                     Sub(f)
                         Dim edit = CType(f, frmEditCalendar)
-                        edit.DescriptionComboBox.Text = "Hose lay drill"
-                        Bound.PullInto(edit.AttendanceBindingSource, edit)
+                        MembersTests.Type(edit.DescriptionComboBox, "Hose lay drill")
                         StationUi.Click(edit.PicSave)
                         If Not edit.IsDisposed AndAlso edit.Visible Then edit.Close()
                     End Sub)
@@ -358,6 +380,7 @@ Public Class CalendarTests
             Assert.Equal("Hose lay drill", CStr(Db.Scalar("SELECT Description FROM Attendance WHERE Customers_CustomerID = @p0 AND EventDate = @p1", customer, day)))
             Assert.Equal(3L, CLng(Db.Scalar("SELECT COUNT(*) FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Hose drill'", customer)))
             Assert.StartsWith("18:30 Hose lay drill", DayList(cal, day).Items(0).ToString)
+            Assert.Equal(before, otherEvent())
 
             'the month after shows its occurrence
             ClickOn(cal.NextMonthButton)
@@ -369,38 +392,36 @@ Public Class CalendarTests
         End Using
     End Sub
 
-    'The description, training and station lists, each opened from event attendance, save what is added
-    'and refill the attendance form's choices when they close.
+    'The description, training and station lists, each opened from event attendance, save what is added beside
+    'the entry they hold and refill the attendance form's choices when they close.
     <Fact>
     Public Sub LookupListsEditedFromAttendanceFillItsChoices()
         Dim customer = NewDepartment()
         NewEvent(customer, Today, "Pump drill")
         Using watcher As New DialogWatcher()
-            Dim lists = {({"frmTrainingList", "TrainingListBindingSource", "TrainingDescription", "Ventilation", "TrainingList"}),
-                         ({"frmEventDescriptionList", "EventDescriptionListBindingSource", "EventDescription", "Fund drive", "EventDescriptionList"}),
-                         ({"frmStationNameList", "StationListBindingSource", "StationName", "Station 2", "StationList"})}
+            Dim lists = {({"frmTrainingList", "TrainingDescription", "Ventilation", "TrainingList"}),
+                         ({"frmEventDescriptionList", "EventDescription", "Fund drive", "EventDescriptionList"}),
+                         ({"frmStationNameList", "StationName", "Station 2", "StationList"})}
             For Each n In lists
                 Dim l = n
+                Db.Exec("INSERT INTO " & l(3) & " (Customers_CustomerID, " & l(1) & ") VALUES (@p0, 'A first')", customer)
                 watcher.OnShown(l(0)) = Sub(d)
-                                            ClickOn(d.Controls.Find("PicAdd", True)(0))
-                                            d.Controls.Find("Customers_CustomerIDTextBox", True)(0).DataBindings(0).WriteValue()
-                                            Dim bs = CType(d.GetType().GetProperty(l(1), BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(d), BindingSource)
-                                            CType(bs.Current, DataRowView)(l(2)) = l(3)
+                                            MembersTests.AddToList(d, l(1), l(2))
                                             d.Close()
                                         End Sub
             Next
             Dim f = OpenAttendance(customer)
-            f.Event_TypeComboBox.Text = "Training"
+            MembersTests.Type(f.Event_TypeComboBox, "Training")
             ClickOn(f.PicEditDescriptionList)
             Assert.Contains("Ventilation", f.DescriptionComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
-            f.Event_TypeComboBox.Text = "Drills"
+            MembersTests.Type(f.Event_TypeComboBox, "Drills")
             ClickOn(f.PicEditDescriptionList)
             Assert.Contains("Fund drive", f.DescriptionComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
             ClickOn(f.PicEditStationList)
             Assert.Contains("Station 2", f.LocationComboBox.Items.Cast(Of Object).Select(Function(o) o.ToString))
             For Each l In lists
                 Assert.Contains(l(0), watcher.Seen)
-                Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM " & l(4) & " WHERE Customers_CustomerID = @p0 AND " & l(2) & " = @p1", customer, l(3))))
+                Assert.Equal("A first|" & l(2), MembersTests.Listed(customer, l(3), l(1)))
             Next
             f.Close()
             Pump(300)

@@ -8,33 +8,25 @@ Public Class ListEditorTests
         watcher.Dispose()
     End Sub
 
-    'The screen's picture opens the editor and disables the screen; a row added there (the customer id set by the add,
-    'pushed as leaving its box does) is saved when the editor closes, and the screen is enabled with the reloaded list.
-    Private Shared Sub AddThroughEditor(form As Data_Demon.frmNERIS_Incidents, handler As String, editor As Form, source As String, values As Dictionary(Of String, String))
+    'The screen's picture opens the editor and disables the screen; a row typed in there after Add is saved, and
+    'when the editor closes the screen is enabled with the reloaded list.
+    Private Shared Sub AddThroughEditor(form As Data_Demon.frmNERIS_Incidents, handler As String, editor As Form, ParamArray cells() As String)
         NerisIncidentTests.Click(form, handler)
         Assert.True(editor.Visible)
         Assert.False(form.Enabled)
-        NerisIncidentTests.Click(editor, "PicAdd_Click")
-        Dim idBox = CType(editor.Controls.Find("Customers_CustomerIDTextBox", True)(0), TextBox)
-        For Each b As Binding In idBox.DataBindings
-            b.WriteValue()
-        Next
-        Dim bs = CType(editor.GetType().GetProperty(source, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(editor), BindingSource)
-        For Each v In values
-            CType(bs.Current, DataRowView)(v.Key) = v.Value
-        Next
+        MembersTests.AddToList(editor, cells)
         editor.Close()
         Assert.True(form.Enabled)
     End Sub
 
+    'The first town of a department.
     <Fact>
     Public Sub ATownWithItsZipCodeIsAddedFromTheIncidentScreen()
         Dim customer = Db.NewCustomer()
         Dim form = NerisIncidentTests.OpenIncidents(customer)
         Try
-            AddThroughEditor(form, "PicEditTownList_Click", Data_Demon.My.MyProject.Forms.frmCity_ZipCodeList, "City_ZipCodeListBindingSource",
-                             New Dictionary(Of String, String) From {{"City", "Lakeville"}, {"State", "NY"}, {"ZipCode", "14480"}})
-            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM City_ZipCodeList WHERE Customers_CustomerID = @p0 AND City = 'Lakeville' AND State = 'NY' AND ZipCode = '14480'", customer)))
+            AddThroughEditor(form, "PicEditTownList_Click", Data_Demon.My.MyProject.Forms.frmCity_ZipCodeList, "City", "Lakeville", "State", "NY", "ZipCode", "14480")
+            Assert.Equal("Lakeville NY 14480", Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS(' ', City, State, ZipCode)) FROM City_ZipCodeList WHERE Customers_CustomerID = @p0", customer))
             Assert.Contains("Lakeville", form.CityComboBox.Items.Cast(Of Object).Select(Function(i) CStr(i)))
             Assert.Contains("14480", form.ZipCodeComboBox.Items.Cast(Of Object).Select(Function(i) CStr(i)))
             Assert.Contains("NY", form.StateComboBox.Items.Cast(Of Object).Select(Function(i) CStr(i)))
@@ -44,14 +36,15 @@ Public Class ListEditorTests
         End Try
     End Sub
 
+    'A mutual aid department beside the one the list holds, which stays as it was.
     <Fact>
     Public Sub AMutualAidDepartmentIsAddedFromTheIncidentScreen()
         Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO MutualAidList (Customers_CustomerID, FDIDNumber, Department) VALUES (@p0, '11111', 'Avon Fire')", customer)
         Dim form = NerisIncidentTests.OpenIncidents(customer)
         Try
-            AddThroughEditor(form, "PicEditMutualAidDepartmentList_Click", Data_Demon.My.MyProject.Forms.frmMutualAidList, "MutualAidListBindingSource",
-                             New Dictionary(Of String, String) From {{"FDIDNumber", "54321"}, {"Department", "Lakeville Fire"}})
-            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM MutualAidList WHERE Customers_CustomerID = @p0 AND FDIDNumber = '54321' AND Department = 'Lakeville Fire'", customer)))
+            AddThroughEditor(form, "PicEditMutualAidDepartmentList_Click", Data_Demon.My.MyProject.Forms.frmMutualAidList, "FDIDNumber", "54321", "Department", "Lakeville Fire")
+            Assert.Equal("11111 Avon Fire|54321 Lakeville Fire", Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS(' ', FDIDNumber, Department) ORDER BY FDIDNumber SEPARATOR '|') FROM MutualAidList WHERE Customers_CustomerID = @p0", customer))
             Assert.Contains("Lakeville Fire", form.MutualAidCheckedListBox.Items.Cast(Of Object).Select(Function(i) CStr(i)))
         Finally
             form.Close()

@@ -9,35 +9,11 @@ Public Class MembersTests
         Application.DoEvents()
     End Sub
 
-    'A user's typing: the text, then what leaving the field writes into the row (Mono's Validate does nothing).
-    Private Shared Sub Type(c As Control, value As String)
-        c.Text = value
-        Pull(c)
-    End Sub
-
-    'What .NET's EndEdit takes from fields whose text the form set itself; Mono's takes nothing.
-    Private Shared Sub Pull(ParamArray controls() As Control)
-        For Each c In controls
-            For Each b As Binding In c.DataBindings
-                b.WriteValue()
-            Next
-        Next
-    End Sub
-
-    'What .NET's EndEdit does and Mono's doesn't: every control bound to the source writes its value into the row.
-    Private Shared Sub PullInto(bs As BindingSource, root As Control)
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is bs Then
-                    Try
-                        b.WriteValue()
-                    Catch ex As Exception
-                        'a value the column can't take (an empty number box) is left out, as .NET's pull does
-                    End Try
-                End If
-            Next
-            PullInto(bs, c)
-        Next
+    'A user's typing into a field that shows.
+    Friend Shared Sub Type(c As Control, value As Object)
+        Assert.True(c.Visible, c.Name & " does not show")
+        If TypeOf c Is NumericUpDown Then CType(c, NumericUpDown).Value = CDec(value) Else c.Text = CStr(value)
+        Application.DoEvents()
     End Sub
 
     Private Shared Sub Pump(ms As Integer)
@@ -48,7 +24,7 @@ Public Class MembersTests
         End While
     End Sub
 
-    'Behind the licence check with edit rights, a department with one member; frmMembers open on it.
+    'Behind the licence check with edit rights, a department with one member (none without idNumber); frmMembers open on it.
     Private Shared Function OpenMembers(ByRef customer As Integer, Optional idNumber As String = "101", Optional setup As Action(Of Integer) = Nothing) As frmMembers
         'a test that failed may have left its forms open
         For Each open As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType().Assembly Is GetType(frmMembers).Assembly AndAlso o.GetType() IsNot GetType(frmLogin)).ToList()
@@ -57,7 +33,7 @@ Public Class MembersTests
         customer = Db.NewCustomer()
         Db.BehindLicence(customer)
         Data_Demon.My.MyProject.Forms.frmLogin.MembersButtonEdit = True
-        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, @p1, 'Smith', 'Ann', 'Active')", customer, idNumber)
+        If idNumber IsNot Nothing Then Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, @p1, 'Smith', 'Ann', 'Active')", customer, idNumber)
         If setup IsNot Nothing Then setup(customer)
         Dim f = Data_Demon.My.MyProject.Forms.frmMembers
         f.Show()
@@ -69,6 +45,7 @@ Public Class MembersTests
         Return CInt(Db.Scalar("SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = @p1", customer, idNumber))
     End Function
 
+    'A member typed after Add and saved at once, twice: each is a member of its own and member 101 stays as it was.
     <Fact>
     Public Sub AddEditSaveAndDeleteAMember()
         Dim customer As Integer
@@ -77,14 +54,15 @@ Public Class MembersTests
             'the member's flags and dates are NULL: the form opens on it all the same
             Assert.Equal("Smith", f.txtLastName.Text)
             Assert.False(f.FirefighterCheckBox.Checked)
-            ClickOn(f.PicAdd)
-            Pull(f.Customers_CustomerIDTextBox, f.MemberStatusComboBox)
-            Type(f.txtIDNumber, "202")
-            Type(f.txtLastName, "Jones")
-            Type(f.txtFirstName, "Bob")
-            ClickOn(f.PicSave)
+            For Each m In {("202", "Jones"), ("203", "Brown")}
+                ClickOn(f.PicAdd)
+                Type(f.txtIDNumber, m.Item1)
+                Type(f.txtLastName, m.Item2)
+                Type(f.txtFirstName, "Bob")
+                ClickOn(f.PicSave)
+            Next
             Assert.Empty(watcher.Seen)
-            Assert.Equal("Jones", Db.Scalar("SELECT LastName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
+            Assert.Equal("101 Smith Ann|202 Jones Bob|203 Brown Bob", Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS(' ', IDNumber, LastName, FirstName) ORDER BY IDNumber SEPARATOR '|') FROM MemberInformation WHERE Customers_CustomerID = @p0", customer))
             Assert.Equal("Active", Db.Scalar("SELECT Status FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer))
 
             f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "202").Cells(0)
@@ -94,12 +72,26 @@ Public Class MembersTests
 
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDelete)
-            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '202'", customer)))
+            Assert.Equal("101|203", Db.Scalar("SELECT GROUP_CONCAT(IDNumber ORDER BY IDNumber SEPARATOR '|') FROM MemberInformation WHERE Customers_CustomerID = @p0", customer))
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM DeletedRecords WHERE Customers_CustomerID = @p0 AND DeletedRecord LIKE 'Deleted Member 202%'", customer)))
             f.Close()
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AddTheFirstMemberOfADepartment()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer, idNumber:=Nothing)
+            ClickOn(f.PicAdd)
+            Type(f.txtIDNumber, "1")
+            Type(f.txtLastName, "Jones")
+            ClickOn(f.PicSave)
+            Assert.Empty(watcher.Seen)
+            Assert.Equal("Jones", Db.Scalar("SELECT LastName FROM MemberInformation WHERE Customers_CustomerID = @p0 AND IDNumber = '1'", customer))
+            f.Close()
+        End Using
+    End Sub
 
     Private Shared ReadOnly Property Forms As Data_Demon.My.MyProject.MyForms
         Get
@@ -126,62 +118,95 @@ Public Class MembersTests
         Return lines
     End Function
 
-    <Fact>
-    Public Sub RecordTrainingAndPrintIt()
-        Dim customer As Integer
-        Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer)
-            ClickOn(f.PicAddTraining)
-            Pump(500)
-            Dim t = Forms.frmEditTraining
-            Type(t.Course_NameComboBox, "Hose Handling")
-            Type(t.InstructorComboBox, "Chief Brown")
-            t.Hours_of_TrainingNumericUpDown.Value = 4
-            PullInto(t.TrainingBindingSource, t)
-            ClickOn(t.PicSaveInventory)
-            Dim member = MemberId(customer, "101")
-            Assert.Equal(4D, CDec(Db.Scalar("SELECT HoursOfTraining FROM Training WHERE MemberInformation_MemberID = @p0 AND CourseName = 'Hose Handling'", member)))
-            Assert.Equal(Today, CDate(Db.Scalar("SELECT CompletionDate FROM Training WHERE MemberInformation_MemberID = @p0", member)))
-            Assert.Equal(1, f.TblTrainingDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+    'Member 101 with one record already in the table (its columns and values after the customer and member ids).
+    Private Shared Function OpenMembersWith(ByRef customer As Integer, table As String, columns As String, values As String) As frmMembers
+        Return OpenMembers(customer, setup:=Sub(c) Db.Exec("INSERT INTO " & table & " (Customers_CustomerID, MemberInformation_MemberID, " & columns & ") VALUES (@p0, @p1, " & values & ")", c, MemberId(c, "101")))
+    End Function
 
-            Dim lines = ReportOf("frmMemberTrainingReportViewer", Sub() ClickOn(f.PicPrintTraining))
-            Assert.Contains(lines, Function(l) l.Contains("Hose Handling"))
-            Assert.Empty(watcher.Seen)
-            f.Close()
-        End Using
-    End Sub
+    'Member 101's records of a table in the database: the columns joined by spaces, the records by "|", in order.
+    Private Shared Function Records(customer As Integer, table As String, columns As String) As String
+        Return CStr(Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS(' ', " & columns & ") ORDER BY CONCAT_WS(' ', " & columns & ") SEPARATOR '|') FROM " & table & " WHERE MemberInformation_MemberID = @p0", MemberId(customer, "101")))
+    End Function
 
-
-    'Opens a record editor from its tab, fills it, pulls its fields (Mono's EndEdit doesn't) and saves.
-    Private Shared Sub AddRecord(Of T As Form)(openPic As Control, editor As Func(Of T), bs As Func(Of T, BindingSource), fill As Action(Of T), savePic As Func(Of T, Control))
+    'Opens a record editor from its tab, types into it and saves at once.
+    Private Shared Sub AddRecord(Of T As Form)(openPic As Control, editor As Func(Of T), fill As Action(Of T), savePic As Func(Of T, Control))
         ClickOn(openPic)
         Pump(500)
         Dim form = editor()
         fill(form)
-        PullInto(bs(form), form)
         ClickOn(savePic(form))
         Pump(300)
+    End Sub
+
+    'A click on the grid's cell that holds the value, in the column bound to the named one.
+    Private Shared Sub ClickCell(grid As DataGridView, column As String, value As String)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)).First(Function(c) c.OwningColumn.DataPropertyName = column AndAlso CStr(c.Value) = value)
+        Application.DoEvents()
+    End Sub
+
+    Private Shared ReadOnly Property TodayText As String
+        Get
+            Return Date.Today.ToString("yyyy-MM-dd")
+        End Get
+    End Property
+
+    'A training added next to the one the member has; then opened from the grid, changed, and deleted.
+    <Fact>
+    Public Sub RecordTrainingAndPrintIt()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembersWith(customer, "Training", "CourseName, HoursOfTraining", "'First aid', 2")
+            AddRecord(f.PicAddTraining, Function() Forms.frmEditTraining,
+                      Sub(t)
+                          Type(t.Course_NameComboBox, "Hose Handling")
+                          Type(t.InstructorComboBox, "Chief Brown")
+                          Type(t.Hours_of_TrainingNumericUpDown, 4)
+                      End Sub, Function(t) t.PicSaveInventory)
+            Assert.Equal("First aid 2.00|Hose Handling Chief Brown 4.00 " & TodayText, Records(customer, "Training", "CourseName, Instructor, HoursOfTraining, CompletionDate"))
+            Dim grid = f.TblTrainingDataGridView
+            Assert.Equal(2, grid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+
+            Dim lines = ReportOf("frmMemberTrainingReportViewer", Sub() ClickOn(f.PicPrintTraining))
+            Assert.Contains(lines, Function(l) l.Contains("Hose Handling"))
+
+            ClickCell(grid, "CourseName", "Hose Handling")
+            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, grid.CurrentCell.RowIndex)})
+            Pump(500)
+            Dim edit = Forms.frmEditTraining
+            Assert.Equal("Hose Handling", edit.Course_NameComboBox.Text)
+            Type(edit.Hours_of_TrainingNumericUpDown, 5)
+            ClickOn(edit.PicSaveInventory)
+            Pump(300)
+            Assert.Equal("First aid 2.00|Hose Handling Chief Brown 5.00 " & TodayText, Records(customer, "Training", "CourseName, Instructor, HoursOfTraining, CompletionDate"))
+
+            ClickCell(grid, "CourseName", "Hose Handling")
+            watcher.Answer = DialogResult.Yes
+            ClickOn(f.PicDeleteTraining)
+            Assert.Equal("First aid 2.00", Records(customer, "Training", "CourseName, Instructor, HoursOfTraining, CompletionDate"))
+            Assert.Empty(watcher.Seen.Where(Function(m) Not m.StartsWith("DELETE TRAINING")))
+            f.Close()
+        End Using
     End Sub
 
     <Fact>
     Public Sub RecordAPhysicalAndAMaskFitTest()
         Dim customer As Integer
         Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer)
-            Dim member = MemberId(customer, "101")
-            AddRecord(f.PicAddPhysical, Function() Forms.frmEditPhysicals, Function(p) p.PhysicalsBindingSource,
-                      Sub(p) p.PhysicianComboBox.Text = "Dr. Kay", Function(p) p.PicSavePhysical)
-            Assert.Equal(Today, CDate(Db.Scalar("SELECT PhysicalDate FROM Physicals WHERE MemberInformation_MemberID = @p0 AND Physician = 'Dr. Kay'", member)))
-            Assert.Equal(1, f.TblMemberPhysicalsDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    Db.Exec("INSERT INTO Physicals (Customers_CustomerID, MemberInformation_MemberID, Physician, PhysicalDate) VALUES (@p0, @p1, 'Dr. Abel', '2020-01-02')", c, MemberId(c, "101"))
+                                                    Db.Exec("INSERT INTO MaskFitTest (Customers_CustomerID, MemberInformation_MemberID, TestResult, MaskSize) VALUES (@p0, @p1, 'Fail', 'Small')", c, MemberId(c, "101"))
+                                                End Sub)
+            AddRecord(f.PicAddPhysical, Function() Forms.frmEditPhysicals, Sub(p) Type(p.PhysicianComboBox, "Dr. Kay"), Function(p) p.PicSavePhysical)
+            Assert.Equal("Dr. Abel 2020-01-02|Dr. Kay " & TodayText, Records(customer, "Physicals", "Physician, PhysicalDate"))
+            Assert.Equal(2, f.TblMemberPhysicalsDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
 
-            AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest, Function(m) m.MaskFitTestBindingSource,
+            AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest,
                       Sub(m)
-                          m.TestResultComboBox.Text = "Pass"
-                          m.MaskSizeComboBox.Text = "Large"
+                          Type(m.TestResultComboBox, "Pass")
+                          Type(m.MaskSizeComboBox, "Large")
                       End Sub, Function(m) m.PicSaveFitTest)
-            Assert.Equal("Large", Db.Scalar("SELECT MaskSize FROM MaskFitTest WHERE MemberInformation_MemberID = @p0 AND TestResult = 'Pass'", member))
-            Assert.Equal(Today, CDate(Db.Scalar("SELECT TestDate FROM MaskFitTest WHERE MemberInformation_MemberID = @p0", member)))
-            Assert.Equal(1, f.TblMemberMaskFitTestDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal("Fail Small|Pass Large " & TodayText, Records(customer, "MaskFitTest", "TestResult, MaskSize, TestDate"))
+            Assert.Equal(2, f.TblMemberMaskFitTestDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
             Assert.Empty(watcher.Seen)
             f.Close()
         End Using
@@ -191,13 +216,13 @@ Public Class MembersTests
     Public Sub RecordAJournalEntryAndPrintIt()
         Dim customer As Integer
         Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer)
-            AddRecord(f.PicAddJournal, Function() Forms.frmEditJournal, Function(j) j.JournalBindingSource,
+            Dim f = OpenMembersWith(customer, "Journal", "Event, Comments", "'Award', 'Ten years'")
+            AddRecord(f.PicAddJournal, Function() Forms.frmEditJournal,
                       Sub(j)
-                          j.EventComboBox.Text = "Commendation"
-                          j.CommentsTextBox.Text = "Rescue on Main St"
+                          Type(j.EventComboBox, "Commendation")
+                          Type(j.CommentsTextBox, "Rescue on Main St")
                       End Sub, Function(j) j.PicSaveInventory)
-            Assert.Equal("Rescue on Main St", Db.Scalar("SELECT Comments FROM Journal WHERE MemberInformation_MemberID = @p0 AND Event = 'Commendation'", MemberId(customer, "101")))
+            Assert.Equal("Award Ten years|Commendation Rescue on Main St " & TodayText, Records(customer, "Journal", "Event, Comments, JournalDate"))
             Dim lines = ReportOf("frmMemberJournalReportViewer", Sub() ClickOn(f.PicPrintJournal))
             Assert.Contains(lines, Function(l) l.Contains("Rescue on Main St"))
             Assert.Empty(watcher.Seen)
@@ -209,13 +234,13 @@ Public Class MembersTests
     Public Sub RecordAQualificationAndPrintIt()
         Dim customer As Integer
         Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer)
-            AddRecord(f.PicAddQualified, Function() Forms.frmEditQualifications, Function(q) q.MemberQualificationsBindingSource,
+            Dim f = OpenMembersWith(customer, "MemberQualifications", "QualifiedToOperate, ApprovedBy", "'Brush 3', 'Capt. Lee'")
+            AddRecord(f.PicAddQualified, Function() Forms.frmEditQualifications,
                       Sub(q)
-                          q.Qualified_to_OperateComboBox.Text = "Engine 1"
-                          q.Approved_ByComboBox.Text = "Chief Brown"
+                          Type(q.Qualified_to_OperateComboBox, "Engine 1")
+                          Type(q.Approved_ByComboBox, "Chief Brown")
                       End Sub, Function(q) q.PicSaveInventory)
-            Assert.Equal("Chief Brown", Db.Scalar("SELECT ApprovedBy FROM MemberQualifications WHERE MemberInformation_MemberID = @p0 AND QualifiedToOperate = 'Engine 1'", MemberId(customer, "101")))
+            Assert.Equal("Brush 3 Capt. Lee|Engine 1 Chief Brown " & TodayText, Records(customer, "MemberQualifications", "QualifiedToOperate, ApprovedBy, QualifiedDate"))
             Dim lines = ReportOf("frmMembersQualificationsReportViewer", Sub() ClickOn(f.PicPrintQualified))
             Assert.Contains(lines, Function(l) l.Contains("Engine 1"))
             Assert.Empty(watcher.Seen)
@@ -227,13 +252,13 @@ Public Class MembersTests
     Public Sub RecordDrivingHoursAndPrintThem()
         Dim customer As Integer
         Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer)
-            AddRecord(f.PicAddCme, Function() Forms.frmEditDrivingHours, Function(d) d.DrivingHoursBindingSource,
+            Dim f = OpenMembersWith(customer, "DrivingHours", "Apparatus, DrivingHours", "'Engine 1', 1")
+            AddRecord(f.PicAddCme, Function() Forms.frmEditDrivingHours,
                       Sub(d)
-                          d.ApparatusComboBox.Text = "Ladder 2"
-                          d.HoursOfTrainingNumericUpDown.Value = 3
+                          Type(d.ApparatusComboBox, "Ladder 2")
+                          Type(d.HoursOfTrainingNumericUpDown, 3)
                       End Sub, Function(d) d.PicSaveDrivingHours)
-            Assert.Equal(3D, CDec(Db.Scalar("SELECT DrivingHours FROM DrivingHours WHERE MemberInformation_MemberID = @p0 AND Apparatus = 'Ladder 2'", MemberId(customer, "101"))))
+            Assert.Equal("Engine 1 1.00|Ladder 2 3.00 " & TodayText, Records(customer, "DrivingHours", "Apparatus, DrivingHours, DrivingDate"))
             Dim lines = ReportOf("frmDriverTrainingReportViewer", Sub() ClickOn(f.PicPrintCme))
             Assert.Contains(lines, Function(l) l.Contains("Ladder 2"))
             Assert.Empty(watcher.Seen)
@@ -241,6 +266,53 @@ Public Class MembersTests
         End Using
     End Sub
 
+
+    'Member 101 holds a helmet and boots: the helmet, picked on the Inventory tab and deleted, is gone; the boots stay.
+    <Fact>
+    Public Sub DeleteAnItemOfTheMembersInventory()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher() With {.Answer = DialogResult.Yes}
+            Dim f = OpenMembers(customer, setup:=Sub(c) Db.Exec("INSERT INTO Inventory (Customers_CustomerID, MemberInformation_MemberID, InventoryItem, PersonalInventory) VALUES (@p0, @p1, 'Helmet', 1), (@p0, @p1, 'Boots', 1)", c, MemberId(c, "101")))
+            f.MemberTabControl.SelectedTab = f.TabInventory
+            Pump(300)
+            Dim grid = f.TblInventoryDataGridView
+            ClickCell(grid, "InventoryItem", "Helmet")
+            ClickOn(f.PicDeleteInventory)
+            Assert.Equal("Boots", Db.Scalar("SELECT GROUP_CONCAT(InventoryItem) FROM Inventory WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal(1, grid.Rows.Count)
+            Assert.Equal({"DELETE INVENTORY: Would you like to delete selected item(s) ?"}, watcher.Seen)
+            f.Close()
+        End Using
+    End Sub
+
+    'The same in the member inventory window that the inventory screen opens.
+    <Fact>
+    Public Sub DeleteAnItemInTheMemberInventoryWindow()
+        Dim customer = Db.NewCustomer()
+        Db.BehindLicence(customer)
+        Forms.frmLogin.InventoryButtonEdit = True
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '101', 'Smith', 'Ann', 'Active')", customer)
+        Db.Exec("INSERT INTO Inventory (Customers_CustomerID, MemberInformation_MemberID, InventoryItem, PersonalInventory) VALUES (@p0, @p1, 'Helmet', 1), (@p0, @p1, 'Boots', 1)", customer, MemberId(customer, "101"))
+        Using watcher As New DialogWatcher() With {.Answer = DialogResult.Yes}, shown As New WhenShown("frmMemberInventory",
+                Sub(d)
+                    Dim m = CType(d, frmMemberInventory)
+                    Pump(600)
+                    ClickCell(m.TblInventoryDataGridView, "InventoryItem", "Helmet")
+                    ClickOn(m.PicDeleteInventory)
+                    Assert.Equal(1, m.TblInventoryDataGridView.Rows.Count)
+                    m.Close()
+                End Sub)
+            Dim inventory = Forms.frmEquipmentInventory
+            inventory.Show()
+            Pump(800)
+            ClickOn(inventory.OpenMemberInventoryButton)
+            Assert.True(shown.Done)
+            Assert.Null(shown.Failure)
+            Assert.Equal("Boots", Db.Scalar("SELECT GROUP_CONCAT(InventoryItem) FROM Inventory WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal({"DELETE INVENTORY: Would you Like To delete selected item(s) ?"}, watcher.Seen)
+            inventory.Close()
+        End Using
+    End Sub
 
     <Fact>
     Public Sub EnrolAnRfidCardRefusingOneGivenToAnotherMember()
@@ -256,8 +328,6 @@ Public Class MembersTests
             f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "101").Cells(0)
             Pump(300)
             pcProxDLLAPI.CardOnReader = {0, 0, 0, 0, 0, 1, 200, 7}
-            'the enrol form puts the card in the member's field and saves through EndEdit, which pulls it in .NET only
-            AddHandler f.CardNumberTextBox.TextChanged, Sub() Pull(f.CardNumberTextBox)
             'once the duplicate is refused, a new card is presented
             Using swap As New Timer With {.Interval = 100}
                 AddHandler swap.Tick, Sub()
@@ -290,104 +360,98 @@ Public Class MembersTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub EditTheRankList()
-        Dim customer As Integer
-        Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer)
-            watcher.OnShown("frmRankList") = Sub(form)
-                                                 Dim r = CType(form, frmRankList)
-                                                 ClickOn(r.PicAdd)
-                                                 CType(r.RankListBindingSource.Current, DataRowView)("MemberRank") = "Captain"
-                                                 Pull(r.Customers_CustomerIDTextBox)
-                                                 ClickOn(r.PicSave)
-                                                 r.Close()
-                                             End Sub
-            ClickOn(f.RankListPic)
-            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM RankList WHERE Customers_CustomerID = @p0 AND MemberRank = 'Captain'", customer)))
-            Assert.Contains("Captain", f.RankComboBox.Items.Cast(Of Object).Select(Function(i) i.ToString()))
-            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
-            f.Close()
-        End Using
+    'A user's typing into a grid: a click on the cell (in the column bound to the named one), then the text.
+    Friend Shared Sub TypeInCell(grid As DataGridView, row As Integer, column As String, value As String)
+        grid.CurrentCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.OwningColumn.DataPropertyName = column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = value
+        Application.DoEvents()
     End Sub
 
-    'The HazMat list editor opened from its icon: a new level, saved, lands in the department's list.
-    <Fact>
-    Public Sub EditTheHazMatList()
-        Dim customer As Integer
-        Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer)
-            For Each l In {({"frmHazMatList", "HazMatLevelListBindingSource", "HazMatLevel", "Technician", "HazMatLevelList"}, CType(f.HazmatListPic, Control))}
-                Dim n = l.Item1
-                watcher.OnShown(n(0)) = Sub(form)
-                                            ClickOn(form.Controls.Find("PicAdd", True)(0))
-                                            Dim bs = CType(form.GetType().GetProperty(n(1), BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form), BindingSource)
-                                            CType(bs.Current, DataRowView)(n(2)) = n(3)
-                                            Pull(form.Controls.Find("Customers_CustomerIDTextBox", True)(0))
-                                            ClickOn(form.Controls.Find("PicSave", True)(0))
-                                            form.Close()
-                                        End Sub
-                ClickOn(l.Item2)
-                Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM " & n(4) & " WHERE Customers_CustomerID = @p0 AND " & n(2) & " = @p1", customer, n(3))))
-            Next
-            Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
-            f.Close()
-        End Using
+    'In a list editor: Add clicked, the row it adds at the bottom typed into (bound column, text, ...), Save clicked at once.
+    Friend Shared Sub AddToList(editor As Form, ParamArray cells() As String)
+        ClickOn(editor.Controls.Find("PicAdd", True)(0))
+        Dim grid = editor.Controls.OfType(Of DataGridView)().Single()
+        For i = 0 To cells.Length - 1 Step 2
+            TypeInCell(grid, grid.Rows.Count - 1, cells(i), cells(i + 1))
+        Next
+        ClickOn(editor.Controls.Find("PicSave", True)(0))
     End Sub
 
-    'The street, station and town / zip code editors opened from their icons: a new entry, saved, reaches the member form's choices.
+    'A list's entries in the database, sorted, joined by "|".
+    Friend Shared Function Listed(customer As Integer, table As String, column As String) As String
+        Return CStr(Db.Scalar("SELECT GROUP_CONCAT(" & column & " ORDER BY " & column & " SEPARATOR '|') FROM " & table & " WHERE Customers_CustomerID = @p0", customer))
+    End Function
+
+    'The list editors opened from the member form's icons: an entry typed into a list beside the one it holds, saved,
+    'reaches the member form's choices; the town icon then renames the town the zip code icon added.
     <Fact>
-    Public Sub EditTheStreetStationTownAndZipCodeLists()
+    Public Sub EditTheMemberFormsLists()
         Dim customer As Integer
         Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer)
-            'the zip code icon adds a town, the town icon then renames it
-            For Each l In {(f.PicEditStreetList, "frmStreetNameList", "StreetNameListBindingSource", True, {"StreetName", "Main St"}, f.Street_NameComboBox, "Main St"),
-                           (f.PicEditStationList, "frmStationNameList", "StationListBindingSource", True, {"StationName", "Station 1"}, f.StationComboBox, "Station 1"),
-                           (f.PicEditZipCodeList, "frmCity_ZipCodeList", "City_ZipCodeListBindingSource", True, {"City", "Springfield", "State", "NY", "ZipCode", "12345"}, f.ZipCodeComboBox, "12345"),
-                           (f.PicEditTownList, "frmCity_ZipCodeList", "City_ZipCodeListBindingSource", False, {"City", "Shelbyville"}, f.CityComboBox, "Shelbyville")}
+            Dim lists = {("RankList", "MemberRank", "Captain", "Lieutenant"), ("HazMatLevelList", "HazMatLevel", "Awareness", "Technician"),
+                         ("StreetNameList", "StreetName", "Elm St", "Main St"), ("StationList", "StationName", "Station 1", "Station 2"),
+                         ("City_ZipCodeList", "ZipCode", "11111", "12345")}
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    For Each l In lists
+                                                        Db.Exec("INSERT INTO " & l.Item1 & " (Customers_CustomerID, " & l.Item2 & ") VALUES (@p0, @p1)", c, l.Item3)
+                                                    Next
+                                                End Sub)
+            For Each l In {(f.RankListPic, "frmRankList", {"MemberRank", "Lieutenant"}, CType(f.RankComboBox, ComboBox)),
+                           (f.HazmatListPic, "frmHazMatList", {"HazMatLevel", "Technician"}, f.HAZ_MAT_LevelComboBox),
+                           (f.PicEditStreetList, "frmStreetNameList", {"StreetName", "Main St"}, f.Street_NameComboBox),
+                           (f.PicEditStationList, "frmStationNameList", {"StationName", "Station 2"}, f.StationComboBox),
+                           (f.PicEditZipCodeList, "frmCity_ZipCodeList", {"City", "Springfield", "State", "NY", "ZipCode", "12345"}, f.ZipCodeComboBox)}
                 watcher.OnShown(l.Item2) = Sub(form)
-                                               If l.Item4 Then ClickOn(form.Controls.Find("PicAdd", True)(0))
-                                               Dim bs = CType(form.GetType().GetProperty(l.Item3, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form), BindingSource)
-                                               For i = 0 To l.Item5.Length - 1 Step 2
-                                                   CType(bs.Current, DataRowView)(l.Item5(i)) = l.Item5(i + 1)
-                                               Next
-                                               Pull(form.Controls.Find("Customers_CustomerIDTextBox", True)(0))
-                                               ClickOn(form.Controls.Find("PicSave", True)(0))
+                                               AddToList(form, l.Item3)
                                                form.Close()
                                            End Sub
                 ClickOn(l.Item1)
-                Assert.Contains(l.Item7, l.Item6.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+                Assert.Contains(l.Item3.Last(), l.Item4.Items.Cast(Of Object).Select(Function(i) i.ToString()))
             Next
-            Assert.Equal({"Shelbyville"}, f.CityComboBox.Items.Cast(Of String).ToArray())
+            For Each l In lists
+                Assert.Equal(l.Item3 & "|" & l.Item4, Listed(customer, l.Item1, l.Item2))
+            Next
+            Assert.Equal("NY", Db.Scalar("SELECT State FROM City_ZipCodeList WHERE Customers_CustomerID = @p0 AND City = 'Springfield' AND ZipCode = '12345'", customer))
+
+            watcher.OnShown("frmCity_ZipCodeList") = Sub(form)
+                                                         Dim grid = form.Controls.OfType(Of DataGridView)().Single()
+                                                         TypeInCell(grid, grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString() = "Springfield").Index, "City", "Shelbyville")
+                                                         ClickOn(form.Controls.Find("PicSave", True)(0))
+                                                         form.Close()
+                                                     End Sub
+            ClickOn(f.PicEditTownList)
+            Assert.Contains("Shelbyville", f.CityComboBox.Items.Cast(Of String))
             Assert.Equal("NY", Db.Scalar("SELECT State FROM City_ZipCodeList WHERE Customers_CustomerID = @p0 AND City = 'Shelbyville' AND ZipCode = '12345'", customer))
             Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
             f.Close()
         End Using
     End Sub
 
-    'The record editors' own lists (physician, journal entry, qualification, approved by): a new entry, saved in the list
-    'editor the record editor opens, reaches that editor's choices. Then a mask fit test goes to the member selected then.
+    'The record editors' own lists (physician, journal entry, qualification, approved by): an entry typed into the list
+    'editor the record editor opens, beside the one the list holds, reaches that editor's choices. Then a mask fit test
+    'goes to the member selected then.
     <Fact>
     Public Sub EditTheRecordEditorsLookupLists()
         Dim customer As Integer
         Using watcher As New DialogWatcher()
-            Dim f = OpenMembers(customer, setup:=Sub(c) Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '102', 'Jones', 'Bob', 'Active')", c))
+            Dim f = OpenMembers(customer, setup:=Sub(c)
+                                                    Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '102', 'Jones', 'Bob', 'Active')", c)
+                                                    For Each l In {("PhysicianList", "Physician"), ("JournalList", "JournalEvent"), ("QualifiedToOperateList", "QualifiedToOperate"), ("ApprovedByList", "ApprovedBy")}
+                                                        Db.Exec("INSERT INTO " & l.Item1 & " (Customers_CustomerID, " & l.Item2 & ") VALUES (@p0, 'A first')", c)
+                                                    Next
+                                                End Sub)
             Dim pick = Sub(id As String)
                            f.tblEmployeeInformationDataGridView.CurrentCell = f.tblEmployeeInformationDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = id).Cells(0)
                            Pump(300)
                        End Sub
             pick("101")
-            For Each l In {(f.PicAddPhysical, "frmEditPhysicals", "PicEditPhysicianList", "frmPhysicianList", "PhysicianListBindingSource", "Physician", "Dr. Kay", "PhysicianComboBox"),
-                           (f.PicAddJournal, "frmEditJournal", "PicEditJournalEntryList", "frmJournalEntryList", "JournalListBindingSource", "JournalEvent", "Commendation", "EventComboBox"),
-                           (f.PicAddQualified, "frmEditQualifications", "PicEditQualifiedList", "frmQualificationList", "QualifiedToOperateListBindingSource", "QualifiedToOperate", "Engine 1", "Qualified_to_OperateComboBox"),
-                           (f.PicAddQualified, "frmEditQualifications", "PicEditAprovedByList", "frmApprovedByList", "ApprovedByListBindingSource", "ApprovedBy", "Chief Brown", "Approved_ByComboBox")}
+            For Each l In {(f.PicAddPhysical, "frmEditPhysicals", "PicEditPhysicianList", "frmPhysicianList", "PhysicianList", "Physician", "Dr. Kay", "PhysicianComboBox"),
+                           (f.PicAddJournal, "frmEditJournal", "PicEditJournalEntryList", "frmJournalEntryList", "JournalList", "JournalEvent", "Commendation", "EventComboBox"),
+                           (f.PicAddQualified, "frmEditQualifications", "PicEditQualifiedList", "frmQualificationList", "QualifiedToOperateList", "QualifiedToOperate", "Engine 1", "Qualified_to_OperateComboBox"),
+                           (f.PicAddQualified, "frmEditQualifications", "PicEditAprovedByList", "frmApprovedByList", "ApprovedByList", "ApprovedBy", "Chief Brown", "Approved_ByComboBox")}
                 watcher.OnShown(l.Item4) = Sub(form)
-                                               ClickOn(form.Controls.Find("PicAdd", True)(0))
-                                               Dim bs = CType(form.GetType().GetProperty(l.Item5, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form), BindingSource)
-                                               CType(bs.Current, DataRowView)(l.Item6) = l.Item7
-                                               Pull(form.Controls.Find("Customers_CustomerIDTextBox", True)(0))
-                                               ClickOn(form.Controls.Find("PicSave", True)(0))
+                                               AddToList(form, l.Item6, l.Item7)
                                                form.Close()
                                            End Sub
                 ClickOn(l.Item1)
@@ -395,11 +459,12 @@ Public Class MembersTests
                 Dim editor = Application.OpenForms.Cast(Of Form).First(Function(o) o.GetType().Name = l.Item2)
                 ClickOn(editor.Controls.Find(l.Item3, True)(0))
                 Assert.Contains(l.Item7, CType(editor.Controls.Find(l.Item8, True)(0), ComboBox).Items.Cast(Of Object).Select(Function(i) i.ToString()))
+                Assert.Equal("A first|" & l.Item7, Listed(customer, l.Item5, l.Item6))
                 editor.Close()
                 Pump(300)
             Next
             pick("102")
-            AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest, Function(m) m.MaskFitTestBindingSource, Sub(m) m.TestResultComboBox.Text = "Pass", Function(m) m.PicSaveFitTest)
+            AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest, Sub(m) Type(m.TestResultComboBox, "Pass"), Function(m) m.PicSaveFitTest)
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM MaskFitTest WHERE MemberInformation_MemberID = @p0", MemberId(customer, "102"))))
             Assert.DoesNotContain(watcher.Seen, Function(m) m.Contains("ERROR"))
             f.Close()
