@@ -47,25 +47,6 @@ Public Module Db
     End Sub
 End Module
 
-'Mono's EndEdit takes nothing from the bound controls; .NET's does. This writes every control bound to the
-'source into its row, as .NET's EndEdit would.
-Public Module Bound
-    Public Sub PullInto(bs As BindingSource, root As Control)
-        For Each c As Control In root.Controls
-            For Each b As Binding In c.DataBindings
-                If b.DataSource Is bs Then
-                    Try
-                        b.WriteValue()
-                    Catch ex As ArgumentException
-                        'a value the column can't take (an empty key box) is left out, as .NET's pull does
-                    End Try
-                End If
-            Next
-            PullInto(bs, c)
-        Next
-    End Sub
-End Module
-
 'Answers the modal dialogs a job shows: message boxes are closed with their default button and their text
 'kept; the forms named in Close are closed as soon as they show.
 Public Class DialogWatcher
