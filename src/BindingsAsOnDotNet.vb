@@ -8,8 +8,8 @@ Imports System.ComponentModel
 ''' formatting is on as the designer asks (Mono's Binding constructor drops it, and a value a control can't show then
 ''' stops the other bindings); a row that AddNew adds becomes current (Mono's stays on the row shown before when a
 ''' grid shares the source); a DBNull shows as .NET shows it (a check box unchecked, other values left as they are);
-''' a value typed into a grid cell reaches its row as it is typed (.NET's Validate ends the grid's edit, Mono's does
-''' nothing); a value that code or a save puts into the current row (the id the database gave it) shows in its bound
+''' a value typed into a grid cell reaches its row as it is typed, and a refill of its table ends its edit (.NET's
+''' Validate ends the grid's edit, Mono's does nothing); a value that code or a save puts into the current row (the id the database gave it) shows in its bound
 ''' controls (Mono's shows it only once the position moves); a grid on a relation's rows maps its columns once those
 ''' rows are there (Mono's maps them only when it binds, before the parent has a current row); a pick in a
 ''' DropDownList raises TextChanged, and a DropDown whose text becomes no item drops its pick.
@@ -21,6 +21,9 @@ Module BindingsAsOnDotNet
             If grid IsNot Nothing Then
                 RemoveHandler grid.EditingControlShowing, AddressOf CommitTyping
                 AddHandler grid.EditingControlShowing, AddressOf CommitTyping
+                'a refill ends the edit first, as the Validate before it does on .NET (Mono's grid writes it into a row gone)
+                Dim view = TryCast(TryCast(grid.DataSource, BindingSource)?.List, DataView)
+                If view IsNot Nothing Then AddHandler view.Table.TableClearing, Sub() grid.EndEdit()
                 If TypeOf grid.DataSource Is BindingSource AndAlso TypeOf CType(grid.DataSource, BindingSource).DataSource Is BindingSource Then
                     AddHandler CType(grid.DataSource, BindingSource).ListChanged,
                         Sub(s, e)
