@@ -19,7 +19,6 @@ Public Class frmOfficerList
         Try
             ' Commit the edit still in progress in the grid or textbox, or it would be left out of
             ' the save.
-            TblOfficersDataGridView.EndEdit()
             Me.Validate()
             Me.OfficerListBindingSource.EndEdit()
             ' Deleted rows are written to the database only here or on closing.
@@ -63,7 +62,6 @@ Public Class frmOfficerList
 
     Private Sub Officers_List_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosing
         Try
-            TblOfficersDataGridView.EndEdit()
             Me.Validate()
             Me.OfficerListBindingSource.EndEdit()
             ' Closing always saves pending changes; any failure is swallowed, so the form still
