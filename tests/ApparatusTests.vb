@@ -36,19 +36,6 @@ Public Class ApparatusTests
         End While
     End Sub
 
-    'A click on the grid row that shows the given text.
-    Private Shared Sub ClickRow(grid As DataGridView, text As String)
-        Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.FormattedValue) = text))
-        grid.CurrentCell = row.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
-        Application.DoEvents()
-    End Sub
-
-    'Typing into the grid's current cell.
-    Private Shared Sub TypeInCell(grid As DataGridView, text As String)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = text
-        Application.DoEvents()
-    End Sub
 
 
     'Runs a job that opens a modal form, and hands back that form's report lines when it shows.

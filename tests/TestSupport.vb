@@ -98,3 +98,20 @@ Public Class DialogWatcher
         tick.Dispose()
     End Sub
 End Class
+
+'A user's click on a grid row and typing into the grid's current cell.
+Public Module Grids
+    'A click on the grid row that shows the given text.
+    Public Sub ClickRow(grid As DataGridView, text As String)
+        Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.FormattedValue) = text))
+        grid.CurrentCell = row.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        Application.DoEvents()
+    End Sub
+
+    'Typing into the grid's current cell.
+    Public Sub TypeInCell(grid As DataGridView, text As String)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        Application.DoEvents()
+    End Sub
+End Module

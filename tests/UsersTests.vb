@@ -143,18 +143,6 @@ Public Class UsersTests
         Return customer
     End Function
 
-    'A click on the grid row whose first column shows text.
-    Private Shared Sub ClickRow(grid As DataGridView, text As String)
-        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(0).Value) = text).Cells(0)
-        Application.DoEvents()
-    End Sub
-
-    'Keys typed into the grid's current cell.
-    Private Shared Sub TypeInCell(grid As DataGridView, text As String)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = text
-        Application.DoEvents()
-    End Sub
 
     'Add: the shown user is saved, a new row is started and its name typed.
     Private Shared Sub AddUser(f As frmUsers, name As String)
