@@ -21,11 +21,12 @@ Module BindingsAsOnDotNet
             If grid IsNot Nothing Then
                 RemoveHandler grid.EditingControlShowing, AddressOf CommitTyping
                 AddHandler grid.EditingControlShowing, AddressOf CommitTyping
+                Dim source = TryCast(grid.DataSource, BindingSource)
                 'a refill ends the edit first, as the Validate before it does on .NET (Mono's grid writes it into a row gone)
-                Dim view = TryCast(TryCast(grid.DataSource, BindingSource)?.List, DataView)
+                Dim view = TryCast(source?.List, DataView)
                 If view IsNot Nothing Then AddHandler view.Table.TableClearing, Sub() grid.EndEdit()
-                If TypeOf grid.DataSource Is BindingSource AndAlso TypeOf CType(grid.DataSource, BindingSource).DataSource Is BindingSource Then
-                    AddHandler CType(grid.DataSource, BindingSource).ListChanged,
+                If TypeOf source?.DataSource Is BindingSource Then
+                    AddHandler source.ListChanged,
                         Sub(s, e)
                             If e.ListChangedType = ListChangedType.Reset Then grid.DataSource = Nothing : grid.DataSource = s
                         End Sub
