@@ -50,12 +50,7 @@ Public Class AdiImporterTests
                 Dim adi = Application.OpenForms.OfType(Of Data_Demon.frmIncidentImporter_ADI)().Single()
                 Try
                     adi.TabControl1.SelectedTab = adi.TabPage2
-                    'Mono's file dialog: the name typed in its file name box, then its Open button.
-                    watcher.OnShown("DialogForm") = Sub(d)
-                                                        Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(adi.OpenFileDialog)
-                                                        CType(field("fileNameComboBox"), ComboBox).Text = log
-                                                        CType(field("openSaveButton"), Button).PerformClick()
-                                                    End Sub
+                    watcher.OnShown("DialogForm") = Sub(d) DialogWatcher.PickFile(adi.OpenFileDialog, log)
                     StationUi.Click(adi.BrowseADIButton)
                     StationUi.Click(adi.TestConnectionButton)
                     Assert.Contains("Connection Test: ADI Connection Successful", watcher.Seen)

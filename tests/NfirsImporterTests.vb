@@ -70,13 +70,7 @@ Public Class NfirsImporterTests
         File.WriteAllBytes(pdf, ImporterTests.PdfOf(ImporterTests.Text("nfirs_ixtatec.txt")))
         Dim c As Integer
         Using picker As New DialogWatcher()
-            'Mono's file dialog: the name typed in its file name box, then its Open button.
-            picker.OnShown("DialogForm") = Sub(d)
-                                               Dim dialog = Application.OpenForms.OfType(Of Data_Demon.frmIxtatec_Importer)().First().OpenIncidentFileDialog
-                                               Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
-                                               CType(field("fileNameComboBox"), ComboBox).Text = pdf
-                                               CType(field("openSaveButton"), Button).PerformClick()
-                                           End Sub
+            picker.OnShown("DialogForm") = Sub(d) DialogWatcher.PickFile(Application.OpenForms.OfType(Of Data_Demon.frmIxtatec_Importer)().First().OpenIncidentFileDialog, pdf)
             c = importer.Run(Of Data_Demon.frmIxtatec_Importer)("E1", "")
         End Using
         Assert.Equal("20240608_09:15|STRUCTURE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))

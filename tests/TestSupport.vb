@@ -93,6 +93,16 @@ Public Class DialogWatcher
         Return condition()
     End Function
 
+    'A user's pick in Mono's file dialog: the file's folder typed in its file name box and opened, then the file's name.
+    'A whole path is refused while the folder that the dialog remembers from an earlier run no longer exists.
+    Public Shared Sub PickFile(dialog As FileDialog, file As String)
+        Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+        For Each typed In {IO.Path.GetDirectoryName(file), IO.Path.GetFileName(file)}
+            CType(field("fileNameComboBox"), ComboBox).Text = typed
+            CType(field("openSaveButton"), Button).PerformClick()
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         tick.Stop()
         tick.Dispose()
