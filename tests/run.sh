@@ -23,18 +23,20 @@ PY
     MONO_IOMAP=all xvfb-run -a timeout -k 10 "${TEST_FILE_TIMEOUT:-300}" mono "$runner" "$out/DataDemon.Tests.dll" -noshadow $classes -xml "$out/$name.xml" -verbose \
       | tee "$out/$name.log" | grep -v '\[STARTING\]\|\[FINISHED\]'
     code=${PIPESTATUS[0]}
-    # Mono's WinForms driver now and then crashes in native code (libgdiplus/cairo) or stalls in a modal loop: a file
-    # whose process ends without its results (no xml) runs once more, and the run names the test that was running.
-    [ -s "$out/$name.xml" ] || [ $code -eq 0 ] && break
+    # Mono's WinForms driver now and then crashes in native code (libgdiplus/cairo), stalls in a modal loop, or throws in
+    # its KillTimer when two threads' message loops stop its one hover timer at once: a file whose process ends without
+    # its results (no xml), or with that throw, runs once more, and the run names the tests that failed or were running.
+    [ -s "$out/$name.xml" ] && ! grep -q 'XplatUIX11.KillTimer' "$out/$name.log" || [ $code -eq 0 ] && break
     last=$(python3 - "$out/$name.log" <<'PY'
 import re, sys
 log = open(sys.argv[1], errors='replace').read()
 started = re.findall(r'^\s+(\S+) \[STARTING\]', log, re.M)
 finished = re.findall(r'^\s+(\S+) \[FINISHED\]', log, re.M)
-print(' '.join(t for t in started if t not in finished) or '-')
+failed = re.findall(r'^\s+(\S+) \[FAIL\]', log, re.M)
+print(' '.join(failed + [t for t in started if t not in finished]) or '-')
 PY
 )
-    notes+=("$name: attempt $attempt ended with code $code, no results; running: $last")
+    notes+=("$name: attempt $attempt ended with code $code; failed or running: $last")
   done
   counts=$(python3 - "$out/$name.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
