@@ -363,9 +363,7 @@ Public Class MembersTests
     'A user's typing into a grid: a click on the cell (in the column bound to the named one), then the text.
     Friend Shared Sub TypeInCell(grid As DataGridView, row As Integer, column As String, value As String)
         grid.CurrentCell = grid.Rows(row).Cells.Cast(Of DataGridViewCell).First(Function(c) c.OwningColumn.DataPropertyName = column)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = value
-        Application.DoEvents()
+        Grids.TypeInCell(grid, value)
     End Sub
 
     'In a list editor: Add clicked, the row it adds at the bottom typed into (bound column, text, ...), Save clicked at once.

@@ -78,7 +78,7 @@ Public Class ScbaTests
         Assert.Equal(2L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0", itemId))
 
         watcher.Answer = DialogResult.Yes
-        Pick(grid, RowOf(grid, "Hydro test"))
+        ClickRow(grid, "Hydro test")
         ClickOn(f.Controls.Find("PicDeleteMaintenance", True)(0))
         Assert.Equal(1L, Count(before, itemId))
         Assert.Equal(1L, Count("SELECT COUNT(*) FROM " & table & " WHERE " & itemColumn & " = @p0", itemId))
