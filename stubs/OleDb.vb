@@ -122,14 +122,16 @@ Namespace Global.System.Data.OleDb
         Friend Sub New(reader As SqliteDataReader, closes As OleDbConnection)
             Me.closes = closes
             Using reader
+                Dim dates(reader.FieldCount - 1) As Boolean
                 For i As Integer = 0 To reader.FieldCount - 1
                     names.Add(reader.GetName(i))
+                    Dim declared = reader.GetDataTypeName(i).ToUpperInvariant()
+                    dates(i) = declared.Contains("DATE") Or declared.Contains("TIME")
                 Next
                 While reader.Read()
                     Dim values(reader.FieldCount - 1) As Object
                     For i As Integer = 0 To reader.FieldCount - 1
-                        Dim declared = reader.GetDataTypeName(i).ToUpperInvariant()
-                        values(i) = If(Not reader.IsDBNull(i) AndAlso (declared.Contains("DATE") Or declared.Contains("TIME")), reader.GetDateTime(i), reader.GetValue(i))
+                        values(i) = If(dates(i) AndAlso Not reader.IsDBNull(i), reader.GetDateTime(i), reader.GetValue(i))
                     Next
                     rows.Add(values)
                 End While
