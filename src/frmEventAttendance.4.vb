@@ -170,8 +170,6 @@ Partial Public Class frmEventAttendance
                     Me.AttendanceLinkTableAdapter.FillByEventID(Me.DataDemonDataSet.AttendanceLink, GlobalCustomerID, 0)
 
 
-                    TotalAttendanceValueLabel.Text = TblAttendanceLinkDataGridView.RowCount.ToString
-                    TotalAttendanceNumericUpDown.Value = TblAttendanceLinkDataGridView.RowCount
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
@@ -182,6 +180,8 @@ Partial Public Class frmEventAttendance
                 ' AddNew must come before the assignments below. The bound controls then write
                 ' into the new row rather than into the previous record.
                 AttendanceBindingSource.AddNew()
+                TotalAttendanceValueLabel.Text = TblAttendanceLinkDataGridView.RowCount.ToString
+                TotalAttendanceNumericUpDown.Value = TblAttendanceLinkDataGridView.RowCount
                 Customers_CustomerIDTextBox.Text = GlobalCustomerID
                 DateDateTimePicker.Value = System.DateTime.Now.Date
 

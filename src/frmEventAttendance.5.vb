@@ -126,12 +126,7 @@ Partial Public Class frmEventAttendance
             ' CInt throws if the hidden ID box is empty or not a number. That lands in the Catch,
             ' which shows the message.
             Me.AttendanceLinkTableAdapter.UpdateCreditHours(CreditHoursNumericUpDown.Value, CInt(AttendanceIDTextBox1.Text), CInt(GlobalCustomerID))
-            ' Fill reloads every attendance row for the customer, not just this event.
-            Me.AttendanceLinkTableAdapter.Fill(Me.DataDemonDataSet.AttendanceLink, CInt(GlobalCustomerID))
-            ' The filter is applied again after the reload so the grid shows only this event's
-            ' attendees.
-            AttendanceLinkBindingSource.Filter = "[Attendance_EventID] = '" & EventIDTextBox.Text & "'"
-            ' The totals are read after the filter, so they count this event's rows only.
+            Me.AttendanceLinkTableAdapter.FillByEventID(Me.DataDemonDataSet.AttendanceLink, CInt(GlobalCustomerID), CInt(EventIDTextBox.Text))
             TotalAttendanceValueLabel.Text = TblAttendanceLinkDataGridView.RowCount.ToString
             TotalAttendanceNumericUpDown.Value = TblAttendanceLinkDataGridView.RowCount
             Cursor = Cursors.Default

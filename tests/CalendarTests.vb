@@ -305,6 +305,59 @@ Public Class CalendarTests
         End Using
     End Sub
 
+    'Members 7 ADAMS and 9 BAKER attend each of the events, whose totals say so.
+    Private Shared Sub TwoAttendEach(customer As Integer, ParamArray events() As Integer)
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '9', 'BAKER', 'BOB', 'ACTIVE')", customer)
+        For Each e In events
+            Db.Exec("INSERT INTO AttendanceLink (Attendance_EventID, Customers_CustomerID, MemberInformation_MemberID, IDNumber, CreditHours) SELECT @p0, @p1, MemberID, IDNumber, 2 FROM MemberInformation WHERE Customers_CustomerID = @p1", e, customer)
+            Db.Exec("UPDATE Attendance SET TotalAttendance = 2 WHERE EventID = @p0", e)
+        Next
+    End Sub
+
+    'Issue 31: an event added after one with two attendees leaves that event's total at 2.
+    <Fact>
+    Public Sub AddingAnEventKeepsTheTotalOfTheEventBefore()
+        Dim customer = NewDepartment()
+        Dim first = NewEvent(customer, Today, "Hose drill")
+        TwoAttendEach(customer, first)
+        Using watcher As New DialogWatcher()
+            Dim f = OpenAttendance(customer)
+            ClickOn(f.PicAdd)
+            MembersTests.Type(f.DescriptionComboBox, "Pump drill")
+            ClickOn(f.PicSave)
+            f.Close()
+            Pump(300)
+            Assert.Equal(2, CInt(Db.Scalar("SELECT TotalAttendance FROM Attendance WHERE EventID = @p0", first)))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
+    'Issue 31: after an attendee's hours are edited on one event, another event shows its two attendees and keeps its total.
+    <Fact>
+    Public Sub AnHoursEditLeavesTheAttendeesOfOtherEventsShowing()
+        Dim customer = NewDepartment()
+        Dim first = NewEvent(customer, Today, "Hose drill", "19:00")
+        Dim second = NewEvent(customer, Today, "Ladder drill", "20:00")
+        TwoAttendEach(customer, first, second)
+        Using watcher As New DialogWatcher()
+            Dim f = OpenAttendance(customer)
+            Grids.ClickRow(f.TblAttendanceDataGridView, "Hose drill")
+            Dim grid = f.TblAttendanceLinkDataGridView
+            Grids.ClickRow(grid, "ADAMS")
+            Invoke(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, grid.CurrentCell.RowIndex))
+            MembersTests.Type(f.CreditHoursNumericUpDown, 3)
+            ClickOn(f.PicSaveEdit)
+            Assert.Equal(3D, CDec(Db.Scalar("SELECT CreditHours FROM AttendanceLink WHERE Attendance_EventID = @p0 AND IDNumber = '7'", first)))
+            Grids.ClickRow(f.TblAttendanceDataGridView, "Ladder drill")
+            Assert.Equal(2, grid.Rows.Count)
+            Assert.Equal("2", f.TotalAttendanceValueLabel.Text)
+            f.Close()
+            Pump(300)
+            Assert.Equal(2, CInt(Db.Scalar("SELECT TotalAttendance FROM Attendance WHERE EventID = @p0", second)))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub InstructorListEditedFromAttendanceFillsTheInstructorChoices()
         Dim customer = NewDepartment()
