@@ -497,7 +497,7 @@ Public Class frmEditInventory
             If frmMembers.IsHandleCreated = True Then
                 ' Cancels the pending row added by AddNew. This runs only when frmMembers is open.
                 InventoryBindingSource.CancelEdit()
-                frmMembers.InventoryTableAdapter.FillBySelectedMember(frmMembers.DataDemonDataSet.Inventory, CInt(GlobalCustomerID), GlobalMemberId)
+                frmMembers.InventoryTableAdapter.FillBySelectedMember(frmMembers.DataDemonDataSet.Inventory, CInt(GlobalCustomerID), frmMembers.GlobalMemberID)
                 frmMembers.Enabled = True
                 frmMembers.Show()
                 If frmMembers.AddNewInventory = False Then

@@ -312,14 +312,15 @@ Public Class frmStockRoom
         End Try
         Try
             If frmMemberInventory.IsHandleCreated Then
-                ' Each open form is refilled for GlobalMemberId, the value taken when this form
-                ' was created, so it shows moves made here.
+                ' Each open form is refilled, so it shows moves made here: the member inventory for
+                ' GlobalMemberId, the value taken when this form was created, the members form for
+                ' the member it shows.
                 frmMemberInventory.InventoryTableAdapter.FillBySelectedMember(frmMemberInventory.DataDemonDataSet.Inventory, CustomerID, GlobalMemberId)
                 frmMemberInventory.Show()
                 frmMemberInventory.Enabled = True
             End If
             If frmMembers.IsHandleCreated Then
-                frmMembers.InventoryTableAdapter.FillBySelectedMember(frmMembers.DataDemonDataSet.Inventory, CustomerID, GlobalMemberId)
+                frmMembers.InventoryTableAdapter.FillBySelectedMember(frmMembers.DataDemonDataSet.Inventory, CustomerID, frmMembers.GlobalMemberID)
                 frmMembers.Show()
                 frmMembers.Enabled = True
             End If

@@ -327,6 +327,52 @@ Public Class InventoryTests
         End Using
     End Sub
 
+    'Issue 31: after an item was edited from the Inventory tile, the member's grid lists only the member's items while
+    'the stock room opened from it adds an item, and after it closes.
+    <Fact>
+    Public Sub TheMembersGridKeepsToTheMemberAroundTheStockRoom()
+        Dim customer = NewDepartment()
+        AddItem(customer, "Engine 1", "BC310", "Hose")
+        AddItem(customer, "Stock Room", "BC311", "Boots")
+        Db.Exec("UPDATE Inventory SET MemberInformation_MemberID = @p0, PersonalInventory = 1, EquipmentLocation_LocationID = '' WHERE InventoryNumber = 'BC311' AND Customers_CustomerID = @p1", Member(customer).ToString, customer)
+        Using watcher As New DialogWatcher(), input As New Answers()
+            Dim f = OpenInventory()
+            SelectLocation(f, "Engine 1")
+            input.WhenShown("frmEditInventory", Sub(d)
+                                                    CType(d, frmEditInventory).ManufactureComboBox.Text = "Akron"
+                                                    ClickOn(CType(d, frmEditInventory).PicSaveInventory)
+                                                End Sub)
+            SelectItem(f.TblInventoryDataGridView, "BC310")
+            Raise(f.TblInventoryDataGridView, "OnCellDoubleClick", 1, f.TblInventoryDataGridView.CurrentRow.Index)
+            Assert.Equal("Akron", ItemField(customer, "BC310", "Manufacturer"))
+            f.Close()
+
+            Dim members = Data_Demon.My.MyProject.Forms.frmMembers
+            members.Show()
+            Pump(2600)
+            members.MemberTabControl.SelectedTab = members.TabInventory
+            Pump(300)
+            Dim listed = Function() String.Join("|", members.TblInventoryDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(members.TblInventoryDataGridView.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "InventoryItem").Index).FormattedValue))
+            Assert.Equal("Boots", listed())
+            ClickOn(members.PicViewStockRoom)
+            Dim stock = Data_Demon.My.MyProject.Forms.frmStockRoom
+            Pump(800)
+            ClickOn(stock.PicAddInventory)
+            Dim edit = Data_Demon.My.MyProject.Forms.frmEditInventory
+            Application.DoEvents()
+            edit.Inventory_ItemComboBox.Text = "Gloves"
+            edit.Inventory_NumberTextBox.Text = "BC312"
+            ClickOn(edit.PicSaveInventory)
+            Assert.Equal(Location(customer, "Stock Room").ToString, ItemField(customer, "BC312", "EquipmentLocation_LocationID"))
+            Assert.Equal("Boots", listed())
+            stock.Close()
+            Pump(300)
+            Assert.Equal("Boots", listed())
+            members.Close()
+            Assert.Empty(watcher.Seen.Where(Function(x) x.Contains("Error")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrintALocationsChecklistAndInventory()
         Dim customer = NewDepartment()
