@@ -4,7 +4,8 @@ Imports System.ComponentModel
 ''' Mono's WinForms binds otherwise than .NET's. Each form that binds calls Join(Me) first in its Load, so that its
 ''' bindings and binding sources act as on .NET: a bound control that is not visible gets its handle (Mono's Binding
 ''' writes nothing from a control without one); each binding writes on property change (Mono's EndEdit and Validate
-''' take nothing from the bound controls), but not while it shows its row's value (Mono's would write it back);
+''' take nothing from the bound controls), but not while it shows its row's value (Mono's would write it back) nor,
+''' where there was no current row, before it has shown one;
 ''' formatting is on as the designer asks (Mono's Binding constructor drops it, and a value a control can't show then
 ''' stops the other bindings); a row that AddNew adds becomes current (Mono's stays on the row shown before when a
 ''' grid shares the source); a DBNull shows as .NET shows it (a check box unchecked, other values left as they are);
@@ -35,7 +36,9 @@ Module BindingsAsOnDotNet
             For Each b As Binding In c.DataBindings
                 Dim handle = c.Handle
                 b.FormattingEnabled = True
-                b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
+                'with no current row yet it takes nothing until it shows one: .NET binds it only then, one binding after
+                'another; Mono's takes what a handler puts into its control while an earlier binding shows the row
+                b.DataSourceUpdateMode = If(b.BindingManagerBase?.Position = -1, DataSourceUpdateMode.OnValidation, DataSourceUpdateMode.OnPropertyChanged)
                 RemoveHandler b.Format, AddressOf Showing
                 AddHandler b.Format, AddressOf Showing
                 RemoveHandler b.BindingComplete, AddressOf Shown

@@ -23,8 +23,12 @@ Public Class frmIncidentAttendance
             GlobalCustomerID = frmLogin.GlobalCustomerID
             UserName = frmLogin.UserNameComboBox.Text
             ApparatusIndex = 0
-            ' The incident ID and number are only taken while the NERIS incidents form exists. If
-            ' it doesn't, both stay empty and the tree loads nothing.
+            ' The incident ID and number come from the incident screen that is open; the NERIS one wins
+            ' when both are.
+            If frmIncidents.IsHandleCreated = True Then
+                GlobalIncidentID = frmIncidents.CurrentSelectedIncident
+                GlobalIncidentNumber = frmIncidents.IncidentNFIRSTextBox.Text
+            End If
             If frmNERIS_Incidents.IsHandleCreated = True Then
                 GlobalIncidentID = frmNERIS_Incidents.CurrentSelectedIncident
                 GlobalIncidentNumber = frmNERIS_Incidents.NerisIncidentIDTextBox.Text
@@ -471,8 +475,9 @@ Public Class frmIncidentAttendance
             Connection.Open()
 
             Dim SelectQuery As String = String.Empty
-            ' The query text is only set when the NERIS incidents form has a handle. Otherwise the
-            ' command runs with empty text.
+            If frmIncidents.IsHandleCreated = True Then
+                SelectQuery = "SELECT DISTINCT ApparatusName FROM IncidentAttendance WHERE Customers_CustomerID = @CustomerID AND Incidents_IncidentID = @IncidentID ORDER BY ApparatusName"
+            End If
             If frmNERIS_Incidents.IsHandleCreated = True Then
                 SelectQuery = "SELECT DISTINCT ApparatusName FROM IncidentAttendance WHERE Customers_CustomerID = @CustomerID AND IncidentAttendance. NERIS_core_mod_incident_IncidentID = @IncidentID ORDER BY ApparatusName"
             End If
@@ -534,6 +539,12 @@ Public Class frmIncidentAttendance
             Dim Command As MySqlCommand
             Connection.Open()
             Dim SelectQuery As String = String.Empty
+            If frmIncidents.IsHandleCreated = True Then
+                SelectQuery = "SELECT IncidentAttendance.Position, MemberInformation.LastName, MemberInformation.FirstName, MemberInformation.MI, MemberInformation.Suffix, MemberInformation.IDNumber, IncidentAttendance.MemberInformation_MemberID
+                         FROM IncidentAttendance INNER JOIN MemberInformation ON IncidentAttendance.MemberInformation_MemberID = MemberInformation.MemberID
+                         WHERE IncidentAttendance.Customers_CustomerID = @CustomerID AND IncidentAttendance.Incidents_IncidentID = @IncidentID AND IncidentAttendance.ApparatusName = @ApparatusName
+                         ORDER BY IncidentAttendance.IncidentAttendanceID"
+            End If
             If frmNERIS_Incidents.IsHandleCreated = True Then
 
                 ' Rows are ordered by IncidentAttendanceID, so members reappear in the order they
@@ -618,11 +629,16 @@ Public Class frmIncidentAttendance
     End Sub
 
     ''' <summary>
-    ''' Closing the form, whether by the save picture or otherwise, refreshes the NERIS form's unit
-    ''' times, attendance grid and total. Each change was already saved when it was made.
+    ''' Closing the form, whether by the save picture or otherwise, refreshes the open incident screen's
+    ''' attendance grid and totals (and the NERIS unit times). Each change was already saved when it was made.
     ''' </summary>
     Private Sub frmIncidentAttendance_Closing(sender As Object, e As EventArgs) Handles Me.FormClosing
         Try
+            If frmIncidents.IsHandleCreated = True Then
+                frmIncidents.IncidentAttendanceTableAdapter.FillByMember(frmIncidents.DataDemonDataSet.IncidentAttendance, GlobalCustomerID, GlobalIncidentID)
+                frmIncidents.TotalAttendanceValueLabel.Text = frmIncidents.tblAlarmLinkDataGridView.RowCount.ToString
+                frmIncidents.TotalPersonnelValueLabel.Text = frmIncidents.TotalAttendanceValueLabel.Text
+            End If
             If frmNERIS_Incidents.IsHandleCreated = True Then
                 frmNERIS_Incidents.UpdateUnitTimes()
                 frmNERIS_Incidents.IncidentAttendanceTableAdapter.FillByNerisID(frmNERIS_Incidents.DataDemonDataSet.IncidentAttendance, GlobalCustomerID, GlobalIncidentID)

@@ -370,19 +370,10 @@ Partial Public Class frmIncidents
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             End If
             Dim YearPrefix As String = Now.ToString("yy")
+            MaxIncidentNumber = HighestIncidentNumber() + 1
             Dim connection As New MySqlConnection(MysqlDatabaseConnectionString)
             connection.Open()
-            Dim command As New MySqlCommand("SELECT MAX(IncidentNFIRS) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND IncidentNFIRS LIKE @Year", connection)
-            command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            command.Parameters.AddWithValue("@Year", YearPrefix & "%")
-            Dim Found As Object = command.ExecuteScalar()
-            If IsDBNull(Found) Or Found Is Nothing Then
-                MaxIncidentNumber = CInt(YearPrefix & "00001")
-            Else
-                MaxIncidentNumber = CInt(Found) + 1
-            End If
-            command.Dispose()
-            command = New MySqlCommand("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, MyFDIDNumber, MyState, DispatchDateNFIRS, EnrouteDateNFIRS, OnSceneDateNFIRS, CloseDateNFIRS, AthorizationDate, TransactionType, MutualAidType, Direction, LosapPoints, ErrorChecked, SentToNFIRS) " &
+            Dim command As New MySqlCommand("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, MyFDIDNumber, MyState, DispatchDateNFIRS, EnrouteDateNFIRS, OnSceneDateNFIRS, CloseDateNFIRS, AthorizationDate, TransactionType, MutualAidType, Direction, LosapPoints, ErrorChecked, SentToNFIRS) " &
                                        "VALUES (@CustomerID, @IncidentNFIRS, @FDID, @State, @Today, @Today, @Today, @Today, @Today, 0, 0, 1, 1, 0, 0)", connection)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             command.Parameters.AddWithValue("@IncidentNFIRS", MaxIncidentNumber)
@@ -471,12 +462,28 @@ Partial Public Class frmIncidents
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The highest incident number of this year in use (the year's two digits and 00000 when none is).
+    ''' </summary>
+    Private Function HighestIncidentNumber() As Integer
+        Dim YearPrefix As String = Now.ToString("yy")
+        Using connection As New MySqlConnection(MysqlDatabaseConnectionString), command As New MySqlCommand("SELECT MAX(IncidentNFIRS) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND IncidentNFIRS LIKE @Year", connection)
+            connection.Open()
+            command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            command.Parameters.AddWithValue("@Year", YearPrefix & "%")
+            Dim Found As Object = command.ExecuteScalar()
+            Return If(IsDBNull(Found) Or Found Is Nothing, CInt(YearPrefix & "00000"), CInt(Found))
+        End Using
+    End Function
+
     Private Sub PicEditIncidentNumber_Click(sender As Object, e As EventArgs) Handles PicEditIncidentNumber.Click
         Try
             If IncidentIDTextBox.Text = "" Then Exit Sub
             Me.Validate()
             Me.IncidentsBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            ' The dialog offers one past this.
+            MaxIncidentNumber = HighestIncidentNumber()
             frmEditIncidentNumber.ShowDialog()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

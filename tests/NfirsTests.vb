@@ -388,4 +388,106 @@ Public Class NfirsTests
             Assert.Equal(Cursors.Default, f.Cursor)
         End Using
     End Sub
+
+    'Renumbering on a freshly opened screen (issue 32 item 3) offers and stores the year's next number.
+    <Fact>
+    Public Sub RenumberOnAFreshScreenOffersTheYearsNextNumber()
+        Dim customer = Db.NewCustomer()
+        Dim yy = Now.ToString("yy")
+        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, DispatchDateNFIRS) VALUES (@p0, @p1, CURDATE()), (@p0, @p2, CURDATE())", customer, yy & "00063", yy & "00005")
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher()
+            Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentListDataGridView.Rows.Count = 2 AndAlso f.IncidentListDataGridView.Enabled, 10))
+            Grids.ClickRow(f.IncidentListDataGridView, yy & "00005")
+            Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentNFIRSTextBox.Text = yy & "00005", 10))
+            f.IncidentsTabControl.SelectedTab = f.TabAllCalls
+            Dim offer As String = Nothing
+            Using shown As New WhenShown("frmEditIncidentNumber",
+                    Sub(d)
+                        Dim edit = CType(d, Data_Demon.frmEditIncidentNumber)
+                        offer = edit.lblMaxIncidentQuestion.Text
+                        StationUi.Click(edit.YesButton)
+                    End Sub)
+                StationUi.Click(f.PicEditIncidentNumber)
+            End Using
+            Assert.Contains(" " & yy & "00064 ?", offer)
+            Assert.Equal(yy & "00063," & yy & "00064", CStr(Db.Scalar("SELECT GROUP_CONCAT(IncidentNFIRS ORDER BY IncidentNFIRS) FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
+            Assert.Empty(watcher.Seen)
+        End Using
+        f.Close()
+    End Sub
+
+    'A fire incident with detector present and mobile property involved and burned (issue 32 item 2): the screen
+    'opened again from the Incidents tile shows both codes, and closing it (which saves) keeps them.
+    <Fact>
+    Public Sub DetectorAndMobilePropertyCodesShowAndStayOnReopening()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE Customers SET ImporterName = 'County Connector' WHERE CustomerID = @p0", customer)
+        Dim f = OpenIncidents(customer)
+        Dim id = AddIncident(f, customer)
+        Dim shownCodes As String = Nothing
+        Using watcher As New DialogWatcher()
+            StationUi.Type(f.IncidentTypeComboBox, "111 Structure fire")
+            f.IncidentsTabControl.SelectedTab = f.TabSmokeDetectors
+            StationUi.Click(f.DetectorPresentRadioButton)
+            f.IncidentsTabControl.SelectedTab = f.TabVehicelFires
+            StationUi.Click(f.CausedIgnitionRadioButton)
+            StationUi.Click(f.PicSave)
+            f.Close()
+            Data_Demon.My.MyProject.Forms.frmMainMenu = Nothing
+            Using shown As New WhenShown("frmIncidents",
+                    Sub(g)
+                        Dim incidents = CType(g, Data_Demon.frmIncidents)
+                        DialogWatcher.PumpUntil(Function() incidents.IncidentIDTextBox.Text = CStr(id), 10)
+                        shownCodes = incidents.DetectorPresentRadioButton.Checked & " " & incidents.CausedIgnitionRadioButton.Checked
+                        incidents.Close()
+                    End Sub)
+                StationUi.Click(Data_Demon.My.MyProject.Forms.frmMainMenu.PicIncidents)
+                Assert.Null(shown.Failure)
+            End Using
+            Assert.Empty(watcher.Seen)
+        End Using
+        Assert.Equal("True True", shownCodes)
+        Assert.Equal("111 Structure fire|1|3", CStr(Db.Scalar("SELECT CONCAT_WS('|', IncidentTypeNFIRS, DetectorPresent, MobilePropertyInvolved) FROM Incidents WHERE IncidentID = @p0", id)))
+    End Sub
+
+    'Add Attendance (issue 32 item 1): unit E7, then members 7 and 12, double-clicked into the attendance tree are
+    'saved to the incident and listed on the screen and in the tree when the dialog opens again.
+    <Fact>
+    Public Sub AttendanceTreeSavesTheMembersAddedToTheIncident()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '12', 'BAKER', 'BOB', 'ACTIVE')", customer)
+        Db.Exec("INSERT INTO NERIS_Unit (Customers_CustomerID, unit_name) VALUES (@p0, 'E7')", customer)
+        Dim f = OpenIncidents(customer)
+        Dim doubleClick = Sub(list As ListBox, item As String)
+                              list.SelectedIndex = list.FindString(item)
+                              GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+                          End Sub
+        Using watcher As New DialogWatcher()
+            Dim id = AddIncident(f, customer)
+            Dim tree As String = Nothing
+            For Each opening In {1, 2}
+                Using shown As New WhenShown("frmIncidentAttendance",
+                        Sub(d)
+                            Dim a = CType(d, Data_Demon.frmIncidentAttendance)
+                            If opening = 1 Then
+                                doubleClick(a.ApparatusListBox, "E7")
+                                doubleClick(a.MemberListBox, "7 ")
+                                doubleClick(a.MemberListBox, "12 ")
+                            End If
+                            tree = String.Join("|", a.IncidentAttendanceTreeView.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text & ":" & n.Nodes.Count))
+                            StationUi.Click(a.PicSave)
+                        End Sub)
+                    StationUi.Click(f.PicAddAttendance)
+                    Assert.Null(shown.Failure)
+                End Using
+                Assert.Equal("E7:2", tree)
+            Next
+            Assert.Empty(watcher.Seen)
+            Assert.Equal("E7|Driver|7|" & f.IncidentNFIRSTextBox.Text & ",E7|Officer|12|" & f.IncidentNFIRSTextBox.Text,
+                         CStr(Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', ApparatusName, Position, IdNumber, IncidentNumber) ORDER BY IncidentAttendanceID) FROM IncidentAttendance WHERE Customers_CustomerID = @p0 AND Incidents_IncidentID = @p1", customer, id)))
+            Assert.Equal("2", f.TotalAttendanceValueLabel.Text)
+        End Using
+        f.Close()
+    End Sub
 End Class
