@@ -708,7 +708,7 @@ Public Class frmBryx_Importer
                 intlooper = strline.IndexOf(":")
                 'Converting this date from UTC to the local time-----------------------------------------
                 Dim strRawDate As String = Trim(Mid(strline, intlooper + 2, 20))
-                Dim GMTTime As TimeZoneInfo = TimeZoneInfo.FindSystemTimeZoneById("Eastern Standard Time")
+                Dim GMTTime As TimeZoneInfo = TimeZoneInfo.FindSystemTimeZoneById(If(TimeZoneInfo.GetSystemTimeZones().Any(Function(z) z.Id = "Eastern Standard Time"), "Eastern Standard Time", "America/New_York"))
                 ' The raw time is treated as UTC. The Windows zone "Eastern Standard Time" carries
                 ' both standard and daylight rules, so 13:15:20 UTC converts to 09:15:20 in summer
                 ' and to 08:15:20 in winter.

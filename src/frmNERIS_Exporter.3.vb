@@ -677,8 +677,7 @@ Partial Public Class frmNERIS_Exporter
                     writer.WriteValue("DD" & CStr(FireCountReader.Item("IncidentID")))
 
                     writer.WritePropertyName("people_present")
-                    ' A NULL people-present value makes this cast throw. The Catch logs it, and
-                    ' "base" is left only partly written.
+                    ' The column's default (b'0') gives an untouched box a value to cast.
                     writer.WriteValue(CType(FireCountReader.Item("incident_people_present"), Boolean))
                     writer.WritePropertyName("animals_rescued")
                     writer.WriteValue(FireCountReader.Item("incident_rescue_animal"))

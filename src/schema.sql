@@ -1021,7 +1021,7 @@ CREATE TABLE IF NOT EXISTS `NERIS_core_mod_incident` (
   `incident_location` varchar(255) DEFAULT NULL,
   `incident_location_use` varchar(255) DEFAULT NULL,
   `incident_indoors` bit(1) DEFAULT NULL,
-  `incident_people_present` bit(1) DEFAULT NULL,
+  `incident_people_present` bit(1) DEFAULT b'0',
   `incident_displaced_number` int DEFAULT NULL,
   `incident_displaced_cause` varchar(255) DEFAULT NULL,
   `exposure` varchar(255) DEFAULT NULL,

@@ -111,7 +111,8 @@ Public Class ImporterTests
     <Fact>
     Public Sub Bryx()
         Dim c = Import(Of Data_Demon.frmBryx_Importer)("", "", Message(Sample("bryx.txt")))
-        Assert.StartsWith("0x1234567890ab|250: VEHICLE LOCKOUT|" & Now.ToString("yyyy-MM-dd"), Incident(c))
+        'its first timestamp, 2023-06-08 13:15:10 UTC, in Eastern daylight time
+        Assert.Equal("0x1234567890ab|250: VEHICLE LOCKOUT|2023-06-08 09:15", Incident(c))
         Assert.Equal("123||FOX FIRE|Road|||LONDON", Location(c))
         Assert.Equal(0, box.Count)
     End Sub

@@ -144,8 +144,8 @@ Public Class NerisExporterTests
         Assert.Contains("second floor", File.ReadAllText(Path.Combine(store, Received()(1))))
     End Sub
 
-    'A complete incident filled through the incident screen only, as a user does it: Check Errors passes it, it is
-    'posted to NERIS, and submitted again it is put.
+    'A complete incident filled through the incident screen only, as a user does it ("people present" untouched): Check
+    'Errors passes it, it is posted to NERIS, and submitted again with its outcome narrative it is put whole.
     <Fact>
     Public Sub AnIncidentFilledOnTheScreenIsPostedAndThenPut()
         Db.Exec("INSERT INTO type_incident_List (active, description_1, description_2, description_3, value_1, value_2, value_3) VALUES ('true', 'Public service', 'Citizen assist', 'Person assist', 'PUBSERV', 'CITIZEN_ASSIST', 'PERSON_ASSIST')")
@@ -223,13 +223,17 @@ Public Class NerisExporterTests
         Dim nerisId = CStr(Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
         Assert.Matches("^FD12345678\|DD" & id & "-[0-9a-f]{8}\|\d{10}$", nerisId)
         Using watcher As New DialogWatcher()
+            NerisIncidentTests.Type(NerisIncidentTests.OpenIncidents(customer).Incident_narrative_outcomeTextBox, "Alarm reset, no CO found")
             CloseAll(Submit(id, watcher, "Incident submitted to NERIS."))
             Assert.Contains(watcher.Seen, Function(s) s.Contains("Incident submitted to NERIS."))
         End Using
         Assert.Equal(nerisId, Db.Scalar("SELECT incident_neris_id FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id))
         Assert.Equal(2, Received().Length)
         Assert.StartsWith("002-PUT-", Received()(1))
-        Assert.Contains("BRIDGE", File.ReadAllText(Path.Combine(store, Received()(1))))
+        Dim put = File.ReadAllText(Path.Combine(store, Received()(1)))
+        Assert.Contains("BRIDGE", put)
+        Assert.Contains("""people_present"": false", put)
+        Assert.Contains("""outcome_narrative"": ""Alarm reset, no CO found""", put)
     End Sub
 
     <Fact>
