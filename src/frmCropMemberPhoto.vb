@@ -187,7 +187,7 @@ Public Class frmCropMemberPhoto
             ' For customer 12 and member 345 this gives pic12_MID345.jpg. The same name is used on
             ' the server.
             NewImageFileName = "pic" & GlobalCustomerID & "_MID" & MemberID & ".jpg"
-            NewImageFilePath = ApplicationPath & "\Photos\" & NewImageFileName
+            NewImageFilePath = IO.Path.Combine(ApplicationPath, "Photos", NewImageFileName)
 
             ' If a photo file exists delete it
             If IO.File.Exists(NewImageFilePath) Then

@@ -18,10 +18,9 @@ Partial Public Class frmMembers
     Friend CurrentUser As String = frmLogin.UserNameComboBox.Text
     Friend ApplicationPath As String = Application.StartupPath
     ''' <summary>
-    ''' The trailing backslash lets a file name be appended directly, e.g. "C:\App" gives
-    ''' "C:\App\Photos\".
+    ''' The Photos folder beside the program; a file name is joined to it with IO.Path.Combine.
     ''' </summary>
-    Friend PhotoFilePath As String = ApplicationPath & "\Photos\"
+    Friend PhotoFilePath As String = IO.Path.Combine(ApplicationPath, "Photos")
     Friend AttachmentsFilePath As String = ApplicationPath & "\Attachments\"
     Friend MembersButtonEdit As Boolean = frmLogin.MembersButtonEdit
     Friend SelectedImage As String = String.Empty

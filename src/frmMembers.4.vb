@@ -453,7 +453,7 @@ Partial Public Class frmMembers
     Public Sub LoadPhoto()
         Try
             Dim fileNameNoPhoto As String = ApplicationPath + "\MaltCross.jpg"
-            Dim fileNameClientPhoto As String = PhotoFilePath + "\pic" + GlobalCustomerID + "_MID" + MemberIDTextBox1.Text + ".jpg"
+            Dim fileNameClientPhoto As String = IO.Path.Combine(PhotoFilePath, "pic" + GlobalCustomerID + "_MID" + MemberIDTextBox1.Text + ".jpg")
 
             If System.IO.File.Exists(fileNameClientPhoto) = True Then
                 PicMember.ImageLocation = fileNameClientPhoto

@@ -66,7 +66,8 @@ CREATE TABLE IF NOT EXISTS `ApparatusMaint` (
   `Odometer` varchar(255) DEFAULT NULL,
   `Cost` decimal(10,2) DEFAULT NULL,
   PRIMARY KEY (`ApparatusMaintID`),
-  KEY `Customers_CustomerID` (`Customers_CustomerID`)
+  KEY `Customers_CustomerID` (`Customers_CustomerID`),
+  CONSTRAINT `fk_ApparatusMaint_Apparatus` FOREIGN KEY (`Apparatus_ApparatusID`) REFERENCES `Apparatus` (`ApparatusID`) ON DELETE CASCADE
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS `ApprovedByList` (

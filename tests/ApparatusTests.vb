@@ -133,6 +133,27 @@ Public Class ApparatusTests
         End Using
     End Sub
 
+    'The second question says so: deleting an apparatus deletes its maintenance records.
+    <Fact>
+    Public Sub DeletingAnApparatusDeletesItsMaintenance()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Apparatus (Customers_CustomerID, ApparatusName, InserviceDate) VALUES (@p0, 'Rescue 7', '2020-01-01')", customer)
+        Dim apparatusId = CInt(Db.Scalar("SELECT ApparatusID FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
+        Db.Exec("INSERT INTO ApparatusMaint (Customers_CustomerID, Apparatus_ApparatusID, MaintItem, ScheduledDate) VALUES (@p0, @p1, 'Pump test', '2024-01-01')", customer, apparatusId)
+        Using watcher As New DialogWatcher() With {.Answer = DialogResult.Yes}
+            Dim f = Forms.frmApparatus
+            f.Show()
+            Pump(800)
+            ClickRow(f.TblApparatusDataGridView, "Rescue 7")
+            ClickRow(f.TblApparatusMaintDataGridView, "Pump test")
+            ClickOn(f.PicDelete)
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM Apparatus WHERE Customers_CustomerID = @p0", customer))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM ApparatusMaint WHERE Customers_CustomerID = @p0", customer))
+            f.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RecordApparatusMaintenance()
         Dim customer = NewDepartment()

@@ -522,7 +522,8 @@ Public Class MembersTests
         End Using
     End Sub
 
-    'The photo: a picture chosen in frmUpdateImage, saved by the crop form as it is, goes to the server's images folder and shows on the member.
+    'The photo: a picture chosen in frmUpdateImage's file dialog, cropped and saved in the crop form, goes to the
+    'server's images folder and shows on the member.
     <Fact>
     Public Sub SetTheMemberPhotoOverFtps()
         Dim customer As Integer
@@ -535,38 +536,33 @@ Public Class MembersTests
             'form's Save and frmUpdateImage's close each call LoadPhoto, so the picture box loads as it is set.
             f.PicMember.WaitOnLoad = True
             Dim name = "pic" & customer & "_MID" & MemberId(customer, "101") & ".jpg"
-            'Mono's GDI+ writes and reads the photo under the literal names "...\Photos\pic...jpg" (the crop form) and
-            '"...\Photos\\pic...jpg" (LoadPhoto), while Mono's file calls read "\" as "/": links join them
+            'the folder the login makes
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Photos"))
             Dim saved = IO.Path.Combine(Application.StartupPath, "Photos", name)
-            Dim literals = {Application.StartupPath & "\Photos\" & name, Application.StartupPath & "\Photos\\" & name}
-            For Each literal In literals
-                'Mono's argument parsing would fold "\\" into "\": the names go through the environment
-                Dim link As New ProcessStartInfo("sh", "-c 'ln -sf ""$SAVED"" ""$LITERAL""'") With {.UseShellExecute = False}
-                link.EnvironmentVariables("SAVED") = saved
-                link.EnvironmentVariables("LITERAL") = literal
-                Process.Start(link).WaitForExit()
-            Next
             Dim picture = IO.Path.Combine(server.Folder, "ann.jpg")
             Using b As New Drawing.Bitmap(300, 400)
                 b.Save(picture, Drawing.Imaging.ImageFormat.Jpeg)
             End Using
-            'the picture the file dialog hands to the crop form (PicChooseNewImage), which is saved as it is
-            watcher.OnShown("frmCropMemberPhoto") = Sub(c) c.BeginInvoke(New Action(Sub() StationUi.Click(CType(c, frmCropMemberPhoto).SaveButton)))
-            watcher.OnShown("frmUpdateImage") = Sub(u)
-                                                    CType(u, frmUpdateImage).SelectedImage = picture
-                                                    u.BeginInvoke(New Action(Sub()
-                                                                                 Forms.frmCropMemberPhoto.ShowDialog()
-                                                                                 'the crop form's Save closes this form too; Mono ignores Close on a form disabled under a modal dialog
-                                                                                 If u.Visible Then u.Close()
-                                                                             End Sub))
-                                                End Sub
+            'Choose New Image, the picture picked in the file dialog, a box dragged over it in the crop form, Save
+            watcher.OnShown("frmUpdateImage") = Sub(u) u.BeginInvoke(New Action(Sub()
+                                                                                    StationUi.Click(CType(u, frmUpdateImage).PicChooseNewImage)
+                                                                                    'the crop form's Save closes this form too; Mono ignores Close on a form disabled under a modal dialog
+                                                                                    If u.Visible Then u.Close()
+                                                                                End Sub))
+            watcher.OnShown("DialogForm") = Sub(d) DialogWatcher.PickFile(Forms.frmUpdateImage.OpenFileDialog, picture)
+            watcher.OnShown("frmCropMemberPhoto") = Sub(c) c.BeginInvoke(New Action(Sub()
+                                                                                        Dim crop = CType(c, frmCropMemberPhoto)
+                                                                                        For Each m In {"OnMouseDown", "OnMouseMove", "OnMouseUp"}
+                                                                                            GetType(Control).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(crop.cropPictureBox, {New MouseEventArgs(MouseButtons.Left, 1, If(m = "OnMouseDown", 50, 250), If(m = "OnMouseDown", 50, 250), 0)})
+                                                                                        Next
+                                                                                        StationUi.Click(crop.SaveButton)
+                                                                                    End Sub))
             ClickOn(f.PhotoButton)
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
             Using photo = Drawing.Image.FromFile(server.PathOf(name))
                 Assert.Equal(New Drawing.Size(255, 225), photo.Size)
             End Using
-            Assert.EndsWith(name, f.PicMember.ImageLocation)
+            Assert.Equal(New Drawing.Size(255, 225), f.PicMember.Image.Size)
             f.Close()
             'customer ids start again in a new database: a later run's member must not find this photo
             IO.File.Delete(saved)

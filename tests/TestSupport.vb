@@ -95,9 +95,12 @@ Public Class DialogWatcher
 
     'A user's pick in Mono's file dialog: the file's folder typed in its file name box and opened, then the file's name.
     'A whole path is refused while the folder that the dialog remembers from an earlier run no longer exists.
+    'The user looks at each folder first: Mono makes its pictures' thumbnails on a thread that ends the program when
+    'the dialog closes before it is done.
     Public Shared Sub PickFile(dialog As FileDialog, file As String)
         Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
         For Each typed In {IO.Path.GetDirectoryName(file), IO.Path.GetFileName(file)}
+            PumpUntil(Function() False, 1)
             CType(field("fileNameComboBox"), ComboBox).Text = typed
             CType(field("openSaveButton"), Button).PerformClick()
         Next
