@@ -66,7 +66,8 @@ CREATE TABLE IF NOT EXISTS `ApparatusMaint` (
   `Odometer` varchar(255) DEFAULT NULL,
   `Cost` decimal(10,2) DEFAULT NULL,
   PRIMARY KEY (`ApparatusMaintID`),
-  KEY `Customers_CustomerID` (`Customers_CustomerID`)
+  KEY `Customers_CustomerID` (`Customers_CustomerID`),
+  CONSTRAINT `fk_ApparatusMaint_Apparatus` FOREIGN KEY (`Apparatus_ApparatusID`) REFERENCES `Apparatus` (`ApparatusID`) ON DELETE CASCADE
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4;
 
 CREATE TABLE IF NOT EXISTS `ApprovedByList` (
@@ -1021,7 +1022,7 @@ CREATE TABLE IF NOT EXISTS `NERIS_core_mod_incident` (
   `incident_location` varchar(255) DEFAULT NULL,
   `incident_location_use` varchar(255) DEFAULT NULL,
   `incident_indoors` bit(1) DEFAULT NULL,
-  `incident_people_present` bit(1) DEFAULT NULL,
+  `incident_people_present` bit(1) DEFAULT b'0',
   `incident_displaced_number` int DEFAULT NULL,
   `incident_displaced_cause` varchar(255) DEFAULT NULL,
   `exposure` varchar(255) DEFAULT NULL,
