@@ -275,6 +275,8 @@ Public Class frmCropMemberPhoto
             End If
 
             If frmUpdateImage.IsHandleCreated Then
+                ' Mono ignores Close on a form that this modal dialog disables; a dialog result ends its ShowDialog on both.
+                frmUpdateImage.DialogResult = DialogResult.Cancel
                 frmUpdateImage.Close()
             End If
             Me.Close()

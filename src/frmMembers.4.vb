@@ -452,6 +452,8 @@ Partial Public Class frmMembers
     ''' </summary>
     Public Sub LoadPhoto()
         Try
+            ' Mono loads an ImageLocation at once, not at the next paint as .NET does, and refuses a second load while one runs.
+            PicMember.WaitOnLoad = True
             Dim fileNameNoPhoto As String = ApplicationPath + "\MaltCross.jpg"
             Dim fileNameClientPhoto As String = IO.Path.Combine(PhotoFilePath, "pic" + GlobalCustomerID + "_MID" + MemberIDTextBox1.Text + ".jpg")
 

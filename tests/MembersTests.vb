@@ -526,15 +526,11 @@ Public Class MembersTests
     'server's images folder and shows on the member.
     <Fact>
     Public Sub SetTheMemberPhotoOverFtps()
-        Dim customer As Integer
+        Dim customer As Integer, leftOpen As Boolean
         Using server As New FtpsServer("images"), watcher As New DialogWatcher()
             Dim f = OpenMembers(customer, setup:=Sub(c)
                                                     server.ServeTheMainMenu()
                                                 End Sub)
-            'Mono starts loading an ImageLocation at once and refuses a second start while the first still runs (on a slow
-            'machine: "WebClient does not support concurrent I/O operations"); .NET loads it at the next paint. The crop
-            'form's Save and frmUpdateImage's close each call LoadPhoto, so the picture box loads as it is set.
-            f.PicMember.WaitOnLoad = True
             Dim name = "pic" & customer & "_MID" & MemberId(customer, "101") & ".jpg"
             'the folder the login makes
             IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Photos"))
@@ -546,8 +542,11 @@ Public Class MembersTests
             'Choose New Image, the picture picked in the file dialog, a box dragged over it in the crop form, Save
             watcher.OnShown("frmUpdateImage") = Sub(u) u.BeginInvoke(New Action(Sub()
                                                                                     StationUi.Click(CType(u, frmUpdateImage).PicChooseNewImage)
-                                                                                    'the crop form's Save closes this form too; Mono ignores Close on a form disabled under a modal dialog
-                                                                                    If u.Visible Then u.Close()
+                                                                                    'the crop form's Save closes this form too
+                                                                                    u.BeginInvoke(New Action(Sub()
+                                                                                                                 leftOpen = u.Visible
+                                                                                                                 If leftOpen Then u.Close()
+                                                                                                             End Sub))
                                                                                 End Sub))
             watcher.OnShown("DialogForm") = Sub(d) DialogWatcher.PickFile(Forms.frmUpdateImage.OpenFileDialog, picture)
             watcher.OnShown("frmCropMemberPhoto") = Sub(c) c.BeginInvoke(New Action(Sub()
@@ -559,6 +558,7 @@ Public Class MembersTests
                                                                                     End Sub))
             ClickOn(f.PhotoButton)
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+            Assert.False(leftOpen)
             Using photo = Drawing.Image.FromFile(server.PathOf(name))
                 Assert.Equal(New Drawing.Size(255, 225), photo.Size)
             End Using
