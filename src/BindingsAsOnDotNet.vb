@@ -8,11 +8,12 @@ Imports System.ComponentModel
 ''' formatting is on as the designer asks (Mono's Binding constructor drops it, and a value a control can't show then
 ''' stops the other bindings); a row that AddNew adds becomes current (Mono's stays on the row shown before when a
 ''' grid shares the source); a DBNull shows as .NET shows it (a check box unchecked, other values left as they are);
-''' a value typed into a grid cell reaches its row as it is typed, and a refill of its table ends its edit (.NET's
+''' a value typed or picked into a grid cell reaches its row as it is typed, and a refill of its table ends its edit (.NET's
 ''' Validate ends the grid's edit, Mono's does nothing); a value that code or a save puts into the current row (the id the database gave it) shows in its bound
 ''' controls (Mono's shows it only once the position moves); a grid on a relation's rows maps its columns once those
 ''' rows are there (Mono's maps them only when it binds, before the parent has a current row); a pick in a
-''' DropDownList raises TextChanged, and a DropDown whose text becomes no item drops its pick.
+''' DropDownList raises TextChanged, and a DropDown whose text becomes no item drops its pick; an emptied list blanks
+''' its bound controls (Mono's leave the last row's values).
 ''' </summary>
 Module BindingsAsOnDotNet
     Public Sub Join(root As Control)
@@ -32,6 +33,11 @@ Module BindingsAsOnDotNet
                         End Sub
                 End If
             End If
+            'a combo, bound or not, drops its pick as on .NET (unbound ones are cleared by code with Text = "")
+            If TypeOf c Is ComboBox Then
+                RemoveHandler c.TextChanged, AddressOf TextDropsPick
+                AddHandler c.TextChanged, AddressOf TextDropsPick
+            End If
             For Each b As Binding In c.DataBindings
                 Dim handle = c.Handle
                 b.FormattingEnabled = True
@@ -43,8 +49,6 @@ Module BindingsAsOnDotNet
                 If TypeOf c Is ComboBox Then
                     RemoveHandler CType(c, ComboBox).SelectedIndexChanged, AddressOf PickIsText
                     AddHandler CType(c, ComboBox).SelectedIndexChanged, AddressOf PickIsText
-                    RemoveHandler c.TextChanged, AddressOf TextDropsPick
-                    AddHandler c.TextChanged, AddressOf TextDropsPick
                 End If
                 Dim bs = TryCast(b.DataSource, BindingSource)
                 If bs IsNot Nothing Then
@@ -59,6 +63,16 @@ Module BindingsAsOnDotNet
     Private Sub NewRowCurrent(sender As Object, e As ListChangedEventArgs)
         Dim bs = CType(sender, BindingSource)
         If e.ListChangedType = ListChangedType.ItemAdded AndAlso TypeOf bs(e.NewIndex) Is DataRowView AndAlso CType(bs(e.NewIndex), DataRowView).IsNew Then bs.Position = e.NewIndex
+        'an emptied list (a fill or filter that finds nothing) blanks its bound controls, as .NET's PushData sets them to
+        'null; Mono's leaves the last row's values there. A combo takes Nothing (no pick), other text "" (Mono's
+        'MaskedTextBox throws on Nothing).
+        If bs.Count = 0 Then
+            For Each b As Binding In bs.CurrencyManager.Bindings
+                Dim p = TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
+                If p.PropertyType Is GetType(String) Then p.SetValue(b.Control, If(TypeOf b.Control Is ComboBox, Nothing, ""))
+                If p.PropertyType Is GetType(Boolean) Then p.SetValue(b.Control, False)
+            Next
+        End If
         'a change to the current row shows in the controls that are not being typed in, as .NET's CurrencyManager pushes it
         If e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex = bs.Position Then
             For Each b As Binding In bs.CurrencyManager.Bindings
@@ -83,6 +97,11 @@ Module BindingsAsOnDotNet
     Private Sub CommitTyping(sender As Object, e As DataGridViewEditingControlShowingEventArgs)
         RemoveHandler e.Control.TextChanged, AddressOf CommitCell
         AddHandler e.Control.TextChanged, AddressOf CommitCell
+        'a pick in a combo-box cell raises no TextChanged under Mono (.NET's grid takes it as a change of the cell)
+        If TypeOf e.Control Is ComboBox Then
+            RemoveHandler CType(e.Control, ComboBox).SelectedIndexChanged, AddressOf CommitCell
+            AddHandler CType(e.Control, ComboBox).SelectedIndexChanged, AddressOf CommitCell
+        End If
     End Sub
 
     'A value not yet whole (half a date) waits for the next key, as .NET's waits for the cell's leaving.
@@ -102,8 +121,9 @@ Module BindingsAsOnDotNet
         If CType(sender, ComboBox).DropDownStyle = ComboBoxStyle.DropDownList Then GetType(Control).GetMethod("OnTextChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sender, {e})
     End Sub
 
-    'A DropDown whose text becomes no item (a NULL record's "") drops its pick on .NET (Windows); Mono's keeps the pick
-    'and its former text, so picking or typing that item again raises neither SelectedIndexChanged nor TextChanged.
+    'A DropDown whose text becomes no item (a NULL record's "", or code's Text = "") drops its pick on .NET (Windows);
+    'Mono's keeps the pick and its former text, so picking or typing that item again raises neither SelectedIndexChanged
+    'nor TextChanged.
     Private Sub TextDropsPick(sender As Object, e As EventArgs)
         Dim cb = CType(sender, ComboBox)
         If cb.DropDownStyle = ComboBoxStyle.DropDown AndAlso cb.FindStringExact(cb.Text) = -1 Then

@@ -133,6 +133,34 @@ Public Class NerisIncidentTests
     End Sub
 
     <Fact>
+    Public Sub AnIncidentWithoutModulesOpenedAfterOneWithThemShowsNone()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Dim buttons = {form.AddFireModuleButton, form.AddHazMatModuleButton, form.AddLocationUseModuleButton}
+        Dim count = "SELECT (SELECT COUNT(*) FROM NERIS_mod_fire WHERE Incident_IncidentID = @p0) + (SELECT COUNT(*) FROM NERIS_mod_hazard WHERE Incident_IncidentID = @p0) + (SELECT COUNT(*) FROM NERIS_mod_location_use WHERE Incident_IncidentID = @p0)"
+        Try
+            Dim a = AddIncident(form)
+            For Each b In buttons
+                ShowTabOf(form, b)
+                b.PerformClick()
+            Next
+            Dim b2 = AddIncident(form)
+            Assert.Equal({"", "", ""}, {form.FireIDTextBox.Text, form.HazardIDTextBox.Text, form.LocationUseIDTextBox.Text})
+            'the buttons add B's own modules; A keeps its modules
+            For Each b In buttons
+                Assert.Equal("Add Module", b.Text)
+                ShowTabOf(form, b)
+                b.PerformClick()
+            Next
+            Assert.Equal(3, CInt(Db.Scalar(count, a)))
+            Assert.Equal(3, CInt(Db.Scalar(count, b2)))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ErrorCheckMarksTheMissingFieldsOfAnIncompleteIncident()
         Db.Exec("INSERT INTO type_incident_List (active, description_1, description_2, description_3, value_1, value_2, value_3) VALUES ('true', 'Fire', 'Structure fire', 'Room and contents fire', 'FIRE', 'STRUCTURE_FIRE', 'ROOM_AND_CONTENTS_FIRE'), ('true', 'Hazardous situation', 'Hazardous materials', 'Gas leak', 'HAZSIT', 'HAZARDOUS_MATERIALS', 'GAS_LEAK')")
         Dim customer = Db.NewCustomer()

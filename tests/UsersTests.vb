@@ -379,6 +379,59 @@ Public Class UsersTests
     End Sub
 
     <Fact>
+    Public Sub APickInThePositionListsGridIsSavedWithItsRow()
+        Dim customer = Members(NewDepartment())
+        Using watcher As New DialogWatcher()
+            Dim menu = ShowMenu()
+            Opens(Of frmOfficers)(menu.PicOfficers,
+                Sub(f)
+                    Opens(Of frmOfficerList)(f.PicEditOfficerList,
+                        Sub(l)
+                            Dim grid = l.TblOfficersDataGridView
+                            For Each position In {({"Lieutenant", "25", "1", "ELECTED"}), ({"Engineer", "15", "2", "APPOINTED"})}
+                                'each cell of the new row clicked and typed in; the last is a pick in its combo box
+                                ClickOn(l.PicAdd)
+                                For i = 0 To 3
+                                    grid.CurrentCell = grid.CurrentRow.Cells(i)
+                                    TypeInCell(grid, position(i))
+                                Next
+                            Next
+                            ClickOn(l.PicSave)
+                            Assert.Equal(1L, Count("SELECT COUNT(*) FROM OfficerList WHERE Customers_CustomerID = @p0 AND Position = 'Lieutenant' AND LOSAPpoints = 25 AND TermLength = 1 AND ElectedApointed = 'ELECTED'", customer))
+                            Assert.Equal(1L, Count("SELECT COUNT(*) FROM OfficerList WHERE Customers_CustomerID = @p0 AND Position = 'Engineer' AND LOSAPpoints = 15 AND TermLength = 2 AND ElectedApointed = 'APPOINTED'", customer))
+                        End Sub)
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheSameMemberOrPositionPickedAgainAfterAddIsSaved()
+        Dim customer = Members(NewDepartment())
+        Using watcher As New DialogWatcher()
+            Dim menu = ShowMenu()
+            Opens(Of frmOfficers)(menu.PicOfficers,
+                Sub(f)
+                    'a pick in the combos' lists
+                    Dim pick = Sub(c As ComboBox, item As String) c.SelectedIndex = c.FindStringExact(item)
+                    'a member with no position is not saved; Add clears the member and it is picked again
+                    ClickOn(f.PicAdd)
+                    pick(f.ID_NumberComboBox, "101")
+                    ClickOn(f.PicSaveEdit)
+                    ClickOn(f.PicAdd)
+                    pick(f.ID_NumberComboBox, "101")
+                    pick(f.PositionComboBox, "Chief")
+                    ClickOn(f.PicSaveEdit)
+                    'a second officer in the position picked for the one before
+                    ClickOn(f.PicAdd)
+                    pick(f.ID_NumberComboBox, "102")
+                    pick(f.PositionComboBox, "Chief")
+                    ClickOn(f.PicSaveEdit)
+                End Sub)
+            Assert.Equal(2L, Count("SELECT COUNT(*) FROM OfficerCredit WHERE Customers_CustomerID = @p0 AND Position = 'Chief' AND IDNumber IN ('101', '102')", customer))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PrintTheSelectedYearsOfficerList()
         Dim customer = Members(NewDepartment())
         Officer(customer, "102", "Captain", New Date(Today.Year - 1, 3, 1))
