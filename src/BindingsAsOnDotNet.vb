@@ -68,9 +68,10 @@ Module BindingsAsOnDotNet
         If e.ListChangedType = ListChangedType.ItemAdded AndAlso TypeOf bs(e.NewIndex) Is DataRowView AndAlso CType(bs(e.NewIndex), DataRowView).IsNew Then bs.Position = e.NewIndex
         'an emptied list (a fill or filter that finds nothing) blanks its bound controls, as .NET's PushData sets them to
         'null; Mono's leaves the last row's values there. A combo takes Nothing (no pick), other text "" (Mono's
-        'MaskedTextBox throws on Nothing).
+        'MaskedTextBox throws on Nothing). As at Join, a binding with no current row takes nothing until it shows one.
         If bs.Count = 0 Then
             For Each b As Binding In bs.CurrencyManager.Bindings
+                b.DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
                 Dim p = TypeDescriptor.GetProperties(b.Control)(b.PropertyName)
                 If p.PropertyType Is GetType(String) Then p.SetValue(b.Control, If(TypeOf b.Control Is ComboBox, Nothing, ""))
                 If p.PropertyType Is GetType(Boolean) Then p.SetValue(b.Control, False)
