@@ -36,8 +36,6 @@ Public Class ApparatusTests
         End While
     End Sub
 
-
-
     'Runs a job that opens a modal form, and hands back that form's report lines when it shows.
     Private Shared Function ReportOf(formName As String, job As Action) As String()
         Dim lines As String() = Nothing
