@@ -8,6 +8,9 @@ dotnet build tests/DataDemon.Tests.vbproj -v q -nologo -clp:ErrorsOnly || exit 1
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
 out=tests/bin/Debug/net48
 passed=0; failed=0; skipped=0; notes=()
+# Each file runs in its own PID namespace: when its run ends, so does all it started (the mail and FTP servers too),
+# and none of it holds the run's output or its ports afterwards.
+ns=(unshare --pid --fork --mount-proc --kill-child); "${ns[@]}" true 2>/dev/null || ns=()
 for file in tests/*Tests.vb; do
   name=$(basename "$file" .vb)
   classes=$(python3 - "$file" <<'PY'
@@ -20,7 +23,7 @@ PY
   [ -z "$classes" ] && continue
   for attempt in 1 2; do
     rm -f "$out/$name.xml"
-    MONO_IOMAP=all xvfb-run -a timeout -k 10 "${TEST_FILE_TIMEOUT:-300}" mono "$runner" "$out/DataDemon.Tests.dll" -noshadow $classes -xml "$out/$name.xml" -verbose \
+    MONO_IOMAP=all xvfb-run -a "${ns[@]}" timeout -k 10 "${TEST_FILE_TIMEOUT:-300}" mono "$runner" "$out/DataDemon.Tests.dll" -noshadow $classes -xml "$out/$name.xml" -verbose \
       | tee "$out/$name.log" | grep -v '\[STARTING\]\|\[FINISHED\]'
     code=${PIPESTATUS[0]}
     # Mono's WinForms driver now and then crashes in native code (libgdiplus/cairo), stalls in a modal loop, or throws in
