@@ -481,13 +481,12 @@ Public Class frmCalnoLio_Importer
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, Counter - 3).Trim
                             End If
-                        Else
+                        ElseIf Mid(StreetName, Counter - 3, 1).Contains(" ") Then
+                            StreetType = Mid(StreetName, Counter - 2, 3).Trim
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, Counter - 4).Trim
                             End If
-                        End If
-                    Else
-                        If Mid(StreetName, Counter - 4, 1).Contains(" ") Then
+                        ElseIf Mid(StreetName, Counter - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, Counter - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, Counter - 5).Trim

@@ -689,12 +689,13 @@ Public Class frmIxsatra_Importer
 
                 LineLength = textLine.Length
                 If LineLength > 4 Then
-                    ' Takes up to 8 characters after "APT" as the unit value. The APT text itself
-                    ' stays in the line, while a LOT match below is cut off.
+                    ' Takes up to 8 characters after "APT" as the unit value, and cuts the APT text
+                    ' off the line, as a LOT match below is.
                     If textLine.Contains("APT") Then
                         pos = textLine.LastIndexOf("APT")
                         UnitValue = Trim(Mid(textLine, pos + 4, 8)).Trim
                         UnitPrefix = "APARTMENT"
+                        textLine = Trim(Mid(textLine, 1, pos)).Trim
                     End If
 
                     LineLength = textLine.Length

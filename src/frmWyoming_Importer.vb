@@ -988,6 +988,7 @@ Public Class frmWyoming_Importer
                         If Not IsNumeric(StreetType) Then StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 3).Trim
                     ElseIf Microsoft.VisualBasic.Mid(StreetName, Iend - 3, 1).Contains(" ") Then
                         StreetType = Microsoft.VisualBasic.Mid(StreetName, Iend - 2, 3).Trim
+                        If Not IsNumeric(StreetType) Then StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 4).Trim
                     ElseIf Microsoft.VisualBasic.Mid(StreetName, Iend - 4, 1).Contains(" ") Then
                         StreetType = Microsoft.VisualBasic.Mid(StreetName, Iend - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 5).Trim

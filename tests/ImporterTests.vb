@@ -159,6 +159,9 @@ Public Class ImporterTests
         Assert.Equal("24-0012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||ARCADE", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'A street type of three letters leaves the street name.
+        Dim d = Import(Of Data_Demon.frmWyoming_Importer)("E1", "", Message("See attached", attachment:="incident.pdf", attachmentData:=Pdf(Sample("wyoming.txt").Replace("123 MAIN ST", "9 MAPLE AVE"))))
+        Assert.Equal("9||MAPLE|Avenue|||ARCADE", Location(d))
         Assert.Equal(0, box.Count)
     End Sub
 
@@ -168,6 +171,10 @@ Public Class ImporterTests
         Assert.Equal("24FD-00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'An apartment is cut off the address, so the street type before it is found.
+        Dim d = Import(Of Data_Demon.frmIxsatra_Importer)("E1", ", CountyID = 'FD'", Message(Sample("ixsatra.txt").Replace("123 MAIN ST; ACME WAREHOUSE", "55 FACTORY LN APT 3")))
+        Assert.Equal("55||FACTORY|Lane|||", Location(d))
+        Assert.Equal("APARTMENT|3", Row("SELECT nl_unit_pre_type, nl_unit_value FROM NERIS_mod_civic_location WHERE Customers_CustomerID = @p0", d))
         Assert.Equal(0, box.Count)
     End Sub
 

@@ -49,6 +49,9 @@ Public Class NfirsImporterTests
         Dim c = importer.Run(Of Data_Demon.frmCalnoLio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt")),
                                                                  ImporterTests.Mail("CALNOLIO FIRE DEPT" & vbLf & "Complaint #24-009999"))
         Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 |2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        'A street type of three letters leaves the street name.
+        Dim d = importer.Run(Of Data_Demon.frmCalnoLio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt").Replace("MAIN ST", "PARK AVE")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||PARK|AVE|SPRINGFIELD|2024-06-08 09:15|2024-06-08 |2024-06-08 09:22|2024-06-08 10:05", Incident(d))
     End Sub
 
     <Fact>
