@@ -481,7 +481,7 @@ Partial Public Class frmIxnoto_Importer
 
 
         Try
-            Dim arrFireApparatus() = Split(FireApparatusTextBox.Text, ",")
+            Dim arrFireApparatus() = Split(EmsApparatusTextBox.Text, ",")
 
             h = 0
             WorkString = ""
@@ -553,7 +553,7 @@ Partial Public Class frmIxnoto_Importer
 
 
         Try
-            Dim arrFireApparatus() = Split(FireApparatusTextBox.Text, ",")
+            Dim arrFireApparatus() = Split(EmsApparatusTextBox.Text, ",")
 
             h = 0
             WorkString = ""

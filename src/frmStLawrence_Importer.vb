@@ -969,6 +969,8 @@ Public Class frmStLawrence_Importer
 
 
         GetMaxIncidentNumber()
+        LookupMunicipality()
+        LookupStreetType()
         PopulateIncidentListBox()
         CheckForDuplicates()
         InsertNewIncident()

@@ -230,7 +230,7 @@ Public Class ImporterTests
     Public Sub StLawrence()
         Dim c = Import(Of Data_Demon.frmStLawrence_Importer)("E1", "", Message(Sample("stlawrence.txt")))
         Assert.Equal("24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
-        Assert.Equal("123||MAIN|ST|||", Location(c))
+        Assert.Equal("123||MAIN|Street|||", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
@@ -268,6 +268,16 @@ Public Class ImporterTests
         Assert.Equal("F24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'An EMS message after a fire message: its close and its EMS unit's dispatch come from its own units' lines.
+    <Fact>
+    Public Sub IxnotoEmsAfterFire()
+        Dim c = Import(Of Data_Demon.frmIxnoto_Importer)("E1", ", CountyID = 'F', EmsID = 'A', EmsApparatus = 'A51,A52'", Message(Sample("ixnoto.txt")), Message(Sample("ixnoto_ems.txt")))
+        Assert.Equal("A24-005678|2024-06-09 04:30;F24-001234|2024-06-08 10:05",
+                     Row("SELECT LocalIncidentNumber, close_date_time FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @p0 ORDER BY LocalIncidentNumber", c))
+        Assert.Equal("A51|2024-06-09 03:15|2024-06-09 03:17|2024-06-09 03:24|2024-06-09 04:30;E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
 
