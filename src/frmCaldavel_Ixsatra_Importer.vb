@@ -240,8 +240,9 @@ Public Class frmCaldavel_Ixsatra_Importer
                         Catch ex As Exception
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
                         End Try
+                        If FromAddress = PopEmailFilter2 And Subject.Contains(PopSubjectFilter2) Then ReadIncident(True)
 
-                        ' Messages that fail the subject filter are saved and deleted too.
+                        ' Messages that fail both counties' filters are saved and deleted too.
                         Pop3.DeleteMessage(X)
                         ProcessedEmailCount += 1
                         NumberOfProcessedTextBox.Text = ProcessedEmailCount.ToString
@@ -286,7 +287,7 @@ Public Class frmCaldavel_Ixsatra_Importer
         End Try
     End Sub
 
-    Private Sub ReadIncident()
+    Private Sub ReadIncident(Optional Ixsatra As Boolean = False)
         'read the raw file in
         Try
             RawIncidentListBox.Items.Clear()
@@ -301,7 +302,7 @@ Public Class frmCaldavel_Ixsatra_Importer
             MessageFileReader.Close()
             MessageFileReader.Dispose()
 
-            ParseIncident()
+            If Ixsatra Then ParseIncidentIxsatra() Else ParseIncident()
 
         Catch ex As Exception
             MessageBox.Show("ERROR READING INCIDENT" & vbCr & ex.Message)

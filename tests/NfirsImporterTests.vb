@@ -76,10 +76,14 @@ Public Class NfirsImporterTests
         Assert.Equal("20240608_09:15|STRUCTURE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
     End Sub
 
+    'The Caldavel clear report, and the Ixsatra close from the second county's sender and subject (PopEmailFilter_2, PopSubjectFilter_2).
     <Fact>
     Public Sub CaldavelClearReport()
-        Dim c = importer.Run(Of Data_Demon.frmCaldavel_Ixsatra_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_caldavel_ixsatra.txt")))
-        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Dim c = importer.Run(Of Data_Demon.frmCaldavel_Ixsatra_Importer)("E1", ", PopEmailFilter_2 = 'ixsatra@county.example', PopSubjectFilter_2 = 'Close'",
+                                                                         ImporterTests.Mail(ImporterTests.Text("nfirs_caldavel_ixsatra.txt")),
+                                                                         ImporterTests.Mail(ImporterTests.Text("nfirs_ixsatra.txt"), subject:="Incident Close", from:="ixsatra@county.example"))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05;" &
+                     "24-005678|BRUSH FIRE|17||PINE|AVE||2024-06-08 11:40|2024-06-08 11:42|2024-06-08 11:47|2024-06-08 12:30", Incident(c))
         Assert.Equal(0, box.Count)
     End Sub
 
