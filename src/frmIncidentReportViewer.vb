@@ -20,6 +20,7 @@ Public Class frmIncidentReportViewer
                 ' ClearBeforeFill is on, so this replaces earlier rows with only this customer's rows
                 ' for the incident.
                 Me.NERIS_Printable_Incident_ReportTableAdapter.Fill(Me.DataDemonDataSet.NERIS_Printable_Incident_Report, GlobalCustomerID, IncidentNumber)
+                ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource() With {.Name = "DataSet2", .Value = frmNERIS_Incidents.IncidentAttendanceBindingSource})
             Else
                 ReportViewer1.LocalReport.DataSources(0).Value = NfirsIncident
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource() With {.Name = "DataSet2", .Value = NfirsAttendance})

@@ -371,6 +371,45 @@ Public Class NerisIncidentTests
         End Try
     End Sub
 
+    'Print Attendance prints the incident with its attendance: each member with the unit and duty given in the attendance form.
+    <Fact>
+    Public Sub PrintAttendancePrintsTheMembersWithTheirUnits()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '101', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '102', 'BAKER', 'BEN', 'ACTIVE')", customer)
+        Db.Exec("INSERT INTO NERIS_Unit (Customers_CustomerID, unit_name) VALUES (@p0, 'E7'), (@p0, 'T9')", customer)
+        Db.Exec("INSERT INTO PossitionList (Customers_CustomerID, Possition) VALUES (@p0, 'Officer')", customer)
+        Dim form = OpenIncidents(customer)
+        Try
+            AddIncident(form)
+            'ADAMS goes on E7 as Driver (Auto), then BAKER on T9 with Officer picked.
+            watcher.OnShown("frmIncidentAttendance") = Sub(f)
+                                                          Dim a = CType(f, Data_Demon.frmIncidentAttendance)
+                                                          For Each pick In {({"E7", "<Auto>"}), ({"T9", "Officer"})}
+                                                              a.ApparatusListBox.SelectedItem = pick(0)
+                                                              GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a.ApparatusListBox, {EventArgs.Empty})
+                                                              a.PossitionListBox.SelectedItem = pick(1)
+                                                              a.MemberListBox.SelectedIndex = 0
+                                                              GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a.MemberListBox, {EventArgs.Empty})
+                                                          Next
+                                                          StationUi.Click(a.PicSave)
+                                                      End Sub
+            Click(form, "AddAttendance_ToolStripMenuItem_Click")
+            Assert.Equal("2", form.TotalAttendanceValueLabel.Text)
+            Dim printed As String() = Nothing
+            watcher.OnShown("frmIncidentReportViewer") = Sub(f)
+                                                            printed = CType(f, Data_Demon.frmIncidentReportViewer).ReportViewer1.RenderedLines
+                                                            f.Close()
+                                                        End Sub
+            ShowTabOf(form, form.PicPrintAttendance)
+            StationUi.Click(form.PicPrintAttendance)
+            Assert.Single(printed, Function(l) l.Contains("| E7 | AMY | 101 |") AndAlso l.Contains("| ADAMS |") AndAlso l.Contains("| Driver |"))
+            Assert.Single(printed, Function(l) l.Contains("| T9 | BEN | 102 |") AndAlso l.Contains("| BAKER |") AndAlso l.Contains("| Officer |"))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
     'An entry added and saved in a list editor is in the incident screen's list when the editor closes.
     <Fact>
     Public Sub TheLookupListsAreEditedFromTheIncidentScreen()
