@@ -187,15 +187,7 @@ Public Class NerisExporterTests
                 NerisIncidentTests.Click(form, pick.Button)
             Next
             'E7 and its member from the attendance form; E7's times in the unit times window.
-            watcher.OnShown("frmIncidentAttendance") = Sub(f)
-                                                          Dim a = CType(f, Data_Demon.frmIncidentAttendance)
-                                                          a.ApparatusListBox.SelectedItem = "E7"
-                                                          GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a.ApparatusListBox, {EventArgs.Empty})
-                                                          a.MemberListBox.SelectedIndex = 0
-                                                          GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a.MemberListBox, {EventArgs.Empty})
-                                                          StationUi.Click(a.PicSave)
-                                                      End Sub
-            NerisIncidentTests.Click(form, "AddAttendance_ToolStripMenuItem_Click")
+            NerisIncidentTests.AddAttendance(watcher, form, {"E7", "<Auto>"})
             watcher.OnShown("frmNERIS_UnitTimes") = Sub(f)
                                                        Dim u = CType(f, Data_Demon.frmNERIS_UnitTimes)
                                                        u.Response_modeComboBox.SelectedItem = "EMERGENT"

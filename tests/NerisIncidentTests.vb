@@ -56,6 +56,25 @@ Public Class NerisIncidentTests
         Return CInt(form.CurrentSelectedIncident)
     End Function
 
+    'Add Attendance from the grid's menu, as a user fills the attendance form: for each unit and duty, the unit is
+    'double-clicked, the duty picked and the first member in the list double-clicked into the tree (<Auto> makes the
+    'first one on a unit its Driver); then Save.
+    Friend Shared Sub AddAttendance(watcher As DialogWatcher, form As Data_Demon.frmNERIS_Incidents, ParamArray unitAndDuty As String()())
+        Dim doubleClick = Sub(c As Control) GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        watcher.OnShown("frmIncidentAttendance") = Sub(f)
+                                                      Dim a = CType(f, Data_Demon.frmIncidentAttendance)
+                                                      For Each pick In unitAndDuty
+                                                          a.ApparatusListBox.SelectedItem = pick(0)
+                                                          doubleClick(a.ApparatusListBox)
+                                                          a.PossitionListBox.SelectedItem = pick(1)
+                                                          a.MemberListBox.SelectedIndex = 0
+                                                          doubleClick(a.MemberListBox)
+                                                      Next
+                                                      StationUi.Click(a.PicSave)
+                                                  End Sub
+        Click(form, "AddAttendance_ToolStripMenuItem_Click")
+    End Sub
+
     <Fact>
     Public Sub AddFillSaveReopenAndDeleteAnIncident()
         Dim customer = Db.NewCustomer()
@@ -260,15 +279,7 @@ Public Class NerisIncidentTests
         Dim form = OpenIncidents(customer)
         Try
             Dim id = AddIncident(form)
-            watcher.OnShown("frmIncidentAttendance") = Sub(f)
-                                                          Dim a = CType(f, Data_Demon.frmIncidentAttendance)
-                                                          a.ApparatusListBox.SelectedItem = "E1"
-                                                          GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a.ApparatusListBox, {EventArgs.Empty})
-                                                          a.MemberListBox.SelectedIndex = 0
-                                                          GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a.MemberListBox, {EventArgs.Empty})
-                                                          StationUi.Click(a.PicSave)
-                                                      End Sub
-            Click(form, "AddAttendance_ToolStripMenuItem_Click")
+            AddAttendance(watcher, form, {"E1", "<Auto>"})
             Assert.Contains("frmIncidentAttendance", watcher.Seen)
             Assert.Equal("E1|Driver|101", CStr(Db.Scalar("SELECT CONCAT_WS('|', ApparatusName, Position, IdNumber) FROM IncidentAttendance WHERE Customers_CustomerID = @p0 AND NERIS_core_mod_incident_IncidentID = @p1", customer, id)))
             Assert.Equal("1", form.TotalAttendanceValueLabel.Text)
@@ -382,18 +393,7 @@ Public Class NerisIncidentTests
         Try
             AddIncident(form)
             'ADAMS goes on E7 as Driver (Auto), then BAKER on T9 with Officer picked.
-            watcher.OnShown("frmIncidentAttendance") = Sub(f)
-                                                          Dim a = CType(f, Data_Demon.frmIncidentAttendance)
-                                                          For Each pick In {({"E7", "<Auto>"}), ({"T9", "Officer"})}
-                                                              a.ApparatusListBox.SelectedItem = pick(0)
-                                                              GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a.ApparatusListBox, {EventArgs.Empty})
-                                                              a.PossitionListBox.SelectedItem = pick(1)
-                                                              a.MemberListBox.SelectedIndex = 0
-                                                              GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(a.MemberListBox, {EventArgs.Empty})
-                                                          Next
-                                                          StationUi.Click(a.PicSave)
-                                                      End Sub
-            Click(form, "AddAttendance_ToolStripMenuItem_Click")
+            AddAttendance(watcher, form, {"E7", "<Auto>"}, {"T9", "Officer"})
             Assert.Equal("2", form.TotalAttendanceValueLabel.Text)
             Dim printed As String() = Nothing
             watcher.OnShown("frmIncidentReportViewer") = Sub(f)
