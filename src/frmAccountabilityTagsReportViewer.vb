@@ -61,16 +61,15 @@ Public Class frmAccountabilityTagsReportViewer
             Dim BlueLightApproved As Boolean = False
             Dim BadgeColorCode As String = String.Empty
 
-            Dim DbConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using DbConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             DbConnection.Open()
             Dim SQL As String
             SQL = "SELECT * FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND MemberID = @MemberID"
-            Dim DbCommand As MySqlCommand
-            DbCommand = New MySqlCommand(SQL, DbConnection)
+            Using DbCommand As MySqlCommand = New MySqlCommand(SQL, DbConnection)
             DbCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             DbCommand.Parameters.AddWithValue("@MemberID", frmMembers.GlobalMemberID)
             ' CloseConnection means closing the reader also closes the connection.
-            Dim DbDataReader As MySqlDataReader = DbCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            Using DbDataReader As MySqlDataReader = DbCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If DbDataReader.HasRows Then
                 ' Each row overwrites the values from the one before it, so if several rows match,
                 ' the last one is shown. If no row matches, every parameter is sent as an empty
@@ -138,6 +137,9 @@ Public Class frmAccountabilityTagsReportViewer
             DbConnection.Close()
             DbCommand.Dispose()
             DbConnection.Dispose()
+            End Using
+            End Using
+            End Using
 
 
             Dim IDParameter As ReportParameter
