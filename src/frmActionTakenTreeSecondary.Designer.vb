@@ -41,8 +41,8 @@ Partial Class frmActionTakenTreeSecondary
         Dim Node29 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("31 Provide first aid & check for injuries")
         Dim Node30 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("32 Provide basic life support (BLS)")
         Dim Node32 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("34 Transport person")
-        Dim Node31 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("33 Provide advanced life support (ALS)", New System.Windows.Forms.TreeNode() {Node32})
-        Dim Node2 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("EMS & Transport", New System.Windows.Forms.TreeNode() {Node28, Node29, Node30, Node31})
+        Dim Node31 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("33 Provide advanced life support (ALS)")
+        Dim Node2 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("EMS & Transport", New System.Windows.Forms.TreeNode() {Node28, Node29, Node30, Node31, Node32})
         Dim Node33 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("40 Hazardous condition, other")
         Dim Node34 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("41 Identify, analyze hazardous materials")
         Dim Node35 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("42 HazMat detection, monitoring, sampling")
@@ -157,6 +157,7 @@ Partial Class frmActionTakenTreeSecondary
         Node30.ForeColor = System.Drawing.Color.Blue
         Node30.Name = "Node30"
         Node30.Text = "32 Provide basic life support (BLS)"
+        Node32.ForeColor = System.Drawing.Color.Blue
         Node32.Name = "Node32"
         Node32.Text = "34 Transport person"
         Node31.ForeColor = System.Drawing.Color.Blue
