@@ -59,7 +59,7 @@ Public Class frmAddEventAttendance
             Dim MemberSql As String = String.Empty
 
 
-            Dim MemberConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MemberConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             MemberConnection.Open()
             ' The two queries differ only in ORDER BY. The status list must be kept identical in
             ' both, or the member list changes when the box is toggled.
@@ -92,6 +92,7 @@ Public Class frmAddEventAttendance
             MemberConnection.Close()
             cmd.Dispose()
             MemberConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Members", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
@@ -169,6 +170,7 @@ Public Class frmAddEventAttendance
         'COMMENT LOOK UP MEMBER ID NUMBER
         ' This routine looks up the GlobalMemberId using the IDNumber that was selected from the list.
         ' This is done to protect from members with the same account number from different locals
+        GlobalMemberID = String.Empty
         Try
             Dim connection As New MySqlConnection(MysqlDatabaseConnectionString)
             connection.Open()
@@ -229,8 +231,8 @@ Public Class frmAddEventAttendance
 
 
                         ' This sets the GlobalMemberID field that the duplicate check and the
-                        ' insert below use. If no row matches, the field keeps the value from the
-                        ' previous lookup. If several rows match, the last one read wins.
+                        ' insert below use. If no row matches, the field is left empty. If several
+                        ' rows match, the last one read wins.
                         LookUpGlobalMemberIdNumber()
 
                         'This SQL Statement checks to make sure a member cannot be inserted twice
