@@ -135,6 +135,9 @@ Public Class frmAddIncidentAttendanceOldSchool
                     PossitionComboBox.Text = ""
                     OmitFromLosapCheckBox.Checked = False
                     ID_NumberComboBox.Focus()
+                    CheckDataBaseReader.Close()
+                    CheckDataBaseCommand.Dispose()
+                    CheckDataBaseConnection.Dispose()
                     Exit Sub
                 End If
 
