@@ -77,7 +77,7 @@ Public Class frmApparatusList
                 frmNERIS_Incidents.Show()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub PicSave_Click(sender As Object, e As EventArgs) Handles PicSave.Click
@@ -104,7 +104,7 @@ Public Class frmApparatusList
             ' current customer ID. Without it, the row would not come back from the filtered Fill.
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub PicDelete_Click(sender As Object, e As EventArgs) Handles PicDelete.Click
