@@ -57,8 +57,9 @@ Public Class frmApprovedByList
                 frmEditQualifications.Show()
                 frmEditQualifications.Enabled = True
             End If
-        Catch
-            'There is no error - just carry on.
+        Catch ex As Exception
+            'There is an error
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -89,8 +90,9 @@ Public Class frmApprovedByList
             ApprovedByListBindingSource.AddNew()
             'Store the customer ID value for the new record
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
-            'There is no error - just carry on.
+        Catch ex As Exception
+            'There is an error
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '=====================================================================
