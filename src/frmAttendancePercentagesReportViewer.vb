@@ -43,8 +43,8 @@ Public Class frmAttendancePercentagesReportViewer
     End Sub
 
     ''' <summary>
-    ''' Sets the pickers to January 1 through December 31 of the current year. The strings are
-    ''' parsed with the current culture. If parsing fails, the pickers keep their designer values
+    ''' Sets the pickers to January 1 through December 31 of the current year. The dates are
+    ''' built from the year number. If setting them fails, the pickers keep their designer values
     ''' and a Date Error box is shown.
     ''' </summary>
     Private Sub SetDefaultDates()
@@ -53,11 +53,9 @@ Public Class frmAttendancePercentagesReportViewer
 
             Dim Today As Date = Now.Date
 
-            Dim TodayString As String = Today.ToString("yyyy")
+            Dim StartDate As Date = New Date(Today.Year, 1, 1)
 
-            Dim StartDate As Date = Convert.ToDateTime("1/1/" & TodayString)
-
-            Dim EndDate As Date = Convert.ToDateTime("12/31/" & TodayString)
+            Dim EndDate As Date = New Date(Today.Year, 12, 31)
 
             StartDateTimePicker.Value = StartDate
 
@@ -239,9 +237,9 @@ Public Class frmAttendancePercentagesReportViewer
 
             Dim Query As String
 
-            ' Only incidents whose DispatchDateNFIRS equals CloseDateNFIRS are added, one row per
+            ' Incidents whose DispatchDateNFIRS falls in the range are added, one row per
             ' attending member, with Activity set to 'Incidents' and no Hours.
-            Query = "INSERT INTO MemberPointsReport ( Members_MemberID, IDNumber, LastName, FirstName, MI, Suffix, Activity, EventDate, Customers_CustomerID ) SELECT  MemberInformation.MemberID, MemberInformation.IDNumber, MemberInformation.LastName, MemberInformation.FirstName, MemberInformation.MI, MemberInformation.Suffix, 'Incidents', Incidents.DispatchDateNFIRS, Incidents.Customers_CustomerID FROM Incidents INNER JOIN IncidentAttendance ON Incidents.IncidentID = IncidentAttendance.Incidents_IncidentID INNER JOIN MemberInformation ON IncidentAttendance.MemberInformation_MemberID = MemberInformation.MemberID WHERE (Incidents.Customers_CustomerID = @CustomerID) AND (Incidents.DispatchDateNFIRS = Incidents.CloseDateNFIRS) AND (Incidents.DispatchDateNFIRS BETWEEN @StartDate AND @EndDate)"
+            Query = "INSERT INTO MemberPointsReport ( Members_MemberID, IDNumber, LastName, FirstName, MI, Suffix, Activity, EventDate, Customers_CustomerID ) SELECT  MemberInformation.MemberID, MemberInformation.IDNumber, MemberInformation.LastName, MemberInformation.FirstName, MemberInformation.MI, MemberInformation.Suffix, 'Incidents', Incidents.DispatchDateNFIRS, Incidents.Customers_CustomerID FROM Incidents INNER JOIN IncidentAttendance ON Incidents.IncidentID = IncidentAttendance.Incidents_IncidentID INNER JOIN MemberInformation ON IncidentAttendance.MemberInformation_MemberID = MemberInformation.MemberID WHERE (Incidents.Customers_CustomerID = @CustomerID) AND (Incidents.DispatchDateNFIRS BETWEEN @StartDate AND @EndDate)"
 
             Dim command As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand(Query, MySqlConn)
 
