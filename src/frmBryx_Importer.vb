@@ -42,6 +42,7 @@ Public Class frmBryx_Importer
     Dim incident_close As DateTime = Nothing
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim ReportFailed As Boolean = False
     Dim StationDispatch As DateTime = Nothing
     Dim ReportYear As String = String.Empty
 
@@ -154,6 +155,8 @@ Public Class frmBryx_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim mpopCon As Pop3 = Nothing
+        Dim imapCon As Imap = Nothing
         Try
 
             If My.Computer.Network.IsAvailable = False Then
@@ -176,8 +179,8 @@ Public Class frmBryx_Importer
             Me.Refresh()
 
             'declare mail connectors
-            Dim mpopCon As New Pop3()
-            Dim imapCon As New Imap
+            mpopCon = New Pop3()
+            imapCon = New Imap
 
             'declare variables
             Dim BoxCount As Integer = 1
@@ -268,6 +271,7 @@ Public Class frmBryx_Importer
 
                                 'write message body to a new file
                                 Try
+                                    ReportFailed = True
                                     If Not File.Exists(MessageFilePath) Then
                                         Dim fs As FileStream = File.Create(MessageFilePath)
                                         fs.Dispose()
@@ -280,6 +284,7 @@ Public Class frmBryx_Importer
                                     FileOpen(3, MessageFilePath, OpenMode.Output)
                                     PrintLine(3, bodyText)
                                     FileClose(3)
+                                    ReportFailed = False
 
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
@@ -307,15 +312,14 @@ Public Class frmBryx_Importer
                                 End Try
 
                                 'read incident report
-                                ReadIncident()
+                                If Not ReportFailed Then ReadIncident()
 
                                 'remove mail message---------------------------
-                                mpopCon.DeleteMessage(AttLoop)
+                                If Not ReportFailed Then mpopCon.DeleteMessage(AttLoop)
 
-                                ' By now the message is already gone from the server, whether or
-                                ' not an incident was saved, because ReadIncident catches its own
-                                ' parse and insert errors. SavedCount counts messages handed to
-                                ' the parser, not rows written.
+                                ' A message whose body could not be saved, or whose report could
+                                ' not be read or stored, stays on the server for the next run.
+                                ' SavedCount counts messages taken for import, not rows written.
                                 SavedCount += 1
                                 NumberOfProcessedTextBox.Text = SavedCount.ToString
                                 Me.Refresh()
@@ -418,7 +422,7 @@ Public Class frmBryx_Importer
                     For AttLoop = 1 To LimitAttToload
 
                         'get header info
-                        from = msgsCollection(AttLoop - 1).From.ToString.Trim
+                        from = msgsCollection(AttLoop - 1).From.Email.Trim
                         Dim sendto As String = msgsCollection(AttLoop - 1).To.ToString.Trim
                         mysubject = msgsCollection(AttLoop - 1).Subject.ToString.Trim
                         ' Same filter rules as the POP branch; failing messages are flagged
@@ -442,6 +446,7 @@ Public Class frmBryx_Importer
 
                                 'write message body to a new file
                                 Try
+                                    ReportFailed = True
                                     If Not File.Exists(MessageFilePath) Then
                                         Dim fs As FileStream = File.Create(MessageFilePath)
                                         fs.Dispose()
@@ -452,6 +457,7 @@ Public Class frmBryx_Importer
                                     FileOpen(3, MessageFilePath, OpenMode.Output)
                                     PrintLine(3, bodyText)
                                     FileClose(3)
+                                    ReportFailed = False
 
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
@@ -476,10 +482,10 @@ Public Class frmBryx_Importer
                                 End Try
 
                                 'read incident report
-                                ReadIncident()
+                                If Not ReportFailed Then ReadIncident()
 
                                 'remove mail message---------------------------
-                                imapCon.DeleteMessages(CType(AttLoop, String), False)
+                                If Not ReportFailed Then imapCon.DeleteMessages(CType(AttLoop, String), False)
 
                                 SavedCount += 1
                                 NumberOfProcessedTextBox.Text = SavedCount.ToString
@@ -551,6 +557,12 @@ Public Class frmBryx_Importer
             Me.Cursor = Cursors.Default
             Exit Sub
 
+        Finally
+            Try
+                If mpopCon IsNot Nothing AndAlso mpopCon.IsConnected Then mpopCon.Disconnect()
+                If imapCon IsNot Nothing AndAlso imapCon.IsConnected Then imapCon.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub
@@ -574,6 +586,7 @@ Public Class frmBryx_Importer
             ParseIncident()
 
         Catch ex As Exception
+            ReportFailed = True
             MessageBox.Show("ERROR READING INCIDENT" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
             Exit Sub
@@ -748,6 +761,11 @@ Public Class frmBryx_Importer
             End While
 
             varlength = strline.Length
+            If Not strline.Contains("incidentId:") Then
+                LogListBox.Items.Add("ERROR READING LOCAL INCIDENT NUMBER")
+                LogListBox.Items.Add("")
+                Exit Sub
+            End If
             If varlength > 10 Then
                 ' Up to 20 characters after the colon become LocalIncidentNumber, the per-customer
                 ' key used for duplicate detection and for finding the inserted row again.
@@ -785,7 +803,7 @@ Public Class frmBryx_Importer
 
 
             varlength = strline.Length
-            If varlength > 10 AndAlso strline.Contains(":") Then
+            If varlength > 10 AndAlso (strline.Contains("street:") Or strline.Contains("location:")) Then
                 ' Up to 50 characters after the colon are kept as the raw address.
                 intlooper = strline.IndexOf(":")
                 'Strip Out the Street Address ----------------------------------------------------------------
@@ -815,6 +833,7 @@ Public Class frmBryx_Importer
                 Else
                     ' Store raw road designation for parsing to street prefix, street name, street suffix
                     intlooper = strline.IndexOf(" ")
+                    If intlooper < 0 Then intlooper = 0
 
                     'capture street number, then remove from raw address
                     StreetNumber = Trim(Mid(strline, 1, intlooper)).Trim
@@ -1008,20 +1027,18 @@ Public Class frmBryx_Importer
                 ' At most 50 characters are kept.
                 Description = Trim(Mid(strline, intlooper + 2, 50)).Trim.ToUpper
                 'check to see if there is a description after a (-) dash
-                If Description.Contains("-") Then
+                If Description.IndexOf("-") > 0 Then
                     intlooper = Description.IndexOf("-")
-                    ' Mid takes intlooper - 1 characters, which ends before the character just
-                    ' ahead of the dash. Example: "FIRE - ALARM" has its dash at index 5 and keeps
-                    ' "FIRE".
-                    Description = Trim(Mid(Description, 1, intlooper - 1)).Trim
+                    ' Mid takes intlooper characters, which ends just before the dash. Example:
+                    ' "FIRE - ALARM" has its dash at index 5 and keeps "FIRE".
+                    Description = Trim(Mid(Description, 1, intlooper)).Trim
                 End If
 
                 'check to see if there is a description after a ( parenthesis
-                If Description.Contains("(") Then
+                If Description.IndexOf("(") > 0 Then
                     intlooper = Description.IndexOf("(")
-                    ' Same cut as for the dash: the text ends before the character just ahead of
-                    ' "(".
-                    Description = Trim(Mid(Description, 1, intlooper - 1)).Trim
+                    ' Same cut as for the dash: the text ends just before "(".
+                    Description = Trim(Mid(Description, 1, intlooper)).Trim
                 End If
 
                 Description = Description.Replace("7100:", "").Trim
@@ -1145,7 +1162,7 @@ Public Class frmBryx_Importer
             'reset
             Incident_Number = ReportYear & "00001"
 
-            Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
 
             MySqlConnection.Open()
             Dim SelectQuery As String = "SELECT MAX(incident_internal_id) FROM NERIS_core_mod_incident WHERE Left(incident_internal_id,2) = @ReportYear AND Customers_CustomerID = @CustomerID"
@@ -1161,6 +1178,7 @@ Public Class frmBryx_Importer
             End If
 
             MySqlConnection.Close()
+            End Using
 
         Catch ex As Exception
             LogListBox.Items.Add("ERROR READING MAX INCIDENT NUMBER" & vbCr & ex.Message)
@@ -1179,7 +1197,7 @@ Public Class frmBryx_Importer
 
         Try
             If ZipCode.Length = 5 Then
-                Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlConnection.Open()
                 Dim SelectQuery As String = "SELECT State, City FROM City_ZipCodeList WHERE Customers_CustomerID = @CustomerID AND City_ZipCodeList.ZipCode = @ZipCode"
                 Dim SelectCommand As New MySqlCommand(SelectQuery, MySqlConnection)
@@ -1202,6 +1220,7 @@ Public Class frmBryx_Importer
                 MySqlConnection.Close()
                 SelectCommand.Dispose()
                 MySqlConnection.Dispose()
+                End Using
 
             Else
                 'No valid zip code
@@ -1223,7 +1242,7 @@ Public Class frmBryx_Importer
 
         Try
             If Municipality.Length >= 2 Then
-                Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlConnection.Open()
                 Dim SelectQuery As String = "SELECT State, ZipCode FROM City_ZipCodeList WHERE Customers_CustomerID = @CustomerID AND LCASE(City_ZipCodeList.City) = @City"
                 Dim SelectCommand As New MySqlCommand(SelectQuery, MySqlConnection)
@@ -1242,6 +1261,7 @@ Public Class frmBryx_Importer
                 MySqlConnection.Close()
                 SelectCommand.Dispose()
                 MySqlConnection.Dispose()
+                End Using
 
             End If
 
@@ -1260,7 +1280,7 @@ Public Class frmBryx_Importer
 
         Try
             If StreetType.Length >= 2 Then
-                Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlConnection.Open()
 
                 Dim SelectQuery As String = "SELECT LongStreetType FROM StreetTypeList 
@@ -1282,6 +1302,7 @@ Public Class frmBryx_Importer
                 MySqlConnection.Close()
                 SelectCommand.Dispose()
                 MySqlConnection.Dispose()
+                End Using
             End If
 
         Catch ex As Exception
@@ -1300,7 +1321,7 @@ Public Class frmBryx_Importer
 
         ' CHECK TO SEE IF THIS REPORT IS ALL READY IN DATABASE     
         Try
-            Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             MySqlConnection.Open()
 
             Dim SelectQuery As String = "SELECT incidentid  FROM NERIS_core_mod_incident WHERE LocalIncidentNumber = @LocalIncidentNumber AND Customers_CustomerID = @CustomerID"
@@ -1318,9 +1339,11 @@ Public Class frmBryx_Importer
             MySqlConnection.Close()
             SelectCommand.Dispose()
             MySqlConnection.Dispose()
+            End Using
 
         Catch ex As Exception
             DuplicateIncident = True
+            ReportFailed = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
@@ -1373,7 +1396,7 @@ Public Class frmBryx_Importer
                 LogListBox.Items.Add("Duplicate Incident NOT imported")
                 LogListBox.Items.Add("")
             Else
-                Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
 
                 'IMPORT THE NEW INCIDENT--------------------------------------------------------------------------------------------
                 Dim StrSQL As String = "INSERT INTO NERIS_core_mod_incident " &
@@ -1395,6 +1418,7 @@ Public Class frmBryx_Importer
                 MySqlConnection.Open()
                 comm.ExecuteNonQuery()
                 MySqlConnection.Close()
+                End Using
 
                 LogListBox.Items.Add("Database updated successfully")
                 LogListBox.Items.Add("")
@@ -1405,6 +1429,7 @@ Public Class frmBryx_Importer
             End If
 
         Catch ex As Exception
+            ReportFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default
@@ -1423,7 +1448,7 @@ Public Class frmBryx_Importer
         Try
             myIncidentID = String.Empty
 
-            Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             MySqlConnection.Open()
             Dim SelectQuery As String = "Select IncidentID FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND LocalIncidentNumber = @LocalIncidentNumber"
             Dim SelectCommand As New MySqlCommand(SelectQuery, MySqlConnection)
@@ -1441,6 +1466,7 @@ Public Class frmBryx_Importer
             MySqlConnection.Close()
             SelectCommand.Dispose()
             MySqlConnection.Dispose()
+            End Using
 
             'insert the incident location
             InsertIncidentLocation()
@@ -1467,7 +1493,7 @@ Public Class frmBryx_Importer
         Try
             ' Intersections and non-numeric house numbers arrive here as empty strings.
             If StreetNumber = "" Then StreetNumber = Nothing
-            Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             Dim StrSQL As String = "INSERT INTO NERIS_mod_civic_location " &
             "(Customers_CustomerID, Incident_incidentID, an_number, an_prefix, sn_street_name, an_suffix, " &
             "sn_post_type, csop_postal_comm, csop_state, csop_postal_code, csop_county, csop_country, place, " &
@@ -1505,6 +1531,7 @@ Public Class frmBryx_Importer
             MySqlConnection.Open()
             comm.ExecuteNonQuery()
             MySqlConnection.Close()
+            End Using
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1724,7 +1751,7 @@ Public Class frmBryx_Importer
 
         Try
             Dim NoDate As Object = Nothing            ' This sets null if the time element is blank.   
-            Dim MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MySqlConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             If MySqlConnection.State = ConnectionState.Open Then MySqlConnection.Close()
             'IMPORT THE new unit response times  -------------------------------------------------------------------------------------
             Dim StrSQL As String = "INSERT INTO NERIS_mod_unit_response " &
@@ -1855,6 +1882,7 @@ Public Class frmBryx_Importer
             MySqlConnection.Open()
             comm.ExecuteNonQuery()
             MySqlConnection.Close()
+            End Using
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default

@@ -84,6 +84,12 @@ Namespace MailBee.Pop3Mail
                 Throw Log.Fail(ex)
             End Try
         End Sub
+
+        Public ReadOnly Property IsConnected As Boolean
+            Get
+                Return _client.IsConnected
+            End Get
+        End Property
     End Class
 
 End Namespace
@@ -208,6 +214,12 @@ Namespace MailBee.ImapMail
                 Throw Log.Fail(ex)
             End Try
         End Sub
+
+        Public ReadOnly Property IsConnected As Boolean
+            Get
+                Return _client.IsConnected
+            End Get
+        End Property
 
         Private ReadOnly Property SelectedFolder As IMailFolder
             Get
