@@ -155,6 +155,8 @@ Public Class frmCaldavel_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim pop As Pop3Mail.Pop3 = Nothing
+        Dim imap As ImapMail.Imap = Nothing
 
         Try
             If My.Computer.Network.IsAvailable = False Then
@@ -173,8 +175,8 @@ Public Class frmCaldavel_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim pop As New Pop3Mail.Pop3
-            Dim imap As New ImapMail.Imap
+            pop = New Pop3Mail.Pop3
+            imap = New ImapMail.Imap
 
             Dim MessageCount As Integer = 1
             Dim MsgNumber As Integer = 0
@@ -355,7 +357,7 @@ Public Class frmCaldavel_Importer
                     ' 0-based, hence Item(m - 1) below.
                     Dim imapMessages As Mime.MailMessageCollection = imap.DownloadMessageHeaders("1:" & RecordCount.ToString, False)
                     For m As Integer = 1 To RecordCount
-                        EmailFrom = imapMessages.Item(m - 1).From.ToString.Trim
+                        EmailFrom = imapMessages.Item(m - 1).From.Email.Trim
                         EmailTo = imapMessages.Item(m - 1).To.ToString.Trim
                         EmailSubject = imapMessages.Item(m - 1).Subject.ToString.Trim
 
@@ -455,6 +457,23 @@ Public Class frmCaldavel_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then
+                    pop.Disconnect()
+                End If
+            Catch
+            End Try
+            Try
+                If imap IsNot Nothing AndAlso imap.IsConnected Then
+                    Try
+                        imap.Close()
+                    Catch
+                    End Try
+                    imap.Disconnect()
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
@@ -862,19 +881,19 @@ Public Class frmCaldavel_Importer
 
             StringLenth = StreetName.Length
             If StringLenth >= 4 Then
-                If Mid(StreetName, StringLenth - 1, 3).Contains(" NE") Then
+                If Mid(StreetName, StringLenth - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Mid(StreetName, 1, StringLenth - 3).Trim
                 End If
-                If Mid(StreetName, StringLenth - 1, 3).Contains(" NW") Then
+                If Mid(StreetName, StringLenth - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Mid(StreetName, 1, StringLenth - 3).Trim
                 End If
-                If Mid(StreetName, StringLenth - 1, 3).Contains(" SE") Then
+                If Mid(StreetName, StringLenth - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Mid(StreetName, 1, StringLenth - 3).Trim
                 End If
-                If Mid(StreetName, StringLenth - 1, 3).Contains(" SW") Then
+                If Mid(StreetName, StringLenth - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Mid(StreetName, 1, StringLenth - 3).Trim
                 End If
@@ -897,19 +916,19 @@ Public Class frmCaldavel_Importer
                     StreetSuffix = "W"
                     StreetName = Mid(StreetName, 1, StringLenth - 2).Trim
                 End If
-                If Mid(StreetName, StringLenth - 1, 6).Contains(" NORTH") Then
+                If Mid(StreetName, Math.Max(1, StringLenth - 5), 6).Contains(" NORTH") Then
                     StreetSuffix = "N"
                     StreetName = Mid(StreetName, 1, StringLenth - 6).Trim
                 End If
-                If Mid(StreetName, StringLenth - 1, 6).Contains(" SOUTH") Then
+                If Mid(StreetName, Math.Max(1, StringLenth - 5), 6).Contains(" SOUTH") Then
                     StreetSuffix = "S"
                     StreetName = Mid(StreetName, 1, StringLenth - 6).Trim
                 End If
-                If Mid(StreetName, StringLenth - 1, 5).Contains(" EAST") Then
-                    StreetSuffix = "S"
+                If Mid(StreetName, Math.Max(1, StringLenth - 4), 5).Contains(" EAST") Then
+                    StreetSuffix = "E"
                     StreetName = Mid(StreetName, 1, StringLenth - 5).Trim
                 End If
-                If Mid(StreetName, StringLenth - 1, 5).Contains(" WEST") Then
+                If Mid(StreetName, Math.Max(1, StringLenth - 4), 5).Contains(" WEST") Then
                     StreetSuffix = "W"
                     StreetName = Mid(StreetName, 1, StringLenth - 5).Trim
                 End If
@@ -1312,8 +1331,11 @@ Public Class frmCaldavel_Importer
             cmd.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
 
             conn.Open()
-            cmd.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
 
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
