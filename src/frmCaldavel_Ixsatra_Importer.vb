@@ -101,6 +101,7 @@ Public Class frmCaldavel_Ixsatra_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim Pop3 As MailBee.Pop3Mail.Pop3 = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -118,7 +119,7 @@ Public Class frmCaldavel_Ixsatra_Importer
 
             LogListBox.Items.Add("Connecting to mail server........")
             Refresh()
-            Dim Pop3 As New MailBee.Pop3Mail.Pop3
+            Pop3 = New MailBee.Pop3Mail.Pop3
             Dim InBoxMessageCount As Integer = 1
             Dim PopHost As String = PopHostTextBox.Text
             Dim PopUsername As String = UserNameTextBox.Text
@@ -284,6 +285,12 @@ Public Class frmCaldavel_Ixsatra_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+            If Pop3 IsNot Nothing AndAlso Pop3.IsConnected Then
+                Try
+                    Pop3.Disconnect()
+                Catch
+                End Try
+            End If
         End Try
     End Sub
 
@@ -521,19 +528,19 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'street suffix and street TYPE
                 Length = StreetName.Length
                 If Length >= 4 Then
-                    If Mid(StreetName, Length - 1, 2).Contains("NE") = True Then
+                    If Mid(StreetName, Length - 2, 3) = " NE" Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, Length - 3).Trim
                     End If
-                    If Mid(StreetName, Length - 1, 2).Contains("NW") = True Then
+                    If Mid(StreetName, Length - 2, 3) = " NW" Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, Length - 3).Trim
                     End If
-                    If Mid(StreetName, Length - 1, 2).Contains("SE") = True Then
+                    If Mid(StreetName, Length - 2, 3) = " SE" Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, Length - 3).Trim
                     End If
-                    If Mid(StreetName, Length - 1, 2).Contains("SW") = True Then
+                    If Mid(StreetName, Length - 2, 3) = " SW" Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, Length - 3).Trim
                     End If
@@ -865,10 +872,11 @@ Public Class frmCaldavel_Ixsatra_Importer
             LogListBox.Items.Add("")
         End Try
 
-        ' This path does not call LookupZipCode or CheckForDuplicates. UpdateDatabase reads
-        ' DuplicateIncident as it was last set.
+        ' This path does not call LookupZipCode. The NFIRS number must exist before
+        ' CheckForDuplicates queries on it.
         GetMaxIncidentNumber()
         PopulateIncidentListBox()
+        CheckForDuplicates()
         UpdateDatabase()
     End Sub
 
@@ -1082,19 +1090,19 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'street suffix and street TYPE
                 Length = StreetName.Length
                 If Length >= 4 Then
-                    If Mid(StreetName, Length - 1, 2).Contains("NE") = True Then
+                    If Mid(StreetName, Length - 2, 3) = " NE" Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, Length - 3).Trim
                     End If
-                    If Mid(StreetName, Length - 1, 2).Contains("NW") = True Then
+                    If Mid(StreetName, Length - 2, 3) = " NW" Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, Length - 3).Trim
                     End If
-                    If Mid(StreetName, Length - 1, 2).Contains("SE") = True Then
+                    If Mid(StreetName, Length - 2, 3) = " SE" Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, Length - 3).Trim
                     End If
-                    If Mid(StreetName, Length - 1, 2).Contains("SW") = True Then
+                    If Mid(StreetName, Length - 2, 3) = " SW" Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, Length - 3).Trim
                     End If
@@ -1206,11 +1214,11 @@ Public Class frmCaldavel_Ixsatra_Importer
                             DispatchDate = DispatchDate.ToShortDateString
                         End If
                     Next
-                    ' This runs for every line. A date set on an earlier line is replaced by
-                    ' DispatchDate unless the current line sets it again.
-                    EnrouteDate = DispatchDate
-                    OnsceneDate = DispatchDate
-                    CloseDate = DispatchDate
+                    ' This runs for every line. A date whose status time is not yet set follows
+                    ' DispatchDate.
+                    If EnrouteTime = "" Then EnrouteDate = DispatchDate
+                    If OnsceneTime = "" Then OnsceneDate = DispatchDate
+                    If CloseTime = "" Then CloseDate = DispatchDate
                 Catch
                 End Try
 
@@ -1336,11 +1344,12 @@ Public Class frmCaldavel_Ixsatra_Importer
     Private Sub CheckForDuplicates()
         'does this local incident number exist in the current database?
         Try
+            DuplicateIncident = False
             ' With a local number shorter than 2 characters, no check runs and DuplicateIncident
-            ' keeps its previous value. The same holds if the query throws.
+            ' stays False. The same holds if the query throws.
             If LocalIncidentNumber.Length >= 2 Then
 
-                Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
                 ' A row counts as a duplicate if it matches either the local number or the new
@@ -1359,9 +1368,11 @@ Public Class frmCaldavel_Ixsatra_Importer
                     DuplicateIncident = False
                 End If
 
+                reader.Close()
                 MysqlConn.Close()
                 command.Dispose()
                 MysqlConn.Dispose()
+                End Using
             End If
 
         Catch ex As Exception
@@ -1436,7 +1447,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                 Exit Sub
             Else
 
-                Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                 query = "INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, LocalIncidentNumber, " _
                 & "DispatchDateNFIRS, DispatchTimeNFIRS, " _
                 & "EnrouteDateNFIRS, EnrouteTimeNFIRS, " _
@@ -1503,6 +1514,7 @@ Public Class frmCaldavel_Ixsatra_Importer
 
                 oCmd.ExecuteNonQuery()
                 MysqlConn.Close()
+                End Using
 
                 LogListBox.Items.Add("Database updated successfully")
                 LogListBox.Items.Add("")
