@@ -393,6 +393,7 @@ Partial Public Class frmCalendar
             ' to bitmap pixel (0,0), so the capture starts inside the frame; the copied block is
             ' the full form size and anything past the bitmap edge is dropped.
             g.CopyFromScreen(Me.Location.X, Me.Location.Y, -10, -35, Me.Size, CopyPixelOperation.SourceCopy)
+            g.Dispose()
 
             PreviousYearButton.Visible = True
             NextYearButton.Visible = True
@@ -436,10 +437,14 @@ Partial Public Class frmCalendar
 
             Catch ex As Exception
 
-                MessageBox.Show("Calendar.pdf is open and needs to be closed before you can continue.", "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("Calendar.pdf could not be saved. If it is open, close it before you continue." & Environment.NewLine & ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' Returning here keeps Process.Start from running after any failure in the save
                 ' block.
                 Exit Sub
+
+            Finally
+
+                b.Dispose()
 
             End Try
 
