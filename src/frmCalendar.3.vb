@@ -846,18 +846,18 @@ Partial Public Class frmCalendar
             Dim FirstDateString As String = FirstDay.ToString("yyyy-MM-dd")
             Dim LastDateString As String = DateForList.ToString("yyyy-MM-dd")
 
-            Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
             ' Only rows for GlobalCustomerID that have DisplayOnCalendar set are listed.
             Dim StatusCmd As String = "SELECT EventDate  FROM Attendance WHERE EventDate BETWEEN @FirstDate AND @LastDate AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true"
-            Dim StatusSqlCommand As New MySqlCommand(StatusCmd, MysqlConn)
+            Using StatusSqlCommand As New MySqlCommand(StatusCmd, MysqlConn)
             ' The dates are sent as "yyyy-MM-dd" strings, a form MySQL reads as a date. Unlike the
             ' list format below, "-" is a literal character, not a culture separator.
             StatusSqlCommand.Parameters.AddWithValue("@FirstDate", FirstDateString)
             StatusSqlCommand.Parameters.AddWithValue("@LastDate", LastDateString)
             StatusSqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' With CloseConnection, closing the reader also closes MysqlConn.
-            Dim StatusReader As MySqlDataReader = StatusSqlCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            Using StatusReader As MySqlDataReader = StatusSqlCommand.ExecuteReader(CommandBehavior.CloseConnection)
             ' If no rows are found, DateListString stays empty.
             If StatusReader.HasRows = True Then
                 Do While StatusReader.Read()
@@ -875,9 +875,12 @@ Partial Public Class frmCalendar
                 Loop
             End If
             StatusReader.Close()
+            End Using
             MysqlConn.Close()
             StatusSqlCommand.Dispose()
+            End Using
             MysqlConn.Dispose()
+            End Using
         Catch EX As Exception
             MessageBox.Show(EX.Message, "Error Creating the date list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
