@@ -25,7 +25,7 @@ Partial Public Class frmCalendar
                 ' Clearing before the query means a day with no matching rows ends up empty.
                 Day0ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -108,6 +108,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
