@@ -21,7 +21,7 @@ Partial Public Class frmCalendar
                 ' Clearing happens before the connection opens, so a failed connection leaves the
                 ' box empty instead of showing the previous list.
                 Day10ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 ' ORDER BY StartTime puts the lines in time order. Rows with DisplayOnCalendar
                 ' false never appear.
@@ -80,12 +80,13 @@ Partial Public Class frmCalendar
                         End If
                     End While
                 End If
-                ' These lines run only when nothing above threw. The Catch does not close the
-                ' reader or the connection.
+                ' These lines run only when nothing above threw. If something does throw, End
+                ' Using still closes the connection, and with it the reader.
                 myData.Close()
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -105,7 +106,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day11) = True Then
                 Day11ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -140,6 +141,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -156,7 +158,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day12) = True Then
                 Day12ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -191,6 +193,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -207,7 +210,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day13) = True Then
                 Day13ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -242,6 +245,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -258,7 +262,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day14) = True Then
                 Day14ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -293,6 +297,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -309,7 +314,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day15) = True Then
                 Day15ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -344,6 +349,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -360,7 +366,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day16) = True Then
                 Day16ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -395,6 +401,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -411,7 +418,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day17) = True Then
                 Day17ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -446,6 +453,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -462,7 +470,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day18) = True Then
                 Day18ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -497,6 +505,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
@@ -514,7 +523,7 @@ Partial Public Class frmCalendar
 
             If DateListString.Contains(Day19) = True Then
                 Day19ListBox.Items.Clear()
-                Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
                 cn.Open()
                 Dim SQL As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " &
                              " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -549,6 +558,7 @@ Partial Public Class frmCalendar
                 cn.Close()
                 cmd.Dispose()
                 cn.Dispose()
+                End Using
             End If
 
         Catch myerror As Exception
