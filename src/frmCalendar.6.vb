@@ -35,16 +35,16 @@ Partial Public Class frmCalendar
                 ' The box is cleared before the connection opens. If opening or the query fails,
                 ' the box stays empty while the error message is shown.
                 Day20ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 ' Only rows for the current customer that have DisplayOnCalendar set are read.
                 ' ORDER BY StartTime sets the order in which rows are added to the box.
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim MySqlCommandSearch As New MySqlCommand(sql, MySqlDatabaseConnection)
+                Using MySqlCommandSearch As New MySqlCommand(sql, MySqlDatabaseConnection)
                 MySqlCommandSearch.Parameters.AddWithValue("@EventDate", TempDateString)
                 MySqlCommandSearch.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-                Dim MysqlDataReaderSearch As MySqlDataReader = MySqlCommandSearch.ExecuteReader(CommandBehavior.CloseConnection)
+                Using MysqlDataReaderSearch As MySqlDataReader = MySqlCommandSearch.ExecuteReader(CommandBehavior.CloseConnection)
 
                 ' When no rows match, the box stays cleared, so a day with no shown events appears
                 ' as an empty list.
@@ -100,6 +100,9 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
 
             Else
                 Exit Sub
