@@ -30,14 +30,14 @@ Partial Public Class frmCalendar
                 ' rather than adding to them.
                 Day30ListBox.Items.Clear()
 
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 ' Only events flagged DisplayOnCalendar, for the current customer, on this exact
                 ' date are returned. Rows are added in the order they are read, so ORDER BY
                 ' StartTime sets their order in the list.
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 ' The date goes in as text in year-month-day form from the custom format above.
                 ' Both values are bound as parameters rather than joined into the SQL string.
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
@@ -46,6 +46,7 @@ Partial Public Class frmCalendar
                 ' With CommandBehavior.CloseConnection, closing the reader also closes the
                 ' connection. The explicit connection Close that follows finds it already closed.
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 ' With no rows the list stays empty after the Clear above, so a day with no
                 ' visible events shows an empty list.
                 If dbDataReader.HasRows Then
@@ -100,11 +101,14 @@ Partial Public Class frmCalendar
                     End While
                 End If
                 ' These cleanup calls run only when every earlier step succeeds. An exception
-                ' jumps straight to the Catch block past them.
+                ' skips them, and the Using blocks release the reader, command and connection.
                 Call dbDataReader.Close()
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             ' Every exception in this method ends up here, not only a failed connection, and the
@@ -125,15 +129,16 @@ Partial Public Class frmCalendar
             If DateListString.Contains(Day31Date) Then
                 Day31ListBox.Items.Clear()
 
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         Dim attendanceDescription As String = (dbDataReader.Item("Description")).ToString
@@ -159,6 +164,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -175,15 +183,16 @@ Partial Public Class frmCalendar
             If DateListString.Contains(Day32Date) Then
                 Day32ListBox.Items.Clear()
 
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         Dim attendanceDescription As String = (dbDataReader.Item("Description")).ToString
@@ -209,6 +218,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -225,15 +237,16 @@ Partial Public Class frmCalendar
             If DateListString.Contains(Day33Date) Then
                 Day33ListBox.Items.Clear()
 
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         Dim attendanceDescription As String = (dbDataReader.Item("Description")).ToString
@@ -259,6 +272,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -281,15 +297,16 @@ Partial Public Class frmCalendar
 
 
                 'Connect to the database and perform the query
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         'Declare variables
@@ -319,6 +336,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -335,15 +355,16 @@ Partial Public Class frmCalendar
             If DateListString.Contains(Day35Date) Then
                 Day35ListBox.Items.Clear()
 
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         'Declare variables
@@ -373,6 +394,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -389,15 +413,16 @@ Partial Public Class frmCalendar
             If DateListString.Contains(Day36Date) Then
                 Day36ListBox.Items.Clear()
 
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         'Declare variables
@@ -427,6 +452,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -449,15 +477,16 @@ Partial Public Class frmCalendar
 
 
                 'Connect to the database and perform the query
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         'Declare variables
@@ -485,6 +514,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -504,15 +536,16 @@ Partial Public Class frmCalendar
                 Me.Day38ListBox.Items.Clear()
 
                 'Connect to the database and perform the query
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         'Declare variables
@@ -540,6 +573,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -562,15 +598,16 @@ Partial Public Class frmCalendar
 
 
                 'Connect to the database and perform the query
-                Dim attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using attendanceDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 attendanceDatabaseConnection.Open()
                 Dim attendanceDatabaseQuery As String
                 attendanceDatabaseQuery = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate  AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
+                Using attendanceDatabaseCommand As New MySql.Data.MySqlClient.MySqlCommand(attendanceDatabaseQuery, attendanceDatabaseConnection)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@EventDate", SearchDate)
                 attendanceDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 Dim dbDataReader As MySql.Data.MySqlClient.MySqlDataReader
                 dbDataReader = attendanceDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                Using dbDataReader
                 If dbDataReader.HasRows Then
                     While dbDataReader.Read()
                         'Declare variables
@@ -600,6 +637,9 @@ Partial Public Class frmCalendar
                 Call attendanceDatabaseConnection.Close()
                 attendanceDatabaseCommand.Dispose()
                 attendanceDatabaseConnection.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
