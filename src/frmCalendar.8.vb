@@ -17,18 +17,18 @@ Partial Public Class frmCalendar
             ' the formatted string.
             If DateListString.Contains(FortiethDay) Then
                 Day40ListBox.Items.Clear()
-                Dim myConnection40 As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                Using myConnection40 As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                 myConnection40.Open()
                 ' Lists only this customer's rows flagged DisplayOnCalendar, ordered by StartTime
                 ' so the cell reads in time order. The date is passed as a yyyy-MM-dd string
                 ' parameter.
                 Dim strSql40 As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim mySqlCommand40 As MySqlCommand = New MySqlCommand(strSql40, myConnection40)
+                Using mySqlCommand40 As MySqlCommand = New MySqlCommand(strSql40, myConnection40)
                 mySqlCommand40.Parameters.AddWithValue("@EventDate", FortiethDayString)
                 mySqlCommand40.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 ' With CloseConnection, closing the reader also closes the connection, so the
                 ' explicit Close below finds it already closed.
-                Dim myReader40 As MySqlDataReader = mySqlCommand40.ExecuteReader(CommandBehavior.CloseConnection)
+                Using myReader40 As MySqlDataReader = mySqlCommand40.ExecuteReader(CommandBehavior.CloseConnection)
                 ' With no rows, the cell stays empty after the Clear above.
                 If myReader40.HasRows = True Then
                     While myReader40.Read()
@@ -72,6 +72,9 @@ Partial Public Class frmCalendar
                 myConnection40.Close()
                 mySqlCommand40.Dispose()
                 myConnection40.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             ' The exception is shown here and does not propagate to the caller.
@@ -89,13 +92,13 @@ Partial Public Class frmCalendar
             Dim FortyFirstDayString As String = FortyFirstDay.ToString("yyyy-MM-dd")
             If DateListString.Contains(FortyFirstDay) Then
                 Day41ListBox.Items.Clear()
-                Dim myConnection41 As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                Using myConnection41 As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                 myConnection41.Open()
                 Dim strSql41 As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
-                Dim mySqlCommand41 As MySqlCommand = New MySqlCommand(strSql41, myConnection41)
+                Using mySqlCommand41 As MySqlCommand = New MySqlCommand(strSql41, myConnection41)
                 mySqlCommand41.Parameters.AddWithValue("@EventDate", FortyFirstDayString)
                 mySqlCommand41.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-                Dim myReader41 As MySqlDataReader = mySqlCommand41.ExecuteReader(CommandBehavior.CloseConnection)
+                Using myReader41 As MySqlDataReader = mySqlCommand41.ExecuteReader(CommandBehavior.CloseConnection)
                 If myReader41.HasRows = True Then
                     While myReader41.Read()
                         Dim rowDescription41 As String = myReader41("Description").ToString
@@ -120,6 +123,9 @@ Partial Public Class frmCalendar
                 myConnection41.Close()
                 mySqlCommand41.Dispose()
                 myConnection41.Dispose()
+                End Using
+                End Using
+                End Using
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Stop)
