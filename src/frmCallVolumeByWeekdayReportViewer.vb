@@ -20,9 +20,8 @@ Public Class frmCallVolumeByWeekdayReportViewer
             Dim EndDate As Date
 
             Dim dt As Date = Now.Date
-            Dim CurrentYear As String = dt.ToString("yyyy")
-            StartDate = Convert.ToDateTime("1/1/" & CurrentYear)
-            EndDate = Convert.ToDateTime("12/31/" & CurrentYear)
+            StartDate = New Date(dt.Year, 1, 1)
+            EndDate = New Date(dt.Year, 12, 31)
 
             StartDateTimePicker.Value = StartDate
             EndDateTimePicker.Value = EndDate
@@ -63,6 +62,7 @@ Public Class frmCallVolumeByWeekdayReportViewer
             lblSelect.Visible = False
             lblSelect.Text = "Select start and end dates to generate report"
         Catch ex As Exception
+            lblSelect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
