@@ -171,12 +171,13 @@ Public Class frmCivilianCasualties
     '-------------------------------------------------------------
     Private Sub frmCivilianCasualties_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosed
         Try
-            ' Closing saves the same way as the save button. Any failure is ignored and the form
+            ' Closing saves the same way as the save button. Any failure is shown and the form
             ' still closes.
             Me.Validate()
             Me.CivillianFireCasualtyBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Try
             frmIncidents.Show()
