@@ -68,7 +68,8 @@ Public Class frmCommentsList
                 frmEditScbaBatteryMaintenance.Show()
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
