@@ -35,7 +35,7 @@ Public Class frmCompartmentList
             ' is not saved.
             Me.Validate()
             CompartmentListBindingSource.EndEdit()
-            ' Any error here is swallowed, so the window still closes.
+            ' An error here is shown, and the window still closes.
             TableAdapterManager.UpdateAll(DataDemonDataSet)
 
             ' The inventory editor is refreshed only if its window already exists.
@@ -44,7 +44,8 @@ Public Class frmCompartmentList
                 frmEditInventory.Enabled = True
                 frmEditInventory.Show()
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
