@@ -27,9 +27,10 @@ Public Class frmCompartmentListReportViewer
     End Sub
 
     Sub LoadEquipmentLocations()
+        Dim mySqlConn As MySqlConnection = Nothing
         Try
             EquipmentLocationComboBox.Items.Clear()
-            Dim mySqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            mySqlConn = New MySqlConnection(MysqlDatabaseConnectionString)
             mySqlConn.Open()
             Dim query = "SELECT EquipmentLocation FROM EquipmentLocations WHERE Customers_CustomerID = @CustomerID ORDER BY EquipmentLocation"
             Dim cmd As New MySqlCommand(query, mySqlConn)
@@ -51,6 +52,8 @@ Public Class frmCompartmentListReportViewer
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Location Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If mySqlConn IsNot Nothing Then mySqlConn.Dispose()
         End Try
     End Sub
 
