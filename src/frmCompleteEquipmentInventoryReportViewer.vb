@@ -10,7 +10,7 @@ Public Class frmCompleteEquipmentInventoryReportViewer
     ' then in the Page Navigation event handler
     ' we wrap in a Try - Catch
     ' and we check whether MouseScroll is set, if so, we set it to False and then Cancel the action
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmCompleteEquipmentInventoryReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
