@@ -13,7 +13,7 @@ Public Class frmCompletedEducationReportViewer
     ''' </summary>
     Private MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmCompletedEducationReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             lblselect.Visible = True
@@ -73,7 +73,7 @@ Public Class frmCompletedEducationReportViewer
         'stops the reportviewer from scrolling when the mouse scroll button is used in the report viewer.
         Try
             ' The flag is cleared on first use, so only one page change is cancelled per wheel
-            ' event; it starts True, so the first page change after load is also cancelled.
+            ' event; it starts False, so page changes before any wheel use go through.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True
