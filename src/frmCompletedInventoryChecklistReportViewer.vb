@@ -5,7 +5,7 @@ Public Class frmCompletedInventoryChecklistReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim GlobalMemberID As String = String.Empty
     Dim IDNumber As String = String.Empty
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmCompletedInventoryChecklistReportViewer_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
@@ -19,10 +19,10 @@ Public Class frmCompletedInventoryChecklistReportViewer
         Try
             Dim CurrentDate As Date = Now.Date
             Dim CY As String = CurrentDate.ToString("yyyy")
-            ' Builds 1 January and 31 December of the current year from text parsed with the
-            ' current culture's date format.
-            Dim StartDate As Date = Convert.ToDateTime("1/1/" & CY)
-            Dim EndDate As Date = Convert.ToDateTime("12/31/" & CY)
+            ' Builds 1 January and 31 December of the current year from numeric year, month
+            ' and day values.
+            Dim StartDate As Date = New Date(CurrentDate.Year, 1, 1)
+            Dim EndDate As Date = New Date(CurrentDate.Year, 12, 31)
             StartDateTimePicker.Value = StartDate
             EndDateTimePicker.Value = EndDate
         Catch ex As Exception
