@@ -134,7 +134,7 @@ Public Class frmContacts
         End Try
     End Sub
     ''' <summary>
-    ''' Pending edits are saved without asking. Any failure is ignored, so the form still closes.
+    ''' Pending edits are saved without asking. Any failure is shown, and the form still closes.
     ''' </summary>
     Private Sub frmContacts_Closing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         Try
@@ -144,7 +144,8 @@ Public Class frmContacts
                 Me.ContactsBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
