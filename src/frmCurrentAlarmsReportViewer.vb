@@ -1,9 +1,9 @@
 Public Class frmCurrentAlarmsReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' Starts True, so the first page change is cancelled too.
+    ''' Starts False, so a page change before any wheel event goes through.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmCurrentAlarmsReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim CustomerID As String = frmLogin.GlobalCustomerID
