@@ -9,7 +9,7 @@ Public Class frmCurrentDiversReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     '6/9/23 - Tracks scrolls to ensure only one page change per scroll
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmCurrentDiversList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -47,8 +47,8 @@ Public Class frmCurrentDiversReportViewer
 
     ''' <summary>
     ''' While MouseScroll is set, one page change is cancelled and the flag cleared, so the next
-    ''' change goes through. It starts True, so the first page change after opening is cancelled
-    ''' too.
+    ''' change goes through. It starts False, so the first page change after opening goes
+    ''' through.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
