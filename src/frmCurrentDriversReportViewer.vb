@@ -9,7 +9,7 @@ Public Class frmCurrentDriversReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     '6/9/23 - Tracks scrolls to ensure only one page change per scroll
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmCurrentDriversReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -31,7 +31,7 @@ Public Class frmCurrentDriversReportViewer
             ' Must come after Fill so the report renders the rows just loaded.
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
@@ -47,8 +47,8 @@ Public Class frmCurrentDriversReportViewer
 
     ''' <summary>
     ''' While MouseScroll is set, one page change is cancelled and the flag cleared, so the next
-    ''' change proceeds. The flag starts True, so the first page change after the form opens is
-    ''' cancelled as well.
+    ''' change proceeds. The flag starts False, so the first page change after the form opens
+    ''' proceeds.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
