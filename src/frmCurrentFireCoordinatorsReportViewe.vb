@@ -6,7 +6,7 @@ Public Class frmCurrentFireCoordinatorsReportViewe
     ''' </summary>
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmCurrentFireCoordinatorsReportViewe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -43,8 +43,8 @@ Public Class frmCurrentFireCoordinatorsReportViewe
 
         ' If the navigation is occurring from turning a page rather than from dragging the scroll bars then cancel the event
         Try
-            ' The flag starts True and each wheel turn sets it again, so the first page change
-            ' after load or after a wheel turn is cancelled.
+            ' The flag starts False and each wheel turn sets it, so the first page change
+            ' after a wheel turn is cancelled.
             If MouseScroll Then
                 MouseScroll = False
                 e.Cancel = True
