@@ -6,9 +6,9 @@ Public Class frmCurrentFirefighterReportViewer
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' The initial True means the first page change after opening is cancelled too.
+    ''' Starts False, so the first page change after opening is not cancelled.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmCurrentFirefighterReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -30,7 +30,7 @@ Public Class frmCurrentFirefighterReportViewer
 
 
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
 
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
