@@ -6,7 +6,7 @@ Public Class frmCurrentHazMatTeamReportViewer
     ''' </summary>
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmCurrentHazMatReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -42,8 +42,8 @@ Public Class frmCurrentHazMatTeamReportViewer
 
         ' If the navigation is occurring from turning a page rather than from dragging the scroll bars then cancel the event
         Try
-            ' Starts True and is re-armed by every wheel turn, so one page change is cancelled
-            ' after load and after each wheel turn.
+            ' Starts False and is armed by every wheel turn, so one page change is cancelled
+            ' after each wheel turn.
             If MouseScroll Then
                 MouseScroll = False
                 e.Cancel = True
