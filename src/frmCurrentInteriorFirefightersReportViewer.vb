@@ -5,7 +5,7 @@ Public Class frmCurrentInteriorFirefightersReportViewer
     ''' Copied when the form is created; a later change in the login form is not seen here.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True ' Starts true to allow the first scroll
+    Dim MouseScroll As Boolean = False ' Starts false so the first page change goes through
 
     Private Sub frmCurrentInteriorFirefightersReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -36,7 +36,7 @@ Public Class frmCurrentInteriorFirefightersReportViewer
         MouseScroll = True
     End Sub
     ''' <summary>
-    ''' The flag starts true and each form wheel event sets it again, so the next page change is
+    ''' The flag starts false and each form wheel event sets it, so the next page change is
     ''' cancelled once.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
