@@ -32,12 +32,12 @@ Public Class frmCurrentLifeMembersReportViewer
             Me.ReportViewer1.RefreshReport()
 
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     ''' <summary>
     ''' Each wheel turn arms the flag, so the next page navigation is cancelled and scrolling does
