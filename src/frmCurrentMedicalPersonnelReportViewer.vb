@@ -7,9 +7,9 @@ Public Class frmCurrentMedicalPersonnelReportViewer
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' Starts True, so the first page change after opening is also cancelled.
+    ''' Starts False, so only a page change that follows a wheel event is cancelled.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmCurrentMedicalPersonnelReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
