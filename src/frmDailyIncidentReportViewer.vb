@@ -54,6 +54,7 @@ Public Class frmDailyIncidentReportViewer
             lblSelect.Text = "Select report date to generate report"
 
         Catch ex As Exception
+            lblSelect.Text = "Select report date to generate report"
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
