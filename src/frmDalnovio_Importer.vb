@@ -107,6 +107,7 @@ Public Class frmDalnovio_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim objPop3 As Pop3 = Nothing
         Try
             'Check for newtork connection
             If My.Computer.Network.IsAvailable = False Then
@@ -127,7 +128,7 @@ Public Class frmDalnovio_Importer
             'Declare new instance of Pop3
             LogListBox.Items.Add("Connecting to mail server........")
             Refresh()
-            Dim objPop3 As New Pop3
+            objPop3 = New Pop3
             Dim MsgCount As Integer = 1
             Dim PopHost As String = PopHostTextBox.Text
             Dim PopUser As String = UserNameTextBox.Text
@@ -273,6 +274,11 @@ Public Class frmDalnovio_Importer
 
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
+            Try
+                If objPop3 IsNot Nothing Then objPop3.Disconnect()
+            Catch
+                'do nothing
+            End Try
             Cursor = Cursors.Default
             Exit Sub
         End Try
@@ -548,22 +554,22 @@ Public Class frmDalnovio_Importer
                 ' calls start past the end of the shorter name and return an empty string, so at
                 ' most one suffix is taken.
                 If s >= 4 Then
-                    If Mid(StreetName, s - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, s - 2, 3) = " NE" Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, s - 3).Trim
                     End If
 
-                    If Mid(StreetName, s - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, s - 2, 3) = " NW" Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, s - 3).Trim
                     End If
 
-                    If Mid(StreetName, s - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, s - 2, 3) = " SE" Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, s - 3).Trim
                     End If
 
-                    If Mid(StreetName, s - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, s - 2, 3) = " SW" Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, s - 3).Trim
                     End If
@@ -759,12 +765,11 @@ Public Class frmDalnovio_Importer
                             DispatchDate = CDate(DispatchDate.ToShortDateString)
                         End If
                     Next
-                    ' These copies run once for every row, not only for dispatch rows. Each row
-                    ' therefore starts with the enroute, on-scene and close dates reset to the
-                    ' dispatch date before the checks below run.
-                    EnrouteDate = DispatchDate
-                    OnsceneDate = DispatchDate
-                    CloseDate = DispatchDate
+                    ' These copies run once for every row. A date whose status time is not yet
+                    ' set follows the dispatch date.
+                    If EnrouteTime = "" Then EnrouteDate = DispatchDate
+                    If OnsceneTime = "" Then OnsceneDate = DispatchDate
+                    If CloseTime = "" Then CloseDate = DispatchDate
                 Catch
                 End Try
 
@@ -842,9 +847,9 @@ Public Class frmDalnovio_Importer
             s = 0
             n = 0
             x = RawIncidentListBox.Items(RowIndex)
-            ' Stops one row before the end, so the last row is not added. Each row is trimmed and
+            ' Adds every row through the last. Each row is trimmed and
             ' ended with CRLF.
-            Do Until RowIndex >= TotalRows - 1
+            Do Until RowIndex >= TotalRows
                 x = RawIncidentListBox.Items(RowIndex)
                 Naritive += Trim(x) & vbCrLf
                 RowIndex += 1
@@ -936,9 +941,9 @@ Public Class frmDalnovio_Importer
 
     Private Sub CheckForDuplicates()
         Try
-            ' DuplicateIncident is a form field reset neither here nor in ParseIncident. When the
-            ' local number is shorter than two characters, or the query throws, the previous
-            ' message's result is used again.
+            ' DuplicateIncident is a form field, so it is cleared here first. When the local
+            ' number is shorter than two characters, or the query throws, it stays False.
+            DuplicateIncident = False
             If LocalIncidentNumber.Length >= 2 Then
                 Dim sqlConnect As New MySqlConnection(MysqlDatabaseConnectionString)
                 sqlConnect.Open()
@@ -1051,8 +1056,12 @@ Public Class frmDalnovio_Importer
             sqlcmd.Parameters.Add("@MyState", MySqlDbType.VarChar).Value = "NY"
             SqlConnection.Open()
 
-            sqlcmd.ExecuteNonQuery()
-            SqlConnection.Close()
+            Try
+                sqlcmd.ExecuteNonQuery()
+            Finally
+                SqlConnection.Close()
+                SqlConnection.Dispose()
+            End Try
 
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
