@@ -19,11 +19,10 @@ Public Class frmDeficientEquipmentChecklistReportViewer
     Private Sub SetDefaultDates()
         Try
             Dim datInThisYear As Date = Now.Date
-            Dim strYear As String = datInThisYear.ToString("yyyy")
-            ' Parsed with the current culture, so month-first order is assumed. For 2025 this
+            ' Built from the year number, so no date order is assumed. For 2025 this
             ' gives 1/1/2025 and 12/31/2025.
-            Dim dtmFirstDateInThisYear As Date = Convert.ToDateTime("1/1/" & strYear)
-            Dim dtmLastDateInThisYear As Date = Convert.ToDateTime("12/31/" & strYear)
+            Dim dtmFirstDateInThisYear As Date = New Date(datInThisYear.Year, 1, 1)
+            Dim dtmLastDateInThisYear As Date = New Date(datInThisYear.Year, 12, 31)
             StartDateTimePicker.Value = dtmFirstDateInThisYear
             EndDateTimePicker.Value = dtmLastDateInThisYear
         Catch ex As Exception
