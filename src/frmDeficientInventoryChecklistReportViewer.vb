@@ -6,7 +6,7 @@ Public Class frmDeficientInventoryChecklistReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim GlobalMemberID As String = String.Empty
     Dim IDNumber As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmDeficientInventoryChecklistReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -24,10 +24,9 @@ Public Class frmDeficientInventoryChecklistReportViewer
             ' Set default start date to January 1 of current year and end date to December 31 of current year
             Dim Now_Date As Date = Now.Date
             Dim Year As String = Now_Date.ToString("yyyy")
-            ' Parsed with the current culture as month/day/year; if parsing fails, the catch shows
-            ' the message and the pickers keep their designer values of 1/1/2000 and 12/31/2000.
-            Dim Start As Date = Convert.ToDateTime("1/1/" & Year)
-            Dim EndDate As Date = Convert.ToDateTime("12/31/" & Year)
+            ' Built from numeric parts, so the current culture does not affect the dates.
+            Dim Start As Date = New Date(Now_Date.Year, 1, 1)
+            Dim EndDate As Date = New Date(Now_Date.Year, 12, 31)
             StartDateTimePicker.Value = Start
             EndDateTimePicker.Value = EndDate
         Catch ex As Exception
@@ -73,8 +72,7 @@ Public Class frmDeficientInventoryChecklistReportViewer
 
     Private Sub ReportViewer_PageNavigation(sender As Object, e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' The flag starts True, so the first page navigation is cancelled. After that, one
-            ' navigation is cancelled after each mouse wheel event on the form.
+            ' One navigation is cancelled after each mouse wheel event on the form.
             If MouseScroll Then
                 MouseScroll = False
                 e.Cancel = True
