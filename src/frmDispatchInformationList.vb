@@ -26,7 +26,7 @@ Public Class frmDispatchInformationList
             ' without them UpdateAll would miss the last change.
             Me.Validate()
             Me.IncidentDescriptionListBindingSource.EndEdit()
-            ' Changes are saved on every close. Any failure here is ignored and the form still
+            ' Changes are saved on every close. Any failure here is shown and the form still
             ' closes.
             Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
 
@@ -42,7 +42,8 @@ Public Class frmDispatchInformationList
                 frmNERIS_Incidents.Enabled = True
                 frmNERIS_Incidents.Show()
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -67,7 +68,8 @@ Public Class frmDispatchInformationList
             ' department ID into that row.
             Me.IncidentDescriptionListBindingSource.AddNew()
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
