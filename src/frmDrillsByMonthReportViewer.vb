@@ -19,11 +19,10 @@ Public Class frmDrillsByMonthReportViewer
         Try
             'get current day to reset calendar month - this ensures selected dates rather than current date
             Dim CurrentDate As Date = Now.Date
-            Dim SelectedYear As String = CurrentDate.ToString("yyyy")
-            ' The date text is parsed with the current culture, so the year 2024 gives 1/1/2024
-            ' and 12/31/2024 in month-first order.
-            Dim Start_Date As Date = Convert.ToDateTime("1/1/" & SelectedYear)
-            Dim End_Date As Date = Convert.ToDateTime("12/31/" & SelectedYear)
+            ' The dates are built from year, month and day, so the year 2024 gives 1 January 2024
+            ' and 31 December 2024 whatever the regional date order.
+            Dim Start_Date As Date = New Date(CurrentDate.Year, 1, 1)
+            Dim End_Date As Date = New Date(CurrentDate.Year, 12, 31)
             StartDateTimePicker.Value = Start_Date
             EndDateTimePicker.Value = End_Date
         Catch ex As Exception
