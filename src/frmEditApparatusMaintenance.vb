@@ -45,7 +45,8 @@ Public Class frmEditApparatusMaintenance
 
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -112,7 +113,7 @@ Public Class frmEditApparatusMaintenance
         Try
             MaintItemComboBox.Items.Clear()
 
-            Dim con As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using con As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             con.Open()
             'Build query
             Dim sSql As String = "SELECT * FROM MaintenanceList WHERE Customers_CustomerID = @CustomerID ORDER BY MaintenanceItem"
@@ -131,6 +132,7 @@ Public Class frmEditApparatusMaintenance
             con.Close()
             selectCMD.Dispose()
             con.Dispose()
+            End Using
             Cursor = Cursors.Default
         Catch ex As Exception
             Cursor = Cursors.Default
@@ -141,7 +143,7 @@ Public Class frmEditApparatusMaintenance
     Sub LoadFormData_WorkCompletedByList()
         Try
             Work_Completed_ByComboBox.Items.Clear()
-            Dim con As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using con As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             con.Open()
             'Build query
             Dim sSql As String = "SELECT * FROM WorkCompletedByList WHERE Customers_CustomerID = @CustomerID ORDER BY WorkCompletedBy"
@@ -158,6 +160,7 @@ Public Class frmEditApparatusMaintenance
             con.Close()
             selectCMD.Dispose()
             con.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -166,7 +169,7 @@ Public Class frmEditApparatusMaintenance
     Sub LoadFormData_CommentsList()
         Try
             CommentsComboBox.Items.Clear()
-            Dim con As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using con As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             con.Open()
             'Build query
             Dim sSql As String = "SELECT * FROM CommentsList WHERE Customers_CustomerID = @CustomerID ORDER BY Comments"
@@ -183,6 +186,7 @@ Public Class frmEditApparatusMaintenance
             con.Close()
             selectCMD.Dispose()
             con.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
