@@ -22,6 +22,8 @@ Public Class frmEditCalendar
             Me.Size = New Size(781, 355)
             If CalendarButtonEdit = False Then
                 CalendarLabel.Text = "Edit Calendar (Read Only)"
+                RecurringPic.Visible = False
+                okButton.Enabled = False
                 PicSave.Visible = False
                 PicDelete.Visible = False
                 EditEventList.Visible = False
@@ -87,9 +89,9 @@ Public Class frmEditCalendar
 
     Public Sub LoadEventsList()
         'fills the description combobox
+        Dim MySqlConn1 As MySqlConnection = Nothing
         Try
             Me.DescriptionComboBox.Items.Clear()
-            Dim MySqlConn1 As MySqlConnection
             MySqlConn1 = New MySqlConnection(MysqlDatabaseConnectionString)
             MySqlConn1.Open()
             Dim sql As String = "SELECT EventDescription FROM EventDescriptionList WHERE Customers_CustomerID = @CustomerID ORDER BY EventDescription"
@@ -110,6 +112,7 @@ Public Class frmEditCalendar
             DateChanged = False
 
         Catch ex As Exception
+            If MySqlConn1 IsNot Nothing Then MySqlConn1.Dispose()
             MessageBox.Show(ex.Message, "Error Loading Event List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -120,9 +123,9 @@ Public Class frmEditCalendar
 
     Public Sub LoadStationList()
         'fills the comboboxes with substation names
+        Dim MySqlConn1 As MySqlConnection = Nothing
         Try
             Me.LocationComboBox.Items.Clear()
-            Dim MySqlConn1 As MySqlConnection
             MySqlConn1 = New MySqlConnection(MysqlDatabaseConnectionString)
             MySqlConn1.Open()
             Dim sql As String = "SELECT StationName FROM StationList WHERE Customers_CustomerID = @CustomerID ORDER BY StationName"
@@ -140,6 +143,7 @@ Public Class frmEditCalendar
             MySqlConn1.Dispose()
 
         Catch ex As Exception
+            If MySqlConn1 IsNot Nothing Then MySqlConn1.Dispose()
             MessageBox.Show(ex.Message, "Error Loading Location List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -153,7 +157,7 @@ Public Class frmEditCalendar
             Me.Cursor = Cursors.WaitCursor
             Me.Size = New Size(781, 355)
             ' A description needs at least 3 characters. Anything shorter cancels the pending edit
-            ' and keeps the form open.
+            ' of an existing event and keeps the form open.
             If DescriptionComboBox.Text.Length > 2 Then
                 ' Assigning the picker its own parsed text with .Date drops any time part, so the
                 ' stored EventDate is at midnight.
@@ -171,7 +175,7 @@ Public Class frmEditCalendar
                 Me.Close()
             Else
                 Me.Cursor = Cursors.Default
-                Me.AttendanceBindingSource.CancelEdit()
+                If AddNewEvent = False Then Me.AttendanceBindingSource.CancelEdit()
                 MessageBox.Show("Description can't be blank", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         Catch ex As Exception
@@ -383,6 +387,7 @@ Public Class frmEditCalendar
                     ' Moves from the first matching weekday to the same week number. For example,
                     ' if the first Tuesday is the 3rd, the third Tuesday is 3 + 14 = the 17th.
                     CurrentDate = CurrentDate.AddDays((StartWeekOfMonth - 1) * 7)
+                    If CurrentDate.Month <> SelectedMonth Then CurrentDate = CurrentDate.AddDays(-7)
                     OccurenceCheckedListBox.Items.Add(CType(CurrentDate, Date).ToLongDateString)
                 Next
             End If
@@ -394,8 +399,8 @@ Public Class frmEditCalendar
                     Dim CurrentDate As DateTime = New DateTime(StartYear, SelectedMonth, 1)
 
                     ' Walks forward from the 1st, one day at a time, until it reaches the start
-                    ' date's day number.
-                    Do Until CurrentDate.Day = StartDay
+                    ' date's day number, or the last day of a shorter month.
+                    Do Until CurrentDate.Day = Math.Min(StartDay, DateTime.DaysInMonth(StartYear, SelectedMonth))
                         CurrentDate = CurrentDate.AddDays(1)
                     Loop
                     OccurenceCheckedListBox.Items.Add(CType(CurrentDate, Date).ToLongDateString)
@@ -436,7 +441,8 @@ Public Class frmEditCalendar
                                                                 DescriptionComboBox.Text, Drill_Length__hrs_NumericUpDown.Value,
                                                                 NotesTextBox.Text, LocationComboBox.Text, ReminderComboBox.Text)
 
-                        Catch
+                        Catch ex As Exception
+                            MessageBox.Show(OccurenceCheckedListBox.Items(i).ToString & ": " & ex.Message, "Error Copying Events", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
                     End If
                 Next
