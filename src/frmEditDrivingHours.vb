@@ -41,23 +41,27 @@ Public Class frmEditDrivingHours
             End If
             Call LoadFormData_ApparatusList()
             Call LoadFormData_instructorList()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Loading Driving Hours", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         End Try
     End Sub
 
     Public Sub LoadFormData_ApparatusList()
 
         'goal: add items from Apparatus list in database into the apparatus combo box
+        Dim Conn As MySqlConnection = Nothing
+        Dim cmd As MySqlCommand = Nothing
         Try
             Dim GetData As String
             ApparatusComboBox.Items.Clear()
 
-            Dim Conn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Conn = New MySqlConnection(MysqlDatabaseConnectionString)
 
             Conn.Open()
             GetData = "SELECT Apparatus FROM ApparatusList WHERE Customers_CustomerID = @CustomerID ORDER BY Apparatus"
 
-            Dim cmd As New MySqlCommand(GetData, Conn)
+            cmd = New MySqlCommand(GetData, Conn)
             cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' With CloseConnection, closing the reader also closes the connection.
             Dim TableReader As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
@@ -77,6 +81,9 @@ Public Class frmEditDrivingHours
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Apparatus", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+        Finally
+            If cmd IsNot Nothing Then cmd.Dispose()
+            If Conn IsNot Nothing Then Conn.Dispose()
         End Try
 
     End Sub
@@ -84,14 +91,16 @@ Public Class frmEditDrivingHours
     Public Sub LoadFormData_instructorList()
 
         'goal: add items from instructor database table to instructor combo box
+        Dim Conn As MySqlConnection = Nothing
+        Dim cmd As MySqlCommand = Nothing
         Try
             Dim GetData As String
             InstructorComboBox.Items.Clear()
-            Dim Conn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Conn = New MySqlConnection(MysqlDatabaseConnectionString)
             Conn.Open()
             GetData = "SELECT InstructorName FROM InstructorList WHERE Customers_CustomerID = @CustomerID ORDER BY InstructorName"
 
-            Dim cmd As New MySqlCommand(GetData, Conn)
+            cmd = New MySqlCommand(GetData, Conn)
             cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             Dim TableReader As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
@@ -108,6 +117,9 @@ Public Class frmEditDrivingHours
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Instructor List", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+        Finally
+            If cmd IsNot Nothing Then cmd.Dispose()
+            If Conn IsNot Nothing Then Conn.Dispose()
         End Try
 
     End Sub
