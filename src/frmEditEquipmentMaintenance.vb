@@ -59,8 +59,7 @@ Public Class frmEditEquipmentMaintenance
         Try
             ' Clearing first lets this run again without listing items twice.
             Maint_ItemComboBox.Items.Clear()
-            Dim MaintDBcon As MySqlConnection
-            MaintDBcon = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MaintDBcon As New MySqlConnection(MysqlDatabaseConnectionString)
             MaintDBcon.Open()
             Dim GetMaintItems As String = "SELECT MaintenanceItem FROM MaintenanceList WHERE Customers_CustomerID = @CustomerID " & _
                 " ORDER BY MaintenanceItem"
@@ -77,6 +76,7 @@ Public Class frmEditEquipmentMaintenance
             MaintDBcon.Close()
             MaintCmd.Dispose()
             MaintDBcon.Dispose()
+            End Using
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
@@ -87,8 +87,7 @@ Public Class frmEditEquipmentMaintenance
         'This loads the work completed by dropdown list
         Try
             Work_Completed_ByComboBox.Items.Clear()
-            Dim WorkCompletedByDBcon As MySqlConnection
-            WorkCompletedByDBcon = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using WorkCompletedByDBcon As New MySqlConnection(MysqlDatabaseConnectionString)
             WorkCompletedByDBcon.Open()
             Dim GetWorkCompletedBy As String = "SELECT WorkCompletedBy FROM WorkCompletedByList WHERE Customers_CustomerID = @CustomerID " & _
                 " ORDER BY WorkCompletedBy"
@@ -104,6 +103,7 @@ Public Class frmEditEquipmentMaintenance
             WorkCompletedByDBcon.Close()
             WorkCompletedByCmd.Dispose()
             WorkCompletedByDBcon.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading work completed by list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -112,8 +112,7 @@ Public Class frmEditEquipmentMaintenance
         'This loads the comments dropdown list
         Try
             CommentsComboBox.Items.Clear()
-            Dim CommentsDBcon As MySqlConnection
-            CommentsDBcon = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using CommentsDBcon As New MySqlConnection(MysqlDatabaseConnectionString)
             CommentsDBcon.Open()
             Dim GetComments As String = "SELECT Comments FROM CommentsList WHERE Customers_CustomerID = @CustomerID " & _
                 " ORDER BY Comments"
@@ -129,6 +128,7 @@ Public Class frmEditEquipmentMaintenance
             CommentsDBcon.Close()
             CommentsCmd.Dispose()
             CommentsDBcon.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading comments list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
