@@ -59,23 +59,25 @@ Public Class frmEditIncidentAttendance
     Public Sub LoadApparatus()
         Try
             ApparatusComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
             ' Only this customer's units are listed.
             Dim Query As String = "SELECT unit_name FROM NERIS_Unit WHERE Customers_CustomerID = @CustomerID ORDER BY unit_name"
             Dim Command As MySqlCommand = New MySqlCommand(Query, MysqlConn)
             Command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' With CloseConnection, closing the reader also closes the connection.
-            Dim Reader As MySqlDataReader = Command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using Reader As MySqlDataReader = Command.ExecuteReader(CommandBehavior.CloseConnection)
             If Reader.HasRows = True Then
                 Do While Reader.Read() = True
                     ApparatusComboBox.Items.Add(Reader("unit_name").ToString)
                 Loop
             End If
             Reader.Close()
+            End Using
             MysqlConn.Close()
             Command.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading apparatus", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -83,21 +85,23 @@ Public Class frmEditIncidentAttendance
     Public Sub LoadPossitions()
         Try
             PossitionComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
             Dim Query As String = "SELECT Possition FROM PossitionList WHERE Customers_CustomerID = @CustomerID ORDER BY Possition"
             Dim Command As MySqlCommand = New MySqlCommand(Query, MysqlConn)
             Command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim Reader As MySqlDataReader = Command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using Reader As MySqlDataReader = Command.ExecuteReader(CommandBehavior.CloseConnection)
             If Reader.HasRows = True Then
                 Do While Reader.Read() = True
                     PossitionComboBox.Items.Add(Reader("Possition").ToString)
                 Loop
             End If
             Reader.Close()
+            End Using
             MysqlConn.Close()
             Command.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading duty", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
