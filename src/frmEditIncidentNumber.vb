@@ -45,8 +45,9 @@ Public Class frmEditIncidentNumber
 
                 Close()
             End If
-        Catch
+        Catch ex As Exception
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Error Saving Incident Number", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
