@@ -259,9 +259,11 @@ Public Class frmEditInventory
                     If CDbl(GlobalEqipmentLocationID) < 1 Then Exit Sub
                 End If
                 '=== Check for duplicates in the database
+                Dim BarcodeBeforeCheck As String = Inventory_NumberTextBox.Text
                 CheckForDuplicateBarcodeNumbers()
                 ' The duplicate check returns nothing to this caller. When it finds the barcode it
-                ' empties the barcode box, and this insert still runs, now with an empty barcode.
+                ' empties the barcode box, and the add stops here so the user can correct it.
+                If Inventory_NumberTextBox.Text <> BarcodeBeforeCheck Then Exit Sub
                 ' The insert takes every value from the controls, not from the row added by
                 ' AddNew.
                 InventoryTableAdapter.InsertNewInventory(CInt(GlobalCustomerID),
@@ -427,9 +429,11 @@ Public Class frmEditInventory
                 ' only one of them runs.
                 If AddNewInventory = True Then
                     '=== Check for duplicates in the database
+                    Dim BarcodeBeforeCheck As String = Me.Inventory_NumberTextBox.Text
                     CheckForDuplicateBarcodeNumbers()
                     ' As in the add path, a duplicate found here empties the barcode box and the
-                    ' insert still runs with the empty barcode.
+                    ' save stops with the form left open.
+                    If Me.Inventory_NumberTextBox.Text <> BarcodeBeforeCheck Then Exit Sub
                     Me.InventoryTableAdapter.InsertNewInventory(CInt(GlobalCustomerID),
                                                             GlobalMemberId,
                                                             GlobalEqipmentLocationID,
@@ -454,7 +458,9 @@ Public Class frmEditInventory
                 End If
                 If AddNewInventory = False Then
                     '=== Check for duplicates in the database
+                    Dim BarcodeBeforeCheck As String = Me.Inventory_NumberTextBox.Text
                     CheckForDuplicateBarcodeNumbers()
+                    If Me.Inventory_NumberTextBox.Text <> BarcodeBeforeCheck Then Exit Sub
                     ' For an edit, the duplicate check runs only if the barcode was typed over
                     ' since load. The location comes from the bound text box, so the row keeps its
                     ' stored location. The equipment ID box must hold a whole number, or CInt
