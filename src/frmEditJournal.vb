@@ -41,12 +41,11 @@ Public Class frmEditJournal
     Public Sub DatabaseConnection_JournalList()
         Try
             EventComboBox.Items.Clear()
-            Dim Connection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using Connection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             Connection.Open()
             Dim Query As String
             Query = "SELECT JournalEvent FROM JournalList WHERE Customers_CustomerID = @CustomerID ORDER BY JournalEvent"
-            Dim Command As MySql.Data.MySqlClient.MySqlCommand
-            Command = New MySql.Data.MySqlClient.MySqlCommand(Query, Connection)
+            Using Command As New MySql.Data.MySqlClient.MySqlCommand(Query, Connection)
             Command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             Dim Reader As MySql.Data.MySqlClient.MySqlDataReader
             ' Closing the reader also closes the connection.
@@ -60,6 +59,8 @@ Public Class frmEditJournal
             Connection.Close()
             Command.Dispose()
             Connection.Dispose()
+            End Using
+            End Using
         Catch err As Exception
             MessageBox.Show(err.Message, "Error Loading Journal List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -90,9 +91,10 @@ Public Class frmEditJournal
             Call Beep()
         Catch err As Exception
             MessageBox.Show(err.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
-        ' This runs even when the save fails, so the dialog always closes and its edits are then
-        ' cancelled.
+        ' This runs only after a successful save; a failed save leaves the dialog open with its
+        ' edits.
         Try
             Call frmMembers.Show()
             frmMembers.Enabled = True
