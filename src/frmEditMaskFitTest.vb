@@ -88,10 +88,11 @@ Public Class frmEditMaskFitTest
             Beep()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
-        ' Runs whether or not the save succeeded, so the dialog closes even after an error and the
-        ' entered values are not kept.
+        ' Runs only after a successful save; on an error the dialog stays open with the entered
+        ' values kept.
         Try
             frmMembers.Show()
             frmMembers.Enabled = True
@@ -105,12 +106,14 @@ Public Class frmEditMaskFitTest
     ''' the reader close the connection too. On error a message is shown and the list stays empty.
     ''' </summary>
     Sub LoadFormData_ManufactureList()
+        Dim ManufacturerListConnection As MySqlConnection = Nothing
+        Dim ManufacturerListDatabaseCommand As MySqlCommand = Nothing
         Try
             MaskManufactureComboBox.Items.Clear()
-            Dim ManufacturerListConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            ManufacturerListConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             ManufacturerListConnection.Open()
             Dim ManufacturerListCommand As String = "SELECT Manufacturer FROM ManufacturerList WHERE Customers_CustomerID = @CustomerID ORDER BY Manufacturer"
-            Dim ManufacturerListDatabaseCommand As MySqlCommand = New MySqlCommand(ManufacturerListCommand, ManufacturerListConnection)
+            ManufacturerListDatabaseCommand = New MySqlCommand(ManufacturerListCommand, ManufacturerListConnection)
             ManufacturerListDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             Dim ManufacturerListReader As MySqlDataReader = ManufacturerListDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If ManufacturerListReader.HasRows = True Then
@@ -124,16 +127,21 @@ Public Class frmEditMaskFitTest
             ManufacturerListConnection.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Manufacturers", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If ManufacturerListDatabaseCommand IsNot Nothing Then ManufacturerListDatabaseCommand.Dispose()
+            If ManufacturerListConnection IsNot Nothing Then ManufacturerListConnection.Dispose()
         End Try
     End Sub
 
     Sub LoadFormData_ModelList()
+        Dim ModelListConnection As MySqlConnection = Nothing
+        Dim ModelListDatabaseCommand As MySqlCommand = Nothing
         Try
             MaskModelComboBox.Items.Clear()
-            Dim ModelListConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            ModelListConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             ModelListConnection.Open()
             Dim ModelListCommand As String = "SELECT Model FROM ModelList WHERE Customers_CustomerID = @CustomerID ORDER BY Model"
-            Dim ModelListDatabaseCommand As MySqlCommand = New MySqlCommand(ModelListCommand, ModelListConnection)
+            ModelListDatabaseCommand = New MySqlCommand(ModelListCommand, ModelListConnection)
             ModelListDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             Dim ModelListReader As MySqlDataReader = ModelListDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If ModelListReader.HasRows = True Then
@@ -147,16 +155,21 @@ Public Class frmEditMaskFitTest
             ModelListConnection.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Model", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If ModelListDatabaseCommand IsNot Nothing Then ModelListDatabaseCommand.Dispose()
+            If ModelListConnection IsNot Nothing Then ModelListConnection.Dispose()
         End Try
     End Sub
 
     Sub LoadFormData_SizeList()
+        Dim SizeListConnection As MySqlConnection = Nothing
+        Dim SizeListDatabaseCommand As MySqlCommand = Nothing
         Try
             MaskSizeComboBox.Items.Clear()
-            Dim SizeListConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            SizeListConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             SizeListConnection.Open()
             Dim SizeListCommand As String = "SELECT Size FROM SizeList WHERE Customers_CustomerID = @CustomerID ORDER BY Size"
-            Dim SizeListDatabaseCommand As MySqlCommand = New MySqlCommand(SizeListCommand, SizeListConnection)
+            SizeListDatabaseCommand = New MySqlCommand(SizeListCommand, SizeListConnection)
             SizeListDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             Dim SizeListReader As MySqlDataReader = SizeListDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If SizeListReader.HasRows = True Then
@@ -170,16 +183,21 @@ Public Class frmEditMaskFitTest
             SizeListConnection.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Size", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If SizeListDatabaseCommand IsNot Nothing Then SizeListDatabaseCommand.Dispose()
+            If SizeListConnection IsNot Nothing Then SizeListConnection.Dispose()
         End Try
     End Sub
 
     Sub LoadFormData_ApprovedByList()
+        Dim ApprovedByListConnection As MySqlConnection = Nothing
+        Dim ApprovedByListDatabaseCommand As MySqlCommand = Nothing
         Try
             TestPerformedByComboBox.Items.Clear()
-            Dim ApprovedByListConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            ApprovedByListConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             ApprovedByListConnection.Open()
             Dim ApprovedByListCommand As String = "SELECT ApprovedBy FROM ApprovedByList WHERE Customers_CustomerID = @CustomerID ORDER BY ApprovedBy"
-            Dim ApprovedByListDatabaseCommand As MySqlCommand = New MySqlCommand(ApprovedByListCommand, ApprovedByListConnection)
+            ApprovedByListDatabaseCommand = New MySqlCommand(ApprovedByListCommand, ApprovedByListConnection)
             ApprovedByListDatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             Dim ApprovedByListReader As MySqlDataReader = ApprovedByListDatabaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If ApprovedByListReader.HasRows = True Then
@@ -193,6 +211,9 @@ Public Class frmEditMaskFitTest
             ApprovedByListConnection.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Approved By", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If ApprovedByListDatabaseCommand IsNot Nothing Then ApprovedByListDatabaseCommand.Dispose()
+            If ApprovedByListConnection IsNot Nothing Then ApprovedByListConnection.Dispose()
         End Try
     End Sub
 
