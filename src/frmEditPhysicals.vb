@@ -13,8 +13,8 @@ Public Class frmEditPhysicals
             frmMembers.Enabled = False
 
             If Not frmMembers.AddNewPhysical Then
-                ' An empty or non-numeric ID makes CInt throw; the bare Catch then skips
-                ' LoadPhysicianList.
+                ' An empty or non-numeric ID makes CInt throw; the Catch reports it and
+                ' LoadPhysicianList still runs.
                 Me.PhysicalsTableAdapter.FillByPhysicalsID(Me.DataDemonDataSet.Physicals, CInt(GlobalCustomerID), CInt(GlobalMemberId), CInt(frmMembers.PhysicalsIDTextBox.Text))
             Else
                 PhysicalsBindingSource.RemoveFilter()
@@ -29,9 +29,10 @@ Public Class frmEditPhysicals
                 PhysicalDateTimePicker.Value = Date.Today.Date.AddDays(-1)
                 PhysicalDateTimePicker.Value = Date.Today.Date
             End If
-            LoadPhysicianList()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Loading Physical", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        LoadPhysicianList()
     End Sub
     Private Sub frmEditPhysicals_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosed
         Try
@@ -60,9 +61,10 @@ Public Class frmEditPhysicals
             Beep()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
-        ' This runs even after a failed save, so the form closes and the close handler cancels the
+        ' This runs only after a successful save; a failed save keeps the form open with the
         ' unsaved edit.
         Try
             frmMembers.Show()
@@ -72,17 +74,18 @@ Public Class frmEditPhysicals
         End Try
     End Sub
     Public Sub LoadPhysicianList()
+        Dim cn As MySqlConnection = Nothing
+        Dim command As MySqlCommand = Nothing
+        Dim mySQLReader As MySqlDataReader = Nothing
         Try
 
             PhysicianComboBox.Items.Clear()
-            Dim cn As MySqlConnection
             cn = New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()
             Dim sql_string As String
             sql_string = "SELECT Physician FROM PhysicianList WHERE Customers_CustomerID = @CustomerID ORDER BY Physician"
-            Dim command As New MySqlCommand(sql_string, cn)
+            command = New MySqlCommand(sql_string, cn)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim mySQLReader As MySqlDataReader
             mySQLReader = command.ExecuteReader(CommandBehavior.CloseConnection)
             If mySQLReader.HasRows = True Then
                 Do While mySQLReader.Read()
@@ -95,6 +98,10 @@ Public Class frmEditPhysicals
             cn.Dispose()
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "Error Loading Physicians", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If mySQLReader IsNot Nothing Then mySQLReader.Close()
+            If command IsNot Nothing Then command.Dispose()
+            If cn IsNot Nothing Then cn.Dispose()
         End Try
     End Sub
     Private Sub PicSavePhysical_Mouse_Enter(sender As Object, e As EventArgs) Handles PicSavePhysical.MouseEnter
