@@ -423,10 +423,7 @@ Public Class frmDutches_Importer
                     ' below.
                     Dim headers As MailMessageCollection = imap.DownloadMessageHeaders("1:" + NumberOfImports2Do.ToString(), False)
                     For numindex As Integer = 1 To NumberOfImports2Do
-                        ' The POP branch compares From.Email, but this branch compares the From
-                        ' header's ToString(). The AcceptEmailFrom value is matched against
-                        ' different text depending on the server type.
-                        InboxEmailFrom = headers(numindex - 1).From.ToString().Trim()
+                        InboxEmailFrom = headers(numindex - 1).From.Email.Trim()
                         InboxEmailTo = headers(numindex - 1).To.ToString().Trim()
                         InboxEmailSubject = headers(numindex - 1).Subject.ToString.Trim
                         LogListBox.Items.Add("From: " & InboxEmailFrom)

@@ -317,10 +317,7 @@ Public Class frmErie_CHARMS_Importer
                     ' message M is item M - 1.
                     Dim ImapHeaders As MailBee.Mime.MailMessageCollection = Imap.DownloadMessageHeaders("1:" & MessageDownloadLimit.ToString, False)
                     For M As Integer = 1 To MessageDownloadLimit
-                        ' From here is the ToString of the From field, while the POP branch uses
-                        ' From.Email, so for IMAP AcceptEmailFrom is compared against different
-                        ' text.
-                        From = ImapHeaders.Item(M - 1).From.ToString.Trim
+                        From = ImapHeaders.Item(M - 1).From.Email.Trim
                         [To] = ImapHeaders.Item(M - 1).To.ToString.Trim
                         Subject = ImapHeaders.Item(M - 1).Subject.ToString.Trim
                         LogListBox.Items.Add("From: " & From)

@@ -381,7 +381,7 @@ Public Class frmGalnolix_Importer
 
                     For Index = 1 To Loopcntr
 
-                        FromAddress = headerc(Index - 1).From.ToString.Trim
+                        FromAddress = headerc(Index - 1).From.Email.Trim
                         ToAddress = headerc(Index - 1).To.ToString.Trim
                         SubjectLine = headerc(Index - 1).Subject.ToString.Trim
 

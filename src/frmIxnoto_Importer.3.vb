@@ -201,7 +201,7 @@ Partial Public Class frmIxnoto_Importer
                     ' The header collection is zero-based, so message number i is at collection(i
                     ' - 1).
                     For i As Integer = 1 To MailStartFrom
-                        CurrentMailSender = collection(i - 1).From.ToString.Trim
+                        CurrentMailSender = collection(i - 1).From.Email.Trim
                         CurrentMailTo = collection(i - 1).To.ToString.Trim
                         CurrentMailSubject = collection(i - 1).Subject.ToString.Trim
                         LogListBox.Items.Add("From: " & CurrentMailSender)

@@ -343,9 +343,7 @@ Public Class frmIxsatra_Importer
                     ' zero-based, so message i is msgs(i - 1).
                     Dim msgs As MailMessageCollection = Imap.DownloadMessageHeaders("1:" & WorkingCount.ToString, False)
                     For i As Integer = 1 To WorkingCount
-                        ' This branch uses From.ToString, where the POP branch uses From.Email.
-                        ' The sender filter is compared against this text.
-                        fromAddress = msgs(i - 1).From.ToString.Trim
+                        fromAddress = msgs(i - 1).From.Email.Trim
                         Dim toAddress As String = msgs(i - 1).To.ToString.Trim
                         subject = msgs(i - 1).Subject.ToString.Trim
                         LogListBox.Items.Add("From: " & fromAddress)

@@ -407,7 +407,7 @@ Public Class frmJefferson_Importer
                     Dim msgs As MailMessageCollection = imap.DownloadMessageHeaders("1:" & ScanCount.ToString, False)
                     For index = 1 To ScanCount
 
-                        sender1 = msgs(index - 1).From.ToString.Trim
+                        sender1 = msgs(index - 1).From.Email.Trim
                         recipient = msgs(index - 1).To.ToString.Trim
                         subject = msgs(index - 1).Subject.ToString.Trim
 

@@ -352,7 +352,7 @@ Public Class frmMeldetec_Importer
                     mColl = MailServer2.DownloadMessageHeaders("1:" + NumberToProcess.ToString, False)
 
                     For i As Integer = 1 To NumberToProcess
-                        FromEmail = mColl(i - 1).From.ToString.Trim()
+                        FromEmail = mColl(i - 1).From.Email.Trim()
                         ToEmail = mColl(i - 1).To.ToString.Trim
                         E_mailubject = mColl(i - 1).Subject.ToString.Trim()
                         LogListBox.Items.Add("From: " & FromEmail)

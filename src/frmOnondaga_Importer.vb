@@ -382,10 +382,7 @@ Public Class frmOnondaga_Importer
                     ' Go into a loop to check the first 25 messages.
                     For currentcount = 1 To ImportLimit
 
-                        ' Here the full text of From is compared, while the POP branch compares
-                        ' only the .Email part, so the sender filter must match the form used by
-                        ' each branch.
-                        SenderEmail = MailMessageCollection.Item(currentcount - 1).From.ToString.Trim
+                        SenderEmail = MailMessageCollection.Item(currentcount - 1).From.Email.Trim
                         RecipientEmail = MailMessageCollection.Item(currentcount - 1).To.ToString.Trim
                         MessageSubject = MailMessageCollection.Item(currentcount - 1).Subject.ToString.Trim
 

@@ -229,7 +229,7 @@ Public Class frmOntario_Importer
                     Dim oHeaders As MailBee.Mime.MailMessageCollection
                     oHeaders = Imap.DownloadMessageHeaders("1:" & TotalMessageCount.ToString, False)
                     For i As Integer = 1 To TotalMessageCount
-                        SenderEmail = oHeaders.Item(i - 1).From.ToString.Trim
+                        SenderEmail = oHeaders.Item(i - 1).From.Email.Trim
                         ReceiverEmail = oHeaders.Item(i - 1).To.ToString.Trim
                         EmailSubjectLine = oHeaders.Item(i - 1).Subject.ToString.Trim
                         LogListBox.Items.Add("From: " & SenderEmail)

@@ -326,9 +326,7 @@ Public Class frmOswego_Importer
                         ' "1:25". The collection is zero-based, hence Item − 1 below.
                         Dim messageHeaders As MailMessageCollection = imap.DownloadMessageHeaders("1:" & RecordsToImport.ToString)
                         For Item As Integer = 1 To RecordsToImport
-                            ' The POP branch compares From.Email, but this compares the whole From
-                            ' text. EmailFrom must match that text exactly.
-                            FromString = messageHeaders(Item - 1).From.ToString.Trim
+                            FromString = messageHeaders(Item - 1).From.Email.Trim
                             ToString = messageHeaders(Item - 1).To.ToString.Trim
                             SubjectString = messageHeaders(Item - 1).Subject.ToString.Trim
                             LogListBox.Items.Add("From: " & FromString)

@@ -471,9 +471,8 @@ Public Class frmPelrinor_Importer
                     For i As Integer = 1 To maxCount
 
                         ' The collection is zero-based while IMAP sequence numbers start at 1,
-                        ' hence i - 1. The sender comes from From.ToString here, not From.Email as
-                        ' in the POP branch, so AcceptEmailFrom has to match that string form.
-                        from = messages(i - 1).From.ToString.Trim
+                        ' hence i - 1.
+                        from = messages(i - 1).From.Email.Trim
                         Dim MsgTo As String = messages(i - 1).To.ToString.Trim
                         subject = messages(i - 1).Subject.ToString.Trim
 

@@ -289,7 +289,7 @@ Public Class frmSolnolor_Importer
                     End If
                     Dim message As MailBee.Mime.MailMessageCollection = imap.DownloadMessageHeaders("1:" & maxImports.ToString, False)
                     For j = 1 To maxImports
-                        SenderEmail = message(j - 1).From.ToString.Trim
+                        SenderEmail = message(j - 1).From.Email.Trim
                         RecipientEmail = message(j - 1).To.ToString.Trim
                         SubjectLine = message(j - 1).Subject.ToString.Trim
                         Me.LogListBox.Items.Add("From: " & SenderEmail)

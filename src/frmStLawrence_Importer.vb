@@ -345,7 +345,7 @@ Public Class frmStLawrence_Importer
 
                     For i = 1 To HighCount
 
-                        msgFromStr = myHeaderCollection(i - 1).From.ToString().Trim
+                        msgFromStr = myHeaderCollection(i - 1).From.Email.Trim
                         msgDateStr = myHeaderCollection(i - 1).To.ToString().Trim()
                         msgSubjectStr = myHeaderCollection(i - 1).Subject.ToString().Trim()
 

@@ -341,7 +341,7 @@ Public Class frmTioga_Importer
                     Dim AllMessageHeaders = imapClient.DownloadMessageHeaders("1:" + emailMax.ToString, False)
 
                     For i = 1 To emailMax
-                        from = AllMessageHeaders(i - 1).From.ToString.Trim
+                        from = AllMessageHeaders(i - 1).From.Email.Trim
                         toEmail = AllMessageHeaders(i - 1).To.ToString.Trim()
                         subject = AllMessageHeaders(i - 1).Subject.ToString.Trim()
 

@@ -256,7 +256,7 @@ Public Class frmTorlavex_Importer
                     Dim msgCollection As MailBee.Mime.MailMessageCollection = ImapClient.DownloadMessageHeaders("1:" & NumberOfEmailsToProcess.ToString, False)
                     For j As Integer = 1 To NumberOfEmailsToProcess
 
-                        FromAddress = msgCollection(j - 1).From.ToString().Trim
+                        FromAddress = msgCollection(j - 1).From.Email.Trim
                         ToAddress = msgCollection(j - 1).To.ToString().Trim
                         SubjectLine = msgCollection(j - 1).Subject.ToString().Trim
 

@@ -333,7 +333,7 @@ Public Class frmWelvivia_Importer
 
                     For i As Integer = 1 To MessageMax
                         ' Use .Trim because some ISPs will pad the variables with spaces
-                        MailSender = MessageCol(i - 1).From.ToString.Trim
+                        MailSender = MessageCol(i - 1).From.Email.Trim
                         Recipient = MessageCol(i - 1).To.ToString.Trim
                         Subject = MessageCol(i - 1).Subject.ToString.Trim
                         LogListBox.Items.Add("From: " & MailSender)

@@ -375,7 +375,7 @@ Public Class frmWyoming_Importer
 
                         For i As Integer = 1 To ProcessMessageCount
 
-                            SenderEmailAddress = messages(i - 1).From.ToString.Trim
+                            SenderEmailAddress = messages(i - 1).From.Email.Trim
                             Dim MessageRecipient = messages(i - 1).To.ToString.Trim
                             SenderSubject = messages(i - 1).Subject.ToString.Trim
 
