@@ -893,19 +893,19 @@ Public Class frmDutches_Importer
             iLen = StreetName.Length
             If iLen >= 4 Then
                 'first check for multiple part street suffix
-                If Mid$(StreetName, iLen - 1, 3).Contains(" NE") Then
+                If Mid$(StreetName, iLen - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Mid$(StreetName, 1, iLen - 3).Trim
                 End If
-                If Mid$(StreetName, iLen - 1, 3).Contains(" NW") Then
+                If Mid$(StreetName, iLen - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Mid$(StreetName, 1, iLen - 3).Trim
                 End If
-                If Mid$(StreetName, iLen - 1, 3).Contains(" SE") Then
+                If Mid$(StreetName, iLen - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Mid$(StreetName, 1, iLen - 3).Trim
                 End If
-                If Mid$(StreetName, iLen - 1, 3).Contains(" SW") Then
+                If Mid$(StreetName, iLen - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Mid$(StreetName, 1, iLen - 3).Trim
                 End If
@@ -927,19 +927,19 @@ Public Class frmDutches_Importer
                     StreetSuffix = "W"
                     StreetName = Mid$(StreetName, 1, iLen - 2).Trim
                 End If
-                If Mid$(StreetName, iLen - 1, 6).Contains(" NORTH") Then
+                If Mid$(StreetName, Math.Max(1, iLen - 5), 6).Contains(" NORTH") Then
                     StreetSuffix = "N"
                     StreetName = Mid$(StreetName, 1, iLen - 6).Trim
                 End If
-                If Mid$(StreetName, iLen - 1, 6).Contains(" SOUTH") Then
+                If Mid$(StreetName, Math.Max(1, iLen - 5), 6).Contains(" SOUTH") Then
                     StreetSuffix = "S"
                     StreetName = Mid$(StreetName, 1, iLen - 6).Trim
                 End If
-                If Mid$(StreetName, iLen - 1, 5).Contains(" EAST") Then
-                    StreetSuffix = "S"
+                If Mid$(StreetName, Math.Max(1, iLen - 4), 5).Contains(" EAST") Then
+                    StreetSuffix = "E"
                     StreetName = Mid$(StreetName, 1, iLen - 5).Trim
                 End If
-                If Mid$(StreetName, iLen - 1, 5).Contains(" WEST") Then
+                If Mid$(StreetName, Math.Max(1, iLen - 4), 5).Contains(" WEST") Then
                     StreetSuffix = "W"
                     StreetName = Mid$(StreetName, 1, iLen - 5).Trim
                 End If

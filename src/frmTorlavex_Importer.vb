@@ -776,19 +776,19 @@ Public Class frmTorlavex_Importer
 
             If LineLength >= 4 Then
 
-                If Mid(StreetName, LineLength - 1, 3).Contains(" NE") Then
+                If Mid(StreetName, LineLength - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Mid(StreetName, 1, LineLength - 3).Trim
                 End If
-                If Mid(StreetName, LineLength - 1, 3).Contains(" NW") Then
+                If Mid(StreetName, LineLength - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Mid(StreetName, 1, LineLength - 3).Trim
                 End If
-                If Mid(StreetName, LineLength - 1, 3).Contains(" SE") Then
+                If Mid(StreetName, LineLength - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Mid(StreetName, 1, LineLength - 3).Trim
                 End If
-                If Mid(StreetName, LineLength - 1, 3).Contains(" SW") Then
+                If Mid(StreetName, LineLength - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Mid(StreetName, 1, LineLength - 3).Trim
                 End If
@@ -810,19 +810,19 @@ Public Class frmTorlavex_Importer
                     StreetName = Mid(StreetName, 1, LineLength - 2).Trim
                 End If
 
-                If Mid(StreetName, LineLength - 1, 6).Contains(" NORTH") Then
+                If Mid(StreetName, Math.Max(1, LineLength - 5), 6).Contains(" NORTH") Then
                     StreetSuffix = "N"
                     StreetName = Mid(StreetName, 1, LineLength - 6).Trim
                 End If
-                If Mid(StreetName, LineLength - 1, 6).Contains(" SOUTH") Then
+                If Mid(StreetName, Math.Max(1, LineLength - 5), 6).Contains(" SOUTH") Then
                     StreetSuffix = "S"
                     StreetName = Mid(StreetName, 1, LineLength - 6).Trim
                 End If
-                If Mid(StreetName, LineLength - 1, 5).Contains(" EAST") Then
-                    StreetSuffix = "S"
+                If Mid(StreetName, Math.Max(1, LineLength - 4), 5).Contains(" EAST") Then
+                    StreetSuffix = "E"
                     StreetName = Mid(StreetName, 1, LineLength - 5).Trim
                 End If
-                If Mid(StreetName, LineLength - 1, 5).Contains(" WEST") Then
+                If Mid(StreetName, Math.Max(1, LineLength - 4), 5).Contains(" WEST") Then
                     StreetSuffix = "W"
                     StreetName = Mid(StreetName, 1, LineLength - 5).Trim
                 End If
