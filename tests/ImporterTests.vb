@@ -126,6 +126,26 @@ Public Class ImporterTests
         Assert.Equal(0, box.Count)
     End Sub
 
+    'Over IMAP (a server name with "imap" in it; the zone "imap" changes nothing of the address) a sender with a display
+    'name passes the sender filter, as over POP: the mail is imported, not deleted as from an unknown sender.
+    <Fact>
+    Public Sub ImapMailFromTheFilterSenderWithADisplayNameIsImported()
+        Dim c = Import(Of Data_Demon.frmBryx_Importer)("", ", PopServerName = '::ffff:127.0.0.1%imap', popPortNumber = " & box.ImapPort,
+                                                       Message(Sample("bryx.txt"), from:="County Dispatch <dispatch@county.example>"))
+        Assert.Equal("0x1234567890ab|250: VEHICLE LOCKOUT|2023-06-08 09:15", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'A direction after the street, in two letters or as a word, is the street's suffix (EAST is E).
+    <Fact>
+    Public Sub CaldavelDirectionAfterTheStreetIsItsSuffix()
+        Dim c = Import(Of Data_Demon.frmCaldavel_Importer)("E1", ", CountyID = 'E1'", Message(Sample("caldavel.txt").Replace("123 MAIN ST,", "123 MAIN ST NE,")))
+        Assert.Equal("123||MAIN|Street|NE||SPRINGFIELD", Location(c))
+        Dim d = Import(Of Data_Demon.frmCaldavel_Importer)("E1", ", CountyID = 'E1'", Message(Sample("caldavel.txt").Replace("123 MAIN ST,", "123 MAIN ST EAST,")))
+        Assert.Equal("123||MAIN|Street|E||SPRINGFIELD", Location(d))
+        Assert.Equal(0, box.Count)
+    End Sub
+
     <Fact>
     Public Sub Dutches()
         Dim c = Import(Of Data_Demon.frmDutches_Importer)("E1", ", CountyID = 'ARFD'", Message(Sample("dutches.txt")))
