@@ -909,25 +909,25 @@ Public Class frmBryx_Importer
 
                     '************************************get the Suffix*****************************************************
                     '"487 MYstreet Rd NW"
-                    If Mid(StreetName, varlength - 1, 2).Contains("NE") Then
-                        ' Only the last two characters are tested, and a hit removes them plus the
-                        ' space before them. Example: "Fox Fire Rd NW" is 14 characters, and
+                    If Mid(StreetName, varlength - 2, 3).Contains(" NE") Then
+                        ' The last two characters are tested with the space before them, and a hit
+                        ' removes all three. Example: "Fox Fire Rd NW" is 14 characters, and
                         ' keeping the first 11 gives "Fox Fire Rd".
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, varlength - 3).Trim
                     End If
 
-                    If Mid(StreetName, varlength - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, varlength - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, varlength - 3).Trim
                     End If
 
-                    If Mid(StreetName, varlength - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, varlength - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, varlength - 3).Trim
                     End If
 
-                    If Mid(StreetName, varlength - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, varlength - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, varlength - 3).Trim
                     End If

@@ -442,19 +442,19 @@ Public Class frmCalnoLio_Importer
                 End If
                 Counter = StreetName.Length
                 If Counter >= 4 Then
-                    If Mid(StreetName, Counter - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, Counter - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, Counter - 3).Trim
                     End If
-                    If Mid(StreetName, Counter - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, Counter - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, Counter - 3).Trim
                     End If
-                    If Mid(StreetName, Counter - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, Counter - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, Counter - 3).Trim
                     End If
-                    If Mid(StreetName, Counter - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, Counter - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, Counter - 3).Trim
                     End If

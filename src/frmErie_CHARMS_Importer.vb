@@ -915,24 +915,24 @@ Public Class frmErie_CHARMS_Importer
             End If
 
             tmpLength = StreetName.Length
-            ' The suffix tests read the last two characters using the length taken here, before
-            ' any suffix is removed. Example: "MAIN ST NE" has length 10, Mid(s, 9, 2) is "NE",
+            ' The suffix tests read the end of the name using the length taken here, before
+            ' any suffix is removed. Example: "MAIN ST NE" has length 10, Mid(s, 8, 3) is " NE",
             ' and the name becomes "MAIN ST". A strip shortens the name by at least two
             ' characters, so the later tests start past its end and find nothing.
             If tmpLength >= 4 Then
-                If Mid(StreetName, tmpLength - 1, 2).Contains("NE") Then
+                If Mid(StreetName, tmpLength - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Mid(StreetName, 1, tmpLength - 3).Trim
                 End If
-                If Mid(StreetName, tmpLength - 1, 2).Contains("NW") Then
+                If Mid(StreetName, tmpLength - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Mid(StreetName, 1, tmpLength - 3).Trim
                 End If
-                If Mid(StreetName, tmpLength - 1, 2).Contains("SE") Then
+                If Mid(StreetName, tmpLength - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Mid(StreetName, 1, tmpLength - 3).Trim
                 End If
-                If Mid(StreetName, tmpLength - 1, 2).Contains("SW") Then
+                If Mid(StreetName, tmpLength - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Mid(StreetName, 1, tmpLength - 3).Trim
                 End If

@@ -547,19 +547,19 @@ Public Class frmErie_Importer
                 ' Mid(StreetName, SubPos - 1, 2) is the last two characters. "MAIN ST W" (9
                 ' characters) ends in " W", giving suffix "W" and name "MAIN ST".
                 If SubPos >= 4 Then
-                    If Mid(StreetName, SubPos - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, SubPos - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, SubPos - 3).Trim
                     End If
-                    If Mid(StreetName, SubPos - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, SubPos - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, SubPos - 3).Trim
                     End If
-                    If Mid(StreetName, SubPos - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, SubPos - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, SubPos - 3).Trim
                     End If
-                    If Mid(StreetName, SubPos - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, SubPos - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, SubPos - 3).Trim
                     End If

@@ -924,22 +924,22 @@ Public Class frmGalnolix_Importer
             ' Names shorter than four characters skip suffix and street-type parsing completely.
             If strlength >= 4 Then
 
-                ' Each test looks at the last two characters, using the length taken before any
-                ' suffix was removed. Two-letter directions drop three characters (the space and
-                ' the letters). One-letter directions drop two.
-                If Mid(StreetName, strlength - 1, 2).Contains("NE") Then
+                ' Each test looks at the end of the name, using the length taken before any
+                ' suffix was removed. Two-letter directions need the space before them and drop
+                ' three characters (the space and the letters). One-letter directions drop two.
+                If Mid(StreetName, strlength - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Mid(StreetName, 1, strlength - 3).Trim
                 End If
-                If Mid(StreetName, strlength - 1, 2).Contains("NW") Then
+                If Mid(StreetName, strlength - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Mid(StreetName, 1, strlength - 3).Trim
                 End If
-                If Mid(StreetName, strlength - 1, 2).Contains("SE") Then
+                If Mid(StreetName, strlength - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Mid(StreetName, 1, strlength - 3).Trim
                 End If
-                If Mid(StreetName, strlength - 1, 2).Contains("SW") Then
+                If Mid(StreetName, strlength - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Mid(StreetName, 1, strlength - 3).Trim
                 End If

@@ -610,19 +610,19 @@ Public Class frmGalnolix_Torlavex_Importer
             'Check for post directional
             ColLength = StreetName.Length
             If ColLength >= 4 Then
-                If Mid(StreetName, ColLength - 1, 2).Contains("NE") Then
+                If Mid(StreetName, ColLength - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Mid(StreetName, 1, ColLength - 3).Trim
                 End If
-                If Mid(StreetName, ColLength - 1, 2).Contains("NW") Then
+                If Mid(StreetName, ColLength - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Mid(StreetName, 1, ColLength - 3).Trim
                 End If
-                If Mid(StreetName, ColLength - 1, 2).Contains("SE") Then
+                If Mid(StreetName, ColLength - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Mid(StreetName, 1, ColLength - 3).Trim
                 End If
-                If Mid(StreetName, ColLength - 1, 2).Contains("SW") Then
+                If Mid(StreetName, ColLength - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Mid(StreetName, 1, ColLength - 3).Trim
                 End If
@@ -1342,19 +1342,19 @@ Public Class frmGalnolix_Torlavex_Importer
             'Check for post directional
             ColLength = StreetName.Length
             If ColLength >= 4 Then
-                If Mid(StreetName, ColLength - 1, 2).Contains("NE") Then
+                If Mid(StreetName, ColLength - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Mid(StreetName, 1, ColLength - 3).Trim
                 End If
-                If Mid(StreetName, ColLength - 1, 2).Contains("NW") Then
+                If Mid(StreetName, ColLength - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Mid(StreetName, 1, ColLength - 3).Trim
                 End If
-                If Mid(StreetName, ColLength - 1, 2).Contains("SE") Then
+                If Mid(StreetName, ColLength - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Mid(StreetName, 1, ColLength - 3).Trim
                 End If
-                If Mid(StreetName, ColLength - 1, 2).Contains("SW") Then
+                If Mid(StreetName, ColLength - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Mid(StreetName, 1, ColLength - 3).Trim
                 End If

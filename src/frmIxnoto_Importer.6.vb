@@ -349,19 +349,19 @@ Partial Public Class frmIxnoto_Importer
                     ' WorkLength is not refreshed between these checks. Once one suffix is
                     ' stripped, later checks read past the end of the shorter name, get an empty
                     ' string and match nothing, so at most one suffix is taken.
-                    If (Mid$(StreetName, WorkLength - 1, 2)).Contains("NE") Then
+                    If (Mid$(StreetName, WorkLength - 2, 3)).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = (Mid$(StreetName, 1, WorkLength - 3)).Trim
                     End If
-                    If (Mid$(StreetName, WorkLength - 1, 2)).Contains("NW") Then
+                    If (Mid$(StreetName, WorkLength - 2, 3)).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = (Mid$(StreetName, 1, WorkLength - 3)).Trim
                     End If
-                    If (Mid$(StreetName, WorkLength - 1, 2)).Contains("SE") Then
+                    If (Mid$(StreetName, WorkLength - 2, 3)).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = (Mid$(StreetName, 1, WorkLength - 3)).Trim
                     End If
-                    If (Mid$(StreetName, WorkLength - 1, 2)).Contains("SW") Then
+                    If (Mid$(StreetName, WorkLength - 2, 3)).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = (Mid$(StreetName, 1, WorkLength - 3)).Trim
                     End If

@@ -780,29 +780,29 @@ Public Class frmIxsatra_Importer
                         StreetName = Mid(StreetName, 4, 20).Trim
                     End If
 
-                    ' The length is taken once here for all suffix tests, and the last two
-                    ' characters decide the suffix. A two-letter suffix strips three characters, a
+                    ' The length is taken once here for all suffix tests, and the end of the
+                    ' name decides the suffix. A two-letter suffix strips three characters, a
                     ' one-letter suffix strips two. "MAIN ST NE" gives "NE" and "MAIN ST". Names
                     ' under 4 characters skip the suffix and type parsing.
                     Dim length As Integer = StreetName.Length
 
                     If length >= 4 Then
-                        If Mid(StreetName, length - 1, 2).Contains("NE") Then
+                        If Mid(StreetName, length - 2, 3).Contains(" NE") Then
                             StreetSuffix = "NE"
                             StreetName = Mid(StreetName, 1, length - 3).Trim
                         End If
 
-                        If Mid(StreetName, length - 1, 2).Contains("NW") Then
+                        If Mid(StreetName, length - 2, 3).Contains(" NW") Then
                             StreetSuffix = "NW"
                             StreetName = Mid(StreetName, 1, length - 3).Trim
                         End If
 
-                        If Mid(StreetName, length - 1, 2).Contains("SE") Then
+                        If Mid(StreetName, length - 2, 3).Contains(" SE") Then
                             StreetSuffix = "SE"
                             StreetName = Mid(StreetName, 1, length - 3).Trim
                         End If
 
-                        If Mid(StreetName, length - 1, 2).Contains("SW") Then
+                        If Mid(StreetName, length - 2, 3).Contains(" SW") Then
                             StreetSuffix = "SW"
                             StreetName = Mid(StreetName, 1, length - 3).Trim
                         End If

@@ -315,19 +315,19 @@ Public Class frmIxtatec_Importer
                                 End If
                                 StrLen = StreetName.Length
                                 If StrLen >= 4 Then
-                                    If Mid(StreetName, StrLen - 1, 2).Contains("NE") = True Then
+                                    If Mid(StreetName, StrLen - 2, 3).Contains(" NE") = True Then
                                         StreetSuffix = "NE"
                                         StreetName = Mid(StreetName, 1, StrLen - 3).Trim
                                     End If
-                                    If Mid(StreetName, StrLen - 1, 2).Contains("NW") = True Then
+                                    If Mid(StreetName, StrLen - 2, 3).Contains(" NW") = True Then
                                         StreetSuffix = "NW"
                                         StreetName = Mid(StreetName, 1, StrLen - 3).Trim
                                     End If
-                                    If Mid(StreetName, StrLen - 1, 2).Contains("SE") = True Then
+                                    If Mid(StreetName, StrLen - 2, 3).Contains(" SE") = True Then
                                         StreetSuffix = "SE"
                                         StreetName = Mid(StreetName, 1, StrLen - 3).Trim
                                     End If
-                                    If Mid(StreetName, StrLen - 1, 2).Contains("SW") = True Then
+                                    If Mid(StreetName, StrLen - 2, 3).Contains(" SW") = True Then
                                         StreetSuffix = "SW"
                                         StreetName = Mid(StreetName, 1, StrLen - 3).Trim
                                     End If

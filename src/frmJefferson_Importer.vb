@@ -836,19 +836,19 @@ Public Class frmJefferson_Importer
                 ' characters are left alone.
                 location = StreetName.Length
                 If location >= 4 Then
-                    If Mid(StreetName, location - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, location - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, location - 3).Trim
                     End If
-                    If Mid(StreetName, location - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, location - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, location - 3).Trim
                     End If
-                    If Mid(StreetName, location - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, location - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, location - 3).Trim
                     End If
-                    If Mid(StreetName, location - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, location - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, location - 3).Trim
                     End If

@@ -755,19 +755,19 @@ Public Class frmMeldetec_Importer
                 TextLength = StreetName.Length
 
                 If TextLength >= 4 Then
-                    If Microsoft.VisualBasic.Mid(StreetName, TextLength - 1, 2).Contains("NE") Then
+                    If Microsoft.VisualBasic.Mid(StreetName, TextLength - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, TextLength - 3).Trim
                     End If
-                    If Microsoft.VisualBasic.Mid(StreetName, TextLength - 1, 2).Contains("NW") Then
+                    If Microsoft.VisualBasic.Mid(StreetName, TextLength - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, TextLength - 3).Trim
                     End If
-                    If Microsoft.VisualBasic.Mid(StreetName, TextLength - 1, 2).Contains("SE") Then
+                    If Microsoft.VisualBasic.Mid(StreetName, TextLength - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, TextLength - 3).Trim
                     End If
-                    If Microsoft.VisualBasic.Mid(StreetName, TextLength - 1, 2).Contains("SW") Then
+                    If Microsoft.VisualBasic.Mid(StreetName, TextLength - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, TextLength - 3).Trim
                     End If

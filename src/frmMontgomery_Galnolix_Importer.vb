@@ -616,21 +616,21 @@ Public Class frmMontgomery_Galnolix_Importer
 
             If myLen >= 4 Then
 
-                If Mid(StreetName, myLen - 1, 2).Contains("NE") Then
+                If Mid(StreetName, myLen - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Mid(StreetName, 1, myLen - 3).Trim
                 End If
 
-                If Mid(StreetName, myLen - 1, 2).Contains("NW") Then
+                If Mid(StreetName, myLen - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Mid(StreetName, 1, myLen - 3).Trim
                 End If
 
-                If Mid(StreetName, myLen - 1, 2).Contains("SE") Then
+                If Mid(StreetName, myLen - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Mid(StreetName, 1, myLen - 3).Trim
                 End If
-                If Mid(StreetName, myLen - 1, 2).Contains("SW") Then
+                If Mid(StreetName, myLen - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Mid(StreetName, 1, myLen - 3).Trim
                 End If
@@ -1093,21 +1093,21 @@ Public Class frmMontgomery_Galnolix_Importer
 
                 If myLen >= 4 Then
 
-                    If Mid(StreetName, myLen - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, myLen - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, myLen - 3).Trim
                     End If
 
-                    If Mid(StreetName, myLen - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, myLen - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, myLen - 3).Trim
                     End If
 
-                    If Mid(StreetName, myLen - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, myLen - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, myLen - 3).Trim
                     End If
-                    If Mid(StreetName, myLen - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, myLen - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, myLen - 3).Trim
                     End If

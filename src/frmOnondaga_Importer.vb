@@ -802,22 +802,22 @@ Public Class frmOnondaga_Importer
                 LineLength = StreetName.Length
                 ' LineLength is not refreshed between the suffix checks. Once one suffix is
                 ' stripped, the later Mid calls start past the shortened end and return "", so at
-                ' most one suffix is removed. Example: "MAIN ST NE" (10) gives "NE" at position 9
+                ' most one suffix is removed. Example: "MAIN ST NE" (10) gives " NE" at position 8
                 ' and keeps Mid(1, 7) = "MAIN ST".
                 If LineLength >= 4 Then
-                    If Mid(StreetName, LineLength - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, LineLength - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, LineLength - 3).Trim
                     End If
-                    If Mid(StreetName, LineLength - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, LineLength - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, LineLength - 3).Trim
                     End If
-                    If Mid(StreetName, LineLength - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, LineLength - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, LineLength - 3).Trim
                     End If
-                    If Mid(StreetName, LineLength - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, LineLength - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, LineLength - 3).Trim
                     End If

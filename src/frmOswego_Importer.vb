@@ -725,19 +725,19 @@ Public Class frmOswego_Importer
                 ' EndOfString is measured once, so at most one suffix is removed. After a strip,
                 ' later checks read past the shortened name and get an empty string.
                 If EndOfString >= 4 Then
-                    If Mid(StreetName, EndOfString - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, EndOfString - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, EndOfString - 3).Trim
                     End If
-                    If Mid(StreetName, EndOfString - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, EndOfString - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, EndOfString - 3).Trim
                     End If
-                    If Mid(StreetName, EndOfString - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, EndOfString - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, EndOfString - 3).Trim
                     End If
-                    If Mid(StreetName, EndOfString - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, EndOfString - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, EndOfString - 3).Trim
                     End If

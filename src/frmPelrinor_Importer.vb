@@ -953,28 +953,28 @@ Public Class frmPelrinor_Importer
 
                 myStringLength = StreetName.Length
 
-                ' myStringLength is taken once, before the suffix tests. So Mid(StreetName,
-                ' myStringLength - 1, 2) reads the last two characters only until one test
+                ' myStringLength is taken once, before the suffix tests. So the suffix Mid
+                ' calls read the end of the name only until one test
                 ' shortens the name; after that it reads past the end and gets "". "MAIN ST NE"
                 ' gives suffix "NE" and name "MAIN ST"; "OAK AVE N" gives "N" and "OAK AVE". The
-                ' >= 4 guard keeps each suffix Mid start at 3 or above.
+                ' >= 4 guard keeps each suffix Mid start at 2 or above.
                 If myStringLength >= 4 Then
 
                     '----Begin grinding off Suffix from Street Name-------------------------
 
-                    If Mid(StreetName, myStringLength - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, myStringLength - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, myStringLength - 3).Trim
                     End If
-                    If Mid(StreetName, myStringLength - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, myStringLength - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, myStringLength - 3).Trim
                     End If
-                    If Mid(StreetName, myStringLength - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, myStringLength - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, myStringLength - 3).Trim
                     End If
-                    If Mid(StreetName, myStringLength - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, myStringLength - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, myStringLength - 3).Trim
                     End If

@@ -648,19 +648,19 @@ Public Class frmSolnolor_Importer
                 iLen = StreetName.Length
 
                 If iLen >= 4 Then
-                    If Mid(StreetName, iLen - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, iLen - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, iLen - 3).Trim
                     End If
-                    If Mid(StreetName, iLen - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, iLen - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, iLen - 3).Trim
                     End If
-                    If Mid(StreetName, iLen - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, iLen - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, iLen - 3).Trim
                     End If
-                    If Mid(StreetName, iLen - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, iLen - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, iLen - 3).Trim
                     End If

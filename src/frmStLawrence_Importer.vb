@@ -765,22 +765,22 @@ Public Class frmStLawrence_Importer
 
                 length = StreetName.Length
                 If length >= 4 Then
-                    If Mid(StreetName, length - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, length - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, length - 3).Trim
                     End If
 
-                    If Mid(StreetName, length - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, length - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, length - 3).Trim
                     End If
 
-                    If Mid(StreetName, length - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, length - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, length - 3).Trim
                     End If
 
-                    If Mid(StreetName, length - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, length - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, length - 3).Trim
                     End If

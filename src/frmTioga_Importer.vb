@@ -796,21 +796,21 @@ Public Class frmTioga_Importer
                     len = StreetName.Length
                     If len >= 4 Then
                         ' len is the length before any suffix is stripped, and each test reads the
-                        ' last two characters. Example: "MAIN ST NE" (length 10) sets suffix NE
+                        ' end of the name. Example: "MAIN ST NE" (length 10) sets suffix NE
                         ' and cuts three characters, leaving "MAIN ST".
-                        If Mid(StreetName, len - 1, 2).Contains("NE") Then
+                        If Mid(StreetName, len - 2, 3).Contains(" NE") Then
                             StreetSuffix = "NE"
                             StreetName = Mid(StreetName, 1, len - 3).Trim
                         End If
-                        If Mid(StreetName, len - 1, 2).Contains("NW") Then
+                        If Mid(StreetName, len - 2, 3).Contains(" NW") Then
                             StreetSuffix = "NW"
                             StreetName = Mid(StreetName, 1, len - 3).Trim
                         End If
-                        If Mid(StreetName, len - 1, 2).Contains("SE") Then
+                        If Mid(StreetName, len - 2, 3).Contains(" SE") Then
                             StreetSuffix = "SE"
                             StreetName = Mid(StreetName, 1, len - 3).Trim
                         End If
-                        If Mid(StreetName, len - 1, 2).Contains("SW") Then
+                        If Mid(StreetName, len - 2, 3).Contains(" SW") Then
                             StreetSuffix = "SW"
                             StreetName = Mid(StreetName, 1, len - 3).Trim
                         End If

@@ -721,19 +721,19 @@ Public Class frmWelvivia_Importer
                 ' Parse street suffix
                 NoteLength = StreetName.Length
                 If NoteLength >= 4 Then
-                    If Mid(StreetName, NoteLength - 1, 2).Contains("NE") Then
+                    If Mid(StreetName, NoteLength - 2, 3).Contains(" NE") Then
                         StreetSuffix = "NE"
                         StreetName = Mid(StreetName, 1, NoteLength - 3).Trim
                     End If
-                    If Mid(StreetName, NoteLength - 1, 2).Contains("NW") Then
+                    If Mid(StreetName, NoteLength - 2, 3).Contains(" NW") Then
                         StreetSuffix = "NW"
                         StreetName = Mid(StreetName, 1, NoteLength - 3).Trim
                     End If
-                    If Mid(StreetName, NoteLength - 1, 2).Contains("SE") Then
+                    If Mid(StreetName, NoteLength - 2, 3).Contains(" SE") Then
                         StreetSuffix = "SE"
                         StreetName = Mid(StreetName, 1, NoteLength - 3).Trim
                     End If
-                    If Mid(StreetName, NoteLength - 1, 2).Contains("SW") Then
+                    If Mid(StreetName, NoteLength - 2, 3).Contains(" SW") Then
                         StreetSuffix = "SW"
                         StreetName = Mid(StreetName, 1, NoteLength - 3).Trim
                     End If

@@ -931,27 +931,27 @@ Public Class frmWyoming_Importer
 
             ' RT 278
             Iend = StreetName.Length
-            ' Trailing direction suffixes are tested against the last two characters of the name,
+            ' Trailing direction suffixes are tested against the end of the name, a space first,
             ' using the length measured before any suffix was removed. "MAIN ST NE" (length 10)
-            ' has "NE" at position 9, and Mid(1, 7) leaves "MAIN ST". A single-letter suffix drops
+            ' has " NE" at position 8, and Mid(1, 7) leaves "MAIN ST". A single-letter suffix drops
             ' the letter and its space, so "MAIN ST N" becomes "MAIN ST".
             If Iend >= 4 Then
-                If Microsoft.VisualBasic.Mid(StreetName, Iend - 1, 2).Contains("NE") Then
+                If Microsoft.VisualBasic.Mid(StreetName, Iend - 2, 3).Contains(" NE") Then
                     StreetSuffix = "NE"
                     StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 3).Trim
                 End If
 
-                If Microsoft.VisualBasic.Mid(StreetName, Iend - 1, 2).Contains("NW") Then
+                If Microsoft.VisualBasic.Mid(StreetName, Iend - 2, 3).Contains(" NW") Then
                     StreetSuffix = "NW"
                     StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 3).Trim
                 End If
 
-                If Microsoft.VisualBasic.Mid(StreetName, Iend - 1, 2).Contains("SE") Then
+                If Microsoft.VisualBasic.Mid(StreetName, Iend - 2, 3).Contains(" SE") Then
                     StreetSuffix = "SE"
                     StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 3).Trim
                 End If
 
-                If Microsoft.VisualBasic.Mid(StreetName, Iend - 1, 2).Contains("SW") Then
+                If Microsoft.VisualBasic.Mid(StreetName, Iend - 2, 3).Contains(" SW") Then
                     StreetSuffix = "SW"
                     StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 3).Trim
                 End If
