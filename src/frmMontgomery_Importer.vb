@@ -568,9 +568,9 @@ Public Class frmMontgomery_Importer
 
                         End If
                     Next
-                    EnrouteDate = DispatchDate
-                    OnsceneDate = DispatchDate
-                    CloseDate = DispatchDate
+                    If EnrouteTime = "" Then EnrouteDate = DispatchDate
+                    If OnsceneTime = "" Then OnsceneDate = DispatchDate
+                    If CloseTime = "" Then CloseDate = DispatchDate
                 Catch
                 End Try
 

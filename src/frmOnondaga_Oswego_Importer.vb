@@ -665,9 +665,9 @@ Public Class frmOnondaga_Oswego_Importer
                             DispatchDate = DispatchDate.ToShortDateString
                         End If
                     Next
-                    EnrouteDate = DispatchDate
-                    OnsceneDate = DispatchDate
-                    CloseDate = DispatchDate
+                    If EnrouteTime = "" Then EnrouteDate = DispatchDate
+                    If OnsceneTime = "" Then OnsceneDate = DispatchDate
+                    If CloseTime = "" Then CloseDate = DispatchDate
                 Catch Exdt As Exception
                 End Try
                 Try 'get company enroute time
