@@ -770,6 +770,7 @@ Public Class frmCalnoLio_Importer
     End Sub
     Private Sub CheckForDuplicates()
         Try
+            DuplicateIncident = False
             If LocalIncidentNumber.Length < 2 Then
                 Exit Sub
             End If

@@ -795,8 +795,9 @@ Public Class frmErie_Importer
 
     Private Sub CheckForDuplicates()
         Try
-            ' The flag is only set here, so when the local number is shorter than 2 characters it
-            ' keeps the value from the previous message.
+            ' The flag is cleared first, so when the local number is shorter than 2 characters
+            ' it stays False instead of keeping the value from the previous message.
+            DuplicateIncident = False
             If LocalIncidentNumber.Length >= 2 Then
                 Dim CheckForDuplicates As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 CheckForDuplicates.Open()

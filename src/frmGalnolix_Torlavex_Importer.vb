@@ -1497,6 +1497,7 @@ Public Class frmGalnolix_Torlavex_Importer
     Private Sub CheckForDuplicates()
         ' Fnd out if the Incident already exists
         Try
+            DuplicateIncident = False
 
             If LocalIncidentNumber.Length >= 2 Then
                 Dim SQLcd As MySqlCommand

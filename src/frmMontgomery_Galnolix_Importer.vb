@@ -1528,6 +1528,7 @@ Public Class frmMontgomery_Galnolix_Importer
     Private Sub CheckForDuplicates()
 
         Try
+            DuplicateIncident = False
             Dim CheckIncidentsDataConnection As MySqlConnection
             Dim CheckIncidentsCmd As MySqlCommand
             Dim CheckIncidentsReader As MySqlDataReader

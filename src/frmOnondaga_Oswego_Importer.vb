@@ -1260,6 +1260,7 @@ Public Class frmOnondaga_Oswego_Importer
 
     Private Sub CheckForDuplicates()
         Try
+            DuplicateIncident = False
             If LocalIncidentNumber.Length >= 2 Then
                 Dim DatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 DatabaseConnection.Open()
