@@ -66,6 +66,14 @@ Public Class NfirsImporterTests
         Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
     End Sub
 
+    'A call that runs past midnight keeps the dates of its unit rows.
+    <Fact>
+    Public Sub DalnovioPastMidnight()
+        Dim c = importer.Run(Of Data_Demon.frmDalnovio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_dalnovio.txt").Replace("06/08/24 09:15", "06/08/24 23:58").
+            Replace("06/08/24 09:17:00", "06/09/24 00:02:00").Replace("06/08/24 09:22:00", "06/09/24 00:08:00").Replace("06/08/24 10:05:00", "06/09/24 01:00:00")))
+        Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 23:58|2024-06-09 00:02|2024-06-09 00:08|2024-06-09 01:00", Incident(c))
+    End Sub
+
     'The summary PDF is picked in the importer's file dialog.
     <Fact>
     Public Sub IxtatecPdf()
@@ -87,6 +95,19 @@ Public Class NfirsImporterTests
                                                                          ImporterTests.Mail(ImporterTests.Text("nfirs_ixsatra.txt"), subject:="Incident Close", from:="ixsatra@county.example"))
         Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05;" &
                      "24-005678|BRUSH FIRE|17||PINE|AVE||2024-06-08 11:40|2024-06-08 11:42|2024-06-08 11:47|2024-06-08 12:30", Incident(c))
+        Assert.Equal(0, box.Count)
+    End Sub
+
+    'An Ixsatra close sent twice goes in once, and the Caldavel clear report after it still goes in.
+    <Fact>
+    Public Sub CaldavelClearReportAfterARepeatedIxsatraClose()
+        Dim close = ImporterTests.Text("nfirs_ixsatra.txt")
+        Dim c = importer.Run(Of Data_Demon.frmCaldavel_Ixsatra_Importer)("E1", ", PopEmailFilter_2 = 'ixsatra@county.example', PopSubjectFilter_2 = 'Close'",
+                                                                         ImporterTests.Mail(close, subject:="Incident Close", from:="ixsatra@county.example"),
+                                                                         ImporterTests.Mail(close, subject:="Incident Close", from:="ixsatra@county.example"),
+                                                                         ImporterTests.Mail(ImporterTests.Text("nfirs_caldavel_ixsatra.txt")))
+        Assert.Equal("24-005678|BRUSH FIRE|17||PINE|AVE||2024-06-08 11:40|2024-06-08 11:42|2024-06-08 11:47|2024-06-08 12:30;" &
+                     "24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
         Assert.Equal(0, box.Count)
     End Sub
 
