@@ -451,7 +451,7 @@ Public Class frmEditCalendar
                 Me.Close()
             Else
                 Me.Cursor = Cursors.Default
-                Me.AttendanceBindingSource.CancelEdit()
+                If AddNewEvent = False Then Me.AttendanceBindingSource.CancelEdit()
                 MessageBox.Show("Description can't be blank", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         Catch ex As Exception
