@@ -133,7 +133,7 @@ Partial Public Class frmCalendar
 
                 Day1ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -184,6 +184,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
@@ -206,7 +207,7 @@ Partial Public Class frmCalendar
 
                 Day2ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -257,6 +258,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
@@ -279,7 +281,7 @@ Partial Public Class frmCalendar
 
                 Day3ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -330,6 +332,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
@@ -352,7 +355,7 @@ Partial Public Class frmCalendar
 
                 Day4ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -403,6 +406,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
@@ -425,7 +429,7 @@ Partial Public Class frmCalendar
 
                 Day5ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -476,6 +480,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
@@ -498,7 +503,7 @@ Partial Public Class frmCalendar
 
                 Day6ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -549,6 +554,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
@@ -571,7 +577,7 @@ Partial Public Class frmCalendar
 
                 Day7ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -622,6 +628,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
@@ -644,7 +651,7 @@ Partial Public Class frmCalendar
 
                 Day8ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -695,6 +702,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
@@ -717,7 +725,7 @@ Partial Public Class frmCalendar
 
                 Day9ListBox.Items.Clear()
 
-                Dim MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
 
 
@@ -768,6 +776,7 @@ Partial Public Class frmCalendar
                 MysqlConn.Close()
                 sqlCmd.Dispose()
                 MysqlConn.Dispose()
+                End Using
 
             End If
 
