@@ -132,7 +132,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day21ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -172,6 +172,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
@@ -197,7 +198,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day22ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -233,6 +234,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
@@ -258,7 +260,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day23ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -294,6 +296,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
@@ -319,7 +322,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day24ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -355,6 +358,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
@@ -380,7 +384,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day25ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -416,6 +420,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
@@ -441,7 +446,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day26ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -477,6 +482,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
@@ -502,7 +508,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day27ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -538,6 +544,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
@@ -563,7 +570,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day28ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -599,6 +606,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
@@ -625,7 +633,7 @@ Partial Public Class frmCalendar
             If (DateListString.Contains(TempDate)) Then
 
                 Day29ListBox.Items.Clear()
-                Dim MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySqlDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySqlDatabaseConnection.Open()
 
                 Dim sql As String = "SELECT EventID, EventDate, StartTime, Description FROM Attendance WHERE EventDate = @EventDate " & " AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true ORDER BY StartTime"
@@ -663,6 +671,7 @@ Partial Public Class frmCalendar
                 MySqlDatabaseConnection.Close()
                 MySqlCommandSearch.Dispose()
                 MySqlDatabaseConnection.Dispose()
+                End Using
 
             Else
                 Exit Sub
