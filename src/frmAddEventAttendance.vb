@@ -113,7 +113,7 @@ Public Class frmAddEventAttendance
             Dim MemberSql As String = String.Empty
 
 
-            Dim MemberConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MemberConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             MemberConnection.Open()
             ' Attendees are always ordered by name, whatever the order checkbox says.
             MemberSql = "SELECT  AttendanceLink.MemberInformation_MemberID, MemberInformation.LastName, MemberInformation.FirstName, 
@@ -156,6 +156,7 @@ Public Class frmAddEventAttendance
             MemberConnection.Close()
             cmd.Dispose()
             MemberConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Event Attendance", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
