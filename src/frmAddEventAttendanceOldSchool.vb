@@ -112,6 +112,7 @@ Public Class frmAddEventAttendanceOldSchool
     ''' Resolves the typed ID number to MemberID for this customer into GlobalMemberID.
     ''' </summary>
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
 
             Dim CheckDataBaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)

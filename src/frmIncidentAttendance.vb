@@ -320,6 +320,7 @@ Public Class frmIncidentAttendance
     End Sub
 
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
             Dim Connection As New MySqlConnection(MysqlDatabaseConnectionString)
             Dim Command As MySqlCommand
@@ -332,7 +333,7 @@ Public Class frmIncidentAttendance
             If NewReader.HasRows Then
                 While NewReader.Read
                     ' If several rows match, the last one read wins. If none match, GlobalMemberID
-                    ' keeps the value it held before.
+                    ' is left empty.
                     GlobalMemberID = NewReader.Item("MemberID").ToString
                 End While
             End If
