@@ -447,6 +447,120 @@ Public Class CalendarTests
         End Using
     End Sub
 
+    'The calendar moved on to the month of the day, and the editor opened by a double-click on that empty day.
+    Private Shared Sub OnEmptyDay(cal As frmCalendar, day As Date, edit As Action(Of frmEditCalendar))
+        For i = 1 To (day.Year - Today.Year) * 12 + day.Month - Today.Month
+            ClickOn(cal.NextMonthButton)
+            Pump(300)
+        Next
+        Using shown As New WhenShown("frmEditCalendar", Sub(f) edit(CType(f, frmEditCalendar)))
+            Dim list = DayList(cal, day)
+            list.ClearSelected()
+            Invoke(list, "OnDoubleClick", EventArgs.Empty)
+            Assert.True(shown.Done)
+            Assert.Null(shown.Failure)
+        End Using
+    End Sub
+
+    'A new event on the day, written again in the next three months through the recurrence part.
+    Private Shared Function Recurring(customer As Integer, day As Date, sameDayNumber As Boolean) As String
+        Using watcher As New DialogWatcher()
+            Dim cal = OpenCalendar()
+            OnEmptyDay(cal, day, Sub(edit)
+                                     MembersTests.Type(edit.DescriptionComboBox, "Hose drill")
+                                     StationUi.Click(edit.RecurringPic)
+                                     If sameDayNumber Then StationUi.Click(edit.RadioButton2)
+                                     MembersTests.Type(edit.OccurancesNumericUpDown, 3)
+                                     StationUi.Click(edit.okButton)
+                                     If Not edit.IsDisposed AndAlso edit.Visible Then edit.Close()
+                                 End Sub)
+            cal.Close()
+            Assert.Empty(watcher.Seen)
+        End Using
+        Return CStr(Db.Scalar("SELECT GROUP_CONCAT(DATE_FORMAT(EventDate, '%Y-%m-%d') ORDER BY EventDate) FROM Attendance WHERE Customers_CustomerID = @p0 AND Description = 'Hose drill'", customer))
+    End Function
+
+    'Same day number from the 31st of a month before a shorter one: the shorter months take their last day.
+    <Fact>
+    Public Sub SameDayRecurrenceFromThe31stStaysInEachMonth()
+        Dim customer = NewDepartment()
+        Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1)
+        While Date.DaysInMonth(day.Year, day.Month) < 31 OrElse Date.DaysInMonth(day.AddMonths(1).Year, day.AddMonths(1).Month) = 31
+            day = day.AddMonths(1)
+        End While
+        day = day.AddDays(30)
+        Dim expected = Enumerable.Range(0, 4).Select(Function(i) New Date(day.AddMonths(i).Year, day.AddMonths(i).Month, Math.Min(31, Date.DaysInMonth(day.AddMonths(i).Year, day.AddMonths(i).Month))).ToString("yyyy-MM-dd"))
+        Assert.Equal(String.Join(",", expected), Recurring(customer, day, True))
+    End Sub
+
+    'Same weekday of week five (days 29 to 31) into a month where that weekday comes four times: its last one.
+    <Fact>
+    Public Sub FifthWeekdayRecurrenceStaysInItsMonth()
+        Dim customer = NewDepartment()
+        Dim lastOf = Function(month As Date, weekday As DayOfWeek)
+                         Dim d = New Date(month.Year, month.Month, Date.DaysInMonth(month.Year, month.Month))
+                         While d.DayOfWeek <> weekday
+                             d = d.AddDays(-1)
+                         End While
+                         Return d
+                     End Function
+        Dim day = New Date(Today.Year, Today.Month, 29).AddMonths(1)
+        While lastOf(day.AddMonths(1), day.DayOfWeek).Day > 28
+            day = day.AddMonths(1)
+        End While
+        Dim expected = Enumerable.Range(0, 4).Select(Function(i) lastOf(day.AddMonths(i), day.DayOfWeek).ToString("yyyy-MM-dd"))
+        Assert.Equal(String.Join(",", expected), Recurring(customer, day, False))
+    End Sub
+
+    'A new event saved with a description too short, told so, then saved with a longer one.
+    <Fact>
+    Public Sub NewEventIsSavedAfterATooShortDescription()
+        Dim customer = NewDepartment()
+        Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(9)
+        Using watcher As New DialogWatcher()
+            Dim cal = OpenCalendar()
+            OnEmptyDay(cal, day, Sub(edit)
+                                     MembersTests.Type(edit.DescriptionComboBox, "Pu")
+                                     StationUi.Click(edit.PicSave)
+                                     MembersTests.Type(edit.DescriptionComboBox, "Pump drill")
+                                     StationUi.Click(edit.PicSave)
+                                     If Not edit.IsDisposed AndAlso edit.Visible Then edit.Close()
+                                 End Sub)
+            Assert.Equal({"Warning: Description can't be blank"}, watcher.Seen.ToArray())
+            Assert.Equal(day.ToString("yyyy-MM-dd") & " Pump drill", CStr(Db.Scalar("SELECT IFNULL(GROUP_CONCAT(CONCAT_WS(' ', DATE_FORMAT(EventDate, '%Y-%m-%d'), Description)), '') FROM Attendance WHERE Customers_CustomerID = @p0", customer)))
+            Assert.Contains("Pump drill", DayList(cal, day).Items(0).ToString)
+            cal.Close()
+        End Using
+    End Sub
+
+    'An attendee taken off, then a member whose ID number holds a space (so no ID is found for it) double-clicked:
+    'the attendee taken off is not recorded again in that member's place.
+    <Fact>
+    Public Sub AMemberWithoutAFoundIdRecordsNoOtherMember()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, 'E 12', 'BAKER', 'BOB', 'ACTIVE')", customer)
+        Dim eventId = NewEvent(customer, Today, "Hose drill")
+        Db.Exec("INSERT INTO AttendanceLink (Attendance_EventID, Customers_CustomerID, MemberInformation_MemberID, IDNumber) SELECT @p0, @p1, MemberID, IDNumber FROM MemberInformation WHERE Customers_CustomerID = @p1 AND IDNumber = '7'", eventId, customer)
+        Using watcher As New DialogWatcher()
+            Dim f = OpenAttendance(customer)
+            Using shown As New WhenShown("frmAddEventAttendance",
+                    Sub(d)
+                        Dim add = CType(d, frmAddEventAttendance)
+                        add.EventAttendanceListBox.SelectedIndex = add.EventAttendanceListBox.FindString("7  ADAMS")
+                        Invoke(add.EventAttendanceListBox, "OnDoubleClick", EventArgs.Empty)
+                        add.MemberListBox.SelectedIndex = add.MemberListBox.FindString("E 12  BAKER")
+                        Invoke(add.MemberListBox, "OnDoubleClick", EventArgs.Empty)
+                        StationUi.Click(add.PicSave)
+                    End Sub)
+                ClickOn(f.PicAddAttendance)
+                Assert.Null(shown.Failure)
+            End Using
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM AttendanceLink a JOIN MemberInformation m ON m.MemberID = a.MemberInformation_MemberID WHERE a.Attendance_EventID = @p0 AND m.LastName = 'ADAMS'", eventId)))
+            f.Close()
+            Pump(300)
+        End Using
+    End Sub
+
     'The description, training and station lists, each opened from event attendance, save what is added beside
     'the entry they hold and refill the attendance form's choices when they close.
     <Fact>
