@@ -55,6 +55,26 @@ Public Class ReportsMembersTests
         End Using
     End Sub
 
+    'A list longer than a page: the first click on the viewer's next-page button shows the second page.
+    <Fact>
+    Public Sub NextPageButtonTurnsThePageOnTheFirstClick()
+        Dim c = ReportsTests.Seed()
+        For i = 1 To 70
+            Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, MI, Status, Driver) VALUES (@p0, @p1, @p2, 'Al', '', 'ACTIVE', 1)", c, (200 + i).ToString(), "Young" & i.ToString("00"))
+        Next
+        Dim page As String = Nothing
+        Using watcher As New DialogWatcher()
+            ReportsTests.Shown("Current Drivers List",
+                Sub(f)
+                    Dim bar = ReportsTests.Viewer(f).Controls.OfType(Of Panel)().First()
+                    bar.Controls.OfType(Of Button)().First(Function(b) b.Text = ">").PerformClick()
+                    page = bar.Controls.OfType(Of Label)().First().Text
+                End Sub)
+            Assert.Equal("Page 2 of 2", page)
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
     'Member Hours and Attendance Percentages rebuild MemberPointsReport for the dates; Personal Vehicle Usage lists
     'the incident crews in a personal vehicle. Another year leaves only the members' blank rows, or nothing.
     <Fact>
