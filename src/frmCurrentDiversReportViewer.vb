@@ -31,7 +31,7 @@ Public Class frmCurrentDiversReportViewer
             ' Must come after Fill so the report renders the rows just loaded.
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try

@@ -26,7 +26,7 @@ Public Class frmCurrentFireCoordinatorsReportViewe
 
         Catch ex As Exception
 
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
 
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 

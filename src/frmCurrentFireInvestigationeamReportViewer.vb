@@ -21,7 +21,7 @@ Public Class frmCurrentFireInvestigationeamReportViewer
 
         Catch ex As Exception
 
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

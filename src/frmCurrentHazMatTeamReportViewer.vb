@@ -25,7 +25,7 @@ Public Class frmCurrentHazMatTeamReportViewer
 
         Catch ex As Exception
 
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
 
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 

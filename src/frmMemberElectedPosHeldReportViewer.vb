@@ -44,7 +44,7 @@ Public Class frmMemberElectedPosHeldReportViewer
                 lblSelect.Visible = False
             End If
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -28,7 +28,7 @@ Public Class frmWorkmansCompReportViewer
             ReportViewer1.RefreshReport()
 
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
