@@ -3,9 +3,9 @@ Imports Microsoft.Reporting.WinForms
 Public Class frmCancerBillReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' Starts True, so the first page navigation after the form opens is also cancelled.
+    ''' Starts False, so a page navigation before any wheel event goes through.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     'load form
     Private Sub frmCancerBillReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -5,9 +5,9 @@ Public Class frmCompleteMemberInventoryReportViewer
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' Starts True, so the first page change is cancelled too.
+    ''' Starts False, so a page change before any wheel event goes through.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmCompleteMemberInventoryReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim p1 As New ReportParameter("StationParameter", frmMainMenu.lblCurrentStation.Text)

@@ -3,7 +3,7 @@ Public Class frmCompletedEquipmentChecklistReportViewer
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Private GlobalMemberID As String = String.Empty
     Private IDNumber As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmCompletedEquipmentChecklistReportViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

@@ -37,7 +37,7 @@ Public Class frmCurrentFirePoliceReportViewer
         End Try
     End Sub
 
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     ''' <summary>
     ''' Each wheel turn arms the flag, so the next page navigation is cancelled and scrolling does

@@ -4,7 +4,7 @@ Public Class frmCurrentTechnicalRescueTeamReportViewer
     ''' CInt.
     ''' </summary>
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
     Private Sub frmCurrentTechnicalRescueTeamReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
@@ -33,8 +33,7 @@ Public Class frmCurrentTechnicalRescueTeamReportViewer
 
     Private Sub ReportViewer_PageNavigation(sender As Object, e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation 'the only reason this is here is to prevent the view from shifting a little if the usercontrols intercepts the mouse scroll
         Try
-            ' Each wheel event arms one cancel, so only the next page change is dropped. The flag
-            ' starts True, so the first page change after opening is dropped too.
+            ' Each wheel event arms one cancel, so only the next page change is dropped.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

@@ -11,7 +11,7 @@ Public Class frmDetailedMemberAttendanceReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim GlobalMemberID As String = String.Empty
     Dim IDNumber As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmDetailedMemberAttendanceReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

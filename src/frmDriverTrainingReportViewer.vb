@@ -2,7 +2,7 @@ Imports Microsoft.Reporting.WinForms
 
 Public Class frmDriverTrainingReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub rptDriverTrainingReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim MemberFilterParameter As New ReportParameter("MemberFilterParameter", frmMembers.txtIDNumber.Text)

@@ -6,7 +6,7 @@ Public Class frmDriversLicenseReportViewer
     ''' value, which ends in the error box.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True ' Starts true to allow the first scroll
+    Dim MouseScroll As Boolean = False ' Starts false so the first page change goes through
 
     Private Sub frmDriversLicenseReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -33,8 +33,7 @@ Public Class frmDriversLicenseReportViewer
         MouseScroll = True
     End Sub
     ''' <summary>
-    ''' Cancels one page change after each wheel event on the form, including the first after
-    ''' opening.
+    ''' Cancels one page change after each wheel event on the form.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try

@@ -14,7 +14,7 @@ Public Class frmEquipmentInventoryReportViewer
     ''' This is only cleared inside PageNavigation, so while it is True the next page change is
     ''' cancelled whatever caused it.
     ''' </summary>
-    Dim MouseScroll As Boolean = True 'Flag to determine if report page change is from mouse scrolling
+    Dim MouseScroll As Boolean = False 'Flag to determine if report page change is from mouse scrolling
 
     Private Sub rptEquipmentInventoryReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

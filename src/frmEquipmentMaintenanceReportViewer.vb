@@ -14,7 +14,7 @@ Public Class frmEquipmentMaintenanceReportViewer
     ''' Set by a wheel event on the form and cleared only when a page turn is cancelled, so it stays
     ''' set until some page turn consumes it.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmEquipmentMaintenanceReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 

@@ -8,7 +8,7 @@ Public Class frmEventAttendanceReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim GlobalMemberID As String = String.Empty
     Dim IDNumber As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub rptEventAttendanceReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
@@ -182,8 +182,7 @@ Public Class frmEventAttendanceReportViewer
     Private Sub ReportViewer_PageNavigation(sender As Object, e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
 
-            ' The flag starts True, so the first page change after load is cancelled. After that,
-            ' only the first page change following each mouse wheel over the form is cancelled.
+            ' Only the first page change following each mouse wheel over the form is cancelled.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

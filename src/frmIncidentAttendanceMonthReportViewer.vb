@@ -2,7 +2,7 @@ Imports Microsoft.Reporting.WinForms
 Public Class frmIncidentAttendanceMonthReportViewer
     Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub rptIncidentAttendanceMonthReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -83,8 +83,7 @@ Public Class frmIncidentAttendanceMonthReportViewer
 
     Private Sub ReportViewer_PageNavigation(sender As Object, e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' A wheel event on the form cancels the next page change once; the flag starts True,
-            ' so the first page change after load is also cancelled.
+            ' A wheel event on the form cancels the next page change once.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

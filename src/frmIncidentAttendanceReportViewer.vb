@@ -10,7 +10,7 @@ Public Class frmIncidentAttendanceReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim GlobalMemberID As String = String.Empty
     Dim IDNumber As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmIncidentAttendanceReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

@@ -8,7 +8,7 @@ Public Class frmIncidentEnouteTimesReportViewer
 
     Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmIncidentEnouteTimesReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

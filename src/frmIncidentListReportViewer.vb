@@ -5,7 +5,7 @@ Public Class frmIncidentListReportViewer
     ''' Captured once when the form is created; every fill filters by it.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub IncidentListReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -78,8 +78,7 @@ Public Class frmIncidentListReportViewer
 
     Private Sub ReportViewer_PageNavigation(ByVal sender As Object, ByVal e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' The flag starts True, so the first page change is cancelled, then one after each
-            ' wheel event over the form.
+            ' One page change is cancelled after each wheel event over the form.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

@@ -4,7 +4,7 @@ Public Class frmIncidentNoResponseReportViewer
     ''' Read once, when the form is created.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmIncidentNoResponseReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -68,8 +68,7 @@ Public Class frmIncidentNoResponseReportViewer
     End Sub
     Private Sub ReportViewer_PageNavigation(ByVal sender As Object, ByVal e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' The flag starts True, so the first page navigation is cancelled even with no wheel
-            ' event. Each wheel event on the form arms one more cancel.
+            ' Each wheel event on the form arms one cancel.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

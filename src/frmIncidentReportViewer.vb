@@ -2,7 +2,7 @@ Imports Microsoft.Reporting.WinForms
 
 Public Class frmIncidentReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     ' Set by the NFIRS screen's Print: its incident and attendance, which print in place of the NERIS report.
     Friend NfirsIncident, NfirsAttendance As BindingSource
 
@@ -47,7 +47,7 @@ Public Class frmIncidentReportViewer
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
             ' A wheel event arms a one-shot cancel: the next page change is blocked and the flag
-            ' cleared. The flag starts True, so the first page change is also blocked.
+            ' cleared.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

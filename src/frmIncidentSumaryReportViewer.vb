@@ -6,7 +6,7 @@ Public Class frmIncidentSumaryReportViewer
     ''' instance.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub rptIncidentSumaryReportViewer_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
@@ -81,7 +81,6 @@ Public Class frmIncidentSumaryReportViewer
         MouseScroll = True
     End Sub
     ''' <summary>
-    ''' MouseScroll starts True, so the first page change after the form opens is also cancelled.
     ''' Each wheel event cancels only the next page change, because the flag is cleared here.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation

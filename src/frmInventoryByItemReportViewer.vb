@@ -4,7 +4,7 @@ Imports MySql.Data.MySqlClient
 Public Class frmInventoryByItemReportViewer
     Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmInventoryByItemReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -94,9 +94,8 @@ Public Class frmInventoryByItemReportViewer
 
     Private Sub ReportViewer_PageNavigation(ByVal sender As System.Object, ByVal e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' The flag starts True, so the first page navigation after the form opens is
-            ' cancelled. After that, only the first navigation following a wheel over the form is
-            ' cancelled, because the flag is cleared here.
+            ' Only the first navigation following a wheel over the form is cancelled, because the
+            ' flag is cleared here.
             If MouseScroll Then
                 MouseScroll = False
                 e.Cancel = True

@@ -7,9 +7,9 @@ Public Class frmMailingLabelsReportViewer
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' Starts True, so the first page navigation after the form opens is cancelled.
+    ''' Starts False, so a page navigation before any wheel event goes through.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
 
     Private Sub frmMailingLabelsReportViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -6,7 +6,7 @@ Public Class frmMemberElectedPosHeldReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim GlobalMemberID As String = String.Empty
     Dim IDNumber As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmMemberElectedPosHeldReportViewer_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Load_Members()
@@ -111,8 +111,7 @@ Public Class frmMemberElectedPosHeldReportViewer
         MouseScroll = True
     End Sub
     ''' <summary>
-    ''' The flag starts True, so the first page navigation is cancelled too. After that, only the
-    ''' navigation right after a wheel turn on the form is cancelled.
+    ''' Only the navigation right after a wheel turn on the form is cancelled.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(ByVal sender As Object, ByVal e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try

@@ -9,7 +9,7 @@ Public Class frmMemberHoursReportViewer
 
     Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmMemberHoursReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

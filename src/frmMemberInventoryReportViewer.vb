@@ -11,7 +11,7 @@ Public Class frmMemberInventoryReportViewer
     Dim GlobalMemberID As String = String.Empty
 
     Dim IDNumber As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmMemberInventoryReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -215,8 +215,7 @@ Public Class frmMemberInventoryReportViewer
 
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' MouseScroll starts True, so the first page navigation is cancelled. After that, each
-            ' wheel event on the form cancels only the next navigation.
+            ' Each wheel event on the form cancels only the next navigation.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

@@ -5,7 +5,7 @@ Public Class frmMemberJournalReportViewer
     ''' This value is read once, when the form is created.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmMemberJournalReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

@@ -11,7 +11,7 @@ Public Class frmMemberListReportViewer
     ''' Read once when the form is created, so both fills below load only this customer's members.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
     Friend CustomerId As String = 1
     ''' <summary>
     ''' Collapses the status list to one row so it looks like a drop-down until the arrow button
@@ -133,8 +133,7 @@ Public Class frmMemberListReportViewer
     End Sub
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' While the flag is set, the next page change is cancelled and the flag cleared. It
-            ' starts True, so the first page change is also cancelled.
+            ' While the flag is set, the next page change is cancelled and the flag cleared.
             If MouseScroll Then
                 MouseScroll = False
                 e.Cancel = True

@@ -9,7 +9,7 @@ Public Class frmMemberPointsReportViewer
 
     Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmMemberPointsReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

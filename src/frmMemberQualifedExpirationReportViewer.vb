@@ -4,7 +4,7 @@ Public Class frmMemberQualifedExpirationReportViewer
     ''' Read once, when the form is created.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
 
     Private Sub frmMemberQualifedExpirationReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -36,8 +36,7 @@ Public Class frmMemberQualifedExpirationReportViewer
 
     Private Sub ReportViewer_PageNavigation(sender As Object, e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' MouseScroll starts True, so the first page navigation is cancelled, as is the first
-            ' one after each wheel scroll.
+            ' The first page navigation after each wheel scroll is cancelled.
             If Me.MouseScroll Then
                 'Cancel the current event if this variable is True
                 Me.MouseScroll = False

@@ -2,10 +2,9 @@ Imports Microsoft.Reporting.WinForms
 Public Class frmMemberQualifiedDateReportViewer
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' Starts True, so the first page change after loading is cancelled too; afterwards each wheel
-    ''' turn over the form blocks one page change.
+    ''' Each wheel turn over the form blocks one page change.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmMemberQualifiedDateReportViewer_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
 

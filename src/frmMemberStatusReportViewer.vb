@@ -6,10 +6,9 @@ Public Class frmMemberStatusReportViewer
     ''' </summary>
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' Begins True, so the report's first page change is cancelled; later ones are cancelled only
-    ''' after a wheel turn over the form.
+    ''' A page change is cancelled only after a wheel turn over the form.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmMemberStatusReportViewer_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Dim p1 As New ReportParameter("StationParameter", frmMainMenu.lblCurrentStation.Text)

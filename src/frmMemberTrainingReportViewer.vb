@@ -6,7 +6,7 @@ Public Class frmMemberTrainingReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim GlobalMemberID As String = String.Empty
     Dim IDNumber As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmMemberTrainingReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim LoggedinCustomer As String = frmLogin.GlobalCustomerID
@@ -149,8 +149,7 @@ Public Class frmMemberTrainingReportViewer
     End Sub
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' MouseScroll starts True, so the first page navigation is cancelled, and so is the
-            ' first navigation after each wheel event on the form.
+            ' The first navigation after each wheel event on the form is cancelled.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

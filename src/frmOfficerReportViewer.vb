@@ -4,7 +4,7 @@ Public Class frmOfficerReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
     'Tracks scrolls to ensure only one page change per scroll
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmOfficerReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

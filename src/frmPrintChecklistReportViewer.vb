@@ -10,10 +10,9 @@ Public Class frmPrintChecklistReportViewer
     ''' </summary>
     Dim SelectedLocation As String = frmEquipmentInventory.EquipmentLocationTextBox1.Text
     ''' <summary>
-    ''' Starts True, so the first page navigation is cancelled. After that, each wheel event on this
-    ''' form cancels just the next one.
+    ''' Each wheel event on this form cancels just the next page navigation.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub rptPrintChecklistReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 

@@ -6,7 +6,7 @@ Imports Microsoft.Reporting.WinForms
 ''' </summary>
 Public Class frmRipAndRunReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmRipAndRunReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 

@@ -6,7 +6,7 @@ Public Class frmScbaBatteryInventoryReportViewer
     ''' Read once when the form is created, so a later change to the login's value is not seen here.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmScbaBatteryInventoryReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim Parameters(0) As ReportParameter
@@ -30,8 +30,7 @@ Public Class frmScbaBatteryInventoryReportViewer
 
     Private Sub ReportViewer_PageNavigation(ByVal sender As Object, ByVal e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' Cancels one page change after each wheel event. The flag starts True, so the first
-            ' page change is also cancelled.
+            ' Cancels one page change after each wheel event.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

@@ -7,7 +7,7 @@ Public Class frmScbaBatteryMaintenanceReportViewer
     Private MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Private ScbaBatteryID As String = String.Empty
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmScbaBatteryMaintenanceReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -141,8 +141,7 @@ Public Class frmScbaBatteryMaintenanceReportViewer
     End Sub
 
     ''' <summary>
-    ''' A set flag cancels exactly one page navigation and is then cleared. The flag starts True, so
-    ''' the first navigation after opening is cancelled too.
+    ''' A set flag cancels exactly one page navigation and is then cleared.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(ByVal sender As Object, ByVal e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try

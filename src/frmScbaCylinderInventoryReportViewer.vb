@@ -5,7 +5,7 @@ Public Class frmScbaCylinderInventoryReportViewer
     ''' Read once at form creation; later login changes don't reach this window.
     ''' </summary>
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmScbaCylinderInventoryReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -35,8 +35,7 @@ Public Class frmScbaCylinderInventoryReportViewer
 
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer2.PageNavigation
         Try
-            ' Cancels one page change per wheel event, then clears the flag; it starts True, so
-            ' the first navigation is blocked too.
+            ' Cancels one page change per wheel event, then clears the flag.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

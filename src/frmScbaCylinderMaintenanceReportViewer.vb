@@ -11,9 +11,9 @@ Public Class frmScbaCylinderMaintenanceReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim ScbaCylinderID As String = String.Empty
     ''' <summary>
-    ''' Starts True, so the first page change after the form opens is swallowed.
+    ''' Starts False, so a page change before any wheel event goes through.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmScbaCylinderMaintenanceReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -222,8 +222,7 @@ Public Class frmScbaCylinderMaintenanceReportViewer
         Try
 
             ' One PageNavigation is cancelled after each wheel event so scrolling doesn't flip
-            ' pages. Because the flag starts True, the first navigation after opening is also
-            ' cancelled.
+            ' pages.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

@@ -5,7 +5,7 @@ Public Class frmScbaMaskInventoryReportViewer
     ''' Read once at form creation; later login changes don't reach this window.
     ''' </summary>
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmScbaMaskInventoryReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -33,8 +33,7 @@ Public Class frmScbaMaskInventoryReportViewer
 
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' Blocks one page change per wheel event, then clears the flag; starting True, it also
-            ' blocks the first navigation.
+            ' Blocks one page change per wheel event, then clears the flag.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

@@ -4,7 +4,7 @@ Public Class frmScbaMaskMaintenanceReportViewer
     Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim ScbaMaskID As String = String.Empty
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmScbaMaskMaintenanceReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -166,8 +166,7 @@ Public Class frmScbaMaskMaintenanceReportViewer
 
     Private Sub ReportViewer_PageNavigation(ByVal sender As System.Object, ByVal e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' One page navigation is cancelled after each form-level wheel event. Since
-            ' MouseScroll starts True, the first navigation after opening is also cancelled.
+            ' One page navigation is cancelled after each form-level wheel event.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True

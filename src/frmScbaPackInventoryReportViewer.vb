@@ -8,9 +8,9 @@ Public Class frmScbaPackInventoryReportViewer
     ''' </summary>
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
     ''' <summary>
-    ''' Starts True, so the first page change is cancelled even before any wheel scroll.
+    ''' Starts False, so a page change before any wheel scroll goes through.
     ''' </summary>
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmScbaPackInventoryReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try

@@ -3,7 +3,7 @@ Imports Microsoft.Reporting.WinForms
 
 Public Class frmSupplementalLocationTotalReportViewer
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub frmSupplementalLocationTotalReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             lblSelect.Visible = True

@@ -6,7 +6,7 @@ Public Class frmTrainingReportByCourseReportViewer
     Private MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Private GlobalCustomerID As String = frmLogin.GlobalCustomerID
 
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmTrainingReportByCourseReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -81,8 +81,7 @@ Public Class frmTrainingReportByCourseReportViewer
     End Sub
     ''' <summary>
     ''' While MouseScroll is set, the next page change is cancelled and the flag cleared, so one
-    ''' page navigation is swallowed per mouse wheel event. The flag starts True, so the first
-    ''' navigation after opening is also cancelled.
+    ''' page navigation is swallowed per mouse wheel event.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(sender As Object, e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try

@@ -4,7 +4,7 @@ Public Class frmWorkmansCompReportViewer
     ''' Read once when the form is created, so a later sign-in does not change this report.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     'fill the report viewer with the table containing the membership list selected
     Private Sub frmWorkmansCompReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
