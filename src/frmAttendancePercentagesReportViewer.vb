@@ -9,10 +9,9 @@ Public Class frmAttendancePercentagesReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID    ' This is the current person logged in.
 
     ''' <summary>
-    ''' Starts True, so the first PageNavigation after the form opens is cancelled, just as one is
-    ''' after each wheel event.
+    ''' One PageNavigation is cancelled after each wheel event.
     ''' </summary>
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     ''' <summary>
     ''' These counts live on the form and outlast a run, so RefreshButton_Click zeroes them before

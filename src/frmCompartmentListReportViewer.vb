@@ -11,7 +11,7 @@ Public Class frmCompartmentListReportViewer
     Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
 
     Dim SelectedLocation As String = frmEquipmentInventory.EquipmentLocationTextBox1.Text
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub frmCompartmentListReportViewer_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
@@ -87,8 +87,7 @@ Public Class frmCompartmentListReportViewer
 
     Private Sub ReportViewer_PageNavigation(sender As Object, e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' One page change is cancelled per wheel event; the flag starts True, so the first
-            ' page change after opening is cancelled as well.
+            ' One page change is cancelled per wheel event.
             If (MouseScroll) Then
                 MouseScroll = False
                 e.Cancel = True

@@ -3,7 +3,7 @@ Public Class frmDailyIncidentReportViewer
     ''' Read once when the form is created.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
 
     Private Sub IncidentListReportViewer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -65,8 +65,7 @@ Public Class frmDailyIncidentReportViewer
 
     ''' <summary>
     ''' Cancels one page change after each wheel event on the form, then clears the flag so the next
-    ''' change goes through. The flag starts True, so the first page change after opening is
-    ''' cancelled too.
+    ''' change goes through.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(sender As Object, e As Microsoft.Reporting.WinForms.PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try

@@ -4,7 +4,7 @@ Public Class frmDeficientEquipmentChecklistReportViewer
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Dim GlobalMemberID As String = String.Empty
     Dim IDNumber As String = String.Empty
-    Private MouseScroll As Boolean = True
+    Private MouseScroll As Boolean = False
 
     Private Sub frmDeficientEquipmentChecklistReportViewer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -74,7 +74,7 @@ Public Class frmDeficientEquipmentChecklistReportViewer
 
     ''' <summary>
     ''' Cancels one page change after each mouse wheel on the form, then clears the flag so the next
-    ''' change goes through. The flag starts True, so the first page change is also cancelled.
+    ''' change goes through.
     ''' </summary>
     Private Sub ReportViewer_PageNavigation(ByVal sender As Object, ByVal e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try

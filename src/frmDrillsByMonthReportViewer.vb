@@ -7,7 +7,7 @@ Public Class frmDrillsByMonthReportViewer
     ''' </summary>
     Dim MysqlDatabaseConnectionString As String = frmLogin.MySqlDatabaseConnectionString
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = True
+    Dim MouseScroll As Boolean = False
     Private Sub rptDrillsByMonthReportViewer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             lblselect.Visible = True
@@ -70,8 +70,7 @@ Public Class frmDrillsByMonthReportViewer
     End Sub
     Private Sub ReportViewer_PageNavigation(ByVal sender As System.Object, ByVal e As PageNavigationEventArgs) Handles ReportViewer1.PageNavigation
         Try
-            ' The first page change after a wheel event is cancelled once; the flag starts True,
-            ' so the first navigation is cancelled too.
+            ' The first page change after a wheel event is cancelled once.
             If MouseScroll = True Then
                 MouseScroll = False
                 e.Cancel = True
