@@ -34,12 +34,8 @@ Public Class frmChiefsReportViewer
         ' pickers to the month wanted.
         Try
             Dim CurrentDate As DateTime = Now.Date ' current date
-            Dim CurrentYear As String = CurrentDate.ToString("yyyy") 'get the current year
-            ' The text is parsed under the current culture, which must read month first for
-            ' "1/31/" to parse. Otherwise this throws, the catch shows the message, and the
-            ' pickers keep their designer values.
-            Dim TempDate As DateTime = Convert.ToDateTime("1/1/" & CurrentYear) 'get the first day of January of the current year
-            Dim TempEndDate As DateTime = Convert.ToDateTime("1/31/" & CurrentYear) 'get the last day of January of the current year
+            Dim TempDate As DateTime = New Date(CurrentDate.Year, 1, 1) 'get the first day of January of the current year
+            Dim TempEndDate As DateTime = New Date(CurrentDate.Year, 1, 31) 'get the last day of January of the current year
             ' The pickers accept only dates from 2000-01-01 to 2099-12-31. A current year outside
             ' that range makes this assignment throw.
             MonthStartDateTimePicker.Value = TempDate 'set start date
@@ -56,11 +52,8 @@ Public Class frmChiefsReportViewer
     Private Sub SetYearDefaultDates()
         Try
             Dim CurrentDate As DateTime = Now.Date ' current date
-            Dim CurrentYear As String = CurrentDate.ToString("yyyy") 'get the current year
-            ' Like the month defaults, this text is parsed under the current culture and needs
-            ' month-first order for "12/31/".
-            Dim TempDate As DateTime = Convert.ToDateTime("1/1/" & CurrentYear) 'get the first day of the current year
-            Dim TempEndDate As DateTime = Convert.ToDateTime("12/31/" & CurrentYear) 'get the last day of the current year
+            Dim TempDate As DateTime = New Date(CurrentDate.Year, 1, 1) 'get the first day of the current year
+            Dim TempEndDate As DateTime = New Date(CurrentDate.Year, 12, 31) 'get the last day of the current year
             ' Start is set before end, but the pickers do not constrain each other, so either
             ' order works.
             YearStartDateTimePicker.Value = TempDate 'set start date

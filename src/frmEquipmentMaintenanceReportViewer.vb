@@ -51,11 +51,10 @@ Public Class frmEquipmentMaintenanceReportViewer
         Try
 
             Dim dateValue As Date = Now.Date
-            Dim yr As String = dateValue.ToString("yyyy")
 
             ' Set start and end date to report defaults
-            Dim startDate As DateTime = Convert.ToDateTime("1/1/" & yr)
-            Dim endDate As DateTime = Convert.ToDateTime("12/31/" & yr)
+            Dim startDate As DateTime = New Date(dateValue.Year, 1, 1)
+            Dim endDate As DateTime = New Date(dateValue.Year, 12, 31)
 
             StartDateTimePicker.Value = startDate
             EndDateTimePicker.Value = endDate

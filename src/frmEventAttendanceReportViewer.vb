@@ -27,14 +27,8 @@ Public Class frmEventAttendanceReportViewer
         Try
 
             Dim CurrentDate As Date = Now.Date
-            Dim ThisYear As String = CurrentDate.ToString("yyyy")
-            Dim LastYearBeginDateString As String = "1/1/" + ThisYear
-            Dim LastYearEndDateString As String = "12/31/" + ThisYear
-
-            ' Parsed with the current culture, which must read month first. Otherwise the second
-            ' parse throws and the Date Error box appears.
-            Dim LastYearStartDate As Date = Convert.ToDateTime(LastYearBeginDateString)
-            Dim LastYearEndDate As Date = Convert.ToDateTime(LastYearEndDateString)
+            Dim LastYearStartDate As Date = New Date(CurrentDate.Year, 1, 1)
+            Dim LastYearEndDate As Date = New Date(CurrentDate.Year, 12, 31)
 
             StartDateTimePicker.Value = LastYearStartDate
             EndDateTimePicker.Value = LastYearEndDate

@@ -45,17 +45,13 @@ Public Class frmExportData
         'Purpose:  Set the starting/earliest date value and ending/latest date value for Start/End Date Time Picker
         '************************************************************************************************************
         Dim CurrentDate As Date
-        Dim CurrentYear As String
         Dim StartDate As Date
         Dim EndDate As Date
         Try
             'Get Date Values
             CurrentDate = Now.Date
-            CurrentYear = CurrentDate.ToString("yyyy")
-            ' These strings are read with the current culture and are written month first. If
-            ' parsing fails, the error is shown and the pickers keep their designer values.
-            StartDate = Convert.ToDateTime("1/1/" & CurrentYear)
-            EndDate = Convert.ToDateTime("12/31/" & CurrentYear)
+            StartDate = New Date(CurrentDate.Year, 1, 1)
+            EndDate = New Date(CurrentDate.Year, 12, 31)
 
             'Set Default Dates
             StartDateTimePicker.Value = StartDate

@@ -21,11 +21,10 @@ Public Class frmIncidentEnouteTimesReportViewer
 
     Private Sub SetDefaultDates()
         Try
-            ' January 1 through December 31 of the current year, parsed with the current culture.
+            ' January 1 through December 31 of the current year.
             Dim CurrentDate As Date = Now.Date
-            Dim SelectedYear As String = CurrentDate.ToString("yyyy")
-            Dim Start_Date As Date = Convert.ToDateTime("1/1/" & SelectedYear)
-            Dim End_Date As Date = Convert.ToDateTime("12/31/" & SelectedYear)
+            Dim Start_Date As Date = New Date(CurrentDate.Year, 1, 1)
+            Dim End_Date As Date = New Date(CurrentDate.Year, 12, 31)
             StartDateTimePicker.Value = Start_Date
             EndDateTimePicker.Value = End_Date
         Catch ex As Exception

@@ -20,9 +20,8 @@ Public Class frmIncidentListReportViewer
     Private Sub SetDefaultDates()
         Try
             Dim nowDate As Date = Now.Date
-            Dim year As String = nowDate.ToString("yyyy")
-            Dim firstDate As Date = Convert.ToDateTime("1/1/" & year)
-            Dim lastDate As Date = Convert.ToDateTime("12/31/" & year)
+            Dim firstDate As Date = New Date(nowDate.Year, 1, 1)
+            Dim lastDate As Date = New Date(nowDate.Year, 12, 31)
 
             StartDateTimePicker.Value = firstDate
             EndDateTimePicker.Value = lastDate

@@ -18,11 +18,8 @@ Public Class frmIncidentNoResponseReportViewer
     Private Sub SetDefaultDates()
         Try
             Dim CurrentDate As DateTime = Now.Date
-            Dim theYear As String = CurrentDate.ToString("yyyy")
-            ' Both strings are parsed with the current culture before either picker is set, so a
-            ' parse failure leaves both pickers unchanged.
-            Dim DefaultStartDate As DateTime = Convert.ToDateTime("1/1/" & theYear)
-            Dim DefaultEndDate As DateTime = Convert.ToDateTime("12/31/" & theYear)
+            Dim DefaultStartDate As DateTime = New Date(CurrentDate.Year, 1, 1)
+            Dim DefaultEndDate As DateTime = New Date(CurrentDate.Year, 12, 31)
 
             StartDateTimePicker.Value = DefaultStartDate
             EndDateTimePicker.Value = DefaultEndDate

@@ -21,11 +21,10 @@ Public Class frmIncidentSumaryReportViewer
     Private Sub SetDefaultDates()
         Try
             Dim TodaysDate As DateTime = Now.Date
-            Dim CurrentYear As String = TodaysDate.ToString("yyyy")
 
-            Dim FirstDayOfYear As DateTime = Convert.ToDateTime("1/1/" & CurrentYear)
+            Dim FirstDayOfYear As DateTime = New Date(TodaysDate.Year, 1, 1)
 
-            Dim LastDayOfYear As DateTime = Convert.ToDateTime("12/31/" & CurrentYear)
+            Dim LastDayOfYear As DateTime = New Date(TodaysDate.Year, 12, 31)
 
             StartDateTimePicker.Value = FirstDayOfYear
             EndDateTimePicker.Value = LastDayOfYear

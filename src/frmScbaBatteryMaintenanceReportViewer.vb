@@ -29,11 +29,10 @@ Public Class frmScbaBatteryMaintenanceReportViewer
     Private Sub SetDefaultDates()
         Try
             Dim LocalData As Date = Now.Date
-            Dim StrDate As String = LocalData.ToString("yyyy")
             'StartDate
-            Dim Year As Date = Convert.ToDateTime("1/1/" & StrDate)
+            Dim Year As Date = New Date(LocalData.Year, 1, 1)
             'EndDate
-            Dim LastEndYear As Date = Convert.ToDateTime("12/31/" & StrDate)
+            Dim LastEndYear As Date = New Date(LocalData.Year, 12, 31)
             Me.StartDateTimePicker.Value = Year
             Me.EndDateTimePicker.Value = LastEndYear
 

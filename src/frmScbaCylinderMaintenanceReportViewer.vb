@@ -51,12 +51,9 @@ Public Class frmScbaCylinderMaintenanceReportViewer
             'Current System datetimers
             Dim D As DateTime = Now.Date
 
-            'Get the current year
-            Dim CurrentYear = D.ToString("yyyy")
-
             'This calculates the date by passing in the year and first and last day
-            Dim FirstDay As Date = Convert.ToDateTime("1/1/" & CurrentYear)
-            Dim LastDay As Date = Convert.ToDateTime("12/31/" & CurrentYear)
+            Dim FirstDay As Date = New Date(D.Year, 1, 1)
+            Dim LastDay As Date = New Date(D.Year, 12, 31)
 
             'Set the start and end datetimers
             StartDateTimePicker.Value = FirstDay

@@ -25,18 +25,12 @@ Public Class frmScbaMaskMaintenanceReportViewer
     Private Sub SetDefaultDates()
         Try
             Dim dt As Date = Now.Date
-            Dim yr As String
             Dim sd As Date
             Dim ed As Date
 
 
-            yr = dt.ToString("yyyy")
-
-
-            ' Convert.ToDateTime parses with the current culture, so these strings assume month
-            ' comes before day.
-            sd = Convert.ToDateTime("1/1/" & yr)
-            ed = Convert.ToDateTime("12/31/" & yr)
+            sd = New Date(dt.Year, 1, 1)
+            ed = New Date(dt.Year, 12, 31)
 
             ' The default range is the whole current calendar year.
             StartDateTimePicker.Value = sd

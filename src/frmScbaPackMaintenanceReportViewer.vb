@@ -44,14 +44,11 @@ Public Class frmScbaPackMaintenanceReportViewer
         Try
 
             Dim dateValue As Date = Now.Date
-            Dim yr As String = dateValue.ToString("yyyy")
 
             ' Set start and end date to report defaults
-            Dim startDate As DateTime = Convert.ToDateTime("1/1/" & yr)
-            ' These strings are parsed with the current culture, so they expect month-first order.
-            ' If the parse fails, the pickers keep their designer values. For a 2024 run the range
-            ' is 1 Jan 2024 to 31 Dec 2024 at midnight.
-            Dim endDate As DateTime = Convert.ToDateTime("12/31/" & yr)
+            Dim startDate As DateTime = New Date(dateValue.Year, 1, 1)
+            ' For a 2024 run the range is 1 Jan 2024 to 31 Dec 2024 at midnight.
+            Dim endDate As DateTime = New Date(dateValue.Year, 12, 31)
 
             ' A year outside the pickers' 2000–2099 range makes this assignment throw.
             StartDateTimePicker.Value = startDate

@@ -18,11 +18,8 @@ Public Class frmSupplementalLocationTotalReportViewer
         Try
             ' Defaults to January 1 through December 31 of the current year.
             Dim currentDateTime As DateTime = Now.Date
-            Dim currentYear As String = currentDateTime.ToString("yyyy")
-            Dim startDateString As String = "1/1/" & currentYear
-            Dim endDateString As String = "12/31/" & currentYear
-            Dim startDate As DateTime = Convert.ToDateTime(startDateString)
-            Dim endDate As DateTime = Convert.ToDateTime(endDateString)
+            Dim startDate As DateTime = New Date(currentDateTime.Year, 1, 1)
+            Dim endDate As DateTime = New Date(currentDateTime.Year, 12, 31)
 
             StartDateTimePicker.Value = startDate
             EndDateTimePicker.Value = endDate
