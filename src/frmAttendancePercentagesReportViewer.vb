@@ -161,6 +161,7 @@ Public Class frmAttendancePercentagesReportViewer
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            lblSelect.Text = "Select start and end dates to generate report"
 
             Cursor = Cursors.Default
 

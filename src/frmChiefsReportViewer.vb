@@ -187,6 +187,7 @@ Public Class frmChiefsReportViewer
             lblSelect.Text = "Select start and end dates to generate report"
             Me.Cursor = Cursors.Default
         Catch Ex As Exception  'An error has occured.
+            lblSelect.Text = "Select start and end dates to generate report"
             ' This catch sees only errors the count routines do not catch themselves, such as
             ' setting the station or date parameters.
             Cursor = Cursors.Default

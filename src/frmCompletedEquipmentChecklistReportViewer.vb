@@ -69,6 +69,7 @@ Public Class frmCompletedEquipmentChecklistReportViewer
             lblselect.Text = "Select start and end dates to generate report"
 
         Catch ex As Exception
+            lblselect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -59,11 +59,11 @@ Public Class frmDeficientEquipmentChecklistReportViewer
 
             Me.ReportViewer1.RefreshReport()
 
-            ' Runs only on success. After an error the wait message stays visible.
             lblselect.Visible = False
             lblselect.Text = "Select start and end dates to generate report"
 
         Catch ex As Exception
+            lblselect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

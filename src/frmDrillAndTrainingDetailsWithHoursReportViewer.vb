@@ -75,6 +75,7 @@ Public Class frmDrillAndTrainingDetailsWithHoursReportViewer
             End If
 
         Catch ex As Exception
+            lblSelect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

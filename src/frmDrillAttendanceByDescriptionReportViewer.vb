@@ -69,6 +69,7 @@ Public Class frmDrillAttendanceByDescriptionReportViewer
             End If
 
         Catch ex As Exception
+            lblSelect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -61,6 +61,7 @@ Public Class frmDrillsByMonthReportViewer
             ' Restore the prompt text so the label can be shown again later.
             lblselect.Text = "Select start and end dates to generate report"
         Catch ex As Exception
+            lblselect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Error generating report",
        MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

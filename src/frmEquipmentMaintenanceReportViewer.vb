@@ -106,6 +106,7 @@ Public Class frmEquipmentMaintenanceReportViewer
 
         Catch ex As Exception
 
+            lblSelect.Text = "Select dates to generate report"
             MessageBox.Show(ex.Message, "Error Generating Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try

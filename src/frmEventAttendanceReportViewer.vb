@@ -93,6 +93,7 @@ Public Class frmEventAttendanceReportViewer
             End If
 
         Catch ex As Exception
+            lblSelect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

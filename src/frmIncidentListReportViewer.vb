@@ -62,11 +62,11 @@ Public Class frmIncidentListReportViewer
 
             ReportViewer1.RefreshReport()
 
-            ' Only reached on success; after an exception the wait message stays visible.
             lblSelect.Visible = False
             lblSelect.Text = "Select start and end dates to generate report"
 
         Catch ex As Exception
+            lblSelect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

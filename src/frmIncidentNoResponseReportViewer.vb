@@ -56,6 +56,7 @@ Public Class frmIncidentNoResponseReportViewer
             lblSelect.Visible = False
             lblSelect.Text = "Select start and end dates to generate report"
         Catch ex As Exception
+            lblSelect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

@@ -83,6 +83,7 @@ Public Class frmInventoryByItemReportViewer
             Me.ReportViewer1.RefreshReport()
 
         Catch ex As Exception
+            lblSelect.Text = "Select Inventory Item to generate report"
             frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

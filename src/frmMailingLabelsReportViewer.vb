@@ -137,6 +137,7 @@ Public Class frmMailingLabelsReportViewer
             Me.ReportViewer1.RefreshReport()
             lblSelect.Visible = False
         Catch ex As Exception
+            lblSelect.Text = "Select members to print"
             MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -44,6 +44,7 @@ Public Class frmMemberElectedPosHeldReportViewer
                 lblSelect.Visible = False
             End If
         Catch ex As Exception
+            lblSelect.Text = "Select member to generate report"
             frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

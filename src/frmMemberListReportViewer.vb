@@ -121,6 +121,7 @@ Public Class frmMemberListReportViewer
             ReportViewer1.RefreshReport()
             lblSelect.Visible = False
         Catch ex As Exception
+            lblSelect.Text = "Select members to generate report"
             MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

@@ -82,6 +82,7 @@ Public Class frmMemberTrainingReportViewer
                 lblSelect.Visible = False
             End If
         Catch ex As Exception
+            lblSelect.Text = "Select member to generate report"
             frmEquipmentInventory.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

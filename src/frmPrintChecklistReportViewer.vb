@@ -102,6 +102,7 @@ Public Class frmPrintChecklistReportViewer
             ReportViewer1.RefreshReport()
             lblSelect.Visible = False
         Catch ex As Exception
+            lblSelect.Text = "Select equipment location to generate report"
             frmEquipmentInventory.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

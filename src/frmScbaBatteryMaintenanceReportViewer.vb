@@ -75,6 +75,7 @@ Public Class frmScbaBatteryMaintenanceReportViewer
                 Me.lblSelect.Text = "Select dates and battery to generate report"
             End If
         Catch ex As Exception
+            Me.lblSelect.Text = "Select dates and battery to generate report"
             MessageBox.Show(ex.Message, "Error Generating Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -117,6 +117,7 @@ Public Class frmScbaCylinderMaintenanceReportViewer
             'Reset the labels
             lblSelect.Text = "Select dates and cylinder to generate report"
         Catch ex As Exception
+            lblSelect.Text = "Select dates and cylinder to generate report"
             MessageBox.Show(ex.Message, "Error Generating Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -79,6 +79,7 @@ Public Class frmScbaMaskMaintenanceReportViewer
             End If
 
         Catch ex As Exception
+            lblSelect.Text = "Select dates and Mask to generate report"
             MessageBox.Show(ex.Message, "Error Generating Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

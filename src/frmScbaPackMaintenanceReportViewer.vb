@@ -102,13 +102,13 @@ Public Class frmScbaPackMaintenanceReportViewer
             ReportViewer1.ZoomPercent = 100
             ReportViewer1.RefreshReport()
 
-            ' Reached only on success; after an error the label keeps showing the wait text.
             lblSelect.Visible = False : lblSelect.Text = "Select dates and pack to generate report"
 
             Exit Sub
 
         Catch ex As Exception
 
+            lblSelect.Text = "Select dates and pack to generate report"
             MessageBox.Show(ex.Message, "Error Generating Report", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try

@@ -62,6 +62,7 @@ Public Class frmTrainingByMonthReportViewer
             lblSelect.Text = "Select start and end dates to generate report"
 
         Catch ex As Exception
+            lblSelect.Text = "Select start and end dates to generate report"
             MessageBox.Show(ex.Message, "Error generating report", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -37,9 +37,9 @@ Public Class frmTrainingReportByCourseReportViewer
             ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
             ReportViewer1.ZoomPercent = 100
             ReportViewer1.RefreshReport()
-            ' Hidden only on success; if any step throws, the wait message stays on screen.
             lblSelect.Visible = False
         Catch ex As Exception
+            lblSelect.Text = "Select course to generate report"
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
