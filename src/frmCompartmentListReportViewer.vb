@@ -21,7 +21,7 @@ Public Class frmCompartmentListReportViewer
             LoadEquipmentLocations()
 
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -76,7 +76,7 @@ Public Class frmCompartmentListReportViewer
             Me.ReportViewer1.RefreshReport()
 
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
