@@ -382,6 +382,46 @@ Public Class NerisIncidentTests
         End Try
     End Sub
 
+    'The printed incident counts its rescues: two civilians and a firefighter added from the casualty grids print as
+    'one incident row with the two counts.
+    <Fact>
+    Public Sub ThePrintedIncidentCountsItsRescuedCiviliansAndFirefighters()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            AddIncident(form)
+            Dim gender = ""
+            watcher.OnShown("frmNERIS_CivilianCasualies") = Sub(f)
+                                                               Dim civ = CType(f, Data_Demon.frmNERIS_CivilianCasualies)
+                                                               Type(civ.Nonff_rescue_genderComboBox1, gender)
+                                                               Click(civ, "PicSave_Click")
+                                                               If f.Visible Then f.Close()
+                                                           End Sub
+            For Each gender In {"FEMALE", "MALE"}
+                Click(form, "Add_Civ_CasualtyToolStripMenuItem_Click")
+            Next
+            watcher.OnShown("frmNERIS_FirefighterCasualies") = Sub(f)
+                                                                  Dim ff = CType(f, Data_Demon.frmNERIS_FirefighterCasualies)
+                                                                  Type(ff.Ff_casualty_typeComboBox, "INJURY")
+                                                                  Click(ff, "PicSave_Click")
+                                                                  If f.Visible Then f.Close()
+                                                              End Sub
+            Click(form, "Add_FF_CasualtyToolStripMenuItem_Click")
+            Dim printed As String() = Nothing
+            watcher.OnShown("frmIncidentReportViewer") = Sub(f)
+                                                            printed = CType(f, Data_Demon.frmIncidentReportViewer).ReportViewer1.RenderedLines
+                                                            f.Close()
+                                                        End Sub
+            Click(form, "PicPrint_Click")
+            Dim incident = Assert.Single(ReportsTests.DataRows(printed))
+            Assert.Equal("1", ReportsTests.Cell(printed, incident, "Resuce_FF_Count"))
+            Assert.Equal("2", ReportsTests.Cell(printed, incident, "Rescue_NonFF_Count"))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
     'Print Attendance prints the incident with its attendance: each member with the unit and duty given in the attendance form.
     <Fact>
     Public Sub PrintAttendancePrintsTheMembersWithTheirUnits()

@@ -102,6 +102,39 @@ Public Class NfirsTests
         Return picked
     End Function
 
+    'Transport (34) is a code of the EMS & Transport group in both action-taken trees, next to ALS (33): picked
+    'there, it is the incident's primary or additional action taken.
+    <Fact>
+    Public Sub TransportIsPickedFromTheEmsGroupOfBothActionTakenTrees()
+        Dim customer = Db.NewCustomer()
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher()
+            watcher.Answer = DialogResult.Yes
+            Invoke(f, "PicAdd_Click")
+            Application.DoEvents()
+            PickTransport(f.PrimaryActionTakenTreeViewButton, "frmActionTakenTreePrimary")
+            Assert.Equal("34 Transport person", f.Primary_Action_TakenComboBox.Text)
+            PickTransport(f.SecondaryActionTakenTreeViewButton, "frmActionTakenTreeSecondary")
+            Assert.Equal("34 Transport person", f.Additional_Action_Taken1ComboBox.Text)
+        End Using
+        f.Close()
+    End Sub
+
+    'Opens the EMS & Transport group of the tree that the button opens and clicks "34 Transport person" in it.
+    Private Shared Sub PickTransport(button As Control, treeForm As String)
+        Using shown As New WhenShown(treeForm,
+                Sub(d)
+                    Dim tree = d.Controls.Cast(Of Control).OfType(Of TreeView).Single()
+                    Dim ems = tree.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "EMS & Transport")
+                    ems.Expand()
+                    tree.SelectedNode = ems.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "34 Transport person")
+                    If d.Visible Then d.Close() 'a pick that is not taken leaves the tree open: closed, so the test can't hang
+                End Sub)
+            StationUi.Click(button)
+            Assert.Null(shown.Failure)
+        End Using
+    End Sub
+
     'The fire, structure, equipment and mobile-property parts, filled from the code trees and the option buttons,
     'are saved and come back when the incident is reopened.
     <Fact>

@@ -110,6 +110,22 @@ Public Class ReportsMembersTests
         End Using
     End Sub
 
+    'Attendance Percentages counts every NFIRS incident dispatched in the dates, and lists each member's attendance
+    'at them, an incident closed on a later day than its dispatch as well.
+    <Fact>
+    Public Sub PercentagesListTheAttendanceOfEveryIncidentTheyCount()
+        Dim c = ReportsTests.Seed()
+        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, DispatchDateNFIRS, CloseDateNFIRS) VALUES (@p0, 2401, '2024-04-20', '2024-04-20'), (@p0, 2402, '2024-05-31', '2024-06-01')", c)
+        Db.Exec("INSERT INTO IncidentAttendance (Customers_CustomerID, Incidents_IncidentID, MemberInformation_MemberID, IdNumber) SELECT @p0, IncidentID, @p1, '103' FROM Incidents WHERE Customers_CustomerID = @p0", c, ReportsTests.MemberId(c, "103"))
+        Using watcher As New DialogWatcher()
+            Dim lines = Report("Member Attendance Percentages")
+            'The two NERIS incidents of the seed and the two NFIRS ones.
+            Assert.Equal("4", Parameter(lines, "IncidentCountParameter"))
+            Assert.Equal(2, Rows(lines).Count(Function(r) Cell(lines, r, "LastName") = "Clark" AndAlso Cell(lines, r, "Activity") = "Incidents"))
+            Assert.Empty(watcher.Seen)
+        End Using
+    End Sub
+
     'Elected Positions Held loads the department's offices and has the report keep the chosen member's; Member
     'Education and the Education branch's list by member fill only the chosen member's courses.
     <Fact>
