@@ -40,8 +40,8 @@ Public Class frmCity_ZipCodeList
                 frmNERIS_Incidents.Enabled = True
                 frmNERIS_Incidents.Show()
             End If
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '====================================

@@ -152,7 +152,8 @@ Public Class frmEventDescriptionList
                 frmEventAttendance.Show()
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

@@ -47,7 +47,8 @@ Public Class frmInstructorList
                 frmEventAttendance.Enabled = True
                 frmEventAttendance.Show()
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

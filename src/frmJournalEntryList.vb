@@ -33,8 +33,8 @@ Public Class frmJournalEntryList
             frmEditJournal.DatabaseConnection_JournalList()
             frmEditJournal.Enabled = True
             frmEditJournal.Show()
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

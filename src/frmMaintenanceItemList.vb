@@ -80,8 +80,8 @@ Public Class frmMaintenanceItemList
                 frmEditScbaBatteryMaintenance.Show()
             End If
 
-        Catch
-
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

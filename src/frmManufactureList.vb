@@ -70,7 +70,8 @@ Public Class frmManufactureList
                 frmScbaBattery.Show()
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub PicSave_Click(sender As Object, e As EventArgs) Handles PicSave.Click

@@ -35,8 +35,8 @@ Public Class frmMutualAidList
                 frmNERIS_Incidents.Enabled = True
                 frmNERIS_Incidents.Show()
             End If
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '====================================

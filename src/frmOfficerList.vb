@@ -64,7 +64,7 @@ Public Class frmOfficerList
         Try
             Me.Validate()
             Me.OfficerListBindingSource.EndEdit()
-            ' Closing always saves pending changes; any failure is swallowed, so the form still
+            ' Closing always saves pending changes; any failure is shown, and the form still
             ' closes.
             Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             ' Refresh the officers form only if it is open, so it picks up the saved positions.
@@ -73,7 +73,8 @@ Public Class frmOfficerList
                 frmOfficers.Enabled = True
                 frmOfficers.Show()
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

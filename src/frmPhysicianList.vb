@@ -160,7 +160,7 @@ Public Class frmPhysicianList
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -72,7 +72,8 @@ Public Class frmPossitionList
                 frmIncidents.Show()
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -25,7 +25,8 @@ Public Class frmQualificationList
             ' Validate and EndEdit come first so the cell being edited is committed to the
             ' dataset; otherwise the last typed value would not be saved when the window closes.
             TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         'Refresh the Qualification List / Repopulate Memory

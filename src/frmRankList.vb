@@ -21,8 +21,7 @@ Public Class frmRankList
         End Try
     End Sub
     Private Sub Street_List_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosing
-        ' Any failure while saving on close is swallowed. The form still closes and nothing is
-        ' reported.
+        ' Any failure while saving on close is shown. The form still closes.
         Try
             ' Validate and EndEdit push the cell still being edited into the dataset. Without
             ' them, UpdateAll would not save that last change.
@@ -41,6 +40,7 @@ Public Class frmRankList
                 frmNERIS_Incidents.Show()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub PicSave_Click(sender As Object, e As EventArgs) Handles PicSave.Click

@@ -56,8 +56,8 @@ Public Class frmSizeList
                 frmScbaMask.Enabled = True
                 frmScbaMask.Show()
             End If
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub PicSave_Click(sender As Object, e As EventArgs) Handles PicSave.Click

@@ -126,7 +126,7 @@ Public Class frmStationNameList
             End If
 
         Catch ex As System.Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '*** END FORM CLOSING ***

@@ -48,8 +48,8 @@ Public Class frmStreetNameList
                 frmNERIS_Incidents.Enabled = True
                 frmNERIS_Incidents.Show()
             End If
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '====================================

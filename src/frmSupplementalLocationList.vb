@@ -39,7 +39,7 @@ Public Class frmSupplementalLocationList
                 frmNERIS_Incidents.Show()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '---------------------------------------------------------------------------------------------------------------------------

@@ -37,8 +37,8 @@ Public Class frmTrainingList
                 frmEditTraining.Enabled = True
                 frmEditTraining.Show()
             End If
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

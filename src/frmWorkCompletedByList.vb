@@ -62,7 +62,8 @@ Public Class frmWorkCompletedByList
                 frmEditScbaBatteryMaintenance.Enabled = True
                 frmEditScbaBatteryMaintenance.Show()
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
