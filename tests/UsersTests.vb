@@ -492,6 +492,24 @@ Public Class UsersTests
         End Using
     End Sub
 
+    'A note typed and the window closed without Save: closing saves it. When that save fails (the contact was
+    'deleted at another computer meanwhile), the user is told so.
+    <Fact>
+    Public Sub ASaveOnClosingThatFailsIsReported()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO Contacts (Customers_CustomerID, ContactFirstName, ContactLastName) VALUES (@p0, 'Ann', 'Lee')", customer)
+        Using watcher As New DialogWatcher()
+            Dim menu = ShowMenu()
+            Opens(Of frmContacts)(menu.PicContacts,
+                Sub(f)
+                    ClickRow(f.TblContactsDataGridView, "Lee")
+                    Type(f.txtNotes, "Hose testing")
+                    Db.Exec("DELETE FROM Contacts WHERE Customers_CustomerID = @p0", customer)
+                End Sub)
+            Assert.Contains(watcher.Seen, Function(m) m.StartsWith("Save Error: "))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TheWebAndMailLinksHandTheAddressToTheDesktop()
         Dim customer = NewDepartment()
