@@ -150,9 +150,10 @@ Public Class frmEditDrivingHours
             Beep()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
-        ' This runs even when the save failed, so the form always closes here.
+        ' This runs only after a successful save; a failed save keeps the form open with the edit.
         Try
             frmMembers.Show()
             frmMembers.Enabled = True
