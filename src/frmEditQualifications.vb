@@ -206,12 +206,13 @@ Public Class frmEditQualifications
             Beep()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
 
         'Exit the current form
         Try
-            ' This runs whether or not the save worked, so a failed save still closes the form.
+            ' This runs only after a successful save; a failed save keeps the form open with the edit.
             frmMembers.Show()
             frmMembers.Enabled = True
             Me.Close()

@@ -168,16 +168,15 @@ Public Class frmEditTraining
 
         Catch ex As Exception
             Try
-                TrainingBindingSource.CancelEdit()
                 Cursor = Cursors.Default
                 MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Catch
             End Try
+            Exit Sub
         End Try
 
-        ' This runs after both success and failure, so the form always closes once the save is
-        ' tried.
+        ' This runs only after a successful save; a failed save keeps the form open with the edit.
         Try
             Cursor = Cursors.Default
             frmMembers.Show()
