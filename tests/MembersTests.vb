@@ -230,6 +230,34 @@ Public Class MembersTests
         End Using
     End Sub
 
+    'A journal entry whose comments pass the 255 characters the journal keeps: the save fails with its message and the
+    'editor stays open with what was typed; shortened, it saves.
+    <Fact>
+    Public Sub AJournalEntryThatFailsToSaveKeepsItsText()
+        Dim customer As Integer
+        Using watcher As New DialogWatcher()
+            Dim f = OpenMembers(customer)
+            ClickOn(f.PicAddJournal)
+            Pump(500)
+            Dim j = Forms.frmEditJournal
+            Dim story = String.Join(" ", Enumerable.Repeat("Pulled the driver from the car on Main St and held C-spine until EMS arrived.", 4))
+            Type(j.EventComboBox, "Commendation")
+            Type(j.CommentsTextBox, story)
+            ClickOn(j.PicSaveInventory)
+            Pump(300)
+            Assert.Contains(watcher.Seen, Function(m) m.StartsWith("Save Error"))
+            Assert.True(j.Visible)
+            Assert.Equal("Commendation", j.EventComboBox.Text)
+            Assert.Equal(story, j.CommentsTextBox.Text)
+            Type(j.CommentsTextBox, story.Substring(0, 77))
+            ClickOn(j.PicSaveInventory)
+            Pump(300)
+            Assert.False(j.Visible)
+            Assert.Equal("Commendation " & story.Substring(0, 77) & " " & TodayText, Records(customer, "Journal", "Event, Comments, JournalDate"))
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RecordAQualificationAndPrintIt()
         Dim customer As Integer
