@@ -251,6 +251,46 @@ Public Class InventoryTests
         End Using
     End Sub
 
+    'A new item given the barcode another item has: the warning shows, nothing is saved and the editor stays open for
+    'another barcode. An item whose barcode is typed over with another item's keeps its own.
+    <Fact>
+    Public Sub ABarcodeThatAnotherItemHasIsNotSaved()
+        Dim customer = NewDepartment()
+        AddItem(customer, "Engine 1", "BC099", "Hose")
+        Using watcher As New DialogWatcher(), input As New Answers()
+            Dim f = OpenInventory()
+            SelectLocation(f, "Engine 1")
+            ClickOn(f.PicAddInventory)
+            Dim edit = Data_Demon.My.MyProject.Forms.frmEditInventory
+            Application.DoEvents()
+            edit.Inventory_ItemComboBox.Text = "Axe"
+            edit.Inventory_NumberTextBox.Text = "BC099"
+            ClickOn(edit.PicSaveInventory)
+            Assert.Contains(watcher.Seen, Function(x) x.StartsWith("Item scanned already exists: Barcode: BC099"))
+            Assert.True(edit.Visible)
+            Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0 AND InventoryItem = 'Axe'", customer)))
+            edit.Inventory_NumberTextBox.Text = "BC100"
+            ClickOn(edit.PicSaveInventory)
+            Assert.False(edit.Visible)
+            Assert.Equal("Axe", ItemField(customer, "BC100", "InventoryItem"))
+
+            Dim stayedOpen As Boolean
+            input.WhenShown("frmEditInventory", Sub(d)
+                                                    Dim e = CType(d, frmEditInventory)
+                                                    e.Inventory_NumberTextBox.Text = "BC099"
+                                                    ClickOn(e.PicSaveInventory)
+                                                    stayedOpen = e.Visible
+                                                End Sub)
+            SelectItem(f.TblInventoryDataGridView, "BC100")
+            Raise(f.TblInventoryDataGridView, "OnCellDoubleClick", 1, f.TblInventoryDataGridView.CurrentRow.Index)
+            Assert.True(stayedOpen)
+            Assert.Equal("Axe", ItemField(customer, "BC100", "InventoryItem"))
+            Assert.Equal("Hose", ItemField(customer, "BC099", "InventoryItem"))
+            Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0", customer)))
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub GiveAnItemToAMemberAndTakeItBack()
         Dim customer = NewDepartment()
