@@ -184,9 +184,10 @@ Public Class frmAddIncidentAttendanceOldSchool
 
     ''' <summary>
     ''' Resolves the typed ID number to MemberID for this customer. If several rows match, the last
-    ''' one read wins. If none match, GlobalMemberID is left unchanged.
+    ''' one read wins. If none match, GlobalMemberID is left empty.
     ''' </summary>
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
 
             Dim CheckDataBaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
