@@ -11,7 +11,7 @@ Public Class frmChiefsReportViewer
     ''' Every query in this form is limited to rows whose Customers_CustomerID equals this value.
     ''' </summary>
     Dim GlobalCustomerID As String = frmLogin.GlobalCustomerID
-    Dim MouseScroll As Boolean = False
+    Dim MouseScroll As Boolean = True
     ''' <summary>
     ''' Show the prompt and load default report date values
     ''' </summary>

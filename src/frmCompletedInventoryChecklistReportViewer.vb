@@ -18,7 +18,6 @@ Public Class frmCompletedInventoryChecklistReportViewer
     Private Sub SetDefaultDates()
         Try
             Dim CurrentDate As Date = Now.Date
-            Dim CY As String = CurrentDate.ToString("yyyy")
             ' Builds 1 January and 31 December of the current year from numeric year, month
             ' and day values.
             Dim StartDate As Date = New Date(CurrentDate.Year, 1, 1)

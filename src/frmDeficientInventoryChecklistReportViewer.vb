@@ -23,7 +23,6 @@ Public Class frmDeficientInventoryChecklistReportViewer
         Try
             ' Set default start date to January 1 of current year and end date to December 31 of current year
             Dim Now_Date As Date = Now.Date
-            Dim Year As String = Now_Date.ToString("yyyy")
             ' Built from numeric parts, so the current culture does not affect the dates.
             Dim Start As Date = New Date(Now_Date.Year, 1, 1)
             Dim EndDate As Date = New Date(Now_Date.Year, 12, 31)
