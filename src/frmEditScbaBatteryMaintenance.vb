@@ -15,15 +15,14 @@ Public Class frmEditScbaBatteryMaintenance
     Private Sub frmEditScbaBattertyMaintenance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BindingsAsOnDotNet.Join(Me)
         Try
-            ' The pack form stays disabled while this dialog is open and is re-enabled when it
+            ' The battery form stays disabled while this dialog is open and is re-enabled when it
             ' closes.
-            frmScbaPack.Enabled = False
+            frmScbaBattery.Enabled = False
             LoadFormData_MaintenanceList()
             LoadFormData_WorkCompletedByList()
             LoadFormData_CommentsList()
             If AddNewMaintenance = False Then
-                ' CInt throws on non-numeric IDs, and the Catch below then leaves the form without
-                ' a row.
+                ' CInt throws on non-numeric IDs, and the Catch below then reports the error.
                 ScbaBatteryMaintTableAdapter.FillByLogID(Me.DataDemonDataSet.ScbaBatteryMaint, CInt(GlobalCustomerID), CInt(MaintLogID))
             Else
                 ScbaBatteryMaintBindingSource.RemoveFilter()
@@ -43,7 +42,8 @@ Public Class frmEditScbaBatteryMaintenance
                 DateDateTimePicker.Value = Today.Date.AddDays(-1)
                 DateDateTimePicker.Value = Today.Date
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading maintenance record", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -153,8 +153,8 @@ Public Class frmEditScbaBatteryMaintenance
             ' Closing without saving discards uncommitted edits.
             ScbaBatteryMaintBindingSource.CancelEdit()
             If frmScbaBattery.IsHandleCreated Then
-                frmScbaPack.Enabled = True
-                frmScbaPack.Show()
+                frmScbaBattery.Enabled = True
+                frmScbaBattery.Show()
                 ' The index is checked against the row count, so a shorter refilled grid does not
                 ' throw.
                 If CurrentItemIndex < frmScbaBattery.ScbaBatteryMaintDataGridView.Rows.Count Then
