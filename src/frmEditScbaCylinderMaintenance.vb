@@ -28,7 +28,7 @@ Public Class frmEditScbaCylinderMaintenance
             If AddNewMaintenance = False Then
 
                 ' Edit mode needs numeric customer and log IDs. If either is not numeric, CInt
-                ' throws, and the empty Catch leaves the dialog with no row loaded.
+                ' throws, and the Catch reports the error and closes the dialog.
                 Me.ScbaCylinderMaintTableAdapter.FillByLogID(Me.DataDemonDataSet.ScbaCylinderMaint, CInt(GlobalCustomerID), CInt(MaintLogID))
 
             Else
@@ -49,8 +49,9 @@ Public Class frmEditScbaCylinderMaintenance
                 DateDateTimePicker.Value = Today.Date
 
             End If
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         End Try
     End Sub
     Public Sub LoadFormData_MaintenanceList()
@@ -58,7 +59,7 @@ Public Class frmEditScbaCylinderMaintenance
 
             Maint_ItemComboBox.Items.Clear()
 
-            Dim mySqlConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using mySqlConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             Dim mySqlCommand As MySqlCommand
             Dim Records As MySqlDataReader
@@ -84,6 +85,7 @@ Public Class frmEditScbaCylinderMaintenance
             mySqlConnection.Close()
             mySqlCommand.Dispose()
             mySqlConnection.Dispose()
+            End Using
             Me.Cursor = Cursors.Default
         Catch ex As Exception
 
@@ -101,7 +103,7 @@ Public Class frmEditScbaCylinderMaintenance
         Try
             Work_Completed_ByComboBox.Items.Clear()
 
-            Dim mySqlConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using mySqlConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             Dim mySqlCommand As MySqlCommand
             Dim Records As MySqlDataReader
@@ -126,6 +128,7 @@ Public Class frmEditScbaCylinderMaintenance
             mySqlConnection.Close()
             mySqlCommand.Dispose()
             mySqlConnection.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading work completed by list", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -139,7 +142,7 @@ Public Class frmEditScbaCylinderMaintenance
 
             CommentsComboBox.Items.Clear()
 
-            Dim mySqlConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using mySqlConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             Dim mySqlCommand As MySqlCommand
             Dim Records As MySqlDataReader
@@ -164,6 +167,7 @@ Public Class frmEditScbaCylinderMaintenance
             mySqlConnection.Close()
             mySqlCommand.Dispose()
             mySqlConnection.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading comments list", MessageBoxButtons.OK, MessageBoxIcon.Error)
