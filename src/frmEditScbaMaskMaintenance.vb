@@ -43,14 +43,15 @@ Public Class frmEditScbaMaskMaintenance
                 DateDateTimePicker.Value = Today.Date
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading maintenance entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Public Sub LoadFormData_MaintenanceList()
         Try
             Maint_ItemComboBox.Items.Clear()
             'Fill Maintenance Item combobox with saved items
-                Dim DatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Using DatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             DatabaseConnection.Open()
             Dim sql As String
             sql = "SELECT MaintenanceItem FROM MaintenanceList WHERE Customers_CustomerID = @CustomerID ORDER BY MaintenanceItem"
@@ -68,6 +69,7 @@ Public Class frmEditScbaMaskMaintenance
             DatabaseConnection.Close()
             sqlCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
             Cursor = Cursors.Default
             
         Catch ex As Exception
@@ -80,7 +82,7 @@ Public Class frmEditScbaMaskMaintenance
         Try
             Work_Completed_ByComboBox.Items.Clear()
 
-            Dim DatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 DatabaseConnection.Open()
                 Dim sql As String
             sql = "SELECT WorkCompletedBy FROM WorkCompletedByList WHERE Customers_CustomerID = @CustomerID ORDER BY WorkCompletedBy"
@@ -98,6 +100,7 @@ Public Class frmEditScbaMaskMaintenance
             sqlCommand.Dispose()
             DatabaseConnection.Dispose()
 
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading work completed by list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -106,7 +109,7 @@ Public Class frmEditScbaMaskMaintenance
     Public Sub LoadFormData_CommentsList()
         Try
             CommentsComboBox.Items.Clear()
-            Dim DatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             DatabaseConnection.Open()
             Dim sql As String
             sql = "SELECT Comments FROM CommentsList WHERE Customers_CustomerID = @CustomerID ORDER BY Comments"
@@ -123,6 +126,7 @@ Public Class frmEditScbaMaskMaintenance
             DatabaseConnection.Close()
             sqlCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading comments list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
