@@ -56,8 +56,7 @@ Public Class frmEditScbaPackMaintenance
     Public Sub LoadFormData_MaintenanceList()
         Try
             Maint_ItemComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection
-            MysqlConn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             MysqlConn.Open()
 
@@ -66,7 +65,7 @@ Public Class frmEditScbaPackMaintenance
             Dim command As MySqlCommand = New MySqlCommand(query, MysqlConn)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' With CloseConnection, closing the reader also closes the connection.
-            Dim reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
 
             ' An empty result leaves the list empty; the combo box still accepts typed text.
             If reader.HasRows Then
@@ -75,9 +74,11 @@ Public Class frmEditScbaPackMaintenance
                 Loop
             End If
             reader.Close()
+            End Using
             MysqlConn.Close()
             command.Dispose()
             MysqlConn.Dispose()
+            End Using
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
@@ -89,8 +90,7 @@ Public Class frmEditScbaPackMaintenance
     Public Sub LoadFormData_WorkCompletedByList()
         Try
             Work_Completed_ByComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection
-            MysqlConn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             MysqlConn.Open()
 
@@ -98,7 +98,7 @@ Public Class frmEditScbaPackMaintenance
             query = "SELECT WorkCompletedBy FROM WorkCompletedByList WHERE Customers_CustomerID = @CustomerID  ORDER BY WorkCompletedBy"
             Dim command As MySqlCommand = New MySqlCommand(query, MysqlConn)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
 
             If reader.HasRows Then
                 Do While reader.Read
@@ -107,10 +107,12 @@ Public Class frmEditScbaPackMaintenance
             End If
 
             reader.Close()
+            End Using
             MysqlConn.Close()
 
             command.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading work completed by list", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
@@ -120,8 +122,7 @@ Public Class frmEditScbaPackMaintenance
     Public Sub LoadFormData_CommentsList()
         Try
             CommentsComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection
-            MysqlConn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             MysqlConn.Open()
 
@@ -129,7 +130,7 @@ Public Class frmEditScbaPackMaintenance
             query = "SELECT Comments FROM CommentsList WHERE Customers_CustomerID = @CustomerID  ORDER BY Comments"
             Dim command As MySqlCommand = New MySqlCommand(query, MysqlConn)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
 
             If reader.HasRows Then
                 Do While reader.Read
@@ -138,10 +139,12 @@ Public Class frmEditScbaPackMaintenance
             End If
 
             reader.Close()
+            End Using
             MysqlConn.Close()
 
             command.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading comments list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
