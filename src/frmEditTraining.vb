@@ -46,7 +46,8 @@ Public Class frmEditTraining
                 Hours_of_TrainingNumericUpDown.Value = 0
                 LocalTrainingCheckBox.Checked = False
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading training record", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -54,7 +55,7 @@ Public Class frmEditTraining
 
         Try
             Course_NameComboBox.Items.Clear()
-            Dim ProgramConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using ProgramConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             ProgramConnection.Open()
             Dim MysqlQuery As String
             MysqlQuery = "SELECT TrainingDescription FROM TrainingList WHERE Customers_CustomerID = @CustomerID ORDER BY TrainingDescription"
@@ -74,6 +75,7 @@ Public Class frmEditTraining
             ProgramConnection.Close()
             ProgramCommand.Dispose()
             ProgramConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading training list", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
@@ -84,7 +86,7 @@ Public Class frmEditTraining
 
         Try
             InstructorComboBox.Items.Clear()
-            Dim ProgramConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using ProgramConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             ProgramConnection.Open()
             Dim MysqlQuery As String
             MysqlQuery = "SELECT InstructorName FROM InstructorList WHERE Customers_CustomerID = @CustomerID ORDER BY InstructorName"
@@ -102,6 +104,7 @@ Public Class frmEditTraining
             ProgramConnection.Close()
             ProgramCommand.Dispose()
             ProgramConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading instuctor list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -112,7 +115,7 @@ Public Class frmEditTraining
 
         Try
             LocationComboBox.Items.Clear()
-            Dim ProgramConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using ProgramConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             ProgramConnection.Open()
             Dim MysqlQuery As String
             MysqlQuery = "SELECT StationName FROM StationList WHERE Customers_CustomerID = @CustomerID ORDER BY StationName"
@@ -130,6 +133,7 @@ Public Class frmEditTraining
             ProgramConnection.Close()
             ProgramCommand.Dispose()
             ProgramConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Location List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
