@@ -69,16 +69,17 @@ Public Class frmEnrollRFID
             Dim Fname As String = String.Empty
             Dim Lname As String = String.Empty
             Dim DestinationDataBaseconnection As MySqlConnection
+            Dim DestinationDataBaseCommand As MySqlCommand = Nothing
+            Dim DestinationDataBaseReader As MySqlDataReader = Nothing
             DestinationDataBaseconnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Try
             DestinationDataBaseconnection.Open()
             ' Check to see if a member already has this card number
             Dim sql = "SELECT IDNumber, FirstName, LastName  FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND CardNumber = @CardNumber"
 
-            Dim DestinationDataBaseCommand As MySqlCommand
             DestinationDataBaseCommand = New MySqlCommand(sql, DestinationDataBaseconnection)
             DestinationDataBaseCommand.Parameters.AddWithValue("@CustomerID", If(GlobalCustomerID, String.Empty))
             DestinationDataBaseCommand.Parameters.AddWithValue("@CardNumber", CardNumberTextBox.Text)
-            Dim DestinationDataBaseReader As MySqlDataReader
             ' With CloseConnection, closing the reader also closes the connection.
             DestinationDataBaseReader = DestinationDataBaseCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If DestinationDataBaseReader.HasRows Then
@@ -116,13 +117,16 @@ Public Class frmEnrollRFID
                 Me.Cursor = System.Windows.Forms.Cursors.Default
                 Me.Close()
             End If
-            DestinationDataBaseReader.Close()
+            Finally
+            If DestinationDataBaseReader IsNot Nothing Then DestinationDataBaseReader.Close()
             DestinationDataBaseconnection.Close()
-            DestinationDataBaseCommand.Dispose()
+            If DestinationDataBaseCommand IsNot Nothing Then DestinationDataBaseCommand.Dispose()
             DestinationDataBaseconnection.Dispose()
+            End Try
         Catch ex As Exception
             Me.Cursor = System.Windows.Forms.Cursors.Default
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            RFIDreadTimer.Enabled = True
         End Try
     End Sub
 
