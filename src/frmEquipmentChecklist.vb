@@ -68,7 +68,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             EquipmentTypeComboBox.Items.Clear()
 
             ' 1) Connection
-            Dim sqlConnection1 As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using sqlConnection1 As New MySqlConnection(MysqlDatabaseConnectionString)
 
             ' 2) Command
             Dim cmd As MySqlCommand
@@ -101,6 +101,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             sqlConnection1.Close()
             cmd.Dispose()
             sqlConnection1.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.message, "Error Loading Equipment Types", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -122,7 +123,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
 
             LoadChecklistTemplateList()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error Loading Checklist", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
 
@@ -315,7 +316,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             CurrentSelectedEquipment = ChecklistComboBox.Text
 
             '1) CONNECTION
-            Dim sqlConnection1 As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using sqlConnection1 As New MySqlConnection(MysqlDatabaseConnectionString)
 
             '2) COMMAND
             Dim cmd As MySqlCommand
@@ -373,6 +374,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             'CLose and dispose connection
             sqlConnection1.Close()
             sqlConnection1.Dispose()
+            End Using
 
             Me.Cursor = Cursors.Default
         Catch ex As Exception
@@ -451,9 +453,9 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
 
             ' Double clicks on the image and marker columns are ignored so that they only toggle
             ' the check.
-            If e.ColumnIndex > 1 Then
-                ' The row comes from CurrentRow, not from the event arguments.
-                Dim row As Integer = InspectionDataGridView.CurrentRow.Index
+            If e.ColumnIndex > 1 AndAlso e.RowIndex >= 0 Then
+                ' The row comes from the event arguments, not from CurrentRow.
+                Dim row As Integer = e.RowIndex
 
                 Dim previousComment As String = InspectionDataGridView.Rows(row).Cells(5).Value
 
