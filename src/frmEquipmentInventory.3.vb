@@ -132,9 +132,16 @@ Partial Public Class frmEquipmentInventory
 
 
                 ' This sets GlobalEqipmentLocationID2, which every location move below uses as the
-                ' destination. If the chosen name matches no row, the variable keeps whatever
-                ' value it held before.
+                ' destination. If the chosen name matches no row or the lookup fails, the variable
+                ' is left empty and the move stops.
                 LookUpGlobalEquipmentLocationIdNumber() 'Must get the equipment location id number first
+
+                If GlobalEqipmentLocationID2 = Nothing Then
+
+                    MessageBox.Show("You must select a new location", "Move", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
+
+                End If
 
 
                 '8/29/2022 19.25.1.3
@@ -254,11 +261,10 @@ Partial Public Class frmEquipmentInventory
 
                 End If
 
-                ' IsNumeric also accepts decimals, zero and negative values. CInt then rounds to
-                ' the nearest even integer, so "2.5" becomes 2 and "3.5" becomes 4.
-                If Not IsNumeric(MoveQty) Then
+                ' Only whole numbers of 1 or more are accepted.
+                If Not IsNumeric(MoveQty) OrElse CDec(MoveQty) < 1 OrElse CDec(MoveQty) <> Decimal.Truncate(CDec(MoveQty)) Then
 
-                    MessageBox.Show("Quantity must be a number", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    MessageBox.Show("Quantity must be a whole number greater than zero", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                     TblInventoryDataGridView.Enabled = True
 
@@ -427,6 +433,13 @@ Partial Public Class frmEquipmentInventory
                 ' This lookup must run before any update, because it fills GlobalMemberId from the
                 ' ID number shown in NewMemberComboBox.
                 LookUpGlobalMemberIdNumber() 'Must get the member id number first
+
+                If GlobalMemberId = Nothing Then
+
+                    MessageBox.Show("You must select a member", "Move", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
+
+                End If
 
 
                 '8/29/2022 19.25.1.3
@@ -702,11 +715,13 @@ Partial Public Class frmEquipmentInventory
 
     ''' <summary>
     ''' Finds MemberID for the ID number shown in NewMemberComboBox. Errors are shown but not
-    ''' rethrown, so the caller continues with the current GlobalMemberId.
+    ''' rethrown; GlobalMemberId is left empty when no row matches or an error occurs.
     ''' </summary>
     Private Sub LookUpGlobalMemberIdNumber()
 
         Try
+
+            GlobalMemberId = Nothing
 
 
             '======================================================================
@@ -736,7 +751,7 @@ Partial Public Class frmEquipmentInventory
                 Do While READER.Read
 
                     ' If several members share the ID number, the last one read wins. If none
-                    ' match, GlobalMemberId keeps its previous value.
+                    ' match, GlobalMemberId stays empty.
                     GlobalMemberId = READER("MemberID").ToString
 
                 Loop
@@ -761,11 +776,13 @@ Partial Public Class frmEquipmentInventory
 
     ''' <summary>
     ''' Finds the ID of the location named in NewLocationComboBox. Errors are shown but not
-    ''' rethrown, so the caller continues with the current GlobalEqipmentLocationID2.
+    ''' rethrown; GlobalEqipmentLocationID2 is left empty when no row matches or an error occurs.
     ''' </summary>
     Private Sub LookUpGlobalEquipmentLocationIdNumber()
 
         Try
+
+            GlobalEqipmentLocationID2 = Nothing
 
 
             '======================================================================
@@ -791,8 +808,8 @@ Partial Public Class frmEquipmentInventory
 
                 Do While READER.Read
 
-                    ' If several rows match, the last one read wins. If none match, the previous
-                    ' value is left in place.
+                    ' If several rows match, the last one read wins. If none match, the value
+                    ' stays empty.
                     GlobalEqipmentLocationID2 = READER("EquipmentLocationsID").ToString
 
                 Loop
@@ -893,7 +910,7 @@ Partial Public Class frmEquipmentInventory
 
     ''' <summary>
     ''' Fills the destination list with this customer's locations in name order. Any error is
-    ''' swallowed, which leaves the list empty or partly filled.
+    ''' shown, and the list may be left empty or partly filled.
     ''' </summary>
     Private Sub DatabaseConnection_LoadLocations()
 
@@ -950,6 +967,7 @@ Partial Public Class frmEquipmentInventory
 
         Catch ex As Exception
 
+            MessageBox.Show(ex.Message, "Error Loading Locations", MessageBoxButtons.OK, MessageBoxIcon.Stop)
 
         End Try
 
