@@ -47,7 +47,7 @@ Partial Public Class frmEquipmentInventory
             ' The list is cleared first so repeat calls do not add the same compartments twice. If
             ' a later step fails, the list stays empty.
             NewCompartmentComboBox.Items.Clear()
-            Dim CompartmentListConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using CompartmentListConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             Dim CompartmentListQuery As String
             Dim CompartmentListMysqlCommand As MySql.Data.MySqlClient.MySqlCommand
             Dim ReadCompartmentList As MySql.Data.MySqlClient.MySqlDataReader
@@ -75,6 +75,7 @@ Partial Public Class frmEquipmentInventory
             'Dispose of objects
             CompartmentListMysqlCommand.Dispose()
             CompartmentListConnection.Dispose()
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -86,7 +87,7 @@ Partial Public Class frmEquipmentInventory
         Try
             StationComboBox.Items.Clear()
 
-            Dim StationListConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using StationListConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             StationListConnection.Open()
 
             Dim StationListQuery As String = "SELECT StationName FROM StationList WHERE Customers_CustomerID = @CustomerID ORDER BY StationName"
@@ -111,6 +112,7 @@ Partial Public Class frmEquipmentInventory
             'Dispose of objects
             StationListMysqlCommand.Dispose()
             StationListConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -119,13 +121,20 @@ Partial Public Class frmEquipmentInventory
     Private Sub PicFind_Click(sender As Object, e As EventArgs) Handles PicFind.Click
         Try
             Me.Cursor = Cursors.WaitCursor
-            ' Pending edits are saved before filtering. A failed save is ignored and the search
-            ' still runs.
+            ' Pending edits are saved before filtering. A failed save is reported and the search
+            ' does not run.
             If InventoryButtonEdit = True Then
                 SaveData()
+                ' SaveData shows its own errors; changes still pending mean the save failed.
+                If DataDemonDataSet.HasChanges() Then
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
+                End If
             End If
-        Catch
-
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Find Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
 
