@@ -224,6 +224,7 @@ Public Class frmEquipmentTemplateSetup
     ''' already set SelectedInspectionID.
     ''' </summary>
     Private Sub EquipmentInspectionTemplateListDataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles EquipmentInspectionTemplateListDataGridView.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Try
             Cursor = Cursors.WaitCursor
             AddNewItem = False
