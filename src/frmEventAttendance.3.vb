@@ -103,7 +103,12 @@ Partial Public Class frmEventAttendance
             LoadTimer.Interval = 100
             LoadTimer.Enabled = True
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Load Error",
+                            MessageBoxButtons.OK,
+                            MessageBoxIcon.Error)
+            LoadTimer.Interval = 100
+            LoadTimer.Enabled = True
         End Try
     End Sub
     Private Sub PreviousYearButton_Click(sender As Object, e As EventArgs) Handles PreviousYearButton.Click
