@@ -117,8 +117,8 @@ Partial Public Class frmEventAttendance
     End Sub
 
     ''' <summary>
-    ''' Pending edits are saved on close only while editing. Any error is ignored, so the form
-    ''' always closes and shows no message.
+    ''' Pending edits are saved on close only while editing. If saving fails, the error is shown
+    ''' and the user may keep the form open.
     ''' </summary>
     Private Sub frmAttedence_Closing(sender As Object, e As EventArgs) Handles Me.FormClosing
         Try
@@ -133,7 +133,11 @@ Partial Public Class frmEventAttendance
                 Me.TableAdapterManager.UpdateAll(DataDemonDataSet)
 
             End If
-        Catch
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            If MessageBox.Show(ex.Message & vbCrLf & "Close without saving?", "Save Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.No Then
+                CType(e, FormClosingEventArgs).Cancel = True
+            End If
         End Try
 
     End Sub
@@ -213,8 +217,7 @@ Partial Public Class frmEventAttendance
     End Sub
 
     ''' <summary>
-    ''' The removal is written to the database by UpdateAll. Any error is swallowed without a
-    ''' message.
+    ''' The removal is written to the database by UpdateAll. Any error is shown in a message.
     ''' </summary>
     Private Sub PicDelete_Click(sender As Object, e As EventArgs) Handles PicDelete.Click
         Try
@@ -233,7 +236,7 @@ Partial Public Class frmEventAttendance
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -293,9 +296,14 @@ Partial Public Class frmEventAttendance
             'save the event first
             If EventIDTextBox.Text < 1 Then
                 SaveEvent()
+                If EventIDTextBox.Text < 1 Then
+                    MessageBox.Show("The event must be saved before attendance can be added.", "Add Attendance", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
             End If
             frmAddEventAttendance.ShowDialog()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Add Attendance Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -305,9 +313,14 @@ Partial Public Class frmEventAttendance
             'save the event first
             If EventIDTextBox.Text < 1 Then
                 SaveEvent()
+                If EventIDTextBox.Text < 1 Then
+                    MessageBox.Show("The event must be saved before attendance can be added.", "Add Attendance", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
             End If
             frmAddEventAttendanceOldSchool.ShowDialog()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Add Attendance Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
@@ -425,14 +438,14 @@ Partial Public Class frmEventAttendance
             Dim SQLSelect As String
             Dim MyReader As MySqlDataReader
 
-            Dim connection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             connection.Open()
             SQLSelect = "SELECT EventDescription FROM EventDescriptionList " &
                         "WHERE Customers_CustomerID = @CustomerID " &
                         "ORDER BY EventDescription"
 
-            Dim command As MySqlCommand = New MySqlCommand(SQLSelect, connection)
+            Using command As MySqlCommand = New MySqlCommand(SQLSelect, connection)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' CloseConnection makes closing the reader close the connection as well.
             MyReader = command.ExecuteReader(CommandBehavior.CloseConnection)
@@ -446,6 +459,8 @@ Partial Public Class frmEventAttendance
             connection.Close()
             command.Dispose()
             connection.Dispose()
+            End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Event List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -457,7 +472,7 @@ Partial Public Class frmEventAttendance
             Dim SQLSelect As String
             Dim MyReader As MySqlDataReader
 
-            Dim connection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             connection.Open()
 
@@ -466,7 +481,7 @@ Partial Public Class frmEventAttendance
                         "WHERE Customers_CustomerID = @CustomerID " &
                         "ORDER BY TrainingDescription"
 
-            Dim command As MySqlCommand = New MySqlCommand(SQLSelect, connection)
+            Using command As MySqlCommand = New MySqlCommand(SQLSelect, connection)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             MyReader = command.ExecuteReader(CommandBehavior.CloseConnection)
 
@@ -479,6 +494,8 @@ Partial Public Class frmEventAttendance
             connection.Close()
             command.Dispose()
             connection.Dispose()
+            End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Training List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
