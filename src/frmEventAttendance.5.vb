@@ -79,14 +79,13 @@ Partial Public Class frmEventAttendance
         ' Edit the credit hours for attendance 
         '
         Try
-            ' Without edit permission, a double-click does nothing.
-            If AttendanceButtonEdit = False Then
+            ' Without edit permission, or on a column header, a double-click does nothing.
+            If AttendanceButtonEdit = False OrElse e.RowIndex < 0 Then
                 Exit Sub
             End If
-            ' The grid stays disabled until PicSaveEdit or PicExit closes the panel.
+            ' The grid stays disabled until PicSaveEdit or PicExit closes the panel, or the row fails to load.
             TblAttendanceLinkDataGridView.Enabled = False
             EditAttendancePanel.Visible = True
-            ' A negative RowIndex comes from a header click, and no values are loaded then.
             If e.RowIndex >= 0 Then
 
                 ' Get the specific row clicked
@@ -107,6 +106,9 @@ Partial Public Class frmEventAttendance
 
             End If
         Catch ex As Exception
+            EditAttendancePanel.Visible = False
+            TblAttendanceLinkDataGridView.Enabled = True
+            MessageBox.Show(ex.Message, "Edit Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
