@@ -36,13 +36,14 @@ Partial Public Class frmEventAttendance
             ' nothing.
             If EventsTabControl.SelectedIndex = 2 Then
                 Dim MysqlConnection As MySqlConnection
-                Dim dr As MySqlDataReader
+                Dim dr As MySqlDataReader = Nothing
                 Dim sql As String
-                Dim cmd As MySqlCommand
+                Dim cmd As MySqlCommand = Nothing
                 Me.Cursor = Cursors.WaitCursor
                 AttachmentsListBox.Items.Clear()
                 'LOAD DATABASE RECORDS FOR WORKING WITH
                 MysqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                Try
                 MysqlConnection.Open()
                 ' DISTINCT shows a file once even if it has several index rows. Deleting it
                 ' removes all of those rows.
@@ -60,10 +61,12 @@ Partial Public Class frmEventAttendance
                     Loop
                 End If
                 Me.Cursor = Cursors.Default
-                dr.Close()
-                MysqlConnection.Close()
-                cmd.Dispose()
-                MysqlConnection.Dispose()
+                Finally
+                    If dr IsNot Nothing Then dr.Close()
+                    MysqlConnection.Close()
+                    If cmd IsNot Nothing Then cmd.Dispose()
+                    MysqlConnection.Dispose()
+                End Try
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default
@@ -90,9 +93,12 @@ Partial Public Class frmEventAttendance
                 Thread4.IsBackground = True
                 Thread4.Start()
             End If
-        Catch
+        Catch ex As IOException
             Me.Cursor = Cursors.Default
             MessageBox.Show("File is aready open", "WARNING", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Error Opening Attachemts ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
@@ -101,35 +107,48 @@ Partial Public Class frmEventAttendance
     ''' </summary>
     Private Sub OpenAttachments()
         Try
-            Me.Cursor = Cursors.WaitCursor
+            SetCursorFromThread(Cursors.WaitCursor)
             'CHECK OUT FILE
-            If AttachmentsListBox.SelectedItem <> Nothing Then
+            Dim selectedItem As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
+            If selectedItem <> Nothing Then
                 'GET FILENAME THEN DOWNLOAD IT
-                Dim SearchTerm As String = AttachmentsListBox.SelectedItem.ToString
+                Dim SearchTerm As String = selectedItem.ToString
                 ' This throws before any download if the name resolves outside the attachments
                 ' folder, and the Catch reports it.
-                Dim currentFilePath As String = GetAttachmentLocalPath(AttachmentsListBox.SelectedItem.ToString)
+                Dim currentFilePath As String = GetAttachmentLocalPath(selectedItem.ToString)
                 Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" + ftpUrl + ":" + ftpPort + "/event_attachments/" + SearchTerm)
                 'Specify secure connection
                 System.Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
                 request.EnableSsl = True
                 request.Credentials = New System.Net.NetworkCredential(ftpUser, ftpPW)
                 request.Method = System.Net.WebRequestMethods.Ftp.DownloadFile
-                Dim response As System.Net.FtpWebResponse = request.GetResponse()
-                Dim stream As Stream = response.GetResponseStream()
-                'CREATE FILE
-                Dim WriteSteam As Stream = File.Create(currentFilePath)
-                stream.CopyTo(WriteSteam)
-                WriteSteam.Close()
-                response.Close()
+                Using response As System.Net.FtpWebResponse = request.GetResponse()
+                    Dim stream As Stream = response.GetResponseStream()
+                    'CREATE FILE
+                    Using WriteSteam As Stream = File.Create(currentFilePath)
+                        stream.CopyTo(WriteSteam)
+                        WriteSteam.Close()
+                    End Using
+                    response.Close()
+                End Using
                 'OPEN FILE
                 Process.Start(currentFilePath)
             End If
-            Me.Cursor = Cursors.Default
+            SetCursorFromThread(Cursors.Default)
 
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromThread(Cursors.Default)
             MessageBox.Show(ex.Message, "Error Opening Attachemts ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Sets the form's cursor from a worker thread through the form's own thread. Once the form is
+    ''' closed there is no cursor to set, so that failure is ignored rather than ending the program.
+    ''' </summary>
+    Private Sub SetCursorFromThread(c As Cursor)
+        Try
+            Me.Invoke(New MethodInvoker(Sub() Me.Cursor = c))
+        Catch
         End Try
     End Sub
     ''' <summary>
@@ -223,12 +242,12 @@ Partial Public Class frmEventAttendance
                 MessageBox.Show("File is too large to upload",
                                 "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
-            ElseIf fileName.Contains(".zip") Then
+            ElseIf fileName.IndexOf(".zip", StringComparison.OrdinalIgnoreCase) >= 0 Then
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.zip)",
                                 "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
-            ElseIf fileName.Contains(".exe") Then
+            ElseIf fileName.IndexOf(".exe", StringComparison.OrdinalIgnoreCase) >= 0 Then
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.exe)",
                                 "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -261,6 +280,7 @@ Partial Public Class frmEventAttendance
             Dim sql As String
             Dim cmd As MySqlCommand
             MysqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Try
             sql = "INSERT INTO EventAttachments (Customers_CustomerID, Attendance_EventID, AttachmentFileName) " +
                 " VALUES (@Customers_CustomerID, @Attendance_EventID, @AttachmentFileName)"
             cmd = New MySqlCommand(sql, MysqlConnection)
@@ -270,6 +290,9 @@ Partial Public Class frmEventAttendance
             MysqlConnection.Open()
             cmd.ExecuteNonQuery()
             MysqlConnection.Close()
+            Finally
+                MysqlConnection.Dispose()
+            End Try
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error updating database with new attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -294,9 +317,10 @@ Partial Public Class frmEventAttendance
     End Sub
     Private Sub DeleteAttachment()
         'DELETE RECORDS FROM MYSQL DATABASE
-        Dim SearchTerm As String = AttachmentsListBox.SelectedItem.ToString
+        Dim SearchTerm As String = Nothing
         Try
-            Me.Cursor = Cursors.WaitCursor
+            SearchTerm = CStr(Me.Invoke(New Func(Of String)(Function() AttachmentsListBox.SelectedItem.ToString)))
+            SetCursorFromThread(Cursors.WaitCursor)
             Dim MysqlConnection As MySqlConnection
             Dim cmd As MySqlCommand
             Dim sql As String
@@ -314,13 +338,14 @@ Partial Public Class frmEventAttendance
             MysqlConnection.Close()
             MysqlConnection.Dispose()
             ' This clears the list box, which is why the selected name was read into SearchTerm
-            ' before the Try. The FTP delete below still needs that name.
-            LoadAttachmentList()
-            Me.Cursor = Cursors.Default
+            ' first. The FTP delete below still needs that name.
+            Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
+            SetCursorFromThread(Cursors.Default)
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromThread(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        If SearchTerm Is Nothing Then Exit Sub
         'REMOVE FROM FTP
         Try
             Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" + ftpUrl + ":" + ftpPort + "/event_attachments/" + SearchTerm)
@@ -330,8 +355,9 @@ Partial Public Class frmEventAttendance
             request.Credentials = New System.Net.NetworkCredential(ftpUser, ftpPW)
             request.Method = System.Net.WebRequestMethods.Ftp.DeleteFile
             Dim response As System.Net.FtpWebResponse = request.GetResponse()
+            response.Close()
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromThread(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -392,9 +418,9 @@ Partial Public Class frmEventAttendance
                     ' grid's column order changes what gets saved.
                     MemberID = TblAttendanceLinkDataGridView.Item(9, i).Value
                     CourseNumber = TblAttendanceLinkDataGridView.Item(0, i).Value
+                    Dim XSQLconnect As MySqlConnection = Nothing
                     Try
                         'CHECK IF RECORD ALREADY EXISTS
-                        Dim XSQLconnect As MySqlConnection
                         XSQLconnect = New MySqlConnection(MysqlDatabaseConnectionString)
                         XSQLconnect.Open()
                         Dim XSqlQuery As String
@@ -421,6 +447,8 @@ Partial Public Class frmEventAttendance
                         XCmd.Dispose()
                         XSQLconnect.Dispose()
                     Catch ex As Exception
+                        If XSQLconnect IsNot Nothing Then XSQLconnect.Dispose()
+                        MessageBox.Show(ex.Message, "Error updating member " & MemberID, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 Next
             End If
