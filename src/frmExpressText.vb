@@ -68,19 +68,19 @@ Public Class frmExpressText
                 iPos3 = InStr(sText, "#")
                 sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim
                 Dim zName As Integer = sName.Length
-                ' The display keeps "#" and at most 39 characters after it, and SendMessage finds
-                ' the address again by that "#". Longer addresses are cut here.
-                sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim & vbTab & Trim$(Mid(sText, iPos3, 40)).Trim
+                ' The display keeps "#" and everything after it, and SendMessage finds
+                ' the address again by that "#".
+                sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim & vbTab & Trim$(Mid(sText, iPos3)).Trim
                 ' Fewer tabs for longer names keep the address column lined up: under 19
                 ' characters gets four tabs, under 25 three, under 30 two, otherwise one.
                 If zName < 30 Then
-                    sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim & vbTab & vbTab & Trim$(Mid(sText, iPos3, 40)).Trim
+                    sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim & vbTab & vbTab & Trim$(Mid(sText, iPos3)).Trim
                 End If
                 If zName < 25 Then
-                    sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim & vbTab & vbTab & vbTab & Trim$(Mid(sText, iPos3, 40)).Trim
+                    sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim & vbTab & vbTab & vbTab & Trim$(Mid(sText, iPos3)).Trim
                 End If
                 If zName < 19 Then
-                    sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim & vbTab & vbTab & vbTab & vbTab & Trim$(Mid(sText, iPos3, 40)).Trim
+                    sName = Trim$(Mid(sText, 1, iPos1 - 2)).Trim & vbTab & vbTab & vbTab & vbTab & Trim$(Mid(sText, iPos3)).Trim
                 End If
 
                 ' Only an exact match on the group text counts, except "All Members", which takes
@@ -103,8 +103,9 @@ Public Class frmExpressText
     Private Sub SendTextButton_Click(sender As System.Object, e As System.EventArgs) Handles SendTextButton.Click
 
         Try
-            ' The send runs off the UI thread so the form stays responsive. As a background
-            ' thread, it does not keep the process alive on exit.
+            ' The send is started on a separate thread, which hands the work to the UI thread. As
+            ' a background thread, it does not keep the process alive on exit.
+            SendTextButton.Enabled = False
             Thread3 = New System.Threading.Thread(AddressOf SendMessage)
             Thread3.IsBackground = True
             Thread3.Start()
@@ -117,6 +118,11 @@ Public Class frmExpressText
     ''' updates the counts as it goes.
     ''' </summary>
     Private Sub SendMessage()
+
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf SendMessage))
+            Exit Sub
+        End If
 
         Try
             lblSentCount.Text = "Sent (0)"
@@ -199,9 +205,9 @@ Public Class frmExpressText
                         ' failed. "Sent" counts addresses added to the message, not confirmed
                         ' deliveries.
                         If zAcct.Length > 16 Then
-                            ' Every recipient goes on the one Cc list and To is the station's own
+                            ' Every recipient goes on the one Bcc list and To is the station's own
                             ' address, so a single Send delivers to all of them.
-                            oSmtp.Cc.Add(zAcct)
+                            oSmtp.Bcc.Add(zAcct)
 
                             iSent += 1
                             lblSentCount.Text = "Sent (" & iSent & ")"
@@ -242,6 +248,9 @@ Public Class frmExpressText
                 Else
                     Application.DoEvents()
                 End If
+                Me.Cursor = Cursors.Default
+                MessageBox.Show("Text message was not sent", "Express Text", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
 
             Me.Cursor = Cursors.Default
@@ -252,6 +261,8 @@ Public Class frmExpressText
             Me.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "SMTP ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
+        Finally
+            SendTextButton.Enabled = True
         End Try
 
     End Sub
@@ -260,13 +271,14 @@ Public Class frmExpressText
     ''' </summary>
     Private Sub LoadMailSettings()
 
+        Dim conString As New OleDbConnection()
+        Dim mbReader As OleDbDataReader = Nothing
         Try
-            Dim conString As New OleDbConnection()
             conString.ConnectionString = frmMainMenu.pathString
             conString.Open()
             Dim selectQuery As String = "SELECT* FROM tblFireStation"
             Dim selCMD As OleDbCommand = New OleDbCommand(selectQuery, conString)
-            Dim mbReader As OleDbDataReader = selCMD.ExecuteReader(CommandBehavior.CloseConnection)
+            mbReader = selCMD.ExecuteReader(CommandBehavior.CloseConnection)
             If mbReader.HasRows Then
                 ' If tblFireStation holds several rows, the last one wins. With no rows, the
                 ' earlier values stay (empty strings and port 25).
@@ -285,6 +297,9 @@ Public Class frmExpressText
             conString.Dispose()
         Catch msg As Exception
             MessageBox.Show(msg.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If mbReader IsNot Nothing Then mbReader.Close()
+            conString.Dispose()
         End Try
 
     End Sub
@@ -293,17 +308,18 @@ Public Class frmExpressText
     ''' </summary>
     Private Sub GetMembersList()
 
+        Dim conString As New OleDbConnection()
+        Dim mbReader As OleDbDataReader = Nothing
         Try
 
-            Dim conString As New OleDbConnection()
             conString.ConnectionString = frmMainMenu.pathString
             conString.Open()
-            ' The inner join on Carrier drops members with no matching carrier row, even those who
-            ' only want e-mail.
-            Dim selectQuery As String = "SELECT* FROM tblCarrierList INNER JOIN tblEmployeeInformation ON tblCarrierList.Carrier = tblEmployeeInformation.Carrier " +
+            ' The right join on Carrier keeps members with no matching carrier row, so those who
+            ' only want e-mail stay in the list.
+            Dim selectQuery As String = "SELECT* FROM tblCarrierList RIGHT JOIN tblEmployeeInformation ON tblCarrierList.Carrier = tblEmployeeInformation.Carrier " +
                 "WHERE tblEmployeeInformation.Notification = 'Text Message' Or tblEmployeeInformation.Notification ='Email' Or tblEmployeeInformation.Notification ='Both' ORDER BY tblEmployeeInformation.[Last Name], tblEmployeeInformation.[First Name]"
             Dim selCMD As OleDbCommand = New OleDbCommand(selectQuery, conString)
-            Dim mbReader As OleDbDataReader = selCMD.ExecuteReader(CommandBehavior.CloseConnection)
+            mbReader = selCMD.ExecuteReader(CommandBehavior.CloseConnection)
 
             If mbReader.HasRows Then
                 While mbReader.Read
@@ -333,6 +349,9 @@ Public Class frmExpressText
             conString.Dispose()
         Catch msg As Exception
             MessageBox.Show(msg.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If mbReader IsNot Nothing Then mbReader.Close()
+            conString.Dispose()
         End Try
 
         Try

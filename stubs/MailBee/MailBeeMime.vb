@@ -24,6 +24,7 @@ Namespace MailBee.Mime
         Public ReadOnly Property From As New EmailAddress
         Public ReadOnly Property [To] As New EmailAddressCollection
         Friend ReadOnly Property Cc As New EmailAddressCollection
+        Friend ReadOnly Property Bcc As New EmailAddressCollection
         Public Property Subject As String = String.Empty
         Public Property Priority As MailPriority
         Public ReadOnly Property BodyParts As New TextBodyPartCollection
@@ -88,6 +89,7 @@ Namespace MailBee.Mime
             If From.Mailbox IsNot Nothing Then mime.From.Add(From.Mailbox)
             mime.To.AddRange(Me.To.List)
             mime.Cc.AddRange(Cc.List)
+            mime.Bcc.AddRange(Bcc.List)
             mime.Subject = Subject
             If Priority = MailPriority.High Then
                 mime.XPriority = XMessagePriority.High
@@ -237,7 +239,7 @@ Namespace MailBee.Mime
         End Function
     End Class
 
-    ''' <summary>An address list (To, Cc). AsString and ToString give the whole list as text.</summary>
+    ''' <summary>An address list (To, Cc, Bcc). AsString and ToString give the whole list as text.</summary>
     Public Class EmailAddressCollection
         Friend ReadOnly List As New InternetAddressList
 

@@ -50,7 +50,7 @@ Namespace MailBee.SmtpMail
         End Property
     End Class
 
-    ''' <summary>Composes one message (Message, BodyPlainText, Cc, AddAttachment) and sends it.</summary>
+    ''' <summary>Composes one message (Message, BodyPlainText, Cc, Bcc, AddAttachment) and sends it.</summary>
     Public Class Smtp
         Public ReadOnly Property SmtpServers As New SmtpServerCollection
         Public ReadOnly Property Message As New MailMessage
@@ -68,6 +68,12 @@ Namespace MailBee.SmtpMail
         Public ReadOnly Property Cc As EmailAddressCollection
             Get
                 Return Message.Cc
+            End Get
+        End Property
+
+        Public ReadOnly Property Bcc As EmailAddressCollection
+            Get
+                Return Message.Bcc
             End Get
         End Property
 
