@@ -14,6 +14,7 @@ Public Class frmFindNfirs
             ' With no key, or a key not listed below, myComboBox stays Nothing and keystrokes then
             ' list nothing.
             If SelectedComboBox = "" Then
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
 
