@@ -126,13 +126,14 @@ Public Class frmFirefighterCasualties
             F_Taken_toComboBox.Text = ""
             Cursor = Cursors.Default
             IDNumberComboBox.Focus()
-        Catch
+        Catch ex As Exception
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Error Adding casualty", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub IDNumberComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles IDNumberComboBox.SelectedIndexChanged
         Try
-            Dim myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             myConnection.Open()
             Dim MyQuery As String = "SELECT LastName, FirstName, MI, Suffix FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
             Dim cmd As New MySqlCommand(MyQuery, myConnection)
@@ -155,6 +156,7 @@ Public Class frmFirefighterCasualties
             myConnection.Close()
             cmd.Dispose()
             myConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Looking up member name", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -171,7 +173,7 @@ Public Class frmFirefighterCasualties
             Dim pLastname As String = Nothing
             Dim pFirstname As String = Nothing
             Dim pMI As String = Nothing
-            Dim myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             myConnection.Open()
             ' Only members whose status is one of the four listed appear in the drop-down.
             Dim MyQuery As String = "SELECT IDNumber,LastName, FirstName, MI, Suffix  FROM MemberInformation WHERE Customers_CustomerID = @CustomerID" &
@@ -194,6 +196,7 @@ Public Class frmFirefighterCasualties
             myConnection.Close()
             cmd.Dispose()
             myConnection.Dispose()
+            End Using
             'load data table into combobox 
             IDNumberComboBox.DataSource = dt
             ' The box shows the ID, and SelectedValue returns the display name, not the ID.
@@ -246,11 +249,12 @@ Public Class frmFirefighterCasualties
     Private Sub frmFirefighterCasualties_Close(sender As Object, e As EventArgs) Handles Me.FormClosed
         Try
             ' Closing saves pending edits with the same steps as the save button. Any failure here
-            ' is discarded without a message.
+            ' is reported in a message.
             Validate()
             FireServiceCasualtyBindingSource.EndEdit()
             TableAdapterManager.UpdateAll(DataDemonDataSet)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
         Try
