@@ -94,7 +94,7 @@ Public Class frmFuelLogs
             txtMember.Items.Clear()
 
             'Connect to database
-            Dim customerData As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using customerData As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             customerData.Open()
             ' Only members whose Status is exactly one of the listed values appear in the
             ' dropdown.
@@ -102,7 +102,7 @@ Public Class frmFuelLogs
             Dim sqlMysql As New MySql.Data.MySqlClient.MySqlCommand(globalCustomerSql, customerData)
             sqlMysql.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' CloseConnection makes closing the reader close the connection as well.
-            Dim customerreader As MySql.Data.MySqlClient.MySqlDataReader = sqlMysql.ExecuteReader(System.Data.CommandBehavior.CloseConnection)
+            Using customerreader As MySql.Data.MySqlClient.MySqlDataReader = sqlMysql.ExecuteReader(System.Data.CommandBehavior.CloseConnection)
             Dim memberID As String = ""
             Dim firstName As String = ""
             Dim lastName As String = ""
@@ -124,6 +124,8 @@ Public Class frmFuelLogs
             customerData.Close()
             sqlMysql.Dispose()
             customerData.Dispose()
+            End Using
+            End Using
             'END OF MEMBERS DROPDOWN
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -135,12 +137,12 @@ Public Class frmFuelLogs
         Try
             'Update Vehicle drop down
             txtVehicle.Items.Clear()
-            Dim customerData As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using customerData As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             customerData.Open()
             Dim globalCustomerSql As String = "SELECT Apparatus FROM ApparatusList WHERE Customers_CustomerID = @CustomerID ORDER BY Apparatus"
             Dim sqlMysql As New MySql.Data.MySqlClient.MySqlCommand(globalCustomerSql, customerData)
             sqlMysql.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim customerreader As MySql.Data.MySqlClient.MySqlDataReader = sqlMysql.ExecuteReader(System.Data.CommandBehavior.CloseConnection)
+            Using customerreader As MySql.Data.MySqlClient.MySqlDataReader = sqlMysql.ExecuteReader(System.Data.CommandBehavior.CloseConnection)
 
             If customerreader.HasRows Then
                 While customerreader.Read()
@@ -152,6 +154,8 @@ Public Class frmFuelLogs
             customerData.Close()
             sqlMysql.Dispose()
             customerData.Dispose()
+            End Using
+            End Using
             'END OF VEHICLE DROPDOWN
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
