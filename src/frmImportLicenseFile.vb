@@ -153,8 +153,10 @@ Public Class frmImportLicenseFile
         Try
             Process.Start(TeamViewerPathSupport)
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
-            MessageBox.Show(ex.Message, "Error Connecting to Team Viewer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                 Me.Cursor = Cursors.Default
+                                                 MessageBox.Show(Me, ex.Message, "Error Connecting to Team Viewer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                             End Sub))
         End Try
     End Sub
 
