@@ -225,6 +225,7 @@ Public Class frmIncidentAttendance
                                     ' Leaving here skips the insert. The tree node and the removal
                                     ' from the member list made above stay as they are.
                                     If AttendanceReaderMain.HasRows Then ' just in case
+                                        AttendanceReaderMain.Close()
                                         Exit Sub
                                     End If
 
@@ -291,6 +292,8 @@ Public Class frmIncidentAttendance
                         Dim Space As Integer = MemberID.IndexOf(" ")
                         idNumber = Mid(MemberID, 1, Space).Trim
                         LookUpGlobalMemberIdNumber()
+                    Else
+                        Exit Sub
                     End If
                     If frmIncidents.IsHandleCreated = True Then
                         IncidentAttendanceTableAdapter.DeleteIncidentAttendance(GlobalIncidentID, GlobalCustomerID, GlobalMemberID)
