@@ -301,6 +301,10 @@ Public Class frmIncidentImporter_ADI
             If drA.HasRows Then
                 While drA.Read()
                     Try
+                        incident_create = #12:00:00 AM#
+                        incident_close = #12:00:00 AM#
+                        County = String.Empty
+                        myIncidentID = String.Empty
                         LocalIncidentNumber2 = drA("Incident").ToString
                         Incident_Number = drA("IncidentNFIRS").ToString
                         IncidentSeries = drA("IncidentSeries").ToString
@@ -351,11 +355,15 @@ Public Class frmIncidentImporter_ADI
                             Dim atSymbol As Integer = 0
                             If StreetName2.Contains("/") Then
                                 atSymbol = StreetName2.IndexOf("/")
+                                CrossStreet = Trim(Mid(StreetName2, atSymbol + 2, 25)).Trim
+                                StreetName2 = Trim(Mid(StreetName2, 1, atSymbol)).Trim
+                                StreetNumber = ""
+                                incident_location = "INTERSECTION"
 
                             ElseIf StreetName2.Contains("@") Then
                                 atSymbol = StreetName2.IndexOf("@")
                                 CrossStreet = Trim(Mid(StreetName2, atSymbol + 2, 25)).Trim
-                                StreetName2 = Trim(Mid(StreetName2, 1, atSymbol - 1)).Trim
+                                StreetName2 = Trim(Mid(StreetName2, 1, atSymbol)).Trim
                                 StreetNumber = ""
                                 incident_location = "INTERSECTION"
 
@@ -377,9 +385,10 @@ Public Class frmIncidentImporter_ADI
                         PopulateIncidentListBox()
                         CheckForDuplicates()
                         InsertNewIncident()
-                        MarkIncidentsAsImported()
+                        If DuplicateIncident Or myIncidentID <> String.Empty Then MarkIncidentsAsImported()
 
-                    Catch
+                    Catch ex As Exception
+                        LogListBox.Items.Add("Incident " + LocalIncidentNumber2 + " Import Error" + ControlChars.Cr + ex.Message)
                     End Try
                 End While
 
@@ -611,6 +620,7 @@ Public Class frmIncidentImporter_ADI
     End Sub
 
     Private Sub InsertNewIncident()
+        Dim MysqlConn As MySqlConnection = Nothing
         Try
 
             If DuplicateIncident = True Then
@@ -619,7 +629,7 @@ Public Class frmIncidentImporter_ADI
                 Exit Sub
             End If
 
-            Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            MysqlConn = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim SQLstring As String = "INSERT INTO NERIS_core_mod_incident (Customers_CustomerID, incident_internal_id, LocalIncidentNumber, DispatchDate, close_date_time, Nature, ImportedFromDispatch, IncidentCloseReport, incident_point) VALUES  (@Customers_CustomerID, @incident_internal_id, @LocalIncidentNumber, @DispatchDate, @close_date_time, @Nature, @ImportedFromDispatch, @IncidentCloseReport, @incident_point)"
             Dim SqlComm As New MySqlCommand(SQLstring, MysqlConn)
             SqlComm.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
@@ -640,6 +650,7 @@ Public Class frmIncidentImporter_ADI
             LogListBox.Items.Add("")
             GetIncidentID()
         Catch ex As Exception
+            If MysqlConn IsNot Nothing Then MysqlConn.Close()
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " + ControlChars.Cr + ex.Message)
             IncidentListBox.Items.Add("")
             Cursor = Cursors.Default
@@ -681,11 +692,12 @@ Public Class frmIncidentImporter_ADI
     End Sub
 
     Private Sub InsertIncidentLocation()
+        Dim ADI_Connection As MySqlConnection = Nothing
         Try
 
             If StreetNumber = "" Then StreetNumber = Nothing
 
-            Dim ADI_Connection As New MySqlConnection(MysqlDatabaseConnectionString)
+            ADI_Connection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim ADI_Insert As String = "INSERT INTO NERIS_mod_civic_location (Customers_CustomerID, Incident_incidentID, an_number, an_prefix, sn_street_name, an_suffix, sn_post_type, csop_postal_comm, csop_state, csop_postal_code, csop_county, csop_country, place, nl_site, nl_subsite, nl_unit_pre_type, nl_unit_value, sn_dir_of_travel, an_distance_marker, nl_additional_info, nl_structure, cross_street) VALUES  (@Customers_CustomerID, @Incident_incidentID, @StreetNumber, @StreetPrefix, @StreetName, @StreetSuffix, @StreetType, @Municipality, @State, @ZipCode, @County, @Country, @place, @Site, @Subsite, @UnitType, @UnitValue, @DirOfTravel, @DistanceMarker, @Location, @StructureName, @CrossStreet)"
             Dim ADI_command As New MySqlCommand(ADI_Insert, ADI_Connection)
             ADI_command.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
@@ -716,6 +728,7 @@ Public Class frmIncidentImporter_ADI
             ADI_Connection.Close()
 
         Catch ex As Exception
+            If ADI_Connection IsNot Nothing Then ADI_Connection.Close()
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " + ControlChars.Cr + ex.Message)
             IncidentListBox.Items.Add("")
             Cursor = Cursors.Default
@@ -804,9 +817,10 @@ Public Class frmIncidentImporter_ADI
     End Sub
 
     Private Sub InsertUnitResponceTimes()
+        Dim ADI_Connection As MySqlConnection = Nothing
         Try
             Dim mynulldate As Object = Nothing
-            Dim ADI_Connection As New MySqlConnection(MysqlDatabaseConnectionString)
+            ADI_Connection = New MySqlConnection(MysqlDatabaseConnectionString)
             If ADI_Connection.State = ConnectionState.Open Then ADI_Connection.Close()
             Dim ADI_Insert As String = "INSERT INTO NERIS_mod_unit_response (Customers_CustomerID, Incident_incidentID, unit_id_reported, unit_neris_id, response_mode, transport_mode, hospital_destination, time_dispatch, time_enroute_to_scene, time_on_scene, time_unit_clear, time_staging, time_canceled_enroute,  time_at_patient, time_enroute_hospital, time_arrived_hospital, time_transfer_to_agency, time_transfer_to_facility, time_hospital_clear, time_turnout, time_travel) VALUES  (@Customers_CustomerID, @Incident_incidentID, @UnitID, @UnitNerisID, @ResponseMode, @UnitTransportMode, @hospital_destination, @UnitDispatch, @UnitEnroute, @UnitOnscene, @UnitClear, @UnitStaging, @UnitCanceled, @at_patient, @enroute_to_hospital, @arrived_at_hospital, @transfer_to_agency, @transfer_to_facility, @hospital_cleared, @EnrouteTimespan, @ArrivedTimespan)"
             Dim ADI_command As New MySqlCommand(ADI_Insert, ADI_Connection)
@@ -853,6 +867,7 @@ Public Class frmIncidentImporter_ADI
             ADI_Connection.Close()
 
         Catch ex As Exception
+            If ADI_Connection IsNot Nothing Then ADI_Connection.Close()
             Cursor = Cursors.Default
             IncidentListBox.Items.Add("ERROR IMPORTING UNIT TIMES " + ControlChars.Cr + ex.Message)
             IncidentListBox.Items.Add("")
