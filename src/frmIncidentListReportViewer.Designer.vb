@@ -24,7 +24,7 @@ Partial Class frmIncidentListReportViewer
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDeficientInventoryChecklistReportViewer))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmIncidentListReportViewer))
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
         Me.StartDateTimePicker = New System.Windows.Forms.DateTimePicker()
         Me.EndDateTimePicker = New System.Windows.Forms.DateTimePicker()
