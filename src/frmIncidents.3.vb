@@ -188,14 +188,14 @@ Partial Public Class frmIncidents
 
 
             'Import Controls (Data Importers)
-            Dim connection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connection As New MySqlConnection(MysqlDatabaseConnectionString)
             connection.Open()
             Dim sql As String = "SELECT ImporterName FROM Customers WHERE CustomerID = @CustomerID"
-            Dim command As New MySqlCommand(sql, connection)
+            Using command As New MySqlCommand(sql, connection)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' With CommandBehavior.CloseConnection, reader.Close also closes the connection, so
             ' the later connection.Close does nothing more.
-            Dim reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
             If reader.HasRows Then
                 While reader.Read
                     ' Only the last row read is kept. If no customer row matches,
@@ -207,6 +207,9 @@ Partial Public Class frmIncidents
             connection.Close()
             command.Dispose()
             connection.Dispose()
+            End Using
+            End Using
+            End Using
 
             ' The importer button is shown only to users with edit rights whose importer name
             ' contains one of these three substrings. String.Contains is case-sensitive.
@@ -233,12 +236,12 @@ Partial Public Class frmIncidents
     Public Sub LoadStation()
         Try
             'Firestation Information
-            Dim connection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connection As New MySqlConnection(MysqlDatabaseConnectionString)
             connection.Open()
             Dim sql As String = "SELECT FDID, State FROM FireStation WHERE Customers_CustomerID = @CustomerID"
-            Dim command As New MySqlCommand(sql, connection)
+            Using command As New MySqlCommand(sql, connection)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
             If reader.HasRows Then
                 While reader.Read
                     ' If a customer has several stations, the last row read wins.
@@ -250,6 +253,9 @@ Partial Public Class frmIncidents
             connection.Close()
             command.Dispose()
             connection.Dispose()
+            End Using
+            End Using
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Station", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -323,23 +329,24 @@ Partial Public Class frmIncidents
             Dim SentChecked As Boolean = Nothing
 
             'Declares the database connection
-            Dim connection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connection As New MySqlConnection(MysqlDatabaseConnectionString)
             connection.Open()
 
             'Declares the incident database connection query and adds found records to variables
             Dim sql As String = "SELECT IncidentID, IncidentNFIRS, LocNumberPost, LocPrefix, LocStreetName, LocStreetType, LocSuffix, DispatchDateNFIRS, City, ErrorChecked, SentToNFIRS, IncidentDescription FROM Incidents WHERE Customers_CustomerID = @CustomerID AND ((DispatchDateNFIRS BETWEEN @StartDate AND @EndDate) OR IncidentNFIRS LIKE @ShortYear) ORDER BY DispatchDateNFIRS DESC, IncidentNFIRS DESC"
-            Dim command As New MySqlCommand(sql, connection)
+            Using command As New MySqlCommand(sql, connection)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             command.Parameters.AddWithValue("@StartDate", StartDate)
             command.Parameters.AddWithValue("@EndDate", EndDate)
             command.Parameters.AddWithValue("@ShortYear", ShortYear)
-            Dim reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
             If reader.HasRows Then
                 While reader.Read
 
                     'Declared and initializes the IncidentChecked and SentChecked Booleans to False
                     IncidentChecked = False
                     SentChecked = False
+                    IncidentDate = Nothing
 
                     Dim IncidentID As String = reader("IncidentID").ToString()
                     Dim IncidentNFIRS As String = reader("IncidentNFIRS").ToString()
@@ -369,6 +376,9 @@ Partial Public Class frmIncidents
             connection.Close() 'Closes the database connection
             command.Dispose()
             connection.Dispose()
+            End Using
+            End Using
+            End Using
 
             'Checks if there are greater than 0 rows in the DataGridView and either disables or Enables
             If IncidentListDataGridView.Rows.Count >= 1 Then
