@@ -226,15 +226,15 @@ Partial Public Class frmIncidents
     End Sub
     Private Sub Thier_FDID_NumberComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Thier_FDID_NumberComboBox.SelectedIndexChanged
         Try
-            Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()
             ' The lookup is limited to the current customer's mutual aid list.
             Dim selectSql As String = "SELECT State FROM MutualAidList WHERE Customers_CustomerID = @CustomerID AND FDIDNumber = @FDIDNumber"
-            Dim cmd As New MySqlCommand(selectSql, cn)
+            Using cmd As New MySqlCommand(selectSql, cn)
             cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             cmd.Parameters.AddWithValue("@FDIDNumber", Thier_FDID_NumberComboBox.Text)
             ' With CloseConnection, closing the reader also closes the connection.
-            Dim reader As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             If reader.HasRows Then
                 ' When several rows match, the last State read wins. When none match, the state
                 ' box keeps its previous text.
@@ -243,6 +243,9 @@ Partial Public Class frmIncidents
                 Loop
             End If
             reader.Close() : cn.Close() : cmd.Dispose() : cn.Dispose()
+            End Using
+            End Using
+            End Using
             IncidentsTabControl.Refresh()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
