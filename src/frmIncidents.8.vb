@@ -459,7 +459,7 @@ Partial Public Class frmIncidents
             ' Minutes counted from the day of the month, for example day 5 at 09:30 gives 5*1440 +
             ' 570 = 7770. A gap of exactly 20 minutes does not warn.
             DispatachMinutes = (Days * 1440) + (Hours * 60) + Minutes
-            Days = Format(OnSceneDate.Value, "dd")
+            Days += (OnSceneDate.Value.Date - DispatchDate.Value.Date).Days
             Hours = Mid(OnSceneTime.Text, 1, 2)
             Minutes = Mid(OnSceneTime.Text, 4, 2)
 
@@ -482,7 +482,7 @@ Partial Public Class frmIncidents
             Dim DispatachMinutes As Integer
 
             DispatachMinutes = (Days * 1440) + (Hours * 60) + Minutes
-            Days = Format(CloseDate.Value, "dd")
+            Days += (CloseDate.Value.Date - DispatchDate.Value.Date).Days
             Hours = Mid(CloseTime.Text, 1, 2)
             Minutes = Mid(CloseTime.Text, 4, 2)
             ' 1440 minutes is 24 hours, so a duration of exactly 24 hours does not warn.
