@@ -26,7 +26,7 @@ Public Class frmInventoryByItemReportViewer
         Try
             InventoryItemComboBox.Items.Clear()
 
-            Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
 
             Dim query As String
@@ -54,6 +54,7 @@ Public Class frmInventoryByItemReportViewer
             MysqlConn.Close()
             command.Dispose()
             MysqlConn.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Inventory Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
