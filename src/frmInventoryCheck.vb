@@ -166,7 +166,7 @@ Public Class frmInventoryCheck
 
             Dim equipmentcommand As MySqlCommand
             Dim equipmentdataread As MySqlDataReader
-            Dim equipmentconnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using equipmentconnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             equipmentconnection.Open()
             Dim equipmentsqlcommand As String = "SELECT Inventory.InventoryItem, Inventory.Compartment, EquipmentLocations.EquipmentLocation, EquipmentLocations.EquipmentLocationsID
                                 FROM Inventory INNER JOIN EquipmentLocations ON Inventory.EquipmentLocation_LocationID = EquipmentLocations.EquipmentLocationsID
@@ -192,6 +192,7 @@ Public Class frmInventoryCheck
                 MemberInventory = False
 
             End If
+            End Using
 
             If ItemFound = True And LocationTextBox.Text <> "" Then
                 MessageBox.Show("Barcode: " + ScanResultTrimmed + vbCrLf + "Item: " + EquipmentItemStringSearch + vbCrLf + "Location: " + Location + vbCrLf + "Compartment: " + Compartment, "Item scanned location", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -220,7 +221,7 @@ Public Class frmInventoryCheck
             If ItemFound = False Then
                 Dim membercommand As MySqlCommand
                 Dim memberdataread As MySqlDataReader
-                Dim memberconnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                Using memberconnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                 memberconnection.Open()
                 Dim membersqlcommand As String = "SELECT Inventory.InventoryItem, Inventory.MemberInformation_MemberID, MemberInformation.IDNumber, MemberInformation.LastName, MemberInformation.FirstName, MemberInformation.MI
                                 FROM Inventory INNER JOIN MemberInformation ON Inventory.MemberInformation_MemberID = MemberInformation.MemberID
@@ -247,6 +248,7 @@ Public Class frmInventoryCheck
                     MemberInventory = True
 
                 End If
+                End Using
 
                 If ItemFound = True And LocationTextBox.Text <> "" Then
                     Dim MemberName As String = FirstName + " " + LastName + "  " + MI
@@ -315,9 +317,12 @@ Public Class frmInventoryCheck
 
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
         Try
-            ' SaveScannedEquipment shows and swallows its own errors, so the form is still cleared
-            ' after a failed save.
+            ' SaveScannedEquipment shows and swallows its own errors. Rows still marked green
+            ' afterwards mean the save failed, so the form is left as it is.
             SaveScannedEquipment()
+            For Each SavedRow As DataGridViewRow In InventoryDataGridView.Rows
+                If SavedRow.DefaultCellStyle.BackColor = Color.LightGreen Then Exit Sub
+            Next
             ' With the location box empty, the next scan of an item not in the grid loads that
             ' item's location or member.
             LocationTextBox.Text = ""
