@@ -69,7 +69,11 @@ Public Class frmInventoryChecklist
             ' Filling with zero keys resets the grid between selections. With ClearBeforeFill set,
             ' the Inventory table is emptied first, and any check marks and comments in the
             ' unbound columns are dropped.
-            InventoryTableAdapter.FillByLocationAndCompartment(DataDemonDataSet.Inventory, 0, 0, 0)
+            Try
+                InventoryTableAdapter.FillByLocationAndCompartment(DataDemonDataSet.Inventory, 0, 0, 0)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error Loading Inventory", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
             lblItemCount.Text = "Item Count: "
             If TypeComboBox.Text = "Equipment Inventory" Then
                 lblLocation.Visible = True
@@ -618,6 +622,7 @@ Public Class frmInventoryChecklist
             ' Assigning here raises BarcodeTextBox_TextChanged at once, so the match runs before
             ' the clear below. Clearing raises this handler again with empty text, which contains
             ' no carriage return and does nothing.
+            BarcodeTextBox.Text = String.Empty
             BarcodeTextBox.Text = BarCodeReaderTest
             ScanResultTextBox.Text = String.Empty
             ScanResultTextBox.Focus()
@@ -706,15 +711,12 @@ Public Class frmInventoryChecklist
                     Location = Reader("EquipmentLocation").ToString
                     LocationID = Reader("EquipmentLocationsID").ToString
                 End While
-                Reader.Close()
-                MysqlConn.Close()
-                Command.Dispose()
-                MysqlConn.Dispose()
                 ItemFound = True
-                ' PopulateInventoryDataGrid and SaveButton_Click read this flag later to choose
-                ' between member mode and location mode.
-                MemberInventory = False
             End If
+            Reader.Close()
+            MysqlConn.Close()
+            Command.Dispose()
+            MysqlConn.Dispose()
             If ItemFound = True Then
                 MessageBox.Show("Barcode: " & CheckEquipmentId & vbCrLf & "Item: " & InventoryItem & vbCrLf & "Location: " & Location & vbCrLf & "Compartment: " & Compartment, "Item scanned location", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
@@ -742,13 +744,12 @@ Public Class frmInventoryChecklist
                         FirstName = Reader3("FirstName").ToString
                         MI = Reader3("MI").ToString
                     End While
-                    Reader3.Close()
-                    MysqlConn3.Close()
-                    Command3.Dispose()
-                    MysqlConn3.Dispose()
                     ItemFound = True
-                    MemberInventory = True
                 End If
+                Reader3.Close()
+                MysqlConn3.Close()
+                Command3.Dispose()
+                MysqlConn3.Dispose()
 
                 If ItemFound = True Then
                     Dim MemberName As String = FirstName & " " & LastName & "  " & MI
@@ -769,8 +770,8 @@ Public Class frmInventoryChecklist
             Dim getInput As String = ""
             ' Columns 0 and 1 are excluded so that a double-click on the check toggle does not
             ' also open the comment editor.
-            If e.ColumnIndex > 1 Then
-                Dim Cell = InventoryDataGridView.CurrentRow.Index
+            If e.ColumnIndex > 1 AndAlso e.RowIndex >= 0 Then
+                Dim Cell = e.RowIndex
                 Dim Comments As String = InventoryDataGridView.Rows(Cell).Cells(9).Value
                 ' An empty cell holds Nothing, and Nothing compares equal to "" in VB.
                 If Comments = "" Then
