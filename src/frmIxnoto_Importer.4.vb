@@ -527,6 +527,7 @@ Partial Public Class frmIxnoto_Importer
             Dim FireApparatus As String = FireApparatusTextBox.Text
             Dim FireEngineWords As String() = Split(FireApparatus, ",")
             '
+            StationDispatch = incident_close
             l = 0
             txt = ""
             i = 0
@@ -592,7 +593,7 @@ Partial Public Class frmIxnoto_Importer
 
 
             '
-            Do Until l >= k - 1
+            Do Until l >= k
                 txt = RawIncidentListBox.Items(l)
                 IncidentCloseReport = IncidentCloseReport + Trim(txt) + vbNewLine
 
