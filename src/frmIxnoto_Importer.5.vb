@@ -3,6 +3,7 @@ Imports System.ComponentModel
 Imports System.Data
 Imports MailBee
 Imports MySql.Data.MySqlClient
+Imports System.Text.RegularExpressions
 
 Partial Public Class frmIxnoto_Importer
     Inherits System.Windows.Forms.Form
@@ -84,8 +85,11 @@ Partial Public Class frmIxnoto_Importer
             myCMD.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
 
             myConnection.Open()
-            myCMD.ExecuteNonQuery()
-            myConnection.Close()
+            Try
+                myCMD.ExecuteNonQuery()
+            Finally
+                myConnection.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
             ' This runs only if the insert above did not throw. A failed incident insert therefore
@@ -115,19 +119,23 @@ Partial Public Class frmIxnoto_Importer
             myCMD.Parameters.Add("@LocalIncidentNumber", MySqlDbType.VarChar).Value = LocalIncidentNumber
 
             ' CloseConnection closes the connection when the reader is closed.
-            Dim myDataReader As MySqlDataReader = myCMD.ExecuteReader(CommandBehavior.CloseConnection)
-            If myDataReader.HasRows Then
-                ' If several rows share this customer and local incident number, the last one read
-                ' is kept. If none match, myIncidentID stays empty and the inserts below still run
-                ' with it.
-                While (myDataReader.Read())
-                    myIncidentID = myDataReader("IncidentID").ToString()
-                End While
-            End If
-            myDataReader.Close()
-            myConnection.Close()
-            myCMD.Dispose()
-            myConnection.Dispose()
+            Dim myDataReader As MySqlDataReader = Nothing
+            Try
+                myDataReader = myCMD.ExecuteReader(CommandBehavior.CloseConnection)
+                If myDataReader.HasRows Then
+                    ' If several rows share this customer and local incident number, the last one read
+                    ' is kept. If none match, myIncidentID stays empty and the inserts below still run
+                    ' with it.
+                    While (myDataReader.Read())
+                        myIncidentID = myDataReader("IncidentID").ToString()
+                    End While
+                End If
+            Finally
+                If myDataReader IsNot Nothing Then myDataReader.Close()
+                myConnection.Close()
+                myCMD.Dispose()
+                myConnection.Dispose()
+            End Try
 
             ' Both inserts need myIncidentID. Each has its own Try, so a failed location insert
             ' does not stop the unit times.
@@ -181,8 +189,11 @@ Partial Public Class frmIxnoto_Importer
             myCMD.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             myConnection.Open()
-            myCMD.ExecuteNonQuery()
-            myConnection.Close()
+            Try
+                myCMD.ExecuteNonQuery()
+            Finally
+                myConnection.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & Chr(13) & ex.Message)
@@ -251,6 +262,7 @@ Partial Public Class frmIxnoto_Importer
             Dim unitarray() As String = Split(FireApparatusTextBox.Text, ",")
             For Each ApparatusID As String In unitarray
                 ApparatusID = ApparatusID.Trim
+                If ApparatusID = "" Then Continue For
                 UnitID = ApparatusID
                 ' reset the copy pointer to the start of times for each vehicle
                 linecounter = LinePointer
@@ -277,17 +289,17 @@ Partial Public Class frmIxnoto_Importer
                     ' code, date and time must all fall within them.
                     Rtext = Mid(Rtext, 1, 40)
 
+                    Try
                     ' find EnRoute Lines
-                    If Rtext.Contains(ApparatusID) = True And Rtext.Contains("ENRT") = True Then
+                    If LineHasUnit(Rtext, ApparatusID) = True And Rtext.Contains("ENRT") = True Then
                         ' "ENRT" is also a substring of "ENRTH", so those lines are excluded from
                         ' the en route time.
                         If Rtext.Contains("ENRTH") = False Then
                             If Rtext.Length > 10 Then
                                 If Rtext.Contains(":") Then
                                     ' If the first colon is within the first three characters, Mid
-                                    ' gets a start below 1 and throws. The Catch at the end then
-                                    ' stops processing for every remaining unit, not just this
-                                    ' line.
+                                    ' gets a start below 1 and throws. The Catch below then
+                                    ' skips only this line.
                                     InStart = Rtext.IndexOf(":")
                                     ' IndexOf is zero-based and Mid is one-based, so Mid starts
                                     ' three characters before the first colon and its 9 characters
@@ -304,8 +316,8 @@ Partial Public Class frmIxnoto_Importer
                                         ' "MM/DD/YY hh:mm:ss", and Convert.ToDateTime reads it
                                         ' using the machine's current culture.
                                         sDate = Trim(Mid(Rtext, InStart - 2, 9)).Trim & " " & sDate
-                                        ' A date that does not parse throws too, and ends the
-                                        ' whole unit loop the same way. When a unit has several
+                                        ' A date that does not parse throws too, and only this
+                                        ' line is skipped the same way. When a unit has several
                                         ' matching lines, the last one scanned overwrites the
                                         ' earlier ones.
                                         UnitEnroute = Convert.ToDateTime(sDate)
@@ -316,7 +328,7 @@ Partial Public Class frmIxnoto_Importer
                     End If
 
                     ' find Arrived line
-                    If Rtext.Contains(ApparatusID) = True And Rtext.Contains("ARRVD") = True Then
+                    If LineHasUnit(Rtext, ApparatusID) = True And Rtext.Contains("ARRVD") = True Then
                         ' "ARRVD" is also a substring of "ARRVDH", so those lines are excluded
                         ' from the on scene time.
                         If Rtext.Contains("ARRVDH") = False Then
@@ -337,7 +349,7 @@ Partial Public Class frmIxnoto_Importer
                     End If
 
                     ' find unit complete line
-                    If Rtext.Contains(ApparatusID) = True And Rtext.Contains("CMPLT") = True Then
+                    If LineHasUnit(Rtext, ApparatusID) = True And Rtext.Contains("CMPLT") = True Then
                         If Rtext.Length > 10 Then
                             If Rtext.Contains(":") Then
                                 InStart = Rtext.IndexOf(":")
@@ -350,6 +362,10 @@ Partial Public Class frmIxnoto_Importer
                             End If
                         End If
                     End If
+
+                    Catch ex As Exception
+                        LogListBox.Items.Add(Now & "  ERROR READING TIMES" & Chr(13) & ex.Message)
+                    End Try
 
                     linecounter = linecounter + 1
                 Loop
@@ -372,6 +388,10 @@ Partial Public Class frmIxnoto_Importer
         End Try
 
     End Sub
+
+    Private Function LineHasUnit(ByVal Line As String, ByVal ID As String) As Boolean
+        Return Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & Regex.Escape(ID) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub InsertUnitResponceTimes()
 
@@ -443,8 +463,11 @@ Partial Public Class frmIxnoto_Importer
             myCMD.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = t
 
             myConnection.Open()
-            myCMD.ExecuteNonQuery()
-            myConnection.Close()
+            Try
+                myCMD.ExecuteNonQuery()
+            Finally
+                myConnection.Close()
+            End Try
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
