@@ -57,7 +57,7 @@ Partial Public Class frmIxnoto_Importer
                 Exit Sub
             End If
 
-            Dim connMySql As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connMySql As New MySqlConnection(MysqlDatabaseConnectionString)
 
             Dim MySqlString As String
             MySqlString = ("INSERT INTO NERIS_core_mod_incident (Customers_CustomerID, incident_internal_id, LocalIncidentNumber, DispatchDate, close_date_time, Nature, ImportedFromDispatch, IncidentCloseReport, incident_point) VALUES  (@Customers_CustomerID, @incident_internal_id, @LocalIncidentNumber, @DispatchDate, @close_date_time, @Nature, @ImportedFromDispatch, @IncidentCloseReport, @incident_point)")
@@ -74,6 +74,7 @@ Partial Public Class frmIxnoto_Importer
             connMySql.Open()
             commandMysql.ExecuteNonQuery()
             connMySql.Close()
+            End Using
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
 
@@ -133,7 +134,7 @@ Partial Public Class frmIxnoto_Importer
             ' An empty street number becomes Nothing before binding; the other fields are bound
             ' unchanged.
             If StreetNumber = "" Then StreetNumber = Nothing
-            Dim connMysql As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connMysql As New MySqlConnection(MysqlDatabaseConnectionString)
             Dim MySqlString As String
 
             MySqlString =
@@ -174,6 +175,7 @@ Partial Public Class frmIxnoto_Importer
             connMysql.Open()
             MySqlcommand.ExecuteNonQuery()
             connMysql.Close()
+            End Using
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -227,13 +229,14 @@ Partial Public Class frmIxnoto_Importer
 
             Dim FirstUnit As Integer = i
 
-            ' One pass is made per comma-separated entry, each trimmed. The unit list comes from
+            ' One pass is made per non-empty comma-separated entry, each trimmed. The unit list comes from
             ' the text box, not from the mail.
             Dim UnitIDarray As String() = Split(EmsApparatusTextBox.Text, ",")
 
             For Each UnitName As String In UnitIDarray
 
                 UnitName = UnitName.Trim
+                If UnitName = "" Then Continue For
                 UnitID = UnitName
                 i = FirstUnit
                 ' All units get the station dispatch time. The other times start as Nothing, which
@@ -317,7 +320,7 @@ Partial Public Class frmIxnoto_Importer
 
                         End If
                     End If
-                    If UnitLine.Contains(UnitName) And UnitLine.Contains("ARVDH") And UnitLine.Length > 10 Then
+                    If UnitLine.Contains(UnitName) And (UnitLine.Contains("ARVDH") Or UnitLine.Contains("ARRVDH")) And UnitLine.Length > 10 Then
                         If UnitLine.Contains(":") Then
                             k = UnitLine.IndexOf(":")
                             Dim TimeHHMM As String = Trim(Mid(UnitLine, k - 2, 9)).Trim
@@ -356,7 +359,7 @@ Partial Public Class frmIxnoto_Importer
             ' DBNull type name inside this method.
             Dim DbNull As Object = Nothing
 
-            Dim connMySql As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connMySql As New MySqlConnection(MysqlDatabaseConnectionString)
             If connMySql.State = ConnectionState.Open Then
                 connMySql.Close()
             End If
@@ -433,6 +436,7 @@ Partial Public Class frmIxnoto_Importer
             connMySql.Open()
             commandMysql.ExecuteNonQuery()
             connMySql.Close()
+            End Using
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
