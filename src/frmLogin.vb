@@ -184,6 +184,7 @@ Public Class frmLogin
     End Sub
     Private Sub CustomerCheckedListBox_SelectedIndexChanged(sender As System.Object, e As EventArgs) Handles CustomerCheckedListBox.SelectedIndexChanged
         Try
+            If CustomerCheckedListBox.SelectedIndex < 0 Then Exit Sub
             For i As Integer = 0 To CustomerCheckedListBox.Items.Count - 1
                 CustomerCheckedListBox.SetItemCheckState(i, CheckState.Unchecked)
             Next
@@ -195,6 +196,7 @@ Public Class frmLogin
                     End If
                 Next
                 GetDepartmentID()
+                LookUpStockRoomID()
             Else
                 MessageBox.Show("You need to select one connection", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
@@ -426,18 +428,16 @@ Public Class frmLogin
                     myPassword = Convert.ToBase64String(ms.ToArray())
                 End Using
             End Using
-            Dim MySqlconn9 As MySqlConnection
-            MySqlconn9 = New MySqlConnection
+            Using MySqlconn9 As New MySqlConnection
             MySqlconn9.ConnectionString = MySqlDatabaseConnectionString
             MySqlconn9.Open()
             Dim Query9 As String
             Query9 = "SELECT* FROM Users WHERE (Customers_CustomerID = @CustomerID AND UserName = @UserName AND Password = @Password)OR (Customers_CustomerID = 4 And UserName = @UserName AND Password = @Password)"
-            Dim cmd9 As MySqlCommand
-            cmd9 = New MySqlCommand(Query9, MySqlconn9)
+            Using cmd9 As New MySqlCommand(Query9, MySqlconn9)
             cmd9.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             cmd9.Parameters.AddWithValue("@UserName", CurrentUser)
             cmd9.Parameters.AddWithValue("@Password", myPassword)
-            Dim reader9 As MySqlDataReader = cmd9.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader9 As MySqlDataReader = cmd9.ExecuteReader(CommandBehavior.CloseConnection)
             If reader9.HasRows Then
                 While reader9.Read()
                     Password = (reader9("Password")).ToString()
@@ -478,6 +478,9 @@ Public Class frmLogin
             MySqlconn9.Close()
             cmd9.Dispose()
             MySqlconn9.Dispose()
+            End Using
+            End Using
+            End Using
             'Use the following to compare passwords
             If myPassword <> "" And Password <> "" Then
                 If myPassword = Password Then
