@@ -95,14 +95,22 @@ Public Class frmMailSetup
     End Sub
 
     ''' <summary>
-    ''' The test runs on its own thread so the form keeps repainting during the network calls.
+    ''' The test is started from its own thread and passed to the form's thread, which owns the
+    ''' controls. Me.Refresh repaints the form during the network calls.
     ''' </summary>
     Private Sub TestSmtpConnectionButton_Click(sender As Object, e As EventArgs) Handles TestSmtpConnectionButton.Click
         Try
-            Thread1 = New Thread(AddressOf TestSmtpConnection)
+            Thread1 = New Thread(Sub() RunOnFormThread(AddressOf TestSmtpConnection))
             ' A background thread does not keep the program running after the forms close.
             Thread1.IsBackground = True
             Thread1.Start()
+        Catch
+        End Try
+    End Sub
+
+    Private Sub RunOnFormThread(test As MethodInvoker)
+        Try
+            Me.Invoke(test)
         Catch
         End Try
     End Sub
@@ -192,7 +200,7 @@ Public Class frmMailSetup
 
     Private Sub TestPopConnectionButton_Click(sender As Object, e As EventArgs) Handles TestPopConnectionButton.Click
         Try
-            Thread2 = New Thread(AddressOf TestPopConnection)
+            Thread2 = New Thread(Sub() RunOnFormThread(AddressOf TestPopConnection))
             Thread2.IsBackground = True
             Thread2.Start()
         Catch
@@ -239,6 +247,7 @@ Public Class frmMailSetup
 
                         'CONNECT & AUTHENTICATE TO SERVER
                         oPop3.Connect(popServerName, popPort, False)
+                        Try
                         ConnectionListBox.Items.Add("Connection established")
                         Me.Refresh()
                         oPop3.Login(popEmailAddress, popEmailPasword, AuthenticationMethods.Auto)
@@ -261,6 +270,13 @@ Public Class frmMailSetup
                         'CLOSE CONNECTION
                         oPop3.Disconnect()
                         Me.Cursor = Cursors.Default
+                        Catch
+                            Try
+                                oPop3.Disconnect()
+                            Catch
+                            End Try
+                            Throw
+                        End Try
                     End If
 
                 Else
@@ -275,6 +291,7 @@ Public Class frmMailSetup
 
                         'CONNECT & AUTHENTICATE TO SERVER
                         oImap.Connect(popServerName, popPort)
+                        Try
                         ConnectionListBox.Items.Add("Connection established")
                         Me.Refresh()
                         oImap.Login(popEmailAddress, popEmailPasword, AuthenticationMethods.Auto)
@@ -299,6 +316,13 @@ Public Class frmMailSetup
                         oImap.Close()
                         oImap.Disconnect()
                         Me.Cursor = Cursors.Default
+                        Catch
+                            Try
+                                oImap.Disconnect()
+                            Catch
+                            End Try
+                            Throw
+                        End Try
                     End If
                 End If
             End If
