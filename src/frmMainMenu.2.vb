@@ -134,31 +134,37 @@ Partial Public Class frmMainMenu
             'download file from specified url
             ftp.Method = WebRequestMethods.Ftp.DownloadFile
             'get response
-            Dim ftpResponse As System.Net.FtpWebResponse = DirectCast(ftp.GetResponse(), FtpWebResponse)
+            Using ftpResponse As System.Net.FtpWebResponse = DirectCast(ftp.GetResponse(), FtpWebResponse)
 
-            Dim ftpSourceStream As System.IO.Stream = ftpResponse.GetResponseStream()
-            'Create file stream
-            Dim file As System.IO.Stream = System.IO.File.Create(DDupdatePath)
-            'Copy contents to the file stream
-            ftpSourceStream.CopyTo(file)
-            'Close flushes contents to disk
-            file.Close()
-            'Close connection to server
-            ftpResponse.Close()
-            ProgressBarTimer.Enabled = False
-            ProgressBar1.Value = 100
-            Me.Refresh()
-            Me.Cursor = Cursors.Default
-            If System.IO.File.Exists(DDupdatePath) Then
-                System.Diagnostics.Process.Start(DDupdatePath)
-            End If
-            Me.Close()
+                Dim ftpSourceStream As System.IO.Stream = ftpResponse.GetResponseStream()
+                'Create file stream
+                Using file As System.IO.Stream = System.IO.File.Create(DDupdatePath)
+                    'Copy contents to the file stream
+                    ftpSourceStream.CopyTo(file)
+                    'Close flushes contents to disk
+                    file.Close()
+                End Using
+                'Close connection to server
+                ftpResponse.Close()
+            End Using
+            Me.Invoke(New MethodInvoker(Sub()
+                                            ProgressBarTimer.Enabled = False
+                                            ProgressBar1.Value = 100
+                                            Me.Refresh()
+                                            Me.Cursor = Cursors.Default
+                                            If System.IO.File.Exists(DDupdatePath) Then
+                                                System.Diagnostics.Process.Start(DDupdatePath)
+                                            End If
+                                            Me.Close()
+                                        End Sub))
 
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
-            ProgressBarTimer.Enabled = False
-            ProgressBar1.Visible = False
-            MessageBox.Show("Check your Internet connection" & vbCrLf & ex.Message, "Update Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Me.Cursor = Cursors.Default
+                                            ProgressBarTimer.Enabled = False
+                                            ProgressBar1.Visible = False
+                                            MessageBox.Show("Check your Internet connection" & vbCrLf & ex.Message, "Update Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        End Sub))
         End Try
     End Sub
 
