@@ -227,7 +227,7 @@ Partial Public Class frmMainMenu
         Try
             ' Counts every incident for the customer in the range across both tables, NFIRS by
             ' DispatchDateNFIRS and NERIS by DispatchDate. BETWEEN includes both end values.
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             Dim QueryString As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID  AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
             Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
@@ -241,6 +241,7 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading total NFIRS incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -248,7 +249,7 @@ Partial Public Class frmMainMenu
         Try
             ' A separate Try lets the NERIS count still be added when the NFIRS query fails, and
             ' the reverse.
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             Dim QueryString As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID  AND DispatchDate BETWEEN @StartDate AND @EndDate"
 
             Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
@@ -260,13 +261,14 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading total NERIS incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Public Sub TotalFireCount()
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             ' Left(...,3) compares the first three characters as text, not as numbers, so '100' to
             ' '199' takes any code whose first three characters fall in that span, for example
             ' '111' or '160'.
@@ -281,13 +283,14 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NFIRS Fire count", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         'NERIS Fire Counts
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             ' This counts any incident_final_type containing "|FIRE" anywhere in the value, not
             ' only at the start.
             Dim QueryString As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID  AND incident_final_type LIKE '%|FIRE%' AND DispatchDate BETWEEN @StartDate AND @EndDate"
@@ -301,13 +304,14 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NERIS Fire count", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Public Sub TotalEmsCount()
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             ' EMS takes NFIRS codes 300 to 321 and Rescue takes 322 to 399. The two ranges meet
             ' without overlap, so moving the boundary means changing both queries.
             Dim QueryString As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID  AND (Left(IncidentTypeNFIRS,3) >='300' AND Left(IncidentTypeNFIRS,3) <='321') AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
@@ -321,13 +325,14 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NFIRS EMS count", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         'NERIS EMS Counts
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             Dim QueryString As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID  AND incident_final_type LIKE '%|MEDICAL%' AND DispatchDate BETWEEN @StartDate AND @EndDate"
 
             Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
@@ -339,13 +344,14 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NERIS EMS count", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Public Sub TotalRescueCount()
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             ' This lower bound of 322 must stay one above the EMS upper bound of 321, or codes
             ' would be counted twice or not at all.
             Dim QueryString As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID  AND (Left(IncidentTypeNFIRS,3) >='322' AND Left(IncidentTypeNFIRS,3) <='399') AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
@@ -359,13 +365,14 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NFIRS rescue count", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         'NERIS Rescue Counts
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             Dim QueryString As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID  AND incident_final_type Like '%|RESCUE%' AND DispatchDate BETWEEN @StartDate AND @EndDate"
 
             Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
@@ -377,6 +384,7 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NERIS rescue count", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -388,7 +396,7 @@ Partial Public Class frmMainMenu
     Public Sub TotalHazardCount()
 
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             Dim QueryString As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE incident_final_type Like '%|HAZSIT%' AND Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
 
             Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
@@ -400,6 +408,7 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NERIS Hazard", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -407,8 +416,8 @@ Partial Public Class frmMainMenu
     End Sub
     Public Sub TotalAlarmActivationCount()
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
-            Dim QueryString As String = "SELECT Count(*) FROM Incidents WHERE (Left(IncidentTypeNFIRS,3) >='700' AND Left(IncidentTypeNFIRS,83) <='799') AND Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Dim QueryString As String = "SELECT Count(*) FROM Incidents WHERE (Left(IncidentTypeNFIRS,3) >='700' AND Left(IncidentTypeNFIRS,3) <='799') AND Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
             Dim DatabaseCommand As New MySqlCommand(QueryString, DatabaseConnection)
             DatabaseCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
@@ -419,12 +428,13 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NFIRS Alarm Activation", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         Try
-            Dim DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
+            Using DatabaseConnection As New MySqlConnection(MySqlDatabaseConnectionString)
             ' The pattern includes the comma and space, so only values containing exactly
             ' "|PUBSERV, ALARMS" are counted.
             Dim QueryString As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE incident_final_type Like '%|PUBSERV, ALARMS%' AND Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
@@ -438,6 +448,7 @@ Partial Public Class frmMainMenu
             DatabaseConnection.Close()
             DatabaseCommand.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading NERIS Alarm Activation", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
