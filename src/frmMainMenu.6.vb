@@ -12,12 +12,13 @@ Partial Public Class frmMainMenu
 
         ' If any query fails, a message box is shown. Months already queried keep their new value,
         ' and later months keep whatever they held before.
+        Dim NFIRSMySqlConn As MySqlConnection = Nothing
         Try
             'Get incidents count for current year by month
             Dim StartDate As String = String.Empty
             Dim EndDate As String = String.Empty
             'Get incidents count for current year by month
-            Dim NFIRSMySqlConn As New MySqlConnection(MySqlDatabaseConnectionString)
+            NFIRSMySqlConn = New MySqlConnection(MySqlDatabaseConnectionString)
             ' One connection is opened and reused for all twelve month queries. Each command is
             ' disposed right after its scalar is read.
             NFIRSMySqlConn.Open()
@@ -152,6 +153,8 @@ Partial Public Class frmMainMenu
             NFIRSMySqlConn.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading monthly incident count", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If NFIRSMySqlConn IsNot Nothing Then NFIRSMySqlConn.Dispose()
         End Try
 
     End Sub
@@ -164,12 +167,13 @@ Partial Public Class frmMainMenu
     ''' </summary>
     Public Sub GetMonthlyIncidentTotalsNERIS()
 
+        Dim NERISMySqlConn As MySqlConnection = Nothing
         Try
             'Get incidents count for current year by month
             Dim StartDate As String = String.Empty
             Dim EndDate As String = String.Empty
             'Get incidents count for current year by month
-            Dim NERISMySqlConn As New MySqlConnection(MySqlDatabaseConnectionString)
+            NERISMySqlConn = New MySqlConnection(MySqlDatabaseConnectionString)
             ' This uses the same connection string as the older-table query. The two tables are
             ' read over separate connections, one after the other.
             NERISMySqlConn.Open()
@@ -302,6 +306,8 @@ Partial Public Class frmMainMenu
             NERISMySqlConn.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading monthly incident count", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If NERISMySqlConn IsNot Nothing Then NERISMySqlConn.Dispose()
         End Try
 
     End Sub
