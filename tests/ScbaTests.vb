@@ -271,6 +271,25 @@ Public Class ScbaTests
         End Using
     End Sub
 
+    'The battery screen waits while its maintenance editor is open, and takes input again once the editor closes.
+    <Fact>
+    Public Sub TheBatteryScreenWaitsForItsMaintenanceEditor()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO ScbaBatteryInventory (Customers_CustomerID, BatteryNumber, InserviceDate, ScheduledRetireDate) VALUES (@p0, 'B1', '2020-01-01', '2035-01-01')", customer)
+        Using watcher As New DialogWatcher()
+            FromPack(Of frmScbaBattery)(Function(p) p.OpenBatteryButton,
+                Sub(f)
+                    ClickOn(f.PicAddMaintenance)
+                    Dim editor = Application.OpenForms.OfType(Of frmEditScbaBatteryMaintenance)().First(Function(x) x.Visible)
+                    Assert.False(f.Enabled)
+                    editor.Close()
+                    Pump(200)
+                    Assert.True(f.Enabled)
+                End Sub)
+            Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Error"))
+        End Using
+    End Sub
+
     'The viewer's rendered lines once it shows from the print icon.
     Private Shared Function Printed(Of T As Form)(icon As Control) As String()
         Dim lines As String() = Nothing
