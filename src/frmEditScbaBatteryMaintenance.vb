@@ -51,7 +51,7 @@ Public Class frmEditScbaBatteryMaintenance
         Try
             ' Clearing first keeps the list from doubling if this runs again.
             Maint_ItemComboBox.Items.Clear()
-            Dim SQLcon As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using SQLcon As New MySqlConnection(MysqlDatabaseConnectionString)
             SQLcon.Open()
             Dim SQLquery As String = "SELECT MaintenanceItem FROM MaintenanceList WHERE Customers_CustomerID = @CustomerID  ORDER BY MaintenanceItem"
             Dim SQLcmd As New MySqlCommand(SQLquery, SQLcon)
@@ -68,6 +68,7 @@ Public Class frmEditScbaBatteryMaintenance
             SQLcon.Close()
             SQLcmd.Dispose()
             SQLcon.Dispose()
+            End Using
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             Me.Cursor = Cursors.Default
@@ -78,7 +79,7 @@ Public Class frmEditScbaBatteryMaintenance
     Sub LoadFormData_WorkCompletedByList()
         Try
             Work_Completed_ByComboBox.Items.Clear()
-            Dim SQLcon As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using SQLcon As New MySqlConnection(MysqlDatabaseConnectionString)
             SQLcon.Open()
             Dim SQLquery As String = "SELECT WorkCompletedBy FROM WorkCompletedByList WHERE Customers_CustomerID = @CustomerID  ORDER BY WorkCompletedBy"
             Dim SQLcmd As New MySqlCommand(SQLquery, SQLcon)
@@ -93,6 +94,7 @@ Public Class frmEditScbaBatteryMaintenance
             SQLcon.Close()
             SQLcmd.Dispose()
             SQLcon.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading work completed by list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -100,7 +102,7 @@ Public Class frmEditScbaBatteryMaintenance
     Sub LoadFormData_CommentsList()
         Try
             CommentsComboBox.Items.Clear()
-            Dim SQLcon As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using SQLcon As New MySqlConnection(MysqlDatabaseConnectionString)
             SQLcon.Open()
             Dim SQLquery As String = "SELECT Comments FROM CommentsList WHERE Customers_CustomerID = @CustomerID  ORDER BY Comments"
             Dim SQLcmd As New MySqlCommand(SQLquery, SQLcon)
@@ -115,6 +117,7 @@ Public Class frmEditScbaBatteryMaintenance
             SQLcon.Close()
             SQLcmd.Dispose()
             SQLcon.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading comments list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
