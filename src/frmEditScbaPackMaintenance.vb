@@ -28,8 +28,8 @@ Public Class frmEditScbaPackMaintenance
             LoadFormData_WorkCompletedByList()
             LoadFormData_CommentsList()
             If AddNewMaintenance = False Then
-                ' CInt throws on an empty or non-numeric ID, and the empty Catch below then leaves
-                ' the form with no record loaded.
+                ' CInt throws on an empty or non-numeric ID, and the Catch below then reports the
+                ' error.
                 ScbaPackMaintTableAdapter.FillByLogID(DataDemonDataSet.ScbaPackMaint, CInt(GlobalCustomerID), CInt(MaintLogID))
             Else
                 ScbaPackMaintBindingSource.RemoveFilter()
@@ -48,8 +48,8 @@ Public Class frmEditScbaPackMaintenance
                 DateDateTimePicker.Value = Today.Date.AddDays(-1)
                 DateDateTimePicker.Value = Today.Date
             End If
-        Catch
-            ' Leave blank as assignment will error atempt as all records have been deleted and no longer exist.
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error loading maintenance record", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
