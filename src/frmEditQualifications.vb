@@ -35,7 +35,7 @@ Public Class frmEditQualifications
             Call DatabaseConnection_ApprovedByList()
 
             ' Edit mode needs frmMembers.MemberQualificationsIDTextBox to hold an integer. If CInt
-            ' fails, the empty catch leaves the form with no record loaded.
+            ' fails, the catch reports the error and no record is loaded.
             If frmMembers.AddNewQualified = False Then
                 'Fill the Table Adapter with the Qualification Records selected
                 MemberQualificationsTableAdapter.FillByQualifiedID(DataDemonDataSet.MemberQualifications, CInt(GlobalCustomerID), CInt(GlobalMemberId), CInt(frmMembers.MemberQualificationsIDTextBox.Text))
@@ -56,8 +56,8 @@ Public Class frmEditQualifications
                 ExpirationDateTimePicker.Value = Today.Date 'This then sets the current day to the true current date.
             End If
 
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Loading Qualification", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub frm_Loaded(sender As Object, e As EventArgs) Handles MyBase.Shown
@@ -131,7 +131,7 @@ Public Class frmEditQualifications
         Try
             Qualified_to_OperateComboBox.Items.Clear()
 
-            Dim MySqlConnector As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MySqlConnector As New MySqlConnection(MysqlDatabaseConnectionString)
             MySqlConnector.Open() 'Open the local MySqlConnector
 
             Dim retrieveData As String = "SELECT QualifiedToOperate FROM QualifiedToOperateList WHERE Customers_CustomerID = @CustomerID ORDER BY QualifiedToOperate"
@@ -151,6 +151,7 @@ Public Class frmEditQualifications
             MySqlConnector.Close() 'Close the Local MySqlConnector
             readData.Dispose() 'Dispose of the SQL instructions since they have been executed and passed to the mysql server.
             MySqlConnector.Dispose() 'Dispose of the connection.
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Qualified List", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -162,7 +163,7 @@ Public Class frmEditQualifications
         Try
             Approved_ByComboBox.Items.Clear() 'clear the combobox to prevent duplicates
 
-            Dim MySqlConnector As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MySqlConnector As New MySqlConnection(MysqlDatabaseConnectionString)
             MySqlConnector.Open() 'Open the local MySqlConnector
 
             Dim retrieveData As String = "SELECT ApprovedBy FROM ApprovedByList WHERE Customers_CustomerID = @CustomerID ORDER BY ApprovedBy"
@@ -179,6 +180,7 @@ Public Class frmEditQualifications
             MySqlConnector.Close() 'Close the Local MySqlConnector
             readData.Dispose() 'Dispose of the SQL instructions since they have been executed and passed to the mysql server.
             MySqlConnector.Dispose() 'Dispose of the connection.
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
