@@ -547,9 +547,9 @@ Partial Public Class frmEquipmentInventory
 
                 End If
 
-                If Not IsNumeric(MoveQty) Then
+                If Not IsNumeric(MoveQty) OrElse CDec(MoveQty) < 1 OrElse CDec(MoveQty) <> Decimal.Truncate(CDec(MoveQty)) Then
 
-                    MessageBox.Show("Quantity must be a number", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    MessageBox.Show("Quantity must be a whole number greater than zero", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                     TblInventoryDataGridView.Enabled = True
 

@@ -327,9 +327,12 @@ Public Class frmMemberInventory
                     Exit Sub
                 Else
                     ' Sets GlobalEqipmentLocationID from the location name. If the name matches no
-                    ' row or the query fails, the field keeps its previous value (empty on a fresh
-                    ' form) and the move carries on with it.
+                    ' row or the query fails, the field is left empty and the move stops.
                     LookUpGlobalEquipmentLocationIdNumber()
+                    If GlobalEqipmentLocationID = Nothing Then
+                        MessageBox.Show("You must select a new location", "Move", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        Exit Sub
+                    End If
                 End If
 
                 'WARNING FOR QTY.....
@@ -398,10 +401,9 @@ Public Class frmMemberInventory
                     Exit Sub
                 End If
 
-                ' IsNumeric accepts decimals such as "2.5". CInt later rounds with banker's
-                ' rounding: "2.5" becomes 2 and "3.5" becomes 4.
-                If Not IsNumeric(MoveQty) Then
-                    MessageBox.Show("Quantity must be a number", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                ' Only whole numbers of 1 or more are accepted.
+                If Not IsNumeric(MoveQty) OrElse CDec(MoveQty) < 1 OrElse CDec(MoveQty) <> Decimal.Truncate(CDec(MoveQty)) Then
+                    MessageBox.Show("Quantity must be a whole number greater than zero", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     TblInventoryDataGridView.Enabled = True
                     Exit Sub
                 End If
@@ -503,9 +505,12 @@ Public Class frmMemberInventory
                 Else
                     ' NewMemberComboBox.Text is the IDNumber, because DisplayMember is "ID". The
                     ' lookup turns it into the MemberID kept in GlobalMemberId2. If no row matches
-                    ' or the query fails, GlobalMemberId2 keeps its previous value and the move
-                    ' goes on with it.
+                    ' or the query fails, GlobalMemberId2 is left empty and the move stops.
                     LookUpGlobalMemberIdNumber()
+                    If GlobalMemberId2 = Nothing Then
+                        MessageBox.Show("You must select a member", "Move", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        Exit Sub
+                    End If
                 End If
 
                 'WARNING FOR QTY.....
@@ -558,8 +563,8 @@ Public Class frmMemberInventory
                     Exit Sub
                 End If
 
-                If Not IsNumeric(MoveQty) Then
-                    MessageBox.Show("Quantity must be a number", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If Not IsNumeric(MoveQty) OrElse CDec(MoveQty) < 1 OrElse CDec(MoveQty) <> Decimal.Truncate(CDec(MoveQty)) Then
+                    MessageBox.Show("Quantity must be a whole number greater than zero", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     TblInventoryDataGridView.Enabled = True
                     Exit Sub
                 End If
@@ -654,6 +659,7 @@ Public Class frmMemberInventory
 
     Private Sub LookUpGlobalMemberIdNumber()
         Try
+            GlobalMemberId2 = Nothing
             Dim myconnection As New MySqlConnection(MysqlDatabaseConnectionString)
             myconnection.Open()
             Dim sqlquery As String = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
@@ -665,7 +671,7 @@ Public Class frmMemberInventory
             Dim readerSQL As MySqlDataReader = mycommand.ExecuteReader(CommandBehavior.CloseConnection)
 
             ' If several rows match, the loop leaves the last one read in GlobalMemberId2. With no
-            ' match the field is not touched.
+            ' match the field stays empty.
             If readerSQL.HasRows Then
                 While readerSQL.Read()
                     GlobalMemberId2 = readerSQL("MemberID").ToString
@@ -683,6 +689,7 @@ Public Class frmMemberInventory
 
     Private Sub LookUpGlobalEquipmentLocationIdNumber()
         Try
+            GlobalEqipmentLocationID = Nothing
             Dim myconnection As New MySqlConnection(MysqlDatabaseConnectionString)
             myconnection.Open()
             Dim sqlquery As String = "SELECT EquipmentLocationsID FROM EquipmentLocations WHERE Customers_CustomerID = @CustomerID AND EquipmentLocation = @EquipmentLocation"
@@ -692,7 +699,7 @@ Public Class frmMemberInventory
             Dim readerSQL As MySqlDataReader = mycommand.ExecuteReader(CommandBehavior.CloseConnection)
 
             ' If several locations share the name, the last one read wins. With no match
-            ' GlobalEqipmentLocationID is not touched.
+            ' GlobalEqipmentLocationID stays empty.
             If readerSQL.HasRows Then
                 While readerSQL.Read()
                     GlobalEqipmentLocationID = readerSQL("EquipmentLocationsID").ToString

@@ -188,8 +188,8 @@ Public Class frmStockRoom
                         If MoveQty = "" Then
                             TblInventoryDataGridView.Enabled = True
                             Exit Sub
-                        ElseIf IsNumeric(MoveQty) = False Then
-                            MessageBox.Show("Quantity must be a number", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        ElseIf IsNumeric(MoveQty) = False OrElse CDec(MoveQty) < 1 OrElse CDec(MoveQty) <> Decimal.Truncate(CDec(MoveQty)) Then
+                            MessageBox.Show("Quantity must be a whole number greater than zero", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             TblInventoryDataGridView.Enabled = True
                             Exit Sub
                         ElseIf MoveQty > Quantity.Value Then
