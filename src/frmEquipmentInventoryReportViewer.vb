@@ -61,7 +61,7 @@ Public Class frmEquipmentInventoryReportViewer
             EquipmentLocationComboBox.Items.Clear()
 
             'Open connection to database
-            Dim EquipmentLocationConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using EquipmentLocationConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             EquipmentLocationConnection.Open()
 
             Dim EquipmentLocationQuery As String = "SELECT EquipmentLocation FROM EquipmentLocations WHERE Customers_CustomerID = @CustomerID ORDER BY EquipmentLocation"
@@ -83,6 +83,7 @@ Public Class frmEquipmentInventoryReportViewer
             EquipmentLocationConnection.Close()
             EquipmentLocationSQLCommand.Dispose()
             EquipmentLocationConnection.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Location Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
