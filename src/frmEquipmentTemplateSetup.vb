@@ -138,6 +138,7 @@ Public Class frmEquipmentTemplateSetup
     End Sub
 
     Private Sub EquipmentInspectionListDataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles EquipmentInspectionListDataGridView.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Try
             Cursor = Cursors.WaitCursor
             SelectedGroup = SelectGroupComboBox.Text

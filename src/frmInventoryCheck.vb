@@ -301,9 +301,9 @@ Public Class frmInventoryCheck
 
     Private Sub InventoryDataGridView_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles InventoryDataGridView.CellDoubleClick
         Try
-            ' Uses CurrentRow rather than the clicked row. On an empty grid CurrentRow is Nothing
-            ' and the exception is swallowed.
-            Dim MyRow As Integer = InventoryDataGridView.CurrentRow.Index
+            ' The row comes from the event arguments; a header double-click does nothing.
+            If e.RowIndex < 0 Then Exit Sub
+            Dim MyRow As Integer = e.RowIndex
             Dim myComment As String
             ' Cancelling the InputBox returns an empty string, which replaces any existing
             ' comment. The comment exists only in the unbound column until it is saved or the grid
