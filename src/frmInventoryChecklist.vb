@@ -176,6 +176,7 @@ Public Class frmInventoryChecklist
             InventoryTableAdapter.FillByLocationAndCompartment(DataDemonDataSet.Inventory, 0, 0, 0)
             lblItemCount.Text = "Item Count: "
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Loading Inventory", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub LocationComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LocationComboBox.SelectedIndexChanged
@@ -196,6 +197,7 @@ Public Class frmInventoryChecklist
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error Loading Inventory", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub LookUpGlobalEquipmentLocationIdNumber()
