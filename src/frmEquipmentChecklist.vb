@@ -135,7 +135,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             ChecklistComboBox.Items.Clear()
 
             '1) connection
-            Dim sqlConnection1 As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using sqlConnection1 As New MySqlConnection(MysqlDatabaseConnectionString)
 
             '2) command
             Dim cmd As MySqlCommand
@@ -166,6 +166,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             sqlConnection1.Close()
             cmd.Dispose()
             sqlConnection1.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.message, "Error Loading Equipment Descriptions", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -189,7 +190,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             CurrentSelectedTemplate = ""
 
             '1) connection
-            Dim sqlConnection1 As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using sqlConnection1 As New MySqlConnection(MysqlDatabaseConnectionString)
 
             '2) command
             Dim cmd As MySqlCommand
@@ -221,6 +222,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             sqlConnection1.Close()
             cmd.Dispose()
             sqlConnection1.Dispose()
+            End Using
 
             PopulateChecklistDataGrid()
 
@@ -268,7 +270,7 @@ Private Sub frmEquipmentChecklist_Load(sender As Object, e As EventArgs) Handles
             EquipmentInspectionTemplateListTableAdapter.FillByTemplate(DataDemonDataSet.EquipmentInspectionTemplateList, 0, 0)
             lblItemCount.Text = "Item Count: "
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error Loading Checklist", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
