@@ -728,7 +728,7 @@ Partial Public Class frmEquipmentInventory
             'Connect To Database
             '----------------------------------------
 
-            Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
 
             MysqlConn.Open()
 
@@ -764,6 +764,7 @@ Partial Public Class frmEquipmentInventory
 
             mscmd.Dispose()
             MysqlConn.Dispose()
+            End Using
 
         Catch ex As Exception
 
@@ -789,7 +790,7 @@ Partial Public Class frmEquipmentInventory
             'Connect To Database
             '----------------------------------------
 
-            Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
 
             MysqlConn.Open()
 
@@ -822,6 +823,7 @@ Partial Public Class frmEquipmentInventory
 
             mscmd.Dispose()
             MysqlConn.Dispose()
+            End Using
 
         Catch ex As Exception
 
@@ -925,7 +927,7 @@ Partial Public Class frmEquipmentInventory
             '------------------------------------------------------------------------------
             'Creates a connection to the MySql database using a connection string
             ' --------------------------------------------------------------------------
-            Dim MysqlConn2 As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn2 As New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn2.Open()
 
 
@@ -959,6 +961,7 @@ Partial Public Class frmEquipmentInventory
 
             mscmd2.Dispose()
             MysqlConn2.Dispose()
+            End Using
 
             ' The placeholder is restored after loading, because MoveButton_Click treats this
             ' exact text as "nothing chosen".
@@ -1001,7 +1004,7 @@ Partial Public Class frmEquipmentInventory
             Dim Sufix As String = Nothing
 
             'Creates a connection to the MySql database using a connection string
-            Dim MysqlConn2 As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn2 As New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn2.Open()
 
             'Set SQL
@@ -1040,6 +1043,7 @@ Partial Public Class frmEquipmentInventory
             MysqlConn2.Close()
             mscmd2.Dispose()
             MysqlConn2.Dispose()
+            End Using
 
             ' Set DataSource to the DataTable
             NewMemberComboBox.DataSource = combinedData
