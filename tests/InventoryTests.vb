@@ -474,6 +474,30 @@ Public Class InventoryTests
         End Using
     End Sub
 
+    'A member's gear scanned during a location's checklist is only reported; the checklist is saved for the location.
+    <Fact>
+    Public Sub AMembersGearScannedInALocationsChecklistKeepsTheLocation()
+        Dim customer = NewDepartment()
+        AddItem(customer, "Engine 1", "BC510", "Halligan")
+        AddItem(customer, "Engine 2", "BC610", "Helmet")
+        Db.Exec("UPDATE Inventory SET MemberInformation_MemberID = @p0, PersonalInventory = 1, EquipmentLocation_LocationID = '' WHERE InventoryNumber = 'BC610' AND Customers_CustomerID = @p1", Member(customer).ToString, customer)
+        Using watcher As New DialogWatcher()
+            Dim f = Data_Demon.My.MyProject.Forms.frmInventoryChecklist
+            f.Show()
+            Application.DoEvents()
+            f.TypeComboBox.SelectedItem = "Equipment Inventory"
+            f.NewChecklistComboBox.SelectedItem = "Start new checklist"
+            f.LocationComboBox.SelectedItem = "Engine 1"
+            Application.DoEvents()
+            f.ScanResultTextBox.Text = "BC610" & vbCr
+            Pump(300)
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Member ID: 101"))
+            ClickOn(f.SaveButton)
+            Assert.Equal("Engine 1", Db.Scalar("SELECT Location FROM ScannedInventory WHERE Customers_CustomerID = @p0 AND Inventory_InventoryNumber = 'BC510'", customer))
+            f.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SetUpATemplateAndRecordAnInspection()
         Dim customer = NewDepartment()
@@ -596,6 +620,24 @@ Public Class InventoryTests
             ClickOn(f.MoveButton)
             Assert.Equal(3L, CLng(Db.Scalar("SELECT Quantity FROM Inventory WHERE Customers_CustomerID = @p0 AND EquipmentLocation_LocationID = @p1", customer, Location(customer, "Engine 1").ToString)))
             Assert.Equal(2L, CLng(Db.Scalar("SELECT Quantity FROM Inventory WHERE Customers_CustomerID = @p0 AND EquipmentLocation_LocationID = @p1", customer, Location(customer, "Engine 2").ToString)))
+            f.Close()
+        End Using
+    End Sub
+
+    'A quantity to move below one is refused: nothing is split off and the item keeps its quantity.
+    <Fact>
+    Public Sub MovingANegativeQuantityChangesNothing()
+        Dim customer = NewDepartment()
+        AddItem(customer, "Engine 1", "BC810", "Road Flare", quantity:=5)
+        Using watcher As New DialogWatcher(), input As New Answers("-2")
+            Dim f = OpenInventory()
+            SelectLocation(f, "Engine 1")
+            SelectItem(f.TblInventoryDataGridView, "BC810")
+            ClickOn(f.PicMoveInventory)
+            f.NewLocationComboBox.Text = "Engine 2"
+            ClickOn(f.MoveButton)
+            Assert.Equal(5L, CLng(ItemField(customer, "BC810", "Quantity")))
+            Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0", customer)))
             f.Close()
         End Using
     End Sub
