@@ -511,14 +511,14 @@ Partial Public Class frmEventAttendance
 
             Dim SQLSelect As String
             Dim MyReader As MySqlDataReader
-            Dim connection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             connection.Open()
             SQLSelect = "SELECT InstructorName FROM InstructorList " &
                         "WHERE Customers_CustomerID = @CustomerID " &
                         "ORDER BY InstructorName"
 
-            Dim command As MySqlCommand = New MySqlCommand(SQLSelect, connection)
+            Using command As MySqlCommand = New MySqlCommand(SQLSelect, connection)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             MyReader = command.ExecuteReader(CommandBehavior.CloseConnection)
 
@@ -532,6 +532,8 @@ Partial Public Class frmEventAttendance
             connection.Close()
             command.Dispose()
             connection.Dispose()
+            End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Instructor List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -556,13 +558,13 @@ Partial Public Class frmEventAttendance
 
             Dim SQLSelect As String
             Dim MyReader As MySqlDataReader
-            Dim connection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             connection.Open()
             SQLSelect = "SELECT Custom1_Name, Custom2_Name FROM MaxLosapCredit " &
                         "WHERE Customers_CustomerID = @CustomerID"
 
-            Dim command As MySqlCommand = New MySqlCommand(SQLSelect, connection)
+            Using command As MySqlCommand = New MySqlCommand(SQLSelect, connection)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             MyReader = command.ExecuteReader(CommandBehavior.CloseConnection)
 
@@ -584,6 +586,8 @@ Partial Public Class frmEventAttendance
             connection.Close()
             command.Dispose()
             connection.Dispose()
+            End Using
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Custom LOSAP descriptions", MessageBoxButtons.OK, MessageBoxIcon.Error)

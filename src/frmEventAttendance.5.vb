@@ -11,10 +11,10 @@ Partial Public Class frmEventAttendance
             ' Cleared first so repeated calls do not add duplicate entries. If the query fails,
             ' the list stays empty or holds only the rows read so far.
             LocationComboBox.Items.Clear()
-            Dim SQLconnection3 As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using SQLconnection3 As New MySqlConnection(MysqlDatabaseConnectionString)
             SQLconnection3.Open()
             Dim strSQL3 As String = "SELECT StationName FROM StationList WHERE Customers_CustomerID = @CustomerID ORDER BY StationName"
-            Dim SQLcommand3 As New MySqlCommand(strSQL3, SQLconnection3)
+            Using SQLcommand3 As New MySqlCommand(strSQL3, SQLconnection3)
             ' The customer ID is sent as a parameter and passed as a string.
             SQLcommand3.Parameters.AddWithValue("@CustomerID", CStr(GlobalCustomerID))
             ' CloseConnection closes the connection as soon as the reader is closed. The later
@@ -32,6 +32,8 @@ Partial Public Class frmEventAttendance
             SQLconnection3.Close()
             SQLcommand3.Dispose()
             SQLconnection3.Dispose()
+            End Using
+            End Using
         Catch EX As Exception
             MessageBox.Show(EX.Message, "Error Loading Location List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -333,10 +333,13 @@ Partial Public Class frmEventAttendance
             cmd.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
             cmd.Parameters.Add("@Attendance_EventID", MySqlDbType.VarChar).Value = EventIDTextBox.Text
             cmd.Parameters.Add("@AttachmentFileName", MySqlDbType.VarChar).Value = SearchTerm
+            Try
             MysqlConnection.Open()
             cmd.ExecuteNonQuery()
             MysqlConnection.Close()
-            MysqlConnection.Dispose()
+            Finally
+                MysqlConnection.Dispose()
+            End Try
             ' This clears the list box, which is why the selected name was read into SearchTerm
             ' first. The FTP delete below still needs that name.
             Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
