@@ -54,8 +54,8 @@ Public Class frmEventAttendanceReportViewer
                 ' exactly the characters before the space.
                 IDNumber = Mid(MemberComboBox.Text, 1, MemberComboBox.Text.IndexOf(" "))
 
-                ' This sets GlobalMemberID for the Fill below. If no row matches, it keeps
-                ' whatever value it held before.
+                ' This sets GlobalMemberID for the Fill below. If no row matches, it is left
+                ' empty.
                 Call LookUpGlobalMemberIdNumber()  'convert the ID number to Globalmemberid
 
                 Dim StationReportParameter As New ReportParameter("StationParameter", frmMainMenu.lblCurrentStation.Text)
@@ -98,6 +98,7 @@ Public Class frmEventAttendanceReportViewer
         End Try
     End Sub
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
 
             Dim SearchMySQLDatabaseConnection As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)

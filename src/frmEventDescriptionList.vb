@@ -54,7 +54,8 @@ Public Class frmEventDescriptionList
             ' Stamps the new row with the signed-in organization through the bound box. Fill
             ' filters on this ID, so a row without it would not come back after a reload.
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

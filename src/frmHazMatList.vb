@@ -76,8 +76,8 @@ Public Class frmHazMatList
             ' with the account. The value reaches the row when the binding is next validated,
             ' which Save and close both do first.
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

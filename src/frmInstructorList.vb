@@ -21,7 +21,7 @@ Public Class frmInstructorList
             Me.InstructorListTableAdapter.Fill(Me.DataDemonDataSet.InstructorList, GlobalCustomerID)
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -76,7 +76,8 @@ Public Class frmInstructorList
             ' The text box is bound to Customers_CustomerID, so this stamps the new row with the
             ' account; without it the row would not come back from a Fill by customer ID.
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -62,8 +62,8 @@ Public Class frmJournalEntryList
             Me.JournalListBindingSource.AddNew()
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
 
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
