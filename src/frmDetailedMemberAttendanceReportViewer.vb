@@ -84,6 +84,7 @@ Public Class frmDetailedMemberAttendanceReportViewer
     End Sub
 
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
 
             Dim SearchMySQLDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)

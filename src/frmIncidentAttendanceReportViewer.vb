@@ -81,6 +81,7 @@ Public Class frmIncidentAttendanceReportViewer
     End Sub
 
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
 
             Dim SearchMySQLDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)

@@ -84,6 +84,7 @@ Public Class frmMemberElectedPosHeldReportViewer
         End Try
     End Sub
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
             Dim objDbVKConnect As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             objDbVKConnect.Open()

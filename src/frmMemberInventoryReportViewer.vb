@@ -130,6 +130,7 @@ Public Class frmMemberInventoryReportViewer
     End Sub
 
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
 
 

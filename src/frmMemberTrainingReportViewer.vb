@@ -74,7 +74,7 @@ Public Class frmMemberTrainingReportViewer
                 Me.ReportViewer1.LocalReport.SetParameters(New ReportParameter() {ReportParameter2})
 
                 ' Must run before the fill, which reads GlobalMemberID. If no row matches,
-                ' GlobalMemberID keeps its previous value.
+                ' GlobalMemberID is left empty.
                 LookUpGlobalMemberIdNumber()
                 TrainingTableAdapter.FillBySelectedMember(DataDemonDataSet.Training, CustomerID, GlobalMemberID)
                 ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
@@ -88,6 +88,7 @@ Public Class frmMemberTrainingReportViewer
         End Try
     End Sub
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
             Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()

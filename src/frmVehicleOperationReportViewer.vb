@@ -81,6 +81,7 @@ Public Class frmVehicleOperationReportViewer
     End Sub
 
     Private Sub LookUpGlobalMemberIdNumber()
+        GlobalMemberID = String.Empty
         Try
 
             Dim SearchMySQLDatabaseConnection As New MySqlConnection(MysqlDatabaseConnectionString)
