@@ -67,7 +67,8 @@ Public Class frmCity_ZipCodeList
             Me.City_ZipCodeListBindingSource.AddNew()
             'CUSTOMER GLOBAL ID SET
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '====================================

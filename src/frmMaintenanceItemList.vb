@@ -133,8 +133,8 @@ Public Class frmMaintenanceItemList
             ' validates, which Save and closing both do first.
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
 
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

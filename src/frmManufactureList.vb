@@ -97,7 +97,8 @@ Public Class frmManufactureList
             ' The new row gets the customer ID through the bound text box. Fill only loads rows
             ' for that ID, so a row without it would not come back after saving.
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

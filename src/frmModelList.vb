@@ -102,7 +102,8 @@ Public Class frmModelList
             Me.ModelListBindingSource.AddNew()
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -62,7 +62,8 @@ Public Class frmMutualAidList
             Me.MutualAidListBindingSource.AddNew()
             'CUSTOMER GLOBAL ID SET
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '====================================

@@ -41,7 +41,8 @@ Public Class frmOfficerList
             ' Must follow AddNew so the hidden bound textbox writes the customer ID into the new
             ' row; the grid has no column for it.
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

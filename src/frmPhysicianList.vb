@@ -45,8 +45,8 @@ Public Class frmPhysicianList
             ' department.
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
 
-        Catch
-            'SHHHHHHHH!!!!!!!!!!!!
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

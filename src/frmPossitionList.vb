@@ -107,7 +107,8 @@ Public Class frmPossitionList
 
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

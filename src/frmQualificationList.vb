@@ -63,7 +63,8 @@ Public Class frmQualificationList
             ' new row with the logged-in customer. The grid does not allow user-added rows, so
             ' this is the only way to add.
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

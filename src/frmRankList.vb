@@ -64,6 +64,7 @@ Public Class frmRankList
             ' ID through the binding.
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub PicDelete_Click(sender As Object, e As EventArgs) Handles PicDelete.Click

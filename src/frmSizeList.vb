@@ -88,7 +88,8 @@ Public Class frmSizeList
             ' customer ID into its Customers_CustomerID field; without it the row would not match
             ' the customer filter that Fill uses.
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub PicDelete_Click(sender As Object, e As EventArgs) Handles PicDelete.Click

@@ -184,7 +184,7 @@ Public Class frmStationNameList
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '*** END ADD RECORD ***

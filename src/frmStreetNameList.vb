@@ -77,7 +77,8 @@ Public Class frmStreetNameList
             Me.StreetNameListBindingSource.AddNew()
             'CUSTOMER GLOBAL ID SET
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '====================================

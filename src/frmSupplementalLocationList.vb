@@ -69,7 +69,7 @@ Public Class frmSupplementalLocationList
             ' returned by the next Fill.
             Me.Customers_CustomerIDTextBox.Text = GlobalCustomerID
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     '---------------------------------------------------------------------------------------------------------------------------

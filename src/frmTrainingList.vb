@@ -66,7 +66,7 @@ Public Class frmTrainingList
             ' row the account's customer ID that Fill filters on.
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -94,7 +94,8 @@ Public Class frmWorkCompletedByList
             ' to the signed-in department when it is saved.
             Customers_CustomerIDTextBox.Text = GlobalCustomerID
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
