@@ -523,4 +523,36 @@ Public Class NfirsTests
         End Using
         f.Close()
     End Sub
+
+    'Removing from the tree a member whose list entry is short ("5  NG, J  ", which gets no attendance row) leaves the
+    'attendance of the member added before it.
+    <Fact>
+    Public Sub RemovingAShortNamedMemberKeepsTheAttendanceOfTheMemberBefore()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '7', 'ADAMS', 'AMY', 'ACTIVE'), (@p0, '5', 'NG', 'J', 'ACTIVE')", customer)
+        Db.Exec("INSERT INTO NERIS_Unit (Customers_CustomerID, unit_name) VALUES (@p0, 'POV')", customer)
+        Dim f = OpenIncidents(customer)
+        Dim doubleClick = Sub(c As Control) GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Using watcher As New DialogWatcher()
+            Dim id = AddIncident(f, customer)
+            Using shown As New WhenShown("frmIncidentAttendance",
+                    Sub(d)
+                        Dim a = CType(d, Data_Demon.frmIncidentAttendance)
+                        a.ApparatusListBox.SelectedIndex = a.ApparatusListBox.FindString("POV")
+                        doubleClick(a.ApparatusListBox)
+                        For Each member In {"7 ", "5 "}
+                            a.MemberListBox.SelectedIndex = a.MemberListBox.FindString(member)
+                            doubleClick(a.MemberListBox)
+                        Next
+                        a.IncidentAttendanceTreeView.SelectedNode = a.IncidentAttendanceTreeView.Nodes(0).Nodes(1)
+                        doubleClick(a.IncidentAttendanceTreeView)
+                        StationUi.Click(a.PicSave)
+                    End Sub)
+                StationUi.Click(f.PicAddAttendance)
+                Assert.Null(shown.Failure)
+            End Using
+            Assert.Equal("POV|7", CStr(Db.Scalar("SELECT IFNULL(GROUP_CONCAT(CONCAT_WS('|', ApparatusName, IdNumber)), '') FROM IncidentAttendance WHERE Customers_CustomerID = @p0 AND Incidents_IncidentID = @p1", customer, id)))
+        End Using
+        f.Close()
+    End Sub
 End Class
