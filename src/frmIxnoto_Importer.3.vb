@@ -6,6 +6,8 @@ Partial Public Class frmIxnoto_Importer
     Inherits System.Windows.Forms.Form
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim PopMail As New MailBee.Pop3Mail.Pop3
+        Dim ImapMail As New MailBee.ImapMail.Imap
         Try
 
             ' Without a network, nothing is cleared and the previous run's log stays visible.
@@ -23,8 +25,6 @@ Partial Public Class frmIxnoto_Importer
             Refresh()
             LogListBox.Items.Add("Connecting to mail server........")
             Refresh()
-            Dim PopMail As New MailBee.Pop3Mail.Pop3
-            Dim ImapMail As New MailBee.ImapMail.Imap
             Dim TotalInBox As Integer = 1
             'Setup fields from temp variables
             Dim PopHost$ = PopHostTextBox.Text
@@ -97,6 +97,7 @@ Partial Public Class frmIxnoto_Importer
                                     FileClose(3)
                                 Catch exp As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & exp.Message)
+                                    Continue For
                                 End Try
 
                                 ' Download incident attachments here
@@ -220,6 +221,7 @@ Partial Public Class frmIxnoto_Importer
                                     FileClose(3)
                                 Catch exp As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & exp.Message)
+                                    Continue For
                                 End Try
 
                                 ' Download incident attachments here
@@ -291,6 +293,15 @@ Partial Public Class frmIxnoto_Importer
             ' the failing one are left untouched.
             LogListBox.Items.Add("ERROR" & vbCr & exp.Message)
             Cursor = Cursors.Default
+        Finally
+            ' Ends a session still open (an error or an empty mailbox): POP3 applies the deletions
+            ' marked so far, and closing the IMAP folder removes the messages flagged deleted.
+            Try
+                If PopMail.IsConnected Then PopMail.Disconnect()
+                If ImapMail.IsConnected Then ImapMail.Close()
+                If ImapMail.IsConnected Then ImapMail.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub
