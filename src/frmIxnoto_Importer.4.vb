@@ -222,7 +222,7 @@ Partial Public Class frmIxnoto_Importer
                 l = l + 1
             Loop
             i = txt.Length
-            If i > 10 Then
+            If i > 10 AndAlso txt.Contains("Address:") Then
 
                 'strip off first 9 characters from the line 
                 j = txt.IndexOf("Address:")
@@ -268,11 +268,11 @@ Partial Public Class frmIxnoto_Importer
                     StreetNumber = ""
                     incident_location = "INTERSECTION"
                 Else
-                    ' A single-word address gives j = -1, Mid throws, and the address Catch logs
-                    ' it.
+                    ' A single-word address gives j = -1; it is then the street name, with no
+                    ' number.
                     j = txt.IndexOf(" ")
-                    StreetNumber = Trim(Mid(txt, 1, j)).Trim
-                    StreetName = Trim(Mid(txt, j + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(txt, 1, Math.Max(j, 0))).Trim
+                    StreetName = Trim(Mid(txt, Math.Max(j, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     incident_location = "ADDRESS"
                     '
@@ -377,7 +377,7 @@ Partial Public Class frmIxnoto_Importer
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, i - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, i - 4, 1).Contains(" ") = True Then
+                        ElseIf i >= 5 AndAlso Mid(StreetName, i - 4, 1).Contains(" ") = True Then
                             ' four character street type
                             StreetType = Mid(StreetName, i - 3, 4).Trim
                             If IsNumeric(StreetType) = False Then
@@ -416,7 +416,7 @@ Partial Public Class frmIxnoto_Importer
 
 
             i = txt.Length
-            If i > 8 Then
+            If i > 8 AndAlso txt.Contains("City:") Then
                 j = txt.IndexOf(":")
                 ' j+2 is the first character after the colon, and up to 20 characters are kept.
                 Municipality = Trim(Mid(txt, j + 2, 20)).Trim

@@ -259,7 +259,7 @@ Partial Public Class frmIxnoto_Importer
             Loop
             WorkLength = WorkString.Length
 
-            If WorkLength > 10 Then
+            If WorkLength > 10 AndAlso WorkString.Contains("Address:") Then
                 WorkPosition = WorkString.IndexOf("Address:")
                 ' IndexOf is 0-based and "Address:" is 8 characters long, so start WorkPosition +
                 ' 9 is the first character after the label. At most 125 characters are kept.
@@ -297,8 +297,8 @@ Partial Public Class frmIxnoto_Importer
 
                 Else
                     WorkPosition = WorkString.IndexOf(" ")
-                    StreetNumber = Trim(Mid$(WorkString, 1, WorkPosition)).Trim
-                    StreetName = Trim(Mid$(WorkString, WorkPosition + 1, 50)).Trim
+                    StreetNumber = Trim(Mid$(WorkString, 1, Math.Max(WorkPosition, 0))).Trim
+                    StreetName = Trim(Mid$(WorkString, Math.Max(WorkPosition, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     incident_location = "ADDRESS"
                     If IsNumeric(StreetNumber) = False Then
@@ -405,7 +405,7 @@ Partial Public Class frmIxnoto_Importer
                                 StreetName = (Mid$(StreetName, 1, WorkLength - 4)).Trim()
                             End If
 
-                        ElseIf (Mid$(StreetName, WorkLength - 4, 1)).Contains(" ") Then
+                        ElseIf WorkLength >= 5 AndAlso (Mid$(StreetName, WorkLength - 4, 1)).Contains(" ") Then
                             StreetType = (Mid$(StreetName, WorkLength - 3, 4)).Trim
                             If IsNumeric(StreetType) = False Then
                                 StreetName = (Mid$(StreetName, 1, WorkLength - 5)).Trim()
@@ -444,7 +444,7 @@ Partial Public Class frmIxnoto_Importer
             Loop
             WorkLength = WorkString.Length
 
-            If WorkLength > 8 Then
+            If WorkLength > 8 AndAlso WorkString.Contains("City:") Then
                 WorkPosition = WorkString.IndexOf(":")
                 Municipality = Trim(Mid$(WorkString, WorkPosition + 2, 20)).Trim
             End If
@@ -495,6 +495,7 @@ Partial Public Class frmIxnoto_Importer
             Loop
 
 
+            StationDispatch = incident_close
             ' Starts at the h left by the scan above, normally the line just after the "Unit
             ' RunTimes" header, and walks every remaining line to the end of the report.
             Do Until (h >= x)
@@ -622,7 +623,7 @@ Partial Public Class frmIxnoto_Importer
             WorkPosition = 0
 
             WorkString = RawIncidentListBox.Items.Item(h)
-            Do Until (h >= (x - 1))
+            Do Until (h >= x)
                 WorkString = RawIncidentListBox.Items.Item(h)
                 IncidentCloseReport = IncidentCloseReport & Trim(WorkString) & Chr(13) & Chr(10)
                 h = h + 1
