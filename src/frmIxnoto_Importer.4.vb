@@ -476,8 +476,8 @@ Partial Public Class frmIxnoto_Importer
                 For Each FireEngine In FireEngineWords
                     FireEngine = FireEngine.Trim
                     ' The unit name must start the line here. An empty entry in
-                    ' FireApparatusTextBox, such as a blank box or a trailing comma, compares ""
-                    ' to "" and so matches every CMPLT line.
+                    ' FireApparatusTextBox, such as a blank box or a trailing comma, is skipped.
+                    If FireEngine = "" Then Continue For
                     If (Mid(txt, 1, FireEngine.Length) = FireEngine) And txt.Contains("CMPLT") Then
                         i = txt.Length
                         If i > 10 Then
@@ -545,8 +545,9 @@ Partial Public Class frmIxnoto_Importer
                 txt = Mid(txt, 1, 40)
                 For Each fireEngine In FireEngineWords
                     fireEngine = fireEngine.Trim
-                    ' Here the unit name may appear anywhere in the first 40 characters, and an
-                    ' empty entry matches every ASSGN line because Contains("") is always True.
+                    ' Here the unit name may appear anywhere in the first 40 characters. An empty
+                    ' entry is skipped, since Contains("") is always True.
+                    If fireEngine = "" Then Continue For
                     If txt.Contains(fireEngine) And txt.Contains("ASSGN") Then
                         i = txt.Length
                         If i > 10 Then

@@ -504,8 +504,8 @@ Partial Public Class frmIxnoto_Importer
                 For Each arrString As String In arrFireApparatus
                     arrString = arrString.Trim
                     ' A unit must start the line (first 40 characters only) and the line must show
-                    ' CMPLT. An empty list entry, such as from a trailing comma, has length 0 and
-                    ' matches every CMPLT line.
+                    ' CMPLT. An empty list entry, such as from a trailing comma, is skipped.
+                    If arrString = "" Then Continue For
                     If Mid$(WorkString, 1, arrString.Length) = arrString And WorkString.Contains("CMPLT") Then
 
                         WorkLength = WorkString.Length
@@ -573,6 +573,7 @@ Partial Public Class frmIxnoto_Importer
                 WorkString = Mid$(WorkString, 1, 40)
                 For Each arrString As String In arrFireApparatus
                     arrString = arrString.Trim
+                    If arrString = "" Then Continue For
 
                     ' Unlike the CMPLT scan, the unit only has to appear somewhere in the first 40
                     ' characters, not at the start.

@@ -261,16 +261,17 @@ Partial Public Class frmIxnoto_Importer
                     ' Only the first 40 characters are searched, so a unit name, status code, date
                     ' or time past that column is not seen.
                     UnitLine = Mid(UnitLine, 1, 40)
+                    Try
                     ' "ENRTH" also contains "ENRT", so hospital-bound lines are excluded here and
                     ' left to the ENRTH check below.
-                    If UnitLine.Contains(UnitName) And UnitLine.Contains("ENRT") And UnitLine.Contains("ENRTH") = False And UnitLine.Length > 10 Then
+                    If LineHasUnit(UnitLine, UnitName) And UnitLine.Contains("ENRT") And UnitLine.Contains("ENRTH") = False And UnitLine.Length > 10 Then
                         If UnitLine.Contains(":") Then
                             k = UnitLine.IndexOf(":")
                             ' The colon index is zero-based but Mid is one-based, so this takes
                             ' nine characters starting three before the first colon. In "...
                             ' 03/14/24 08:15:42" that is " 08:15:42", trimmed to "08:15:42". A
                             ' colon in the first three characters gives a start below 1, so Mid
-                            ' throws and the outer catch ends the loop for all remaining units.
+                            ' throws and the catch below skips only this line.
                             Dim TimeHHMM As String = Trim(Mid(UnitLine, k - 2, 9)).Trim
                             If UnitLine.Contains("/") Then
                                 k = UnitLine.IndexOf(("/"))
@@ -284,7 +285,7 @@ Partial Public Class frmIxnoto_Importer
                         End If
                     End If
                     ' Likewise, lines with "ARRVDH" are excluded so they cannot set UnitOnscene.
-                    If UnitLine.Contains(UnitName) And UnitLine.Contains("ARRVD") And UnitLine.Contains("ARRVDH") = False And UnitLine.Length > 10 Then
+                    If LineHasUnit(UnitLine, UnitName) And UnitLine.Contains("ARRVD") And UnitLine.Contains("ARRVDH") = False And UnitLine.Length > 10 Then
                         If UnitLine.Contains(":") Then
                             k = UnitLine.IndexOf(":")
                             Dim TimeHHMM As String = Trim(Mid(UnitLine, k - 2, 9)).Trim
@@ -296,7 +297,7 @@ Partial Public Class frmIxnoto_Importer
 
                         End If
                     End If
-                    If UnitLine.Contains(UnitName) And UnitLine.Contains("CMPLT") And UnitLine.Length > 10 Then
+                    If LineHasUnit(UnitLine, UnitName) And UnitLine.Contains("CMPLT") And UnitLine.Length > 10 Then
                         If UnitLine.Contains(":") Then
                             k = UnitLine.IndexOf(":")
                             Dim TimeHHMM As String = Trim(Mid(UnitLine, k - 2, 9)).Trim
@@ -308,7 +309,7 @@ Partial Public Class frmIxnoto_Importer
 
                         End If
                     End If
-                    If UnitLine.Contains(UnitName) And UnitLine.Contains("ENRTH") And UnitLine.Length > 10 Then
+                    If LineHasUnit(UnitLine, UnitName) And UnitLine.Contains("ENRTH") And UnitLine.Length > 10 Then
                         If UnitLine.Contains(":") Then
                             k = UnitLine.IndexOf(":")
                             Dim TimeHHMM As String = Trim(Mid(UnitLine, k - 2, 9)).Trim
@@ -320,7 +321,7 @@ Partial Public Class frmIxnoto_Importer
 
                         End If
                     End If
-                    If UnitLine.Contains(UnitName) And (UnitLine.Contains("ARVDH") Or UnitLine.Contains("ARRVDH")) And UnitLine.Length > 10 Then
+                    If LineHasUnit(UnitLine, UnitName) And (UnitLine.Contains("ARVDH") Or UnitLine.Contains("ARRVDH")) And UnitLine.Length > 10 Then
                         If UnitLine.Contains(":") Then
                             k = UnitLine.IndexOf(":")
                             Dim TimeHHMM As String = Trim(Mid(UnitLine, k - 2, 9)).Trim
@@ -332,6 +333,9 @@ Partial Public Class frmIxnoto_Importer
 
                         End If
                     End If
+                    Catch ex As Exception
+                        LogListBox.Items.Add(Now & "  ERROR READING TIMES" & vbCr & ex.Message)
+                    End Try
 
                     i = i + 1
                 Loop
