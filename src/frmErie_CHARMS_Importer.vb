@@ -140,6 +140,8 @@ Public Class frmErie_CHARMS_Importer
     ''' subject filters. Every message it looks at is deleted.
     ''' </summary>
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
+        Dim Pop3 As MailBee.Pop3Mail.Pop3 = Nothing
+        Dim Imap As MailBee.ImapMail.Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -157,8 +159,8 @@ Public Class frmErie_CHARMS_Importer
 
             LogListBox.Items.Add("Connecting to mail server........")
             Refresh()
-            Dim Pop3 As New MailBee.Pop3Mail.Pop3
-            Dim Imap As New MailBee.ImapMail.Imap
+            Pop3 = New MailBee.Pop3Mail.Pop3
+            Imap = New MailBee.ImapMail.Imap
             Dim TotalMessageCount As Integer = 1
             Dim PopHost As String = PopHostTextBox.Text
             Dim Pop3Username As String = UserNameTextBox.Text
@@ -399,6 +401,12 @@ Public Class frmErie_CHARMS_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Cursor = Cursors.Default
+        Finally
+            Try
+                If Pop3 IsNot Nothing AndAlso Pop3.IsConnected Then Pop3.Disconnect()
+                If Imap IsNot Nothing AndAlso Imap.IsConnected Then Imap.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub
@@ -763,6 +771,9 @@ Public Class frmErie_CHARMS_Importer
                 tmpX += 1
             Loop
             tmpString = RawIncidentListBox.Items.Item(tmpX - 1)
+            If tmpString.Contains("Address:") = False Then
+                tmpString = ""
+            End If
             tmpLength = tmpString.Length
             If tmpLength > 10 Then
                 If tmpString.Contains("Address:") Then
@@ -808,8 +819,8 @@ Public Class frmErie_CHARMS_Importer
                     Municipality = Municipality.Replace("BUF", "BUFFALO")
                     Municipality = Municipality.Replace("CHE", "CHEEKTOWAGA")
                     Municipality = Municipality.Replace("CLA", "CLARENCE")
-                    Municipality = Municipality.Replace("CLD", "COLDEN")
                     Municipality = Municipality.Replace("COL", "COLLINS")
+                    Municipality = Municipality.Replace("CLD", "COLDEN")
                     Municipality = Municipality.Replace("CON", "CONCORD")
                     Municipality = Municipality.Replace("DEP", "DEPEW")
                     Municipality = Municipality.Replace("EDN", "EDEN")
@@ -1234,8 +1245,11 @@ Public Class frmErie_CHARMS_Importer
             mySqlCmd.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
 
             mySqlConnection.Open()
-            mySqlCmd.ExecuteNonQuery()
-            mySqlConnection.Close()
+            Try
+                mySqlCmd.ExecuteNonQuery()
+            Finally
+                mySqlConnection.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
             ' The new row's IncidentID is read back by LocalIncidentNumber because the location
@@ -1316,8 +1330,11 @@ Public Class frmErie_CHARMS_Importer
             mySqlCmd.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             mySqlConnection.Open()
-            mySqlCmd.ExecuteNonQuery()
-            mySqlConnection.Close()
+            Try
+                mySqlCmd.ExecuteNonQuery()
+            Finally
+                mySqlConnection.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1565,9 +1582,11 @@ Public Class frmErie_CHARMS_Importer
             End Try
             mySqlCmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = enrouteToSceneDuration
             mySqlConnection.Open()
-            mySqlCmd.ExecuteNonQuery()
-
-            mySqlConnection.Close()
+            Try
+                mySqlCmd.ExecuteNonQuery()
+            Finally
+                mySqlConnection.Close()
+            End Try
         Catch ex As Exception
             Cursor = Cursors.Default
             IncidentListBox.Items.Add("ERROR IMPORTING UNIT TIMES " & vbCr & ex.Message)
