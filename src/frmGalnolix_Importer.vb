@@ -165,6 +165,8 @@ Public Class frmGalnolix_Importer
     ''' it examined.
     ''' </summary>
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
+        Dim objPOP As Pop3Mail.Pop3 = Nothing
+        Dim imapClient As Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -187,8 +189,8 @@ Public Class frmGalnolix_Importer
             Me.LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim objPOP As New Pop3Mail.Pop3
-            Dim imapClient As New Imap
+            objPOP = New Pop3Mail.Pop3
+            imapClient = New Imap
 
             Dim Counter As Integer = 1
 
@@ -282,9 +284,10 @@ Public Class frmGalnolix_Importer
                                     If myemail.HasAttachments Then
                                         For Each attachment As Attachment In myemail.attachments
                                             ' Every attachment is written to the same path with
-                                            ' overwrite on, so ReadIncident only sees the last one
-                                            ' saved.
+                                            ' overwrite on, and saving stops at the first PDF, so
+                                            ' ReadIncident sees that PDF or else the last one saved.
                                             attachment.Save(AttachmentFilePath, True)
+                                            If attachment.Filename.ToLower.EndsWith(".pdf") Then Exit For
                                         Next attachment
                                     End If
 
@@ -418,6 +421,7 @@ Public Class frmGalnolix_Importer
                                     If myemail.HasAttachments Then
                                         For Each attachment As Attachment In myemail.attachments
                                             attachment.Save(AttachmentFilePath, True)
+                                            If attachment.Filename.ToLower.EndsWith(".pdf") Then Exit For
                                         Next
                                     End If
 
@@ -481,6 +485,12 @@ Public Class frmGalnolix_Importer
         Catch ex As Exception
             Me.LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            Try
+                If objPOP IsNot Nothing AndAlso objPOP.IsConnected Then objPOP.Disconnect()
+                If imapClient IsNot Nothing AndAlso imapClient.IsConnected Then imapClient.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
 
@@ -556,6 +566,7 @@ Public Class frmGalnolix_Importer
         incident_clear = Nothing
         myIncidentID = String.Empty
         DuplicateIncident = False
+        StationDispatch = Nothing
 
         ReportYear = String.Empty
 
@@ -799,9 +810,9 @@ Public Class frmGalnolix_Importer
                         ' characters are kept. Example: "INTERSECTION: OAK ST AND ELM AVE
                         ' (HILLTOWN)" gives "OAK ST AND ELM AVE (HILLTOWN)".
                         mysubstring = Trim(Mid(mysubstring, (commapos + 2), 50)).Trim
-                        If mysubstring.Contains("AND") Then
-                            commapos = mysubstring.IndexOf("AND")
-                            ' The split is at the first "AND" in the text. Mid up to commapos - 1
+                        If mysubstring.Contains(" AND ") Then
+                            commapos = mysubstring.IndexOf(" AND ") + 1
+                            ' The split is at the first " AND " word in the text. Mid up to commapos - 1
                             ' drops the space before it, and commapos + 4 starts after it.
                             ' Example: "OAK ST" and "ELM AVE (HILLTOWN)". The cross street then
                             ' becomes "ELM AVE" after the "(" cut.
@@ -1015,9 +1026,9 @@ Public Class frmGalnolix_Importer
             strlength = mysubstring.Length
             If strlength > 10 Then
 
-                ' Everything from the first "(" or "[" is cut before the municipality is read. On
-                ' intersection lines, the following IndexOf("(") therefore finds nothing.
-                If mysubstring.Contains("(") Then  'Galnolix County
+                ' Everything from the first "[" is cut before the municipality is read, and from
+                ' the first "(" too except on intersection lines, where the town is read from it.
+                If mysubstring.Contains("(") AndAlso Not mysubstring.Contains("INTERSECTION:") Then  'Galnolix County
                     commapos = mysubstring.IndexOf("(")
                     mysubstring = Trim(Mid(mysubstring, 1, (commapos))).Trim
                 End If
@@ -1384,10 +1395,13 @@ Public Class frmGalnolix_Importer
 
             ' open the database connection
             dbcon.Open()
-            ' execute the command
-            cmd.ExecuteNonQuery()
-            ' close the database connection
-            dbcon.Close()
+            Try
+                ' execute the command
+                cmd.ExecuteNonQuery()
+            Finally
+                ' close the database connection
+                dbcon.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
             GetIncidentID()
@@ -1487,10 +1501,13 @@ Public Class frmGalnolix_Importer
 
 
             dbcon.Open()
-            ' execute the command
-            cmd.ExecuteNonQuery()
-            ' close the database connection
-            dbcon.Close()
+            Try
+                ' execute the command
+                cmd.ExecuteNonQuery()
+            Finally
+                ' close the database connection
+                dbcon.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1569,9 +1586,9 @@ Public Class frmGalnolix_Importer
                 Counter = 0
                 UnitEnroute = Nothing
                 ' A unit's times are searched for in the nine lines after a line that equals the
-                ' unit name exactly. The bound of MaxListBoxItemNum - 12 keeps Counter + 9 inside
-                ' the list. Exit Do takes the first match only.
-                Do While Counter < MaxListBoxItemNum - 12
+                ' unit name exactly. Every line is checked, and a read past the end of the list is
+                ' caught. Exit Do takes the first match only.
+                Do While Counter < MaxListBoxItemNum
                     mysubstring = RawIncidentListBox.Items(Counter).trim
                     If mysubstring = unitname Then 'find unit name in line
                         Try
@@ -1592,7 +1609,7 @@ Public Class frmGalnolix_Importer
 
                 Counter = 0
                 UnitOnscene = Nothing
-                Do While Counter < MaxListBoxItemNum - 12
+                Do While Counter < MaxListBoxItemNum
                     mysubstring = RawIncidentListBox.Items(Counter).trim
                     If mysubstring = unitname Then 'find unit name in line
                         Try
@@ -1765,8 +1782,11 @@ Public Class frmGalnolix_Importer
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedInterval
 
             dbcon.Open()
-            cmd.ExecuteNonQuery()
-            dbcon.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                dbcon.Close()
+            End Try
 
 
         Catch ex As Exception

@@ -171,6 +171,14 @@ Namespace MailBee.Mime
             Me.Entity = entity
         End Sub
 
+        ''' <summary>The attachment's file name, or an empty string when it has none.</summary>
+        Public ReadOnly Property Filename As String
+            Get
+                Dim mp = TryCast(Entity, MimePart)
+                Return If(mp?.FileName, String.Empty)
+            End Get
+        End Property
+
         ''' <summary>
         ''' Writes the decoded content to filename. With overwrite False an existing file is left as
         ''' it is and False is returned.
