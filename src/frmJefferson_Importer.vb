@@ -174,6 +174,8 @@ Public Class frmJefferson_Importer
 #Region "Read Email"
 
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
+        Dim pop As Pop3 = Nothing
+        Dim imap As Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -193,8 +195,8 @@ Public Class frmJefferson_Importer
             Me.Refresh()
 
             ' Creates Pop3 and Imap objects that are used to retrieve messages
-            Dim pop As New Pop3
-            Dim imap As New Imap
+            pop = New Pop3
+            imap = New Imap
 
             Dim msgnum As Integer = 1
             Dim PopHost As String = PopHostTextBox.Text
@@ -508,11 +510,18 @@ Public Class frmJefferson_Importer
                 End If
             End If
         Catch ex As Exception
-            ' An error mid-loop skips Disconnect/Close, so POP3 deletions marked so far are not
-            ' applied and IMAP flags are not expunged. Incidents already inserted stay in the
-            ' database; a rerun reads those messages again and the duplicate check skips them.
+            ' An error mid-loop skips the normal Disconnect/Close. The session is ended below,
+            ' which applies POP3 deletions marked so far; IMAP flags are not expunged. Incidents
+            ' already inserted stay in the database; a rerun reads any messages still on the
+            ' server again and the duplicate check skips them.
             LogListBox.Items.Add("ERROR" & Chr(13) & ex.Message)
             Cursor = Cursors.Default
+        Finally
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
+                If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
 
@@ -1293,8 +1302,11 @@ Public Class frmJefferson_Importer
             MyInsertCommand.Parameters.Add("@IncidentCloseReport", MySqlDbType.VarChar).Value = IncidentCloseReport
             MyInsertCommand.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
             Insert.Open()
-            MyInsertCommand.ExecuteNonQuery()
-            Insert.Close()
+            Try
+                MyInsertCommand.ExecuteNonQuery()
+            Finally
+                Insert.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
 
@@ -1387,8 +1399,11 @@ Public Class frmJefferson_Importer
             MyLocationCommand.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             InsertLocationConnection.Open()
-            MyLocationCommand.ExecuteNonQuery()
-            InsertLocationConnection.Close()
+            Try
+                MyLocationCommand.ExecuteNonQuery()
+            Finally
+                InsertLocationConnection.Close()
+            End Try
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & Chr(13) & ex.Message)
             IncidentListBox.Items.Add("")
@@ -1713,8 +1728,11 @@ Public Class frmJefferson_Importer
             MyInsertCommand.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
 
             InsertUnitTimesConnection.Open()
-            MyInsertCommand.ExecuteNonQuery()
-            InsertUnitTimesConnection.Close()
+            Try
+                MyInsertCommand.ExecuteNonQuery()
+            Finally
+                InsertUnitTimesConnection.Close()
+            End Try
 
         Catch ex As Exception
             Cursor = Cursors.Default
