@@ -80,16 +80,18 @@ Public Class frmIxtatec_Importer
         Catch ex As Exception
             MessageBox.Show("ERROR INCIDENT SUMMARY REPORT" & vbCr & ex.Message)
         End Try
+        Dim PdfReader As iTextSharp.text.pdf.PdfReader = Nothing
         Try
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
-            Dim PdfReader As New iTextSharp.text.pdf.PdfReader(OpenIncidentFileDialog.FileName)
+            PdfReader = New iTextSharp.text.pdf.PdfReader(OpenIncidentFileDialog.FileName)
             Dim oStrategy As iTextSharp.text.pdf.parser.ITextExtractionStrategy = New iTextSharp.text.pdf.parser.SimpleTextExtractionStrategy()
             Dim sLine As String
             Dim Ndx As Integer = 1
             Dim TempSTR As String = ""
             For i As Integer = 1 To PdfReader.NumberOfPages
+                oStrategy = New iTextSharp.text.pdf.parser.SimpleTextExtractionStrategy()
                 sLine = iTextSharp.text.pdf.parser.PdfTextExtractor.GetTextFromPage(PdfReader, i, oStrategy)
                 Ndx = 1
                 While Ndx <> Len(sLine) + 1
@@ -102,6 +104,10 @@ Public Class frmIxtatec_Importer
                         Ndx = Ndx + 1
                     End If
                 End While
+                If TempSTR <> "" Then
+                    RawIncidentListBox.Items.Add(TempSTR)
+                    TempSTR = ""
+                End If
             Next i
             PdfReader.Close()
             PdfReader = Nothing
@@ -112,6 +118,7 @@ Public Class frmIxtatec_Importer
             Me.Cursor = Cursors.Default
             MessageBox.Show("Incident import complete", "Data Demon", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            If PdfReader IsNot Nothing Then PdfReader.Close()
             MessageBox.Show("ERROR READING INCIDENT" & vbCr & ex.Message)
         End Try
     End Sub
@@ -146,6 +153,7 @@ Public Class frmIxtatec_Importer
                 Municipality = ""
                 ZipCode = ""
                 CrossStreet = ""
+                Direction = ""
                 DispatchDate = Nothing
                 DispatchTime = ""
                 EnrouteDate = Nothing
@@ -157,26 +165,28 @@ Public Class frmIxtatec_Importer
                 TempSTR = RawIncidentListBox.Items(row)
                 If TempSTR.Contains("Page") = True Then
                     row = row + 1
+                    Continue While
                 End If
                 If TempSTR.Contains("Date") = True Then
                     row = row + 1
+                    Continue While
                 End If
                 TempSTR = TempSTR.Replace("MUTUAL AID", "MUTUAL_AID")
                 TempSTR = TempSTR.Replace("ONTARIO COUNTY", "ONTARIO_COUNTY")
-                TempSTR = TempSTR.Replace("1-0", "")
                 TempSTR = TempSTR.Replace("1-01", "")
                 TempSTR = TempSTR.Replace("1-02", "")
                 TempSTR = TempSTR.Replace("1-03", "")
+                TempSTR = TempSTR.Replace("1-0", "")
                 TempSTR = TempSTR.Replace("PT42", "")
                 TempSTR = TempSTR.Replace("TA14", "")
                 TempSTR = TempSTR.Replace("R6", "")
                 TempSTR = TempSTR.Replace("X1", "")
                 TempSTR = TempSTR.Replace("X2", "")
                 TempSTR = TempSTR.Replace("X3", "")
-                TempSTR = TempSTR.Replace("1 - 0", "")
                 TempSTR = TempSTR.Replace("1 - 0 1", "")
                 TempSTR = TempSTR.Replace("1 - 0 2", "")
                 TempSTR = TempSTR.Replace("1 - 0 3", "")
+                TempSTR = TempSTR.Replace("1 - 0", "")
                 TempSTR = TempSTR.Replace("P T 4 2", "")
                 TempSTR = TempSTR.Replace("T A 1 4", "")
                 TempSTR = TempSTR.Replace("R 6", "")
@@ -184,6 +194,10 @@ Public Class frmIxtatec_Importer
                 TempSTR = TempSTR.Replace("X 2", "")
                 TempSTR = TempSTR.Replace("X 3", "")
                 Dim Splitter As String() = TempSTR.Split(" ")
+                If Splitter.Length < 8 Then
+                    row = row + 1
+                    Continue While
+                End If
                 Dim ReportedDateOfIncident As String = Splitter(0).ToString.Trim
                 Dim ReportedType As String = Splitter(1).ToString.Trim
                 Dim ReportedDispatched As String = Splitter(2).ToString.Trim
@@ -200,7 +214,8 @@ Public Class frmIxtatec_Importer
                 Catch ex As Exception
                     LogListBox.Items.Add("Error READING INCIDENT Date" & vbCr & ex.Message)
                     LogListBox.Items.Add("")
-                    Exit Sub
+                    row = row + 1
+                    Continue While
                 End Try
                 Try
                     Description = ReportedType
@@ -388,10 +403,11 @@ Public Class frmIxtatec_Importer
         End Try
     End Sub
     Private Sub GetMaxIncidentNumber()
+        Dim myConnection As MySqlConnection = Nothing
         Try
             Dim RightNow As DateTime = Now.Date
             IncidentNumber = RightNow.ToString("yy") & "00001"
-            Dim myConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            myConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             myConnection.Open()
             Dim mySQL As String = "Select MAX(IncidentNFIRS) FROM Incidents WHERE Customers_CustomerID = @Customers_CustomerID"
             Dim myCommand As New MySqlCommand(mySQL, myConnection)
@@ -405,12 +421,15 @@ Public Class frmIxtatec_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR READING MAX INCIDENT NUMBER" & vbCr & ex.Message)
             LogListBox.Items.Add("")
+        Finally
+            If myConnection IsNot Nothing Then myConnection.Dispose()
         End Try
     End Sub
     Private Sub CheckForDuplicates()
+        Dim myConnection As MySqlConnection = Nothing
         Try
             If LocalIncidentNumber.Length >= 2 Then
-                Dim myConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                myConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                 myConnection.Open()
                 Dim myCommand As New MySqlCommand("SELECT LocalIncidentNumber, IncidentNFIRS  FROM Incidents WHERE " & "(LocalIncidentNumber = @LocalIncidentNumber OR IncidentNFIRS = @IncidentNFIRS) AND Customers_CustomerID = @Customers_CustomerID", myConnection)
                 myCommand.Parameters.AddWithValue("@LocalIncidentNumber", LocalIncidentNumber)
@@ -427,7 +446,10 @@ Public Class frmIxtatec_Importer
                 myConnection.Dispose()
             End If
         Catch ex As Exception
+            DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If myConnection IsNot Nothing Then myConnection.Dispose()
         End Try
     End Sub
     Private Sub PopulateIncidentListBox()
@@ -456,13 +478,14 @@ Public Class frmIxtatec_Importer
         End Try
     End Sub
     Private Sub UpdateDatabase()
+        Dim myconnection As MySqlConnection = Nothing
         Try
             If DuplicateIncident = True Then
                 LogListBox.Items.Add("Duplicate Incident NOT imported")
                 LogListBox.Items.Add("")
                 Exit Sub
             End If
-            Dim myconnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            myconnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim mySQL As String = "INSERT INTO Incidents (" &
                                             "Customers_CustomerID, " &
                                             "IncidentNFIRS, " &
@@ -559,6 +582,8 @@ Public Class frmIxtatec_Importer
             LogListBox.Items.Add("DATABASE WRITE ERROR " & vbCr & ex.Message)
             LogListBox.Items.Add("")
             Me.Cursor = Cursors.Default
+        Finally
+            If myconnection IsNot Nothing Then myconnection.Dispose()
         End Try
     End Sub
 
