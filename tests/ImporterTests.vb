@@ -170,6 +170,9 @@ Public Class ImporterTests
         Assert.Equal("24-012345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||HILLTOWN", Location(c))
         Assert.Equal("E1|2024-06-08 09:16|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'A unit listed within the report's last twelve lines is found too.
+        Dim d = Import(Of Data_Demon.frmGalnolix_Importer)("E1", "", Message("See attached", attachment:="incident.pdf", attachmentData:=Pdf(Sample("galnolix.txt").Replace("ALARM RESET" & vbLf, "").Replace("ALL UNITS CLEAR" & vbLf, ""))))
+        Assert.Equal("E1|2024-06-08 09:16|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(d))
         Assert.Equal(0, box.Count)
     End Sub
 
@@ -295,6 +298,11 @@ Public Class ImporterTests
         Assert.Equal("F24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'A next report whose unit has no CMPLT line yet: the unit's dispatch comes from that report, not the one before.
+        Dim d = Import(Of Data_Demon.frmIxnoto_Importer)("E1", ", CountyID = 'F'", Message(Sample("ixnoto.txt")),
+                                                         Message(Sample("ixnoto.txt").Replace("E1 CMPLT 06/08/24 10:05:00" & vbLf, "").Replace("06/08/24", "06/09/24").Replace("F24-001234", "F24-001235")))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17;E1|2024-06-09 09:15|2024-06-09 09:17",
+                     Row("SELECT unit_id_reported, time_dispatch, time_enroute_to_scene FROM NERIS_mod_unit_response WHERE Customers_CustomerID = @p0 ORDER BY time_enroute_to_scene", d))
         Assert.Equal(0, box.Count)
     End Sub
 
