@@ -457,6 +457,7 @@ Public Class frmErie_CHARMS_Importer
         incident_clear = #12:00:00 AM#
         myIncidentID = String.Empty
         DuplicateIncident = False
+        StationDispatch = #12:00:00 AM#
         ReportYear = String.Empty
 
         incident_location = String.Empty

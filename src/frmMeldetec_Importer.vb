@@ -498,6 +498,7 @@ Public Class frmMeldetec_Importer
         myIncidentID = String.Empty
 
         DuplicateIncident = False
+        StationDispatch = Nothing
 
         incident_location = String.Empty
         Municipality = String.Empty

@@ -460,6 +460,7 @@ Public Class frmOswego_Importer
         incident_close = Nothing
         myIncidentID = String.Empty
         DuplicateIncident = False
+        StationDispatch = Nothing
         incident_location = String.Empty
         Municipality = String.Empty
         ' County and Country are fixed for every incident. State and ZipCode are filled only by

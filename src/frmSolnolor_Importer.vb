@@ -408,6 +408,7 @@ Public Class frmSolnolor_Importer
         incident_close = Nothing
         myIncidentID = String.Empty
         DuplicateIncident = False
+        StationDispatch = Nothing
         '
         incident_location = String.Empty
         Municipality = String.Empty

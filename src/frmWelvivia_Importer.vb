@@ -470,6 +470,7 @@ Public Class frmWelvivia_Importer
         incident_close = Nothing
         myIncidentID = String.Empty
         DuplicateIncident = False
+        StationDispatch = Nothing
 
         incident_location = String.Empty
         Municipality = String.Empty
