@@ -1117,9 +1117,8 @@ Public Class frmBryx_Importer
             varlength = 0
             strline = RawIncidentListBox.Items(RawReportLoop)
 
-            ' Every line from the first up to but not including the last is trimmed and appended
-            ' with a line break. The result is stored as IncidentCloseReport.
-            While RawReportLoop < Linecount - 1
+            ' Every line from the first to the last is trimmed and appended with a line break. The result is stored as IncidentCloseReport.
+            While RawReportLoop < Linecount
                 strline = RawIncidentListBox.Items(RawReportLoop)
                 IncidentCloseReport = IncidentCloseReport + Trim(strline) & vbNewLine
                 RawReportLoop += 1

@@ -1120,8 +1120,8 @@ Public Class frmCaldavel_Importer
             curpos = 0
 
             s = RawIncidentListBox.Items.Item(counter)
-            ' Every line except the last is trimmed and joined with CRLF to form the close report.
-            While (counter < listboxcount - 1)
+            ' Every line is trimmed and joined with CRLF to form the close report.
+            While (counter < listboxcount)
                 s = RawIncidentListBox.Items.Item(counter)
                 IncidentCloseReport += Trim(s) & vbCrLf
                 counter += 1

@@ -859,9 +859,8 @@ Public Class frmCaldavel_Ixsatra_Importer
             Position = 0
 
             Temp = CStr(RawIncidentListBox.Items.Item(N))
-            ' The whole message except its last line, each line trimmed and joined with CRLF. It
-            ' is stored in RipAndRun.
-            Do Until N >= Count - 1
+            ' The whole message, each line trimmed and joined with CRLF. It is stored in RipAndRun.
+            Do Until N >= Count
                 Temp = CStr(RawIncidentListBox.Items.Item(N))
                 Naritive = Naritive & Trim(Temp) & vbCrLf
                 N = N + 1
@@ -1293,7 +1292,7 @@ Public Class frmCaldavel_Ixsatra_Importer
             Position = 0
 
             Temp = CStr(RawIncidentListBox.Items.Item(N))
-            Do Until N >= Count - 1
+            Do Until N >= Count
                 Temp = CStr(RawIncidentListBox.Items.Item(N))
                 Naritive = Naritive & Trim(Temp) & vbCrLf
                 N = N + 1

@@ -703,7 +703,7 @@ Public Class frmCalnoLio_Importer
             FindRecord = 0
             EndRecord = 0
             ReadString = RawIncidentListBox.Items(i)
-            Do Until i >= RecordCount - 1
+            Do Until i >= RecordCount
                 ReadString = RawIncidentListBox.Items(i)
                 Naritive += Trim(ReadString) & vbCrLf
                 i += 1

@@ -1130,10 +1130,9 @@ Public Class frmDutches_Importer
             LineContents = RawIncidentListBox.Items(ListBoxIndex)
 
 
-            Do Until ListBoxIndex >= ListBoxCount - 1
+            Do Until ListBoxIndex >= ListBoxCount
                 LineContents = RawIncidentListBox.Items(ListBoxIndex)
-                ' The stored report holds every line except the last, each trimmed and ended with
-                ' vbNewLine. A 10-line body stores 9 lines.
+                ' The stored report holds every line, each trimmed and ended with vbNewLine.
                 IncidentCloseReport = IncidentCloseReport & Trim$(LineContents) & vbNewLine
                 ListBoxIndex = ListBoxIndex + 1
             Loop

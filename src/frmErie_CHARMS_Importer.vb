@@ -1009,10 +1009,10 @@ Public Class frmErie_CHARMS_Importer
             tmpLength = 0
             tmpIndex = 0
             tmpString = RawIncidentListBox.Items.Item(tmpX)
-            Do Until tmpX >= RawListCount - 1
+            Do Until tmpX >= RawListCount
                 tmpString = RawIncidentListBox.Items.Item(tmpX)
-                ' The lines from the first through the second-to-last are joined, each trimmed and
-                ' ending in CRLF, and stored as the close report.
+                ' All the lines are joined, each trimmed and ending in CRLF, and stored as the close
+                ' report.
                 IncidentCloseReport = IncidentCloseReport & Trim(tmpString) & vbCrLf
                 tmpX += 1
             Loop

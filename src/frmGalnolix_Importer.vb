@@ -1106,8 +1106,8 @@ Public Class frmGalnolix_Importer
             mysubstring = RawIncidentListBox.Items(Counter)
 
 
-            ' All lines except the last are copied into the close report.
-            Do While (Counter < MaxListBoxItemNum - 1)
+            ' All lines are copied into the close report.
+            Do While (Counter < MaxListBoxItemNum)
                 mysubstring = RawIncidentListBox.Items(Counter)
                 IncidentCloseReport += Trim(mysubstring) & vbCrLf
                 Counter += 1

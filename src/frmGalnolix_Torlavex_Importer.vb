@@ -868,7 +868,7 @@ Public Class frmGalnolix_Torlavex_Importer
             ColLength = 0
             ColIndex = 0
             GetRowText = RawIncidentListBox.Items(RowIndex)
-            Do Until RowIndex >= (RowCount - 1)
+            Do Until RowIndex >= RowCount
                 GetRowText = RawIncidentListBox.Items(RowIndex)
                 Naritive = Naritive & Trim(GetRowText) & vbNewLine
                 RowIndex = RowIndex + 1
@@ -1410,7 +1410,7 @@ Public Class frmGalnolix_Torlavex_Importer
             ColLength = 0
             ColIndex = 0
             RowText = RawIncidentListBox.Items(RowIndex)
-            Do Until RowIndex >= (RowCount - 1)
+            Do Until RowIndex >= RowCount
                 RowText = RawIncidentListBox.Items(RowIndex)
                 Naritive = Naritive & Trim(RowText) & vbNewLine
                 RowIndex = RowIndex + 1

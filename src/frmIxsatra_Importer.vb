@@ -962,10 +962,10 @@ Public Class frmIxsatra_Importer
             LineLength = 0
             pos = 0
             textLine = RawIncidentListBox.Items(pointer)
-            Do Until pointer >= lineCount - 1
+            Do Until pointer >= lineCount
                 textLine = RawIncidentListBox.Items(pointer)
                 ' Stores the whole body as the close report, each line trimmed and joined with
-                ' CRLF. The same loop bound leaves out the final line.
+                ' CRLF.
                 IncidentCloseReport += Trim(textLine) & vbCrLf
                 pointer += 1
             Loop

@@ -1052,11 +1052,10 @@ Public Class frmJefferson_Importer
             location = 0
 
             ItemText = CType(RawIncidentListBox.Items(RawListIndex), String)
-            Do While RawListIndex < RawListCount - 1
+            Do While RawListIndex < RawListCount
 
                 ItemText = CType(RawIncidentListBox.Items(RawListIndex), String)
-                ' Lines are trimmed and joined with CRLF; the loop stops before the final list
-                ' entry.
+                ' Lines are trimmed and joined with CRLF, the final list entry included.
                 IncidentCloseReport = IncidentCloseReport & Trim(ItemText) & vbCrLf
 
                 RawListIndex = RawListIndex + 1

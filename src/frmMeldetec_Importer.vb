@@ -1002,7 +1002,7 @@ Public Class frmMeldetec_Importer
             TextLength = 0
             TextListboxLine = RawIncidentListBox.Items.Item(LineCount)
 
-            Do Until LineCount >= ItemCount - 1
+            Do Until LineCount >= ItemCount
                 TextListboxLine = RawIncidentListBox.Items.Item(LineCount)
                 IncidentCloseReport = IncidentCloseReport + Trim(TextListboxLine) + vbCrLf
                 LineCount += 1

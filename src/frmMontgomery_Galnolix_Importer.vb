@@ -871,7 +871,7 @@ Public Class frmMontgomery_Galnolix_Importer
             myLen = 0.0
             myCounter = 0.0
             myString = RawIncidentListBox.Items.Item(Looper)
-            Do Until Looper >= listboxcount - 1
+            Do Until Looper >= listboxcount
 
                 myString = RawIncidentListBox.Items.Item(Looper)
 
@@ -1440,7 +1440,7 @@ Public Class frmMontgomery_Galnolix_Importer
             myLen = 0.0
             myCounter = 0.0
             myString = RawIncidentListBox.Items.Item(Looper)
-            Do Until Looper >= listboxcount - 1
+            Do Until Looper >= listboxcount
                 myString = RawIncidentListBox.Items.Item(Looper)
                 Naritive = Naritive + Trim(myString) + vbCrLf
                 Looper = Looper + 1

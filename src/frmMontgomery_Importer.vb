@@ -731,7 +731,7 @@ Public Class frmMontgomery_Importer
             length = 0
             index = 0
             detailLine = RawIncidentListBox.Items(rowCount)
-            Do Until rowCount >= listBoxLength - 1
+            Do Until rowCount >= listBoxLength
                 detailLine = RawIncidentListBox.Items(rowCount)
                 Naritive &= Trim(detailLine) + vbCrLf
                 rowCount += 1

@@ -1102,9 +1102,8 @@ Public Class frmOnondaga_Importer
             LineLength = 0
             x = 0
             Line = RawIncidentListBox.Items(lineNum)
-            ' All lines except the last are joined with CRLF, each one trimmed, to form the stored
-            ' close report.
-            Do Until lineNum >= (NumberOfLines - 1)
+            ' All lines are joined with CRLF, each one trimmed, to form the stored close report.
+            Do Until lineNum >= NumberOfLines
                 Line = RawIncidentListBox.Items(lineNum)
                 IncidentCloseReport = IncidentCloseReport & Trim(Line) & vbCrLf
                 lineNum += 1

@@ -724,7 +724,7 @@ Public Class frmOnondaga_Oswego_Importer
             IndexInt = 0
 
             LineString = RawIncidentListBox.Items(LineNumber)
-            Do Until LineNumber >= NumberOfLines - 1
+            Do Until LineNumber >= NumberOfLines
                 LineString = RawIncidentListBox.Items(LineNumber)
                 Naritive = Naritive & Trim(LineString) & ControlChars.CrLf
                 LineNumber += 1
@@ -1184,7 +1184,7 @@ Public Class frmOnondaga_Oswego_Importer
             IndexInt = 0
 
             LineString = RawIncidentListBox.Items(LineNumber)
-            Do Until LineNumber >= NumberOfLines - 1
+            Do Until LineNumber >= NumberOfLines
                 LineString = RawIncidentListBox.Items(LineNumber)
                 Naritive = Naritive & Trim(LineString) & ControlChars.CrLf
                 LineNumber += 1

@@ -709,7 +709,7 @@ Public Class frmOntario_Importer
             LineLength = 0
             CurrentIndex = 0
             CurrentLine = CStr(RawIncidentListBox.Items.Item(ListItemIndex))
-            Do Until ListItemIndex >= TotalLineCount - 1
+            Do Until ListItemIndex >= TotalLineCount
                 CurrentLine = CStr(RawIncidentListBox.Items.Item(ListItemIndex))
                 Naritive = Naritive & Trim(CurrentLine) & vbCrLf
                 ListItemIndex += 1

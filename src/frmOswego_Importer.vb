@@ -926,9 +926,8 @@ Public Class frmOswego_Importer
             APos = 0
             LineLength = 0
             Line = RawIncidentListBox.Items(i)
-            ' Every line except the last is trimmed and joined with CRLF. The result is stored as
-            ' the close report.
-            Do Until i >= ListLenght - 1
+            ' Every line is trimmed and joined with CRLF. The result is stored as the close report.
+            Do Until i >= ListLenght
                 Line = RawIncidentListBox.Items(i)
                 IncidentCloseReport += Trim(Line) & vbCrLf
                 i += 1

@@ -1225,9 +1225,8 @@ Public Class frmPelrinor_Importer
 
             myString = RawIncidentListBox.Items.Item(Record)
 
-            ' Builds the stored close report from every line except the last, each trimmed and
-            ' ended with CRLF.
-            Do While Record < (RecordCount - 1)
+            ' Builds the stored close report from every line, each trimmed and ended with CRLF.
+            Do While Record < RecordCount
                 myString = RawIncidentListBox.Items.Item(Record)
                 IncidentCloseReport = IncidentCloseReport &
                         Trim(myString) & vbCrLf

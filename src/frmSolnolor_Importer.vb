@@ -890,7 +890,7 @@ Public Class frmSolnolor_Importer
             iLen = 0
             iList = 0
             rawText = RawIncidentListBox.Items(n)
-            Do Until n >= iLst - 1
+            Do Until n >= iLst
                 rawText = RawIncidentListBox.Items(n)
                 Me.IncidentCloseReport = Me.IncidentCloseReport & Trim(rawText) & Chr(13) + Chr(10)
                 n = n + 1

@@ -953,7 +953,7 @@ Public Class frmStLawrence_Importer
 
             tempString = RawIncidentListBox.Items(listCount)
 
-            Do Until listCount >= Max - 1
+            Do Until listCount >= Max
 
                 tempString = RawIncidentListBox.Items(listCount)
                 IncidentCloseReport = IncidentCloseReport + Trim(tempString) & vbCrLf

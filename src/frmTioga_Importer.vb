@@ -957,7 +957,7 @@ Public Class frmTioga_Importer
             len = 0
             strLine = RawIncidentListBox.Items.Item(m)
 
-            While m < n - 1
+            While m < n
                 strLine = RawIncidentListBox.Items.Item(m)
                 ' The trimmed raw lines are joined with line breaks into the report text stored
                 ' with the incident.

@@ -1017,7 +1017,7 @@ Public Class frmTorlavex_Importer
 
             TextLine = RawIncidentListBox.Items.Item(X)
 
-            Do Until X >= ItemCount - 1
+            Do Until X >= ItemCount
                 TextLine = RawIncidentListBox.Items.Item(X)
                 IncidentCloseReport = IncidentCloseReport & Trim(TextLine) & vbCrLf
                 X = X + 1

@@ -966,7 +966,7 @@ Public Class frmWelvivia_Importer
             mypoint = 0
             myNote = RawIncidentListBox.Items(rowcount)
 
-            Do While rowcount < ListBoxCount - 1
+            Do While rowcount < ListBoxCount
                 myNote = RawIncidentListBox.Items(rowcount)
                 Me.IncidentCloseReport &= Trim(myNote) & vbCrLf
                 rowcount += 1

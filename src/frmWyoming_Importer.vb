@@ -1018,7 +1018,7 @@ Public Class frmWyoming_Importer
             TextLine = RawIncidentListBox.Items(x)
             ' IncidentCloseReport is built from the raw lines, each trimmed and followed by a line
             ' break, and stored whole with the incident.
-            Do Until x >= LineItems - 1
+            Do Until x >= LineItems
                 TextLine = RawIncidentListBox.Items(x)
                 IncidentCloseReport += Trim(TextLine) & vbNewLine
                 x += 1
