@@ -1068,7 +1068,7 @@ Public Class frmBryx_Importer
             varlength = strline.Length
             ' The matched key is lowercase "city:", case-sensitive. Up to 50 characters are kept
             ' and upper-cased; LookupZipCode later compares the result case-insensitively.
-            If varlength > 10 Then
+            If varlength > 10 AndAlso strline.Contains("city:") Then
                 intlooper = strline.IndexOf(":")
 
                 'Strip Out Municipality---------------------------------------------------------------------

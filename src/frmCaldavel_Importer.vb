@@ -779,7 +779,7 @@ Public Class frmCaldavel_Importer
             'MunicipalitySplit
             Dim Address As String = String.Empty
             StringLenth = s.Length
-            If StringLenth > 10 Then
+            If StringLenth > 10 AndAlso s.Contains("ADDR:") Then
                 If s.Contains(",") Then
                     ' Only the text before the first comma (address) and between the first and
                     ' second comma (municipality) is kept.

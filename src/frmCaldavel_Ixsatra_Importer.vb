@@ -714,7 +714,7 @@ Public Class frmCaldavel_Ixsatra_Importer
 
             Length = Temp.Length
 
-            If Length > 10 Then
+            If Length > 10 AndAlso Temp.Contains("Municipality:") Then
                 Position = Temp.IndexOf(":")
                 Municipality = Trim(Mid(Temp, Position + 2, 20)).Trim
             End If
@@ -1027,7 +1027,7 @@ Public Class frmCaldavel_Ixsatra_Importer
 
             Length = Temp.Length
 
-            If Length > 10 Then
+            If Length > 10 AndAlso Temp.Contains("Address:") Then
                 Position = Temp.IndexOf(":")
                 Temp = Trim(Mid(Temp, Position + 2, 50)).Trim
                 ' Anything after a semicolon in the address is dropped before parsing.

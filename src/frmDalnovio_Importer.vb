@@ -458,7 +458,7 @@ Public Class frmDalnovio_Importer
             Loop
 
             s = x.Length
-            If s > 10 Then
+            If s > 10 AndAlso x.Contains("Address:") Then
                 n = x.IndexOf("Address:")
                 ' "Address:" is eight characters, so 1-based start n + 9 is the first character
                 ' after the label. At most 50 characters are kept, and the apt, zone and street
@@ -659,8 +659,8 @@ Public Class frmDalnovio_Importer
                 RowIndex += 1
             Loop
 
-            ' Only this search checks the label after the loop, so a message without "City:"
-            ' leaves Municipality empty and the zip lookup is skipped.
+            ' The label is checked after the loop, so a message without "City:" leaves
+            ' Municipality empty and the zip lookup is skipped.
             If x.Contains("City:") Then
                 s = x.Length
                 If s > 10 Then

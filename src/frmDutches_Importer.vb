@@ -790,7 +790,7 @@ Public Class frmDutches_Importer
             ' The address is the line after "Call Location:". The text before the first comma is
             ' the address and the second part is the municipality with "V/" removed. Any further
             ' comma parts are ignored.
-            LineContents = RawIncidentListBox.Items(ListBoxIndex)
+            If LineContents.Contains("Call Location:") Then LineContents = RawIncidentListBox.Items(ListBoxIndex) Else LineContents = ""
             iLen = LineContents.Length
             If iLen > 10 Then
                 If LineContents.Contains(",") Then

@@ -439,7 +439,7 @@ Public Class frmErie_Importer
             SubPos = Lin.Length
             ' Each trimming step only runs while more than 10 characters remain, so short
             ' addresses skip it.
-            If SubPos > 10 Then
+            If SubPos > 10 AndAlso Lin.Contains("Location:") Then
                 Pos1 = Lin.IndexOf("Location:")
                 ' IndexOf is 0-based and Mid is 1-based; "Location:" is 9 characters, so Pos1 + 10
                 ' starts just after the colon. "Location: 12 MAIN ST" gives "12 MAIN ST".

@@ -799,7 +799,7 @@ Public Class frmGalnolix_Importer
             Loop
             ' The address, municipality and GPS sections all parse this same line: the line after
             ' "Event Location:".
-            mysubstring = RawIncidentListBox.Items(Counter)
+            If mysubstring.Contains("Event Location:") Then mysubstring = RawIncidentListBox.Items(Counter) Else mysubstring = ""
             strlength = mysubstring.Length
             If strlength > 10 Then
 
@@ -1022,7 +1022,7 @@ Public Class frmGalnolix_Importer
                 mysubstring = RawIncidentListBox.Items(Counter)
                 Counter += 1
             Loop
-            mysubstring = RawIncidentListBox.Items(Counter)
+            If mysubstring.Contains("Event Location:") Then mysubstring = RawIncidentListBox.Items(Counter) Else mysubstring = ""
             strlength = mysubstring.Length
             If strlength > 10 Then
 
@@ -1072,7 +1072,7 @@ Public Class frmGalnolix_Importer
                 mysubstring = RawIncidentListBox.Items(Counter)
                 Counter += 1
             Loop
-            mysubstring = RawIncidentListBox.Items(Counter)
+            If mysubstring.Contains("Event Location:") Then mysubstring = RawIncidentListBox.Items(Counter) Else mysubstring = ""
             strlength = mysubstring.Length
 
             If strlength > 10 AndAlso mysubstring.Contains("(") And mysubstring.Contains(")") Then

@@ -501,7 +501,7 @@ Public Class frmGalnolix_Torlavex_Importer
                 GetRowText = RawIncidentListBox.Items(RowIndex)
                 RowIndex = RowIndex + 1
             Loop
-            GetRowText = RawIncidentListBox.Items(RowIndex)
+            If GetRowText.Contains("Event Location:") Then GetRowText = RawIncidentListBox.Items(RowIndex) Else GetRowText = ""
             ColLength = GetRowText.Length
             If ColLength > 10 Then
                 'May contain a street number and name
@@ -727,7 +727,7 @@ Public Class frmGalnolix_Torlavex_Importer
                 GetRowText = RawIncidentListBox.Items(RowIndex)
                 RowIndex = RowIndex + 1
             Loop
-            GetRowText = RawIncidentListBox.Items(RowIndex)
+            If GetRowText.Contains("Event Location:") Then GetRowText = RawIncidentListBox.Items(RowIndex) Else GetRowText = ""
             ColLength = GetRowText.Length
             If ColLength > 10 Then
                 'May contain municipality 

@@ -678,7 +678,7 @@ Public Class frmIxsatra_Importer
                 pointer += 1
             Loop
             LineLength = textLine.Length
-            If LineLength > 10 Then
+            If LineLength > 10 AndAlso textLine.Contains("Address:") Then
 
                 ' pos is zero-based and Mid is one-based, so pos + 9 is the first character after
                 ' the 8-character "Address:". Up to 75 characters are kept.

@@ -736,7 +736,7 @@ Public Class frmJefferson_Importer
 
             location = ItemText.Length
             'Confirm that column header is found
-            If location > 10 Then
+            If location > 10 AndAlso ItemText.Contains("Address:") Then
                 start_position = ItemText.IndexOf("Address:")
                 ' Text after "Address:" (8 characters), up to 75 characters.
                 ItemText = Trim(Mid(ItemText, start_position + 9, 75)).Trim
@@ -930,7 +930,7 @@ Public Class frmJefferson_Importer
             location = ItemText.Length
 
             'Confirm that column header is found
-            If location > 8 Then
+            If location > 8 AndAlso ItemText.Contains("City:") Then
                 start_position = ItemText.IndexOf(":")
                 ' Takes up to 20 characters after the colon, upper-cased. "(V)" and "(T)" are
                 ' removed after the Trim, so a space before them stays.

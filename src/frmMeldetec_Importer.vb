@@ -669,7 +669,7 @@ Public Class frmMeldetec_Importer
             Loop
 
             TextLength = TextListboxLine.Length
-            If TextLength > 10 Then
+            If TextLength > 10 AndAlso TextListboxLine.Contains("Address:") Then
                 TextPosition = TextListboxLine.IndexOf("Address:")
                 TextListboxLine = (Trim(Microsoft.VisualBasic.Mid(TextListboxLine, TextPosition + 9, 75))).Trim
 

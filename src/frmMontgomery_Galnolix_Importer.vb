@@ -489,7 +489,7 @@ Public Class frmMontgomery_Galnolix_Importer
                 Looper = Looper + 1
             Loop
 
-            myString = RawIncidentListBox.Items.Item(Looper)
+            If myString.Contains("Event Location:") Then myString = RawIncidentListBox.Items.Item(Looper) Else myString = ""
             myLen = myString.Length
 
             If myLen > 10 Then
@@ -736,7 +736,7 @@ Public Class frmMontgomery_Galnolix_Importer
                 Looper = Looper + 1
             Loop
 
-            myString = RawIncidentListBox.Items.Item(Looper)
+            If myString.Contains("Event Location:") Then myString = RawIncidentListBox.Items.Item(Looper) Else myString = ""
             myLen = myString.Length
 
             If myLen > 10 Then
@@ -1012,7 +1012,7 @@ Public Class frmMontgomery_Galnolix_Importer
             Loop
             myLen = myString.Length
 
-            If myLen > 10 Then
+            If myLen > 10 AndAlso myString.Contains("Location:") Then
 
                 myCounter = myString.IndexOf(":")
 

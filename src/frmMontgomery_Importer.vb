@@ -361,7 +361,7 @@ Public Class frmMontgomery_Importer
                 rowCount += 1
             Loop
             length = detailLine.Length
-            If length > 10 Then
+            If length > 10 AndAlso detailLine.Contains("Location:") Then
                 index = detailLine.IndexOf(":")
                 detailLine = Trim(Mid(detailLine, index + 2, 75)).Trim
                 If detailLine.Contains("@") Then 'This is a cross street

@@ -941,7 +941,7 @@ Public Class frmOnondaga_Importer
                 lineNum += 1
             Loop
             LineLength = Line.Length
-            If LineLength > 10 Then
+            If LineLength > 10 AndAlso Line.Contains("Municipality:") Then
                 x = Line.IndexOf(":")
                 ' Only the first five characters after the colon are kept, so every code mapped
                 ' below must fit in five characters.

@@ -415,7 +415,7 @@ Public Class frmOnondaga_Oswego_Importer
                 LineNumber += 1
             Loop
             LineLength = LineString.Length
-            If LineLength > 10 Then
+            If LineLength > 10 AndAlso LineString.Contains("Address:") Then
                 IndexInt = LineString.IndexOf("Address:")
                 LineString = Trim(Mid(LineString, IndexInt + 9, 75)).Trim
                 LineLength = LineString.Length
@@ -547,7 +547,7 @@ Public Class frmOnondaga_Oswego_Importer
                 LineNumber += 1
             Loop
             LineLength = LineString.Length
-            If LineLength > 8 Then
+            If LineLength > 8 AndAlso LineString.Contains("City:") Then
                 IndexInt = LineString.IndexOf(":")
                 Municipality = Trim(Mid(LineString, IndexInt + 2, 20)).Trim
             End If
@@ -1054,7 +1054,7 @@ Public Class frmOnondaga_Oswego_Importer
                 LineNumber += 1
             Loop
             LineLength = LineString.Length
-            If LineLength > 10 Then
+            If LineLength > 10 AndAlso LineString.Contains("Municipality:") Then
                 IndexInt = LineString.IndexOf(":")
                 Municipality = Trim(Mid(LineString, IndexInt + 2, 5)).Trim
             End If

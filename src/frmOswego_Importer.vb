@@ -632,7 +632,7 @@ Public Class frmOswego_Importer
                 i += 1
             Loop
             LineLength = Line.Length
-            If LineLength > 10 Then
+            If LineLength > 10 AndAlso Line.Contains("Address:") Then
                 APos = Line.IndexOf("Address:")
                 ' Starts right after "Address:" (8 characters from APos) and keeps up to 75
                 ' characters.
@@ -801,7 +801,7 @@ Public Class frmOswego_Importer
                 i += 1
             Loop
             LineLength = Line.Length
-            If LineLength > 8 Then
+            If LineLength > 8 AndAlso Line.Contains("City:") Then
                 APos = Line.IndexOf(":")
                 ' Takes the text after the first colon and space, up to 20 characters.
                 Municipality = Trim(Mid(Line, APos + 2, 20)).Trim

@@ -841,7 +841,7 @@ Public Class frmPelrinor_Importer
             Loop
 
             myStringLength = myString.Length
-            If myStringLength > 10 Then
+            If myStringLength > 10 AndAlso myString.Contains("Address:") Then
 
                 myStringPosition = myString.IndexOf("Address:")
                 ' "Address:" is eight characters long, so pos + 9 in 1-based Mid is the first
@@ -1046,7 +1046,7 @@ Public Class frmPelrinor_Importer
 
             myStringLength = myString.Length
 
-            If myStringLength > 8 Then
+            If myStringLength > 8 AndAlso myString.Contains("City:") Then
                 myStringPosition = myString.IndexOf(":")
                 ' Keeps up to 20 characters after the first colon. The replacements below are not
                 ' followed by a trim, so any space before a "(V)" or "(T)" marker stays.

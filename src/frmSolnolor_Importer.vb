@@ -560,7 +560,7 @@ Public Class frmSolnolor_Importer
                 n = n + 1
             Loop
             iLen = rawText.Length
-            If iLen > 10 Then
+            If iLen > 10 AndAlso rawText.Contains("Address:") Then
                 iList = rawText.IndexOf("Address:")
                 rawText = Trim(Mid(rawText, iList + 9, 75)).Trim
                 If rawText.Contains(",") Then

@@ -649,7 +649,7 @@ Public Class frmStLawrence_Importer
 
             length = tempString.Length
 
-            If length > 10 Then
+            If length > 10 AndAlso tempString.Contains("Address:") Then
                 location = tempString.IndexOf("Address:")
                 tempString = Trim(Mid(tempString, location + 9, 75)).Trim
 

@@ -687,7 +687,7 @@ Public Class frmTioga_Importer
             End While
 
             len = strLine.Length
-            If len > 10 Then
+            If len > 10 AndAlso strLine.Contains("Address:") Then
                 index = strLine.IndexOf("Address:")
                 ' IndexOf is zero-based and Mid one-based, so index + 9 is the first character
                 ' after the 8-character "Address:".

@@ -677,7 +677,7 @@ Public Class frmTorlavex_Importer
             Loop
 
             Dim AddressLine As String = String.Empty
-            TextLine = RawIncidentListBox.Items.Item(X)
+            If TextLine.Contains("Location:") Then TextLine = RawIncidentListBox.Items.Item(X) Else TextLine = ""
             LineLength = TextLine.Length
 
             If LineLength > 10 Then

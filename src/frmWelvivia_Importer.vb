@@ -637,7 +637,7 @@ Public Class frmWelvivia_Importer
             Loop
 
             NoteLength = myNote.Length
-            If NoteLength > 10 Then
+            If NoteLength > 10 AndAlso myNote.Contains("Address:") Then
 
                 mypoint = myNote.IndexOf("Address:")
                 myNote = Trim(Mid(myNote, mypoint + 9, 75)).Trim
@@ -800,7 +800,7 @@ Public Class frmWelvivia_Importer
             Loop
 
             NoteLength = myNote.Length
-            If NoteLength > 8 Then
+            If NoteLength > 8 AndAlso myNote.Contains("City:") Then
                 mypoint = myNote.IndexOf(":")
                 Municipality = Trim(Mid(myNote, mypoint + 2, 20)).Trim.ToUpper
             End If
