@@ -981,7 +981,7 @@ Public Class frmBryx_Importer
                                 StreetName = Mid(StreetName, 1, varlength - 4).Trim.ToUpper
                             End If
 
-                        ElseIf Mid(StreetName, varlength - 4, 1).Contains(" ") Then
+                        ElseIf varlength >= 5 AndAlso Mid(StreetName, varlength - 4, 1).Contains(" ") Then
                             ' Four-digit street type
                             StreetType = Mid(StreetName, varlength - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then

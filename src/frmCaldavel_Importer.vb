@@ -949,7 +949,7 @@ Public Class frmCaldavel_Importer
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, StringLenth - 4).Trim
                         End If
-                    ElseIf Mid(StreetName, StringLenth - 4, 1).Contains(" ") Then
+                    ElseIf StringLenth >= 5 AndAlso Mid(StreetName, StringLenth - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, StringLenth - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, StringLenth - 5).Trim

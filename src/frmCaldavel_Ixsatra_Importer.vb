@@ -481,11 +481,10 @@ Public Class frmCaldavel_Ixsatra_Importer
                     Direction = "2"
                 Else
                     ' Splits at the first space, e.g. "123 MAIN ST" gives number "123" and name
-                    ' "MAIN ST". With no space, IndexOf is -1, Mid gets a negative length and
-                    ' throws, and the Catch logs it.
+                    ' "MAIN ST". With no space, IndexOf is -1 and the whole text is the name.
                     Position = Temp.IndexOf(" ")
-                    StreetNumber = Trim(Mid(Temp, 1, Position)).Trim
-                    StreetName = Trim(Mid(Temp, Position + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(Temp, 1, Math.Max(Position, 0))).Trim
+                    StreetName = Trim(Mid(Temp, Math.Max(Position, 0) + 1, 50)).Trim
                     Direction = "1"
                     CrossStreet = ""
                     If IsNumeric(StreetNumber) = False Then StreetNumber = ""
@@ -586,7 +585,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                             ElseIf IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, Length - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, Length - 4, 1).Contains(" ") = True Then
+                        ElseIf Length >= 5 AndAlso Mid(StreetName, Length - 4, 1).Contains(" ") = True Then
                             StreetType = Mid(StreetName, Length - 3, 4).Trim
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, Length - 5).Trim
@@ -1045,8 +1044,8 @@ Public Class frmCaldavel_Ixsatra_Importer
                     Direction = "2"
                 Else
                     Position = Temp.IndexOf(" ")
-                    StreetNumber = Trim(Mid(Temp, 1, Position)).Trim
-                    StreetName = Trim(Mid(Temp, Position + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(Temp, 1, Math.Max(Position, 0))).Trim
+                    StreetName = Trim(Mid(Temp, Math.Max(Position, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     Direction = "1"
                     If IsNumeric(StreetNumber) = False Then StreetNumber = ""
@@ -1135,7 +1134,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, Length - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, Length - 4, 1).Contains(" ") = True Then
+                        ElseIf Length >= 5 AndAlso Mid(StreetName, Length - 4, 1).Contains(" ") = True Then
                             StreetType = Mid(StreetName, Length - 3, 4).Trim
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, Length - 5).Trim

@@ -400,8 +400,8 @@ Public Class frmCalnoLio_Importer
                     StreetNumber = ""
                 Else
                     FindRecord = ReadString.IndexOf(" ")
-                    StreetNumber = Trim(Mid(ReadString, 1, FindRecord)).Trim
-                    StreetName = Trim(Mid(ReadString, FindRecord + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(ReadString, 1, Math.Max(FindRecord, 0))).Trim
+                    StreetName = Trim(Mid(ReadString, Math.Max(FindRecord, 0) + 1, 50)).Trim
                     Direction = "1"
                     CrossStreet = ""
                 End If
@@ -486,7 +486,7 @@ Public Class frmCalnoLio_Importer
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, Counter - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, Counter - 4, 1).Contains(" ") Then
+                        ElseIf Counter >= 5 AndAlso Mid(StreetName, Counter - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, Counter - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, Counter - 5).Trim

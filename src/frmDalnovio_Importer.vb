@@ -608,7 +608,7 @@ Public Class frmDalnovio_Importer
                     ElseIf Mid(StreetName, s - 3, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, (s - 2), 3).Trim
                         If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, (s - 4)).Trim
-                    ElseIf Mid(StreetName, s - 4, 1).Contains(" ") Then
+                    ElseIf s >= 5 AndAlso Mid(StreetName, s - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, (s - 3), 4).Trim
                         If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, (s - 5)).Trim
                     End If

@@ -962,7 +962,7 @@ Public Class frmDutches_Importer
                         'so a test must be done before I remove it from street name
                         StreetType = Mid$(StreetName, iLen - 2, 3).Trim
                         If Not IsNumeric(StreetType) Then StreetName = Mid$(StreetName, 1, iLen - 4).Trim
-                    ElseIf Mid$(StreetName, iLen - 4, 1).Contains(" ") Then
+                    ElseIf iLen >= 5 AndAlso Mid$(StreetName, iLen - 4, 1).Contains(" ") Then
                         'street types are different lengths so stuffing into (5%) I could be getting the first part of the st name
                         'so a test must be done before I remove it from street name
                         StreetType = Mid$(StreetName, iLen - 3, 4).Trim

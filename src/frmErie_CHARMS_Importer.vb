@@ -984,7 +984,7 @@ Public Class frmErie_CHARMS_Importer
                         If IsNumeric(StreetType) = False Then
                             StreetName = Mid(StreetName, 1, tmpLength - 4).Trim
                         End If
-                    ElseIf Mid(StreetName, tmpLength - 4, 1).Contains(" ") Then
+                    ElseIf tmpLength >= 5 AndAlso Mid(StreetName, tmpLength - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, tmpLength - 3, 4).Trim
                         If IsNumeric(StreetType) = False Then
                             StreetName = Mid(StreetName, 1, tmpLength - 5).Trim

@@ -497,11 +497,10 @@ Public Class frmErie_Importer
                     StreetNumber = ""
                     Direction = "2"
                 Else
-                    ' With no space, IndexOf returns -1 and Mid throws on the negative length; the
-                    ' Catch below logs it and the address fields stay as already set.
+                    ' With no space, IndexOf returns -1 and the whole text is the street name.
                     Pos1 = Lin.IndexOf(" ")
-                    StreetNumber = Trim(Mid(Lin, 1, Pos1)).Trim
-                    StreetName = Trim(Mid(Lin, Pos1 + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(Lin, 1, Math.Max(Pos1, 0))).Trim
+                    StreetName = Trim(Mid(Lin, Math.Max(Pos1, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     Direction = "1"
                     ' The first word is kept as the house number only if it is numeric.
@@ -596,7 +595,7 @@ Public Class frmErie_Importer
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, SubPos - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, SubPos - 4, 1).Contains(" ") Then
+                        ElseIf SubPos >= 5 AndAlso Mid(StreetName, SubPos - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, SubPos - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, SubPos - 5).Trim

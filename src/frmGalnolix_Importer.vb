@@ -989,7 +989,7 @@ Public Class frmGalnolix_Importer
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, strlength - 4).Trim
                         End If
-                    ElseIf Mid(StreetName, strlength - 4, 1).Contains(" ") Then
+                    ElseIf strlength >= 5 AndAlso Mid(StreetName, strlength - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, strlength - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, strlength - 5).Trim

@@ -555,8 +555,8 @@ Public Class frmGalnolix_Torlavex_Importer
                         GetRowText = Trim(Mid(GetRowText, ColIndex + 2, 50)).Trim
                     End If
                     ColIndex = GetRowText.IndexOf(" ")
-                    StreetNumber = Trim(Mid(GetRowText, 1, ColIndex)).Trim
-                    StreetName = Trim(Mid(GetRowText, ColIndex + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(GetRowText, 1, Math.Max(ColIndex, 0))).Trim
+                    StreetName = Trim(Mid(GetRowText, Math.Max(ColIndex, 0) + 1, 50)).Trim
                     If StreetName.Contains("-") Then
                         ColIndex = StreetName.IndexOf("-")
                         StreetName = Trim(Mid(StreetName, 1, ColIndex)).Trim
@@ -655,7 +655,7 @@ Public Class frmGalnolix_Torlavex_Importer
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, ColLength - 4).Trim
                         End If
-                    ElseIf Mid(StreetName, ColLength - 4, 1).Contains(" ") Then
+                    ElseIf ColLength >= 5 AndAlso Mid(StreetName, ColLength - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, ColLength - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, ColLength - 5).Trim
@@ -1387,7 +1387,7 @@ Public Class frmGalnolix_Torlavex_Importer
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, ColLength - 4).Trim
                         End If
-                    ElseIf Mid(StreetName, ColLength - 4, 1).Contains(" ") Then
+                    ElseIf ColLength >= 5 AndAlso Mid(StreetName, ColLength - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, ColLength - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, ColLength - 5).Trim

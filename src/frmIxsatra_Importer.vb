@@ -727,11 +727,10 @@ Public Class frmIxsatra_Importer
                         incident_location = "INTERSECTION"
                     Else
                         ' Splits at the first space: "123 N MAIN ST" gives "123" and "N MAIN ST".
-                        ' With no space, pos is -1 and Mid raises an error. The catch logs it and
-                        ' keeps the fields set so far.
+                        ' With no space, pos is -1 and the whole text is the street name.
                         pos = textLine.IndexOf(" ")
-                        StreetNumber = Trim(Mid(textLine, 1, pos)).Trim
-                        StreetName = Trim(Mid(textLine, pos + 1, 50)).Trim.ToUpper
+                        StreetNumber = Trim(Mid(textLine, 1, Math.Max(pos, 0))).Trim
+                        StreetName = Trim(Mid(textLine, Math.Max(pos, 0) + 1, 50)).Trim.ToUpper
                         CrossStreet = ""
                         incident_location = "ADDRESS"
                         If IsNumeric(StreetNumber) = False Then StreetNumber = ""
@@ -843,7 +842,7 @@ Public Class frmIxsatra_Importer
                                 If IsNumeric(StreetType) = False Then
                                     StreetName = Mid(StreetName, 1, length - 4).Trim.ToUpper
                                 End If
-                            ElseIf Mid(StreetName, length - 4, 1).Contains(" ") Then
+                            ElseIf length >= 5 AndAlso Mid(StreetName, length - 4, 1).Contains(" ") Then
                                 StreetType = Mid(StreetName, length - 3, 4).Trim
                                 If IsNumeric(StreetType) = False Then
                                     StreetName = Mid(StreetName, 1, length - 5).Trim.ToUpper

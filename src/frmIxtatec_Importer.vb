@@ -374,7 +374,7 @@ Public Class frmIxtatec_Importer
                                             If IsNumeric(StreetType) = False Then
                                                 StreetName = Mid(StreetName, 1, StrLen - 4).Trim
                                             End If
-                                        ElseIf Mid(StreetName, StrLen - 4, 1).Contains(" ") = True Then
+                                        ElseIf StrLen >= 5 AndAlso Mid(StreetName, StrLen - 4, 1).Contains(" ") = True Then
                                             StreetType = Mid(StreetName, StrLen - 3, 4).Trim
                                             If IsNumeric(StreetType) = False Then
                                                 StreetName = Mid(StreetName, 1, StrLen - 5).Trim

@@ -792,11 +792,10 @@ Public Class frmJefferson_Importer
                 Else
                     ' Otherwise the first word is the house number: "123 MAIN ST" gives "123" and
                     ' "MAIN ST". A non-numeric first word is cleared from StreetNumber and is not
-                    ' put back into StreetName. Text without a space makes Mid throw, which lands
-                    ' in the Catch below.
+                    ' put back into StreetName. Text without a space is all street name.
                     start_position = ItemText.IndexOf(" ")
-                    StreetNumber = Trim(Mid(ItemText, 1, start_position)).Trim
-                    StreetName = Trim(Mid(ItemText, start_position + 1, 50)).Trim.ToUpper
+                    StreetNumber = Trim(Mid(ItemText, 1, Math.Max(start_position, 0))).Trim
+                    StreetName = Trim(Mid(ItemText, Math.Max(start_position, 0) + 1, 50)).Trim.ToUpper
                     CrossStreet = ""
                     incident_location = "ADDRESS"
                     If Not IsNumeric(StreetNumber) Then StreetNumber = ""
@@ -890,7 +889,7 @@ Public Class frmJefferson_Importer
                         ElseIf Mid(StreetName, location - 3, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, location - 2, 3).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, location - 4).Trim.ToUpper
-                        ElseIf Mid(StreetName, location - 4, 1).Contains(" ") Then
+                        ElseIf location >= 5 AndAlso Mid(StreetName, location - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, location - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, location - 5).Trim.ToUpper
                         End If

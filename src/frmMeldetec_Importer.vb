@@ -802,7 +802,7 @@ Public Class frmMeldetec_Importer
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, TextLength - 4).Trim
                             End If
-                        ElseIf Microsoft.VisualBasic.Mid(StreetName, TextLength - 4, 1).Contains(" ") Then
+                        ElseIf TextLength >= 5 AndAlso Microsoft.VisualBasic.Mid(StreetName, TextLength - 4, 1).Contains(" ") Then
                             StreetType = Microsoft.VisualBasic.Mid(StreetName, TextLength - 3, 4).Trim
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, TextLength - 5).Trim

@@ -555,8 +555,8 @@ Public Class frmMontgomery_Galnolix_Importer
 
                     myCounter = myString.IndexOf(" ")
 
-                    StreetNumber = Trim(Mid(myString, 1, myCounter)).Trim
-                    StreetName = Trim(Mid(myString, myCounter + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(myString, 1, Math.Max(myCounter, 0))).Trim
+                    StreetName = Trim(Mid(myString, Math.Max(myCounter, 0) + 1, 50)).Trim
                     If StreetName.Contains("-") Then
                         myCounter = StreetName.IndexOf("-")
                         StreetName = Trim(Mid(StreetName, 1, myCounter)).Trim
@@ -664,7 +664,7 @@ Public Class frmMontgomery_Galnolix_Importer
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, myLen - 4).Trim
                         End If
-                    ElseIf Mid(StreetName, myLen - 4, 1).Contains(" ") Then
+                    ElseIf myLen >= 5 AndAlso Mid(StreetName, myLen - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, myLen - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then
                             StreetName = Mid(StreetName, 1, myLen - 5).Trim
@@ -1029,8 +1029,8 @@ Public Class frmMontgomery_Galnolix_Importer
                 Else
 
                     myCounter = myString.IndexOf(" ")
-                    StreetNumber = Trim(Mid(myString, 1, myCounter)).Trim
-                    StreetName = Trim(Mid(myString, myCounter + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(myString, 1, Math.Max(myCounter, 0))).Trim
+                    StreetName = Trim(Mid(myString, Math.Max(myCounter, 0) + 1, 50)).Trim
                     Direction = "1"
                     CrossStreet = ""
 
@@ -1141,7 +1141,7 @@ Public Class frmMontgomery_Galnolix_Importer
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, myLen - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, myLen - 4, 1).Contains(" ") Then
+                        ElseIf myLen >= 5 AndAlso Mid(StreetName, myLen - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, myLen - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, myLen - 5).Trim

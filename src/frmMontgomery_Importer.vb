@@ -372,8 +372,8 @@ Public Class frmMontgomery_Importer
                     StreetNumber = ""
                 Else ' Not a cross street
                     index = detailLine.IndexOf(" ")
-                    StreetNumber = Trim(Mid(detailLine, 1, index)).Trim
-                    StreetName = Trim(Mid(detailLine, index + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(detailLine, 1, Math.Max(index, 0))).Trim
+                    StreetName = Trim(Mid(detailLine, Math.Max(index, 0) + 1, 50)).Trim
                     Direction = "1"
                     CrossStreet = ""
                     If IsNumeric(StreetNumber) = False Then
@@ -470,7 +470,7 @@ Public Class frmMontgomery_Importer
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, length - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, length - 4, 1).Contains(" ") Then
+                        ElseIf length >= 5 AndAlso Mid(StreetName, length - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, length - 3, 4).Trim
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, length - 5).Trim

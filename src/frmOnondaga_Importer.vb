@@ -749,11 +749,11 @@ Public Class frmOnondaga_Importer
                 Else
                     ' The first word is the street number and the rest is the name. Example: "123
                     ' MAIN ST" gives x = 3, number "123" and name "MAIN ST". A line with no space
-                    ' makes x = -1, so Mid throws and the address is left partly filled. A
-                    ' non-numeric first word is blanked but still dropped from the name.
+                    ' makes x = -1, and the whole line is the name. A non-numeric first word is
+                    ' blanked but still dropped from the name.
                     x = Line.IndexOf(" ")
-                    StreetNumber = Trim(Mid(Line, 1, x)).Trim
-                    StreetName = Trim(Mid(Line, x + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(Line, 1, Math.Max(x, 0))).Trim
+                    StreetName = Trim(Mid(Line, Math.Max(x, 0) + 1, 50)).Trim
                     incident_location = "ADDRESS"
                     CrossStreet = ""
                     If IsNumeric(StreetNumber) = False Then StreetNumber = ""
@@ -849,7 +849,7 @@ Public Class frmOnondaga_Importer
                         If Mid(StreetName, LineLength - 2, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, LineLength - 1, 2).Trim
                             If IsNumeric(StreetType) = False Then StreetName = Mid(StreetName, 1, LineLength - 3).Trim
-                        ElseIf Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
+                        ElseIf LineLength >= 5 AndAlso Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, LineLength - 3, 4).Trim
                             If IsNumeric(StreetType) = False Then StreetName = Mid(StreetName, 1, LineLength - 5).Trim
                         End If

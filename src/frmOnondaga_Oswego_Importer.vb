@@ -436,8 +436,8 @@ Public Class frmOnondaga_Oswego_Importer
                     Direction = "2"
                 Else
                     IndexInt = LineString.IndexOf(" ")
-                    StreetNumber = Trim(Mid(LineString, 1, IndexInt)).Trim
-                    StreetName = Trim(Mid(LineString, IndexInt + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(LineString, 1, Math.Max(IndexInt, 0))).Trim
+                    StreetName = Trim(Mid(LineString, Math.Max(IndexInt, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     Direction = "1"
                     If Not IsNumeric(StreetNumber) Then StreetNumber = ""
@@ -520,7 +520,7 @@ Public Class frmOnondaga_Oswego_Importer
                         ElseIf Mid(StreetName, LineLength - 3, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, LineLength - 2, 3).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, LineLength - 4).Trim
-                        ElseIf Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
+                        ElseIf LineLength >= 5 AndAlso Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, LineLength - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, LineLength - 5).Trim
                         End If
@@ -874,8 +874,8 @@ Public Class frmOnondaga_Oswego_Importer
                     Direction = "2"
                 Else
                     IndexInt = LineString.IndexOf(" ")
-                    StreetNumber = Trim(Mid(LineString, 1, IndexInt)).Trim
-                    StreetName = Trim(Mid(LineString, IndexInt + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(LineString, 1, Math.Max(IndexInt, 0))).Trim
+                    StreetName = Trim(Mid(LineString, Math.Max(IndexInt, 0) + 1, 50)).Trim
                     Direction = "1"
                     CrossStreet = ""
                     If Not IsNumeric(StreetNumber) Then StreetNumber = ""
@@ -958,7 +958,7 @@ Public Class frmOnondaga_Oswego_Importer
                             ElseIf Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, LineLength - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
+                        ElseIf LineLength >= 5 AndAlso Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, LineLength - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, LineLength - 5).Trim
                         End If

@@ -530,8 +530,8 @@ Public Class frmOntario_Importer
                     End If
                     CurrentIndex = 0
                     CurrentIndex = CurrentLine.IndexOf(" ")
-                    StreetNumber = Trim(Mid(CurrentLine, 1, CurrentIndex)).Trim
-                    StreetName = Trim(Mid(CurrentLine, CurrentIndex + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(CurrentLine, 1, Math.Max(CurrentIndex, 0))).Trim
+                    StreetName = Trim(Mid(CurrentLine, Math.Max(CurrentIndex, 0) + 1, 50)).Trim
                     If Not IsNumeric(StreetNumber) Then StreetNumber = ""
                 End If
                 If Mid(StreetName, 1, 2).Contains("N ") Then
@@ -614,7 +614,7 @@ Public Class frmOntario_Importer
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, LineLength - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
+                        ElseIf LineLength >= 5 AndAlso Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, LineLength - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then
                                 StreetName = Mid(StreetName, 1, LineLength - 5).Trim

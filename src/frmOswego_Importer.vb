@@ -667,11 +667,11 @@ Public Class frmOswego_Importer
                     StreetNumber = ""
                     incident_location = "INTERSECTION"
                 Else
-                    ' The first word is taken as the number. A line with no space makes Mid throw,
-                    ' and the catch leaves the remaining address fields empty.
+                    ' The first word is taken as the number. A line with no space is all street
+                    ' name.
                     APos = Line.IndexOf(" ")
-                    StreetNumber = Trim(Mid(Line, 1, APos)).Trim
-                    StreetName = Trim(Mid(Line, APos + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(Line, 1, Math.Max(APos, 0))).Trim
+                    StreetName = Trim(Mid(Line, Math.Max(APos, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     incident_location = "ADDRESS"
                     ' A non-numeric first word is not kept as the street number.
@@ -773,7 +773,7 @@ Public Class frmOswego_Importer
                         ElseIf Mid(StreetName, EndOfString - 3, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, EndOfString - 2, 3).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, EndOfString - 4).Trim
-                        ElseIf Mid(StreetName, EndOfString - 4, 1).Contains(" ") Then
+                        ElseIf EndOfString >= 5 AndAlso Mid(StreetName, EndOfString - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, EndOfString - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, EndOfString - 5).Trim
                         End If

@@ -902,11 +902,11 @@ Public Class frmPelrinor_Importer
                 Else
 
                     ' The first word is taken as the street number, so "123 MAIN ST" gives "123"
-                    ' and "MAIN ST". With no space, IndexOf returns -1, and Mid with a negative
-                    ' length throws, which skips the rest of the address through the Catch below.
+                    ' and "MAIN ST". With no space, IndexOf returns -1, and the whole text is the
+                    ' street name.
                     myStringPosition = myString.IndexOf(" ")
-                    StreetNumber = Trim(Mid(myString, 1, myStringPosition)).Trim    '---bind to Street Number---
-                    StreetName = Trim(Mid(myString, myStringPosition + 1, 50)).Trim.ToUpper  '---bind to StreetName---
+                    StreetNumber = Trim(Mid(myString, 1, Math.Max(myStringPosition, 0))).Trim    '---bind to Street Number---
+                    StreetName = Trim(Mid(myString, Math.Max(myStringPosition, 0) + 1, 50)).Trim.ToUpper  '---bind to StreetName---
                     CrossStreet = ""
                     incident_location = "ADDRESS"
 
@@ -1011,7 +1011,7 @@ Public Class frmPelrinor_Importer
                         ElseIf Mid(StreetName, myStringLength - 3, 1).Contains(" ") Then 'HWY 17
                             StreetType = Mid(StreetName, myStringLength - 2, 3).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, myStringLength - 4).Trim.ToUpper
-                        ElseIf Mid(StreetName, myStringLength - 4, 1).Contains(" ") Then 'HWY 171
+                        ElseIf myStringLength >= 5 AndAlso Mid(StreetName, myStringLength - 4, 1).Contains(" ") Then 'HWY 171
                             StreetType = Mid(StreetName, myStringLength - 3, 4).Trim
                             If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, myStringLength - 5).Trim.ToUpper
                         End If

@@ -694,7 +694,7 @@ Public Class frmSolnolor_Importer
                             If Not (IsNumeric(StreetType)) Then
                                 StreetName = Mid(StreetName, 1, iLen - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, iLen - 4, 1).Contains(" ") Then 'expect 3 letter street type
+                        ElseIf iLen >= 5 AndAlso Mid(StreetName, iLen - 4, 1).Contains(" ") Then 'expect 3 letter street type
                             StreetType = Mid(StreetName, iLen - 3, 4).Trim
                             If Not (IsNumeric(StreetType)) Then
                                 StreetName = Mid(StreetName, 1, iLen - 5).Trim

@@ -706,8 +706,8 @@ Public Class frmStLawrence_Importer
 
                 Else
                     location = tempString.IndexOf(" ")
-                    StreetNumber = Trim(Mid(tempString, 1, location)).Trim   'Pull the street number out
-                    StreetName = Trim(Mid(tempString, location + 1, 50)).Trim.ToUpper 'Pull the street out
+                    StreetNumber = Trim(Mid(tempString, 1, Math.Max(location, 0))).Trim   'Pull the street number out
+                    StreetName = Trim(Mid(tempString, Math.Max(location, 0) + 1, 50)).Trim.ToUpper 'Pull the street out
 
                     CrossStreet = ""
                     incident_location = "ADDRESS"
@@ -823,7 +823,7 @@ Public Class frmStLawrence_Importer
                                 StreetName = Mid(StreetName, 1, length - 4).Trim.ToUpper  'Pull the street out
                             End If
 
-                        ElseIf Mid(StreetName, length - 4, 1).Contains(" ") Then    'AVE
+                        ElseIf length >= 5 AndAlso Mid(StreetName, length - 4, 1).Contains(" ") Then    'AVE
                             StreetType = Mid(StreetName, length - 3, 4).Trim
 
                             If Not IsNumeric(StreetType) Then

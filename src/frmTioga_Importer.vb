@@ -738,12 +738,11 @@ Public Class frmTioga_Importer
 
                     Else
                         ' The line is split at the first space: the part before is the house
-                        ' number, the rest the street. With no space, IndexOf returns -1, Mid gets
-                        ' a negative length and throws, and the address Catch logs it with fields
-                        ' partly set.
+                        ' number, the rest the street. With no space, IndexOf returns -1 and the
+                        ' whole line is the street.
                         index = strLine.IndexOf(" ")
-                        StreetNumber = Microsoft.VisualBasic.Trim(Mid(strLine, 1, index)).Trim
-                        StreetName = Microsoft.VisualBasic.Trim(Mid(strLine, index + 1, 50)).Trim.ToUpper
+                        StreetNumber = Microsoft.VisualBasic.Trim(Mid(strLine, 1, Math.Max(index, 0))).Trim
+                        StreetName = Microsoft.VisualBasic.Trim(Mid(strLine, Math.Max(index, 0) + 1, 50)).Trim.ToUpper
                         CrossStreet = ""
                         incident_location = "ADDRESS"
                         If Not IsNumeric(StreetNumber) Then StreetNumber = ""
@@ -843,7 +842,7 @@ Public Class frmTioga_Importer
                             ElseIf Mid(StreetName, len - 3, 1).Contains(" ") Then
                                 StreetType = Mid(StreetName, len - 2, 3).Trim
                                 If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, len - 4).Trim.ToUpper
-                            ElseIf Mid(StreetName, len - 4, 1).Contains(" ") Then
+                            ElseIf len >= 5 AndAlso Mid(StreetName, len - 4, 1).Contains(" ") Then
                                 StreetType = Mid(StreetName, len - 3, 4).Trim
                                 If Not IsNumeric(StreetType) Then StreetName = Mid(StreetName, 1, len - 5).Trim.ToUpper
                             End If

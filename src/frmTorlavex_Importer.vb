@@ -845,7 +845,7 @@ Public Class frmTorlavex_Importer
                             StreetName = Mid(StreetName, 1, LineLength - 4).Trim
                         End If
                         'Try for 4 char streettype
-                    ElseIf Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
+                    ElseIf LineLength >= 5 AndAlso Mid(StreetName, LineLength - 4, 1).Contains(" ") Then
                         StreetType = Mid(StreetName, LineLength - 3, 4).Trim
                         If IsNumeric(StreetType) = False Then
                             StreetName = Mid(StreetName, 1, LineLength - 5).Trim

@@ -670,8 +670,8 @@ Public Class frmWelvivia_Importer
                     incident_location = "INTERSECTION"
                 Else
                     mypoint = myNote.IndexOf(" ")
-                    StreetNumber = Trim(Mid(myNote, 1, mypoint)).Trim
-                    StreetName = Trim(Mid(myNote, mypoint + 1, 50)).Trim
+                    StreetNumber = Trim(Mid(myNote, 1, Math.Max(mypoint, 0))).Trim
+                    StreetName = Trim(Mid(myNote, Math.Max(mypoint, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     incident_location = "ADDRESS"
                     If IsNumeric(StreetNumber) = False Then
@@ -768,7 +768,7 @@ Public Class frmWelvivia_Importer
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, NoteLength - 4).Trim
                             End If
-                        ElseIf Mid(StreetName, NoteLength - 4, 1).Contains(" ") Then
+                        ElseIf NoteLength >= 5 AndAlso Mid(StreetName, NoteLength - 4, 1).Contains(" ") Then
                             StreetType = Mid(StreetName, NoteLength - 3, 4).Trim
                             If IsNumeric(StreetType) = False Then
                                 StreetName = Mid(StreetName, 1, NoteLength - 5).Trim

@@ -876,12 +876,11 @@ Public Class frmWyoming_Importer
                 incident_location = "ADDRESS"
                 CrossStreet = ""
                 ' Otherwise the first word is the house number, so "123 MAIN ST" gives "123" and
-                ' "MAIN ST". A line with no space makes IndexOf return -1, Mid then throws, and
-                ' address parsing ends for this incident. A first word that is not numeric leaves
-                ' StreetNumber empty.
+                ' "MAIN ST". A line with no space makes IndexOf return -1, and the whole line is
+                ' the street name. A first word that is not numeric leaves StreetNumber empty.
                 Istart = TextLine.IndexOf(" ")
-                StreetNumber = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, Istart)).Trim
-                StreetName = Trim(Microsoft.VisualBasic.Mid(TextLine, Istart + 1, 50)).Trim
+                StreetNumber = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, Math.Max(Istart, 0))).Trim
+                StreetName = Trim(Microsoft.VisualBasic.Mid(TextLine, Math.Max(Istart, 0) + 1, 50)).Trim
                 If Not IsNumeric(StreetNumber) Then StreetNumber = ""
             End If
             ' These are leading direction prefixes. The first two characters must be the letter
@@ -989,7 +988,7 @@ Public Class frmWyoming_Importer
                     ElseIf Microsoft.VisualBasic.Mid(StreetName, Iend - 3, 1).Contains(" ") Then
                         StreetType = Microsoft.VisualBasic.Mid(StreetName, Iend - 2, 3).Trim
                         If Not IsNumeric(StreetType) Then StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 4).Trim
-                    ElseIf Microsoft.VisualBasic.Mid(StreetName, Iend - 4, 1).Contains(" ") Then
+                    ElseIf Iend >= 5 AndAlso Microsoft.VisualBasic.Mid(StreetName, Iend - 4, 1).Contains(" ") Then
                         StreetType = Microsoft.VisualBasic.Mid(StreetName, Iend - 3, 4).Trim
                         If Not IsNumeric(StreetType) Then StreetName = Microsoft.VisualBasic.Mid(StreetName, 1, Iend - 5).Trim
                     End If
