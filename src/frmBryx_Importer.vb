@@ -288,6 +288,7 @@ Public Class frmBryx_Importer
 
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 'download attachments
@@ -461,6 +462,7 @@ Public Class frmBryx_Importer
 
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 'download attachments

@@ -261,6 +261,7 @@ Public Class frmCaldavel_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 'Save Message Attachments
@@ -383,6 +384,7 @@ Public Class frmCaldavel_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 'Save Message Attachments

@@ -193,6 +193,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                             FileClose(3)
                         Catch ex As Exception
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                            Continue For
                         End Try
 
                         'Save attachments
@@ -240,6 +241,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                             FileClose(3)
                         Catch ex As Exception
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                            Continue For
                         End Try
                         If FromAddress = PopEmailFilter2 And Subject.Contains(PopSubjectFilter2) Then ReadIncident(True)
 

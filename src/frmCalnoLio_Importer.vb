@@ -160,6 +160,7 @@ Public Class frmCalnoLio_Importer
                                 FileClose(3)
                             Catch ex As Exception
                                 LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                Continue For
                             End Try
                             '*******************DOWNLOAD ATTACHMENTS********************
                             Try

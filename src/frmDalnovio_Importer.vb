@@ -199,6 +199,7 @@ Public Class frmDalnovio_Importer
                                 FileClose(3)
                             Catch ex As Exception
                                 LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                Continue For
                             End Try
 
                             'Save message attachments

@@ -321,6 +321,7 @@ Public Class frmDutches_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 Try
@@ -445,6 +446,7 @@ Public Class frmDutches_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 Try

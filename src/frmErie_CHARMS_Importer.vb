@@ -229,6 +229,7 @@ Public Class frmErie_CHARMS_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
                                 Try
                                     If Not System.IO.File.Exists(AttachmentFilePath) Then
@@ -338,6 +339,7 @@ Public Class frmErie_CHARMS_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
                                 Try
                                     If Not System.IO.File.Exists(AttachmentFilePath) Then

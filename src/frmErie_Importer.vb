@@ -213,6 +213,7 @@ Public Class frmErie_Importer
 
                             Catch ex As Exception
                                 LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                Continue For
                             End Try
 
                             Try

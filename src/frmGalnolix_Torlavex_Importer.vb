@@ -232,6 +232,7 @@ Public Class frmGalnolix_Torlavex_Importer
                             FileClose(3)
                         Catch ex As Exception
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                            Continue For
                         End Try
 
                         ReadIncidentTorlavex()

@@ -255,6 +255,7 @@ Public Class frmIxsatra_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 'save attachments to txt file
@@ -364,6 +365,7 @@ Public Class frmIxsatra_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 'save attachments to txt file

@@ -296,6 +296,7 @@ Public Class frmJefferson_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & Chr(13) & ex.Message)
+                                    Continue For
                                 End Try
 
 
@@ -434,6 +435,7 @@ Public Class frmJefferson_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & Chr(13) & ex.Message)
+                                    Continue For
                                 End Try
 
 

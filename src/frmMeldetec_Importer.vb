@@ -241,6 +241,7 @@ Public Class frmMeldetec_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 ' Save attachment to disk
@@ -377,6 +378,7 @@ Public Class frmMeldetec_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 ' Save attachment to disk

@@ -222,6 +222,7 @@ Public Class frmMontgomery_Galnolix_Importer
                             FileClose(3)
                         Catch ex As Exception
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" + vbCr + ex.Message)
+                            Continue For
                         End Try
 
                         ReadIncidentMontgomery()

@@ -162,6 +162,7 @@ Public Class frmMontgomery_Importer
                                 FileClose(3)
                             Catch myerror As Exception
                                 LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" + vbCr + myerror.Message)
+                                Continue For
                             End Try
 
                             Try

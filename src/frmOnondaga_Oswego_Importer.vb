@@ -148,6 +148,7 @@ Public Class frmOnondaga_Oswego_Importer
                             FileClose(3)
                         Catch exD As Exception
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & ControlChars.Cr & exD.Message)
+                            Continue For
                         End Try ' WRITE EMAIL BODY TO FILE
                         ReadIncidentOswego()
                         Pop.DeleteMessage(i)

@@ -159,6 +159,7 @@ Public Class frmOntario_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
                                 Try
                                     If Not IO.File.Exists(AttachmentFilePath) Then File.Create(AttachmentFilePath).Dispose()
@@ -246,6 +247,7 @@ Public Class frmOntario_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
                                 Try
                                     If Not IO.File.Exists(AttachmentFilePath) Then File.Create(AttachmentFilePath).Dispose()

@@ -238,6 +238,7 @@ Public Class frmOswego_Importer
                                         FileClose(3)
                                     Catch ex As Exception
                                         LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                        Continue For
                                     End Try
                                     Try 'Save Msg Attachments 
                                         If Not System.IO.File.Exists(AttachmentFilePath) Then
@@ -349,6 +350,7 @@ Public Class frmOswego_Importer
                                         FileClose(3)
                                     Catch ex As Exception
                                         LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                        Continue For
                                     End Try
                                     Try 'Save Msg Attachments 
                                         If Not System.IO.File.Exists(AttachmentFilePath) Then

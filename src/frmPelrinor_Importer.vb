@@ -349,6 +349,7 @@ Public Class frmPelrinor_Importer
 
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 Try
@@ -497,6 +498,7 @@ Public Class frmPelrinor_Importer
 
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
                                 End Try
 
                                 Try

@@ -208,6 +208,7 @@ Public Class frmSolnolor_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     Me.LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" + Chr(13) + ex.Message)
+                                    Continue For
                                 End Try
                                 Try
                                     If Not System.IO.File.Exists(AttachmentFilePath) Then
@@ -307,6 +308,7 @@ Public Class frmSolnolor_Importer
                                     FileClose(3)
                                 Catch ex As Exception
                                     Me.LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & Chr(13) & ex.Message)
+                                    Continue For
                                 End Try
                                 Try
                                     If Not System.IO.File.Exists(AttachmentFilePath) Then

@@ -235,6 +235,7 @@ Public Class frmStLawrence_Importer
                                 Catch ex As Exception
 
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
 
                                 End Try
 
@@ -372,6 +373,7 @@ Public Class frmStLawrence_Importer
                                 Catch ex As Exception
 
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
+                                    Continue For
 
                                 End Try
 
