@@ -1586,7 +1586,7 @@ Public Class frmBryx_Importer
 
             Dim ProcessingLine As Integer = RawReportLoop
 
-            For Each ApparatusUnit In Split(ApparatusTextBox.Text, ",")
+            For Each ApparatusUnit In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 Dim TrimmedUnitString As String = ApparatusUnit
                 TrimmedUnitString = TrimmedUnitString.Trim
                 UnitID = TrimmedUnitString

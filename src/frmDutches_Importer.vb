@@ -1512,7 +1512,7 @@ Public Class frmDutches_Importer
 
             ' The list is comma-separated, for example "22,2202,P224", and each name is trimmed
             ' before it is matched.
-            Dim UnitIDSeparator As String() = Split(ApparatusTextBox.Text, ",")
+            Dim UnitIDSeparator As String() = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
             For Each UnitName As String In UnitIDSeparator
                 UnitName = UnitName.Trim

@@ -1380,7 +1380,7 @@ Public Class frmErie_CHARMS_Importer
             tmpString = RawIncidentListBox.Items.Item(tmpX)
             ' ApparatusTextBox holds a comma-separated list of unit codes, for example "SW 9-1, SW
             ' 9-2".
-            For Each UnitCode As String In Split(ApparatusTextBox.Text, ",")
+            For Each UnitCode As String In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 UnitCode = UnitCode.Trim
 
                 Me.UnitID = UnitCode

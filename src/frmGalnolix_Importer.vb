@@ -1578,7 +1578,7 @@ Public Class frmGalnolix_Importer
             hospital_cleared = Nothing
 
 
-            For Each unitname In Split(ApparatusTextBox.Text, ",")
+            For Each unitname In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 unitname = unitname.Trim
                 UnitID = unitname
                 UnitDispatch = StationDispatch 'dispatch time = 1.5 min after incident create

@@ -905,7 +905,7 @@ Public Class frmIxsatra_Importer
 
             ' Comma-separated unit list such as "CATCHF, CATSQ1". Each entry is trimmed before
             ' matching.
-            For Each str As String In Split(ApparatusTextBox.Text, ",")
+            For Each str As String In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 str = str.Trim
                 pointer = zeroPoint
                 textLine = ""
@@ -1394,7 +1394,7 @@ Public Class frmIxsatra_Importer
             Loop
             Dim zeroPoint As Integer = pointer
 
-            For Each str As String In Split(ApparatusTextBox.Text, ",")
+            For Each str As String In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 str = str.Trim
                 UnitID = str
                 ' Starts from StationDispatch and is replaced if the unit's DISP line is found.

@@ -996,7 +996,7 @@ Public Class frmJefferson_Importer
 
             'Add Apparatus from List
 
-            Dim ApparatusList() As String = Split(ApparatusTextBox.Text, ",")
+            Dim ApparatusList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
             ' Each entry is compared with the start of a line, so "10" also matches lines for
             ' "1011", and "CL" may appear anywhere in the line. An empty apparatus list splits
@@ -1466,7 +1466,7 @@ Public Class frmJefferson_Importer
             ' and an empty entry matches every line.
             Dim start_index1 As Integer = RawListIndex
 
-            Dim ApparatusList() As String = Split(ApparatusTextBox.Text, ",")
+            Dim ApparatusList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
             For Each ApparatusInList As String In ApparatusList
                 ApparatusInList = ApparatusInList.Trim

@@ -895,7 +895,7 @@ Public Class frmMeldetec_Importer
             Dim tempLineCount As Integer = LineCount
 
 
-            Dim ApparatusArray2() As String = Split(ApparatusTextBox.Text, ",")
+            Dim ApparatusArray2() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each ApparatusID2 In ApparatusArray2
                 ApparatusID2 = ApparatusID2.Trim
 
@@ -948,7 +948,7 @@ Public Class frmMeldetec_Importer
 
             Dim tempLineCount As Integer = LineCount
 
-            Dim ApparatusArray2() As String = Split(ApparatusTextBox.Text, ",")
+            Dim ApparatusArray2() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each ApparatusID2 In ApparatusArray2
 
                 ApparatusID2 = ApparatusID2.Trim
@@ -1371,7 +1371,7 @@ Public Class frmMeldetec_Importer
             Dim StartLineCount As Integer = TempLineCount
 
 
-            Dim ApparatusArray2() As String = Split(ApparatusTextBox.Text, ",")
+            Dim ApparatusArray2() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each ApparatusID2 In ApparatusArray2
                 ApparatusID2 = ApparatusID2.Trim
 

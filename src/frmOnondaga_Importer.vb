@@ -1510,7 +1510,7 @@ Public Class frmOnondaga_Importer
 
             ' ApparatusList is comma separated. Each entry is trimmed and searched for on its own,
             ' and is stored as unit_id_reported.
-            Dim ApparatusArray() As String = Split(ApparatusTextBox.Text, ",", -1, CompareMethod.Binary)
+            Dim ApparatusArray() As String = Split(ApparatusTextBox.Text, ",", -1, CompareMethod.Binary).Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each ApparatusText As String In ApparatusArray
                 ApparatusText = ApparatusText.Trim
                 UnitID = ApparatusText

@@ -865,7 +865,7 @@ Public Class frmOswego_Importer
         Try
             ' An empty apparatus list splits into one empty entry. An empty entry matches the
             ' start of every line.
-            Dim FilterApparatus() As String = Split(ApparatusTextBox.Text, ",")
+            Dim FilterApparatus() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             i = 0
             Line = ""
             APos = 0
@@ -1250,7 +1250,7 @@ Public Class frmOswego_Importer
             Loop
             ' starti is the line after the section header, and every unit starts from there.
             Dim starti As Integer = i
-            Dim FilterApparatus() As String = Split(ApparatusTextBox.Text, ",")
+            Dim FilterApparatus() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each Item In FilterApparatus
                 Item = Item.Trim
                 UnitID = Item

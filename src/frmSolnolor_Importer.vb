@@ -801,7 +801,7 @@ Public Class frmSolnolor_Importer
                 n = n + 1
             Loop
             Dim timestamp As Integer = n
-            For Each item In Split(ApparatusTextBox.Text, ",")
+            For Each item In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 item = item.Trim
                 n = timestamp
                 rawText = ""
@@ -846,7 +846,7 @@ Public Class frmSolnolor_Importer
                 n = n + 1
             Loop
             Dim timestamp As Integer = n
-            For Each item In Split(ApparatusTextBox.Text, ",")
+            For Each item In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 item = item.Trim
                 UnitID = item
                 n = timestamp
@@ -1202,7 +1202,7 @@ Public Class frmSolnolor_Importer
                 n = n + 1
             Loop
             Dim timestamp As Integer = n
-            For Each item In Split(ApparatusTextBox.Text, ",")
+            For Each item In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 item = item.Trim
 
                 UnitID = item

@@ -893,7 +893,7 @@ Public Class frmStLawrence_Importer
             Loop
 
             Dim minCount As Integer = listCount
-            Dim ApparatusArray() As String = Split(ApparatusTextBox.Text, ",")
+            Dim ApparatusArray() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each UnitID As String In ApparatusArray
                 UnitID = UnitID.Trim
                 listCount = minCount
@@ -1359,7 +1359,7 @@ Public Class frmStLawrence_Importer
             Loop
 
             Dim minCount As Integer = listCount
-            Dim ApparatusArray() As String = Split(ApparatusTextBox.Text, ",")
+            Dim ApparatusArray() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each UnitID As String In ApparatusArray
                 UnitID = UnitID.Trim
 

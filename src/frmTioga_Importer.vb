@@ -903,7 +903,7 @@ Public Class frmTioga_Importer
             ' header is known to exist here because the first block exits when it is missing.
             Dim CloseStart As Integer = m
 
-            Dim words As String() = Split(ApparatusTextBox.Text, ",")
+            Dim words As String() = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each WholeWord As String In words
                 WholeWord = WholeWord.Trim
 

@@ -882,7 +882,7 @@ Public Class frmTorlavex_Importer
             Loop
 
             Dim Index2 As Integer = X
-            Dim UnitList() As String = Split(ApparatusTextBox.Text, ",")
+            Dim UnitList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
             For Each a As String In UnitList
 
@@ -963,7 +963,7 @@ Public Class frmTorlavex_Importer
             Loop
 
             Dim Index2 As Integer = X
-            UnitList = Split(ApparatusTextBox.Text, ",")
+            UnitList = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
             For Each a As String In UnitList
 
@@ -1371,7 +1371,7 @@ Public Class frmTorlavex_Importer
             Dim Index2 As Integer = X
 
             Dim Index As Integer = X
-            Dim UnitList() As String = Split(ApparatusTextBox.Text, ",")
+            Dim UnitList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
             For Each a As String In UnitList
 

@@ -922,7 +922,7 @@ Public Class frmWelvivia_Importer
 
             ' Parse the apparatus list into individual units
             Dim UnitList() As String
-            UnitList = Split(ApparatusTextBox.Text, ",", -1, CompareMethod.Binary)
+            UnitList = Split(ApparatusTextBox.Text, ",", -1, CompareMethod.Binary).Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each UnitID As String In UnitList
                 UnitID = UnitID.Trim
                 Me.UnitID = UnitID
@@ -1311,7 +1311,7 @@ Public Class frmWelvivia_Importer
 
             ' Parse the apparatus list into individual units
             Dim UnitList() As String
-            UnitList = Split(ApparatusTextBox.Text, ",", -1, CompareMethod.Binary)
+            UnitList = Split(ApparatusTextBox.Text, ",", -1, CompareMethod.Binary).Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each UnitID As String In UnitList
                 UnitID = UnitID.Trim
                 Me.UnitID = UnitID

@@ -1392,7 +1392,7 @@ Public Class frmWyoming_Importer
 
             ' ApparatusTextBox holds the configured units as a comma list, for example "SH CHIEF,
             ' SH 2". Each name is trimmed and searched for separately.
-            Dim IncidentApparatusList() As String = Split(ApparatusTextBox.Text, ",")
+            Dim IncidentApparatusList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
             For Each UnitName As String In IncidentApparatusList
                 UnitName = UnitName.Trim
