@@ -530,6 +530,7 @@ Public Class frmGalnolix_Importer
                         End If
                     Loop
                 Next
+                If NextString <> "" Then Me.RawIncidentListBox.Items.Add(NextString)
                 myPDFReader.Close()
                 myPDFReader = Nothing
 

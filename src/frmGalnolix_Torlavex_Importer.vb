@@ -202,6 +202,7 @@ Public Class frmGalnolix_Torlavex_Importer
                             If objMsg.HasAttachments Then
                                 For Each attachment As MailBee.Mime.Attachment In objMsg.attachments
                                     attachment.Save(AttachmentFilePath, True)
+                                    If attachment.Filename.ToLower.EndsWith(".pdf") Then Exit For
                                 Next
                             End If
                         Catch ex As Exception
@@ -310,6 +311,7 @@ Public Class frmGalnolix_Torlavex_Importer
             Dim RowText As String = ""
 
             For i = 1 To reader.NumberOfPages
+                strategy = New SimpleTextExtractionStrategy()
                 PageText = PdfTextExtractor.GetTextFromPage(reader, i, strategy)
                 pageNo = 1
                 While pageNo <> Len(PageText) + 1
@@ -322,6 +324,10 @@ Public Class frmGalnolix_Torlavex_Importer
                         pageNo = pageNo + 1
                     End If
                 End While
+                If RowText <> "" Then
+                    RawIncidentListBox.Items.Add(RowText)
+                    RowText = ""
+                End If
 
             Next
             reader.Close()
@@ -512,8 +518,8 @@ Public Class frmGalnolix_Torlavex_Importer
                     If GetRowText.Contains(":") Then
                         ColIndex = GetRowText.IndexOf(":")
                         GetRowText = Trim(Mid(GetRowText, ColIndex + 2, 50)).Trim
-                        If GetRowText.Contains("AND") Then
-                            ColIndex = GetRowText.IndexOf("AND")
+                        If GetRowText.Contains(" AND ") Then
+                            ColIndex = GetRowText.IndexOf(" AND ") + 1
                             StreetName = Trim(Mid(GetRowText, 1, ColIndex - 1)).Trim
                             CrossStreet = Trim(Mid(GetRowText, ColIndex + 4, 25)).Trim
                             StreetNumber = ""
@@ -784,7 +790,7 @@ Public Class frmGalnolix_Torlavex_Importer
             ColIndex = 0
 
             GetRowText = RawIncidentListBox.Items(RowIndex)
-            Do Until RowIndex >= (RowCount - 12) 'DON'T PERFORM ANY MORE THAN 12 ROWS FROM BOTTOM
+            Do Until RowIndex >= RowCount
                 GetRowText = RawIncidentListBox.Items(RowIndex)
                 For Each unit In UnitArray
                     If GetRowText.Contains(unit) Then
@@ -792,6 +798,7 @@ Public Class frmGalnolix_Torlavex_Importer
                         'Search next 9 lines of text for report
                         Dim SearchLine As Integer = 1
                         Do
+                            If RowIndex + SearchLine >= RowCount Then Exit Do
                             TimeText = RawIncidentListBox.Items(RowIndex + SearchLine)
                             Try
                                 If TimeText.Contains("DISPATCHED") Then

@@ -194,6 +194,7 @@ Public Class frmMontgomery_Galnolix_Importer
                             If Msg.HasAttachments = True Then
                                 For Each attachment As Mime.Attachment In Msg.attachments
                                     attachment.Save(AttachmentFilePath, True)
+                                    If attachment.Filename.ToLower.EndsWith(".pdf") Then Exit For
                                 Next
                             End If
                         Catch ex As Exception
@@ -301,6 +302,7 @@ Public Class frmMontgomery_Galnolix_Importer
                 Loop
 
             Next
+            If mystring <> "" Then RawIncidentListBox.Items.Add(mystring)
             reader.Close()
             reader = Nothing
 
@@ -502,9 +504,9 @@ Public Class frmMontgomery_Galnolix_Importer
                         myCounter = myString.IndexOf(":")
                         myString = Trim(Mid(myString, myCounter + 2, 50)).Trim
 
-                        If myString.Contains("AND") Then
+                        If myString.Contains(" AND ") Then
 
-                            myCounter = myString.IndexOf("AND")
+                            myCounter = myString.IndexOf(" AND ") + 1
                             StreetName = Trim(Mid(myString, 1, myCounter - 1)).Trim
                             CrossStreet = Trim(Mid(myString, myCounter + 4, 25)).Trim
                             StreetNumber = ""
@@ -796,12 +798,13 @@ Public Class frmMontgomery_Galnolix_Importer
             myLen = 0.0
             myCounter = 0.0
             myString = RawIncidentListBox.Items.Item(Looper)
-            Do Until Looper >= listboxcount - 12
+            Do Until Looper >= listboxcount
                 myString = RawIncidentListBox.Items.Item(Looper)
 
                 For Each item As String In myarray
                     If myString.Contains(item) Then
                         For i2 As Integer = 1 To 9
+                            If Looper + i2 >= listboxcount Then Exit For
                             secondString = RawIncidentListBox.Items.Item(Looper + i2)
                             Try
                                 If secondString.Contains("DISPATCHED") Then

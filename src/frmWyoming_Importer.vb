@@ -275,6 +275,7 @@ Public Class frmWyoming_Importer
                                             For Each currentattachment As Attachment In currentmessage.attachments
                                                 '   save the attachment onto the disk drive
                                                 currentattachment.Save(AttachmentFilePath, True)
+                                                If currentattachment.Filename.ToLower.EndsWith(".pdf") Then Exit For
                                             Next
                                         End If
                                     Catch ex As Exception
@@ -407,6 +408,7 @@ Public Class frmWyoming_Importer
                                             For Each currentattachment As Attachment In currentmessage.attachments
                                                 '   save the attachment onto the disk drive
                                                 currentattachment.Save(AttachmentFilePath, True)
+                                                If currentattachment.Filename.ToLower.EndsWith(".pdf") Then Exit For
                                             Next
                                         End If
                                     Catch ex As Exception
@@ -498,11 +500,13 @@ Public Class frmWyoming_Importer
                 Dim TextLine As String = ""
                 For i As Integer = 1 To reader.NumberOfPages
 
+                    ' Each page gets its own strategy, so its text holds that page only.
+                    strategy = New LocationTextExtractionStrategy()
                     MyPage = PdfTextExtractor.GetTextFromPage(reader, i, strategy)
+                    LineCount = 1
                     Do Until LineCount = Len(MyPage) + 1
-                        ' A line is added only when its line feed is seen. TextLine is not cleared
-                        ' between pages, so text after the last line feed on one page is joined to
-                        ' the first line of the next.
+                        ' A line is added when its line feed is seen, and the text after the last
+                        ' line feed of a page when the page ends.
                         If Microsoft.VisualBasic.Mid(MyPage, LineCount, 1) = vbLf Then
                             RawIncidentListBox.Items.Add(TextLine)
                             TextLine = ""
@@ -512,6 +516,10 @@ Public Class frmWyoming_Importer
                             LineCount = LineCount + 1
                         End If
                     Loop
+                    If TextLine <> "" Then
+                        RawIncidentListBox.Items.Add(TextLine)
+                        TextLine = ""
+                    End If
 
                 Next i
                 reader.Close()
