@@ -1535,6 +1535,7 @@ Public Class frmOnondaga_Importer
                     ' The scan runs to the end of the list without stopping, so for each status a
                     ' later line for the unit replaces an earlier one.
                     Line = RawIncidentListBox.Items(lineNum)
+                    Try
                     'FIND DISPATCHED TIMES
                     If Line.Contains(ApparatusText) And Line.Contains(vbTab & "DP") Then
                         If Line.Contains("-") Then
@@ -1571,6 +1572,9 @@ Public Class frmOnondaga_Importer
                             UnitClear = Convert.ToDateTime(DateString)
                         End If
                     End If
+                    Catch ex As Exception
+                        LogListBox.Items.Add(Now & "  ERROR READING TIMES" & vbCr & ex.Message)
+                    End Try
                     lineNum += 1
                 Loop 'read line till end of unit list
 

@@ -1270,6 +1270,7 @@ Public Class frmOswego_Importer
 
                 Do Until i >= ListLenght
                     Line = RawIncidentListBox.Items(i).trim
+                    Try
                     'Get Enroute
                     If Mid(Line, 1, Item.Length) = Item And Line.Contains("RESP") AndAlso Line.Length > 10 AndAlso Line.Contains(":") Then
                         APos = Line.IndexOf(":")
@@ -1300,6 +1301,9 @@ Public Class frmOswego_Importer
                             UnitClear = Convert.ToDateTime(ClearDate)
                         End If
                     End If
+                    Catch ex As Exception
+                        LogListBox.Items.Add(Now & "  ERROR READING TIMES" & vbCr & ex.Message)
+                    End Try
 
                     i += 1
                 Loop
