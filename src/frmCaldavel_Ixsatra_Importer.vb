@@ -477,7 +477,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                 ' "MAIN ST / ELM ST" gives "MAIN ST" and "ELM ST".
                 If Temp.Contains("/") Then
                     Position = Temp.IndexOf("/")
-                    StreetName = Trim(Mid(Temp, 1, Position - 1)).Trim
+                    StreetName = Trim(Mid(Temp, 1, Position)).Trim
                     CrossStreet = Trim(Mid(Temp, Position + 2, 25)).Trim
                     StreetNumber = ""
                     Direction = "2"
@@ -1040,7 +1040,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                 ' "&" marks an intersection, handled like the slash in the Caldavel parser.
                 If Temp.Contains("&") Then
                     Position = Temp.IndexOf("&")
-                    StreetName = Trim(Mid(Temp, 1, Position - 1)).Trim
+                    StreetName = Trim(Mid(Temp, 1, Position)).Trim
                     CrossStreet = Trim(Mid(Temp, Position + 2, 25)).Trim
                     StreetNumber = ""
                     Direction = "2"

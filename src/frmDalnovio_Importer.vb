@@ -485,10 +485,10 @@ Public Class frmDalnovio_Importer
 
                 If AddressPart.Contains("&") Then
                     n = AddressPart.IndexOf("&")
-                    ' An "&" marks an intersection. The street is everything up to the character
-                    ' before "&", the cross street is up to 25 characters after it, and Direction
-                    ' is stored as "2" instead of "1".
-                    StreetName = Trim(Mid(AddressPart, 1, n - 1)).Trim
+                    ' An "&" marks an intersection. The street is everything before "&", the cross
+                    ' street is up to 25 characters after it, and Direction is stored as "2"
+                    ' instead of "1".
+                    StreetName = Trim(Mid(AddressPart, 1, n)).Trim
                     CrossStreet = Trim(Mid(AddressPart, n + 2, 25)).Trim
                     StreetNumber = ""
                     Direction = "2"

@@ -493,7 +493,7 @@ Public Class frmErie_Importer
                 ' characters after it is the cross street, and there is no house number.
                 If Lin.Contains("&") Then
                     Pos1 = Lin.IndexOf("&")
-                    StreetName = Trim(Mid(Lin, 1, Pos1 - 1)).Trim
+                    StreetName = Trim(Mid(Lin, 1, Pos1)).Trim
                     CrossStreet = Trim(Mid(Lin, Pos1 + 2, 25)).Trim
                     StreetNumber = ""
                     Direction = "2"

@@ -723,7 +723,7 @@ Public Class frmIxsatra_Importer
                     ' gives StreetName "MAIN ST" and CrossStreet "OAK AVE" (up to 25 characters).
                     If textLine.Contains("&") Then
                         pos = textLine.IndexOf("&")
-                        StreetName = Trim(Mid(textLine, 1, pos - 1)).Trim.ToUpper
+                        StreetName = Trim(Mid(textLine, 1, pos)).Trim.ToUpper
                         CrossStreet = Trim(Mid(textLine, pos + 2, 25)).Trim.ToUpper
                         StreetNumber = ""
                         incident_location = "INTERSECTION"

@@ -787,7 +787,7 @@ Public Class frmJefferson_Importer
                 ' prefix or type.
                 If ItemText.Contains("&") Then
                     start_position = ItemText.IndexOf("&")
-                    StreetName = Trim(Mid(ItemText, 1, start_position - 1)).Trim.ToUpper
+                    StreetName = Trim(Mid(ItemText, 1, start_position)).Trim.ToUpper
                     CrossStreet = Trim(Mid(ItemText, start_position + 2, 25)).Trim.ToUpper
                     StreetNumber = ""
                     incident_location = "INTERSECTION"

@@ -1025,7 +1025,7 @@ Public Class frmMontgomery_Galnolix_Importer
                 If myString.Contains("@") Then
 
                     myCounter = myString.IndexOf("@")
-                    StreetName = Trim(Mid(myString, 1, myCounter - 1)).Trim
+                    StreetName = Trim(Mid(myString, 1, myCounter)).Trim
                     CrossStreet = Trim(Mid(myString, myCounter + 2, 25)).Trim
                     Direction = "2"
                     StreetNumber = ""

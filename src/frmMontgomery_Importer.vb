@@ -367,7 +367,7 @@ Public Class frmMontgomery_Importer
                 detailLine = Trim(Mid(detailLine, index + 2, 75)).Trim
                 If detailLine.Contains("@") Then 'This is a cross street
                     index = detailLine.IndexOf("@")
-                    StreetName = Trim(Mid(detailLine, 1, index - 1)).Trim
+                    StreetName = Trim(Mid(detailLine, 1, index)).Trim
                     CrossStreet = Trim(Mid(detailLine, index + 2, 25)).Trim
                     Direction = "2"
                     StreetNumber = ""

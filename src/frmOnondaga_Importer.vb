@@ -737,12 +737,11 @@ Public Class frmOnondaga_Importer
             If LineLength > 10 Then
                 Line = Trim(Mid(Line, 1, 50)).Trim
 
-                ' A slash marks an intersection. Exactly one character, normally a space, is
-                ' expected before the slash. Example: "MAIN ST / ELM ST" has the slash at index 8,
-                ' so Mid(1, 7) gives "MAIN ST" and Mid(10, 25) trimmed gives "ELM ST".
+                ' A slash marks an intersection. Example: "MAIN ST / ELM ST" has the slash at index
+                ' 8, so Mid(1, 8) trimmed gives "MAIN ST" and Mid(10, 25) trimmed gives "ELM ST".
                 If Line.Contains("/") Then
                     x = Line.IndexOf("/")
-                    StreetName = Trim(Mid(Line, 1, x - 1)).Trim
+                    StreetName = Trim(Mid(Line, 1, x)).Trim
                     CrossStreet = Trim(Mid(Line, x + 2, 25)).Trim
                     StreetNumber = ""
                     incident_location = "INTERSECTION"

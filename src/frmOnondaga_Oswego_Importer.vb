@@ -431,7 +431,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End If
                 If LineString.Contains("&") Then '19-44 & UTICA ST - UTIC ST, OSWE HILL RD & HARNESS LN
                     IndexInt = LineString.IndexOf("&")
-                    StreetName = Trim(Mid(LineString, 1, IndexInt - 1)).Trim
+                    StreetName = Trim(Mid(LineString, 1, IndexInt)).Trim
                     CrossStreet = Trim(Mid(LineString, IndexInt + 2, 25)).Trim
                     StreetNumber = ""
                     Direction = "2"
@@ -869,7 +869,7 @@ Public Class frmOnondaga_Oswego_Importer
                 LineString = Trim(Mid(LineString, 1, 50)).Trim
                 If LineString.Contains("/") Then
                     IndexInt = LineString.IndexOf("/")
-                    StreetName = Trim(Mid(LineString, 1, IndexInt - 1)).Trim
+                    StreetName = Trim(Mid(LineString, 1, IndexInt)).Trim
                     CrossStreet = Trim(Mid(LineString, IndexInt + 2, 25)).Trim
                     StreetNumber = ""
                     Direction = "2"

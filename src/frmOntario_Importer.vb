@@ -509,7 +509,7 @@ Public Class frmOntario_Importer
                 CurrentLine = Trim(Mid(CurrentLine, CurrentIndex + 10, 75)).Trim
                 If CurrentLine.Contains("@") Then
                     CurrentIndex = CurrentLine.IndexOf("@")
-                    StreetName = Trim(Mid(CurrentLine, 1, CurrentIndex - 1)).Trim
+                    StreetName = Trim(Mid(CurrentLine, 1, CurrentIndex)).Trim
                     CrossStreet = Trim(Mid(CurrentLine, CurrentIndex + 2, 25)).Trim
                     StreetNumber = ""
                     Direction = "2"

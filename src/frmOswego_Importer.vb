@@ -661,10 +661,9 @@ Public Class frmOswego_Importer
                 End If
                 If Line.Contains("&") Then
                     APos = Line.IndexOf("&")
-                    ' Drops the character just before "&". The cross street starts just after it,
-                    ' up to 25 characters. A leading "&" makes Mid throw, and the address is
-                    ' logged as unreadable.
-                    StreetName = Trim(Mid(Line, 1, APos - 1)).Trim
+                    ' The street is the text before "&". The cross street starts just after it,
+                    ' up to 25 characters.
+                    StreetName = Trim(Mid(Line, 1, APos)).Trim
                     CrossStreet = Trim(Mid(Line, APos + 2, 25)).Trim
                     StreetNumber = ""
                     incident_location = "INTERSECTION"

@@ -896,7 +896,7 @@ Public Class frmPelrinor_Importer
                 If myString.Contains("&") Then
 
                     myStringPosition = myString.IndexOf("&")
-                    StreetName = Trim(Mid(myString, 1, myStringPosition - 1)).Trim.ToUpper  '---bind to StreetName---
+                    StreetName = Trim(Mid(myString, 1, myStringPosition)).Trim.ToUpper  '---bind to StreetName---
                     CrossStreet = Trim(Mid(myString, myStringPosition + 2, 25)).Trim.ToUpper
                     StreetNumber = ""
                     incident_location = "INTERSECTION"

@@ -701,7 +701,7 @@ Public Class frmStLawrence_Importer
 
                 If tempString.Contains("&") Then
                     location = tempString.IndexOf("&")
-                    StreetName = Trim(Mid(tempString, 1, location - 1)).Trim.ToUpper  'Pull the street name out
+                    StreetName = Trim(Mid(tempString, 1, location)).Trim.ToUpper  'Pull the street name out
                     CrossStreet = Trim(Mid(tempString, location + 2, 25)).Trim.ToUpper  'Pull the cross street out
                     StreetNumber = ""
                     incident_location = "INTERSECTION"

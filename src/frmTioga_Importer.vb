@@ -729,10 +729,9 @@ Public Class frmTioga_Importer
 
                     If strLine.Contains("&") Then
                         index = strLine.IndexOf("&")
-                        ' This keeps the characters up to the one before "&" and the text after
-                        ' it. Example: "MAIN ST & ELM ST" gives StreetName "MAIN ST" and
+                        ' This keeps the text before "&" and the text after it. Example: "MAIN ST & ELM ST" gives StreetName "MAIN ST" and
                         ' CrossStreet "ELM ST". Intersections get no street number.
-                        StreetName = Microsoft.VisualBasic.Trim(Mid(strLine, 1, index - 1)).Trim.ToUpper
+                        StreetName = Microsoft.VisualBasic.Trim(Mid(strLine, 1, index)).Trim.ToUpper
                         CrossStreet = Microsoft.VisualBasic.Trim(Mid(strLine, index + 2, 25)).Trim.ToUpper
                         StreetNumber = ""
 

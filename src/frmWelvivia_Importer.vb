@@ -666,7 +666,7 @@ Public Class frmWelvivia_Importer
 
                 If myNote.Contains("&") Then
                     mypoint = myNote.IndexOf("&")
-                    StreetName = Trim(Mid(myNote, 1, mypoint - 1)).Trim
+                    StreetName = Trim(Mid(myNote, 1, mypoint)).Trim
                     CrossStreet = Trim(Mid(myNote, mypoint + 2, 25)).Trim
                     StreetNumber = ""
                     incident_location = "INTERSECTION"

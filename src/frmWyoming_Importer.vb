@@ -871,12 +871,12 @@ Public Class frmWyoming_Importer
                 Municipality = Municipality.Replace("WYO", "WYOMING")
             End If
 
-            ' An "@" marks an intersection. The character just before "@" is dropped, and up to 25
+            ' An "@" marks an intersection. The text before "@" is the street, and up to 25
             ' characters after it form the cross street. "MAIN ST @ ELM ST" gives "MAIN ST" and
             ' "ELM ST".
             If TextLine.Contains("@") Then
                 Istart = TextLine.IndexOf("@")
-                StreetName = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, Istart - 1)).Trim
+                StreetName = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, Istart)).Trim
                 CrossStreet = Trim(Microsoft.VisualBasic.Mid(TextLine, Istart + 2, 25)).Trim
                 StreetNumber = ""
                 incident_location = "INTERSECTION"
