@@ -24,7 +24,7 @@ Partial Class frmCurrentTechnicalRescueTeamReportViewer
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCurrentHazMatTeamReportViewer))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCurrentTechnicalRescueTeamReportViewer))
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
         Me.DataDemonDataSet = New Data_Demon.DataDemonDataSet()
         Me.MemberInformationBindingSource = New System.Windows.Forms.BindingSource(Me.components)

@@ -24,7 +24,7 @@ Partial Class frmDailyIncidentReportViewer
     Private Sub InitializeComponent()
         components = New System.ComponentModel.Container()
         Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDeficientInventoryChecklistReportViewer))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDailyIncidentReportViewer))
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
         Me.RefreshButton = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
