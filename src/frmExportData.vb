@@ -19,6 +19,7 @@ Public Class frmExportData
     Friend FieldCheckedCount As Integer = 0
     Friend Thread1 As Thread
     Friend Thread2 As Thread
+    Private ReadOnly LoadFieldsLock As New Object
 
     Private Sub frmExportData_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Purpose:  Setup initial form appearance and values
@@ -250,6 +251,9 @@ Public Class frmExportData
     Private Sub LoadFields()
         'Purpose:  Load list of fields under selected report name
         '********************************************************
+        ' Only one load runs at a time, so loads started by quick source changes do not fill the
+        ' list together.
+        SyncLock LoadFieldsLock
         Try
             'Set Cursor
             Cursor = Cursors.WaitCursor
@@ -257,18 +261,18 @@ Public Class frmExportData
             'Clear Box
             SelectedFieldsCheckedListBox.Items.Clear()
 
-            Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()
 
             'Set SQL
             Dim SQL As String = "Select column_name from information_schema.columns WHERE table_schema = DATABASE() AND table_name = @TableName ORDER BY ordinal_position"
 
             'Setup Command
-            Dim cmd As New MySqlCommand(SQL, cn)
+            Using cmd As New MySqlCommand(SQL, cn)
             cmd.Parameters.AddWithValue("@TableName", SelectedTable)
             ' CloseConnection ties the connection's lifetime to the reader, so closing the reader
             ' also closes cn.
-            Dim dr As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Using dr As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             'Get Fields
             If dr.HasRows = True Then
@@ -287,6 +291,9 @@ Public Class frmExportData
             cn.Close()  'Close connection
             cmd.Dispose()
             cn.Dispose()
+            End Using
+            End Using
+            End Using
 
             'Clear Cursor
             Cursor = Cursors.Default
@@ -294,6 +301,7 @@ Public Class frmExportData
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error Loading Column Names", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        End SyncLock
     End Sub
 
     Private Sub ExportButton_Click(sender As Object, e As EventArgs) Handles ExportButton.Click
@@ -312,7 +320,7 @@ Public Class frmExportData
         '******************************
         Dim FieldsSelected As String
         Dim SQL As String
-        Dim ExportStream As System.IO.StreamWriter
+        Dim ExportStream As System.IO.StreamWriter = Nothing
         Dim StartDate As String
         Dim EndDate As String
 
@@ -362,9 +370,13 @@ Public Class frmExportData
             ' display text, e.g. "Export Member Physicals.csv". ASCII encoding writes non-ASCII
             ' characters as '?'.
             ExportStream = My.Computer.FileSystem.OpenTextFileWriter(ExportFilePath, False, System.Text.Encoding.ASCII)
-            ' The header uses the same comma-joined names as the SELECT list, so the header
-            ' columns follow the same order as the data.
-            ExportStream.WriteLine(FieldsSelected)
+            ' The header uses the same comma-joined names as the SELECT list, plus the four
+            ' member columns the joined sources add, so it follows the same order as the data.
+            If SelectedDataSource = "Member Physicals" OrElse SelectedDataSource = "Member Mask Fit Test" Then
+                ExportStream.WriteLine(FieldsSelected & ",IDNumber,LastName,FirstName,MI")
+            Else
+                ExportStream.WriteLine(FieldsSelected)
+            End If
 
             'Replace query join locations
             If SelectedDataSource = "Member Physicals" Then
@@ -478,16 +490,16 @@ Public Class frmExportData
             If SelectedDataSource = "Member Mask Fit Test" Then FieldCheckedCount += 4
 
             'Open the connection
-            Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()
 
             'Setup Command
-            Dim cmd As New MySqlCommand(SQL, cn)
+            Using cmd As New MySqlCommand(SQL, cn)
             ' Dates are bound even for sources without a date filter.
             cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             cmd.Parameters.AddWithValue("@StartDate", StartDate)
             cmd.Parameters.AddWithValue("@EndDate", EndDate)
-            Dim dr As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Using dr As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             If dr.HasRows = True Then
                 Do While dr.Read
                     Dim TextLine As String = ""
@@ -496,16 +508,20 @@ Public Class frmExportData
                     ' Physicals gives 3 + 4 = 7 values per row.
                     For i = 0 To FieldCheckedCount - 1
                         Dim text As String = dr.Item(i).ToString
-                        ' Values are joined with bare commas and no quoting, so commas inside a
-                        ' value are removed to keep each row at the header's column count.
+                        ' Values are joined with bare commas, so commas inside a value are removed
+                        ' to keep each row at the header's column count. A value holding a quote or
+                        ' a line break is quoted, with its quotes doubled, so it stays one field.
                         text = Replace(text, ",", "")
+                        If text.IndexOfAny(New Char() {""""c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+                            text = """" & text.Replace("""", """""") & """"
+                        End If
                         If i = 0 Then
                             TextLine = text
                         Else
                             TextLine = TextLine & "," & text
                         End If
                     Next
-                    ' One CSV line is written per database row. No rows leaves a file with only
+                    ' One CSV record is written per database row. No rows leaves a file with only
                     ' the header.
                     ExportStream.WriteLine(TextLine)
                 Loop
@@ -515,6 +531,9 @@ Public Class frmExportData
             cn.Close()  'Close connection
             cmd.Dispose()
             cn.Dispose()
+            End Using
+            End Using
+            End Using
             ExportStream.Close()    'close the stream writer
             ExportStream.Dispose()  'dispose the stream writer
             Cursor = Cursors.Default
@@ -522,6 +541,8 @@ Public Class frmExportData
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error Creating CSV File", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If ExportStream IsNot Nothing Then ExportStream.Dispose()
         End Try
     End Sub
 
