@@ -290,6 +290,28 @@ Public Class NfirsTests
         End Using
     End Sub
 
+    'Times across a month's end count from the dispatch: dispatched 23:50 on Jan 31, on scene 00:30 on Feb 1 is
+    '40 minutes and warned of; closed 02:00 on Feb 2 is more than 24 hours and warned of.
+    <Fact>
+    Public Sub ErrorCheckWarnsOfLateArrivalAndLongDurationAcrossAMonthsEnd()
+        StationUi.InstallMailBee()
+        Dim customer = Db.NewCustomer()
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher()
+            AddIncident(f, customer)
+            StationUi.Type(f.DispatchTime, "23:50")
+            StationUi.Type(f.OnSceneTime, "00:30")
+            StationUi.Type(f.CloseTime, "02:00")
+            f.DispatchDate.Value = New Date(2024, 1, 31)
+            f.OnSceneDate.Value = New Date(2024, 2, 1)
+            f.CloseDate.Value = New Date(2024, 2, 2)
+            StationUi.Click(f.PicCheckErrors)
+            Assert.StartsWith("WARNING onscene time is greater than 20 minutes", f.WarningProvider1.GetError(f.OnSceneTime))
+            Assert.StartsWith("WARNING incident duration is greater than 24 hours", f.WarningProvider1.GetError(f.CloseTime))
+            Data_Demon.My.MyProject.Forms.frmNFIRSExporter.Close()
+        End Using
+    End Sub
+
     'A complete incident is checked (its flat file stored), then the month's file is written and mailed to the
     'state's address through the local SMTP server; the incident is marked sent.
     <Fact>
