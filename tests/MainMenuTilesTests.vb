@@ -329,4 +329,78 @@ Public Class MainMenuTilesTests
             Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = False
         End Using
     End Sub
+
+    'A member who wants e-mail only and has no carrier gets the text at the whole of a long address, and the message
+    'names no recipient to the others.
+    <Fact>
+    Public Sub ExpressTextReachesAnEmailOnlyMemberWithoutACarrierAndShowsNoRecipientToTheOthers()
+        Dim c = Db.NewCustomer()
+        Db.BehindLicence(c)
+        StationUi.InstallMailBee()
+        AccessFile.Write(Path.Combine(Application.StartupPath, "Data", "DataDemon.mdb"),
+            "CREATE TABLE tblFireStation (smtpServerName TEXT, MyEmailAddress TEXT, MyEmailPassword TEXT, smtpPortNumber INTEGER)",
+            "INSERT INTO tblFireStation VALUES ('127.0.0.1', 'chief@station.example', 'pw', " & MailServers.SmtpPort & ")",
+            "CREATE TABLE tblCarrierList (Carrier TEXT, SMS TEXT)",
+            "INSERT INTO tblCarrierList VALUES ('Verizon', '@vtext.example')",
+            "CREATE TABLE tblEmployeeInformation ([ID Number] TEXT, [Last Name] TEXT, [First Name] TEXT, MI TEXT, Suffix TEXT, [Paging Group] TEXT, " &
+            "[Cell Phone] TEXT, [Email Address] TEXT, Notification TEXT, Carrier TEXT)",
+            "INSERT INTO tblEmployeeInformation VALUES ('7', 'ADAMS', 'Amy', '', '', 'Chief', '(555) 123-4567', '', 'Text Message', 'Verizon'), " &
+            "('9', 'CARTER', 'Cal', '', '', 'EMS', '', 'cal.carter@northriver-volunteer-fire.example', 'Email', '')")
+        Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = True
+        Using servers As New MailServers(), watcher As New DialogWatcher()
+            Dim menu = ShowMenu()
+            Dim listed As String() = Nothing
+            WhenShown("frmExpressText", Function(f) CType(f, Data_Demon.frmExpressText).RecipiantListBox.Items.Count > 0,
+                Sub(f)
+                    Dim express = CType(f, Data_Demon.frmExpressText)
+                    listed = express.RecipiantListBox.CheckedItems.Cast(Of Object).Select(Function(o) o.ToString().Split("#"c)(1)).ToArray()
+                    express.HeaderTextBox.Text = "Drill"
+                    express.BodyTextBox.Text = "Tonight at 7"
+                    ClickOn(express.SendTextButton)
+                    DialogWatcher.PumpUntil(Function() watcher.Seen.Contains("Express Text: Text message sent") AndAlso servers.Delivered() >= 2)
+                    express.Close()
+                End Sub)
+            ClickOn(menu.PicExpressText)
+            Assert.Equal({"5551234567@vtext.example", "cal.carter@northriver-volunteer-fire.example"}, listed)
+            Dim mail = Directory.GetFiles(Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) File.ReadAllText(n)).Single(Function(t) t.Contains("Subject: Drill"))
+            Assert.Matches("X-RcptTo: .*cal.carter@northriver-volunteer-fire.example", mail)
+            Assert.DoesNotMatch("(?mi)^b?cc:", mail)
+            menu.Close()
+            Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = False
+        End Using
+    End Sub
+
+    'When the mail server can't be reached, Express Text says the message was not sent.
+    <Fact>
+    Public Sub ExpressTextSaysSoWhenTheMessageIsNotSent()
+        Dim c = Db.NewCustomer()
+        Db.BehindLicence(c)
+        StationUi.InstallMailBee()
+        AccessFile.Write(Path.Combine(Application.StartupPath, "Data", "DataDemon.mdb"),
+            "CREATE TABLE tblFireStation (smtpServerName TEXT, MyEmailAddress TEXT, MyEmailPassword TEXT, smtpPortNumber INTEGER)",
+            "INSERT INTO tblFireStation VALUES ('127.0.0.1', 'chief@station.example', 'pw', 9599)",
+            "CREATE TABLE tblCarrierList (Carrier TEXT, SMS TEXT)",
+            "INSERT INTO tblCarrierList VALUES ('Verizon', '@vtext.example')",
+            "CREATE TABLE tblEmployeeInformation ([ID Number] TEXT, [Last Name] TEXT, [First Name] TEXT, MI TEXT, Suffix TEXT, [Paging Group] TEXT, " &
+            "[Cell Phone] TEXT, [Email Address] TEXT, Notification TEXT, Carrier TEXT)",
+            "INSERT INTO tblEmployeeInformation VALUES ('7', 'ADAMS', 'Amy', '', '', 'Chief', '(555) 123-4567', '', 'Text Message', 'Verizon')")
+        Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = True
+        Using watcher As New DialogWatcher()
+            Dim menu = ShowMenu()
+            WhenShown("frmExpressText", Function(f) CType(f, Data_Demon.frmExpressText).RecipiantListBox.Items.Count > 0,
+                Sub(f)
+                    Dim express = CType(f, Data_Demon.frmExpressText)
+                    express.HeaderTextBox.Text = "Drill"
+                    express.BodyTextBox.Text = "Tonight at 7"
+                    ClickOn(express.SendTextButton)
+                    DialogWatcher.PumpUntil(Function() watcher.Seen.Any(Function(s) s.StartsWith("Express Text: Text message")))
+                    express.Close()
+                End Sub)
+            ClickOn(menu.PicExpressText)
+            Assert.Contains("Express Text: Text message was not sent", watcher.Seen)
+            Assert.DoesNotContain("Express Text: Text message sent", watcher.Seen)
+            menu.Close()
+            Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = False
+        End Using
+    End Sub
 End Class
