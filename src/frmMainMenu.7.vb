@@ -18,6 +18,7 @@ Partial Public Class frmMainMenu
     ''' fields.
     ''' </summary>
     Public Sub GetYearlyIncidentTotalsNFIRS()
+        Dim CountConnectionReader As MySqlConnection = Nothing
         Try
             'Gets the yearly incident count for each of the last 10 years.
 
@@ -28,7 +29,7 @@ Partial Public Class frmMainMenu
             Dim CountCommandReader As MySqlDataReader
 
             ' Open connection to MySQL
-            Dim CountConnectionReader As New MySqlConnection(MySqlDatabaseConnectionString)
+            CountConnectionReader = New MySqlConnection(MySqlDatabaseConnectionString)
             CountConnectionReader.Open()
 
             'Get Year0 Count (Current Year)
@@ -187,6 +188,8 @@ Partial Public Class frmMainMenu
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading yearly NFIRS incident count", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If CountConnectionReader IsNot Nothing Then CountConnectionReader.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -195,6 +198,7 @@ Partial Public Class frmMainMenu
     ''' second time.
     ''' </summary>
     Public Sub GetYearlyIncidentTotalsNERIS()
+        Dim CountConnectionReader As MySqlConnection = Nothing
         Try
             'Adds the yearly incident count for each of the last 10 years from the NERIS incidents.
 
@@ -205,7 +209,7 @@ Partial Public Class frmMainMenu
             Dim CountCommandReader As MySqlDataReader
 
             ' Open connection to MySQL
-            Dim CountConnectionReader As New MySqlConnection(MySqlDatabaseConnectionString)
+            CountConnectionReader = New MySqlConnection(MySqlDatabaseConnectionString)
             CountConnectionReader.Open()
 
             'Get Year0 Count (Current Year)
@@ -368,6 +372,8 @@ Partial Public Class frmMainMenu
         Catch ex As Exception
             ' As with the NFIRS method, years after a failing query keep only their NFIRS count.
             MessageBox.Show(ex.Message, "Error loading yearly NERIS incident count", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If CountConnectionReader IsNot Nothing Then CountConnectionReader.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -376,6 +382,7 @@ Partial Public Class frmMainMenu
     ''' before MutualAidReceivedTotals, which appends to the same grid.
     ''' </summary>
     Private Sub MutualAidGivenTotals()
+        Dim CountConnection As MySqlConnection = Nothing
         Try
             MutualAidDataGridView.Rows.Clear()
             Dim DepartmentFound As Boolean = False
@@ -386,7 +393,7 @@ Partial Public Class frmMainMenu
             Dim StartDateString As String = SelectedYear & "-01" & "-01  00:00:00"
             Dim EndDateString As String = SelectedYear & "-12" & "-31 23:59:59"
 
-            Dim CountConnection As New MySqlConnection(MySqlDatabaseConnectionString) 'connection for count lists
+            CountConnection = New MySqlConnection(MySqlDatabaseConnectionString) 'connection for count lists
             CountConnection.Open()
             Dim LookupCommand As String = "SELECT incident_aid_department_name
                                   FROM NERIS_core_mod_incident 
@@ -471,6 +478,8 @@ Partial Public Class frmMainMenu
             Panel1.BackColor = Color.Black
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Mutual Aid Totals", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If CountConnection IsNot Nothing Then CountConnection.Dispose()
         End Try
 
     End Sub
@@ -479,13 +488,14 @@ Partial Public Class frmMainMenu
     ''' run after MutualAidGivenTotals, because that method clears the grid.
     ''' </summary>
     Private Sub MutualAidReceivedTotals()
+        Dim CountConnection As MySqlConnection = Nothing
         Try
             Dim ThisCount As Integer = 0
 
             Dim StartDateString As String = SelectedYear & "-01" & "-01  00:00:00"
             Dim EndDateString As String = SelectedYear & "-12" & "-31 23:59:59"
 
-            Dim CountConnection As New MySqlConnection(MySqlDatabaseConnectionString) 'connection for count lists
+            CountConnection = New MySqlConnection(MySqlDatabaseConnectionString) 'connection for count lists
             CountConnection.Open()
             Dim LookupCommand As String = "SELECT incident_aid_department_name
                                   FROM NERIS_core_mod_incident 
@@ -525,6 +535,8 @@ Partial Public Class frmMainMenu
             Panel1.BackColor = Color.Black
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Mutual Aid ReceivedTotals", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If CountConnection IsNot Nothing Then CountConnection.Dispose()
         End Try
 
     End Sub
