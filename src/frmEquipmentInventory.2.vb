@@ -44,13 +44,13 @@ Partial Public Class frmEquipmentInventory
             TblInventoryDataGridView.EnableHeadersVisualStyles = False
             TblInventoryDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.Orange
 
-            ' Column 8 shows currency and columns 9 to 11 show short dates, both in the current
+            ' Column 8 shows currency and columns 10 to 12 show short dates, both in the current
             ' culture. These are fixed column positions, so reordering the grid columns changes
             ' what gets formatted.
             TblInventoryDataGridView.Columns(8).DefaultCellStyle.Format = "c"
-            TblInventoryDataGridView.Columns(9).DefaultCellStyle.Format = "d"
             TblInventoryDataGridView.Columns(10).DefaultCellStyle.Format = "d"
             TblInventoryDataGridView.Columns(11).DefaultCellStyle.Format = "d"
+            TblInventoryDataGridView.Columns(12).DefaultCellStyle.Format = "d"
 
             LoadTimer.Interval = 100
             LoadTimer.Enabled = True
