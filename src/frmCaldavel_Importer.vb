@@ -1488,8 +1488,7 @@ Public Class frmCaldavel_Importer
 
             Dim Cntr As Integer = counter
             Dim Cntr2 As Integer = counter
-            ' An empty entry, such as one from a trailing comma, searches for "Unit: " alone and
-            ' so matches any unit line.
+            ' Empty entries, such as one from a trailing comma, are left out.
             Dim lines As String() = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each sItem As String In lines
                 sItem = sItem.Trim

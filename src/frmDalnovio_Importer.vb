@@ -192,8 +192,7 @@ Public Class frmDalnovio_Importer
 
                                 ' Output mode overwrites, so the file holds only the current
                                 ' message, and ReadIncident parses this file. If the write fails,
-                                ' the file still holds the previous message and that text is
-                                ' parsed instead.
+                                ' the message is left for the next run.
                                 FileOpen(3, MessageFilePath, OpenMode.Output)
                                 PrintLine(3, MSG_Body)
                                 FileClose(3)

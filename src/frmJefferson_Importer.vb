@@ -999,9 +999,8 @@ Public Class frmJefferson_Importer
             Dim ApparatusList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
             ' Each entry is compared with the start of a line, so "10" also matches lines for
-            ' "1011", and "CL" may appear anywhere in the line. An empty apparatus list splits
-            ' into one empty entry, which matches every line. The latest CL time across all listed
-            ' units becomes incident_close.
+            ' "1011", and "CL" may appear anywhere in the line. Empty entries are left out. The
+            ' latest CL time across all listed units becomes incident_close.
             For Each ApparatusInList As String In ApparatusList
                 ApparatusInList = ApparatusInList.Trim
                 RawListIndex = start_index1
@@ -1462,8 +1461,7 @@ Public Class frmJefferson_Importer
                 RawListIndex = RawListIndex + 1
             Loop
 
-            ' The line after the header. The same prefix matching as the close-time scan applies,
-            ' and an empty entry matches every line.
+            ' The line after the header. The same prefix matching as the close-time scan applies.
             Dim start_index1 As Integer = RawListIndex
 
             Dim ApparatusList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()

@@ -862,8 +862,7 @@ Public Class frmOswego_Importer
 
 #Region "Get Incident Close Time"
         Try
-            ' An empty apparatus list splits into one empty entry. An empty entry matches the
-            ' start of every line.
+            ' Empty entries, such as the one an empty apparatus list splits into, are left out.
             Dim FilterApparatus() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             i = 0
             Line = ""

@@ -1734,7 +1734,7 @@ Public Class frmPelrinor_Importer
 
             ' The apparatus list is comma-separated, e.g. "401,402,461,471". Lines are matched by
             ' prefix, so an ID that is the start of another (40 and 401) also picks up that unit's
-            ' lines. An empty entry, such as one from a trailing comma, matches every line.
+            ' lines. Empty entries, such as one from a trailing comma, are left out.
             Dim Items As String() = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
             For Each Item As String In Items
                 Item = Item.Trim

@@ -914,8 +914,7 @@ Public Class frmTioga_Importer
                     strLine = RawIncidentListBox.Items.Item(m)
                     Try
                         ' This is a substring match. An id also matches lines that merely contain
-                        ' it, and an empty entry from a doubled or trailing comma matches every
-                        ' CMPLT line.
+                        ' it. Empty entries from a doubled or trailing comma were left out above.
                         If strLine.Contains(WholeWord) And strLine.Contains("CMPLT") Then
                             len = strLine.Length
                             If len > 10 Then
