@@ -48,7 +48,6 @@ Partial Class frmEquipmentInvolvedTree
         Dim TreeNode24 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("143 Heater, oil filled")
         Dim TreeNode25 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("144 Heat lamp")
         Dim TreeNode26 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("145 Heat tape")
-        Dim TreeNode27 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("145 Heat tape")
         Dim TreeNode28 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("151 Water heater")
         Dim TreeNode29 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("152 Steam line, heat pipe, hot air duct")
         Dim TreeNode30 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Furnace, boiler, water heater", New System.Windows.Forms.TreeNode() {TreeNode19, TreeNode20, TreeNode21, TreeNode22, TreeNode23, TreeNode24, TreeNode25, TreeNode26, TreeNode28, TreeNode29})
@@ -385,9 +384,6 @@ Partial Class frmEquipmentInvolvedTree
         TreeNode26.ForeColor = System.Drawing.Color.Blue
         TreeNode26.Name = "Node18"
         TreeNode26.Text = "145 Heat tape"
-        TreeNode27.ForeColor = System.Drawing.Color.Blue
-        TreeNode27.Name = "Node19"
-        TreeNode27.Text = "145 Heat tape"
         TreeNode28.ForeColor = System.Drawing.Color.Blue
         TreeNode28.Name = "Node20"
         TreeNode28.Text = "151 Water heater"
