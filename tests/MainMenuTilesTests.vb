@@ -289,62 +289,16 @@ Public Class MainMenuTilesTests
 
     'Express Text reads its mail settings and members from the Access file Data\DataDemon.mdb (the test writes it for
     'the program's OLE DB stand-in) and sends one message: a member by text message through the carrier's SMS
-    'gateway, a member by e-mail.
+    'gateway, a member by e-mail, and one who wants e-mail only and has no carrier at the whole of a long address. The
+    'message names no recipient to the others.
     <Fact>
     Public Sub ExpressTextSendsTheMessageToEachMembersPhoneGatewayOrMailAddress()
         Dim c = Db.NewCustomer()
         Db.BehindLicence(c)
         StationUi.InstallMailBee()
-        AccessFile.Write(Path.Combine(Application.StartupPath, "Data", "DataDemon.mdb"),
-            "CREATE TABLE tblFireStation (smtpServerName TEXT, MyEmailAddress TEXT, MyEmailPassword TEXT, smtpPortNumber INTEGER)",
-            "INSERT INTO tblFireStation VALUES ('127.0.0.1', 'chief@station.example', 'pw', " & MailServers.SmtpPort & ")",
-            "CREATE TABLE tblCarrierList (Carrier TEXT, SMS TEXT)",
-            "INSERT INTO tblCarrierList VALUES ('Verizon', '@vtext.example')",
-            "CREATE TABLE tblEmployeeInformation ([ID Number] TEXT, [Last Name] TEXT, [First Name] TEXT, MI TEXT, Suffix TEXT, [Paging Group] TEXT, " &
-            "[Cell Phone] TEXT, [Email Address] TEXT, Notification TEXT, Carrier TEXT)",
-            "INSERT INTO tblEmployeeInformation VALUES ('7', 'ADAMS', 'Amy', '', '', 'Chief', '(555) 123-4567', '', 'Text Message', 'Verizon'), " &
-            "('8', 'BAKER', 'Bob', '', '', 'EMS', '', 'bob.baker@example.org', 'Email', 'Verizon')")
-        Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = True
-        Using servers As New MailServers(), watcher As New DialogWatcher()
-            Dim menu = ShowMenu()
-            Dim listed As String() = Nothing
-            WhenShown("frmExpressText", Function(f) CType(f, Data_Demon.frmExpressText).RecipiantListBox.Items.Count > 0,
-                Sub(f)
-                    Dim express = CType(f, Data_Demon.frmExpressText)
-                    listed = express.RecipiantListBox.CheckedItems.Cast(Of Object).Select(Function(o) o.ToString().Split("#"c)(1)).ToArray()
-                    express.HeaderTextBox.Text = "Drill"
-                    express.BodyTextBox.Text = "Tonight at 7"
-                    ClickOn(express.SendTextButton)
-                    DialogWatcher.PumpUntil(Function() watcher.Seen.Contains("Express Text: Text message sent") AndAlso servers.Delivered() >= 2)
-                    express.Close()
-                End Sub)
-            ClickOn(menu.PicExpressText)
-            Assert.Equal({"5551234567@vtext.example", "bob.baker@example.org"}, listed)
-            Assert.Contains("Express Text: Text message sent", watcher.Seen)
-            Dim mail = Directory.GetFiles(Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) File.ReadAllText(n)).Single(Function(t) t.Contains("Subject: Drill"))
-            Assert.Matches("X-RcptTo: .*5551234567@vtext.example", mail)
-            Assert.Matches("X-RcptTo: .*bob.baker@example.org", mail)
-            Assert.Contains("Tonight at 7", mail)
-            menu.Close()
-            Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = False
-        End Using
-    End Sub
-
-    'A member who wants e-mail only and has no carrier gets the text at the whole of a long address, and the message
-    'names no recipient to the others.
-    <Fact>
-    Public Sub ExpressTextReachesAnEmailOnlyMemberWithoutACarrierAndShowsNoRecipientToTheOthers()
-        Dim c = Db.NewCustomer()
-        Db.BehindLicence(c)
-        StationUi.InstallMailBee()
-        AccessFile.Write(Path.Combine(Application.StartupPath, "Data", "DataDemon.mdb"),
-            "CREATE TABLE tblFireStation (smtpServerName TEXT, MyEmailAddress TEXT, MyEmailPassword TEXT, smtpPortNumber INTEGER)",
-            "INSERT INTO tblFireStation VALUES ('127.0.0.1', 'chief@station.example', 'pw', " & MailServers.SmtpPort & ")",
-            "CREATE TABLE tblCarrierList (Carrier TEXT, SMS TEXT)",
-            "INSERT INTO tblCarrierList VALUES ('Verizon', '@vtext.example')",
-            "CREATE TABLE tblEmployeeInformation ([ID Number] TEXT, [Last Name] TEXT, [First Name] TEXT, MI TEXT, Suffix TEXT, [Paging Group] TEXT, " &
-            "[Cell Phone] TEXT, [Email Address] TEXT, Notification TEXT, Carrier TEXT)",
-            "INSERT INTO tblEmployeeInformation VALUES ('7', 'ADAMS', 'Amy', '', '', 'Chief', '(555) 123-4567', '', 'Text Message', 'Verizon'), " &
+        WriteExpressTextData(MailServers.SmtpPort,
+            "('7', 'ADAMS', 'Amy', '', '', 'Chief', '(555) 123-4567', '', 'Text Message', 'Verizon'), " &
+            "('8', 'BAKER', 'Bob', '', '', 'EMS', '', 'bob.baker@example.org', 'Email', 'Verizon'), " &
             "('9', 'CARTER', 'Cal', '', '', 'EMS', '', 'cal.carter@northriver-volunteer-fire.example', 'Email', '')")
         Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = True
         Using servers As New MailServers(), watcher As New DialogWatcher()
@@ -361,10 +315,14 @@ Public Class MainMenuTilesTests
                     express.Close()
                 End Sub)
             ClickOn(menu.PicExpressText)
-            Assert.Equal({"5551234567@vtext.example", "cal.carter@northriver-volunteer-fire.example"}, listed)
+            Assert.Equal({"5551234567@vtext.example", "bob.baker@example.org", "cal.carter@northriver-volunteer-fire.example"}, listed)
+            Assert.Contains("Express Text: Text message sent", watcher.Seen)
             Dim mail = Directory.GetFiles(Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) File.ReadAllText(n)).Single(Function(t) t.Contains("Subject: Drill"))
+            Assert.Matches("X-RcptTo: .*5551234567@vtext.example", mail)
+            Assert.Matches("X-RcptTo: .*bob.baker@example.org", mail)
             Assert.Matches("X-RcptTo: .*cal.carter@northriver-volunteer-fire.example", mail)
             Assert.DoesNotMatch("(?mi)^b?cc:", mail)
+            Assert.Contains("Tonight at 7", mail)
             menu.Close()
             Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = False
         End Using
@@ -376,14 +334,7 @@ Public Class MainMenuTilesTests
         Dim c = Db.NewCustomer()
         Db.BehindLicence(c)
         StationUi.InstallMailBee()
-        AccessFile.Write(Path.Combine(Application.StartupPath, "Data", "DataDemon.mdb"),
-            "CREATE TABLE tblFireStation (smtpServerName TEXT, MyEmailAddress TEXT, MyEmailPassword TEXT, smtpPortNumber INTEGER)",
-            "INSERT INTO tblFireStation VALUES ('127.0.0.1', 'chief@station.example', 'pw', 9599)",
-            "CREATE TABLE tblCarrierList (Carrier TEXT, SMS TEXT)",
-            "INSERT INTO tblCarrierList VALUES ('Verizon', '@vtext.example')",
-            "CREATE TABLE tblEmployeeInformation ([ID Number] TEXT, [Last Name] TEXT, [First Name] TEXT, MI TEXT, Suffix TEXT, [Paging Group] TEXT, " &
-            "[Cell Phone] TEXT, [Email Address] TEXT, Notification TEXT, Carrier TEXT)",
-            "INSERT INTO tblEmployeeInformation VALUES ('7', 'ADAMS', 'Amy', '', '', 'Chief', '(555) 123-4567', '', 'Text Message', 'Verizon')")
+        WriteExpressTextData(9599, "('7', 'ADAMS', 'Amy', '', '', 'Chief', '(555) 123-4567', '', 'Text Message', 'Verizon')")
         Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = True
         Using watcher As New DialogWatcher()
             Dim menu = ShowMenu()
@@ -402,5 +353,18 @@ Public Class MainMenuTilesTests
             menu.Close()
             Data_Demon.My.MyProject.Forms.frmLogin.ExpressTextButtonEnabled = False
         End Using
+    End Sub
+
+    'Writes the Access file Express Text reads: the station's mail settings (SMTP on smtpPort), one carrier, and the
+    'members given as VALUES rows.
+    Private Shared Sub WriteExpressTextData(smtpPort As Integer, members As String)
+        AccessFile.Write(Path.Combine(Application.StartupPath, "Data", "DataDemon.mdb"),
+            "CREATE TABLE tblFireStation (smtpServerName TEXT, MyEmailAddress TEXT, MyEmailPassword TEXT, smtpPortNumber INTEGER)",
+            "INSERT INTO tblFireStation VALUES ('127.0.0.1', 'chief@station.example', 'pw', " & smtpPort & ")",
+            "CREATE TABLE tblCarrierList (Carrier TEXT, SMS TEXT)",
+            "INSERT INTO tblCarrierList VALUES ('Verizon', '@vtext.example')",
+            "CREATE TABLE tblEmployeeInformation ([ID Number] TEXT, [Last Name] TEXT, [First Name] TEXT, MI TEXT, Suffix TEXT, [Paging Group] TEXT, " &
+            "[Cell Phone] TEXT, [Email Address] TEXT, Notification TEXT, Carrier TEXT)",
+            "INSERT INTO tblEmployeeInformation VALUES " & members)
     End Sub
 End Class
