@@ -132,12 +132,14 @@ Public Class frmMaintenance
             Dim i As Integer = EquipmentInventoryDataGridView.CurrentRow.Index
             ' Cell 4 is the EquipmentID column in this grid's Columns order, so adding or moving
             ' columns in the designer changes which value is read. If CurrentRow is Nothing (empty
-            ' grid), the empty Catch leaves the log showing the previous item.
+            ' grid), the Catch clears the log and the selection so neither stays on the previous item.
             CurrentSelectedEquipmentID = EquipmentInventoryDataGridView(4, i).Value
             ' ClearBeforeFill is True, so this replaces the whole EquipmentMaint table with the
             ' new item's rows. Unsaved log changes are dropped on every selection change.
             Me.EquipmentMaintTableAdapter.FillByEquipmentID(DataDemonDataSet.EquipmentMaint, GlobalCustomerID, CurrentSelectedEquipmentID)
         Catch
+            CurrentSelectedEquipmentID = String.Empty
+            Me.DataDemonDataSet.EquipmentMaint.Clear()
         End Try
     End Sub
     Private Sub MemberInventoryDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles MemberInventoryDataGridView.SelectionChanged
@@ -169,10 +171,10 @@ Public Class frmMaintenance
                 Me.Validate()
                 Me.EquipmentMaintBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-                ' The refill uses the EquipmentID of the current InventoryMaint row, whichever
-                ' grid is showing. It is skipped when that value is empty or not numeric.
-                If IsNumeric(MaintEquipmentIDTextBox.Text) = True Then
-                    Me.EquipmentMaintTableAdapter.FillByEquipmentID(Me.DataDemonDataSet.EquipmentMaint, GlobalCustomerID, MaintEquipmentIDTextBox.Text)
+                ' The refill uses the EquipmentID selected in whichever grid is showing. It is
+                ' skipped when that value is empty or not numeric.
+                If IsNumeric(CurrentSelectedEquipmentID) = True Then
+                    Me.EquipmentMaintTableAdapter.FillByEquipmentID(Me.DataDemonDataSet.EquipmentMaint, GlobalCustomerID, CurrentSelectedEquipmentID)
                 End If
                 Cursor = Cursors.Default
                 Beep()
@@ -242,7 +244,7 @@ Public Class frmMaintenance
     End Sub
     Private Sub DataGridView_DataError1(sender As Object, e As DataGridViewDataErrorEventArgs) Handles InventoryMaintDataGridView.DataError
         Try
-            Me.EquipmentMaintBindingSource.CancelEdit()
+            Me.InventoryMaintBindingSource.CancelEdit()
         Catch
         End Try
     End Sub
