@@ -56,7 +56,7 @@ Public Class frmMemberElectedPosHeldReportViewer
             Dim LastName As String = Nothing
             Dim FirstName As String = Nothing
             Dim MI As String = Nothing
-            Dim objDbVKConnect As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using objDbVKConnect As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             objDbVKConnect.Open()
             Dim Query As String = "SELECT IDNumber,LastName, FirstName, MI " & " FROM MemberInformation WHERE Customers_CustomerID = @CustomerID " & " AND (Status = 'ACTIVE' OR Status = 'INACTIVE' OR Status = 'PROBATIONARY' OR Status = 'CAREER') ORDER BY LastName"
             Dim objDbCmd As New MySql.Data.MySqlClient.MySqlCommand(Query, objDbVKConnect)
@@ -79,6 +79,7 @@ Public Class frmMemberElectedPosHeldReportViewer
             objDbVKConnect.Close()
             objDbCmd.Dispose()
             objDbVKConnect.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -86,7 +87,7 @@ Public Class frmMemberElectedPosHeldReportViewer
     Private Sub LookUpGlobalMemberIdNumber()
         GlobalMemberID = String.Empty
         Try
-            Dim objDbVKConnect As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using objDbVKConnect As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             objDbVKConnect.Open()
             Dim Query As String = Nothing
             Query = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
@@ -105,6 +106,7 @@ Public Class frmMemberElectedPosHeldReportViewer
             objDbVKConnect.Close()
             objDbCmd.Dispose()
             objDbVKConnect.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Looking up member ID number", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
