@@ -123,7 +123,7 @@ Public Class frmMemberInventoryReportViewer
 
         Catch ex As Exception
             lblSelect.Text = "Select member to generate report"
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -134,7 +134,7 @@ Public Class frmMemberInventoryReportViewer
         Try
 
 
-            Dim cnData As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cnData As New MySqlConnection(MysqlDatabaseConnectionString)
             cnData.Open()
 
             Dim Sql As String = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
@@ -156,6 +156,7 @@ Public Class frmMemberInventoryReportViewer
 
             cmdData.Dispose()
             cnData.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Looking up member ID number", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -173,7 +174,7 @@ Public Class frmMemberInventoryReportViewer
             MIDr = ""
 
 
-            Dim cnMemberData As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cnMemberData As New MySqlConnection(MysqlDatabaseConnectionString)
             cnMemberData.Open()
 
             ' Only these four statuses are listed, sorted by last name and not by ID.
@@ -202,6 +203,7 @@ Public Class frmMemberInventoryReportViewer
             cnMemberData.Close()
             cmdMemberData.Dispose()
             cnMemberData.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
