@@ -90,7 +90,7 @@ Public Class frmMemberTrainingReportViewer
     Private Sub LookUpGlobalMemberIdNumber()
         GlobalMemberID = String.Empty
         Try
-            Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()
             Dim Select_Command As String = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
             Dim cmd As New MySqlCommand(Select_Command, cn)
@@ -108,6 +108,7 @@ Public Class frmMemberTrainingReportViewer
             cn.Close()
             cmd.Dispose()
             cn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Looking up member ID number", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -120,7 +121,7 @@ Public Class frmMemberTrainingReportViewer
             Dim Display2 As String = Nothing
             Dim Display3 As String = Nothing
             Dim Display4 As String = Nothing
-            Dim cn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cn As New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()
             ' Members with any other status are left out of the selector list.
             Dim SqlCommand As String = "SELECT IDNumber, LastName, FirstName, MI FROM MemberInformation WHERE Customers_CustomerID = @CustomerID " & " AND (Status = 'ACTIVE' OR Status = 'INACTIVE' OR Status = 'PROBATIONARY' OR Status = 'SOCIAL' OR Status = 'ASSOCIATE' OR Status = 'CAREER') ORDER BY LastName"
@@ -142,6 +143,7 @@ Public Class frmMemberTrainingReportViewer
             cn.Close()
             cmd.Dispose()
             cn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Members", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
