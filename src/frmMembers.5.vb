@@ -31,6 +31,7 @@ Partial Public Class frmMembers
         Catch ex As Exception
 
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Print Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -188,6 +189,7 @@ Partial Public Class frmMembers
         Catch ex As Exception
 
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Print Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -309,6 +311,8 @@ Partial Public Class frmMembers
 
     Public Sub DatabaseConnection_LastPhysical()
 
+        Dim MysqlConn As MySqlConnection = Nothing
+        Dim reader As MySqlDataReader = Nothing
 
         Try
 
@@ -320,7 +324,6 @@ Partial Public Class frmMembers
             Dim MySQLLastPhysical As Date = Nothing
 
 
-            Dim MysqlConn As MySqlConnection
             MysqlConn = New MySqlConnection
             MysqlConn.ConnectionString = MysqlDatabaseConnectionString
             MysqlConn.Open()
@@ -339,7 +342,6 @@ Partial Public Class frmMembers
             command = New MySqlCommand(Query, MysqlConn)
             command.Parameters.AddWithValue("@MemberID", MemberIDTextBox.Text)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim reader As MySqlDataReader
             ' With CommandBehavior.CloseConnection, closing the reader also closes MysqlConn.
             reader = command.ExecuteReader(CommandBehavior.CloseConnection)
 
@@ -405,6 +407,9 @@ Partial Public Class frmMembers
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Reading last Physical", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If MysqlConn IsNot Nothing Then MysqlConn.Dispose()
         End Try
 
     End Sub
@@ -568,22 +573,32 @@ Partial Public Class frmMembers
 
                 End While
 
-                'VARIABLE CONVERTS FIT TEST FREQUENCY NUMERIC UP DOWN TO INTEGER
+                If MySQLLastMaskFitTest < #01/01/1900# Then
 
-                Dim NumericCheck As Integer = Convert.ToInt32(FitTestFrequencyNumericUpDown.Value)
+                    'DISPLAY TO USER EMPTY TEXTBOXES INSTEAD OF FALSE DATE
+                    LastMaskFitTestTextBox1.Text = ""
+                    MaskFitTestExpDateTextBox1.Text = ""
 
-                ' Same rule as the physical: the expiry is the last test date plus the whole
-                ' number of years taken from FitTestFrequencyNumericUpDown. With a frequency of 1,
-                ' a test on 10 June expires on 10 June of the next year.
-                LastMaskFitTestTextBox1.Text = MySQLLastMaskFitTest.ToString("MM/dd/yyyy")
+                Else
 
-                'TAKES THE LAST FIT TEST DATE FROM MYSQL AND ADDS ADDITIONAL YEARS WHICH ARE CONVERTED FROM AN INTEGER EARLIER.
+                    'VARIABLE CONVERTS FIT TEST FREQUENCY NUMERIC UP DOWN TO INTEGER
 
-                MaskFitTestExpDateTextBox1.Text = (MySQLLastMaskFitTest.AddYears(NumericCheck)).ToString("MM/dd/yyyy")
+                    Dim NumericCheck As Integer = Convert.ToInt32(FitTestFrequencyNumericUpDown.Value)
 
-                LastMaskFitTestTextBox1.Text = LastMaskFitTestTextBox1.Text
+                    ' Same rule as the physical: the expiry is the last test date plus the whole
+                    ' number of years taken from FitTestFrequencyNumericUpDown. With a frequency of 1,
+                    ' a test on 10 June expires on 10 June of the next year.
+                    LastMaskFitTestTextBox1.Text = MySQLLastMaskFitTest.ToString("MM/dd/yyyy")
 
-                MaskFitTestExpDateTextBox1.Text = MaskFitTestExpDateTextBox1.Text
+                    'TAKES THE LAST FIT TEST DATE FROM MYSQL AND ADDS ADDITIONAL YEARS WHICH ARE CONVERTED FROM AN INTEGER EARLIER.
+
+                    MaskFitTestExpDateTextBox1.Text = (MySQLLastMaskFitTest.AddYears(NumericCheck)).ToString("MM/dd/yyyy")
+
+                    LastMaskFitTestTextBox1.Text = LastMaskFitTestTextBox1.Text
+
+                    MaskFitTestExpDateTextBox1.Text = MaskFitTestExpDateTextBox1.Text
+
+                End If
 
             Else
 
@@ -1141,10 +1156,13 @@ Partial Public Class frmMembers
 
             End If
 
-        Catch ex As Exception
-            ' Every exception in this method ends in the same "already open" notice.
+        Catch ex As IOException When (System.Runtime.InteropServices.Marshal.GetHRForException(ex) And &HFFFF) = 32
+            ' A sharing violation ends in the "already open" notice.
             Cursor = Cursors.Default
             MessageBox.Show("File is aready open", "WARNING", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Error opening attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

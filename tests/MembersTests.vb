@@ -200,6 +200,10 @@ Public Class MembersTests
             Assert.Equal("Dr. Abel 2020-01-02|Dr. Kay " & TodayText, Records(customer, "Physicals", "Physician, PhysicalDate"))
             Assert.Equal(2, f.TblMemberPhysicalsDataGridView.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
 
+            'the fit test on record has no date: the last fit test shows empty, as a physical's does
+            f.MemberTabControl.SelectedTab = f.TabMaskFitTest
+            Pump(300)
+            Assert.Equal("", f.LastMaskFitTestTextBox1.Text)
             AddRecord(f.PicAddFitTest, Function() Forms.frmEditMaskFitTest,
                       Sub(m)
                           Type(m.TestResultComboBox, "Pass")
