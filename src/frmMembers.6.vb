@@ -36,15 +36,18 @@ Partial Public Class frmMembers
                 request.EnableSsl = True
                 request.Credentials = New Net.NetworkCredential(ftpUser, ftpPW)
                 request.Method = System.Net.WebRequestMethods.Ftp.DownloadFile
-                Dim response As System.Net.FtpWebResponse = request.GetResponse()
-                Dim responseStream As IO.Stream = response.GetResponseStream()
+                Using response As System.Net.FtpWebResponse = request.GetResponse()
+                    Using responseStream As IO.Stream = response.GetResponseStream()
 
-                ' The local file is fully written and closed before Process.Start. This lets the
-                ' opening application read the whole file without hitting a sharing lock.
-                Dim fs As System.IO.Stream = File.Create(StrPath)
-                responseStream.CopyTo(fs)
-                fs.Close()
-                response.Close()
+                        ' The local file is fully written and closed before Process.Start. This lets the
+                        ' opening application read the whole file without hitting a sharing lock.
+                        Using fs As System.IO.Stream = File.Create(StrPath)
+                            responseStream.CopyTo(fs)
+                            fs.Close()
+                        End Using
+                    End Using
+                    response.Close()
+                End Using
 
                 ' Passing a document path opens it in whatever program Windows associates with its
                 ' extension.
@@ -148,12 +151,12 @@ Partial Public Class frmMembers
             End If
             ' These tests look for the text anywhere in the file name, not only at its end. For
             ' example, "notes.zip.txt" is blocked as well.
-            If fname.Contains(".zip") Then
+            If fname.ToLowerInvariant().Contains(".zip") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.zip)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            If fname.Contains(".exe") Then
+            If fname.ToLowerInvariant().Contains(".exe") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.exe)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
@@ -173,10 +176,11 @@ Partial Public Class frmMembers
             ' The whole file is held in memory. The size check above keeps this to at most
             ' 5,000,000 bytes.
             Dim fileContents As Byte() = IO.File.ReadAllBytes(SourcePath)
-            Dim requestStream As IO.Stream = request.GetRequestStream
-            requestStream.Write(fileContents, 0, fileContents.Length)
-            requestStream.Close()  'places the file in the ftp folder
-            requestStream.Dispose()
+            Using requestStream As IO.Stream = request.GetRequestStream
+                requestStream.Write(fileContents, 0, fileContents.Length)
+                requestStream.Close()  'places the file in the ftp folder
+                requestStream.Dispose()
+            End Using
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error Adding Attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -186,7 +190,7 @@ Partial Public Class frmMembers
         ' This block is reached only after a successful upload, because the catch above exits the
         ' Sub.
         Try
-            Dim memberconnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using memberconnection As New MySqlConnection(MysqlDatabaseConnectionString)
             Dim insertstring = "INSERT INTO MemberAttachments (Customers_CustomerID, MemberInformation_MemberID, IDNumber, AttachmentFileName)  " &
                 "VALUES (@Customers_CustomerID, @MemberInformation_MemberID, @IDNumber, @AttachmentFileName)"
             Dim sqlcomm As New MySqlCommand(insertstring, memberconnection)
@@ -199,6 +203,7 @@ Partial Public Class frmMembers
             memberconnection.Open()
             sqlcomm.ExecuteNonQuery()
             memberconnection.Close()
+            End Using
             Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error updating database with new attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -212,7 +217,7 @@ Partial Public Class frmMembers
             Else
                 Dim response = MessageBox.Show("Are you sure you want to permanently delete this attachment?", "DELETE ATTACHMENT", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If response = DialogResult.Yes Then
-                    ' The delete runs on a separate thread. IsBackground means this thread does
+                    ' The delete is started from a separate thread. IsBackground means this thread does
                     ' not keep the process alive if the form closes while it runs.
                     Thread3 = New Thread(AddressOf DeleteAttachment)
                     Thread3.IsBackground = True
@@ -228,13 +233,17 @@ Partial Public Class frmMembers
     ''' message, so the FTP delete is still tried when the row delete fails.
     ''' </summary>
     Private Sub DeleteAttachment()
+        If InvokeRequired Then
+            Invoke(New MethodInvoker(AddressOf DeleteAttachment))
+            Exit Sub
+        End If
         ' The name is captured before anything else, because LoadAttachmentList below reloads the
         ' list. After the reload, SelectedItem can no longer be relied on.
         Dim itemname As String = AttachmentsListBox.SelectedItem.ToString
 
         Try
             Cursor = Cursors.WaitCursor
-            Dim memberconnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using memberconnection As New MySqlConnection(MysqlDatabaseConnectionString)
             ' A row is removed only when customer, member and stored file name all match.
             Dim deletestring = "DELETE FROM MemberAttachments WHERE Customers_CustomerID = @Customers_CustomerID AND " &
                  "MemberInformation_MemberID = @MemberInformation_MemberID AND AttachmentFileName = @AttachmentFileName "
@@ -247,6 +256,7 @@ Partial Public Class frmMembers
             sqlcomm.ExecuteNonQuery()
             memberconnection.Close()
             memberconnection.Dispose()
+            End Using
             ' The list is reloaded after the row is gone but before the server file is deleted.
             LoadAttachmentList()
             Cursor = Cursors.Default
@@ -264,6 +274,7 @@ Partial Public Class frmMembers
             ' GetResponse sends the delete command. A server error such as a missing file raises
             ' an exception that is reported below. The response body itself is not read.
             Dim response As System.Net.FtpWebResponse = request.GetResponse
+            response.Close()
 
         Catch ex As Exception
             Cursor = Cursors.Default
