@@ -120,6 +120,10 @@ Public Class frmNERIS_CivilianCasualies
         End Try
     End Sub
 
+    Private Sub rescue_actionCheckedListBox_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles rescue_actionCheckedListBox.KeyUp
+        rescue_actionCheckedListBox_MouseUp(sender, Nothing)
+    End Sub
+
     Private Sub CheckRescueAction_Boxes()
         Try
             ' Text of two characters or fewer is treated as no actions.

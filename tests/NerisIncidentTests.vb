@@ -269,6 +269,34 @@ Public Class NerisIncidentTests
         End Try
     End Sub
 
+    'A rescue action checked with the space bar is saved with the civilian casualty.
+    <Fact>
+    Public Sub ARescueActionCheckedWithTheKeyboardIsSaved()
+        Dim customer = Db.NewCustomer()
+        Dim form = OpenIncidents(customer)
+        Try
+            Dim id = AddIncident(form)
+            watcher.OnShown("frmNERIS_CivilianCasualies") = Sub(f)
+                                                               Dim civ = CType(f, Data_Demon.frmNERIS_CivilianCasualies)
+                                                               Type(civ.Nonff_rescue_typeComboBox1, "RESCUED_BY_FIREFIGHTER")
+                                                               Dim list = civ.rescue_actionCheckedListBox
+                                                               list.Focus()
+                                                               list.SelectedIndex = 1
+                                                               'The space bar's key down, character and key up, as the list gets them.
+                                                               For Each m In {&H100, &H102, &H101}
+                                                                   GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {Message.Create(list.Handle, m, New IntPtr(32), IntPtr.Zero)})
+                                                               Next
+                                                               Click(civ, "PicSave_Click")
+                                                               If f.Visible Then f.Close()
+                                                           End Sub
+            Click(form, "Add_Civ_CasualtyToolStripMenuItem_Click")
+            Assert.Equal("HYDRAULIC_TOOL_USE", Db.Scalar("SELECT nonff_rescue_actions FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
     'Attendance: the unit and then a member are double-clicked into the tree (Auto makes the first one Driver),
     'and the edit dialog changes the member's duty; the incident screen's grid and units follow.
     <Fact>
