@@ -83,7 +83,6 @@ Public Class frmNERIS_EditUnits
             Cursor = Cursors.Default
             Close()
         Catch ex As Exception
-            NERIS_UnitBindingSource.CancelEdit()
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message,
                         "Save Error",
