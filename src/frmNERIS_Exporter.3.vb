@@ -39,7 +39,7 @@ Partial Public Class frmNERIS_Exporter
                     LocationCommand1.Parameters.AddWithValue("@IncidentID", IncidentID)
                     ' CommandBehavior.CloseConnection makes closing the reader also close its
                     ' connection.
-                    Dim LocationReader1 As MySql.Data.MySqlClient.MySqlDataReader = LocationCommand1.ExecuteReader(CommandBehavior.CloseConnection)
+                    Using LocationReader1 As MySql.Data.MySqlClient.MySqlDataReader = LocationCommand1.ExecuteReader(CommandBehavior.CloseConnection)
                     ' Each location use row is checked on its own. Having no row at all counts as
                     ' an incomplete tab.
                     If LocationReader1.HasRows Then
@@ -75,6 +75,7 @@ Partial Public Class frmNERIS_Exporter
                     LocationConnection1.Close()
                     LocationCommand1.Dispose()
                     LocationConnection1.Dispose()
+                    End Using
                 End If
 
 
@@ -104,7 +105,7 @@ Partial Public Class frmNERIS_Exporter
             UnitCommand1 = New MySql.Data.MySqlClient.MySqlCommand(UnitquerystringM1, UnitConnection1)
             UnitCommand1.Parameters.AddWithValue("@CustomerID", CustomerID)
             UnitCommand1.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Dim UnitReader1 As MySql.Data.MySqlClient.MySqlDataReader = UnitCommand1.ExecuteReader(CommandBehavior.CloseConnection)
+            Using UnitReader1 As MySql.Data.MySqlClient.MySqlDataReader = UnitCommand1.ExecuteReader(CommandBehavior.CloseConnection)
             If UnitReader1.HasRows Then
                 While UnitReader1.Read()
 
@@ -305,6 +306,7 @@ Partial Public Class frmNERIS_Exporter
             UnitConnection1.Close()
             UnitCommand1.Dispose()
             UnitConnection1.Dispose()
+            End Using
 
 
         Catch ex As Exception
@@ -562,7 +564,7 @@ Partial Public Class frmNERIS_Exporter
             FireCountCommand = New MySql.Data.MySqlClient.MySqlCommand(FirequerystringM, FireCountConnection)
             FireCountCommand.Parameters.AddWithValue("@CustomerID", CustomerID)
             FireCountCommand.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Dim FireCountReader As MySql.Data.MySqlClient.MySqlDataReader = FireCountCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            Using FireCountReader As MySql.Data.MySqlClient.MySqlDataReader = FireCountCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If FireCountReader.HasRows Then
                 While FireCountReader.Read()
                     myIncidentTypeString = FireCountReader.Item("incident_final_type".ToString.ToUpper)
@@ -638,6 +640,7 @@ Partial Public Class frmNERIS_Exporter
             FireCountConnection.Close()
             FireCountCommand.Dispose()
             FireCountConnection.Dispose()
+            End Using
 
         Catch ex As Exception
             Cursor = Cursors.Default
@@ -662,7 +665,7 @@ Partial Public Class frmNERIS_Exporter
             FireCountCommand = New MySql.Data.MySqlClient.MySqlCommand(FirequerystringM, FireCountConnection)
             FireCountCommand.Parameters.AddWithValue("@CustomerID", CustomerID)
             FireCountCommand.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Dim FireCountReader As MySql.Data.MySqlClient.MySqlDataReader = FireCountCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            Using FireCountReader As MySql.Data.MySqlClient.MySqlDataReader = FireCountCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If FireCountReader.HasRows Then
                 While FireCountReader.Read()
 
@@ -676,9 +679,12 @@ Partial Public Class frmNERIS_Exporter
                     writer.WritePropertyName("incident_number")
                     writer.WriteValue("DD" & CStr(FireCountReader.Item("IncidentID")))
 
-                    writer.WritePropertyName("people_present")
-                    ' The column's default (b'0') gives an untouched box a value to cast.
-                    writer.WriteValue(CType(FireCountReader.Item("incident_people_present"), Boolean))
+                    ' The column's default (b'0') gives an untouched box a value to cast. A NULL
+                    ' leaves people_present out.
+                    If IsDBNull(FireCountReader.Item("incident_people_present")) = False Then
+                        writer.WritePropertyName("people_present")
+                        writer.WriteValue(CType(FireCountReader.Item("incident_people_present"), Boolean))
+                    End If
                     writer.WritePropertyName("animals_rescued")
                     writer.WriteValue(FireCountReader.Item("incident_rescue_animal"))
                     writer.WritePropertyName("displacement_count")
@@ -713,6 +719,7 @@ Partial Public Class frmNERIS_Exporter
             FireCountConnection.Close()
             FireCountCommand.Dispose()
             FireCountConnection.Dispose()
+            End Using
 
         Catch ex As Exception
             Cursor = Cursors.Default
