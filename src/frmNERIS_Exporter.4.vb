@@ -98,7 +98,7 @@ Partial Public Class frmNERIS_Exporter
                     ' inside this null check, so a null nl_additional_info skips them too.
                     If IsDBNull(daILT("nl_additional_info")) = False Then
                         If daILT("nl_additional_info".ToString) <> "" Then
-                            incident_classification = daILT("nl_additional_info".ToString.ToUpper)
+                            incident_classification = daILT("nl_additional_info").ToString.ToUpper
 
                             If IsDBNull(daILT("place")) = False Then
                                 If daILT("place".ToString) <> "" Then
@@ -181,9 +181,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteEndArray()
                         End If
                     End If
+                    writer.WriteEndObject()
                 Loop
             End If
-            writer.WriteEndObject()
             daILT.Close()
             LoadLocationConnection.Close()
             cmdILT.Dispose()
@@ -203,15 +203,17 @@ Partial Public Class frmNERIS_Exporter
     ''' DBNull throws, and the section then ends in the Catch.
     ''' </summary>
     Private Sub LoadLocationUse()
+        Dim LoadLocationConnection As MySqlConnection = Nothing
+        Dim daILT As MySqlDataReader = Nothing
         Try
-            Dim LoadLocationConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            LoadLocationConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             LoadLocationConnection.Open()
             Dim SQLILT As String = "SELECT* FROM NERIS_mod_location_use WHERE Customers_CustomerID = @CustomerID AND Incident_IncidentID = @IncidentID"
 
             Dim cmdILT As New MySqlCommand(SQLILT, LoadLocationConnection)
             cmdILT.Parameters.AddWithValue("@CustomerID", CustomerID)
             cmdILT.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Dim daILT As MySqlDataReader = cmdILT.ExecuteReader(CommandBehavior.CloseConnection)
+            daILT = cmdILT.ExecuteReader(CommandBehavior.CloseConnection)
             If daILT.HasRows Then
                 Do While daILT.Read
                     writer.WritePropertyName("location_use")
@@ -256,6 +258,8 @@ Partial Public Class frmNERIS_Exporter
             Me.Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  Location Use")
             FileErrorListBox.Items.Add(ex.Message)
+            If daILT IsNot Nothing Then daILT.Close()
+            If LoadLocationConnection IsNot Nothing Then LoadLocationConnection.Dispose()
 
         End Try
     End Sub
@@ -327,15 +331,17 @@ Partial Public Class frmNERIS_Exporter
     ''' differs.
     ''' </summary>
     Private Sub LoadActionTaken()
+        Dim LoadLocationConnection As MySqlConnection = Nothing
+        Dim daILT As MySqlDataReader = Nothing
         Try
-            Dim LoadLocationConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            LoadLocationConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             LoadLocationConnection.Open()
             Dim SQLILT As String = "SELECT* FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND IncidentID = @IncidentID"
 
             Dim cmdILT As New MySqlCommand(SQLILT, LoadLocationConnection)
             cmdILT.Parameters.AddWithValue("@CustomerID", CustomerID)
             cmdILT.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Dim daILT As MySqlDataReader = cmdILT.ExecuteReader(CommandBehavior.CloseConnection)
+            daILT = cmdILT.ExecuteReader(CommandBehavior.CloseConnection)
             If daILT.HasRows Then
                 Do While daILT.Read
                     Dim NoAction As Boolean = False
@@ -410,6 +416,8 @@ Partial Public Class frmNERIS_Exporter
             Me.Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  Action Taken")
             FileErrorListBox.Items.Add(ex.Message)
+            If daILT IsNot Nothing Then daILT.Close()
+            If LoadLocationConnection IsNot Nothing Then LoadLocationConnection.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -417,19 +425,23 @@ Partial Public Class frmNERIS_Exporter
     ''' or RECEIVED.
     ''' </summary>
     Private Sub LoadMutualAid()
+        Dim LoadLocationConnection As MySqlConnection = Nothing
+        Dim daILT As MySqlDataReader = Nothing
+        Dim LoadFDConnection As MySqlConnection = Nothing
+        Dim dardFD As MySqlDataReader = Nothing
         Try
-            Dim LoadLocationConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            LoadLocationConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             LoadLocationConnection.Open()
             Dim SQLILT As String = "SELECT* FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND IncidentID = @IncidentID"
 
             Dim cmdILT As New MySqlCommand(SQLILT, LoadLocationConnection)
             cmdILT.Parameters.AddWithValue("@CustomerID", CustomerID)
             cmdILT.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Dim daILT As MySqlDataReader = cmdILT.ExecuteReader(CommandBehavior.CloseConnection)
+            daILT = cmdILT.ExecuteReader(CommandBehavior.CloseConnection)
             If daILT.HasRows Then
                 Do While daILT.Read
-                    Dim AIDDirection As String = daILT("incident_aid_direction".ToString.ToUpper)
-                    Dim AIDType As String = daILT("incident_aid_type".ToString.ToUpper)
+                    Dim AIDDirection As String = daILT("incident_aid_direction").ToString.ToUpper
+                    Dim AIDType As String = daILT("incident_aid_type").ToString.ToUpper
                     If AIDDirection = "GIVEN" Or AIDDirection = "RECEIVED" Then
                         writer.WritePropertyName("aids")
                         writer.WriteStartArray()
@@ -445,14 +457,14 @@ Partial Public Class frmNERIS_Exporter
                                     Dim AidFD As String = strArry(i)
                                     ' One connection per listed department. It is closed before
                                     ' the next name is looked up.
-                                    Dim LoadFDConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                                    LoadFDConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                                     LoadFDConnection.Open()
                                     Dim SQLSource6 As String = "SELECT NERIS_ID FROM MutualAidList WHERE Customers_CustomerID = @CustomerID AND department = @Department"
 
                                     Dim cmdfd As New MySqlCommand(SQLSource6, LoadFDConnection)
                                     cmdfd.Parameters.AddWithValue("@CustomerID", CustomerID)
                                     cmdfd.Parameters.AddWithValue("@Department", AidFD)
-                                    Dim dardFD As MySqlDataReader = cmdfd.ExecuteReader(CommandBehavior.CloseConnection)
+                                    dardFD = cmdfd.ExecuteReader(CommandBehavior.CloseConnection)
 
                                     ' Every matching MutualAidList row produces an entry. A
                                     ' department named twice in the list, or stored twice in the
@@ -501,6 +513,10 @@ Partial Public Class frmNERIS_Exporter
             Me.Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  Mutual Aid")
             FileErrorListBox.Items.Add(ex.Message)
+            If dardFD IsNot Nothing Then dardFD.Close()
+            If LoadFDConnection IsNot Nothing Then LoadFDConnection.Dispose()
+            If daILT IsNot Nothing Then daILT.Close()
+            If LoadLocationConnection IsNot Nothing Then LoadLocationConnection.Dispose()
 
         End Try
     End Sub
