@@ -18,11 +18,13 @@ Partial Public Class frmNERIS_Exporter
     ''' writer currently has open.
     ''' </summary>
     Private Sub LoadHazards()
+        Dim conn As MySqlConnection = Nothing
+        Dim reader As MySqlDataReader = Nothing
         Try
             ' Nothing is written and no query runs unless the incident is flagged as a hazard.
             If Hazard = False Then Exit Sub
 
-            Dim conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            conn = New MySqlConnection(MysqlDatabaseConnectionString)
             conn.Open()
             Dim query As String
             query = "SELECT* FROM NERIS_mod_hazard WHERE Customers_CustomerID = @CustomerID AND Incident_IncidentID = @IncidentID"
@@ -30,7 +32,7 @@ Partial Public Class frmNERIS_Exporter
             Command.Parameters.AddWithValue("@CustomerID", CustomerID)
             Command.Parameters.AddWithValue("@IncidentID", IncidentID)
             ' Because of CloseConnection, closing this reader also closes conn.
-            Dim reader As MySqlDataReader = Command.ExecuteReader(CommandBehavior.CloseConnection)
+            reader = Command.ExecuteReader(CommandBehavior.CloseConnection)
             If reader.HasRows Then
                 Do While reader.Read()
                     ' Each matching row writes another "hazsit_detail" property into the same
@@ -42,7 +44,7 @@ Partial Public Class frmNERIS_Exporter
                     If IsDBNull(reader("hazsit_disposition")) = False Then
                         If reader("hazsit_disposition".ToString()) <> "" Then
                             writer.WritePropertyName("disposition")
-                            writer.WriteValue((reader("hazsit_disposition".ToString().ToUpper())))
+                            writer.WriteValue((reader("hazsit_disposition").ToString().ToUpper()))
 
                         End If
 
@@ -127,6 +129,8 @@ Partial Public Class frmNERIS_Exporter
             Me.Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  Hazard Module")
             FileErrorListBox.Items.Add(ex.Message)
+            If reader IsNot Nothing Then reader.Close()
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -312,19 +316,21 @@ Partial Public Class frmNERIS_Exporter
     ''' into the writer's open object. There is no wrapper object.
     ''' </summary>
     Private Sub LoadFireAlarm()
+        Dim conn As MySqlConnection = Nothing
+        Dim reader As MySqlDataReader = Nothing
         Try
             ' This module is gated on StructureFire, not on a flag of its own, so outside-only
             ' fires export no alarm data.
             If StructureFire = False Then Exit Sub
 
-            Dim conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            conn = New MySqlConnection(MysqlDatabaseConnectionString)
             conn.Open()
             Dim query As String
             query = "SELECT* FROM NERIS_mod_risk_reduction WHERE Customers_CustomerID = @CustomerID AND Incident_IncidentID = @IncidentID"
             Dim Command As MySqlCommand = New MySqlCommand(query, conn)
             Command.Parameters.AddWithValue("@CustomerID", CustomerID)
             Command.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Dim reader As MySqlDataReader = Command.ExecuteReader(CommandBehavior.CloseConnection)
+            reader = Command.ExecuteReader(CommandBehavior.CloseConnection)
             If reader.HasRows Then
                 Do While reader.Read()
 
@@ -335,17 +341,18 @@ Partial Public Class frmNERIS_Exporter
                             ' all, not even its presence.
                             If IsDBNull(reader("smoke_alarm_operation")) = False Then
                                 Dim writeAlarmOperation As String
-                                writeAlarmOperation = reader("smoke_alarm_operation".ToString().ToUpper())
+                                writeAlarmOperation = reader("smoke_alarm_operation").ToString().ToUpper()
                                 writer.WritePropertyName("smoke_alarm")
                                 writer.WriteStartObject()
                                 writer.WritePropertyName("presence")
                                 writer.WriteStartObject()
                                 writer.WritePropertyName("type")
                                 writer.WriteValue(("PRESENT"))
-                                writer.WritePropertyName("working")
-                                ' CBool on a NULL column throws. The rest of this module is then
-                                ' dropped through the catch.
-                                writer.WriteValue(CBool(reader("smoke_alarm_working")))
+                                ' A NULL working column leaves "working" out.
+                                If IsDBNull(reader("smoke_alarm_working")) = False Then
+                                    writer.WritePropertyName("working")
+                                    writer.WriteValue(CBool(reader("smoke_alarm_working")))
+                                End If
 
                                 writer.WritePropertyName("alarm_types")
                                 writer.WriteStartArray()
@@ -557,6 +564,8 @@ Partial Public Class frmNERIS_Exporter
             Me.Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  Fire and Smoke Alarms")
             FileErrorListBox.Items.Add(ex.Message)
+            If reader IsNot Nothing Then reader.Close()
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
     End Sub
 
