@@ -27,7 +27,7 @@ Partial Public Class frmNERIS_Exporter
             cmd1.Parameters.AddWithValue("@IncidentID", IncidentID)
             ' CloseConnection ties the connection to the reader: closing reader1 also closes
             ' MysqlConn6.
-            Dim reader1 As MySqlDataReader = cmd1.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader1 As MySqlDataReader = cmd1.ExecuteReader(CommandBehavior.CloseConnection)
 
             ' With no matching row nothing is written and both suppression keys are absent from
             ' the output.
@@ -52,7 +52,7 @@ Partial Public Class frmNERIS_Exporter
                             ' sprinklers_activated is written only for the two OPERATED_ outcomes;
                             ' failure_reason below only for OPERATED_NOT_EFFECTIVE and
                             ' NO_OPERATION.
-                            If reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_NOT_EFFECTIVE" Or reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_EFFECTIVE" Then
+                            If IsDBNull(reader1("fire_suppression_operation")) = False AndAlso (reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_NOT_EFFECTIVE" Or reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_EFFECTIVE") Then
                                 writer.WritePropertyName("sprinklers_activated")
                                 writer.WriteValue(reader1("fire_suppression_operation_sprinkler".ToString))
                             End If
@@ -62,7 +62,7 @@ Partial Public Class frmNERIS_Exporter
                                     writer.WriteValue(reader1("fire_suppression_operation".ToString.ToUpper))
                                 End If
                             End If
-                            If reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_NOT_EFFECTIVE" Or reader1("fire_suppression_operation".ToString.ToUpper) = "NO_OPERATION" Then
+                            If IsDBNull(reader1("fire_suppression_operation")) = False AndAlso (reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_NOT_EFFECTIVE" Or reader1("fire_suppression_operation".ToString.ToUpper) = "NO_OPERATION") Then
                                 writer.WritePropertyName("failure_reason")
                                 writer.WriteValue(reader1("fire_suppression_operation_failure".ToString.ToUpper))
                             End If
@@ -161,6 +161,7 @@ Partial Public Class frmNERIS_Exporter
             MysqlConn6.Close()
             cmd1.Dispose()
             MysqlConn6.Dispose()
+            End Using
         Catch ex As Exception
             ' Resets the cursor because the export stops here and the form is left waiting for the
             ' user.
@@ -188,13 +189,13 @@ Partial Public Class frmNERIS_Exporter
             Dim cmd1 As MySqlCommand = New MySqlCommand(selectSQL1, MysqlConn6)
             cmd1.Parameters.AddWithValue("@CustomerID", CustomerID)
             cmd1.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Dim reader1 As MySqlDataReader = cmd1.ExecuteReader(CommandBehavior.CloseConnection)
+            Using reader1 As MySqlDataReader = cmd1.ExecuteReader(CommandBehavior.CloseConnection)
 
             ' No matching row means none of the three hazard keys are written.
             If reader1.HasRows Then
                 While reader1.Read
-                    ' This null check also encloses the powergen block, so powergen_hazards is
-                    ' written only when elec_category is not null, even when it is empty.
+                    ' This null check encloses only the electric block; powergen_hazards below
+                    ' does not depend on elec_category.
                     If IsDBNull(reader1("elec_category")) = False Then
                         If reader1("elec_category".ToString) <> "" Then
                             ' The array always holds exactly one hazard object per row.
@@ -221,11 +222,11 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteValue(fullstring)
                             writer.WritePropertyName("fire_details")
                             writer.WriteStartObject()
-                            writer.WritePropertyName("reignition")
-                            ' A null elec_reignition makes CBool throw, which ends the whole
-                            ' section through the Catch and leaves the partly written JSON in
-                            ' writer.
-                            writer.WriteValue(CBool(reader1("elec_reignition")))
+                            ' A null elec_reignition leaves reignition out.
+                            If IsDBNull(reader1("elec_reignition")) = False Then
+                                writer.WritePropertyName("reignition")
+                                writer.WriteValue(CBool(reader1("elec_reignition")))
+                            End If
                             writer.WritePropertyName("suppression_types")
                             writer.WriteStartArray()
                             If IsDBNull(reader1("elec_suppress")) = False Then
@@ -238,6 +239,7 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteEndObject() 'close hazard object
                             writer.WriteEndArray() 'close electric_hazards array
                         End If
+                    End If
                         ' Any non-empty hardware type opens pv_other; PHOTOVOLTAICS alone adds the
                         ' PV-specific fields.
                         If IsDBNull(reader1("powergen_hardware_type")) = False Then
@@ -279,7 +281,6 @@ Partial Public Class frmNERIS_Exporter
 
                             End If
                         End If
-                    End If
                     ' csst_hazard is written for every row, whatever the electric and powergen
                     ' columns hold.
                     writer.WritePropertyName("csst_hazard")
@@ -291,10 +292,12 @@ Partial Public Class frmNERIS_Exporter
                         End If
 
                     End If
-                    writer.WritePropertyName("ignition_source")
-                    ' As with elec_reignition, a null csst_ignition_source throws and the Catch
-                    ' ends the section.
-                    writer.WriteValue(CBool(reader1("csst_ignition_source")))
+                    ' As with elec_reignition, a null csst_ignition_source leaves ignition_source
+                    ' out.
+                    If IsDBNull(reader1("csst_ignition_source")) = False Then
+                        writer.WritePropertyName("ignition_source")
+                        writer.WriteValue(CBool(reader1("csst_ignition_source")))
+                    End If
 
                     If IsDBNull(reader1("csst_lightning")) = False Then
                         If reader1("csst_lightning".ToString) <> "" Then
@@ -312,6 +315,7 @@ Partial Public Class frmNERIS_Exporter
             MysqlConn6.Close()
             cmd1.Dispose()
             MysqlConn6.Dispose()
+            End Using
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  Emerging Hazard")
