@@ -179,8 +179,9 @@ Partial Public Class frmNERIS_Exporter
     ''' array. With no rows nothing is written and the array stays empty.
     ''' </summary>
     Private Sub Load_FF_Rescue()
+        Dim connect As MySqlConnection = Nothing
         Try
-            Dim connect As New MySqlConnection(MysqlDatabaseConnectionString)
+            connect = New MySqlConnection(MysqlDatabaseConnectionString)
             connect.Open()
 
             Dim str As String
@@ -470,6 +471,8 @@ Partial Public Class frmNERIS_Exporter
             Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  Firefighter Rescue")
             FileErrorListBox.Items.Add(ex.Message)
+        Finally
+            If connect IsNot Nothing Then connect.Dispose()
         End Try
     End Sub
 
