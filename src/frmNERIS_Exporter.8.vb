@@ -10,7 +10,7 @@ Partial Public Class frmNERIS_Exporter
     Inherits System.Windows.Forms.Form
 
     Private Sub Load_NON_FF_Rescue()
-        Dim myConnection As MySqlConnection
+        Dim myConnection As MySqlConnection = Nothing
         Try
 
             myConnection = New MySqlConnection(MysqlDatabaseConnectionString)
@@ -49,9 +49,9 @@ Partial Public Class frmNERIS_Exporter
                     End If
                     writer.WritePropertyName("casualty")
                     writer.WriteStartObject()
-                    ' Any casualty type other than the two injured values, including an empty
-                    ' value, is reported as UNINJURED.
-                    Select Case CStr(reader("nonff_casualty_casualty_type".ToString.ToUpper))
+                    ' Any casualty type other than the two injured values, including an empty or
+                    ' NULL value, is reported as UNINJURED.
+                    Select Case reader("nonff_casualty_casualty_type").ToString
                         Case "INJURED_NONFATAL", "INJURED_FATAL"
                             writer.WritePropertyName("injury_or_noninjury")
                             writer.WriteStartObject()
@@ -88,7 +88,7 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteValue(reader("nonff_rescue_type".ToString.ToUpper))
                         End If
                     End If
-                    Dim Rescue_Act As String = reader("nonff_rescue_type".ToString.ToUpper)
+                    Dim Rescue_Act As String = reader("nonff_rescue_type").ToString
                     Select Case Rescue_Act
                         ' Actions and impediments are written only for these three rescue types.
                         Case "RESCUED_BY_FIREFIGHTER", "RESCUED_BY_FF_RIT", "RESCUED_BY_NONFIREFIGHTER"
@@ -158,6 +158,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteEndObject()
                             writer.WriteEndObject()
 
+                        Case Else
+                            writer.WriteEndObject()
+                            writer.WriteEndObject()
                     End Select
                     writer.WriteEndObject()
                 End While
@@ -172,6 +175,8 @@ Partial Public Class frmNERIS_Exporter
             Me.Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  NON Firefighter Rescue")
             FileErrorListBox.Items.Add(ex.Message)
+        Finally
+            If myConnection IsNot Nothing Then myConnection.Dispose()
         End Try
     End Sub
 
@@ -320,8 +325,12 @@ Partial Public Class frmNERIS_Exporter
             command.Parameters.Add("@IncidentID", MySqlDbType.VarChar).Value = myIncidentID
             command.Parameters.Add("@CustomerID", MySqlDbType.VarChar).Value = CustomerID
             myConnection.Open()
-            myStatus = command.ExecuteNonQuery
-            myConnection.Close()
+            Try
+                myStatus = command.ExecuteNonQuery
+            Finally
+                myConnection.Close()
+                myConnection.Dispose()
+            End Try
             ' The incident list is re-enabled and reloaded only when that form already has a
             ' window handle.
             If frmNERIS_Incidents.IsHandleCreated Then
@@ -351,8 +360,12 @@ Partial Public Class frmNERIS_Exporter
             command.Parameters.Add("@IncidentID", MySqlDbType.VarChar).Value = myIncidentID
             command.Parameters.Add("@CustomerID", MySqlDbType.VarChar).Value = CustomerID
             myConnection.Open()
-            myStatus = command.ExecuteNonQuery
-            myConnection.Close()
+            Try
+                myStatus = command.ExecuteNonQuery
+            Finally
+                myConnection.Close()
+                myConnection.Dispose()
+            End Try
             If frmNERIS_Incidents.IsHandleCreated Then
                 frmNERIS_Incidents.Enabled = True
                 frmNERIS_Incidents.Show()
