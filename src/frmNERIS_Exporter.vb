@@ -141,7 +141,7 @@ Partial Public Class frmNERIS_Exporter
     Private Sub GetEntityNerisID()
 
         Try
-            Dim cn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()
 
             Dim sSql As String
@@ -168,6 +168,7 @@ Partial Public Class frmNERIS_Exporter
 
             cm.Dispose()
             cn.Dispose()
+            End Using
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
@@ -188,12 +189,12 @@ Partial Public Class frmNERIS_Exporter
 
             Me.Fire = False
             Me.StructureFire = False
-
+            Me.OutsideFire = False
             Me.CookingFire = False
             Me.Hazard = False
             Me.Medical = False
 
-            Dim cn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using cn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             cn.Open()
 
             Dim sSql As String
@@ -233,6 +234,7 @@ Partial Public Class frmNERIS_Exporter
 
             cm.Dispose()
             cn.Dispose()
+            End Using
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
