@@ -158,8 +158,8 @@ Partial Public Class frmNERIS_Incidents
 
                 ' These locals hide the form fields SelectedDate, CurrentDate and neris_id. The
                 ' insert and lookup below use only these local values.
-                Dim SelectedDate As DateTime = DateTime.Now
-                Dim CurrentDate As DateTime = DateTime.Now
+                Dim SelectedDate As DateTime = DateTime.Now.AddYears(IncDecYear)
+                Dim CurrentDate As DateTime = SelectedDate
                 Dim neris_id As String = ""
                 ' This must run before the insert. It sets MaxIncidentNumber from the rows of the
                 ' year now shown in the grid.
@@ -170,11 +170,11 @@ Partial Public Class frmNERIS_Incidents
                 Dim GetNewIncidentID As String = String.Empty
                 Dim sSQLcmd As String
 
-                Dim myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 myConnection.Open()
                 ' The new row's IncidentID is looked up by customer and neris_id. If several rows
-                ' match, the last one read wins.
-                sSQLcmd = "Select IncidentID FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND incident_neris_id = @neris_id"
+                ' match, the last one read wins: in IncidentID order, the row just added.
+                sSQLcmd = "Select IncidentID FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND incident_neris_id = @neris_id ORDER BY IncidentID"
                 Dim mysqlComm As New MySqlCommand(sSQLcmd, myConnection)
                 mysqlComm.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
                 mysqlComm.Parameters.AddWithValue("@neris_id", neris_id)
@@ -191,6 +191,7 @@ Partial Public Class frmNERIS_Incidents
                 myConnection.Close()
                 mysqlComm.Dispose()
                 myConnection.Dispose()
+                End Using
 
                 ' The location and timestamp rows need the new IncidentID. If the lookup found no
                 ' row, GetNewIncidentID is empty, CInt throws, and the incident row inserted above
@@ -261,12 +262,12 @@ Partial Public Class frmNERIS_Incidents
             Dim sqlQuery As String
 
             'gets department info data
-            Dim myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             myConnection.Open()
             sqlQuery = "SELECT neris_id  FROM Customers WHERE CustomerID = @CustomerID"
             Dim mysqlComm As New MySqlCommand(sqlQuery, myConnection)
             mysqlComm.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim mysqlReader As MySqlDataReader = mysqlComm.ExecuteReader(CommandBehavior.CloseConnection)
+            Using mysqlReader As MySqlDataReader = mysqlComm.ExecuteReader(CommandBehavior.CloseConnection)
 
             If mysqlReader.HasRows Then
                 While mysqlReader.Read()
@@ -277,9 +278,11 @@ Partial Public Class frmNERIS_Incidents
             End If
 
             mysqlReader.Close()
+            End Using
             myConnection.Close()
             mysqlComm.Dispose()
             myConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading NERIS ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
