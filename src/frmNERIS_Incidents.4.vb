@@ -37,13 +37,13 @@ Partial Public Class frmNERIS_Incidents
             End Try
 
             IncidentListDataGridView.Rows.Clear()
-            Dim DispatchTime As Date
+            Dim DispatchTime As Object
             Dim IncidentChecked As Boolean = False
             Dim SubmitIncident As Boolean = False
             Dim LocationString As String = String.Empty
 
 
-            Dim conn1 As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using conn1 As New MySqlConnection(MysqlDatabaseConnectionString)
             conn1.Open()
             ' The LEFT JOIN keeps incidents that have no civic location row. Their location
             ' columns read as DBNull, and ToString turns these into "", so every location part is
@@ -68,10 +68,12 @@ Partial Public Class frmNERIS_Incidents
             MyReader1 = cmd1.ExecuteReader(CommandBehavior.CloseConnection)
             If MyReader1.HasRows Then
                 While MyReader1.Read()
-                    If (MyReader1("IncidentChecked") IsNot Nothing) Then
+                    IncidentChecked = False
+                    SubmitIncident = False
+                    If Not IsDBNull(MyReader1("IncidentChecked")) Then
                         IncidentChecked = CBool(MyReader1("IncidentChecked"))
                     End If
-                    If (MyReader1("SubmitIncident") IsNot Nothing) Then
+                    If Not IsDBNull(MyReader1("SubmitIncident")) Then
                         SubmitIncident = CBool(MyReader1("SubmitIncident"))
                     End If
                     LocationString = String.Empty
@@ -81,6 +83,7 @@ Partial Public Class frmNERIS_Incidents
                     Dim incident_internal_id As String = (MyReader1("incident_internal_id")).ToString()
                     Dim Nature As String = (MyReader1("Nature")).ToString()
 
+                    DispatchTime = Nothing
                     If IsDate(MyReader1("DispatchDate")) = True Then
 
                         DispatchTime = CDate(MyReader1("DispatchDate"))
@@ -224,6 +227,7 @@ Partial Public Class frmNERIS_Incidents
             conn1.Close()
             cmd1.Dispose()
             conn1.Dispose()
+            End Using
 
             ' After a new incident is added, the old index is not restored, so the grid's own
             ' current row stays selected. The bounds check covers a list that has become shorter.
@@ -413,6 +417,8 @@ Partial Public Class frmNERIS_Incidents
 
 
         Catch ex As Exception
+            FlowLayoutPanel1.ResumeLayout()
+            FlowLayoutPanel1.Enabled = True
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Incident Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -553,77 +559,77 @@ Partial Public Class frmNERIS_Incidents
             ' 0–3 and 10 are always lime, and tabs 12–15 are always light blue.
             Select Case e.Index
                 Case 0
-                    e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                 Case 1
-                    e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                 Case 2
-                    e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                 Case 3
-                    e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                 Case 4
                     If AllFiresTabActive = False Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Gainsboro), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Gainsboro, e.Bounds)
                     End If
                     If AllFiresTabActive = True Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                     End If
                 Case 5
                     If MedicalTabActive = False Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Gainsboro), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Gainsboro, e.Bounds)
                     End If
                     If MedicalTabActive = True Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                     End If
                 Case 6
                     If HazardsTabActive = False Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Gainsboro), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Gainsboro, e.Bounds)
                     End If
                     If HazardsTabActive = True Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                     End If
                 Case 7
                     If EmergingHazardsTabActive = False Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Gainsboro), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Gainsboro, e.Bounds)
                     End If
                     If EmergingHazardsTabActive = True Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                     End If
                 Case 8
                     If FireAlarmTabActive = False Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Gainsboro), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Gainsboro, e.Bounds)
                     End If
                     If FireAlarmTabActive = True Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                     End If
                 Case 9
                     If AutomaticFireSuppressionTabActive = False Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Gainsboro), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Gainsboro, e.Bounds)
                     End If
                     If AutomaticFireSuppressionTabActive = True Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                     End If
                 Case 10
-                    e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                 Case 11
                     If LocationUseTabActive = False Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Gainsboro), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Gainsboro, e.Bounds)
                     End If
                     If LocationUseTabActive = True Then
-                        e.Graphics.FillRectangle(New SolidBrush(Color.Lime), e.Bounds)
+                        e.Graphics.FillRectangle(Brushes.Lime, e.Bounds)
                     End If
                 Case 12
-                    e.Graphics.FillRectangle(New SolidBrush(Color.LightBlue), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.LightBlue, e.Bounds)
                 Case 13
-                    e.Graphics.FillRectangle(New SolidBrush(Color.LightBlue), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.LightBlue, e.Bounds)
                 Case 14
-                    e.Graphics.FillRectangle(New SolidBrush(Color.LightBlue), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.LightBlue, e.Bounds)
                 Case 15
-                    e.Graphics.FillRectangle(New SolidBrush(Color.LightBlue), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.LightBlue, e.Bounds)
             End Select
 
             e.Graphics.TextRenderingHint = System.Drawing.Text.TextRenderingHint.ClearTypeGridFit
 
-            Dim br As SolidBrush = New SolidBrush(Color.Black)
+            Dim br As Brush = Brushes.Black
 
             Dim r As System.Drawing.Rectangle
             r = e.Bounds
