@@ -152,8 +152,9 @@ Partial Public Class frmNERIS_Incidents
 
         Try
 
-            ' Deletion needs an incident, because the grid is refilled by incident ID afterwards.
-            If CurrentSelectedIncident = "" Then Exit Sub
+            ' Deletion needs edit mode and an incident, because the grid is refilled by incident ID
+            ' afterwards.
+            If IncidentsButtonEdit <> True OrElse CurrentSelectedIncident = "" Then Exit Sub
 
             If MessageBox.Show("Would you like to delete selectedCasualty(s) ?",
                                      "DELETE CASUALTY", MessageBoxButtons.YesNo,
@@ -234,7 +235,6 @@ Partial Public Class frmNERIS_Incidents
 
             If IncidentsButtonEdit = True Then
 
-                ' Unlike the firefighter delete, this also requires incident edit mode.
                 If CurrentSelectedIncident = "" Then Exit Sub
 
                 If MessageBox.Show("Would you like to delete selectedCasualty(s) ?",

@@ -27,9 +27,9 @@ Public Class NerisIncidentTests
         End If
     End Sub
 
-    Friend Shared Function OpenIncidents(customer As Integer) As Data_Demon.frmNERIS_Incidents
+    Friend Shared Function OpenIncidents(customer As Integer, Optional edit As Boolean = True) As Data_Demon.frmNERIS_Incidents
         Db.BehindLicence(customer)
-        Data_Demon.My.MyProject.Forms.frmLogin.IncidentsButtonEdit = True
+        Data_Demon.My.MyProject.Forms.frmLogin.IncidentsButtonEdit = edit
         'The main menu stays open behind the incident screen: its year is set, as its Load does (a save reloads its charts on close).
         Dim menu = Data_Demon.My.MyProject.Forms.frmMainMenu
         menu.GetType().GetMethod("SetCurrentYear", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, Nothing)
@@ -291,6 +291,26 @@ Public Class NerisIncidentTests
                                                            End Sub
             Click(form, "Add_Civ_CasualtyToolStripMenuItem_Click")
             Assert.Equal("HYDRAULIC_TOOL_USE", Db.Scalar("SELECT nonff_rescue_actions FROM NERIS_mod_rescue_nonff WHERE Incident_IncidentID = @p0", id))
+        Finally
+            form.Close()
+            Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
+        End Try
+    End Sub
+
+    'A user without edit rights deletes no casualty from the grid's menu.
+    <Fact>
+    Public Sub AReadOnlyUserDeletesNoCasualty()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("INSERT INTO NERIS_core_mod_incident (Customers_CustomerID, incident_internal_id, DispatchDate) VALUES (@p0, '1', NOW())", customer)
+        Dim id = Db.Scalar("SELECT MAX(IncidentID) FROM NERIS_core_mod_incident")
+        Db.Exec("INSERT INTO NERIS_mod_rescue_ff (Customers_CustomerID, Incident_IncidentID, ff_casualty_type) VALUES (@p0, @p1, 'INJURY')", customer, id)
+        Dim form = OpenIncidents(customer, edit:=False)
+        Try
+            Dim grid = form.NERIS_mod_rescue_ffDataGridView
+            ShowTabOf(form, grid)
+            grid.CurrentCell = grid.Rows(0).Cells(1)
+            Click(form, "Delete_FF_CasualtyToolStripMenuItem_Click")
+            Assert.Equal(1, CInt(Db.Scalar("SELECT COUNT(*) FROM NERIS_mod_rescue_ff WHERE Incident_IncidentID = @p0", id)))
         Finally
             form.Close()
             Assert.Empty(watcher.Seen.Where(Function(m) m.Contains("Error")))
