@@ -36,6 +36,7 @@ Public Class frmNERIS_SelectionList
     End Sub
 
     Private Sub NERIS_TypeListDataGridView_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles NERIS_TypeListDataGridView.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
         Try
             Me.Cursor = Cursors.WaitCursor
             Dim controlsName = frmNERIS_Entity.ControlsName
