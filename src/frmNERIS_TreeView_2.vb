@@ -81,18 +81,18 @@ Public Class frmNERIS_TreeView_2
 
         Try
 
-            Dim connection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using connection As New MySqlConnection(MysqlDatabaseConnectionString)
             connection.Open()
             Dim sql As String = "SELECT DISTINCT description_2, description_1, value_2, value_1 FROM " & QuotedTableName() & " WHERE active = 'true'"
-            Dim command As New MySqlCommand(sql, connection)
-            Dim reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
+            Using command As New MySqlCommand(sql, connection)
+            Using reader As MySqlDataReader = command.ExecuteReader(CommandBehavior.CloseConnection)
             If reader.HasRows Then
                 While reader.Read()
                     desc1 = reader("description_1").ToString()
                     desc2 = reader("description_2").ToString()
                     value1 = reader("value_1").ToString()
                     value2 = reader("value_2").ToString()
-                    If desc2 <> "" Then
+                    If desc2 <> "" AndAlso desc1 <> "" Then
                         ' Each child row's description_1 must match a parent key loaded earlier.
                         ' That is why this runs only after LoadParentNodes has filled the root
                         ' level.
@@ -108,6 +108,9 @@ Public Class frmNERIS_TreeView_2
             connection.Close()
             command.Dispose()
             connection.Dispose()
+            End Using
+            End Using
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading child Nodes", MessageBoxButtons.OK, MessageBoxIcon.Error)
