@@ -71,11 +71,11 @@ Public Class frmNERIS_TreeView_3
 
     Sub LoadChildNodes()
         Try
-            Dim ConnectionString As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using ConnectionString As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             ConnectionString.Open()
             Dim mysqlCom As String = "Select DISTINCT description_2, description_1, value_2, value_1 FROM " & tableName & " WHERE active = 'true'"
             Dim cmd As MySqlCommand = New MySqlCommand(mysqlCom, ConnectionString)
-            Dim Reader As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Using Reader As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             If Reader.HasRows Then
                 While Reader.Read()
@@ -98,6 +98,8 @@ Public Class frmNERIS_TreeView_3
             ConnectionString.Close()
             cmd.Dispose()
             ConnectionString.Dispose()
+            End Using
+            End Using
             LoadGrandchildNodes()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading child Nodes", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -106,12 +108,12 @@ Public Class frmNERIS_TreeView_3
 
     Sub LoadGrandchildNodes()
         Try
-            Dim ConnectionString As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using ConnectionString As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             ConnectionString.Open()
             ' There is no DISTINCT here: every active row becomes a leaf.
             Dim mysqlCom As String = "Select description_3,description_2, description_1, value_3, value_2, value_1 FROM " & tableName & " WHERE active = 'true'"
             Dim cmd As MySqlCommand = New MySqlCommand(mysqlCom, ConnectionString)
-            Dim Reader As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Using Reader As MySqlDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             If Reader.HasRows Then
                 While Reader.Read()
@@ -138,6 +140,8 @@ Public Class frmNERIS_TreeView_3
             ConnectionString.Close()
             cmd.Dispose()
             ConnectionString.Dispose()
+            End Using
+            End Using
             NERIS_TreeView_3.CollapseAll()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading grandchild nodes", MessageBoxButtons.OK, MessageBoxIcon.Error)
