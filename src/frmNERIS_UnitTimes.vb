@@ -59,15 +59,20 @@ Public Class frmNERIS_UnitTimes
 
     Private Sub SaveUnitResponseTimes_Click(sender As Object, e As EventArgs) Handles SaveUnitResponseTimesButton.Click
         Try
-            ' Dispatch and cleared are always sent from their pickers. DispatchedNull and
-            ' ClearedNull are not consulted, so a blanked dispatch or cleared field still saves
-            ' the picker's date.
-            Dim DispatchTime As DateTime = DispatchedDatePicker.Value
+            ' Dispatch and cleared are sent from their pickers only when DispatchedNull and
+            ' ClearedNull are False, so a blanked dispatch or cleared field is saved as Nothing.
+            Dim DispatchTime = Nothing
+            If DispatchedNull = False Then
+                DispatchTime = DispatchedDatePicker.Value
+            End If
             Dim EnrouteTime = Nothing
             Dim ArrivedTime = Nothing
             Dim StagedTime = Nothing
             Dim CanceledTime = Nothing
-            Dim ClearDateTime As DateTime = ClearedDatePicker.Value
+            Dim ClearDateTime = Nothing
+            If ClearedNull = False Then
+                ClearDateTime = ClearedDatePicker.Value
+            End If
             Dim ResponseModeIn As String = Response_modeComboBox.Text.ToUpper
             ' Response_modeComboBox is a DropDownList with no empty item. Its Text is empty when
             ' the bound value is null or not in the list, and the save stops before anything is
@@ -156,12 +161,18 @@ Public Class frmNERIS_UnitTimes
     ''' </summary>
     Private Sub SavePatientTransportTimesButton_Click(sender As Object, e As EventArgs) Handles SavePatientTransportTimesButton.Click
         Try
-            Dim DispatchTime As DateTime = DispatchedDatePicker.Value
+            Dim DispatchTime = Nothing
+            If DispatchedNull = False Then
+                DispatchTime = DispatchedDatePicker.Value
+            End If
             Dim EnrouteTime = Nothing
             Dim ArrivedTime = Nothing
             Dim StagedTime = Nothing
             Dim CanceledTime = Nothing
-            Dim ClearDateTime As DateTime = ClearedDatePicker.Value
+            Dim ClearDateTime = Nothing
+            If ClearedNull = False Then
+                ClearDateTime = ClearedDatePicker.Value
+            End If
             Dim ResponseModeIn As String = Response_modeComboBox.Text.ToUpper
             If ResponseModeIn = "" Then
                 MessageBox.Show("Response mode can not be blank", "INCIDENT", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -222,10 +233,11 @@ Public Class frmNERIS_UnitTimes
             NERIS_mod_unit_responseTableAdapter.UpdateTimes(DispatchTime, EnrouteTime, ArrivedTime, CanceledTime, StagedTime, ClearDateTime, ClosedTime, TravelTime, SceneTime, ResponseModeIn, GlobalCustomerID, CurrentSelectedIncident, UnitID)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Saving Selected Units", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
 
-        ' This block runs even if the unit-times block above failed and showed its error. A blank
+        ' This block runs only if the unit-times block above succeeded. A blank
         ' response mode, however, exits the whole method before transport times are saved.
         Try
             Dim PatientTime = Nothing
@@ -380,7 +392,7 @@ Public Class frmNERIS_UnitTimes
 
     Private Sub ClearedDatePicker_ValueChanged(sender As Object, e As EventArgs) Handles ClearedDatePicker.DropDown
         ' Unlike the other fields, a blank cleared time is not seeded from dispatch. ClearedNull
-        ' is not read when saving.
+        ' decides whether it is saved.
         ClearedDatePicker.CustomFormat = "MM/dd/yyyy    HH:mm:ss"
         ClearedNull = False
     End Sub

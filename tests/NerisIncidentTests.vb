@@ -378,6 +378,8 @@ Public Class NerisIncidentTests
             Click(form, "EditUnit_Click")
             Assert.Contains("frmNERIS_UnitTimes", watcher.Seen)
             Assert.Equal("EMERGENT|00:02:00|00:07:30", CStr(Db.Scalar("SELECT CONCAT_WS('|', response_mode, time_turnout, time_travel) FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0 AND unit_id_reported = 'L2'", id)))
+            'The cleared time was left blank, so none is stored.
+            Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(time_unit_clear) FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0", id)))
             Assert.True(form.Enabled)
         Finally
             form.Close()
