@@ -178,45 +178,51 @@ Public Class frmOfficers
     End Sub
     Private Sub LookUpGlobalMemberIdNumber()
         Try
-            Dim ConnecOfficerCreditInfo As New MySqlConnection(MysqlDatabaseConnectionString)
-            ConnecOfficerCreditInfo.Open()
-            Dim cmdtext As String = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
-            Dim ComGetMemberInfo As New MySqlCommand(cmdtext, ConnecOfficerCreditInfo)
-            ComGetMemberInfo.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            ComGetMemberInfo.Parameters.AddWithValue("@IDNumber", ID_NumberComboBox.Text)
-            Dim DrGetmemberInfo As MySqlDataReader = ComGetMemberInfo.ExecuteReader(CommandBehavior.CloseConnection)
-            If DrGetmemberInfo.HasRows Then
-                While DrGetmemberInfo.Read
-                    GlobalMemberId = DrGetmemberInfo("MemberID").ToString
-                End While
-            End If
-            DrGetmemberInfo.Close()
-            ConnecOfficerCreditInfo.Close()
-            ComGetMemberInfo.Dispose()
-            ConnecOfficerCreditInfo.Dispose()
+            GlobalMemberId = ""
+            Using ConnecOfficerCreditInfo As New MySqlConnection(MysqlDatabaseConnectionString)
+                ConnecOfficerCreditInfo.Open()
+                Dim cmdtext As String = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
+                Using ComGetMemberInfo As New MySqlCommand(cmdtext, ConnecOfficerCreditInfo)
+                    ComGetMemberInfo.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+                    ComGetMemberInfo.Parameters.AddWithValue("@IDNumber", ID_NumberComboBox.Text)
+                    Dim DrGetmemberInfo As MySqlDataReader = ComGetMemberInfo.ExecuteReader(CommandBehavior.CloseConnection)
+                    If DrGetmemberInfo.HasRows Then
+                        While DrGetmemberInfo.Read
+                            GlobalMemberId = DrGetmemberInfo("MemberID").ToString
+                        End While
+                    End If
+                    DrGetmemberInfo.Close()
+                    ConnecOfficerCreditInfo.Close()
+                    ComGetMemberInfo.Dispose()
+                    ConnecOfficerCreditInfo.Dispose()
+                End Using
+            End Using
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error Looking up member ID number", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
     Private Sub LookUpGlobalOfficerListPositionID()
         Try
             Dim sqlPosition As String = PositionComboBox.Text
-            Dim ConnecPositionId As New MySqlConnection(MysqlDatabaseConnectionString)
-            ConnecPositionId.Open()
-            Dim cmdtext As String = "SELECT PositionID FROM OfficerList WHERE Customers_CustomerID = @CustomerID AND Position = @Position"
-            Dim ComGetMemberPosition As New MySqlCommand(cmdtext, ConnecPositionId)
-            ComGetMemberPosition.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            ComGetMemberPosition.Parameters.AddWithValue("@Position", sqlPosition)
-            Dim DrGetPositionId As MySqlDataReader = ComGetMemberPosition.ExecuteReader(CommandBehavior.CloseConnection)
-            If DrGetPositionId.HasRows Then
-                While DrGetPositionId.Read
-                    GlobalPositionId = DrGetPositionId("PositionID").ToString
-                End While
-            End If
-            DrGetPositionId.Close()
-            ConnecPositionId.Close()
-            ComGetMemberPosition.Dispose()
-            ConnecPositionId.Dispose()
+            GlobalPositionId = ""
+            Using ConnecPositionId As New MySqlConnection(MysqlDatabaseConnectionString)
+                ConnecPositionId.Open()
+                Dim cmdtext As String = "SELECT PositionID FROM OfficerList WHERE Customers_CustomerID = @CustomerID AND Position = @Position"
+                Using ComGetMemberPosition As New MySqlCommand(cmdtext, ConnecPositionId)
+                    ComGetMemberPosition.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+                    ComGetMemberPosition.Parameters.AddWithValue("@Position", sqlPosition)
+                    Dim DrGetPositionId As MySqlDataReader = ComGetMemberPosition.ExecuteReader(CommandBehavior.CloseConnection)
+                    If DrGetPositionId.HasRows Then
+                        While DrGetPositionId.Read
+                            GlobalPositionId = DrGetPositionId("PositionID").ToString
+                        End While
+                    End If
+                    DrGetPositionId.Close()
+                    ConnecPositionId.Close()
+                    ComGetMemberPosition.Dispose()
+                    ConnecPositionId.Dispose()
+                End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Looking up officer position ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -392,20 +398,23 @@ Public Class frmOfficers
                 Cursor = Cursors.WaitCursor
                 Dim LastYear As String = CType(SelectedYear, Double) - 1
 
-                Dim Conn As New MySqlConnection(MysqlDatabaseConnectionString)
-                Dim CmdText As String
-                Dim Cmd As MySqlCommand
-                Conn.Open()
-                CmdText = "INSERT INTO OfficerCredit (Customers_CustomerID, MemberInformation_MemberID, OfficerList_PositionID, IDNumber, Position, ElectedDate)
+                Using Conn As New MySqlConnection(MysqlDatabaseConnectionString)
+                    Dim CmdText As String
+                    Dim Cmd As MySqlCommand
+                    Conn.Open()
+                    CmdText = "INSERT INTO OfficerCredit (Customers_CustomerID, MemberInformation_MemberID, OfficerList_PositionID, IDNumber, Position, ElectedDate)
                        SELECT Customers_CustomerID, MemberInformation_MemberID, OfficerList_PositionID, IDNumber, Position, DATE_ADD(ElectedDate, INTERVAL 1 YEAR) AS Expr1
                        FROM OfficerCredit
                        WHERE (YEAR(ElectedDate)= @LastYear) AND (Customers_CustomerID = @CustomerID)"
-                Cmd = New MySqlCommand(CmdText, Conn)
-                Cmd.Parameters.AddWithValue("@LastYear", LastYear)
-                Cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-                Cmd.ExecuteNonQuery()
-                Conn.Close()
-                Conn.Dispose()
+                    Cmd = New MySqlCommand(CmdText, Conn)
+                    Using Cmd
+                        Cmd.Parameters.AddWithValue("@LastYear", LastYear)
+                        Cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+                        Cmd.ExecuteNonQuery()
+                        Conn.Close()
+                        Conn.Dispose()
+                    End Using
+                End Using
 
                 OfficerCreditTableAdapter.Fill(DataDemonDataSet.OfficerCredit, GlobalCustomerID)
                 OfficerCreditBindingSource.Filter = "[ElectedDate] >= '" & FromDate & "' AND [ElectedDate] <= '" & ToDate & "'"

@@ -426,8 +426,14 @@ Public Class UsersTests
                     pick(f.ID_NumberComboBox, "102")
                     pick(f.PositionComboBox, "Chief")
                     ClickOn(f.PicSaveEdit)
+                    'an ID number that is no member's: not saved as the member before
+                    ClickOn(f.PicAdd)
+                    Type(f.ID_NumberComboBox, "999")
+                    pick(f.PositionComboBox, "Chief")
+                    ClickOn(f.PicSaveEdit)
                 End Sub)
             Assert.Equal(2L, Count("SELECT COUNT(*) FROM OfficerCredit WHERE Customers_CustomerID = @p0 AND Position = 'Chief' AND IDNumber IN ('101', '102')", customer))
+            Assert.Equal(0L, Count("SELECT COUNT(*) FROM OfficerCredit WHERE Customers_CustomerID = @p0 AND IDNumber = '999' AND MemberInformation_MemberID IS NOT NULL", customer))
         End Using
     End Sub
 
