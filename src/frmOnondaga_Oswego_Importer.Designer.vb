@@ -336,6 +336,7 @@ Partial Class frmOnondaga_Oswego_Importer
         Me.NfirsIncidentNumberOffset3.DataBindings.Add("Value", Me.FireStationBindingSource, "FireOffset_2", True)
         Me.NfirsIncidentNumberOffset3.Location = New System.Drawing.Point(497, 436)
         Me.NfirsIncidentNumberOffset3.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.NfirsIncidentNumberOffset3.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
         Me.NfirsIncidentNumberOffset3.Name = "NfirsIncidentNumberOffset3"
         Me.NfirsIncidentNumberOffset3.ReadOnly = True
         Me.NfirsIncidentNumberOffset3.Size = New System.Drawing.Size(77, 23)
@@ -563,7 +564,7 @@ Partial Class frmOnondaga_Oswego_Importer
         '
         'PasswordTextBox2
         '
-        Me.PasswordTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FireStationBindingSource, "popAuthentication", True))
+        Me.PasswordTextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FireStationBindingSource, "PopPassword", True))
         Me.PasswordTextBox2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PasswordTextBox2.Location = New System.Drawing.Point(257, 80)
         Me.PasswordTextBox2.Name = "PasswordTextBox2"
