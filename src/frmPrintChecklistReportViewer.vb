@@ -59,7 +59,7 @@ Public Class frmPrintChecklistReportViewer
         Try
             EquipmentLocationComboBox.Items.Clear()
 
-            Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
 
             Dim Query As String = "SELECT EquipmentLocation FROM EquipmentLocations WHERE Customers_CustomerID = @CustomerID ORDER BY EquipmentLocation"
@@ -78,6 +78,7 @@ Public Class frmPrintChecklistReportViewer
             MysqlConn.Close()
             Command.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Location Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
