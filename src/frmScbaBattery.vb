@@ -417,6 +417,7 @@ Public Class frmScbaBattery
 
 
         Catch ex As Exception
+            If dBconnection IsNot Nothing Then dBconnection.Dispose()
             MessageBox.Show(ex.Message, "Error Loading Pack List", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
@@ -458,6 +459,7 @@ Public Class frmScbaBattery
 
 
         Catch ex As Exception
+            If dBconnection IsNot Nothing Then dBconnection.Dispose()
             MessageBox.Show(ex.Message, "Error Loading Manufacturer List", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
@@ -496,6 +498,7 @@ Public Class frmScbaBattery
 
 
         Catch ex As Exception
+            If dBconnection IsNot Nothing Then dBconnection.Dispose()
             MessageBox.Show(ex.Message, "Error Loading Model List", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
@@ -536,6 +539,7 @@ Public Class frmScbaBattery
 
 
         Catch ex As Exception
+            If dBconnection IsNot Nothing Then dBconnection.Dispose()
             MessageBox.Show(ex.Message, "Error Loading Station List", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
@@ -735,7 +739,7 @@ Public Class frmScbaBattery
             If ScbaTabControl.SelectedIndex = 1 Then
                 Me.Cursor = Cursors.WaitCursor
                 AttachmentsListBox.Items.Clear()
-                Dim dbCon = New MySqlConnection(MysqlDatabaseConnectionString)
+                Using dbCon = New MySqlConnection(MysqlDatabaseConnectionString)
                 dbCon.Open()
                 ' DISTINCT lists a file name once even if several rows carry it.
                 Dim sql As String = "SELECT DISTINCT(AttachmentFileName) FROM ScbaBatteryAttachments" &
@@ -757,6 +761,7 @@ Public Class frmScbaBattery
                 dbCon.Close()
                 command.Dispose()   ' Clean up resources
                 dbCon.Dispose()     ' Clean up resources
+                End Using
             End If
 
         Catch ex As Exception
@@ -802,14 +807,22 @@ Public Class frmScbaBattery
         End Try
     End Sub
 
+    Private Sub SetCursorFromWorker(ByVal cur As Cursor)
+        Try
+            Me.Invoke(New Action(Sub() Me.Cursor = cur))
+        Catch
+        End Try
+    End Sub
+
     Private Sub OpenAttachments()
         ' Download an attachment from the ftp site. Save it to local attachments folder and open it.
         Try
-            Me.Cursor = Cursors.WaitCursor
+            SetCursorFromWorker(Cursors.WaitCursor)
+            Dim selectedItem As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
 
-            If AttachmentsListBox.SelectedItem <> Nothing Then
-                Dim fileName As String = AttachmentsListBox.SelectedItem.ToString
-                Dim destFile As String = System.IO.Path.Combine(AttachmentsFilePath, AttachmentsListBox.SelectedItem.ToString)
+            If selectedItem <> Nothing Then
+                Dim fileName As String = selectedItem.ToString
+                Dim destFile As String = System.IO.Path.Combine(AttachmentsFilePath, selectedItem.ToString)
                 Dim Uri As String = "ftp://" + ftpUrl + ":" + ftpPort + "/scba_attachments/" + fileName
 
                 Dim request As System.Net.FtpWebRequest = DirectCast(Net.WebRequest.Create(Uri), Net.FtpWebRequest)
@@ -821,22 +834,25 @@ Public Class frmScbaBattery
                 request.Credentials = New Net.NetworkCredential(ftpUser, ftpPW)
                 request.Method = Net.WebRequestMethods.Ftp.DownloadFile
 
-                Dim response As System.Net.FtpWebResponse = DirectCast(request.GetResponse(), Net.FtpWebResponse)
-                Dim responseStream As IO.Stream = response.GetResponseStream()
+                Using response As System.Net.FtpWebResponse = DirectCast(request.GetResponse(), Net.FtpWebResponse)
+                Using responseStream As IO.Stream = response.GetResponseStream()
                 ' File.Create overwrites any earlier local copy, so each open fetches the current
                 ' server file.
-                Dim fileStream As IO.FileStream = IO.File.Create(destFile)
+                Using fileStream As IO.FileStream = IO.File.Create(destFile)
                 responseStream.CopyTo(fileStream)
                 fileStream.Close()
                 response.Close()
+                End Using
+                End Using
+                End Using
 
                 ' Process.Start opens the downloaded file with whatever program is registered for
                 ' its file type.
                 Process.Start(destFile)
             End If
-            Me.Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error Opening Attachemts ", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
@@ -970,7 +986,7 @@ Public Class frmScbaBattery
         ' sub. If the insert fails, the uploaded file stays on the server with no row to list it.
         Try
             ' Insert a record into the database
-            Dim dbCon As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using dbCon As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim sql As String = "INSERT INTO ScbaBatteryAttachments (Customers_CustomerID, ScbaBatteryInventory_ScbaBatteryID, BatteryNumber, AttachmentFileName) " &
                  " VALUES (@Customers_CustomerID, @ScbaBatteryInventory_ScbaBatteryID, @BatteryNumber, @AttachmentFileName)"
 
@@ -984,6 +1000,7 @@ Public Class frmScbaBattery
 
             command.ExecuteNonQuery()
             dbCon.Close()
+            End Using
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error updating database with new attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -1019,9 +1036,18 @@ Public Class frmScbaBattery
     Private Sub DeleteAttachment()
 
         ' Delete current row from attachments table
-        Dim DeleteFileName As String = AttachmentsListBox.SelectedItem.ToString
+        Dim DeleteFileName As String = String.Empty
+        Dim ScbaBatteryID As String = String.Empty
         Try
-            Me.Cursor = Cursors.WaitCursor
+            Me.Invoke(New Action(Sub()
+                                     DeleteFileName = AttachmentsListBox.SelectedItem.ToString
+                                     ScbaBatteryID = ScbaBatteryIDTextBox.Text
+                                 End Sub))
+        Catch
+            Exit Sub
+        End Try
+        Try
+            SetCursorFromWorker(Cursors.WaitCursor)
             Dim dbCon As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim sql As String = "DELETE FROM ScbaBatteryAttachments" &
             " WHERE Customers_CustomerID = @CustomerID" &
@@ -1030,18 +1056,18 @@ Public Class frmScbaBattery
 
             Dim command As MySqlCommand = New MySqlCommand(sql, dbCon)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            command.Parameters.AddWithValue("@ScbaBatteryID", ScbaBatteryIDTextBox.Text)
+            command.Parameters.AddWithValue("@ScbaBatteryID", ScbaBatteryID)
             command.Parameters.AddWithValue("@AttachmentFileName", DeleteFileName)
             dbCon.Open()
 
             command.ExecuteNonQuery()
             dbCon.Close()
             dbCon.Dispose()
-            LoadAttachmentList()
-            Me.Cursor = Cursors.Default
+            Me.Invoke(New Action(AddressOf LoadAttachmentList))
+            SetCursorFromWorker(Cursors.Default)
 
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -1056,9 +1082,10 @@ Public Class frmScbaBattery
             request.Credentials = New Net.NetworkCredential(ftpUser, ftpPW)
             request.Method = Net.WebRequestMethods.Ftp.DeleteFile
             Dim response As System.Net.FtpWebResponse = DirectCast(request.GetResponse(), Net.FtpWebResponse)
+            response.Close()
 
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
