@@ -578,13 +578,15 @@ Public Class frmScbaCylinder
     End Sub
 
     ''' <summary>
-    ''' Pending cylinder edits are written to the database before the report opens.
+    ''' When editing is allowed, pending cylinder edits are written to the database before the report opens.
     ''' </summary>
     Private Sub PicPrint_Click(sender As Object, e As EventArgs) Handles PicPrint.Click
         Try
-            Me.Validate()
-            Me.ScbaCylinderInventoryBindingSource.EndEdit()
-            Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            If ScbaButtonEdit = True Then
+                Me.Validate()
+                Me.ScbaCylinderInventoryBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
             frmScbaCylinderInventoryReportViewer.ShowDialog()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -642,7 +644,7 @@ Public Class frmScbaCylinder
             If ScbaTabControl.SelectedIndex = 1 Then
                 Cursor = Cursors.WaitCursor
                 AttachmentsListBox.Items.Clear()
-                Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                 MysqlConn.Open()
                 Dim query As String
                 ' DISTINCT collapses several rows that carry the same stored name into one list
@@ -663,6 +665,7 @@ Public Class frmScbaCylinder
                 MysqlConn.Close()
                 SqlCommand.Dispose()
                 MysqlConn.Dispose()
+                End Using
             End If
         Catch ex As Exception
             Cursor = Cursors.Default
@@ -699,9 +702,10 @@ Public Class frmScbaCylinder
     ''' </summary>
     Private Sub OpenAttachments()
         Try
-            Cursor = Cursors.WaitCursor
-            If AttachmentsListBox.SelectedItem <> Nothing Then
-                Dim fileToDownload As String = AttachmentsListBox.SelectedItem.ToString()
+            SetCursorFromWorker(Cursors.WaitCursor)
+            Dim SelectedAttachment As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
+            If SelectedAttachment <> Nothing Then
+                Dim fileToDownload As String = SelectedAttachment.ToString()
                 Dim FileName As String = AttachmentLocalPath(fileToDownload)
                 Const ftpFolder = "scba_attachments"
                 Dim reqFTP As Net.FtpWebRequest
@@ -714,20 +718,30 @@ Public Class frmScbaCylinder
                 reqFTP.EnableSsl = True
                 reqFTP.Credentials = New Net.NetworkCredential(ftpUser, ftpPW)
                 reqFTP.Method = Net.WebRequestMethods.Ftp.DownloadFile
-                Dim response As Net.FtpWebResponse = DirectCast(reqFTP.GetResponse(), Net.FtpWebResponse)
-                Dim responsestream As Stream = response.GetResponseStream()
-                Dim writestream As Stream = File.Create(FileName)
-                responsestream.CopyTo(writestream)
-                ' The local file is closed before Process.Start so the opening program can read
-                ' it.
-                writestream.Close()
-                response.Close()
+                Using response As Net.FtpWebResponse = DirectCast(reqFTP.GetResponse(), Net.FtpWebResponse)
+                    Using responsestream As Stream = response.GetResponseStream()
+                        Using writestream As Stream = File.Create(FileName)
+                            responsestream.CopyTo(writestream)
+                            ' The local file is closed before Process.Start so the opening program can read
+                            ' it.
+                            writestream.Close()
+                        End Using
+                    End Using
+                    response.Close()
+                End Using
                 Process.Start(FileName)
             End If
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error Opening Attachemts ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub SetCursorFromWorker(ByVal NewCursor As Windows.Forms.Cursor)
+        Try
+            Me.Invoke(New MethodInvoker(Sub() Cursor = NewCursor))
+        Catch
         End Try
     End Sub
 
@@ -851,10 +865,11 @@ Public Class frmScbaCylinder
             Dim fileData() As Byte
             ' The whole file is read into memory and sent as one write.
             fileData = IO.File.ReadAllBytes(SourcePath)
-            Dim s As IO.Stream = reqFTP.GetRequestStream
-            s.Write(fileData, 0, fileData.Length)
-            s.Close()
-            s.Dispose()
+            Using s As IO.Stream = reqFTP.GetRequestStream
+                s.Write(fileData, 0, fileData.Length)
+                s.Close()
+                s.Dispose()
+            End Using
 
         Catch ex As Exception
             Cursor = Cursors.Default
@@ -923,7 +938,7 @@ Public Class frmScbaCylinder
             MysqlConn.Close()
             MysqlConn.Dispose()
             ' The list is reloaded after the rows are gone, before the server file is deleted.
-            LoadAttachmentList()
+            Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
             Cursor = Cursors.Default
         Catch ex As Exception
             Cursor = Cursors.Default
@@ -939,6 +954,7 @@ Public Class frmScbaCylinder
             reqFTP.Credentials = New Net.NetworkCredential(ftpUser, ftpPW)
             reqFTP.Method = Net.WebRequestMethods.Ftp.DeleteFile
             Dim response As Net.FtpWebResponse = DirectCast(reqFTP.GetResponse(), Net.FtpWebResponse)
+            response.Close()
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
