@@ -316,7 +316,11 @@ Public Class frmScbaMask
                 Me.ScbaMaskMaintBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             End If
-        Catch
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            If MessageBox.Show(ex.Message & vbCrLf & "Close without saving changes?", "Save Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.No Then
+                DirectCast(e, FormClosingEventArgs).Cancel = True
+            End If
         End Try
     End Sub
 
@@ -329,7 +333,7 @@ Public Class frmScbaMask
             Dim LastName As String = Nothing
             Dim FirstName As String = Nothing
             Dim MiddleInitial As String = Nothing
-            Dim DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             DatabaseConnection.Open()
             Dim Query As String = "SELECT IDNumber,LastName, FirstName, MI  FROM MemberInformation WHERE Customers_CustomerID = @Customers_CustomerID" & _
                                   "  AND (Status = 'ACTIVE' OR Status = 'INACTIVE' OR Status = 'PROBATIONARY' OR Status = 'CAREER') ORDER BY LastName"
@@ -350,6 +354,7 @@ Public Class frmScbaMask
             DatabaseConnection.Close()
             command.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Members", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -359,7 +364,7 @@ Public Class frmScbaMask
     Public Sub LoadFormData_ManufactureList()
         Try
             ManufacturerComboBox.Items.Clear()
-            Dim DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             DatabaseConnection.Open()
             Dim Query As String = "SELECT Manufacturer FROM ManufacturerList WHERE Customers_CustomerID = @Customers_CustomerID  ORDER BY Manufacturer"
             Dim command As MySqlCommand = New MySqlCommand(Query, DatabaseConnection)
@@ -375,6 +380,7 @@ Public Class frmScbaMask
             DatabaseConnection.Close()
             command.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Manufacturer List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -384,7 +390,7 @@ Public Class frmScbaMask
     Public Sub LoadFormData_ModelList()
         Try
             ModelComboBox.Items.Clear()
-            Dim DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             DatabaseConnection.Open()
             Dim Query As String = "SELECT Model FROM ModelList WHERE Customers_CustomerID = @Customers_CustomerID  ORDER BY Model"
             Dim command As MySqlCommand = New MySqlCommand(Query, DatabaseConnection)
@@ -400,6 +406,7 @@ Public Class frmScbaMask
             DatabaseConnection.Close()
             command.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Model List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -409,7 +416,7 @@ Public Class frmScbaMask
     Sub DatabaseConnection_StationNames()
         Try
             StationComboBox.Items.Clear()
-            Dim DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             DatabaseConnection.Open()
             Dim Query As String = "SELECT StationName FROM StationList WHERE Customers_CustomerID = @Customers_CustomerID  ORDER BY StationName"
             Dim command As MySqlCommand = New MySqlCommand(Query, DatabaseConnection)
@@ -425,6 +432,7 @@ Public Class frmScbaMask
             DatabaseConnection.Close()
             command.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Station List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -435,7 +443,7 @@ Public Class frmScbaMask
     Public Sub LoadFormData_SizeList()
         Try
             SizeComboBox.Items.Clear()
-            Dim DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             DatabaseConnection.Open()
             Dim Query As String = "SELECT Size FROM SizeList WHERE Customers_CustomerID = @Customers_CustomerID ORDER BY Size"
             Dim command As MySqlCommand = New MySqlCommand(Query, DatabaseConnection)
@@ -451,6 +459,7 @@ Public Class frmScbaMask
             DatabaseConnection.Close()
             command.Dispose()
             DatabaseConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading size list", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -599,9 +608,11 @@ Public Class frmScbaMask
     'save then print mask inventory
     Private Sub PicPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicPrint.Click
         Try
-            Me.Validate()
-            Me.ScbaMaskInventoryBindingSource.EndEdit()
-            Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            If ScbaButtonEdit Then
+                Me.Validate()
+                Me.ScbaMaskInventoryBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
             frmScbaMaskInventoryReportViewer.ShowDialog()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -649,7 +660,7 @@ Public Class frmScbaMask
             If ScbaTabControl.SelectedIndex = 1 Then
                 Cursor = Cursors.WaitCursor
                 AttachmentsListBox.Items.Clear()
-                Dim DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                 DatabaseConnection.Open()
                 Dim Query As String = "SELECT DISTINCT(AttachmentFileName) FROM ScbaMaskAttachments WHERE Customers_CustomerID = @Customers_CustomerID" & _
                     " AND ScbaMaskInventory_ScbaMaskID = @ScbaMaskInventory_ScbaMaskID  ORDER BY AttachmentFileName"
@@ -668,6 +679,7 @@ Public Class frmScbaMask
                 DatabaseConnection.Close()
                 command.Dispose()
                 DatabaseConnection.Dispose()
+                End Using
             End If
         Catch ex As Exception
             Cursor = Cursors.Default
@@ -700,27 +712,38 @@ Public Class frmScbaMask
 
     Private Sub OpenAttachments()
         Try
-            Cursor = Cursors.WaitCursor
-            If AttachmentsListBox.SelectedItem <> Nothing Then
-                Dim FileName As String = AttachmentsListBox.SelectedItem.ToString
-                Dim LocalFileName As String = Path.Combine(AttachmentsFilePath, AttachmentsListBox.SelectedItem.ToString)
+            SetCursorFromWorker(Cursors.WaitCursor)
+            Dim SelectedItem As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
+            If SelectedItem IsNot Nothing Then
+                Dim FileName As String = SelectedItem.ToString
+                Dim LocalFileName As String = Path.Combine(AttachmentsFilePath, SelectedItem.ToString)
                 Dim ftpRequest As System.Net.FtpWebRequest = CType(WebRequest.Create("ftp://" & ftpUrl & ":" & ftpPort & "/scba_attachments/" & FileName), Net.FtpWebRequest)
                 ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
                 ftpRequest.EnableSsl = True 'Enables ssl
                 ftpRequest.Credentials = New NetworkCredential(ftpUser, ftpPW)
                 ftpRequest.Method = Net.WebRequestMethods.Ftp.DownloadFile
-                Dim ftpResponse As Net.FtpWebResponse = CType(ftpRequest.GetResponse(), Net.FtpWebResponse)
+                Using ftpResponse As Net.FtpWebResponse = CType(ftpRequest.GetResponse(), Net.FtpWebResponse)
                 Dim ftpStream As IO.Stream = ftpResponse.GetResponseStream
-                Dim fs As IO.Stream = IO.File.Create(LocalFileName)
+                Using fs As IO.Stream = IO.File.Create(LocalFileName)
                 ftpStream.CopyTo(fs)
                 fs.Close()
+                End Using
                 ftpResponse.Close()
+                End Using
                 Process.Start(LocalFileName)
             End If
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error Opening Attachemts ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    'a form closed while the download ran has no cursor left to set
+    Private Sub SetCursorFromWorker(ByVal NewCursor As Windows.Forms.Cursor)
+        Try
+            Me.Invoke(New MethodInvoker(Sub() Cursor = NewCursor))
+        Catch
         End Try
     End Sub
 
@@ -818,10 +841,10 @@ Public Class frmScbaMask
 
         'log data in the database
         Try
-            Dim DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim Query As String = "INSERT INTO ScbaMaskAttachments (Customers_CustomerID, ScbaMaskInventory_ScbaMaskID, MaskNumber, AttachmentFileName) " & _
                         " VALUES (@Customers_CustomerID, @ScbaMaskInventory_ScbaMaskID, @MaskNumber, @AttachmentFileName)"
-            Dim command As MySqlCommand = New MySqlCommand(Query, DatabaseConnection)
+            Using command As MySqlCommand = New MySqlCommand(Query, DatabaseConnection)
             command.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
             command.Parameters.Add("@ScbaMaskInventory_ScbaMaskID", MySqlDbType.VarChar).Value = ScbaMaskIDTextBox.Text
             command.Parameters.Add("@MaskNumber", MySqlDbType.VarChar).Value = ID_NumberTextBox.Text
@@ -829,6 +852,8 @@ Public Class frmScbaMask
             DatabaseConnection.Open()
             command.ExecuteNonQuery()
             DatabaseConnection.Close()
+            End Using
+            End Using
             Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error updating database with new attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -853,7 +878,7 @@ Public Class frmScbaMask
     End Sub
 
     Private Sub DeleteAttachment()
-        Dim AttachmentFileName As String = AttachmentsListBox.SelectedItem.ToString
+        Dim AttachmentFileName As String = CStr(Me.Invoke(New Func(Of String)(Function() AttachmentsListBox.SelectedItem.ToString)))
         'first delete from database
         Try
             Cursor = Cursors.WaitCursor
@@ -868,11 +893,12 @@ Public Class frmScbaMask
             command.ExecuteNonQuery()
             DatabaseConnection.Close()
             DatabaseConnection.Dispose()
-            LoadAttachmentList()
+            Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
             Cursor = Cursors.Default
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         'now delete from server
@@ -883,6 +909,7 @@ Public Class frmScbaMask
             Ftp_Delete.Credentials = New NetworkCredential(ftpUser, ftpPW)
             Ftp_Delete.Method = Net.WebRequestMethods.Ftp.DeleteFile
             Dim response2 As FtpWebResponse = Ftp_Delete.GetResponse()
+            response2.Close()
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
