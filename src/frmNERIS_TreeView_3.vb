@@ -84,10 +84,9 @@ Public Class frmNERIS_TreeView_3
                     value1 = Reader.Item("value_1").ToString
                     value2 = Reader.Item("value_2").ToString
 
-                    If desc2 <> "" Then
+                    If desc2 <> "" AndAlso desc1 <> "" Then
                         ' Nodes(desc1) finds the parent by its key, so LoadParentNodes must have
-                        ' run first; a missing parent throws, the message is shown and
-                        ' grandchildren are not loaded.
+                        ' run first; it skips a blank description_1, and so does this.
                         NERIS_TreeView_3.Nodes(desc1).Nodes.Add(key:=desc2, text:=desc2)
                         NERIS_TreeView_3.Nodes(desc1).Nodes(desc2).Tag = value1 & ", " & value2
                     End If
@@ -127,7 +126,7 @@ Public Class frmNERIS_TreeView_3
 
                     ' A row with a blank description_3 adds no leaf, which leaves its level-2 node
                     ' childless and therefore selectable, with a two-part Tag.
-                    If desc3 <> "" Then
+                    If desc3 <> "" AndAlso desc2 <> "" AndAlso desc1 <> "" Then
                         NERIS_TreeView_3.Nodes(desc1).Nodes(desc2).Nodes.Add(key:=desc3, text:=desc3)
                         ' The Tag joins the whole value path, e.g. values 10, 20 and 30 give "10,
                         ' 20, 30".
