@@ -437,31 +437,31 @@ Partial Public Class frmNERIS_Incidents
         End Try
     End Sub
 
-    Private Sub MutualAidCheckedListBox_MouseUp(sender As Object, e As MouseEventArgs) Handles MutualAidCheckedListBox.MouseUp
+    Private Sub MutualAidCheckedListBox_MouseUp(sender As Object, e As EventArgs) Handles MutualAidCheckedListBox.MouseUp, MutualAidCheckedListBox.KeyUp
         Incident_aid_department_nameTextBox.Text = CheckedItemsString(MutualAidCheckedListBox)
     End Sub
 
-    Private Sub FireSuppressionApplianceCheckedListBox_MouseUp(sender As Object, e As MouseEventArgs) Handles FireSuppressionApplianceCheckedListBox.MouseUp
+    Private Sub FireSuppressionApplianceCheckedListBox_MouseUp(sender As Object, e As EventArgs) Handles FireSuppressionApplianceCheckedListBox.MouseUp, FireSuppressionApplianceCheckedListBox.KeyUp
         Fire_suppression_applianceTextBox.Text = CheckedItemsString(FireSuppressionApplianceCheckedListBox)
     End Sub
 
-    Private Sub FireInvestigationTypeCheckedListBox_MouseUp(sender As Object, e As MouseEventArgs) Handles FireInvestigationTypeCheckedListBox.MouseUp
+    Private Sub FireInvestigationTypeCheckedListBox_MouseUp(sender As Object, e As EventArgs) Handles FireInvestigationTypeCheckedListBox.MouseUp, FireInvestigationTypeCheckedListBox.KeyUp
         Fire_investigation_typeTextBox.Text = CheckedItemsString(FireInvestigationTypeCheckedListBox)
     End Sub
 
-    Private Sub SmokeAlarmTypeCheckedListBox_MouseUp(sender As Object, e As MouseEventArgs) Handles SmokeAlarmTypeCheckedListBox.MouseUp
+    Private Sub SmokeAlarmTypeCheckedListBox_MouseUp(sender As Object, e As EventArgs) Handles SmokeAlarmTypeCheckedListBox.MouseUp, SmokeAlarmTypeCheckedListBox.KeyUp
         Smoke_alarm_typeTextBox.Text = CheckedItemsString(SmokeAlarmTypeCheckedListBox)
     End Sub
 
-    Private Sub OtherAlarmTypeCheckedListBox_MouseUp(sender As Object, e As MouseEventArgs) Handles OtherAlarmTypeCheckedListBox.MouseUp
+    Private Sub OtherAlarmTypeCheckedListBox_MouseUp(sender As Object, e As EventArgs) Handles OtherAlarmTypeCheckedListBox.MouseUp, OtherAlarmTypeCheckedListBox.KeyUp
         Other_alarm_typeTextBox.Text = CheckedItemsString(OtherAlarmTypeCheckedListBox)
     End Sub
 
-    Private Sub FireSuppressionTypeCheckedListBox_MouseUp(sender As Object, e As MouseEventArgs) Handles FireSuppressionTypeCheckedListBox.MouseUp
+    Private Sub FireSuppressionTypeCheckedListBox_MouseUp(sender As Object, e As EventArgs) Handles FireSuppressionTypeCheckedListBox.MouseUp, FireSuppressionTypeCheckedListBox.KeyUp
         Fire_suppression_typeTextBox.Text = CheckedItemsString(FireSuppressionTypeCheckedListBox)
     End Sub
 
-    Private Sub CookingFireSuppressionTypeCheckedListBox_MouseUp(sender As Object, e As MouseEventArgs) Handles CookingFireSuppressionTypeCheckedListBox.MouseUp
+    Private Sub CookingFireSuppressionTypeCheckedListBox_MouseUp(sender As Object, e As EventArgs) Handles CookingFireSuppressionTypeCheckedListBox.MouseUp, CookingFireSuppressionTypeCheckedListBox.KeyUp
         Cooking_fire_suppression_typeTextBox.Text = CheckedItemsString(CookingFireSuppressionTypeCheckedListBox)
     End Sub
 
