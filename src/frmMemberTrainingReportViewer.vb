@@ -83,7 +83,7 @@ Public Class frmMemberTrainingReportViewer
             End If
         Catch ex As Exception
             lblSelect.Text = "Select member to generate report"
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
