@@ -64,7 +64,7 @@ Public Class frmScbaBatteryMaintenanceReportViewer
                 ' customer.
                 Call LookUpGlobalBatteryIdNumber()
                 ' Fill reads ScbaBatteryID from the lookup just above, so the lookup must run
-                ' first. If no battery has ever matched, the ID is still empty and CInt throws
+                ' first. If no battery matched, the ID is empty and CInt throws
                 ' into the message box below.
                 Me.ScbaBatteryMaintReportTableAdapter.Fill(Me.DataDemonDataSet.ScbaBatteryMaintReport, CInt(GlobalCustomerID), CInt(ScbaBatteryID), Me.StartDateTimePicker.Value, Me.EndDateTimePicker.Value)
                 Me.ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
@@ -84,7 +84,7 @@ Public Class frmScbaBatteryMaintenanceReportViewer
             Dim LocalString As String = String.Empty
             ' Clear first so a second call doesn't duplicate entries.
             IdNumberComboBox.Items.Clear()
-            Dim Connection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using Connection As New MySqlConnection(MysqlDatabaseConnectionString)
             Connection.Open()
             ' Only batteries belonging to the logged-in customer are listed.
             Dim Query As String = "SELECT BatteryNumber  FROM ScbaBatteryInventory WHERE Customers_CustomerID = @CustomerID ORDER BY BatteryNumber"
@@ -103,13 +103,15 @@ Public Class frmScbaBatteryMaintenanceReportViewer
             Connection.Close()
             Command.Dispose()
             Connection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub LookUpGlobalBatteryIdNumber()
+        Me.ScbaBatteryID = String.Empty
         Try
-            Dim Connection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using Connection As New MySqlConnection(MysqlDatabaseConnectionString)
             Connection.Open()
             'lookup batteryID
             Dim Query As String = "SELECT ScbaBatteryID FROM ScbaBatteryInventory WHERE Customers_CustomerID = @CustomerID AND BatteryNumber = @BatteryNumber"
@@ -128,6 +130,7 @@ Public Class frmScbaBatteryMaintenanceReportViewer
             Connection.Close()
             Command.Dispose()
             Connection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Looking up battery ID number", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
