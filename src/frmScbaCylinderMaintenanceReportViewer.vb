@@ -102,8 +102,7 @@ Public Class frmScbaCylinderMaintenanceReportViewer
             'Get ID of cylinder
             LookUpGlobalCylinderIdNumber()
 
-            ' ScbaCylinderID comes from the lookup just above. If no row matches, it keeps its
-            ' previous value, which is empty on first use or the last cylinder found.
+            ' ScbaCylinderID comes from the lookup just above. If no row matches, it is empty.
             Me.ScbaCylinderMaintReportTableAdapter.Fill(Me.DataDemonDataSet.ScbaCylinderMaintReport, GlobalCustomerID, ScbaCylinderID, StartDateTimePicker.Value, EndDateTimePicker.Value)
             ' Shows the page as it will print, at 100 percent.
             Me.ReportViewer1.SetDisplayMode(DisplayMode.PrintLayout)
@@ -131,8 +130,7 @@ Public Class frmScbaCylinderMaintenanceReportViewer
             IdNumberComboBox.Items.Clear()
 
             'connect to the database
-            Dim MysqlConn As MySqlConnection
-            MysqlConn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
 
             MysqlConn.Open()
 
@@ -161,6 +159,7 @@ Public Class frmScbaCylinderMaintenanceReportViewer
             MysqlConn.Close()
             command.Dispose()
             MysqlConn.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -169,11 +168,11 @@ Public Class frmScbaCylinderMaintenanceReportViewer
 
     Private Sub LookUpGlobalCylinderIdNumber()
         'Looks up the currentComboBox value ID Number then sets the ScbaCylinderID
+        ScbaCylinderID = String.Empty
         Try
 
             'connect to the database
-            Dim MysqlConn As MySqlConnection
-            MysqlConn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
 
             ' Open connection
             MysqlConn.Open()
@@ -203,6 +202,7 @@ Public Class frmScbaCylinderMaintenanceReportViewer
 
             command.Dispose()
             MysqlConn.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Looking up pack ID number", MessageBoxButtons.OK, MessageBoxIcon.Error)
