@@ -125,6 +125,7 @@ Public Class frmScbaMaskMaintenanceReportViewer
     End Sub
 
     Private Sub LookUpGlobalMaskIdNumber()
+        ScbaMaskID = String.Empty
         Try
             'create database connection
             Dim myConnection As New MySqlConnection(MysqlDatabaseConnectionString)

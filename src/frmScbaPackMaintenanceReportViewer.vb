@@ -173,6 +173,7 @@ Public Class frmScbaPackMaintenanceReportViewer
     Private Sub LookUpGlobalPackIdNumber()
 
         ' Find and set the Global pack ID number 
+        ScbaPackID = String.Empty
         Try
 
             Dim conn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
