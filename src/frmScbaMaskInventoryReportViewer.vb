@@ -22,7 +22,7 @@ Public Class frmScbaMaskInventoryReportViewer
             ReportViewer1.ZoomPercent = 100
             ReportViewer1.RefreshReport()
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

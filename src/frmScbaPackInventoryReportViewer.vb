@@ -23,7 +23,7 @@ Public Class frmScbaPackInventoryReportViewer
             ReportViewer1.ZoomPercent = 100
             Me.ReportViewer1.RefreshReport()
         Catch ex As Exception
-            frmEquipmentInventory.Cursor = Cursors.Default
+            frmReportSelectorTree.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
