@@ -153,6 +153,29 @@ Public Class ReportsMembersTests
         End Using
     End Sub
 
+    'A member chosen after another whose ID number the lookup does not find (it holds a space): no report shows the
+    'member before under the new name.
+    <Fact>
+    Public Sub AMemberNotFoundDoesNotShowTheMemberChosenBefore()
+        Dim c = ReportsTests.Seed()
+        Dim adams = ReportsTests.MemberId(c, "101")
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, MI, Status) VALUES (@p0, '12 A', 'Doe', 'Dan', '', 'ACTIVE')", c)
+        Db.Exec("INSERT INTO Training (Customers_CustomerID, MemberInformation_MemberID, IDNumber, CourseName, CompletionDate) VALUES (@p0, @p1, '101', 'Hazmat Ops', '2024-02-01')", c, adams)
+        Db.Exec("INSERT INTO Inventory (Customers_CustomerID, MemberInformation_MemberID, IDNumber, InventoryItem, PersonalInventory) VALUES (@p0, @p1, '101', 'Helmet', 1)", c, adams)
+        Using watcher As New DialogWatcher()
+            For Each leaf In {"Elected Positions Held", "Member Inventory", "Member Education"}
+                Dim lines = ReportsTests.Shown(leaf,
+                    Sub(f)
+                        Dim combo = CType(f.Controls.Find("MemberComboBox", True)(0), ComboBox)
+                        For Each m In {"101 ", "12 A "}
+                            combo.Text = combo.Items.Cast(Of String).First(Function(s) s.StartsWith(m))
+                        Next
+                    End Sub)
+                Assert.False(lines.Contains("MemberParameter = 12 A  Doe, Dan ") AndAlso lines.Any(Function(l) l = "MemberFilterParameter = " & adams OrElse l.Contains("Hazmat Ops") OrElse l.Contains("Helmet")), leaf & ": " & String.Join(" / ", lines))
+            Next
+        End Using
+    End Sub
+
     'List of members by course completion lists the chosen course's members whose status the query keeps.
     <Fact>
     Public Sub CourseCompletionByCourseListsTheCoursesMembers()

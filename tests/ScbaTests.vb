@@ -305,6 +305,22 @@ Public Class ScbaTests
         Return lines
     End Function
 
+    'The maintenance report of the item listed, then of a number typed that matches no item: that report does not
+    'list the item's entries under the new number.
+    Private Shared Sub UnknownNumber(Of T As Form)(icon As Control)
+        Opens(Of T)(icon, Sub(v)
+                              Pump(300)
+                              Dim pick = CType(v.Controls.Find("IdNumberComboBox", True)(0), ComboBox)
+                              pick.SelectedIndex = 0
+                              ClickOn(v.Controls.Find("RefreshButton", True)(0))
+                              Assert.Contains(FindViewer(v).RenderedLines, Function(l) l.Contains("Checked"))
+                              Type(pick, "9")
+                              ClickOn(v.Controls.Find("RefreshButton", True)(0))
+                              Dim lines = FindViewer(v).RenderedLines
+                              Assert.False(lines.Contains("IDNumberParameter = 9") AndAlso lines.Any(Function(l) l.Contains("Checked")), GetType(T).Name & ": " & String.Join(" / ", lines))
+                          End Sub)
+    End Sub
+
     Private Shared Function FindViewer(root As Control) As Microsoft.Reporting.WinForms.ReportViewer
         For Each c As Control In root.Controls
             If TypeOf c Is Microsoft.Reporting.WinForms.ReportViewer Then Return CType(c, Microsoft.Reporting.WinForms.ReportViewer)
@@ -359,6 +375,24 @@ Public Class ScbaTests
             Assert.True(reports.ContainsKey(e.Key) AndAlso reports(e.Key) IsNot Nothing, e.Key & " report not shown")
             Assert.True(reports(e.Key).Any(Function(l) l.Contains(e.Value)), e.Key & ": " & String.Join(" / ", reports(e.Key)))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub AMaintenanceReportOfAnUnknownNumberShowsNoOtherItemsEntries()
+        Dim customer = NewDepartment()
+        For Each k In {"Pack", "Cylinder", "Mask", "Battery"}
+            Db.Exec("INSERT INTO Scba" & k & "Inventory (Customers_CustomerID, " & k & "Number, InserviceDate, ScheduledRetireDate) VALUES (@p0, '1', '2020-01-01', '2035-01-01')", customer)
+            Db.Exec("INSERT INTO Scba" & k & "Maint (Customers_CustomerID, Scba" & k & "Inventory_Scba" & k & "ID, LogDate, MaintItem, Cost) SELECT @p0, Scba" & k & "ID, CURDATE(), 'Checked', 1 FROM Scba" & k & "Inventory WHERE Customers_CustomerID = @p0", customer)
+        Next
+        Using watcher As New DialogWatcher()
+            FromTile(
+                Sub(p)
+                    UnknownNumber(Of frmScbaPackMaintenanceReportViewer)(p.PicPrintMaintenance)
+                    Opens(Of frmScbaCylinder)(p.OpenCylindersButton, Sub(f) UnknownNumber(Of frmScbaCylinderMaintenanceReportViewer)(f.PicPrintMaintenance))
+                    Opens(Of frmScbaMask)(p.OpenFaceMaskButton, Sub(f) UnknownNumber(Of frmScbaMaskMaintenanceReportViewer)(f.PicPrintMaintenance))
+                    Opens(Of frmScbaBattery)(p.OpenBatteryButton, Sub(f) UnknownNumber(Of frmScbaBatteryMaintenanceReportViewer)(f.PicPrintMaintenance))
+                End Sub)
+        End Using
     End Sub
 
     <Fact>
