@@ -738,6 +738,7 @@ Partial Public Class frmMembers
 
         Catch ex As Exception
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Print Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -916,6 +917,7 @@ Partial Public Class frmMembers
         Catch ex As Exception
 
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Print Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
@@ -1038,6 +1040,7 @@ Partial Public Class frmMembers
 
         Catch ex As Exception
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Print Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

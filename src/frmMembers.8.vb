@@ -111,6 +111,7 @@ Partial Public Class frmMembers
             End Select
         Catch ex As Exception
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Print Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
