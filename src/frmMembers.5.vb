@@ -531,6 +531,8 @@ Partial Public Class frmMembers
 
     Public Sub DatabaseConnection_LastMaskFitTest()
 
+        Dim MysqlConn As MySqlConnection = Nothing
+        Dim reader As MySqlDataReader = Nothing
 
         Try
 
@@ -539,7 +541,6 @@ Partial Public Class frmMembers
             Dim MySQLLastMaskFitTest As Date = Nothing
 
 
-            Dim MysqlConn As MySqlConnection
             MysqlConn = New MySqlConnection
             MysqlConn.ConnectionString = MysqlDatabaseConnectionString
             MysqlConn.Open()
@@ -556,7 +557,6 @@ Partial Public Class frmMembers
             command = New MySqlCommand(Query, MysqlConn)
             command.Parameters.AddWithValue("@MemberID", MemberIDTextBox.Text)
             command.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            Dim reader As MySqlDataReader
             reader = command.ExecuteReader(CommandBehavior.CloseConnection)
 
             ' IF RECORDS FOUND DISPLAY DATA
@@ -615,6 +615,9 @@ Partial Public Class frmMembers
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Reading last mask fit test", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If MysqlConn IsNot Nothing Then MysqlConn.Dispose()
         End Try
 
     End Sub
