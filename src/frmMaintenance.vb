@@ -151,6 +151,8 @@ Public Class frmMaintenance
             CurrentSelectedEquipmentID = MemberInventoryDataGridView(5, i).Value
             Me.EquipmentMaintTableAdapter.FillByEquipmentID(DataDemonDataSet.EquipmentMaint, GlobalCustomerID, CurrentSelectedEquipmentID)
         Catch
+            CurrentSelectedEquipmentID = String.Empty
+            Me.DataDemonDataSet.EquipmentMaint.Clear()
         End Try
     End Sub
     Private Sub InventoryMaintDataGridView_SelectionChanged(sender As Object, e As EventArgs) Handles InventoryMaintDataGridView.SelectionChanged
@@ -161,6 +163,8 @@ Public Class frmMaintenance
             CurrentSelectedEquipmentID = InventoryMaintDataGridView(4, i).Value
             Me.EquipmentMaintTableAdapter.FillByEquipmentID(DataDemonDataSet.EquipmentMaint, GlobalCustomerID, CurrentSelectedEquipmentID)
         Catch
+            CurrentSelectedEquipmentID = String.Empty
+            Me.DataDemonDataSet.EquipmentMaint.Clear()
         End Try
     End Sub
     Private Sub PicSaveMaintenance_Click(sender As Object, e As EventArgs) Handles PicSaveMaintenance.Click
