@@ -788,6 +788,7 @@ Public Class frmMemberInventory
     Public Sub DatabaseConnection_LoadMembers()
 
         Try
+            NewMemberComboBox.DataSource = Nothing
             NewMemberComboBox.Items.Clear()
 
             ' Create new DataTable instance.
@@ -1064,6 +1065,7 @@ Public Class frmMemberInventory
 
         Catch ex As Exception
             Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Print Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
