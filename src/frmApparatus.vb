@@ -707,14 +707,14 @@ Partial Public Class frmApparatus
                 MessageBox.Show("File is too large to upload", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            ' Contains matches the text anywhere in the name and is case-sensitive, so
+            ' Contains matches the text anywhere in the name, in any case, so
             ' "plan.zip.pdf" is blocked as well.
-            If FileName.Contains(".zip") Then
+            If FileName.ToLowerInvariant().Contains(".zip") Then
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.zip)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            If FileName.Contains(".exe") Then
+            If FileName.ToLowerInvariant().Contains(".exe") Then
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.exe)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub

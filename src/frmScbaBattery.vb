@@ -945,12 +945,12 @@ Public Class frmScbaBattery
             End If
 
             ' Check if file contains prohibited file types
-            If FileName.Contains(".zip") Then
+            If FileName.ToLowerInvariant().Contains(".zip") Then
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.zip)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            If FileName.Contains(".exe") Then
+            If FileName.ToLowerInvariant().Contains(".exe") Then
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.exe)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub

@@ -834,14 +834,14 @@ Public Class frmScbaCylinder
                 MessageBox.Show("File is too large to upload", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            ' Contains matches the text anywhere in the name and is case-sensitive, so
+            ' Contains matches the text anywhere in the name, in any case, so
             ' "report.zip.pdf" is blocked here as well.
-            If AttachmentFileName.Contains(".zip") Then
+            If AttachmentFileName.ToLowerInvariant().Contains(".zip") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.zip)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            If AttachmentFileName.Contains(".exe") Then
+            If AttachmentFileName.ToLowerInvariant().Contains(".exe") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.exe)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub

@@ -812,12 +812,12 @@ Public Class frmScbaMask
                 MessageBox.Show("File is too large to upload", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            If FileName.Contains(".zip") Then
+            If FileName.ToLowerInvariant().Contains(".zip") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.zip)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            If FileName.Contains(".exe") Then
+            If FileName.ToLowerInvariant().Contains(".exe") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.exe)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub

@@ -838,12 +838,12 @@ Public Class frmScbaPack
             End If
             ' This is a plain substring test on the name, not an extension check, so any name
             ' holding ".zip" anywhere is refused.
-            If FileName.Contains(".zip") Then
+            If FileName.ToLowerInvariant().Contains(".zip") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.zip)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            If FileName.Contains(".exe") Then
+            If FileName.ToLowerInvariant().Contains(".exe") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type (.exe)", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
