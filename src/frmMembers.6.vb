@@ -321,15 +321,17 @@ Partial Public Class frmMembers
 #Region "PRINTING"
 
     ''' <summary>
-    ''' Validate and EndEdit push pending edits into DataDemonDataSet, and UpdateAll writes them to
-    ''' the database before the report dialog opens. If any step throws, the dialog is not shown and
-    ''' no message appears.
+    ''' With edit rights, Validate and EndEdit push pending edits into DataDemonDataSet, and UpdateAll
+    ''' writes them to the database before the report dialog opens. If any step throws, the dialog
+    ''' is not shown and no message appears.
     ''' </summary>
     Private Sub Print_Accountability_Tags_Pic_Click(sender As Object, e As System.EventArgs) Handles Print_Accountability_Tags_Pic.Click
         Try
-            Validate()
-            MemberInformationBindingSource.EndEdit()
-            TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            If MembersButtonEdit = True Then
+                Validate()
+                MemberInformationBindingSource.EndEdit()
+                TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            End If
             frmAccountabilityTagsReportViewer.ShowDialog()
         Catch ex As Exception
 
@@ -356,9 +358,11 @@ Partial Public Class frmMembers
     ''' </summary>
     Private Sub Print_ID_Cards_Pic_Click_1(sender As Object, e As System.EventArgs) Handles Print_ID_Cards_Pic.Click
         Try
-            Validate()
-            MemberInformationBindingSource.EndEdit()
-            TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            If MembersButtonEdit = True Then
+                Validate()
+                MemberInformationBindingSource.EndEdit()
+                TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            End If
             frmMemberID_CardReportViewer.ShowDialog()
         Catch ex As Exception
         End Try

@@ -551,10 +551,12 @@ Public Class frmScbaBattery
 
         Try
 
-            ' Pending edits are saved first so the printed report reflects what is on screen.
-            Me.Validate()
-            ScbaBatteryInventoryBindingSource.EndEdit()
-            TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            ' With edit rights, pending edits are saved first so the printed report reflects what is on screen.
+            If ScbaButtonEdit = True Then
+                Me.Validate()
+                ScbaBatteryInventoryBindingSource.EndEdit()
+                TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
 
             frmScbaBatteryInventoryReportViewer.ShowDialog()
 
@@ -569,10 +571,12 @@ Public Class frmScbaBattery
 
         Try
 
-            ' Pending maintenance changes are committed before the report opens.
-            Me.Validate()
-            ScbaBatteryMaintBindingSource.EndEdit()
-            TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            ' With edit rights, pending maintenance changes are committed before the report opens.
+            If ScbaButtonEdit = True Then
+                Me.Validate()
+                ScbaBatteryMaintBindingSource.EndEdit()
+                TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
 
             frmScbaBatteryMaintenanceReportViewer.ShowDialog()
 

@@ -594,13 +594,15 @@ Public Class frmScbaCylinder
     End Sub
 
     ''' <summary>
-    ''' Pending maintenance edits are written to the database before the report opens.
+    ''' When editing is allowed, pending maintenance edits are written to the database before the report opens.
     ''' </summary>
     Private Sub PicPrintMaintenance_Click_1(sender As Object, e As EventArgs) Handles PicPrintMaintenance.Click
         Try
-            Me.Validate()
-            Me.ScbaCylinderMaintBindingSource.EndEdit()
-            Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            If ScbaButtonEdit = True Then
+                Me.Validate()
+                Me.ScbaCylinderMaintBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
             frmScbaCylinderMaintenanceReportViewer.ShowDialog()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -605,7 +605,7 @@ Public Class frmScbaMask
         Me.Dispose()
     End Sub
 
-    'save then print mask inventory
+    'save (with edit rights) then print mask inventory
     Private Sub PicPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicPrint.Click
         Try
             If ScbaButtonEdit Then
@@ -619,12 +619,14 @@ Public Class frmScbaMask
         End Try
     End Sub
 
-    'save then print maintenance record for only selected mask
+    'save (with edit rights) then print maintenance record for only selected mask
     Private Sub PicPrintMaintenance_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicPrintMaintenance.Click
         Try
-            Me.Validate()
-            Me.ScbaMaskMaintBindingSource.EndEdit()
-            Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            If ScbaButtonEdit Then
+                Me.Validate()
+                Me.ScbaMaskMaintBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
             frmScbaMaskMaintenanceReportViewer.ShowDialog()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -596,13 +596,15 @@ Public Class frmScbaPack
     End Sub
 
     ''' <summary>
-    ''' Pending pack edits are written to the database before the report viewer opens.
+    ''' With edit rights, pending pack edits are written to the database before the report viewer opens.
     ''' </summary>
     Private Sub PicPrint_Click(sender As Object, e As EventArgs) Handles PicPrint.Click
         Try
-            Me.Validate()
-            Me.ScbaPackInventoryBindingSource.EndEdit()
-            Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            If ScbaButtonEdit = True Then
+                Me.Validate()
+                Me.ScbaPackInventoryBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
             frmScbaPackInventoryReportViewer.ShowDialog()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -610,13 +612,15 @@ Public Class frmScbaPack
     End Sub
 
     ''' <summary>
-    ''' Pending maintenance edits are written to the database before the report viewer opens.
+    ''' With edit rights, pending maintenance edits are written to the database before the report viewer opens.
     ''' </summary>
     Private Sub PicPrintMaintenance_Click(sender As Object, e As EventArgs) Handles PicPrintMaintenance.Click
         Try
-            Me.Validate()
-            Me.ScbaPackMaintBindingSource.EndEdit()
-            Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            If ScbaButtonEdit = True Then
+                Me.Validate()
+                Me.ScbaPackMaintBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
             frmScbaPackMaintenanceReportViewer.ShowDialog()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
