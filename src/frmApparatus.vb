@@ -591,10 +591,11 @@ Partial Public Class frmApparatus
     End Sub
     Private Sub OpenAttachments()
         Try
-            Me.Cursor = Cursors.WaitCursor
-            If AttachmentsListBox.SelectedItem <> Nothing Then
-                Dim FileName As String = AttachmentsListBox.SelectedItem.ToString
-                Dim FilePath = AttachmentLocalPath(AttachmentsListBox.SelectedItem.ToString)
+            SetCursorFromWorker(Cursors.WaitCursor)
+            Dim SelectedAttachment As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
+            If SelectedAttachment <> Nothing Then
+                Dim FileName As String = SelectedAttachment.ToString
+                Dim FilePath = AttachmentLocalPath(SelectedAttachment.ToString)
 
                 ' List entries are the stored server names with their prefix, so they go into the
                 ' URL unchanged.
@@ -617,10 +618,20 @@ Partial Public Class frmApparatus
                 Process.Start(FilePath)
 
             End If
-            Me.Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error Opening Attachemts ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Sets the cursor from an attachment thread through the form's thread; a form closed in the
+    ''' meantime has no cursor left to set.
+    ''' </summary>
+    Private Sub SetCursorFromWorker(ByVal NewCursor As Cursor)
+        Try
+            Me.Invoke(New MethodInvoker(Sub() Me.Cursor = NewCursor))
+        Catch
         End Try
     End Sub
     ''' <summary>

@@ -17,14 +17,15 @@ Partial Public Class frmMembers
     ''' </summary>
     Private Sub OpenAttachments()
         Try
-            Cursor = Cursors.WaitCursor
+            SetCursorFromWorker(Cursors.WaitCursor)
             Dim fName As String
             Dim StrPath As String
+            Dim SelectedAttachment As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
             ' With nothing selected this does nothing and shows no message.
-            If AttachmentsListBox.SelectedItem = Nothing Then
+            If SelectedAttachment = Nothing Then
             Else
-                fName = AttachmentsListBox.SelectedItem.ToString
-                StrPath = Path.Combine(AttachmentsFilePath, AttachmentsListBox.SelectedItem.ToString)
+                fName = SelectedAttachment.ToString
+                StrPath = Path.Combine(AttachmentsFilePath, SelectedAttachment.ToString)
                 Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" & ftpUrl & ":" & ftpPort & "/member_attachments/" & fName)
 
                 ' This setting is process-wide, so every later secure connection in the
@@ -54,11 +55,22 @@ Partial Public Class frmMembers
                 System.Diagnostics.Process.Start(StrPath)
             End If
 
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
 
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error Opening Attachemts ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sets the cursor from the download thread through the form's thread; a form closed in the
+    ''' meantime has no cursor left to set.
+    ''' </summary>
+    Private Sub SetCursorFromWorker(ByVal NewCursor As Cursor)
+        Try
+            Me.Invoke(New MethodInvoker(Sub() Cursor = NewCursor))
+        Catch
         End Try
     End Sub
 

@@ -715,10 +715,11 @@ Public Class frmScbaPack
     ''' </summary>
     Private Sub OpenAttachments()
         Try
-            Cursor = Cursors.WaitCursor
-            If AttachmentsListBox.SelectedItem <> Nothing Then
-                Dim remoteFile As String = AttachmentsListBox.SelectedItem.ToString
-                Dim localPath As String = GetAttachmentLocalPath(AttachmentsListBox.SelectedItem.ToString)
+            SetCursorFromWorker(Cursors.WaitCursor)
+            Dim SelectedAttachment As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
+            If SelectedAttachment <> Nothing Then
+                Dim remoteFile As String = SelectedAttachment.ToString
+                Dim localPath As String = GetAttachmentLocalPath(SelectedAttachment.ToString)
                 Dim ftpRequest As FtpWebRequest = CType(WebRequest.Create("ftp://" & ftpUrl & ":" & ftpPort & "/scba_attachments/" & remoteFile), FtpWebRequest)
                 ' Process-wide, not per request; it is set before the request is sent so the TLS
                 ' 1.2 choice applies to this connection.
@@ -736,10 +737,21 @@ Public Class frmScbaPack
                 response.Close()
                 Process.Start(localPath)
             End If
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error Opening Attachemts ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sets the cursor from an attachment thread through the form's thread; a form closed in the
+    ''' meantime has no cursor left to set.
+    ''' </summary>
+    Private Sub SetCursorFromWorker(ByVal NewCursor As Cursor)
+        Try
+            Me.Invoke(New MethodInvoker(Sub() Cursor = NewCursor))
+        Catch
         End Try
     End Sub
 
