@@ -39,9 +39,9 @@ Partial Public Class frmApparatus
         BindingsAsOnDotNet.Join(Me)
         Try
             Me.Cursor = Cursors.WaitCursor
-            ' OpenAttachments and DeleteAttachment run on background threads and set the cursor
-            ' and list box directly. With this check on, those calls throw
-            ' InvalidOperationException under the debugger.
+            ' Turns the debugger's cross-thread check off for the whole program. OpenAttachments
+            ' and DeleteAttachment, on their background threads, reach the cursor and list box
+            ' through Invoke.
             Control.CheckForIllegalCrossThreadCalls = False
             If ApparatusButtonEdit = False Then
                 ApparatusLabel.Text = "Apparatus and Maintenance (Read Only)"
@@ -793,26 +793,35 @@ Partial Public Class frmApparatus
         End Try
     End Sub
     Private Sub DeleteAttachment()
-        ' The selection is read first because LoadAttachmentList further down clears the list,
-        ' after which SelectedItem is Nothing.
-        Dim FTPFileName As String = AttachmentsListBox.SelectedItem.ToString
+        ' The selection is read first, on the form's thread, because LoadAttachmentList further down
+        ' clears the list, after which SelectedItem is Nothing.
+        Dim FTPFileName As String = String.Empty
+        Dim ApparatusID As String = String.Empty
         Try
-            Me.Cursor = Cursors.WaitCursor
+            Me.Invoke(New MethodInvoker(Sub()
+                                            FTPFileName = AttachmentsListBox.SelectedItem.ToString
+                                            ApparatusID = ApparatusIDTextBox1.Text
+                                        End Sub))
+        Catch
+            Exit Sub
+        End Try
+        Try
+            SetCursorFromWorker(Cursors.WaitCursor)
             Dim con As New MySqlConnection(MysqlDatabaseConnectionString)
             Dim mysql As String = "DELETE FROM ApparatusAttachments WHERE Customers_CustomerID = @GlobalCustomerID AND Apparatus_ApparatusID = @ApparatusID AND AttachmentFileName = @AttachmentFileName "
             Dim cmd As MySqlCommand = New MySqlCommand(mysql, con)
             cmd.Parameters.AddWithValue("@GlobalCustomerID", GlobalCustomerID)
-            cmd.Parameters.AddWithValue("@ApparatusID", ApparatusIDTextBox1.Text)
+            cmd.Parameters.AddWithValue("@ApparatusID", ApparatusID)
             cmd.Parameters.AddWithValue("@AttachmentFileName", FTPFileName)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
             con.Dispose()
-            ' Refreshes the list from the background thread once the row is gone.
-            LoadAttachmentList()
-            Me.Cursor = Cursors.Default
+            ' Refreshes the list on the form's thread once the row is gone.
+            Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         ' Runs whether or not the database delete succeeded.
@@ -825,7 +834,7 @@ Partial Public Class frmApparatus
             request.Method = WebRequestMethods.Ftp.DeleteFile
             Dim response = CType(request.GetResponse, FtpWebResponse)
         Catch ex As Exception
-            Me.Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

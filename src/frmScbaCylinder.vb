@@ -924,16 +924,26 @@ Public Class frmScbaCylinder
     ''' step has its own Try, so a failure in one still lets the other run.
     ''' </summary>
     Private Sub DeleteAttachment()
-        ' The name is read once, so the rows and the server file are removed under the same name.
-        Dim AttachmentFileName As String = AttachmentsListBox.SelectedItem.ToString()
+        ' The name is read once, on the form's thread, so the rows and the server file are removed
+        ' under the same name.
+        Dim AttachmentFileName As String = String.Empty
+        Dim ScbaCylinderID As String = String.Empty
         Try
-            Cursor = Cursors.WaitCursor
+            Me.Invoke(New MethodInvoker(Sub()
+                                            AttachmentFileName = AttachmentsListBox.SelectedItem.ToString()
+                                            ScbaCylinderID = ScbaCylinderIDTextBox.Text
+                                        End Sub))
+        Catch
+            Exit Sub
+        End Try
+        Try
+            SetCursorFromWorker(Cursors.WaitCursor)
             Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim query As String
             query = "DELETE FROM ScbaCylinderAttachments WHERE Customers_CustomerID = @Customers_CustomerID AND ScbaCylinderInventory_ScbaCylinderID = @ScbaCylinderInventory_ScbaCylinderID AND AttachmentFileName = @AttachmentFileName "
             Dim SqlCommand As MySqlCommand = New MySqlCommand(query, MysqlConn)
             SqlCommand.Parameters.AddWithValue("@Customers_CustomerID", GlobalCustomerID)
-            SqlCommand.Parameters.AddWithValue("@ScbaCylinderInventory_ScbaCylinderID", ScbaCylinderIDTextBox.Text)
+            SqlCommand.Parameters.AddWithValue("@ScbaCylinderInventory_ScbaCylinderID", ScbaCylinderID)
             SqlCommand.Parameters.AddWithValue("@AttachmentFileName", AttachmentFileName)
             MysqlConn.Open()
             SqlCommand.ExecuteNonQuery()
@@ -941,9 +951,9 @@ Public Class frmScbaCylinder
             MysqlConn.Dispose()
             ' The list is reloaded after the rows are gone, before the server file is deleted.
             Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -958,7 +968,7 @@ Public Class frmScbaCylinder
             Dim response As Net.FtpWebResponse = DirectCast(reqFTP.GetResponse(), Net.FtpWebResponse)
             response.Close()
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

@@ -927,27 +927,36 @@ Public Class frmScbaPack
     ''' first failed, so a failed row delete can still remove the file.
     ''' </summary>
     Private Sub DeleteAttachment()
-        ' Read once at the start so both steps use the same name, even after the list is reloaded
-        ' below.
-        Dim ftpFilePath As String = AttachmentsListBox.SelectedItem.ToString
+        ' Read once at the start, on the form's thread, so both steps use the same name, even after
+        ' the list is reloaded below.
+        Dim ftpFilePath As String = String.Empty
+        Dim ScbaPackID As String = String.Empty
         Try
-            Cursor = Cursors.WaitCursor
+            Me.Invoke(New MethodInvoker(Sub()
+                                            ftpFilePath = AttachmentsListBox.SelectedItem.ToString
+                                            ScbaPackID = ScbaPackIDTextBox.Text
+                                        End Sub))
+        Catch
+            Exit Sub
+        End Try
+        Try
+            SetCursorFromWorker(Cursors.WaitCursor)
             Dim command As MySqlCommand
             Dim deletetAttachmentSQL As String
             Dim conn As New MySqlConnection(MysqlDatabaseConnectionString)
             deletetAttachmentSQL = "DELETE FROM ScbaPackAttachments WHERE Customers_CustomerID = @Customers_CustomerID AND ScbaPackInventory_ScbaPackID = @ScbaPackInventory_ScbaPackID AND AttachmentFileName = @AttachmentFileName "
             command = New MySqlCommand(deletetAttachmentSQL, conn)
             command.Parameters.AddWithValue("@Customers_CustomerID", GlobalCustomerID)
-            command.Parameters.AddWithValue("@ScbaPackInventory_ScbaPackID", ScbaPackIDTextBox.Text)
+            command.Parameters.AddWithValue("@ScbaPackInventory_ScbaPackID", ScbaPackID)
             command.Parameters.AddWithValue("@AttachmentFileName", ftpFilePath)
             conn.Open()
             command.ExecuteNonQuery()
             conn.Close()
             conn.Dispose()
-            LoadAttachmentList()
-            Cursor = Cursors.Default
+            Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Try
@@ -958,7 +967,7 @@ Public Class frmScbaPack
             reqDelete.Method = WebRequestMethods.Ftp.DeleteFile
             Dim respDelete As FtpWebResponse = reqDelete.GetResponse()
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
