@@ -833,6 +833,7 @@ Partial Public Class frmApparatus
             request.Credentials = New NetworkCredential(ftpUser, ftpPW)
             request.Method = WebRequestMethods.Ftp.DeleteFile
             Dim response = CType(request.GetResponse, FtpWebResponse)
+            response.Close()
         Catch ex As Exception
             SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

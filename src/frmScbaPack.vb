@@ -966,6 +966,7 @@ Public Class frmScbaPack
             reqDelete.Credentials = New NetworkCredential(ftpUser, ftpPW)
             reqDelete.Method = WebRequestMethods.Ftp.DeleteFile
             Dim respDelete As FtpWebResponse = reqDelete.GetResponse()
+            respDelete.Close()
         Catch ex As Exception
             SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
