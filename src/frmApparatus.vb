@@ -607,14 +607,16 @@ Partial Public Class frmApparatus
                 request.EnableSsl = True
                 request.Credentials = New NetworkCredential(ftpUser, ftpPW)
                 request.Method = WebRequestMethods.Ftp.DownloadFile
-                Dim response As FtpWebResponse = DirectCast(request.GetResponse(), FtpWebResponse)
+                Using response As FtpWebResponse = DirectCast(request.GetResponse(), FtpWebResponse)
                 Dim ftpResponseStream As IO.Stream = response.GetResponseStream()
                 ' File.Create truncates any earlier local copy, so every open fetches the current
                 ' server file.
-                Dim fcreate As IO.Stream = File.Create(FilePath)
+                Using fcreate As IO.Stream = File.Create(FilePath)
                 ftpResponseStream.CopyTo(fcreate)
                 fcreate.Close()
+                End Using
                 response.Close()
+                End Using
                 Process.Start(FilePath)
 
             End If

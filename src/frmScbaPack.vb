@@ -727,14 +727,16 @@ Public Class frmScbaPack
                 ftpRequest.EnableSsl = True
                 ftpRequest.Credentials = New NetworkCredential(ftpUser, ftpPW)
                 ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
-                Dim response As FtpWebResponse = CType(ftpRequest.GetResponse(), FtpWebResponse)
+                Using response As FtpWebResponse = CType(ftpRequest.GetResponse(), FtpWebResponse)
                 Dim responseStream As Stream = response.GetResponseStream()
                 ' File.Create truncates an existing file, so each open shows the server's current
                 ' copy.
-                Dim fileStream As Stream = File.Create(localPath)
+                Using fileStream As Stream = File.Create(localPath)
                 responseStream.CopyTo(fileStream)
                 fileStream.Close()
+                End Using
                 response.Close()
+                End Using
                 Process.Start(localPath)
             End If
             SetCursorFromWorker(Cursors.Default)
