@@ -749,10 +749,11 @@ Partial Public Class frmApparatus
             ' bytes.
             Dim bytes As Byte() = System.IO.File.ReadAllBytes(FilePath)
 
-            Dim Stream As System.IO.Stream = request.GetRequestStream
+            Using Stream As System.IO.Stream = request.GetRequestStream
             Stream.Write(bytes, 0, bytes.Length)
             Stream.Close()
             Stream.Dispose()
+            End Using
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error Adding Attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -975,10 +975,11 @@ Public Class frmScbaBattery
             request.Method = Net.WebRequestMethods.Ftp.UploadFile
             ' The whole file is read into memory. The 5,000,000-byte limit above bounds its size.
             Dim content As Byte() = IO.File.ReadAllBytes(SourcePath)
-            Dim str As IO.Stream = request.GetRequestStream()
+            Using str As IO.Stream = request.GetRequestStream()
             str.Write(content, 0, content.Length)
             str.Close()
             str.Dispose()
+            End Using
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default

@@ -831,10 +831,11 @@ Public Class frmScbaMask
             ftpRequest.Credentials = New NetworkCredential(ftpUser, ftpPW)
             ftpRequest.Method = Net.WebRequestMethods.Ftp.UploadFile
             Dim bytesToSend As Byte() = File.ReadAllBytes(SourcePath)
-            Dim ftpStream As IO.Stream = ftpRequest.GetRequestStream
+            Using ftpStream As IO.Stream = ftpRequest.GetRequestStream
             ftpStream.Write(bytesToSend, 0, bytesToSend.Length)
             ftpStream.Close()
             ftpStream.Dispose()
+            End Using
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error Adding Attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -880,10 +880,11 @@ Public Class frmScbaPack
             ftpRequest.Method = WebRequestMethods.Ftp.UploadFile
             ' The whole file is read into memory; the size check above bounds it.
             Dim fileToBupload() As Byte = File.ReadAllBytes(SourcePath)
-            Dim writer As Stream = ftpRequest.GetRequestStream
+            Using writer As Stream = ftpRequest.GetRequestStream
             writer.Write(fileToBupload, 0, fileToBupload.Length)
             writer.Close()
             writer.Dispose()
+            End Using
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error Adding Attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)
