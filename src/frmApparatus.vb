@@ -764,7 +764,7 @@ Partial Public Class frmApparatus
         ' The row is inserted only after the upload. If this insert fails, the uploaded file stays
         ' on the server but never appears in the list.
         Try
-            Dim con As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using con As New MySqlConnection(MysqlDatabaseConnectionString)
             Dim mysql As String = "INSERT INTO ApparatusAttachments (Customers_CustomerID, Apparatus_ApparatusID, ApparatusName, AttachmentFileName) " & _
                                           " VALUES (@Customers_CustomerID, @Apparatus_ApparatusID, @ApparatusName, @AttachmentFileName)"
             Dim cmd As MySqlCommand = New MySqlCommand(mysql, con)
@@ -776,6 +776,7 @@ Partial Public Class frmApparatus
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
+            End Using
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error updating database with new attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)

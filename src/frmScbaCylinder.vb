@@ -882,7 +882,7 @@ Public Class frmScbaCylinder
         ' The database row is written only after the upload succeeds. Any upload failure, or a
         ' blocked size or type, leaves through Exit Sub before this point.
         Try
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim query As String
             query = "INSERT INTO ScbaCylinderAttachments (Customers_CustomerID, ScbaCylinderInventory_ScbaCylinderID, CylinderNumber, AttachmentFileName) " &
                     " VALUES (@Customers_CustomerID, @ScbaCylinderInventory_ScbaCylinderID, @CylinderNumber, @AttachmentFileName)"
@@ -895,6 +895,7 @@ Public Class frmScbaCylinder
             MysqlConn.Open()
             SqlCommand.ExecuteNonQuery()
             MysqlConn.Close()
+            End Using
             Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error updating database with new attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)

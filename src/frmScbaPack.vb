@@ -891,7 +891,7 @@ Public Class frmScbaPack
             Exit Sub
         End Try
         Try
-            Dim addConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using addConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim addCommand = "INSERT INTO ScbaPackAttachments (Customers_CustomerID, ScbaPackInventory_ScbaPackID, PackNumber, AttachmentFileName)  VALUES (@Customers_CustomerID, @ScbaPackInventory_ScbaPackID, @PackNumber, @AttachmentFileName)"
             Dim addUserInfoSQL = New MySqlCommand(addCommand, addConnection)
             addUserInfoSQL.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
@@ -901,6 +901,7 @@ Public Class frmScbaPack
             addConnection.Open()
             addUserInfoSQL.ExecuteNonQuery()
             addConnection.Close()
+            End Using
             Cursor = Cursors.Default
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error updating database with new attachment", MessageBoxButtons.OK, MessageBoxIcon.Error)
