@@ -811,7 +811,7 @@ Partial Public Class frmApparatus
         End Try
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim con As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using con As New MySqlConnection(MysqlDatabaseConnectionString)
             Dim mysql As String = "DELETE FROM ApparatusAttachments WHERE Customers_CustomerID = @GlobalCustomerID AND Apparatus_ApparatusID = @ApparatusID AND AttachmentFileName = @AttachmentFileName "
             Dim cmd As MySqlCommand = New MySqlCommand(mysql, con)
             cmd.Parameters.AddWithValue("@GlobalCustomerID", GlobalCustomerID)
@@ -821,6 +821,7 @@ Partial Public Class frmApparatus
             cmd.ExecuteNonQuery()
             con.Close()
             con.Dispose()
+            End Using
             ' Refreshes the list on the form's thread once the row is gone.
             Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
             SetCursorFromWorker(Cursors.Default)

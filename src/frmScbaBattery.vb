@@ -1053,7 +1053,7 @@ Public Class frmScbaBattery
         End Try
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim dbCon As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using dbCon As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim sql As String = "DELETE FROM ScbaBatteryAttachments" &
             " WHERE Customers_CustomerID = @CustomerID" &
             " AND ScbaBatteryInventory_ScbaBatteryID = @ScbaBatteryID" &
@@ -1068,6 +1068,7 @@ Public Class frmScbaBattery
             command.ExecuteNonQuery()
             dbCon.Close()
             dbCon.Dispose()
+            End Using
             Me.Invoke(New Action(AddressOf LoadAttachmentList))
             SetCursorFromWorker(Cursors.Default)
 

@@ -939,7 +939,7 @@ Public Class frmScbaCylinder
         End Try
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim query As String
             query = "DELETE FROM ScbaCylinderAttachments WHERE Customers_CustomerID = @Customers_CustomerID AND ScbaCylinderInventory_ScbaCylinderID = @ScbaCylinderInventory_ScbaCylinderID AND AttachmentFileName = @AttachmentFileName "
             Dim SqlCommand As MySqlCommand = New MySqlCommand(query, MysqlConn)
@@ -950,6 +950,7 @@ Public Class frmScbaCylinder
             SqlCommand.ExecuteNonQuery()
             MysqlConn.Close()
             MysqlConn.Dispose()
+            End Using
             ' The list is reloaded after the rows are gone, before the server file is deleted.
             Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
             SetCursorFromWorker(Cursors.Default)

@@ -885,7 +885,7 @@ Public Class frmScbaMask
         'first delete from database
         Try
             Cursor = Cursors.WaitCursor
-            Dim DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim Query As String = "DELETE FROM ScbaMaskAttachments WHERE Customers_CustomerID = @Customers_CustomerID" & _
                 " AND ScbaMaskInventory_ScbaMaskID = @ScbaMaskInventory_ScbaMaskID AND AttachmentFileName = @AttachmentFileName "
             Dim command As MySqlCommand = New MySqlCommand(Query, DatabaseConnection)
@@ -896,6 +896,7 @@ Public Class frmScbaMask
             command.ExecuteNonQuery()
             DatabaseConnection.Close()
             DatabaseConnection.Dispose()
+            End Using
             Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
             Cursor = Cursors.Default
         Catch ex As Exception

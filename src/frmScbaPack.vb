@@ -947,7 +947,7 @@ Public Class frmScbaPack
             SetCursorFromWorker(Cursors.WaitCursor)
             Dim command As MySqlCommand
             Dim deletetAttachmentSQL As String
-            Dim conn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using conn As New MySqlConnection(MysqlDatabaseConnectionString)
             deletetAttachmentSQL = "DELETE FROM ScbaPackAttachments WHERE Customers_CustomerID = @Customers_CustomerID AND ScbaPackInventory_ScbaPackID = @ScbaPackInventory_ScbaPackID AND AttachmentFileName = @AttachmentFileName "
             command = New MySqlCommand(deletetAttachmentSQL, conn)
             command.Parameters.AddWithValue("@Customers_CustomerID", GlobalCustomerID)
@@ -957,6 +957,7 @@ Public Class frmScbaPack
             command.ExecuteNonQuery()
             conn.Close()
             conn.Dispose()
+            End Using
             Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
             SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
