@@ -540,7 +540,7 @@ Partial Public Class frmApparatus
             If ApparatusTabControl.SelectedIndex = 1 Then
                 Me.Cursor = Cursors.WaitCursor
                 AttachmentsListBox.Items.Clear()
-                Dim con As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using con As New MySqlConnection(MysqlDatabaseConnectionString)
                 con.Open()
                 ' DISTINCT lists each stored name once, even if it was recorded more than once.
                 Dim mysql As String = "SELECT DISTINCT(AttachmentFileName) FROM ApparatusAttachments WHERE Customers_CustomerID = @GlobalCustomerID AND Apparatus_ApparatusID = @ApparatusID  ORDER BY AttachmentFileName"
@@ -558,6 +558,7 @@ Partial Public Class frmApparatus
                 con.Close()
                 MysqlCMD.Dispose()
                 con.Dispose()
+                End Using
             End If
         Catch ex As Exception
             Me.Cursor = Cursors.Default

@@ -658,7 +658,7 @@ Public Class frmScbaPack
             If ScbaTabControl.SelectedIndex = 1 Then
                 Cursor = Cursors.WaitCursor
                 AttachmentsListBox.Items.Clear()
-                Dim conn2 = New MySqlConnection(MysqlDatabaseConnectionString)
+                Using conn2 = New MySqlConnection(MysqlDatabaseConnectionString)
                 conn2.Open()
                 ' DISTINCT collapses repeated rows, e.g. when the same file was attached to the
                 ' same pack twice and so got the same stored name.
@@ -677,6 +677,7 @@ Public Class frmScbaPack
                 conn2.Close()
                 command2.Dispose()
                 conn2.Dispose()
+                End Using
             End If
         Catch ex As Exception
             Cursor = Cursors.Default
