@@ -338,7 +338,7 @@ Public Class frmScbaCylinder
     Sub DatabaseConnection_Apparatus()
         Try
             LoacationComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
             Dim query As String
             query = "SELECT Apparatus FROM ApparatusList WHERE Customers_CustomerID = @Customers_CustomerID ORDER BY Apparatus"
@@ -355,6 +355,7 @@ Public Class frmScbaCylinder
             MysqlConn.Close()
             SqlCommand.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Apparatus List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -366,7 +367,7 @@ Public Class frmScbaCylinder
     Sub LoadFormData_ManufactureList()
         Try
             ManufacturerComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
             Dim query As String
             query = "SELECT Manufacturer FROM ManufacturerList WHERE Customers_CustomerID = @Customers_CustomerID  ORDER BY Manufacturer"
@@ -383,6 +384,7 @@ Public Class frmScbaCylinder
             MysqlConn.Close()
             SqlCommand.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Manufacturer List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -394,7 +396,7 @@ Public Class frmScbaCylinder
     Sub LoadFormData_ModelList()
         Try
             ModelComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
             Dim query As String
             query = "SELECT Model FROM ModelList WHERE Customers_CustomerID = @Customers_CustomerID  ORDER BY Model"
@@ -411,6 +413,7 @@ Public Class frmScbaCylinder
             MysqlConn.Close()
             SqlCommand.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Model List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -422,7 +425,7 @@ Public Class frmScbaCylinder
     Sub DatabaseConnection_StationNames()
         Try
             StationComboBox.Items.Clear()
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
             Dim query As String
             query = "SELECT StationName FROM StationList WHERE Customers_CustomerID = @Customers_CustomerID  ORDER BY StationName"
@@ -439,6 +442,7 @@ Public Class frmScbaCylinder
             MysqlConn.Close()
             SqlCommand.Dispose()
             MysqlConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Station List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

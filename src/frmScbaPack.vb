@@ -333,8 +333,7 @@ Public Class frmScbaPack
     Public Sub DatabaseConnection_Apparatus()
         Try
             LoacationComboBox.Items.Clear()
-            Dim conn As MySqlConnection
-            conn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using conn As New MySqlConnection(MysqlDatabaseConnectionString)
             conn.Open()
             Dim selectCmd As String
             selectCmd = "SELECT Apparatus FROM ApparatusList" & " WHERE " & "Customers_CustomerID = @Customers_CustomerID" & " ORDER BY Apparatus"
@@ -351,6 +350,7 @@ Public Class frmScbaPack
             conn.Close()
             command.Dispose()
             conn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Apparatus List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -362,8 +362,7 @@ Public Class frmScbaPack
     Public Sub LoadFormData_ManufactureList()
         Try
             ManufacturerComboBox.Items.Clear()
-            Dim conn As MySqlConnection
-            conn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using conn As New MySqlConnection(MysqlDatabaseConnectionString)
             conn.Open()
             Dim selectCmd As String
             selectCmd = "SELECT Manufacturer FROM ManufacturerList" & " WHERE " & "Customers_CustomerID = @Customers_CustomerID " & " ORDER BY Manufacturer"
@@ -379,6 +378,7 @@ Public Class frmScbaPack
             conn.Close()
             command.Dispose()
             conn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Manufacturer List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -390,8 +390,7 @@ Public Class frmScbaPack
     Public Sub LoadFormData_ModelList()
         Try
             ModelComboBox.Items.Clear()
-            Dim conn As MySqlConnection
-            conn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using conn As New MySqlConnection(MysqlDatabaseConnectionString)
             conn.Open()
             Dim selectCmd As String
             selectCmd = "SELECT Model FROM ModelList" & " WHERE " & "Customers_CustomerID = @Customers_CustomerID " & " ORDER BY Model"
@@ -407,6 +406,7 @@ Public Class frmScbaPack
             conn.Close()
             command.Dispose()
             conn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Model List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -418,8 +418,7 @@ Public Class frmScbaPack
     Public Sub DatabaseConnection_StationNames()
         Try
             StationComboBox.Items.Clear()
-            Dim conn As MySqlConnection
-            conn = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using conn As New MySqlConnection(MysqlDatabaseConnectionString)
             conn.Open()
             Dim selectCmd As String
             selectCmd = "SELECT StationName FROM StationList" & " WHERE " & "Customers_CustomerID = @Customers_CustomerID " & " ORDER BY StationName"
@@ -435,6 +434,7 @@ Public Class frmScbaPack
             conn.Close()
             command.Dispose()
             conn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Station List", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
