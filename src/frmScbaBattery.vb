@@ -309,8 +309,8 @@ Public Class frmScbaBattery
     End Sub
 
     ''' <summary>
-    ''' Pending edits are saved automatically on close, only for users with edit rights. Errors are
-    ''' swallowed so that a failed save never blocks closing.
+    ''' Pending edits are saved automatically on close, only for users with edit rights. If saving
+    ''' fails, the error is shown and the user may keep the form open.
     ''' </summary>
     Private Sub frmLogs_Closing(sender As Object, e As EventArgs) Handles Me.FormClosing
 
@@ -324,7 +324,11 @@ Public Class frmScbaBattery
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             End If
 
-        Catch
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            If MessageBox.Show(ex.Message & vbCrLf & "Close without saving changes?", "Save Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.No Then
+                DirectCast(e, FormClosingEventArgs).Cancel = True
+            End If
         End Try
 
     End Sub

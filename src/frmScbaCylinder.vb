@@ -314,8 +314,8 @@ Public Class frmScbaCylinder
     End Sub
 
     ''' <summary>
-    ''' When editing is allowed, pending changes are saved silently on close. Errors are swallowed
-    ''' so closing is never blocked.
+    ''' When editing is allowed, pending changes are saved silently on close. If saving fails, the
+    ''' error is shown and the user may keep the form open.
     ''' </summary>
     Private Sub frmLogs_Closing(sender As Object, e As EventArgs) Handles Me.FormClosing
         Try
@@ -326,7 +326,11 @@ Public Class frmScbaCylinder
                 Me.ScbaCylinderMaintBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             End If
-        Catch
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            If MessageBox.Show(ex.Message & vbCrLf & "Close without saving changes?", "Save Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.No Then
+                DirectCast(e, FormClosingEventArgs).Cancel = True
+            End If
         End Try
     End Sub
 

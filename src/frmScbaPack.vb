@@ -272,8 +272,8 @@ Public Class frmScbaPack
     End Sub
 
     ''' <summary>
-    ''' With edit rights, pending changes are saved without asking when the form closes. Any save
-    ''' error is swallowed, so closing is never blocked.
+    ''' With edit rights, pending changes are saved without asking when the form closes. If saving
+    ''' fails, the error is shown and the user may keep the form open.
     ''' </summary>
     Private Sub frmLogs_Closing(sender As Object, e As EventArgs) Handles MyBase.FormClosing
         Try
@@ -284,7 +284,11 @@ Public Class frmScbaPack
                 Me.ScbaPackMaintBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             End If
-        Catch
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            If MessageBox.Show(ex.Message & vbCrLf & "Close without saving changes?", "Save Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.No Then
+                DirectCast(e, FormClosingEventArgs).Cancel = True
+            End If
         End Try
     End Sub
 
