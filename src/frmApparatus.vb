@@ -829,8 +829,9 @@ Partial Public Class frmApparatus
         Catch ex As Exception
             SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
-        ' Runs whether or not the database delete succeeded.
+        ' Runs only when the database delete succeeded.
         Try
             Dim DeleteUrl As String = "ftp://" & ftpUrl & ":" & ftpPort & "/apparatus_attachments/" & FTPFileName
             Dim request As FtpWebRequest = DirectCast(WebRequest.Create(DeleteUrl), FtpWebRequest)

@@ -242,7 +242,7 @@ Partial Public Class frmMembers
 
     ''' <summary>
     ''' Deletes the database row first, then the server file. Each step has its own catch and
-    ''' message, so the FTP delete is still tried when the row delete fails.
+    ''' message; the FTP delete is tried only when the row delete succeeded.
     ''' </summary>
     Private Sub DeleteAttachment()
         If InvokeRequired Then
@@ -275,6 +275,7 @@ Partial Public Class frmMembers
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         Try

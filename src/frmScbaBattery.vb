@@ -1079,9 +1079,10 @@ Public Class frmScbaBattery
         Catch ex As Exception
             SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
-        ' The server delete runs whether or not the row delete above succeeded.
+        ' The server delete runs only when the row delete above succeeded.
         Try
             ' Delete selected file from ftp web site
             Dim Uri As String = "ftp://" + ftpUrl + ":" + ftpPort + "/scba_attachments/" + DeleteFileName

@@ -930,7 +930,7 @@ Public Class frmScbaCylinder
     End Sub
     ''' <summary>
     ''' Runs on a background thread. It removes the database rows first, then the server file. Each
-    ''' step has its own Try, so a failure in one still lets the other run.
+    ''' step has its own Try; the server file is deleted only once the rows are gone.
     ''' </summary>
     Private Sub DeleteAttachment()
         ' The name is read once, on the form's thread, so the rows and the server file are removed
@@ -965,6 +965,7 @@ Public Class frmScbaCylinder
         Catch ex As Exception
             SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
         Try

@@ -932,8 +932,8 @@ Public Class frmScbaPack
     End Sub
 
     ''' <summary>
-    ''' Deletes the database row first and the FTP file second. The second block runs even when the
-    ''' first failed, so a failed row delete can still remove the file.
+    ''' Deletes the database row first and the FTP file second. The second block runs only when the
+    ''' first succeeded, so a row that stays keeps its file.
     ''' </summary>
     Private Sub DeleteAttachment()
         ' Read once at the start, on the form's thread, so both steps use the same name, even after
@@ -968,6 +968,7 @@ Public Class frmScbaPack
         Catch ex As Exception
             SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         Try
             Dim reqDelete As FtpWebRequest = WebRequest.Create("ftp://" & ftpUrl & ":" & ftpPort & "/scba_attachments/" & ftpFilePath)
