@@ -521,6 +521,11 @@ Public Class MembersTests
             Dim stored = "doc" & customer & "_MID" & member & "! first aid.txt"
             Assert.Equal("First aid 2026", IO.File.ReadAllText(server.PathOf(stored)))
             Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM MemberAttachments WHERE Customers_CustomerID = @p0 AND MemberInformation_MemberID = @p1 AND AttachmentFileName = @p2", customer, member, stored)))
+            'an upper-case .EXE is refused as a lower-case one is
+            Dim setup = IO.Path.Combine(server.Folder, "SETUP.EXE")
+            IO.File.WriteAllText(setup, "MZ")
+            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.AttachmentsListBox, {New DragEventArgs(New DataObject(DataFormats.FileDrop, {setup}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+            Assert.Equal({"FILE BLOCKED: Prohibited file type (.exe)"}, watcher.Seen.ToArray())
             Assert.Equal({stored}, f.AttachmentsListBox.Items.Cast(Of String).ToArray())
 
             'open: a double-click downloads it into the Attachments folder
