@@ -442,14 +442,24 @@ Public Class ScbaTests
 
     <Fact>
     Public Sub WithoutEditRightsTheScbaFormsAreReadOnly()
-        NewDepartment()
+        Dim customer = NewDepartment()
+        Db.Exec("INSERT INTO ScbaCylinderInventory (Customers_CustomerID, CylinderNumber, SerialNumber, InserviceDate, ScheduledRetireDate, HydroDueDate) VALUES (@p0, 'C1', 'CSN-1', '2020-01-01', '2035-01-01', '2025-01-01')", customer)
         Forms.frmLogin.ScbaButtonEdit = False
         Using watcher As New DialogWatcher()
             FromTile(
                 Sub(p)
                     Assert.Equal("SCBA Pack Inventory and Maintenance (Read Only)", p.PackLabel.Text)
                     Assert.False(p.PicSave.Visible OrElse p.PicAdd.Visible OrElse p.PicDelete.Visible OrElse p.PicAddMaintenance.Visible OrElse p.PicDeleteMaintenance.Visible)
-                    Opens(Of frmScbaCylinder)(p.OpenCylindersButton, Sub(f) Assert.False(f.PicSave.Visible OrElse f.PicAdd.Visible OrElse f.PicDelete.Visible))
+                    Opens(Of frmScbaCylinder)(p.OpenCylindersButton,
+                        Sub(f)
+                            Assert.False(f.PicSave.Visible OrElse f.PicAdd.Visible OrElse f.PicDelete.Visible)
+                            'what is typed into a field that takes it is not saved by printing
+                            Pump(400)
+                            Assert.True(f.Serial_NumberTextBox.Enabled)
+                            Type(f.Serial_NumberTextBox, "CSN-2")
+                            Printed(Of frmScbaCylinderInventoryReportViewer)(f.PicPrint)
+                            Assert.Equal("CSN-1", Db.Scalar("SELECT SerialNumber FROM ScbaCylinderInventory WHERE Customers_CustomerID = @p0", customer))
+                        End Sub)
                     Opens(Of frmScbaMask)(p.OpenFaceMaskButton, Sub(f) Assert.False(f.PicSave.Visible OrElse f.PicAdd.Visible OrElse f.PicDelete.Visible))
                     Opens(Of frmScbaBattery)(p.OpenBatteryButton, Sub(f) Assert.False(f.PicSave.Visible OrElse f.PicAdd.Visible OrElse f.PicDelete.Visible))
                 End Sub)
