@@ -232,10 +232,9 @@ Partial Public Class frmNERIS_Exporter
 
                     writer.WritePropertyName("casualty")
                     writer.WriteStartObject()
-                    ' CStr throws on a NULL casualty type, which sends the row, and every row
-                    ' after it, to the catch. Only these two exact values take the injury branch.
-                    ' Any other value is reported as UNINJURED.
-                    Select Case CStr(Reader2("ff_casualty_type".ToString.ToUpper))
+                    ' Only these two exact values take the injury branch. Any other value, NULL
+                    ' included, is reported as UNINJURED.
+                    Select Case Reader2("ff_casualty_type").ToString
                         Case "INJURED_NONFATAL", "INJURED_FATAL"
                             writer.WritePropertyName("injury_or_noninjury")
                             writer.WriteStartObject()
@@ -370,7 +369,7 @@ Partial Public Class frmNERIS_Exporter
 
                     ' Only REMOVAL_FROM_STRUCTURE carries path, elevation, room, gas, fire-removal
                     ' and mayday details. Every other mode writes just its type.
-                    Select Case CStr(Reader2("ff_rescue_primary_mode".ToString.ToUpper))
+                    Select Case Reader2("ff_rescue_primary_mode").ToString
                         Case "REMOVAL_FROM_STRUCTURE"
                             writer.WritePropertyName("removal_or_nonremoval")
                             writer.WriteStartObject()

@@ -115,7 +115,7 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteValue(reader("nonff_rescue_impedance_type".ToString.ToUpper))
                             writer.WriteEndArray()
                     End Select
-                    Select Case CStr(reader("nonff_rescue_primary_mode".ToString.ToUpper))
+                    Select Case reader("nonff_rescue_primary_mode").ToString
                         Case "REMOVAL_FROM_STRUCTURE"
                             writer.WritePropertyName("removal_or_nonremoval")
                             writer.WriteStartObject()
