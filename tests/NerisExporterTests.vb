@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 
 'Submit incidents to NERIS (issue 10): frmNERIS_Incidents' Check Errors button opens frmNERIS_Exporter, which checks
 'the incident's modules, writes NERIS\Incident.json and sends it through NerisApiClient to the local NERIS stand-in
@@ -226,6 +227,41 @@ Public Class NerisExporterTests
         Assert.Contains("BRIDGE", put)
         Assert.Contains("""people_present"": false", put)
         Assert.Contains("""outcome_narrative"": ""Alarm reset, no CO found""", put)
+    End Sub
+
+    'Casualty rescues as the casualty screens leave them: a firefighter and a civilian with no casualty type, rescue type
+    'or primary mode, a civilian extricated (not removed from a structure) and one removed from a structure. Every row
+    'is sent, as valid JSON (the stand-in keeps no other body).
+    <Fact>
+    Public Sub EveryCasualtyRescueIsSentWhateverItsModeOrCasualtyType()
+        Dim id = CompleteIncident()
+        Db.Exec("INSERT INTO NERIS_mod_rescue_ff (Customers_CustomerID, Incident_IncidentID, ff_rescue_mayday, ff_rescue_rit_activated, ff_rescue_gas_isolation, ff_casualty_unit_cont, ff_casualty_incident_command) VALUES (@p0, @p1, 0, 0, 0, 0, 0)", customer, id)
+        For Each row In {New Object() {"RESCUED_BY_FIREFIGHTER", "EXTRICATION", "INJURED_NONFATAL"}, New Object() {DBNull.Value, DBNull.Value, DBNull.Value}, New Object() {"RESCUED_BY_FIREFIGHTER", "REMOVAL_FROM_STRUCTURE", "INJURED_FATAL"}}
+            Db.Exec("INSERT INTO NERIS_mod_rescue_nonff (Customers_CustomerID, Incident_IncidentID, nonff_rescue_type, nonff_rescue_primary_mode, nonff_casualty_casualty_type, nonff_rescue_gas_isolation) VALUES (@p0, @p1, @p2, @p3, @p4, 0)", customer, id, row(0), row(1), row(2))
+        Next
+        Using watcher As New DialogWatcher()
+            CloseAll(Submit(id, watcher, "Incident submitted to NERIS."))
+        End Using
+        Dim sent = File.ReadAllText(Directory.GetFiles(store, "001-POST-*").Single())
+        Assert.Equal(1, Regex.Matches(sent, """type"": ""FF""").Count)
+        Assert.Equal(3, Regex.Matches(sent, """type"": ""NONFF""").Count)
+        Assert.Contains("""type"": ""REMOVAL_FROM_STRUCTURE""", sent)
+    End Sub
+
+    'An outside fire whose emerging hazard module holds only a solar panel (no electric hazard, no CSST answer): the
+    'panel is sent.
+    <Fact>
+    Public Sub AnOutsideFireSendsItsSolarPanelHazardWithoutAnElectricOne()
+        Dim id = CompleteIncident()
+        Db.Exec("UPDATE NERIS_core_mod_incident SET incident_final_type = '|FIRE, OUTSIDE_FIRE, VEGETATION_GRASS_FIRE|' WHERE IncidentID = @p0", id)
+        Db.Exec("INSERT INTO NERIS_mod_fire (Customers_CustomerID, Incident_IncidentID, fire_water_supply, fire_investigation_need, outside_fire_cause, outside_fire_acres_burned) VALUES (@p0, @p1, 'HYDRANT', 'NO', 'NATURAL', 2)", customer, id)
+        Db.Exec("INSERT INTO NERIS_mod_emerging_hazard (Customers_CustomerID, Incident_IncidentID, powergen_hardware_type, powergen_pv_ignition) VALUES (@p0, @p1, 'PHOTOVOLTAICS', 'ROOF_MOUNTED')", customer, id)
+        Using watcher As New DialogWatcher()
+            CloseAll(Submit(id, watcher, "Incident submitted to NERIS."))
+        End Using
+        Dim sent = File.ReadAllText(Directory.GetFiles(store, "001-POST-*").Single())
+        Assert.Contains("""powergen_hazards""", sent)
+        Assert.Contains("""type"": ""PHOTOVOLTAICS""", sent)
     End Sub
 
     <Fact>
