@@ -79,7 +79,7 @@ Public Class frmOnondaga_Oswego_Importer
         End Try
     End Sub
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
-
+        Dim Pop As MailBee.Pop3Mail.Pop3 = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -96,7 +96,7 @@ Public Class frmOnondaga_Oswego_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim Pop As New MailBee.Pop3Mail.Pop3
+            Pop = New MailBee.Pop3Mail.Pop3
 
             Dim NumberOfEmails As Int32 = 1
             Dim PopHost As String = PopHostTextBox.Text
@@ -228,6 +228,11 @@ Public Class frmOnondaga_Oswego_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & ControlChars.Cr & ex.Message)
             Cursor = Cursors.Default
+        Finally
+            Try
+                If Pop IsNot Nothing AndAlso Pop.IsConnected Then Pop.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
 

@@ -151,6 +151,8 @@ Public Class frmOswego_Importer
     ''' from the host name.
     ''' </summary>
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
+        Dim pop As Pop3 = Nothing
+        Dim imap As MailBee.ImapMail.Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -166,8 +168,8 @@ Public Class frmOswego_Importer
                 Me.Refresh()
                 LogListBox.Items.Add("Connecting to mail server........")
                 Me.Refresh()
-                Dim pop As New Pop3
-                Dim imap As New MailBee.ImapMail.Imap
+                pop = New Pop3
+                imap = New MailBee.ImapMail.Imap
                 Dim TotalEmails As Integer = 1
                 Dim MailServer As String = PopHostTextBox.Text 'address of the mail server
                 Dim MailServerUserName As String = UserNameTextBox.Text 'server user name
@@ -417,6 +419,12 @@ Public Class frmOswego_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
+                If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
 

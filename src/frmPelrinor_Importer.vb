@@ -231,6 +231,8 @@ Public Class frmPelrinor_Importer
 #Region "IMPORT MAIN ROUTINE"
 
     Private Sub GetMailButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
+        Dim pop As MailBee.Pop3Mail.Pop3 = Nothing
+        Dim imap As MailBee.ImapMail.Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -252,8 +254,8 @@ Public Class frmPelrinor_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim pop As New MailBee.Pop3Mail.Pop3
-            Dim imap As New MailBee.ImapMail.Imap
+            pop = New MailBee.Pop3Mail.Pop3
+            imap = New MailBee.ImapMail.Imap
 
             Dim NewMsgCount As Integer = 1
 
@@ -576,6 +578,12 @@ Public Class frmPelrinor_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
+                If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
 
