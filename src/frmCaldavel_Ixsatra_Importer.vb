@@ -171,7 +171,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                     LogListBox.Items.Add("Subject: " & Subject)
 
                     'process only the correct emails
-                    If Subject.Contains(PopSubjectFilter) Then
+                    If Subject.Contains(PopSubjectFilter) And (PopSubjectFilter <> "" Or FromAddress <> PopEmailFilter2) Then
                         'process file
 
                         Dim message As Object = Pop3.DownloadEntireMessage(X)

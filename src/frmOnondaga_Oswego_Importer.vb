@@ -137,7 +137,7 @@ Public Class frmOnondaga_Oswego_Importer
                     LogListBox.Items.Add("From: " & SenderEmail)
                     LogListBox.Items.Add("Subject: " & SenderSubject)
 
-                    If SenderEmail.ToLower = AcceptFrom.ToLower Or SenderSubject.Contains(SubjectFilter) Then 'OSWEGO COUNTY
+                    If SenderEmail.ToLower = AcceptFrom.ToLower Or (SubjectFilter <> "" AndAlso SenderSubject.Contains(SubjectFilter)) Then 'OSWEGO COUNTY
                         Dim OnondagaCounty As String = Pop.DownloadEntireMessage(i).bodyPlainText.ToString
                         Try ' WRITE EMAIL BODY TO FILE
                             If Not System.IO.File.Exists(MessageFilePath) Then
