@@ -278,9 +278,7 @@ Public Class frmGalnolix_Importer
 
                                 ' Save incoming attachments 
                                 Try
-                                    If Not (System.IO.File.Exists(AttachmentFilePath)) Then
-                                        System.IO.File.Create(AttachmentFilePath).Dispose()
-                                    End If
+                                    System.IO.File.Create(AttachmentFilePath).Dispose()
                                     If myemail.HasAttachments Then
                                         For Each attachment As Attachment In myemail.attachments
                                             ' Every attachment is written to the same path with
@@ -415,9 +413,7 @@ Public Class frmGalnolix_Importer
 
                                 ' Save incoming attachments 
                                 Try
-                                    If Not (File.Exists(AttachmentFilePath)) Then
-                                        File.Create(AttachmentFilePath).Dispose()
-                                    End If
+                                    File.Create(AttachmentFilePath).Dispose()
                                     If myemail.HasAttachments Then
                                         For Each attachment As Attachment In myemail.attachments
                                             attachment.Save(AttachmentFilePath, True)

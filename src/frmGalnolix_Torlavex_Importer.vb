@@ -196,9 +196,7 @@ Public Class frmGalnolix_Torlavex_Importer
                         End Try
 
                         Try
-                            If (Not System.IO.File.Exists(AttachmentFilePath)) Then
-                                System.IO.File.Create(AttachmentFilePath).Dispose()
-                            End If
+                            System.IO.File.Create(AttachmentFilePath).Dispose()
                             If objMsg.HasAttachments Then
                                 For Each attachment As MailBee.Mime.Attachment In objMsg.attachments
                                     attachment.Save(AttachmentFilePath, True)

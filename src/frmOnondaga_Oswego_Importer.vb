@@ -170,9 +170,7 @@ Public Class frmOnondaga_Oswego_Importer
                                 LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & ControlChars.Cr & exD.Message)
                             End Try ' WRITE EMAIL BODY TO FILE
                             Try ' WRITE EMAIL ATTACHMENT TO FILE
-                                If Not System.IO.File.Exists(AttachmentFilePath) Then
-                                    System.IO.File.Create(AttachmentFilePath).Dispose()
-                                End If
+                                System.IO.File.Create(AttachmentFilePath).Dispose()
                                 If Msg.HasAttachments Then
                                     For Each attachment As MailBee.Mime.Attachment In Msg.attachments
                                         attachment.Save(AttachmentFilePath, True)

@@ -260,13 +260,11 @@ Public Class frmWyoming_Importer
                                     End Try
                                     Try
                                         ' save attachments
-                                        If Not System.IO.File.Exists(AttachmentFilePath) Then
-                                            ' An empty file is created if none exists, so
-                                            ' File.Exists in ReadIncident holds even when no
-                                            ' attachment was saved. An empty file then fails in
-                                            ' PdfReader, and ReadIncident's Catch reports it.
-                                            System.IO.File.Create(AttachmentFilePath).Dispose()
-                                        End If
+                                        ' The file is emptied first, so a message without an
+                                        ' attachment is not read from the previous message's
+                                        ' file. An empty file then fails in PdfReader, and
+                                        ' ReadIncident's Catch reports it.
+                                        System.IO.File.Create(AttachmentFilePath).Dispose()
 
                                         ' does message contain any attachments?
                                         If currentmessage.HasAttachments Then
@@ -399,9 +397,7 @@ Public Class frmWyoming_Importer
                                     End Try
                                     Try
                                         ' save attachments
-                                        If Not System.IO.File.Exists(AttachmentFilePath) Then
-                                            System.IO.File.Create(AttachmentFilePath).Dispose()
-                                        End If
+                                        System.IO.File.Create(AttachmentFilePath).Dispose()
 
                                         ' does message contain any attachments?
                                         If currentmessage.HasAttachments Then

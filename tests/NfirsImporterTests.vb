@@ -111,12 +111,16 @@ Public Class NfirsImporterTests
         Assert.Equal(0, box.Count)
     End Sub
 
-    'The Onondaga County text attachment, from the second sender (PopEmailFilter_2).
+    'The Onondaga County text attachment, from the second sender (PopEmailFilter_2); a later mail without an
+    'attachment imports nothing, not the attachment before it again.
     <Fact>
     Public Sub OnondagaOswegoTextAttachment()
-        Dim c = importer.Run(Of Data_Demon.frmOnondaga_Oswego_Importer)("E1", ", popEmailFilter = 'oswego@county.example', PopEmailFilter_2 = 'dispatch@county.example', PopSubjectFilter_2 = '', ApparatusList_2 = 'E1', FireOffset_2 = 0",
+        Dim settings = ", popEmailFilter = 'oswego@county.example', PopEmailFilter_2 = 'dispatch@county.example', PopSubjectFilter_2 = '', ApparatusList_2 = 'E1', FireOffset_2 = 0"
+        Dim c = importer.Run(Of Data_Demon.frmOnondaga_Oswego_Importer)("E1", settings,
                                                                          ImporterTests.Mail("See attached", subject:="Clear", attachment:="report.txt", attachmentData:=System.Text.Encoding.ASCII.GetBytes(ImporterTests.Text("onondaga.txt"))))
         Assert.Equal("F2024-0001234|STRUCTURE FIRE|123||MAIN|ST|TLY|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        Dim d = importer.Run(Of Data_Demon.frmOnondaga_Oswego_Importer)("E1", settings, ImporterTests.Mail("See attached", subject:="Clear"))
+        Assert.Equal("", Incident(d))
         Assert.Equal(0, box.Count)
     End Sub
 
