@@ -791,6 +791,7 @@ Public Class frmOnondaga_Oswego_Importer
         State = String.Empty
         ZipCode = String.Empty
         CrossStreet = String.Empty
+        Apt = String.Empty
         Direction = "1"
         DispatchDate = Nothing
         DispatchTime = String.Empty
