@@ -1370,8 +1370,11 @@ Public Class frmOnondaga_Oswego_Importer
             NewIncidentCommand.Parameters.Add("@MyFDIDNumber", MySqlDbType.VarChar).Value = FDID
             NewIncidentCommand.Parameters.Add("@MyState", MySqlDbType.VarChar).Value = "NY"
             DatabaseConnection.Open()
-            NewIncidentCommand.ExecuteNonQuery()
-            DatabaseConnection.Close()
+            Try
+                NewIncidentCommand.ExecuteNonQuery()
+            Finally
+                DatabaseConnection.Close()
+            End Try
 
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")

@@ -1127,8 +1127,11 @@ Public Class frmOswego_Importer
             comm.Parameters.Add("@IncidentCloseReport", MySqlDbType.VarChar).Value = IncidentCloseReport
             comm.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
             connectionstring.Open()
-            comm.ExecuteNonQuery()
-            connectionstring.Close()
+            Try
+                comm.ExecuteNonQuery()
+            Finally
+                connectionstring.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
             ' Runs only after a successful insert, so location and unit rows are never written for
@@ -1207,8 +1210,11 @@ Public Class frmOswego_Importer
             comm.Parameters.Add("@StructureName", MySqlDbType.VarChar).Value = StructureName
             comm.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
             connectionstring.Open()
-            comm.ExecuteNonQuery()
-            connectionstring.Close()
+            Try
+                comm.ExecuteNonQuery()
+            Finally
+                connectionstring.Close()
+            End Try
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
@@ -1434,8 +1440,11 @@ Public Class frmOswego_Importer
             comm.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
 
             conn.Open()
-            comm.ExecuteNonQuery()
-            conn.Close()
+            Try
+                comm.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             IncidentListBox.Items.Add("ERROR IMPORTING UNIT TIMES " & vbCr & ex.Message)

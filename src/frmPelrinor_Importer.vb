@@ -1523,8 +1523,11 @@ Public Class frmPelrinor_Importer
             SQLcmd.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
 
             SQLconn.Open()
-            SQLcmd.ExecuteNonQuery()
-            SQLconn.Close()
+            Try
+                SQLcmd.ExecuteNonQuery()
+            Finally
+                SQLconn.Close()
+            End Try
 
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
@@ -1668,8 +1671,11 @@ Public Class frmPelrinor_Importer
             SQLcmd.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             SQLconn.Open()
-            SQLcmd.ExecuteNonQuery()
-            SQLconn.Close()
+            Try
+                SQLcmd.ExecuteNonQuery()
+            Finally
+                SQLconn.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -2052,8 +2058,11 @@ Public Class frmPelrinor_Importer
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
 
             SQLconn.Open()
-            cmd.ExecuteNonQuery()
-            SQLconn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                SQLconn.Close()
+            End Try
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
