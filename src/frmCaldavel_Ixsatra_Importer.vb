@@ -175,6 +175,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                         'process file
 
                         Dim message As Object = Pop3.DownloadEntireMessage(X)
+                        If String.IsNullOrEmpty(message.bodyPlainText) Then message.MakePlainBodyFromHtmlBody()
                         ' message is Object, so bodyPlainText and attachments are resolved by name
                         ' at run time.
                         Dim message_Content As String = message.bodyPlainText.ToString
@@ -227,6 +228,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                     Else
                         'process other email files
                         Dim message As Object = Pop3.DownloadEntireMessage(X)
+                        If String.IsNullOrEmpty(message.bodyPlainText) Then message.MakePlainBodyFromHtmlBody()
                         Dim message_Content As String = message.bodyPlainText.ToString
 
                         'Save message

@@ -279,6 +279,7 @@ Public Class frmJefferson_Importer
                             If subject.Contains(AcceptSubject) Or AcceptSubject = "" Then
 
                                 Dim msg = pop.DownloadEntireMessage(index)
+                                If String.IsNullOrEmpty(msg.bodyPlainText) Then msg.MakePlainBodyFromHtmlBody()
                                 Dim BodyText1 As String = msg.bodyPlainText.ToString()
 
                                 '***************WRITE MSG BODY TO FILE********************
@@ -422,6 +423,7 @@ Public Class frmJefferson_Importer
 
                                 ' False: index is a sequence number, not a UID.
                                 Dim msg = imap.DownloadEntireMessage(index, False)
+                                If String.IsNullOrEmpty(msg.bodyPlainText) Then msg.MakePlainBodyFromHtmlBody()
                                 Dim BodyText1 As String = msg.bodyPlainText.ToString()
 
                                 '***************WRITE MSG BODY TO FILE********************

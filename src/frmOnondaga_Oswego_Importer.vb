@@ -138,7 +138,9 @@ Public Class frmOnondaga_Oswego_Importer
                     LogListBox.Items.Add("Subject: " & SenderSubject)
 
                     If SenderEmail.ToLower = AcceptFrom.ToLower Or (SubjectFilter <> "" AndAlso SenderSubject.Contains(SubjectFilter)) Then 'OSWEGO COUNTY
-                        Dim OnondagaCounty As String = Pop.DownloadEntireMessage(i).bodyPlainText.ToString
+                        Dim OswegoMsg = Pop.DownloadEntireMessage(i)
+                        If String.IsNullOrEmpty(OswegoMsg.bodyPlainText) Then OswegoMsg.MakePlainBodyFromHtmlBody()
+                        Dim OnondagaCounty As String = OswegoMsg.bodyPlainText.ToString
                         Try ' WRITE EMAIL BODY TO FILE
                             If Not System.IO.File.Exists(MessageFilePath) Then
                                 System.IO.File.Create(MessageFilePath).Dispose()

@@ -226,6 +226,7 @@ Public Class frmOswego_Importer
                                     ' attachments are resolved late-bound at run time. A misspelt
                                     ' member compiles and fails only when it runs.
                                     Dim msg As Object = pop.DownloadEntireMessage(Item)
+                                    If String.IsNullOrEmpty(msg.bodyPlainText) Then msg.MakePlainBodyFromHtmlBody()
                                     Dim MsgBody As String = msg.bodyPlainText.ToString()
 
                                     Try 'Save Msg Body

@@ -334,6 +334,7 @@ Public Class frmPelrinor_Importer
                                 ' and attachments are resolved at run time, and a misspelt member
                                 ' fails only then.
                                 Dim message As Object = pop.DownloadEntireMessage(i) ' Get the message from the mailbox
+                                If String.IsNullOrEmpty(message.bodyPlainText) Then message.MakePlainBodyFromHtmlBody()
 
                                 Dim smsg As String = message.bodyPlainText.ToString
 
@@ -486,6 +487,7 @@ Public Class frmPelrinor_Importer
                             If subject.Contains(SubjectFilter) Or SubjectFilter = "" Then
 
                                 Dim message As Object = imap.DownloadEntireMessage(i, False)
+                                If String.IsNullOrEmpty(message.bodyPlainText) Then message.MakePlainBodyFromHtmlBody()
 
                                 Dim smsg As String = message.bodyPlainText.ToString
 

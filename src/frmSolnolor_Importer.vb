@@ -198,6 +198,7 @@ Public Class frmSolnolor_Importer
                         If SenderEmail = AcceptFrom Or AcceptFrom = "" Then
                             If SubjectLine.Contains(SubjectFilter) Or SubjectFilter = "" Then
                                 Dim message As Object = pop.DownloadEntireMessage(j)
+                                If String.IsNullOrEmpty(message.bodyPlainText) Then message.MakePlainBodyFromHtmlBody()
                                 Dim body As String = message.bodyPlainText.ToString
                                 Try
                                     If Not System.IO.File.Exists(MessageFilePath) Then
@@ -298,6 +299,7 @@ Public Class frmSolnolor_Importer
                         If SenderEmail = AcceptFrom Or AcceptFrom = "" Then
                             If SubjectLine.Contains(SubjectFilter) Or SubjectFilter = "" Then
                                 Dim m As Object = imap.DownloadEntireMessage(j, False)
+                                If String.IsNullOrEmpty(m.bodyPlainText) Then m.MakePlainBodyFromHtmlBody()
                                 Dim body As String = m.bodyPlainText.ToString
                                 Try
                                     If Not System.IO.File.Exists(MessageFilePath) Then

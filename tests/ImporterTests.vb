@@ -235,6 +235,11 @@ Public Class ImporterTests
         Assert.Equal("24FD00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'A report sent with an HTML body only is imported too.
+        Dim html = Message("")
+        html.Body = New TextPart("html") With {.Text = "<pre>" & Sample("oswego.txt") & "</pre>"}
+        Dim d = Import(Of Data_Demon.frmOswego_Importer)("E1", ", CountyID = 'FD'", html)
+        Assert.Equal("24FD00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(d))
         Assert.Equal(0, box.Count)
     End Sub
 
