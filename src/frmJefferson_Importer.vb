@@ -751,8 +751,8 @@ Public Class frmJefferson_Importer
                     ' Only when a ';' is present. The unit number is up to 8 characters after the
                     ' last "APT", and the address is cut just before it. "123 MAIN ST; SMITH RES
                     ' APT 4B" leaves UnitValue "4B" and "123 MAIN ST; SMITH RES".
-                    If location > 10 AndAlso ItemText.Contains("APT") Then
-                        start_position = ItemText.LastIndexOf("APT")
+                    If location > 10 AndAlso ItemText.Contains(" APT") Then
+                        start_position = ItemText.LastIndexOf(" APT") + 1
                         UnitValue = Trim(Mid(ItemText, start_position + 4, 8)).Trim
 
                         UnitPrefix = "APARTMENT"

@@ -425,9 +425,10 @@ Public Class frmOnondaga_Oswego_Importer
                 IndexInt = LineString.IndexOf("Address:")
                 LineString = Trim(Mid(LineString, IndexInt + 9, 75)).Trim
                 LineLength = LineString.Length
-                If LineLength > 10 AndAlso LineString.Contains("apt") Then
-                    IndexInt = LineString.LastIndexOf("apt")
+                If LineLength > 10 AndAlso LineString.Contains(" APT") Then
+                    IndexInt = LineString.LastIndexOf(" APT") + 1
                     Apt = Trim(Mid(LineString, IndexInt + 4, 8)).Trim
+                    LineString = Trim(Mid(LineString, 1, IndexInt)).Trim
                 End If
                 If LineString.Contains(";") AndAlso LineLength > 10 Then
                     IndexInt = LineString.IndexOf(";")

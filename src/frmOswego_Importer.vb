@@ -650,15 +650,18 @@ Public Class frmOswego_Importer
                 Line = Trim(Mid(Line, APos + 9, 75)).Trim
                 LineLength = Line.Length
                 If LineLength > 4 Then
-                    If Line.Contains("APT") Then
-                        APos = Line.LastIndexOf("APT")
+                    ' APT or RM starts a word; the unit text is cut off the address.
+                    If Line.Contains(" APT") Then
+                        APos = Line.LastIndexOf(" APT") + 1
                         ' Starts right after "APT" and keeps up to 8 characters.
                         UnitValue = Trim(Mid(Line, APos + 4, 8)).Trim
+                        Line = Trim(Mid(Line, 1, APos)).Trim
                     End If
                     ' Checked after APT, so when both appear the RM value wins.
-                    If Line.Contains("RM") Then
-                        APos = Line.LastIndexOf("RM")
+                    If Line.Contains(" RM") Then
+                        APos = Line.LastIndexOf(" RM") + 1
                         UnitValue = Trim(Mid(Line, APos + 3, 8)).Trim
+                        Line = Trim(Mid(Line, 1, APos)).Trim
                     End If
                 End If
                 If Line.Contains(";") AndAlso LineLength > 10 Then

@@ -868,8 +868,8 @@ Public Class frmPelrinor_Importer
                         ' "APT" is searched from the end. "12 OAK ST; APT 5" gives UnitValue "5"
                         ' (up to 8 characters after "APT") and UnitPrefix "APARTMENT", and leaves
                         ' "12 OAK ST;" for the next steps.
-                        If myString.Contains("APT") Then
-                            myStringPosition = myString.LastIndexOf("APT")
+                        If myString.Contains(" APT") Then
+                            myStringPosition = myString.LastIndexOf(" APT") + 1
                             UnitValue = Trim(Mid(myString, myStringPosition + 4, 8)).Trim
                             UnitPrefix = "APARTMENT"
                             myString = Trim(Mid(myString, 1, myStringPosition)).Trim

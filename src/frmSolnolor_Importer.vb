@@ -576,13 +576,13 @@ Public Class frmSolnolor_Importer
                     iList = rawText.IndexOf(";")
                     iLen = rawText.Length
                     If iLen > 10 Then
-                        If rawText.Contains("APT") Then
-                            iList = rawText.LastIndexOf("APT")
+                        If rawText.Contains(" APT") Then
+                            iList = rawText.LastIndexOf(" APT") + 1
                             UnitValue = Trim(Mid(rawText, iList + 4, 8)).Trim
                             UnitPrefix = "APARTMENT"
                         End If
-                        If rawText.Contains("RM") Then
-                            iList = rawText.LastIndexOf("RM")
+                        If rawText.Contains(" RM") Then
+                            iList = rawText.LastIndexOf(" RM") + 1
                             UnitValue = Trim(Mid(rawText, iList + 3, 8)).Trim
                             UnitPrefix = "ROOM"
                             If rawText.Contains("LOT") Then

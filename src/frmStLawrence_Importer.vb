@@ -660,8 +660,8 @@ Public Class frmStLawrence_Importer
                     length = tempString.Length
 
                     If length > 10 Then
-                        If tempString.Contains("APT") Then
-                            location = tempString.LastIndexOf("APT")
+                        If tempString.Contains(" APT") Then
+                            location = tempString.LastIndexOf(" APT") + 1
                             UnitValue = Trim(Mid(tempString, location + 4, 8)).Trim
                             UnitPrefix = "APARTMENT"
                             tempString = Trim(Mid(tempString, 1, location)).Trim  'Pull the apartment out of the address line

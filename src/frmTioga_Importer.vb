@@ -696,17 +696,18 @@ Public Class frmTioga_Importer
                 strLine = Microsoft.VisualBasic.Trim(Mid(strLine, index + 9, 75)).Trim
                 len = strLine.Length
                 If len > 4 Then
-                    If strLine.Contains("APT") Then
-                        index = strLine.LastIndexOf("APT")
+                    If strLine.Contains(" APT") Then
+                        index = strLine.LastIndexOf(" APT") + 1
                         ' This takes up to 8 characters starting right after "APT".
                         UnitValue = Microsoft.VisualBasic.Trim(Mid(strLine, index + 4, 8)).Trim
                         UnitPrefix = "APARTMENT"
+                        strLine = Microsoft.VisualBasic.Trim(Mid(strLine, 1, index)).Trim.TrimEnd(";"c)
                     End If
 
                     len = strLine.Length
                     If len > 10 Then
-                        ' Only the LOT text is cut from strLine. When both appear, LOT's value and
-                        ' prefix replace APT's because LOT is checked second.
+                        ' The LOT text is cut from strLine as the APT text is. When both appear, LOT's
+                        ' value and prefix replace APT's because LOT is checked second.
                         If strLine.Contains("LOT") Then
                             index = strLine.LastIndexOf("LOT")
                             UnitValue = Microsoft.VisualBasic.Trim(Mid(strLine, index + 4, 8)).Trim

@@ -646,14 +646,16 @@ Public Class frmWelvivia_Importer
                 NoteLength = myNote.Length
 
                 If NoteLength > 4 Then
-                    If myNote.Contains("APT") Then
-                        mypoint = myNote.LastIndexOf("APT")
+                    If myNote.Contains(" APT") Then
+                        mypoint = myNote.LastIndexOf(" APT") + 1
                         UnitValue = Trim(Mid(myNote, mypoint + 4, 8)).Trim
                         UnitPrefix = "APARTMENT"
+                        myNote = Trim(Mid(myNote, 1, mypoint)).Trim
                     End If
-                    If myNote.Contains("RM") Then
-                        mypoint = myNote.LastIndexOf("RM")
+                    If myNote.Contains(" RM") Then
+                        mypoint = myNote.LastIndexOf(" RM") + 1
                         UnitValue = Trim(Mid(myNote, mypoint + 3, 8)).Trim
+                        myNote = Trim(Mid(myNote, 1, mypoint)).Trim
                     End If
                 End If
 

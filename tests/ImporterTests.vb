@@ -240,6 +240,9 @@ Public Class ImporterTests
         html.Body = New TextPart("html") With {.Text = "<pre>" & Sample("oswego.txt") & "</pre>"}
         Dim d = Import(Of Data_Demon.frmOswego_Importer)("E1", ", CountyID = 'FD'", html)
         Assert.Equal("24FD00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(d))
+        'An apartment is cut off the address, and RM inside a word is no room.
+        Dim u = Import(Of Data_Demon.frmOswego_Importer)("E1", ", CountyID = 'FD'", Message(Sample("oswego.txt").Replace("123 MAIN ST; ACME WAREHOUSE", "55 FARM RD APT 3")))
+        Assert.Equal("55||FARM|Road|||SPRINGFIELD|3", Row("SELECT an_number, an_prefix, sn_street_name, sn_post_type, an_suffix, cross_street, csop_postal_comm, nl_unit_value FROM NERIS_mod_civic_location WHERE Customers_CustomerID = @p0", u))
         Assert.Equal(0, box.Count)
     End Sub
 
