@@ -750,18 +750,18 @@ Public Class frmPelrinor_Importer
 
             If myStringLength > 10 AndAlso myString.Contains(":") Then
 
-                ' The time is cut as eight characters starting five before the last colon on the
-                ' line. This gives hh:mm:ss only when that colon is the one before the seconds.
-                ' Mid is 1-based and LastIndexOf is 0-based, hence the offset of 4.
-                myStringPosition = myString.LastIndexOf(":")
-                Dim TimeOnly As String = Trim(Mid(myString, myStringPosition - 4, 8)).Trim
+                ' The time is cut as eight characters starting two before the first colon after
+                ' the last slash, which is the colon after the hours.
+                ' Mid is 1-based and IndexOf is 0-based, hence the offset of 1.
+                myStringPosition = myString.IndexOf(":", myString.LastIndexOf("/") + 1)
+                Dim TimeOnly As String = Trim(Mid(myString, myStringPosition - 1, 8)).Trim
 
                 If myString.Contains("/") Then
-                    ' The date is cut the same way, as eight characters starting five before the
-                    ' last slash.
+                    ' The date is cut from up to ten characters starting five before the last
+                    ' slash, ending at the first space.
                     myStringPosition = myString.LastIndexOf("/")
 
-                    Dim Datestr As String = Trim(Mid(myString, myStringPosition - 4, 8)).Trim
+                    Dim Datestr As String = Trim(Mid(myString, myStringPosition - 4, 10)).Split(" "c)(0).Trim
                     Datestr = Datestr & " " & TimeOnly
 
                     ' Convert.ToDateTime reads the string with the current culture, so the month
@@ -1153,7 +1153,7 @@ Public Class frmPelrinor_Importer
                         If myString.Contains("/") Then
                             myStringPosition = myString.IndexOf("/")
 
-                            Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 8)).Trim
+                            Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 10)).Split(" "c)(0).Trim
                             Datestr = Datestr & " " & TimeOnly
 
                             incident_close = Convert.ToDateTime(Datestr)
@@ -1202,13 +1202,13 @@ Public Class frmPelrinor_Importer
 
                     If myStringLength > 10 AndAlso myString.Contains(":") Then
 
-                        myStringPosition = myString.IndexOf(":")
+                        myStringPosition = myString.IndexOf(":", myString.IndexOf("/") + 1)
                         Dim TimeOnly As String = Trim(Mid(myString, myStringPosition - 1, 8)).Trim
 
                         If myString.Contains("/") Then
                             myStringPosition = myString.IndexOf("/")
 
-                            Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 8)).Trim
+                            Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 10)).Split(" "c)(0).Trim
                             Datestr = Datestr & " " & TimeOnly
 
                             StationDispatch = Convert.ToDateTime(Datestr)
@@ -1797,7 +1797,7 @@ Public Class frmPelrinor_Importer
                                 If myString.Contains("/") Then
                                     myStringPosition = myString.IndexOf("/")
 
-                                    Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 8)).Trim
+                                    Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 10)).Split(" "c)(0).Trim
                                     Datestr = Datestr & " " & TimeOnly
 
                                     UnitEnroute = Convert.ToDateTime(Datestr)
@@ -1828,7 +1828,7 @@ Public Class frmPelrinor_Importer
                                 If myString.Contains("/") Then
                                     myStringPosition = myString.IndexOf("/")
 
-                                    Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 8)).Trim
+                                    Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 10)).Split(" "c)(0).Trim
                                     Datestr = Datestr & " " & TimeOnly
 
                                     UnitOnscene = Convert.ToDateTime(Datestr)
@@ -1861,7 +1861,7 @@ Public Class frmPelrinor_Importer
                                 If myString.Contains("/") Then
                                     myStringPosition = myString.IndexOf("/")
 
-                                    Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 8)).Trim
+                                    Dim Datestr As String = Trim(Mid(myString, myStringPosition - 1, 10)).Split(" "c)(0).Trim
                                     Datestr = Datestr & " " & TimeOnly
 
                                     UnitClear = Convert.ToDateTime(Datestr)

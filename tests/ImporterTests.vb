@@ -252,6 +252,10 @@ Public Class ImporterTests
         Assert.Equal("24FD-00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'Dates with a four-digit year and a status after the time, as the dispatch center writes them.
+        Dim d = Import(Of Data_Demon.frmPelrinor_Importer)("E1", ", CountyID = 'FD'", Message(Sample("pelrinor.txt").Replace("/24", "/2025").Replace("09:15:10", "09:15:10 Status: CMPLT")))
+        Assert.Equal("24FD-00123|STRUCTURE FIRE|2025-06-08 09:15", Incident(d))
+        Assert.Equal("E1|2025-06-08 09:15|2025-06-08 09:17|2025-06-08 09:22|2025-06-08 10:05", Units(d))
         Assert.Equal(0, box.Count)
     End Sub
 
