@@ -352,6 +352,7 @@ Partial Class frmGalnolix_Torlavex_Importer
         Me.NfirsIncidentNumberOffset3.DataBindings.Add("Value", Me.FireStationBindingSource, "FireOffset_2", True)
         Me.NfirsIncidentNumberOffset3.Location = New System.Drawing.Point(486, 462)
         Me.NfirsIncidentNumberOffset3.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.NfirsIncidentNumberOffset3.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
         Me.NfirsIncidentNumberOffset3.Name = "NfirsIncidentNumberOffset3"
         Me.NfirsIncidentNumberOffset3.ReadOnly = True
         Me.NfirsIncidentNumberOffset3.Size = New System.Drawing.Size(77, 23)

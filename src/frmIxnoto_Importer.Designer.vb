@@ -305,6 +305,7 @@ Partial Class frmIxnoto_Importer
         Me.EmsOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "EMS Offset", True)
         Me.EmsOffset.Location = New System.Drawing.Point(643, 332)
         Me.EmsOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.EmsOffset.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
         Me.EmsOffset.Name = "EmsOffset"
         Me.EmsOffset.ReadOnly = True
         Me.EmsOffset.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -356,6 +357,7 @@ Partial Class frmIxnoto_Importer
         Me.FireOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "Fire Offset", True)
         Me.FireOffset.Location = New System.Drawing.Point(643, 263)
         Me.FireOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.FireOffset.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
         Me.FireOffset.Name = "FireOffset"
         Me.FireOffset.ReadOnly = True
         Me.FireOffset.RightToLeft = System.Windows.Forms.RightToLeft.No

@@ -168,6 +168,7 @@ Partial Class frmWelvivia_Importer
         Me.NfirsIncidentNumberOffset.DataBindings.Add("Value", Me.FireStationBindingSource, "NFIRSoffset", True)
         Me.NfirsIncidentNumberOffset.Location = New System.Drawing.Point(509, 362)
         Me.NfirsIncidentNumberOffset.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
+        Me.NfirsIncidentNumberOffset.Minimum = New Decimal(New Integer() {99, 0, 0, -2147483648})
         Me.NfirsIncidentNumberOffset.Name = "NfirsIncidentNumberOffset"
         Me.NfirsIncidentNumberOffset.ReadOnly = True
         Me.NfirsIncidentNumberOffset.RightToLeft = System.Windows.Forms.RightToLeft.No
