@@ -44,6 +44,7 @@ Public Class frmCaldavel_Importer
     Private incident_clear As DateTime = Nothing
     Private myIncidentID As String = String.Empty
     Private DuplicateIncident As Boolean = False
+    Private IncidentStoreFailed As Boolean = False
 
     Private incident_location As String = String.Empty
     Private Municipality As String = String.Empty
@@ -283,8 +284,9 @@ Public Class frmCaldavel_Importer
 
                                 ' POP3 only marks a message for deletion until the session ends,
                                 ' so message numbers stay fixed while this loop runs. A message is
-                                ' deleted here whether or not its parse and insert worked.
-                                pop.DeleteMessage(m)
+                                ' deleted here whether or not its parse worked, but not when its
+                                ' duplicate check or insert failed.
+                                If Not IncidentStoreFailed Then pop.DeleteMessage(m)
                                 ProcessedCount += 1
                                 NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                                 Me.Refresh()
@@ -405,7 +407,7 @@ Public Class frmCaldavel_Importer
                                 ' False means m is a sequence number, not a UID. The message is
                                 ' only flagged as deleted, so the numbers of later messages do not
                                 ' shift during the loop.
-                                imap.DeleteMessages(m, False)
+                                If Not IncidentStoreFailed Then imap.DeleteMessages(m, False)
                                 ProcessedCount += 1
                                 NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                                 Me.Refresh()
@@ -485,6 +487,7 @@ Public Class frmCaldavel_Importer
     ''' indexes that list. A read failure shows a message box and skips the parse.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             Dim objReader As New System.IO.StreamReader(MessageFilePath)
@@ -1273,6 +1276,7 @@ Public Class frmCaldavel_Importer
             cmd.Dispose()
             conn.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1345,6 +1349,7 @@ Public Class frmCaldavel_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

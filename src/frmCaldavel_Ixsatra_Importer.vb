@@ -48,6 +48,7 @@ Public Class frmCaldavel_Ixsatra_Importer
     ''' Set only by CheckForDuplicates and not reset at the start of a parse.
     ''' </summary>
     Friend DuplicateIncident As Boolean = False
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         BindingsAsOnDotNet.Join(Me)
@@ -220,7 +221,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                         ' POP3 only marks the message here. Numbers stay stable for the session,
                         ' so X keeps addressing the right message, and deletion is committed at
                         ' Disconnect.
-                        Pop3.DeleteMessage(X)
+                        If Not IncidentStoreFailed Then Pop3.DeleteMessage(X)
                         ProcessedEmailCount += 1
                         NumberOfProcessedTextBox.Text = ProcessedEmailCount.ToString
                         Me.Refresh()
@@ -245,10 +246,11 @@ Public Class frmCaldavel_Ixsatra_Importer
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
                             Continue For
                         End Try
+                        IncidentStoreFailed = False
                         If FromAddress = PopEmailFilter2 And Subject.Contains(PopSubjectFilter2) Then ReadIncident(True)
 
                         ' Messages that fail both counties' filters are saved and deleted too.
-                        Pop3.DeleteMessage(X)
+                        If Not IncidentStoreFailed Then Pop3.DeleteMessage(X)
                         ProcessedEmailCount += 1
                         NumberOfProcessedTextBox.Text = ProcessedEmailCount.ToString
                         Me.Refresh()
@@ -299,6 +301,7 @@ Public Class frmCaldavel_Ixsatra_Importer
     End Sub
 
     Private Sub ReadIncident(Optional Ixsatra As Boolean = False)
+        IncidentStoreFailed = False
         'read the raw file in
         Try
             RawIncidentListBox.Items.Clear()
@@ -1378,6 +1381,7 @@ Public Class frmCaldavel_Ixsatra_Importer
             End If
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -1524,6 +1528,7 @@ Public Class frmCaldavel_Ixsatra_Importer
             End If
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " & vbCr & ex.Message)
             LogListBox.Items.Add("")
             Me.Cursor = Cursors.Default

@@ -41,6 +41,7 @@ Public Class frmCalnoLio_Importer
     Friend Direction As String = String.Empty
     Friend FDID As String = frmLogin.DepartmentFDID
     Friend DuplicateIncident As Boolean = False
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub frmCalnoLio_Importer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         BindingsAsOnDotNet.Join(Me)
@@ -176,7 +177,7 @@ Public Class frmCalnoLio_Importer
                                 LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                             End Try
                             ReadIncident()
-                            p3.DeleteMessage(p3Count)
+                            If Not IncidentStoreFailed Then p3.DeleteMessage(p3Count)
                             ReadCounter += 1
                             NumberOfProcessedTextBox.Text = ReadCounter.ToString
                             Me.Refresh()
@@ -228,6 +229,7 @@ Public Class frmCalnoLio_Importer
 
     End Sub
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             'Open text file
@@ -797,6 +799,7 @@ Public Class frmCalnoLio_Importer
             myCommand.Dispose()
             myConnection.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -925,6 +928,7 @@ Public Class frmCalnoLio_Importer
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " & vbCr & ex.Message)
             LogListBox.Items.Add("")
             Me.Cursor = Cursors.Default

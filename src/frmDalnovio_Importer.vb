@@ -52,6 +52,7 @@ Public Class frmDalnovio_Importer
     Friend Direction As String = String.Empty
     Friend FDID As String = frmLogin.DepartmentFDID
     Friend DuplicateIncident As Boolean = False
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BindingsAsOnDotNet.Join(Me)
@@ -218,12 +219,12 @@ Public Class frmDalnovio_Importer
                                 LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                             End Try
 
-                            ' ReadIncident handles its own errors, so the message is deleted and
-                            ' counted as processed whether or not it parsed or was stored.
+                            ' ReadIncident handles its own errors. The message is deleted unless
+                            ' its duplicate check or insert failed; it is counted as processed.
                             ReadIncident()
 
                             'Delete processed message
-                            objPop3.DeleteMessage(popindex)
+                            If Not IncidentStoreFailed Then objPop3.DeleteMessage(popindex)
                             ProcessedCount += 1
                             NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                             Refresh()
@@ -287,6 +288,7 @@ Public Class frmDalnovio_Importer
     End Sub
 
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             ' RawIncidentListBox is the line store that ParseIncident searches. It must be filled
@@ -973,6 +975,7 @@ Public Class frmDalnovio_Importer
                 Exit Sub
             End If
         Catch ex As Exception
+            IncidentStoreFailed = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -1067,6 +1070,7 @@ Public Class frmDalnovio_Importer
             LogListBox.Items.Add("")
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " & vbCr & ex.Message)
             LogListBox.Items.Add("")
             Cursor = Cursors.Default

@@ -58,6 +58,7 @@ Public Class frmDutches_Importer
     Dim incident_clear As Date = Nothing
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
 #End Region
 
 #Region " Location Module Variables "
@@ -339,11 +340,12 @@ Public Class frmDutches_Importer
                                     LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                                 End Try
                                 ' ReadIncident and everything it calls catch their own errors. The
-                                ' message is therefore deleted and counted as processed even when
-                                ' it was not a close report, was a duplicate, or failed to insert.
+                                ' message is deleted and counted as processed even when it was not
+                                ' a close report or was a duplicate; one whose duplicate check or
+                                ' insert failed stays on the server for the next run.
                                 ReadIncident()
 
-                                pop3.DeleteMessage(x)
+                                If Not IncidentStoreFailed Then pop3.DeleteMessage(x)
 
                                 NumberOfProcessed = NumberOfProcessed + 1
                                 NumberOfProcessedTextBox.Text = NumberOfProcessed.ToString
@@ -468,7 +470,7 @@ Public Class frmDutches_Importer
                                 ' This only flags the message as deleted. IMAP sequence numbers do
                                 ' not shift until the mailbox is expunged, so numindex still
                                 ' matches the headers fetched above for the rest of the loop.
-                                imap.DeleteMessages(CStr(numindex), False)
+                                If Not IncidentStoreFailed Then imap.DeleteMessages(CStr(numindex), False)
 
                                 NumberOfProcessed = NumberOfProcessed + 1
                                 NumberOfProcessedTextBox.Text = NumberOfProcessed.ToString
@@ -537,6 +539,7 @@ Public Class frmDutches_Importer
     ''' its Items, so the list must be filled before ParseIncident runs.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             Dim sr As New StreamReader(MessageFilePath)
@@ -1293,6 +1296,7 @@ Public Class frmDutches_Importer
             readexist.Dispose()
             cn.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1366,6 +1370,7 @@ Public Class frmDutches_Importer
             End If
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

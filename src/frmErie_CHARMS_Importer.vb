@@ -31,6 +31,7 @@ Public Class frmErie_CHARMS_Importer
     Dim incident_clear As DateTime = #12:00:00 AM#
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
     Dim StationDispatch As DateTime = #12:00:00 AM#
 
     Dim incident_location As String = String.Empty
@@ -246,9 +247,10 @@ Public Class frmErie_CHARMS_Importer
                                     LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                                 End Try
                                 ' The message is deleted after ReadIncident whether the incident
-                                ' was stored, skipped as a duplicate or failed to parse.
+                                ' was stored, skipped as a duplicate or failed to parse, but not
+                                ' when its duplicate check or insert failed.
                                 ReadIncident()
-                                Pop3.DeleteMessage(M)
+                                If Not IncidentStoreFailed Then Pop3.DeleteMessage(M)
                                 NewMailCount += 1
                                 NumberOfProcessedTextBox.Text = NewMailCount.ToString
                                 Refresh()
@@ -354,7 +356,7 @@ Public Class frmErie_CHARMS_Importer
                                     LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                                 End Try
                                 ReadIncident()
-                                Imap.DeleteMessages(M, False)
+                                If Not IncidentStoreFailed Then Imap.DeleteMessages(M, False)
                                 NewMailCount += 1
                                 NumberOfProcessedTextBox.Text = NewMailCount.ToString
                                 Refresh()
@@ -417,6 +419,7 @@ Public Class frmErie_CHARMS_Importer
     ''' then parses it.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             Dim myStreamReader2 As New System.IO.StreamReader(MessageFilePath)
@@ -1180,6 +1183,7 @@ Public Class frmErie_CHARMS_Importer
             MysqlConn.Dispose()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             ' A failed check counts as a duplicate, so nothing is inserted when the database
             ' cannot be read.
             DuplicateIncident = True
@@ -1259,6 +1263,7 @@ Public Class frmErie_CHARMS_Importer
             ' and unit rows need it as their parent key.
             GetIncidentID()
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Cursor = Cursors.Default

@@ -57,6 +57,7 @@ Public Class frmErie_Importer
     Friend MailReceivedDate As Date
     Friend FDID As String = frmLogin.DepartmentFDID
     Friend DuplicateIncident As Boolean = False
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub frmErie_Importer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BindingsAsOnDotNet.Join(Me)
@@ -232,10 +233,11 @@ Public Class frmErie_Importer
                             End Try
 
                             ' ReadIncident handles its own errors, so the message is deleted below
-                            ' even when parsing fails.
+                            ' even when parsing fails, but not when its duplicate check or insert
+                            ' failed.
                             ReadIncident()
 
-                            Pop.DeleteMessage(x)
+                            If Not IncidentStoreFailed Then Pop.DeleteMessage(x)
 
                             IncidentMailBoxCount += 1
                             NumberOfProcessedTextBox.Text = IncidentMailBoxCount.ToString
@@ -293,6 +295,7 @@ Public Class frmErie_Importer
 
     End Sub
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             ' The parser works from the list box items, not the file, so every section below reads
@@ -820,6 +823,7 @@ Public Class frmErie_Importer
 
             End If
         Catch ex As Exception
+            IncidentStoreFailed = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -911,6 +915,7 @@ Public Class frmErie_Importer
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " & vbCr & ex.Message)
             LogListBox.Items.Add("")
             Me.Cursor = Cursors.Default

@@ -36,6 +36,7 @@ Public Class frmGalnolix_Importer
     Private incident_clear As Date = Nothing
     Private myIncidentID As String = String.Empty
     Private DuplicateIncident As Boolean = False
+    Private IncidentStoreFailed As Boolean = False
     Private StationDispatch As Date = Nothing
 
     Private incident_location As String = String.Empty
@@ -294,11 +295,11 @@ Public Class frmGalnolix_Importer
 
                                 End Try
 
-                                ' Whatever ReadIncident finds, the message is deleted and counted
-                                ' as imported afterwards. A report that is not closed, or fails to
-                                ' parse, is not retried on the next run.
+                                ' Unless its duplicate check or insert failed, the message is
+                                ' deleted afterwards; it is counted as imported. A report that is
+                                ' not closed, or fails to parse, is not retried on the next run.
                                 ReadIncident()
-                                objPOP.DeleteMessage(index)
+                                If Not IncidentStoreFailed Then objPOP.DeleteMessage(index)
                                 CountEmailImported += 1
                                 Me.NumberOfProcessedTextBox.Text = CountEmailImported.ToString
                                 Me.Refresh()
@@ -429,7 +430,7 @@ Public Class frmGalnolix_Importer
                                 ReadIncident()
                                 ' Deletion only flags the message, so sequence numbers stay the
                                 ' same for the rest of the loop.
-                                imapClient.DeleteMessages(Index, False)
+                                If Not IncidentStoreFailed Then imapClient.DeleteMessages(Index, False)
                                 CountEmailImported += 1
                                 Me.NumberOfProcessedTextBox.Text = CountEmailImported.ToString
                                 Me.Refresh()
@@ -496,6 +497,7 @@ Public Class frmGalnolix_Importer
     ''' logs a message. Any PDF or parse exception is swallowed here.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             'Check for attachment
             Me.RawIncidentListBox.Items.Clear()
@@ -1311,6 +1313,7 @@ Public Class frmGalnolix_Importer
             cmd.Dispose()
             dbcon.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             ' When the check fails, the incident is treated as a duplicate, so nothing is inserted
             ' without a completed check.
             DuplicateIncident = True
@@ -1404,6 +1407,7 @@ Public Class frmGalnolix_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

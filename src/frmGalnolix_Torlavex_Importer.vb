@@ -46,6 +46,7 @@ Public Class frmGalnolix_Torlavex_Importer
     Friend FDID As String = frmLogin.DepartmentFDID
 
     Friend DuplicateIncident As Boolean = False
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BindingsAsOnDotNet.Join(Me)
@@ -209,7 +210,7 @@ Public Class frmGalnolix_Torlavex_Importer
 
 
                         ReadIncidentGalnolix()
-                        pop.DeleteMessage(i)
+                        If Not IncidentStoreFailed Then pop.DeleteMessage(i)
 
                         ' Increment the numeber of processed emails
                         ProcessedEmailCount = ProcessedEmailCount + 1
@@ -235,7 +236,7 @@ Public Class frmGalnolix_Torlavex_Importer
                         End Try
 
                         ReadIncidentTorlavex()
-                        pop.DeleteMessage(i)
+                        If Not IncidentStoreFailed Then pop.DeleteMessage(i)
 
                         ' Increment the numeber of processed emails
                         ProcessedEmailCount = ProcessedEmailCount + 1
@@ -298,6 +299,7 @@ Public Class frmGalnolix_Torlavex_Importer
 
     End Sub
     Private Sub ReadIncidentGalnolix()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
 
@@ -339,6 +341,7 @@ Public Class frmGalnolix_Torlavex_Importer
         End Try
     End Sub
     Private Sub ReadIncidentTorlavex()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
 
@@ -1532,6 +1535,7 @@ Public Class frmGalnolix_Torlavex_Importer
                 SQLconnection.Dispose()
             End If
         Catch ex As Exception
+            IncidentStoreFailed = True
             MessageBox.Show(ex.Message,
                             "Error Checking for Duplicate Incidents",
                             MessageBoxButtons.OK,
@@ -1628,6 +1632,7 @@ Public Class frmGalnolix_Torlavex_Importer
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " & vbCr & ex.Message)
             LogListBox.Items.Add("")
             Me.Cursor = Cursors.Default

@@ -120,8 +120,8 @@ Partial Public Class frmIxnoto_Importer
                                 ' the numbers 1 to MailStartFrom stay valid for the rest of this
                                 ' loop. Deletion happens after ReadIncident, which catches its own
                                 ' errors, so a message is removed even when reading or parsing
-                                ' fails.
-                                PopMail.DeleteMessage(intCounter)
+                                ' fails, but not when its duplicate check or insert failed.
+                                If Not IncidentStoreFailed Then PopMail.DeleteMessage(intCounter)
                                 MailsProcessed = MailsProcessed + 1
                                 NumberOfProcessedTextBox.Text = MailsProcessed.ToString
                                 Refresh()
@@ -240,7 +240,7 @@ Partial Public Class frmIxnoto_Importer
                                 ' False means i is a sequence number, not a UID. The flagged
                                 ' message stays in place until the folder is closed, so the
                                 ' indexes used by later passes still match.
-                                ImapMail.DeleteMessages(i, False)
+                                If Not IncidentStoreFailed Then ImapMail.DeleteMessages(i, False)
                                 MailsProcessed = MailsProcessed + 1
                                 NumberOfProcessedTextBox.Text = MailsProcessed.ToString
                                 Refresh()
@@ -306,6 +306,7 @@ Partial Public Class frmIxnoto_Importer
 
     End Sub
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             ' The raw list is rebuilt from the saved body for each message, so it only shows the

@@ -761,6 +761,7 @@ Partial Public Class frmIxnoto_Importer
 
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             'cant check for duplicate incidents - treat as duplicate
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)

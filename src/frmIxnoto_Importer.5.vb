@@ -97,6 +97,7 @@ Partial Public Class frmIxnoto_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & Chr(13) & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

@@ -803,6 +803,7 @@ Partial Public Class frmIxnoto_Importer
             ConnectionString.Dispose()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             ' A failed check counts as a duplicate.
             DuplicateIncident = True
 

@@ -84,6 +84,7 @@ Partial Public Class frmIxnoto_Importer
             GetIncidentIDEMS()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

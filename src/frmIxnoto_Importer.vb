@@ -105,6 +105,7 @@ Partial Public Class frmIxnoto_Importer
     ''' This is a form-level flag, so it keeps its last value until something assigns it again.
     ''' </summary>
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
     Dim StationDispatch As Date = Nothing
     ''' <summary>
     ''' The location, unit and time fields live as long as the form does. A field that is not

@@ -41,6 +41,7 @@ Public Class frmIxsatra_Importer
     Private incident_close As DateTime = Nothing
     Private myIncidentID As String = String.Empty
     Private DuplicateIncident As Boolean = False
+    Private IncidentStoreFailed As Boolean = False
     Private StationDispatch As DateTime = Nothing
     Private ReportYear As String = String.Empty
     Private incident_location As String = String.Empty
@@ -273,9 +274,10 @@ Public Class frmIxsatra_Importer
 
                                 ' ReadIncident returns normally even when the parser rejects the
                                 ' mail, so the message is still deleted and counted as processed
-                                ' on the next lines.
+                                ' on the next lines; only a failed duplicate check or insert
+                                ' keeps it on the server.
                                 ReadIncident()
-                                Pop3.DeleteMessage(i)
+                                If Not IncidentStoreFailed Then Pop3.DeleteMessage(i)
                                 processedCount += 1
                                 NumberOfProcessedTextBox.Text = processedCount.ToString
                                 Me.Refresh()
@@ -383,7 +385,7 @@ Public Class frmIxsatra_Importer
                                 ReadIncident()
                                 ' Under IMAP, flagging a message deleted does not renumber the
                                 ' others. Sequence numbers shift only on expunge.
-                                Imap.DeleteMessages(CStr(i), False)
+                                If Not IncidentStoreFailed Then Imap.DeleteMessages(CStr(i), False)
                                 processedCount += 1
                                 NumberOfProcessedTextBox.Text = processedCount.ToString
                                 Me.Refresh()
@@ -442,6 +444,7 @@ Public Class frmIxsatra_Importer
     ''' this.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
 
         Try
 
@@ -1166,6 +1169,7 @@ Public Class frmIxsatra_Importer
             mySqlConnection.Dispose()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1248,6 +1252,7 @@ Public Class frmIxsatra_Importer
 
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

@@ -54,6 +54,7 @@ Public Class frmJefferson_Importer
     Private incident_close As Date = System.DateTime.MinValue
     Private myIncidentID As String = String.Empty
     Private DuplicateIncident As Boolean = False
+    Private IncidentStoreFailed As Boolean = False
     Private StationDispatch As Date = System.DateTime.MinValue
     ''' <summary>
     ''' Not reset by ParseIncident, so a message without an "Incident #:" line keeps the previous
@@ -318,10 +319,11 @@ Public Class frmJefferson_Importer
                                 End Try
 
                                 ' ReadIncident and every step below it catch their own errors. The
-                                ' message is therefore deleted and counted as processed even when
-                                ' it was not a close report or the insert failed.
+                                ' message is deleted and counted as processed even when it was not
+                                ' a close report; one whose duplicate check or insert failed stays
+                                ' on the server for the next run.
                                 ReadIncident()
-                                pop.DeleteMessage(index)
+                                If Not IncidentStoreFailed Then pop.DeleteMessage(index)
                                 NumberProcessed = NumberProcessed + 1
                                 NumberOfProcessedTextBox.Text = NumberProcessed.ToString
                                 Me.Refresh()
@@ -462,7 +464,7 @@ Public Class frmJefferson_Importer
                                 ' number, not a UID). Sequence numbers stay unchanged until
                                 ' imap.Close expunges, so later indexes in this loop still match
                                 ' msgs.
-                                imap.DeleteMessages(index, False)
+                                If Not IncidentStoreFailed Then imap.DeleteMessages(index, False)
                                 NumberProcessed = NumberProcessed + 1
                                 NumberOfProcessedTextBox.Text = NumberProcessed.ToString
                                 Me.Refresh()
@@ -539,6 +541,7 @@ Public Class frmJefferson_Importer
     ''' as its line buffer. An unreadable file shows a MessageBox, and nothing is imported.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             Dim inFile As New System.IO.StreamReader(MessageFilePath)
@@ -1231,6 +1234,7 @@ Public Class frmJefferson_Importer
             DuplicateIncidentConnection.Dispose()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1318,6 +1322,7 @@ Public Class frmJefferson_Importer
 
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & Chr(13) & ex.Message)
             IncidentListBox.Items.Add("")
             Cursor = Cursors.Default

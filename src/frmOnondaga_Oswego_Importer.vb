@@ -38,6 +38,7 @@ Public Class frmOnondaga_Oswego_Importer
     Friend FDID As String = frmLogin.DepartmentFDID
     Friend BusinessName As String = String.Empty
     Friend DuplicateIncident As Boolean = False
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BindingsAsOnDotNet.Join(Me)
@@ -153,7 +154,7 @@ Public Class frmOnondaga_Oswego_Importer
                             Continue For
                         End Try ' WRITE EMAIL BODY TO FILE
                         ReadIncidentOswego()
-                        Pop.DeleteMessage(i)
+                        If Not IncidentStoreFailed Then Pop.DeleteMessage(i)
                         NewMessageNumber += 1
                         NumberOfProcessedTextBox.Text = NewMessageNumber.ToString
                         Me.Refresh()
@@ -182,7 +183,7 @@ Public Class frmOnondaga_Oswego_Importer
                                 LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & ControlChars.Cr & exd.Message)
                             End Try ' WRITE EMAIL ATTACHMENT TO FILE
                             ReadIncidentAttachmentOnondaga()
-                            Pop.DeleteMessage(i)
+                            If Not IncidentStoreFailed Then Pop.DeleteMessage(i)
                             NewMessageNumber += 1
                             NumberOfProcessedTextBox.Text = NewMessageNumber.ToString
                             Me.Refresh()
@@ -237,6 +238,7 @@ Public Class frmOnondaga_Oswego_Importer
     End Sub
 
     Private Sub ReadIncidentOswego()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             Dim SourceReader As New IO.StreamReader(MessageFilePath)
@@ -253,6 +255,7 @@ Public Class frmOnondaga_Oswego_Importer
     End Sub
 
     Private Sub ReadIncidentAttachmentOnondaga()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             Dim SourceReader As New IO.StreamReader(AttachmentFilePath)
@@ -1292,6 +1295,7 @@ Public Class frmOnondaga_Oswego_Importer
                 DatabaseConnection.Dispose()
             End If
         Catch ex As Exception
+            IncidentStoreFailed = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -1382,6 +1386,7 @@ Public Class frmOnondaga_Oswego_Importer
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " & ControlChars.Cr & ex.Message)
             LogListBox.Items.Add("")
             Cursor = Cursors.Default

@@ -40,6 +40,7 @@ Public Class frmOswego_Importer
     Dim incident_close As DateTime = Nothing
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
     Dim StationDispatch As DateTime = Nothing
     Dim incident_location As String = String.Empty
     Dim Municipality As String = String.Empty
@@ -147,8 +148,8 @@ Public Class frmOswego_Importer
 
     ''' <summary>
     ''' Handles at most 25 messages per click. Every message examined is deleted from the server:
-    ''' imported ones, wrong-subject ones and unknown senders alike. The protocol is chosen only
-    ''' from the host name.
+    ''' imported ones, wrong-subject ones and unknown senders alike, except a report whose duplicate
+    ''' check or insert failed. The protocol is chosen only from the host name.
     ''' </summary>
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
         Dim pop As Pop3 = Nothing
@@ -259,13 +260,13 @@ Public Class frmOswego_Importer
                                         LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                                     End Try
                                     ' Parse and insert errors are caught and logged inside
-                                    ' ReadIncident and its callees. The delete below runs whether
-                                    ' or not an incident was stored.
+                                    ' ReadIncident and its callees. The delete below is skipped
+                                    ' only when the duplicate check or the insert failed.
                                     ReadIncident()
                                     ' POP only marks the message here, and the server removes it
                                     ' at Disconnect. Message numbers therefore stay the same for
                                     ' the rest of this loop.
-                                    pop.DeleteMessage(Item)
+                                    If Not IncidentStoreFailed Then pop.DeleteMessage(Item)
                                     MessageCounter += 1
                                     NumberOfProcessedTextBox.Text = MessageCounter.ToString
                                     Me.Refresh()
@@ -372,7 +373,7 @@ Public Class frmOswego_Importer
                                     ' Only flags the message. The Close below removes flagged
                                     ' messages, so sequence numbers used in this loop stay valid
                                     ' until then.
-                                    imap.DeleteMessages(Item)
+                                    If Not IncidentStoreFailed Then imap.DeleteMessages(Item)
                                     MessageCounter += 1
                                     NumberOfProcessedTextBox.Text = MessageCounter.ToString
                                     Me.Refresh()
@@ -434,6 +435,7 @@ Public Class frmOswego_Importer
     ''' ParseIncident and ReadUnitTimes scan.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             Dim MsgBodyReader As New System.IO.StreamReader(MessageFilePath)
@@ -1074,6 +1076,7 @@ Public Class frmOswego_Importer
             comm.Dispose()
             conn.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1142,6 +1145,7 @@ Public Class frmOswego_Importer
             ' a failed or duplicate incident.
             GetIncidentID()
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

@@ -2,8 +2,8 @@ Imports MySql.Data.MySqlClient
 
 ''' <summary>
 ''' Imports close-report emails. Each click fetches up to 25 messages, deletes every message it
-''' examines, and stores each accepted report as an incident with location and unit rows. The Setup
-''' tab edits the bound FireStation row.
+''' examines unless storing its report failed, and stores each accepted report as an incident with
+''' location and unit rows. The Setup tab edits the bound FireStation row.
 ''' </summary>
 Public Class frmPelrinor_Importer
 
@@ -49,6 +49,7 @@ Public Class frmPelrinor_Importer
 
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
     Dim StationDispatch As Date = Nothing
     Dim ReportYear As String = String.Empty
 
@@ -371,11 +372,10 @@ Public Class frmPelrinor_Importer
 
                                 '------Import Mail------------------------------
                                 ReadIncident()
-                                ' The message is deleted as soon as ReadIncident returns, whether
-                                ' or not an incident was stored. ReadIncident and ParseIncident
-                                ' trap their own errors, and the only local copy is the message
-                                ' file, which the next message overwrites.
-                                pop.DeleteMessage(i)
+                                ' The message is deleted as soon as ReadIncident returns, unless
+                                ' its duplicate check or insert failed (the database could not be
+                                ' reached); it then stays on the server for the next run.
+                                If Not IncidentStoreFailed Then pop.DeleteMessage(i)
 
                                 cnt = cnt + 1
                                 NumberOfProcessedTextBox.Text = cnt.ToString
@@ -522,7 +522,7 @@ Public Class frmPelrinor_Importer
 
                                 ' A message marked as deleted keeps its sequence number until the
                                 ' folder is expunged, so i stays valid for the rest of the loop.
-                                imap.DeleteMessages(CStr(i), False)
+                                If Not IncidentStoreFailed Then imap.DeleteMessages(CStr(i), False)
                                 cnt = cnt + 1
                                 NumberOfProcessedTextBox.Text = cnt.ToString
                                 Me.Refresh()
@@ -599,6 +599,7 @@ Public Class frmPelrinor_Importer
     ''' dismissed.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
 
             RawIncidentListBox.Items.Clear()
@@ -1433,6 +1434,7 @@ Public Class frmPelrinor_Importer
             SQLcmd.Dispose()
             SQLconn.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             ' A failed check counts as a duplicate, so nothing is inserted for that message.
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -1539,6 +1541,7 @@ Public Class frmPelrinor_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

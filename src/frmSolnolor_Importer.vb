@@ -26,6 +26,7 @@ Public Class frmSolnolor_Importer
     Private incident_close As Date = Nothing
     Private myIncidentID As String = String.Empty
     Private DuplicateIncident As Boolean = False
+    Private IncidentStoreFailed As Boolean = False
 
     'New Fields
     Private StationDispatch As Date = Nothing
@@ -226,7 +227,7 @@ Public Class frmSolnolor_Importer
                                 End Try
 
                                 ReadIncident()
-                                pop.DeleteMessage(j)
+                                If Not IncidentStoreFailed Then pop.DeleteMessage(j)
                                 ProcessedEmailCount = ProcessedEmailCount + 1
                                 NumberOfProcessedTextBox.Text = ProcessedEmailCount.ToString
                                 Me.Refresh()
@@ -327,7 +328,7 @@ Public Class frmSolnolor_Importer
                                 End Try
 
                                 ReadIncident()
-                                imap.DeleteMessages(j, False)
+                                If Not IncidentStoreFailed Then imap.DeleteMessages(j, False)
                                 ProcessedEmailCount = ProcessedEmailCount + 1
                                 NumberOfProcessedTextBox.Text = ProcessedEmailCount.ToString
                                 Me.Refresh()
@@ -381,6 +382,7 @@ Public Class frmSolnolor_Importer
     End Sub
 
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             Me.RawIncidentListBox.Items.Clear()
             Dim sr As New StreamReader(MessageFilePath)
@@ -1029,6 +1031,7 @@ Public Class frmSolnolor_Importer
             cmd.Dispose()
             conn.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1094,6 +1097,7 @@ Public Class frmSolnolor_Importer
             LogListBox.Items.Add("")
             GetIncidentID()
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & Chr(13) & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

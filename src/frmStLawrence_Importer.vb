@@ -25,6 +25,7 @@ Public Class frmStLawrence_Importer
     Dim incident_close As DateTime = Nothing
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
     Dim StationDispatch As DateTime = Nothing
     Dim ReportYear As String = String.Empty
     Dim incident_location As String = String.Empty
@@ -258,7 +259,7 @@ Public Class frmStLawrence_Importer
                                 End Try
 
                                 ReadIncident()
-                                Pop3Client.DeleteMessage(i)
+                                If Not IncidentStoreFailed Then Pop3Client.DeleteMessage(i)
                                 ProcessMessageCount = ProcessMessageCount + 1
                                 NumberOfProcessedTextBox.Text = ProcessMessageCount.ToString
 
@@ -395,7 +396,7 @@ Public Class frmStLawrence_Importer
                                 End Try
 
                                 ReadIncident()
-                                ImapClient.DeleteMessages(CStr(i))
+                                If Not IncidentStoreFailed Then ImapClient.DeleteMessages(CStr(i))
                                 ProcessMessageCount = ProcessMessageCount + 1
                                 NumberOfProcessedTextBox.Text = ProcessMessageCount.ToString
                                 Me.Refresh()
@@ -460,6 +461,7 @@ Public Class frmStLawrence_Importer
 
     End Sub
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
 
         Try
 
@@ -1147,6 +1149,7 @@ Public Class frmStLawrence_Importer
             mainDBConnection.Dispose()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1223,6 +1226,7 @@ Public Class frmStLawrence_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

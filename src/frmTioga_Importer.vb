@@ -28,6 +28,7 @@ Public Class frmTioga_Importer
     Dim incident_close As DateTime = Nothing
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
     Dim StationDispatch As DateTime = Nothing
     Dim ReportYear As String = String.Empty
     Dim incident_location As String = String.Empty
@@ -266,8 +267,9 @@ Public Class frmTioga_Importer
                                 ' POP3 deletion only marks the message, so message numbers stay
                                 ' valid for the rest of the loop and removal is committed when the
                                 ' session ends. The email is deleted whatever ReadIncident did
-                                ' with it, including duplicates and parses that stopped early.
-                                popClient.DeleteMessage(i)
+                                ' with it, including duplicates and parses that stopped early,
+                                ' unless its duplicate check or insert failed.
+                                If Not IncidentStoreFailed Then popClient.DeleteMessage(i)
                                 ProcessedEmailCount += 1
                                 NumberOfProcessedTextBox.Text = ProcessedEmailCount.ToString
                                 Me.Refresh()
@@ -389,7 +391,7 @@ Public Class frmTioga_Importer
                                 ' False means i is a sequence number, not a UID. IMAP deletion
                                 ' only flags the message, so later sequence numbers do not shift
                                 ' during the loop.
-                                imapClient.DeleteMessages(i, False)
+                                If Not IncidentStoreFailed Then imapClient.DeleteMessages(i, False)
                                 ProcessedEmailCount += 1
                                 NumberOfProcessedTextBox.Text = ProcessedEmailCount.ToString
                                 Me.Refresh()
@@ -446,6 +448,7 @@ Public Class frmTioga_Importer
     End Sub
 
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
 
             RawIncidentListBox.Items.Clear()
@@ -1117,6 +1120,7 @@ Public Class frmTioga_Importer
             cmd.Dispose()
             SQLconnection1.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             ' Any failure counts as a duplicate, so a database error never leads to an insert.
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -1192,6 +1196,7 @@ Public Class frmTioga_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

@@ -178,7 +178,7 @@ Public Class frmTorlavex_Importer
                                 End Try
 
                                 ReadIncident()
-                                Pop3Client.DeleteMessage(j)
+                                If Not IncidentStoreFailed Then Pop3Client.DeleteMessage(j)
                                 ProcessedCount = ProcessedCount + 1
                                 NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                                 Refresh()
@@ -306,7 +306,7 @@ Public Class frmTorlavex_Importer
 
                                 ReadIncident()
 
-                                ImapClient.DeleteMessages(j, False)
+                                If Not IncidentStoreFailed Then ImapClient.DeleteMessages(j, False)
                                 ProcessedCount = ProcessedCount + 1
                                 NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                                 Refresh()
@@ -380,6 +380,7 @@ Public Class frmTorlavex_Importer
     Dim incident_clear As Date = Nothing
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
 
     Dim incident_location As String = String.Empty
     Dim Municipality As String = String.Empty
@@ -437,6 +438,7 @@ Public Class frmTorlavex_Importer
 
 
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
 
             RawIncidentListBox.Items.Clear()
@@ -1168,6 +1170,7 @@ Public Class frmTorlavex_Importer
             command1.Dispose()
             MysqlConn.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -1242,6 +1245,7 @@ Public Class frmTorlavex_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Cursor = Cursors.Default

@@ -29,6 +29,7 @@ Public Class frmWelvivia_Importer
     Dim incident_close As DateTime = Nothing
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
     Dim StationDispatch As DateTime = Nothing
 
     Dim ReportYear As String = String.Empty
@@ -260,7 +261,7 @@ Public Class frmWelvivia_Importer
 
                                 ReadIncident()
 
-                                myPOPMailServer.DeleteMessage(i)
+                                If Not IncidentStoreFailed Then myPOPMailServer.DeleteMessage(i)
                                 ProcessedCount += 1
                                 NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                                 Me.Refresh()
@@ -386,7 +387,7 @@ Public Class frmWelvivia_Importer
 
                                 ReadIncident()
 
-                                myIMAPMailServer.DeleteMessages(CStr(i), False)
+                                If Not IncidentStoreFailed Then myIMAPMailServer.DeleteMessages(CStr(i), False)
                                 ProcessedCount += 1
                                 NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                                 Me.Refresh()
@@ -439,6 +440,7 @@ Public Class frmWelvivia_Importer
         End Try
     End Sub
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             Dim reader As New StreamReader(MessageFilePath)
@@ -1113,6 +1115,7 @@ Public Class frmWelvivia_Importer
             Sqlcom.Dispose()
             MySqlConn.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1184,6 +1187,7 @@ Public Class frmWelvivia_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

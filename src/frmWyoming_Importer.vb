@@ -39,6 +39,7 @@ Public Class frmWyoming_Importer
     Dim incident_clear As Date = Nothing
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
 
     Dim StationDispatch As Date = Nothing
     Dim incident_location As String = String.Empty
@@ -279,11 +280,11 @@ Public Class frmWyoming_Importer
                                     Catch ex As Exception
                                         LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                                     End Try
-                                    ' ReadIncident catches its own errors, so the message is
-                                    ' deleted below whether or not the incident was stored.
+                                    ' ReadIncident catches its own errors; the message is
+                                    ' deleted below unless its duplicate check or insert failed.
                                     ReadIncident()
 
-                                    pop3.DeleteMessage(i)
+                                    If Not IncidentStoreFailed Then pop3.DeleteMessage(i)
                                     MailInCount += +1
                                     NumberOfProcessedTextBox.Text = MailInCount.ToString
                                     Me.Refresh()
@@ -416,7 +417,7 @@ Public Class frmWyoming_Importer
                                     ' The IMAP message is flagged by sequence number. Flagged
                                     ' messages stay in the folder, so the numbers stay stable
                                     ' until the folder is closed.
-                                    imap.DeleteMessages(i, False)
+                                    If Not IncidentStoreFailed Then imap.DeleteMessages(i, False)
                                     MailInCount += +1
                                     NumberOfProcessedTextBox.Text = MailInCount.ToString
                                     Me.Refresh()
@@ -483,6 +484,7 @@ Public Class frmWyoming_Importer
     ''' ParseIncident works only from those items. A missing file is logged and nothing is parsed.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
 
@@ -1204,6 +1206,7 @@ Public Class frmWyoming_Importer
             cnLocal.Dispose()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             ' A failed check counts as a duplicate, so the insert is skipped rather than risking a
             ' second copy.
             DuplicateIncident = True
@@ -1277,6 +1280,7 @@ Public Class frmWyoming_Importer
             ' and unit rows.
             GetIncidentID()
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = System.Windows.Forms.Cursors.Default
