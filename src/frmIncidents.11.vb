@@ -724,7 +724,7 @@ Partial Public Class frmIncidents
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("File is too large to upload", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
-            ElseIf fileName.Contains(".zip") Or fileName.Contains(".exe") Then
+            ElseIf fileName.ToLowerInvariant().Contains(".zip") Or fileName.ToLowerInvariant().Contains(".exe") Then
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub

@@ -902,7 +902,7 @@ Partial Public Class frmNERIS_Incidents
                 Cursor = Cursors.Default
                 MessageBox.Show("File is too large to upload", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
-            ElseIf fileName.Contains(".zip") Or fileName.Contains(".exe") Then
+            ElseIf fileName.ToLowerInvariant().Contains(".zip") Or fileName.ToLowerInvariant().Contains(".exe") Then
                 Cursor = Cursors.Default
                 MessageBox.Show("Prohibited file type", "FILE BLOCKED", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
