@@ -16,14 +16,16 @@ Partial Public Class frmMembers
 
             ' The order matters. Validate commits the focused control's value, EndEdit moves the
             ' pending row into the DataTable, and UpdateAll writes all DataSet changes to the
-            ' database. Edits made just before clicking print are therefore saved before the
+            ' database. With edit rights, edits made just before clicking print are therefore saved before the
             ' report opens.
-            Me.Validate()
+            If MembersButtonEdit = True Then
+                Me.Validate()
 
-            Me.InventoryBindingSource.EndEdit()
+                Me.InventoryBindingSource.EndEdit()
 
 
-            TableAdapterManager1.UpdateAll(DataDemonDataSet)
+                TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            End If
 
             ' ShowDialog blocks here until the report viewer is closed.
             frmMemberInventoryReportViewer.ShowDialog()
@@ -178,11 +180,13 @@ Partial Public Class frmMembers
             'USER MUST LAUNCH A REPORT VIEWER WITHIN THIS FORM
             Cursor = Cursors.WaitCursor
 
-            Me.Validate()
+            If MembersButtonEdit = True Then
+                Me.Validate()
 
-            Me.TrainingBindingSource.EndEdit()
+                Me.TrainingBindingSource.EndEdit()
 
-            Me.TableAdapterManager1.UpdateAll(DataDemonDataSet)
+                Me.TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            End If
 
             frmMemberTrainingReportViewer.ShowDialog()
 
@@ -733,9 +737,11 @@ Partial Public Class frmMembers
             'USER MUST LAUNCH A REPORT VIEWER WITHIN THIS FORM
             Cursor = Cursors.WaitCursor
 
-            Me.Validate()
-            Me.JournalBindingSource.EndEdit()
-            Me.TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            If MembersButtonEdit = True Then
+                Me.Validate()
+                Me.JournalBindingSource.EndEdit()
+                Me.TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            End If
 
             frmMemberJournalReportViewer.ShowDialog()
 
@@ -911,9 +917,11 @@ Partial Public Class frmMembers
             'USER MUST LAUNCH A REPORT VIEWER WITHIN THIS FORM
             Cursor = Cursors.WaitCursor
 
-            Me.Validate()
-            Me.MemberQualificationsBindingSource.EndEdit()
-            Me.TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            If MembersButtonEdit = True Then
+                Me.Validate()
+                Me.MemberQualificationsBindingSource.EndEdit()
+                Me.TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            End If
 
             frmMembersQualificationsReportViewer.ShowDialog()
 
@@ -1035,9 +1043,11 @@ Partial Public Class frmMembers
             'USER MUST LAUNCH A REPORT VIEWER WITHIN THIS FORM
             Cursor = Cursors.WaitCursor
 
-            Me.Validate()
-            Me.DrivingHoursBindingSource.EndEdit()
-            Me.TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            If MembersButtonEdit = True Then
+                Me.Validate()
+                Me.DrivingHoursBindingSource.EndEdit()
+                Me.TableAdapterManager1.UpdateAll(DataDemonDataSet)
+            End If
 
             frmDriverTrainingReportViewer.ShowDialog()
 

@@ -87,7 +87,7 @@ Partial Public Class frmMembers
     End Sub
 
     ''' <summary>
-    ''' Print saves pending edits and prints the selected member's tab: education, journal,
+    ''' Print saves pending edits (with edit rights) and prints the selected member's tab: education, journal,
     ''' qualifications, driving hours or inventory. On the other tabs it prints the member list.
     ''' </summary>
     Private Sub PicPrint_Click(sender As Object, e As EventArgs) Handles PicPrint.Click
@@ -104,9 +104,11 @@ Partial Public Class frmMembers
                 Case 7
                     PicPrintCme_Click(sender, e)
                 Case Else
-                    Me.Validate()
-                    Me.MemberInformationBindingSource.EndEdit()
-                    Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
+                    If MembersButtonEdit = True Then
+                        Me.Validate()
+                        Me.MemberInformationBindingSource.EndEdit()
+                        Me.TableAdapterManager1.UpdateAll(Me.DataDemonDataSet)
+                    End If
                     frmMemberListReportViewer.ShowDialog()
             End Select
         Catch ex As Exception
