@@ -619,8 +619,8 @@ Public Class frmMeldetec_Importer
 
             'The following code extracts the incident number
             TextLength = TextListboxLine.Length
-            If TextLength >= 7 And TextListboxLine.Contains(AgencyCodeTextBox.Text.ToUpper) Then
-                TextPosition = TextListboxLine.IndexOf(AgencyCodeTextBox.Text + "-")
+            If TextLength >= 7 And TextListboxLine.Contains(AgencyCodeTextBox.Text.ToUpper + "-") Then
+                TextPosition = TextListboxLine.IndexOf(AgencyCodeTextBox.Text.ToUpper + "-")
                 LocalIncidentNumber = (Trim(Microsoft.VisualBasic.Mid(TextListboxLine, TextPosition - 1, 9))).Trim
             Else
                 LogListBox.Items.Add("INCIDENT DOES NOT CONTAIN AGENCY CODE")
