@@ -140,7 +140,8 @@ Public Class frmMeldetec_Importer
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
 
-
+        Dim MailServer As MailBee.Pop3Mail.Pop3 = Nothing
+        Dim MailServer2 As MailBee.ImapMail.Imap = Nothing
         Try
             ' Checking if Network connection is available
             If My.Computer.Network.IsAvailable = False Then
@@ -162,9 +163,9 @@ Public Class frmMeldetec_Importer
             Refresh()
 
             '***** Start Import Code **********
-            Dim MailServer As New MailBee.Pop3Mail.Pop3()
+            MailServer = New MailBee.Pop3Mail.Pop3()
 
-            Dim MailServer2 As New MailBee.ImapMail.Imap()
+            MailServer2 = New MailBee.ImapMail.Imap()
 
             Dim TotalCount As Integer = 1
             Dim PopHost As String = PopHostTextBox.Text 'Pop3 Server Name
@@ -456,6 +457,12 @@ Public Class frmMeldetec_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Cursor = Cursors.Default
+        Finally
+            Try
+                If MailServer IsNot Nothing AndAlso MailServer.IsConnected Then MailServer.Disconnect()
+                If MailServer2 IsNot Nothing AndAlso MailServer2.IsConnected Then MailServer2.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub

@@ -81,6 +81,7 @@ Public Class frmMontgomery_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim pop As Pop3 = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -98,7 +99,7 @@ Public Class frmMontgomery_Importer
 
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
-            Dim pop As New Pop3()
+            pop = New Pop3()
             Dim inboxCount As Integer = 1
             Dim popHost As String = PopHostTextBox.Text
             Dim popUser As String = UserNameTextBox.Text
@@ -238,6 +239,11 @@ Public Class frmMontgomery_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" + vbCr + ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub

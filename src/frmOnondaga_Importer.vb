@@ -143,6 +143,8 @@ Public Class frmOnondaga_Importer
     ''' parsed and stored; every handled message is deleted from the mailbox.
     ''' </summary>
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim pop As Pop3Mail.Pop3 = Nothing
+        Dim imap As ImapMail.Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -163,10 +165,10 @@ Public Class frmOnondaga_Importer
             Me.Refresh()
 
             'Create a Pop3 instance and specify your POP3 server:
-            Dim pop As New Pop3Mail.Pop3
+            pop = New Pop3Mail.Pop3
 
             'Create an Imap instance and specify your IMAP4 server:
-            Dim imap As New ImapMail.Imap
+            imap = New ImapMail.Imap
             Dim MailMessageCollection As Mime.MailMessageCollection
 
             Dim MsgTotalCount As Integer = 1
@@ -327,8 +329,8 @@ Public Class frmOnondaga_Importer
                     'Clean up quickly
                     Try
                         ' POP3 servers apply deletions only when the session ends with a normal
-                        ' logout. A run that stops before this point keeps its deletions from
-                        ' taking effect. Errors here are swallowed.
+                        ' logout. A run that stops before this point logs out in the Finally
+                        ' below. Errors here are swallowed.
                         pop.Disconnect()
                     Catch
                     End Try
@@ -504,6 +506,12 @@ Public Class frmOnondaga_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
+                If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
     ''' <summary>

@@ -90,6 +90,8 @@ Public Class frmOntario_Importer
         End Try
     End Sub
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim Pop3 As MailBee.Pop3Mail.Pop3 = Nothing
+        Dim Imap As MailBee.ImapMail.Imap = Nothing
         Try
             If Not My.Computer.Network.IsAvailable Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -105,8 +107,8 @@ Public Class frmOntario_Importer
             Me.Refresh()
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
-            Dim Pop3 As New MailBee.Pop3Mail.Pop3
-            Dim Imap As New MailBee.ImapMail.Imap
+            Pop3 = New MailBee.Pop3Mail.Pop3
+            Imap = New MailBee.ImapMail.Imap
 
             Dim NumberOfMessages As Integer = 1
             Dim Server As String = PopHostTextBox.Text
@@ -306,6 +308,12 @@ Public Class frmOntario_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
             Exit Sub
+        Finally
+            Try
+                If Pop3 IsNot Nothing AndAlso Pop3.IsConnected Then Pop3.Disconnect()
+                If Imap IsNot Nothing AndAlso Imap.IsConnected Then Imap.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
 
