@@ -1241,8 +1241,11 @@ Public Class frmMeldetec_Importer
             command.Parameters.Add("@IncidentCloseReport", MySqlDbType.VarChar).Value = IncidentCloseReport
             command.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
             Conn.Open()
-            command.ExecuteNonQuery()
-            Conn.Close()
+            Try
+                command.ExecuteNonQuery()
+            Finally
+                Conn.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
             GetIncidentID()
@@ -1322,8 +1325,11 @@ Public Class frmMeldetec_Importer
             command3.Parameters.Add("@StructureName", MySqlDbType.VarChar).Value = StructureName
             command3.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
             Conn3.Open()
-            command3.ExecuteNonQuery()
-            Conn3.Close()
+            Try
+                command3.ExecuteNonQuery()
+            Finally
+                Conn3.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1628,8 +1634,11 @@ Public Class frmMeldetec_Importer
             sqlquery.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
 
             conn.Open()
-            sqlquery.ExecuteNonQuery()
-            conn.Close()
+            Try
+                sqlquery.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
 
         Catch ex As Exception
             Cursor = Cursors.Default

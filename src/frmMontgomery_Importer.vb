@@ -864,8 +864,11 @@ Public Class frmMontgomery_Importer
             cmd.Parameters.Add("@MyFDIDNumber", MySqlDbType.VarChar).Value = FDID
             cmd.Parameters.Add("@MyState", MySqlDbType.VarChar).Value = "NY"
             MysqlConn.Open()
-            cmd.ExecuteNonQuery()
-            MysqlConn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                MysqlConn.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch myerror As Exception

@@ -1347,8 +1347,11 @@ Public Class frmOnondaga_Importer
             cmd.Parameters.Add("@IncidentCloseReport", MySqlDbType.VarChar).Value = IncidentCloseReport
             cmd.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
             conn.Open()
-            cmd.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
 
@@ -1451,8 +1454,11 @@ Public Class frmOnondaga_Importer
             cmd.Parameters.Add("@StructureName", MySqlDbType.VarChar).Value = StructureName
             cmd.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
             conn.Open()
-            cmd.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1728,8 +1734,11 @@ Public Class frmOnondaga_Importer
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
 
             conn.Open()
-            cmd.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             IncidentListBox.Items.Add("ERROR IMPORTING UNIT TIMES " & vbCr & ex.Message)

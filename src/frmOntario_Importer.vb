@@ -741,18 +741,19 @@ Public Class frmOntario_Importer
         Try
             IncidentNumber = ReportYear & "00001"
 
-            Dim SQLconnection As New MySqlConnection(MysqlDatabaseConnectionString)
-            SQLconnection.Open()
-            Dim Query As String = "SELECT MAX(IncidentNFIRS) FROM Incidents " & "WHERE Left(IncidentNFIRS,2) = @ReportYear AND Customers_CustomerID = @Customers_CustomerID"
-            Dim QueryCommand As New MySqlCommand(Query, SQLconnection)
-            QueryCommand.Parameters.Add("@ReportYear", MySqlDbType.VarChar).Value = ReportYear
-            QueryCommand.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
-            If Not IsNumeric(QueryCommand.ExecuteScalar) = False Then
-                Dim MaxIncidentNumber As Integer = CInt(QueryCommand.ExecuteScalar)
-                MaxIncidentNumber += 1
-                IncidentNumber = MaxIncidentNumber.ToString
-            End If
-            SQLconnection.Close()
+            Using SQLconnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                SQLconnection.Open()
+                Dim Query As String = "SELECT MAX(IncidentNFIRS) FROM Incidents " & "WHERE Left(IncidentNFIRS,2) = @ReportYear AND Customers_CustomerID = @Customers_CustomerID"
+                Dim QueryCommand As New MySqlCommand(Query, SQLconnection)
+                QueryCommand.Parameters.Add("@ReportYear", MySqlDbType.VarChar).Value = ReportYear
+                QueryCommand.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
+                If Not IsNumeric(QueryCommand.ExecuteScalar) = False Then
+                    Dim MaxIncidentNumber As Integer = CInt(QueryCommand.ExecuteScalar)
+                    MaxIncidentNumber += 1
+                    IncidentNumber = MaxIncidentNumber.ToString
+                End If
+                SQLconnection.Close()
+            End Using
         Catch ex As Exception
             LogListBox.Items.Add("ERROR READING MAX INCIDENT NUMBER" & vbCr & ex.Message)
             LogListBox.Items.Add("")
@@ -762,24 +763,25 @@ Public Class frmOntario_Importer
     Private Sub LookupZipCode()
         Try
             If Municipality.Length < 2 Then Exit Sub
-            Dim SQLconnection As New MySqlConnection(MysqlDatabaseConnectionString)
-            SQLconnection.Open()
+            Using SQLconnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                SQLconnection.Open()
 
-            Dim Query As String = "SELECT State, ZipCode FROM City_ZipCodeList " & "WHERE Customers_CustomerID = @Customers_CustomerID AND City_ZipCodeList.City = @City"
-            Dim QueryCommand As New MySqlCommand(Query, SQLconnection)
-            QueryCommand.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
-            QueryCommand.Parameters.Add("@City", MySqlDbType.VarChar).Value = Municipality
-            Dim QueryReader As MySqlDataReader = QueryCommand.ExecuteReader(CommandBehavior.CloseConnection)
-            If QueryReader.HasRows Then
-                While QueryReader.Read()
-                    State = QueryReader("State").ToString
-                    ZipCode = QueryReader("ZipCode").ToString
-                End While
-            End If
-            QueryReader.Close()
-            SQLconnection.Close()
-            QueryCommand.Dispose()
-            SQLconnection.Dispose()
+                Dim Query As String = "SELECT State, ZipCode FROM City_ZipCodeList " & "WHERE Customers_CustomerID = @Customers_CustomerID AND City_ZipCodeList.City = @City"
+                Dim QueryCommand As New MySqlCommand(Query, SQLconnection)
+                QueryCommand.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
+                QueryCommand.Parameters.Add("@City", MySqlDbType.VarChar).Value = Municipality
+                Dim QueryReader As MySqlDataReader = QueryCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                If QueryReader.HasRows Then
+                    While QueryReader.Read()
+                        State = QueryReader("State").ToString
+                        ZipCode = QueryReader("ZipCode").ToString
+                    End While
+                End If
+                QueryReader.Close()
+                SQLconnection.Close()
+                QueryCommand.Dispose()
+                SQLconnection.Dispose()
+            End Using
         Catch ex As Exception
         End Try
 
@@ -787,23 +789,24 @@ Public Class frmOntario_Importer
     Private Sub CheckForDuplicates()
         Try
             If LocalIncidentNumber.Length < 2 Then Exit Sub
-            Dim SQLconnection As New MySqlConnection(MysqlDatabaseConnectionString)
-            SQLconnection.Open()
-            Dim Query As String = "SELECT LocalIncidentNumber, IncidentNFIRS  FROM Incidents " + "WHERE (LocalIncidentNumber = @LocalIncidentNumber OR IncidentNFIRS = @IncidentNFIRS) AND Customers_CustomerID = @Customers_CustomerID"
-            Dim QueryCommand As New MySqlCommand(Query, SQLconnection)
-            QueryCommand.Parameters.Add("@LocalIncidentNumber", MySqlDbType.VarChar).Value = LocalIncidentNumber
-            QueryCommand.Parameters.Add("@IncidentNFIRS", MySqlDbType.VarChar).Value = IncidentNumber
-            QueryCommand.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
-            Dim QueryReader As MySqlDataReader
-            QueryReader = QueryCommand.ExecuteReader(CommandBehavior.CloseConnection)
-            If QueryReader.HasRows = True Then
-                DuplicateIncident = True
-            Else
-                DuplicateIncident = False
-            End If
-            SQLconnection.Close()
-            QueryCommand.Dispose()
-            SQLconnection.Dispose()
+            Using SQLconnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                SQLconnection.Open()
+                Dim Query As String = "SELECT LocalIncidentNumber, IncidentNFIRS  FROM Incidents " + "WHERE (LocalIncidentNumber = @LocalIncidentNumber OR IncidentNFIRS = @IncidentNFIRS) AND Customers_CustomerID = @Customers_CustomerID"
+                Dim QueryCommand As New MySqlCommand(Query, SQLconnection)
+                QueryCommand.Parameters.Add("@LocalIncidentNumber", MySqlDbType.VarChar).Value = LocalIncidentNumber
+                QueryCommand.Parameters.Add("@IncidentNFIRS", MySqlDbType.VarChar).Value = IncidentNumber
+                QueryCommand.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
+                Dim QueryReader As MySqlDataReader
+                QueryReader = QueryCommand.ExecuteReader(CommandBehavior.CloseConnection)
+                If QueryReader.HasRows = True Then
+                    DuplicateIncident = True
+                Else
+                    DuplicateIncident = False
+                End If
+                SQLconnection.Close()
+                QueryCommand.Dispose()
+                SQLconnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -932,8 +935,11 @@ Public Class frmOntario_Importer
             SQLcommand.Parameters.Add("@MyFDIDNumber", MySqlDbType.VarChar).Value = FDID
             SQLcommand.Parameters.Add("@MyState", MySqlDbType.VarChar).Value = "NY"
             SQLconnection.Open()
-            SQLcommand.ExecuteNonQuery()
-            SQLconnection.Close()
+            Try
+                SQLcommand.ExecuteNonQuery()
+            Finally
+                SQLconnection.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception
