@@ -39,6 +39,7 @@ Public Class frmMontgomery_Importer
     Friend Direction As String = String.Empty
     Friend MailReceivedDate As Date
     Friend FDID As String = frmLogin.DepartmentFDID
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub frmMontgomery_Importer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BindingsAsOnDotNet.Join(Me)
@@ -180,7 +181,7 @@ Public Class frmMontgomery_Importer
                             End Try
 
                             ReadIncident()
-                            pop.DeleteMessage(index)
+                            If Not IncidentStoreFailed Then pop.DeleteMessage(index)
                             x += 1
                             NumberOfProcessedTextBox.Text = x.ToString
                             Me.Refresh()
@@ -249,6 +250,7 @@ Public Class frmMontgomery_Importer
     End Sub
 
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
 
@@ -872,6 +874,7 @@ Public Class frmMontgomery_Importer
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch myerror As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " + vbCr + myerror.Message)
             LogListBox.Items.Add("")
             Me.Cursor = Cursors.Default
