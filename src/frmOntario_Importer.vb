@@ -356,7 +356,7 @@ Public Class frmOntario_Importer
         StreetName = String.Empty
         StreetSuffix = String.Empty
         StreetType = String.Empty
-
+        Apt = String.Empty
 
         Municipality = String.Empty
         ZipCode = String.Empty
