@@ -188,9 +188,7 @@ Public Class frmMontgomery_Galnolix_Importer
 
                         'SAVE ATTACHEMENTS TO ATTACHMENTS FOLDER
                         Try
-                            If System.IO.File.Exists(AttachmentFilePath) = False Then
-                                System.IO.File.Create(AttachmentFilePath).Dispose()
-                            End If
+                            System.IO.File.Create(AttachmentFilePath).Dispose()
                             If Msg.HasAttachments = True Then
                                 For Each attachment As Mime.Attachment In Msg.attachments
                                     attachment.Save(AttachmentFilePath, True)

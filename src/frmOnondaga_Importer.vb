@@ -266,9 +266,9 @@ Public Class frmOnondaga_Importer
 
                                 'SaveAttachments: 
                                 Try
-                                    ' The file is created empty if missing, so ReadIncident can
-                                    ' always open it, even for a message without attachments.
-                                    If Not System.IO.File.Exists(AttachmentFilePath) Then System.IO.File.Create(AttachmentFilePath).Dispose()
+                                    ' The file is created or emptied for each message, so ReadIncident
+                                    ' can always open it and reads no earlier message's attachment.
+                                    System.IO.File.Create(AttachmentFilePath).Dispose()
                                     ' Every attachment is saved to the same path with overwrite
                                     ' on, so only the last attachment of a message remains to be
                                     ' parsed.
@@ -424,7 +424,7 @@ Public Class frmOnondaga_Importer
 
                                 'SaveAttachments: 
                                 Try
-                                    If Not System.IO.File.Exists(AttachmentFilePath) Then System.IO.File.Create(AttachmentFilePath).Dispose()
+                                    System.IO.File.Create(AttachmentFilePath).Dispose()
                                     If _Message.HasAttachments Then
                                         For Each ConvertedAttachment As Mime.Attachment In _Message.attachments
                                             ConvertedAttachment.Save(AttachmentFilePath, True)
