@@ -1267,6 +1267,8 @@ Public Class frmBryx_Importer
             End If
 
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
             Exit Sub
         End Try
 

@@ -1217,6 +1217,8 @@ Public Class frmCaldavel_Importer
                 conn.Dispose()
             End If
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

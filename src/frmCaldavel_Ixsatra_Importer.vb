@@ -1410,7 +1410,8 @@ Public Class frmCaldavel_Ixsatra_Importer
                 MysqlConn.Dispose()
             End If
         Catch ex As Exception
-
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

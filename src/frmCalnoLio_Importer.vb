@@ -769,6 +769,8 @@ Public Class frmCalnoLio_Importer
             myCommand.Dispose()
             myConnection.Dispose()
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
     Private Sub CheckForDuplicates()

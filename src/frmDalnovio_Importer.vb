@@ -935,8 +935,9 @@ Public Class frmDalnovio_Importer
                 sqlConnect.Dispose()
 
             End If
-        Catch
-            'do nothing
+        Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
 
     End Sub

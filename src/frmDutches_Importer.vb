@@ -1241,7 +1241,8 @@ Public Class frmDutches_Importer
                 mySQLcn.Dispose()
             End If
         Catch ex As Exception
-            'do nothing other than leave state and ZipCode values blank
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

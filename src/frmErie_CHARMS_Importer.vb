@@ -1127,7 +1127,8 @@ Public Class frmErie_CHARMS_Importer
             End If
 
         Catch ex As Exception
-
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
 
     End Sub

@@ -793,6 +793,8 @@ Public Class frmErie_Importer
                 LookupZipCodeConnection.Dispose()
             End If
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

@@ -1244,7 +1244,8 @@ Public Class frmGalnolix_Importer
 
             End If
         Catch ex As Exception
-
+            Me.LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            Me.LogListBox.Items.Add("")
         End Try
     End Sub
 

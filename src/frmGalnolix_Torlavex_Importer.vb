@@ -1470,7 +1470,9 @@ Public Class frmGalnolix_Torlavex_Importer
                 SQLconnection.Dispose()
             End If
 
-        Catch
+        Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

@@ -1099,7 +1099,9 @@ Public Class frmIxsatra_Importer
 
             End If
 
-        Catch
+        Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
 
     End Sub

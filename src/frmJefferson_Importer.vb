@@ -1173,6 +1173,8 @@ Public Class frmJefferson_Importer
 
             End If
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & Chr(13) & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

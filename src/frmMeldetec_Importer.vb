@@ -1119,7 +1119,8 @@ Public Class frmMeldetec_Importer
                 MysqlConn5.Dispose()
             End If
         Catch ex As Exception
-
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

@@ -1523,6 +1523,8 @@ Public Class frmMontgomery_Galnolix_Importer
             End If
 
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" + vbCr + ex.Message)
+            LogListBox.Items.Add("")
         End Try
 
     End Sub

@@ -801,7 +801,9 @@ Public Class frmMontgomery_Importer
                 sqlCmd.Dispose()
                 mysqlConn.Dispose()
             End If
-        Catch
+        Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" + vbCr + ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

@@ -1212,6 +1212,8 @@ Public Class frmOnondaga_Importer
             End If
 
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
     ''' <summary>

@@ -783,6 +783,8 @@ Public Class frmOntario_Importer
                 SQLconnection.Dispose()
             End Using
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
 
     End Sub

@@ -984,7 +984,8 @@ Public Class frmSolnolor_Importer
             End If
 
         Catch ex As Exception
-
+            Me.LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" + Chr(13) + ex.Message)
+            Me.LogListBox.Items.Add("")
         End Try
     End Sub
     Private Sub LookupStreetType()

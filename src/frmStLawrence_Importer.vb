@@ -1080,7 +1080,8 @@ Public Class frmStLawrence_Importer
             End If
 
         Catch ex As Exception
-
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
 
     End Sub

@@ -1065,6 +1065,8 @@ Public Class frmTioga_Importer
                 SQLconnection1.Dispose()
             End If
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

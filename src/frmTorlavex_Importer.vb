@@ -1106,7 +1106,8 @@ Public Class frmTorlavex_Importer
             End If
 
         Catch ex As Exception
-
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

@@ -1065,6 +1065,8 @@ Public Class frmWelvivia_Importer
             End If
         Catch ex As Exception
             ' Municipality Or State Not found in the database
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
     Private Sub LookupStreetType()

@@ -1139,7 +1139,8 @@ Public Class frmWyoming_Importer
                 cnLocal.Dispose()
             End If
         Catch ex As Exception
-
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
     Private Sub LookupStreetType()
