@@ -164,6 +164,7 @@ Public Class frmBryx_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
 
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
@@ -560,6 +561,7 @@ Public Class frmBryx_Importer
             Exit Sub
 
         Finally
+            GetMailButton.Enabled = True
             Try
                 If mpopCon IsNot Nothing AndAlso mpopCon.IsConnected Then mpopCon.Disconnect()
                 If imapCon IsNot Nothing AndAlso imapCon.IsConnected Then imapCon.Disconnect()

@@ -165,6 +165,7 @@ Public Class frmCaldavel_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
 
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
@@ -462,6 +463,7 @@ Public Class frmCaldavel_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If pop IsNot Nothing AndAlso pop.IsConnected Then
                     pop.Disconnect()

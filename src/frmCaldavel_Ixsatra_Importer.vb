@@ -110,6 +110,7 @@ Public Class frmCaldavel_Ixsatra_Importer
             End If
 
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -297,6 +298,8 @@ Public Class frmCaldavel_Ixsatra_Importer
                 Catch
                 End Try
             End If
+        Finally
+            GetMailButton.Enabled = True
         End Try
     End Sub
 

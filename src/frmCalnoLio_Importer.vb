@@ -91,6 +91,7 @@ Public Class frmCalnoLio_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -225,6 +226,8 @@ Public Class frmCalnoLio_Importer
 
             Me.Cursor = Cursors.Default
             Exit Sub
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

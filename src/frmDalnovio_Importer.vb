@@ -118,6 +118,7 @@ Public Class frmDalnovio_Importer
 
             'Clear the logs and counters
             Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -282,6 +283,8 @@ Public Class frmDalnovio_Importer
             End Try
             Cursor = Cursors.Default
             Exit Sub
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
 

@@ -227,6 +227,7 @@ Public Class frmDutches_Importer
             End If
 
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -530,6 +531,8 @@ Public Class frmDutches_Importer
             ' whatever values they reached.
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

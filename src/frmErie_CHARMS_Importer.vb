@@ -149,6 +149,7 @@ Public Class frmErie_CHARMS_Importer
                 Exit Sub
             End If
             Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -406,6 +407,7 @@ Public Class frmErie_CHARMS_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If Pop3 IsNot Nothing AndAlso Pop3.IsConnected Then Pop3.Disconnect()
                 If Imap IsNot Nothing AndAlso Imap.IsConnected Then Imap.Disconnect()

@@ -130,6 +130,7 @@ Public Class frmErie_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -291,6 +292,8 @@ Public Class frmErie_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

@@ -175,6 +175,7 @@ Public Class frmGalnolix_Importer
             End If
 
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
 
             Me.LogListBox.Items.Clear()
             Me.IncidentListBox.Items.Clear()
@@ -483,6 +484,7 @@ Public Class frmGalnolix_Importer
             Me.LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If objPOP IsNot Nothing AndAlso objPOP.IsConnected Then objPOP.Disconnect()
                 If imapClient IsNot Nothing AndAlso imapClient.IsConnected Then imapClient.Disconnect()

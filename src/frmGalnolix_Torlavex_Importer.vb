@@ -117,6 +117,7 @@ Public Class frmGalnolix_Torlavex_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -295,6 +296,8 @@ Public Class frmGalnolix_Torlavex_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
             Exit Sub
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

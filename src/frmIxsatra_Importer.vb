@@ -167,6 +167,7 @@ Public Class frmIxsatra_Importer
             End If
 
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
 
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
@@ -434,6 +435,8 @@ Public Class frmIxsatra_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

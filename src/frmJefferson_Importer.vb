@@ -184,6 +184,7 @@ Public Class frmJefferson_Importer
             End If
 
             Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -523,6 +524,7 @@ Public Class frmJefferson_Importer
             LogListBox.Items.Add("ERROR" & Chr(13) & ex.Message)
             Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
                 If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()

@@ -149,6 +149,7 @@ Public Class frmMeldetec_Importer
                 Exit Sub
             End If
             Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
 
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
@@ -458,6 +459,7 @@ Public Class frmMeldetec_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If MailServer IsNot Nothing AndAlso MailServer.IsConnected Then MailServer.Disconnect()
                 If MailServer2 IsNot Nothing AndAlso MailServer2.IsConnected Then MailServer2.Disconnect()

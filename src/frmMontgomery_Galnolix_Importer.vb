@@ -108,6 +108,7 @@ Public Class frmMontgomery_Galnolix_Importer
             End If
 
             Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -270,6 +271,8 @@ Public Class frmMontgomery_Galnolix_Importer
             LogListBox.Items.Add("ERROR" + vbCr + ex.Message)
             Cursor = Cursors.Default
             Exit Sub
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

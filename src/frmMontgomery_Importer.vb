@@ -89,6 +89,7 @@ Public Class frmMontgomery_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -241,6 +242,7 @@ Public Class frmMontgomery_Importer
             LogListBox.Items.Add("ERROR" + vbCr + ex.Message)
             Me.Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
             Catch

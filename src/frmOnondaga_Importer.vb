@@ -151,6 +151,7 @@ Public Class frmOnondaga_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -507,6 +508,7 @@ Public Class frmOnondaga_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
                 If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()

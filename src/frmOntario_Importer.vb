@@ -98,6 +98,7 @@ Public Class frmOntario_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -309,6 +310,7 @@ Public Class frmOntario_Importer
             Me.Cursor = Cursors.Default
             Exit Sub
         Finally
+            GetMailButton.Enabled = True
             Try
                 If Pop3 IsNot Nothing AndAlso Pop3.IsConnected Then Pop3.Disconnect()
                 If Imap IsNot Nothing AndAlso Imap.IsConnected Then Imap.Disconnect()

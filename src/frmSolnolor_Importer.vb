@@ -141,6 +141,7 @@ Public Class frmSolnolor_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             Me.LogListBox.Items.Clear()
             Me.IncidentListBox.Items.Clear()
             Me.RawIncidentListBox.Items.Clear()
@@ -377,6 +378,8 @@ Public Class frmSolnolor_Importer
             Me.LogListBox.Items.Add("ERROR" + Chr(13) + ex.Message)
             Me.Cursor = Cursors.Default
             Exit Sub
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

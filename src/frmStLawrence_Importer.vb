@@ -144,6 +144,7 @@ Public Class frmStLawrence_Importer
 
 
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -457,6 +458,8 @@ Public Class frmStLawrence_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
 
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

@@ -145,6 +145,7 @@ Public Class frmTioga_Importer
                 Exit Sub
             End If
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
 
 
             LogListBox.Items.Clear()
@@ -444,6 +445,8 @@ Public Class frmTioga_Importer
             ' A connect or login failure ends the run here; it is logged, not shown in a dialog.
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
+        Finally
+            GetMailButton.Enabled = True
         End Try
     End Sub
 

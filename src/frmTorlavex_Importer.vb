@@ -66,6 +66,7 @@ Public Class frmTorlavex_Importer
             End If
 
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -364,6 +365,8 @@ Public Class frmTorlavex_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
 
             Me.Cursor = Cursors.Default
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub

@@ -164,6 +164,7 @@ Public Class frmWyoming_Importer
                 Dim BodyText As String
 
                 Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+                GetMailButton.Enabled = False
                 LogListBox.Items.Clear()
                 IncidentListBox.Items.Clear()
                 RawIncidentListBox.Items.Clear()
@@ -476,6 +477,8 @@ Public Class frmWyoming_Importer
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = System.Windows.Forms.Cursors.Default
+        Finally
+            GetMailButton.Enabled = True
         End Try
 
     End Sub
