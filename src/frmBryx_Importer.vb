@@ -1617,7 +1617,7 @@ Public Class frmBryx_Importer
                 While RawReportLoop < Linecount
                     strline = RawIncidentListBox.Items(RawReportLoop)
                     Try
-                        If strline.Contains(TrimmedUnitString) And strline.Contains("DISP") Then
+                        If LineHasUnit(strline, TrimmedUnitString) And strline.Contains("DISP") Then
                             If strline.Contains(":") Then
 
                                 intlooper = strline.IndexOf(":")
@@ -1648,7 +1648,7 @@ Public Class frmBryx_Importer
                 While RawReportLoop < Linecount
                     strline = RawIncidentListBox.Items(RawReportLoop)
                     Try
-                        If strline.Contains(TrimmedUnitString) And strline.Contains("ENRT") Then
+                        If LineHasUnit(strline, TrimmedUnitString) And strline.Contains("ENRT") Then
                             If strline.Contains(":") Then
 
                                 intlooper = strline.IndexOf(":")
@@ -1679,7 +1679,7 @@ Public Class frmBryx_Importer
                 While RawReportLoop < Linecount
                     strline = RawIncidentListBox.Items(RawReportLoop)
                     Try
-                        If strline.Contains(TrimmedUnitString) And strline.Contains("ARRVD") Then
+                        If LineHasUnit(strline, TrimmedUnitString) And strline.Contains("ARRVD") Then
                             If strline.Contains(":") Then
                                 intlooper = strline.IndexOf(":")
                                 Dim TimePartA As String = Trim(Mid(strline, intlooper - 2, 9)).Trim
@@ -1709,7 +1709,7 @@ Public Class frmBryx_Importer
                 While RawReportLoop < Linecount
                     strline = RawIncidentListBox.Items(RawReportLoop)
                     Try
-                        If strline.Contains(TrimmedUnitString) And strline.Contains("COMP") Then
+                        If LineHasUnit(strline, TrimmedUnitString) And strline.Contains("COMP") Then
                             If strline.Contains(":") Then
                                 intlooper = strline.IndexOf(":")
                                 Dim TimePartA As String = Trim(Mid(strline, intlooper - 2, 9)).Trim
@@ -1751,6 +1751,9 @@ Public Class frmBryx_Importer
         End Try
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub InsertUnitResponceTimes()
 

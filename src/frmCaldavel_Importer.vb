@@ -1017,8 +1017,8 @@ Public Class frmCaldavel_Importer
             ' is found.
             StationDispatch = incident_create
 
-            ' A blank station ID is reported but the parse goes on. "Unit: " alone then matches
-            ' every unit line.
+            ' A blank station ID is reported but the parse goes on, and then matches no unit
+            ' line.
             If StationID = "" Then
                 LogListBox.Items.Add("STATION ID CAN NOT BE BLANK")
                 LogListBox.Items.Add("")
@@ -1036,9 +1036,8 @@ Public Class frmCaldavel_Importer
             While (counter < listboxcount)
                 s = RawIncidentListBox.Items.Item(counter)
                 Try
-                    ' This is a Contains match, so a station ID such as "E2" also matches "Unit:
-                    ' E22".
-                    If s.Contains("Unit: " & StationID) Then
+                    ' The station ID must be a whole unit name, so "E2" does not match "Unit: E22".
+                    If LineHasUnit(s, "Unit: " & StationID) Then
                         While (counter < listboxcount)
                             s = RawIncidentListBox.Items.Item(counter)
                             If s.Contains("Dispatched:") Then
@@ -1523,7 +1522,7 @@ Public Class frmCaldavel_Importer
                 'Get Unit Dispatch
                 While (counter < listboxcount)
                     s = RawIncidentListBox.Items.Item(counter)
-                    If s.Contains("Unit: " & sItem) Then
+                    If LineHasUnit(s, "Unit: " & sItem) Then
                         ' Each of the three searches below restarts at the line after the unit
                         ' line and stops at the next "Unit:" line or the second-to-last line. Text
                         ' that does not convert is skipped and the search goes on.
@@ -1627,6 +1626,9 @@ Public Class frmCaldavel_Importer
         End Try
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub InsertUnitResponceTimes()
         Try

@@ -793,7 +793,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                     For Each Apparatus In ApparatusList
                         ' A status line must contain an apparatus ID and a tab followed by the
                         ' code: DP for dispatch, ER for enroute, AR for on scene.
-                        If Temp.Contains(Apparatus) = True And Temp.Contains(vbTab + "DP") = True Then
+                        If LineHasUnit(Temp, Apparatus) = True And Temp.Contains(vbTab + "DP") = True Then
                             ' The first colon on the line must be the time's. Mid starts three
                             ' characters before it, so " 13:58:10" gives "13:58".
                             Position = Temp.IndexOf(":")
@@ -816,7 +816,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'read enroute time
                 Try
                     For Each Apparatus In ApparatusList
-                        If Temp.Contains(Apparatus) = True And Temp.Contains(vbTab + "ER") = True Then
+                        If LineHasUnit(Temp, Apparatus) = True And Temp.Contains(vbTab + "ER") = True Then
                             Position = Temp.IndexOf(":")
                             If EnrouteTime > Trim(Mid(Temp, Position - 2, 6)).Trim = True Or EnrouteTime = "" Then
                                 EnrouteTime = Trim(Mid(Temp, Position - 2, 6)).Trim
@@ -836,7 +836,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'read onscene time
                 Try
                     For Each Apparatus In ApparatusList
-                        If Temp.Contains(Apparatus) = True And Temp.Contains(vbTab + "AR") = True Then
+                        If LineHasUnit(Temp, Apparatus) = True And Temp.Contains(vbTab + "AR") = True Then
                             Position = Temp.IndexOf(":")
                             If OnsceneTime > Trim(Mid(Temp, Position - 2, 6)).Trim = True Or OnsceneTime = "" Then
                                 OnsceneTime = Trim(Mid(Temp, Position - 2, 6)).Trim
@@ -1233,7 +1233,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'read enroute time
                 Try
                     For Each Apparatus In ApparatusList
-                        If Temp.Contains(Apparatus) = True And Temp.Contains("ENRT") = True Then
+                        If LineHasUnit(Temp, Apparatus) = True And Temp.Contains("ENRT") = True Then
                             Position = Temp.IndexOf(":")
                             If EnrouteTime > Trim(Mid(Temp, Position - 2, 6)).Trim = True Or EnrouteTime = "" Then
                                 EnrouteTime = Trim(Mid(Temp, Position - 2, 6)).Trim
@@ -1251,7 +1251,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'read onscene time
                 Try
                     For Each Apparatus In ApparatusList
-                        If Temp.Contains(Apparatus) = True And Temp.Contains("ARRVD") = True Then
+                        If LineHasUnit(Temp, Apparatus) = True And Temp.Contains("ARRVD") = True Then
                             Position = Temp.IndexOf(":")
                             If OnsceneTime > Trim(Mid(Temp, Position - 2, 6)).Trim = True Or OnsceneTime = "" Then
                                 OnsceneTime = Trim(Mid(Temp, Position - 2, 6)).Trim
@@ -1269,7 +1269,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'read close time
                 Try
                     For Each Apparatus In ApparatusList
-                        If Temp.Contains(Apparatus) = True And Temp.Contains("COMP") = True Then
+                        If LineHasUnit(Temp, Apparatus) = True And Temp.Contains("COMP") = True Then
                             Position = Temp.IndexOf(":")
                             ' Close keeps the latest time, the opposite of the other statuses,
                             ' e.g. "15:10" < "15:42" keeps "15:42".
@@ -1320,6 +1320,9 @@ Public Class frmCaldavel_Ixsatra_Importer
         CheckForDuplicates()
         UpdateDatabase()
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub GetMaxIncidentNumber()
         'Read MAX incident number from current DB so this incident can be given a unique NFIRS number

@@ -1547,7 +1547,7 @@ Public Class frmDutches_Importer
                 Do Until ListBoxIndex >= ListBoxCount
 
                     LineContents = RawIncidentListBox.Items(ListBoxIndex)
-                    If LineContents.Contains("Unit: " & UnitName) Then
+                    If LineHasUnit(LineContents, "Unit: " & UnitName) Then
                         'find index where dispatch time is listed
 
                         DispatchTimeIndex = ListBoxIndex + 1
@@ -1706,6 +1706,9 @@ Public Class frmDutches_Importer
         End Try
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub InsertUnitResponceTimes()
         Try

@@ -797,7 +797,7 @@ Public Class frmGalnolix_Torlavex_Importer
             Do Until RowIndex >= RowCount
                 GetRowText = RawIncidentListBox.Items(RowIndex)
                 For Each unit In UnitArray
-                    If GetRowText.Contains(unit) Then
+                    If LineHasUnit(GetRowText, unit) Then
                         'We've found an Unit Unit
                         'Search next 9 lines of text for report
                         Dim SearchLine As Integer = 1
@@ -899,6 +899,9 @@ Public Class frmGalnolix_Torlavex_Importer
 
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub ParseIncidentTorlavex()
         Dim RowText As String = ""

@@ -506,7 +506,7 @@ Partial Public Class frmIxnoto_Importer
                     ' A unit must start the line (first 40 characters only) and the line must show
                     ' CMPLT. An empty list entry, such as from a trailing comma, is skipped.
                     If arrString = "" Then Continue For
-                    If Mid$(WorkString, 1, arrString.Length) = arrString And WorkString.Contains("CMPLT") Then
+                    If Mid$(WorkString, 1, arrString.Length) = arrString AndAlso Not Char.IsLetterOrDigit(WorkString & " ", arrString.Length) And WorkString.Contains("CMPLT") Then
 
                         WorkLength = WorkString.Length
                         If WorkLength > 10 Then
@@ -577,7 +577,7 @@ Partial Public Class frmIxnoto_Importer
 
                     ' Unlike the CMPLT scan, the unit only has to appear somewhere in the first 40
                     ' characters, not at the start.
-                    If WorkString.Contains(arrString) And WorkString.Contains("ASSGN") Then
+                    If LineHasUnit(WorkString, arrString) And WorkString.Contains("ASSGN") Then
                         WorkLength = WorkString.Length
                         If WorkLength > 10 Then
                             If WorkString.Contains(":") Then

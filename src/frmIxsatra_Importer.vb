@@ -925,7 +925,7 @@ Public Class frmIxsatra_Importer
                         ' Scans every line for every listed unit without stopping early. The
                         ' incident close time becomes the latest COMP time found for any listed
                         ' unit. The per-line Try skips lines that do not parse.
-                        If textLine.Contains(str) And textLine.Contains("COMP") Then
+                        If LineHasUnit(textLine, str) And textLine.Contains("COMP") Then
                             LineLength = textLine.Length
                             If LineLength > 10 Then
 
@@ -1433,7 +1433,7 @@ Public Class frmIxsatra_Importer
                     Try
                         ' Same layout rule as the close scan: the time and date must be the first
                         ' colon and first slash on the line.
-                        If textLine.Contains(str) And textLine.Contains("DISP") Then
+                        If LineHasUnit(textLine, str) And textLine.Contains("DISP") Then
                             If textLine.Contains(":") Then
                                 pos = textLine.IndexOf(":")
                                 Dim timePart As String = Trim(Mid(textLine, pos - 2, 9)).Trim
@@ -1461,7 +1461,7 @@ Public Class frmIxsatra_Importer
 
                     textLine = RawIncidentListBox.Items(pointer)
                     Try
-                        If textLine.Contains(str) And textLine.Contains("ENRT") Then
+                        If LineHasUnit(textLine, str) And textLine.Contains("ENRT") Then
                             If textLine.Contains(":") Then
                                 pos = textLine.IndexOf(":")
                                 Dim timePart As String = Trim(Mid(textLine, pos - 2, 9)).Trim
@@ -1489,7 +1489,7 @@ Public Class frmIxsatra_Importer
 
                     textLine = RawIncidentListBox.Items(pointer)
                     Try
-                        If textLine.Contains(str) And textLine.Contains("ARRVD") Then
+                        If LineHasUnit(textLine, str) And textLine.Contains("ARRVD") Then
                             If textLine.Contains(":") Then
                                 pos = textLine.IndexOf(":")
                                 Dim timePart As String = Trim(Mid(textLine, pos - 2, 9)).Trim
@@ -1517,7 +1517,7 @@ Public Class frmIxsatra_Importer
 
                     textLine = RawIncidentListBox.Items(pointer)
                     Try
-                        If textLine.Contains(str) And textLine.Contains("COMP") Then
+                        If LineHasUnit(textLine, str) And textLine.Contains("COMP") Then
                             If textLine.Contains(":") Then
                                 pos = textLine.IndexOf(":")
                                 Dim timePart As String = Trim(Mid(textLine, pos - 2, 9)).Trim
@@ -1548,6 +1548,9 @@ Public Class frmIxsatra_Importer
         End Try
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
 
     ''' <summary>

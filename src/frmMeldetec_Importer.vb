@@ -915,7 +915,7 @@ Public Class frmMeldetec_Importer
 
                 Do Until LineCount >= ItemCount
                     TextListboxLine = RawIncidentListBox.Items.Item(LineCount)
-                    If TextListboxLine.Contains(ApparatusID2) And TextListboxLine.Contains("DISP") Then
+                    If LineHasUnit(TextListboxLine, ApparatusID2) And TextListboxLine.Contains("DISP") Then
                         TextLength = TextListboxLine.Length
                         If TextLength > 10 Then
                             If TextListboxLine.Contains(":") Then
@@ -971,7 +971,7 @@ Public Class frmMeldetec_Importer
                 Do Until LineCount >= ItemCount
                     TextListboxLine = RawIncidentListBox.Items.Item(LineCount)
                     Try
-                        If TextListboxLine.Contains(ApparatusID2) And (TextListboxLine.Contains("CLEAR") Or TextListboxLine.Contains("CMPLT")) Then
+                        If LineHasUnit(TextListboxLine, ApparatusID2) And (TextListboxLine.Contains("CLEAR") Or TextListboxLine.Contains("CMPLT")) Then
                             TextLength = TextListboxLine.Length
                             If TextLength > 10 Then
                                 If TextListboxLine.Contains(":") Then
@@ -1418,7 +1418,7 @@ Public Class frmMeldetec_Importer
                 Do Until TempLineCount >= TempItemCount
                     TempTextListboxLine = RawIncidentListBox.Items.Item(TempLineCount)
                     Try
-                        If TempTextListboxLine.Contains(ApparatusID2) And (TempTextListboxLine.Contains("RESP") Or TempTextListboxLine.Contains("ENRT")) Then
+                        If LineHasUnit(TempTextListboxLine, ApparatusID2) And (TempTextListboxLine.Contains("RESP") Or TempTextListboxLine.Contains("ENRT")) Then
 
                             If TempTextListboxLine.Contains(":") Then
                                 TempTextPosition = TempTextListboxLine.IndexOf(":")
@@ -1446,7 +1446,7 @@ Public Class frmMeldetec_Importer
                 Do Until TempLineCount >= TempItemCount
                     TempTextListboxLine = RawIncidentListBox.Items.Item(TempLineCount)
                     Try
-                        If TempTextListboxLine.Contains(ApparatusID2) And TempTextListboxLine.Contains("ARRVD") Then
+                        If LineHasUnit(TempTextListboxLine, ApparatusID2) And TempTextListboxLine.Contains("ARRVD") Then
 
                             If TempTextListboxLine.Contains(":") Then
                                 TempTextPosition = TempTextListboxLine.IndexOf(":")
@@ -1474,7 +1474,7 @@ Public Class frmMeldetec_Importer
                 Do Until TempLineCount >= TempItemCount
                     TempTextListboxLine = RawIncidentListBox.Items.Item(TempLineCount)
                     Try
-                        If TempTextListboxLine.Contains(ApparatusID2) And (TempTextListboxLine.Contains("CLEAR") Or TempTextListboxLine.Contains("CMPLT")) Then
+                        If LineHasUnit(TempTextListboxLine, ApparatusID2) And (TempTextListboxLine.Contains("CLEAR") Or TempTextListboxLine.Contains("CMPLT")) Then
 
                             If TempTextListboxLine.Contains(":") Then
                                 TempTextPosition = TempTextListboxLine.IndexOf(":")
@@ -1511,6 +1511,9 @@ Public Class frmMeldetec_Importer
 
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
 
     Private Sub InsertUnitResponceTimes()

@@ -803,7 +803,7 @@ Public Class frmMontgomery_Galnolix_Importer
                 myString = RawIncidentListBox.Items.Item(Looper)
 
                 For Each item As String In myarray
-                    If myString.Contains(item) Then
+                    If LineHasUnit(myString, item) Then
                         For i2 As Integer = 1 To 9
                             If Looper + i2 >= listboxcount Then Exit For
                             secondString = RawIncidentListBox.Items.Item(Looper + i2)
@@ -1223,7 +1223,7 @@ Public Class frmMontgomery_Galnolix_Importer
 
                     For Each item As String In myarray
                         myString = RawIncidentListBox.Items.Item(Looper)
-                        If myString.Contains("Unit: " + item) Then
+                        If LineHasUnit(myString, "Unit: " + item) Then
                             If Not myString.Contains("Dispatched") Then
                                 myString = RawIncidentListBox.Items.Item(Looper + 1)
                             End If
@@ -1271,7 +1271,7 @@ Public Class frmMontgomery_Galnolix_Importer
                     For Each item As String In myarray
 
                         myString = RawIncidentListBox.Items.Item(Looper)
-                        If myString.Contains("Unit: " + item) Then
+                        If LineHasUnit(myString, "Unit: " + item) Then
                             If Not myString.Contains("Enroute") Then
                                 myString = RawIncidentListBox.Items.Item(Looper + 1)
                             End If
@@ -1324,7 +1324,7 @@ Public Class frmMontgomery_Galnolix_Importer
                     For Each item As String In myarray
 
                         myString = RawIncidentListBox.Items.Item(Looper)
-                        If myString.Contains("Unit: " + item) Then
+                        If LineHasUnit(myString, "Unit: " + item) Then
                             If Not myString.Contains("Arrived") Then
                                 myString = RawIncidentListBox.Items.Item(Looper + 1)
                             End If
@@ -1375,7 +1375,7 @@ Public Class frmMontgomery_Galnolix_Importer
                     For Each item As String In myarray
                         myString = RawIncidentListBox.Items.Item(Looper)
 
-                        If myString.Contains("Unit: " + item) Then
+                        If LineHasUnit(myString, "Unit: " + item) Then
                             If Not myString.Contains("Cleared") Then
                                 myString = RawIncidentListBox.Items.Item(Looper + 1)
                             End If
@@ -1467,6 +1467,9 @@ Public Class frmMontgomery_Galnolix_Importer
         Cursor = Cursors.Default
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub GetMaxIncidentNumber()
 

@@ -544,7 +544,7 @@ Public Class frmMontgomery_Importer
                     For Each number In deptApparatusArray
                         detailLine = RawIncidentListBox.Items(rowCount)
 
-                        If detailLine.Contains("Unit: " + number) Then
+                        If LineHasUnit(detailLine, "Unit: " + number) Then
                             If detailLine.Contains("Dispatched") = False Then
                                 detailLine = RawIncidentListBox.Items(rowCount + 1)
                             End If
@@ -588,7 +588,7 @@ Public Class frmMontgomery_Importer
                 Try
                     For Each number In deptApparatusArray
                         detailLine = RawIncidentListBox.Items(rowCount)
-                        If detailLine.Contains("Unit: " + number) Then
+                        If LineHasUnit(detailLine, "Unit: " + number) Then
                             If detailLine.Contains("Enroute") = False Then
                                 detailLine = RawIncidentListBox.Items(rowCount + 1)
                             End If
@@ -634,7 +634,7 @@ Public Class frmMontgomery_Importer
                 Try
                     For Each number In deptApparatusArray
                         detailLine = RawIncidentListBox.Items(rowCount)
-                        If detailLine.Contains("Unit: " + number) Then
+                        If LineHasUnit(detailLine, "Unit: " + number) Then
                             If detailLine.Contains("Arrived") = False Then
                                 detailLine = RawIncidentListBox.Items(rowCount + 1)
                             End If
@@ -680,7 +680,7 @@ Public Class frmMontgomery_Importer
                 Try
                     For Each number In deptApparatusArray
                         detailLine = RawIncidentListBox.Items(rowCount)
-                        If detailLine.Contains("Unit: " + number) Then
+                        If LineHasUnit(detailLine, "Unit: " + number) Then
                             If detailLine.Contains("Cleared") = False Then
                                 detailLine = RawIncidentListBox.Items(rowCount + 1)
                             End If
@@ -759,6 +759,9 @@ Public Class frmMontgomery_Importer
         Me.Cursor = Cursors.Default
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub GetMaxIncidentNumber()
         Try

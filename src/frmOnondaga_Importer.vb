@@ -1554,7 +1554,7 @@ Public Class frmOnondaga_Importer
                     Line = RawIncidentListBox.Items(lineNum)
                     Try
                     'FIND DISPATCHED TIMES
-                    If Line.Contains(ApparatusText) And Line.Contains(vbTab & "DP") Then
+                    If LineHasUnit(Line, ApparatusText) And Line.Contains(vbTab & "DP") Then
                         If Line.Contains("-") Then
                             x = Line.IndexOf("-")
                             Dim DateString As String = Trim(Mid(Line, x - 2, 25)).Trim
@@ -1563,7 +1563,7 @@ Public Class frmOnondaga_Importer
                     End If
 
                     'FIND ENROUTE ***********
-                    If Line.Contains(ApparatusText) And Line.Contains(vbTab & "ER") Then
+                    If LineHasUnit(Line, ApparatusText) And Line.Contains(vbTab & "ER") Then
                         If Line.Contains("-") Then
                             x = Line.IndexOf("-")
                             Dim DateString As String = Trim(Mid(Line, x - 2, 25)).Trim
@@ -1573,7 +1573,7 @@ Public Class frmOnondaga_Importer
                     End If
 
                     'FIND ONSCENE *********
-                    If Line.Contains(ApparatusText) And Line.Contains(vbTab & "OS") Then
+                    If LineHasUnit(Line, ApparatusText) And Line.Contains(vbTab & "OS") Then
                         If Line.Contains("-") Then
                             x = Line.IndexOf("-")
                             Dim DateString As String = Trim(Mid(Line, x - 2, 25)).Trim
@@ -1582,7 +1582,7 @@ Public Class frmOnondaga_Importer
                     End If
 
                     'FIND AVAILABLE ******************** "AV" OR "AM"
-                    If Line.Contains(ApparatusText) And (Line.Contains(vbTab & "AV") Or Line.Contains(vbTab & "AM")) Then
+                    If LineHasUnit(Line, ApparatusText) And (Line.Contains(vbTab & "AV") Or Line.Contains(vbTab & "AM")) Then
                         If Line.Contains("-") Then
                             x = Line.IndexOf("-")
                             Dim DateString As String = Trim(Mid(Line, x - 2, 25)).Trim
@@ -1608,6 +1608,9 @@ Public Class frmOnondaga_Importer
         End Try
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
     ''' <summary>
     ''' Writes one NERIS_mod_unit_response row from the current unit fields, linked to myIncidentID.
     ''' </summary>

@@ -817,7 +817,7 @@ Public Class frmSolnolor_Importer
                 'Get STATION DISPATCH
                 Do While n < iLst
                     rawText = RawIncidentListBox.Items(n)
-                    If rawText.Contains(item) And rawText.Contains("DISP") Then
+                    If LineHasUnit(rawText, item) And rawText.Contains("DISP") Then
                         iLen = rawText.Length
                         If iLen > 10 Then
                             If rawText.Contains(":") Then
@@ -864,7 +864,7 @@ Public Class frmSolnolor_Importer
                 Do While n < iLst
                     rawText = RawIncidentListBox.Items(n)
                     Try
-                        If rawText.Contains(item) And (rawText.Contains("CLEAR") Or rawText.Contains("CMPLT")) Then
+                        If LineHasUnit(rawText, item) And (rawText.Contains("CLEAR") Or rawText.Contains("CMPLT")) Then
                             iLen = rawText.Length
                             If iLen > 10 Then
                                 If rawText.Contains(":") Then
@@ -1234,7 +1234,7 @@ Public Class frmSolnolor_Importer
                 Do While n < iLst
                     rawText = RawIncidentListBox.Items(n)
                     Try
-                        If rawText.Contains(item) And (rawText.Contains("RESP") Or rawText.Contains("ENRT")) Then
+                        If LineHasUnit(rawText, item) And (rawText.Contains("RESP") Or rawText.Contains("ENRT")) Then
                             If rawText.Contains(":") Then
                                 iList = rawText.IndexOf(":")
                                 Dim tstTime As String = Trim(Mid(rawText, iList - 2, 9)).Trim
@@ -1257,7 +1257,7 @@ Public Class frmSolnolor_Importer
                 Do While n < iLst
                     rawText = RawIncidentListBox.Items(n)
                     Try
-                        If rawText.Contains(item) And rawText.Contains("ARRVD") Then
+                        If LineHasUnit(rawText, item) And rawText.Contains("ARRVD") Then
                             If rawText.Contains(":") Then
                                 iList = rawText.IndexOf(":")
                                 Dim tstTime As String = Trim(Mid(rawText, iList - 2, 9)).Trim
@@ -1280,7 +1280,7 @@ Public Class frmSolnolor_Importer
                 Do While n < iLst
                     rawText = RawIncidentListBox.Items(n)
                     Try
-                        If rawText.Contains(item) And (rawText.Contains("CLEAR") Or rawText.Contains("CMPLT")) Then
+                        If LineHasUnit(rawText, item) And (rawText.Contains("CLEAR") Or rawText.Contains("CMPLT")) Then
                             If rawText.Contains(":") Then
                                 iList = rawText.IndexOf(":")
                                 Dim tstTime As String = Trim(Mid(rawText, iList - 2, 9)).Trim
@@ -1311,6 +1311,9 @@ Public Class frmSolnolor_Importer
         End Try
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
     Private Sub InsertUnitResponceTimes()
         Try
             Dim MyNull As Object = Nothing

@@ -910,7 +910,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID And tempString.Contains("CMPLT") Then
+                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And tempString.Contains("CMPLT") Then
                             length = tempString.Length
 
                             If length > 10 Then
@@ -1396,7 +1396,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID And tempString.Contains("DISP") Then
+                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And tempString.Contains("DISP") Then
 
                             If tempString.Contains(":") Then
                                 location = tempString.IndexOf(":")
@@ -1425,7 +1425,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID And tempString.Contains("ENRT") Then
+                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And tempString.Contains("ENRT") Then
 
                             If tempString.Contains(":") Then
                                 location = tempString.IndexOf(":")
@@ -1455,7 +1455,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID And (tempString.Contains("ARRVD") Or tempString.Contains("ONSCN")) Then
+                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And (tempString.Contains("ARRVD") Or tempString.Contains("ONSCN")) Then
 
                             If tempString.Contains(":") Then
                                 location = tempString.IndexOf(":")
@@ -1485,7 +1485,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID And tempString.Contains("CMPLT") Then
+                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And tempString.Contains("CMPLT") Then
 
                             If tempString.Contains(":") Then
                                 location = tempString.IndexOf(":")

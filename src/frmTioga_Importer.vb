@@ -920,9 +920,9 @@ Public Class frmTioga_Importer
                 While m < n
                     strLine = RawIncidentListBox.Items.Item(m)
                     Try
-                        ' This is a substring match. An id also matches lines that merely contain
-                        ' it. Empty entries from a doubled or trailing comma were left out above.
-                        If strLine.Contains(WholeWord) And strLine.Contains("CMPLT") Then
+                        ' The id must appear as a whole unit name, so E1 does not match E11. Empty
+                        ' entries from a doubled or trailing comma were left out above.
+                        If LineHasUnit(strLine, WholeWord) And strLine.Contains("CMPLT") Then
                             len = strLine.Length
                             If len > 10 Then
                                 If strLine.Contains(":") Then
@@ -1364,7 +1364,7 @@ Public Class frmTioga_Importer
                         ' for the unit (Exit While). The close time in ParseIncident instead takes
                         ' the latest CMPLT of all units. Slicing is the same: two characters
                         ' before the first colon and the first slash.
-                        If strLine.Contains(WholeWord) And strLine.Contains("DISP") Then
+                        If LineHasUnit(strLine, WholeWord) And strLine.Contains("DISP") Then
                             If strLine.Contains(":") Then
                                 index = strLine.IndexOf(":")
                                 Dim Time As String = Microsoft.VisualBasic.Trim(Mid(strLine, index - 1, 8)).Trim
@@ -1387,7 +1387,7 @@ Public Class frmTioga_Importer
                 While m < n
                     strLine = RawIncidentListBox.Items.Item(m)
                     Try
-                        If strLine.Contains(WholeWord) And strLine.Contains("ENRT") Then
+                        If LineHasUnit(strLine, WholeWord) And strLine.Contains("ENRT") Then
                             If strLine.Contains(":") Then
                                 index = strLine.IndexOf(":")
                                 Dim Time As String = Microsoft.VisualBasic.Trim(Mid(strLine, index - 1, 8)).Trim
@@ -1410,7 +1410,7 @@ Public Class frmTioga_Importer
                 While m < n
                     strLine = RawIncidentListBox.Items.Item(m)
                     Try
-                        If strLine.Contains(WholeWord) And strLine.Contains("ONSCN") Then
+                        If LineHasUnit(strLine, WholeWord) And strLine.Contains("ONSCN") Then
                             If strLine.Contains(":") Then
                                 index = strLine.IndexOf(":")
                                 Dim Time As String = Microsoft.VisualBasic.Trim(Mid(strLine, index - 1, 8)).Trim
@@ -1433,7 +1433,7 @@ Public Class frmTioga_Importer
                 While m < n
                     strLine = RawIncidentListBox.Items.Item(m)
                     Try
-                        If strLine.Contains(WholeWord) And strLine.Contains("CMPLT") Then
+                        If LineHasUnit(strLine, WholeWord) And strLine.Contains("CMPLT") Then
                             If strLine.Contains(":") Then
                                 index = strLine.IndexOf(":")
                                 Dim Time As String = Microsoft.VisualBasic.Trim(Mid(strLine, index - 1, 8)).Trim
@@ -1464,6 +1464,9 @@ Public Class frmTioga_Importer
 
         End Try
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub InsertUnitResponceTimes()
         Try

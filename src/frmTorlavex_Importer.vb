@@ -898,7 +898,7 @@ Public Class frmTorlavex_Importer
                 Do Until X >= ItemCount
                     TextLine = RawIncidentListBox.Items.Item(X)
 
-                    If TextLine.Contains(a) Then
+                    If LineHasUnit(TextLine, a) Then
 
                         Do Until X >= ItemCount
                             TextLine = RawIncidentListBox.Items.Item(X)
@@ -979,7 +979,7 @@ Public Class frmTorlavex_Importer
                 Do Until X >= ItemCount
                     TextLine = RawIncidentListBox.Items.Item(X)
 
-                    If TextLine.Contains(a) Then
+                    If LineHasUnit(TextLine, a) Then
 
                         Do Until X >= ItemCount
                             TextLine = RawIncidentListBox.Items.Item(X)
@@ -1404,7 +1404,7 @@ Public Class frmTorlavex_Importer
                 Do Until X >= ItemCount
                     TextLine = RawIncidentListBox.Items.Item(X)
 
-                    If TextLine.Contains("Unit: " & a) Then
+                    If LineHasUnit(TextLine, "Unit: " & a) Then
                         Index = X + 1
                         X = Index
 
@@ -1554,6 +1554,9 @@ Public Class frmTorlavex_Importer
 
 
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub InsertUnitResponceTimes()
         Try

@@ -941,7 +941,7 @@ Public Class frmWelvivia_Importer
                 While rowcount < ListBoxCount
                     myNote = RawIncidentListBox.Items(rowcount)
                     Try
-                        If myNote.Contains(UnitID) And (myNote.Contains("CLEAR") Or myNote.Contains("CMPLT")) Then
+                        If LineHasUnit(myNote, UnitID) And (myNote.Contains("CLEAR") Or myNote.Contains("CMPLT")) Then
                             NoteLength = myNote.Length
                             If NoteLength > 10 AndAlso myNote.Contains(":") Then
                                 mypoint = myNote.IndexOf(":")
@@ -1352,7 +1352,7 @@ Public Class frmWelvivia_Importer
                 While rowcount < ListBoxCount
                     myNote = RawIncidentListBox.Items(rowcount)
                     Try
-                        If myNote.Contains(UnitID) And (myNote.Contains("RESP") Or myNote.Contains("ENRT")) AndAlso myNote.Contains(":") Then
+                        If LineHasUnit(myNote, UnitID) And (myNote.Contains("RESP") Or myNote.Contains("ENRT")) AndAlso myNote.Contains(":") Then
                             mypoint = myNote.IndexOf(":")
                             Dim UnitEnrouteTime As String = Trim(Mid(myNote, mypoint - 2, 9)).Trim
                             If myNote.Contains("/") Then
@@ -1375,7 +1375,7 @@ Public Class frmWelvivia_Importer
                 While rowcount < ListBoxCount
                     myNote = RawIncidentListBox.Items(rowcount)
                     Try
-                        If myNote.Contains(UnitID) And myNote.Contains("ARRVD") AndAlso myNote.Contains(":") Then
+                        If LineHasUnit(myNote, UnitID) And myNote.Contains("ARRVD") AndAlso myNote.Contains(":") Then
                             mypoint = myNote.IndexOf(":")
                             Dim UnitOnsceneTime As String = Trim(Mid(myNote, mypoint - 2, 9)).Trim
                             If myNote.Contains("/") Then
@@ -1398,7 +1398,7 @@ Public Class frmWelvivia_Importer
                 While rowcount < ListBoxCount
                     myNote = RawIncidentListBox.Items(rowcount)
                     Try
-                        If myNote.Contains(UnitID) And (myNote.Contains("CLEAR") Or myNote.Contains("CMPLT")) AndAlso myNote.Contains(":") Then
+                        If LineHasUnit(myNote, UnitID) And (myNote.Contains("CLEAR") Or myNote.Contains("CMPLT")) AndAlso myNote.Contains(":") Then
                             mypoint = myNote.IndexOf(":")
                             Dim UnitClearTime As String = Trim(Mid(myNote, mypoint - 2, 9)).Trim
                             If myNote.Contains("/") Then
@@ -1427,6 +1427,9 @@ Public Class frmWelvivia_Importer
             Return
         End Try
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
     Private Sub InsertUnitResponceTimes()
         Try
             Dim NullDateValue As Object = Nothing

@@ -1440,7 +1440,7 @@ Public Class frmWyoming_Importer
                         ' word. Its first 8 characters are the time, for example "13:07:40". The
                         ' first matching line wins, and a line whose time does not parse is
                         ' skipped by the empty Catch so the search continues.
-                        If TextLine.Contains(UnitName) And TextLine.Contains("UNT") And TextLine.Contains("Dispatched") Then
+                        If LineHasUnit(TextLine, UnitName) And TextLine.Contains("UNT") And TextLine.Contains("Dispatched") Then
                             Dim UnitTime As String = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, 8)).Trim
                             Dim FormatedDate As String = search & " " & UnitTime
                             UnitDispatch = Convert.ToDateTime(FormatedDate)
@@ -1458,7 +1458,7 @@ Public Class frmWyoming_Importer
                     TextLine = RawIncidentListBox.Items(x)
                     TextLine = TextLine.Replace("-", " ")
                     Try
-                        If TextLine.Contains(UnitName) And TextLine.Contains("UNT") And TextLine.Contains("Enroute") Then
+                        If LineHasUnit(TextLine, UnitName) And TextLine.Contains("UNT") And TextLine.Contains("Enroute") Then
                             Dim UnitTime As String = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, 8)).Trim
                             Dim FormatedDate As String = search & " " & UnitTime
 
@@ -1477,7 +1477,7 @@ Public Class frmWyoming_Importer
                     TextLine = RawIncidentListBox.Items(x)
                     TextLine = TextLine.Replace("-", " ")
                     Try
-                        If TextLine.Contains(UnitName) And TextLine.Contains("UNT") And TextLine.Contains("On Scene") Then
+                        If LineHasUnit(TextLine, UnitName) And TextLine.Contains("UNT") And TextLine.Contains("On Scene") Then
                             Dim UnitTime As String = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, 8)).Trim
                             Dim FormatedDate As String = search & " " & UnitTime
                             UnitOnscene = Convert.ToDateTime(FormatedDate)
@@ -1505,6 +1505,9 @@ Public Class frmWyoming_Importer
             Me.Cursor = System.Windows.Forms.Cursors.Default
         End Try
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
     Private Sub InsertUnitResponceTimes()
         Try
             ' nullDate is an Object holding Nothing. Unset times are therefore passed to the
