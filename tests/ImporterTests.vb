@@ -226,6 +226,10 @@ Public Class ImporterTests
         Assert.Equal("F2024-0001234|STRUCTURE FIRE,  RESIDENTIAL|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||LYSANDER", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'A unit whose name begins another's (E1, E11) keeps its own times.
+        Dim d = Import(Of Data_Demon.frmOnondaga_Importer)("E1,E11", "", Message("See attached", attachment:="report.txt", attachmentData:=System.Text.Encoding.ASCII.GetBytes(
+                                                           Sample("onondaga.txt").Replace("END", "E11" & vbTab & "CFC" & vbTab & "OS" & vbTab & "06-08-2024 09:30:00" & vbLf & "END"))))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05;E11|||2024-06-08 09:30|", Units(d))
         Assert.Equal(0, box.Count)
     End Sub
 

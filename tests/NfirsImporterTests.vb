@@ -58,6 +58,10 @@ Public Class NfirsImporterTests
     Public Sub Ontario()
         Dim c = importer.Run(Of Data_Demon.frmOntario_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_ontario.txt").Replace("123 MAIN ST", "123 MAIN AVE")))
         Assert.Equal("F24012345|STRUCTURE FIRE|123||MAIN|AVE|CANANDAIGUA|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        'An apartment stays with its incident: the next mail, without one, stores none.
+        Dim d = importer.Run(Of Data_Demon.frmOntario_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_ontario.txt").Replace("123 MAIN ST", "123 MAIN ST APT 4")),
+                                                                ImporterTests.Mail(ImporterTests.Text("nfirs_ontario.txt").Replace("F24012345", "F24012346")))
+        Assert.Equal("F24012345|APT 4;F24012346|", ImporterTests.Rows("SELECT LocalIncidentNumber, Appartment FROM Incidents WHERE Customers_CustomerID = @p0 ORDER BY LocalIncidentNumber", d))
     End Sub
 
     <Fact>
