@@ -27,6 +27,7 @@ Public Class frmMeldetec_Importer
     Dim myIncidentID As String = String.Empty
 
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
 
     'Dispatch; begin this is call time
     Dim StationDispatch As DateTime = Nothing
@@ -266,7 +267,7 @@ Public Class frmMeldetec_Importer
                                 ReadIncident()
 
                                 ' Delete Emails
-                                MailServer.DeleteMessage(i)
+                                If Not IncidentStoreFailed Then MailServer.DeleteMessage(i)
                                 NumberOfProcessed += 1
                                 NumberOfProcessedTextBox.Text = NumberOfProcessed.ToString
                                 Refresh()
@@ -403,7 +404,7 @@ Public Class frmMeldetec_Importer
                                 ReadIncident()
 
                                 ' Delete Emails
-                                MailServer2.DeleteMessages(i, False)
+                                If Not IncidentStoreFailed Then MailServer2.DeleteMessages(i, False)
                                 NumberOfProcessed += 1
                                 NumberOfProcessedTextBox.Text = NumberOfProcessed.ToString
                                 Refresh()
@@ -470,6 +471,7 @@ Public Class frmMeldetec_Importer
     End Sub
 
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
 
@@ -1179,6 +1181,7 @@ Public Class frmMeldetec_Importer
             command3.Dispose()
             MysqlConn3.Dispose()
         Catch ex As Exception
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1253,6 +1256,7 @@ Public Class frmMeldetec_Importer
             LogListBox.Items.Add("")
             GetIncidentID()
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Cursor = Cursors.Default

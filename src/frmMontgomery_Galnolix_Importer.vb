@@ -43,6 +43,7 @@ Public Class frmMontgomery_Galnolix_Importer
     Friend Direction As String = String.Empty
     Friend FDID As String = frmLogin.DepartmentFDID
     Friend DuplicateIncident As Boolean = False
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub frmMontgomery_Galnolix_Importer_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BindingsAsOnDotNet.Join(Me)
@@ -201,7 +202,7 @@ Public Class frmMontgomery_Galnolix_Importer
                         End Try
 
                         ReadIncidentGalnolix()
-                        pop.DeleteMessage(i)
+                        If Not IncidentStoreFailed Then pop.DeleteMessage(i)
                         ProcessedCount = ProcessedCount + 1
                         NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                         Refresh()
@@ -226,7 +227,7 @@ Public Class frmMontgomery_Galnolix_Importer
                         End Try
 
                         ReadIncidentMontgomery()
-                        pop.DeleteMessage(i)
+                        If Not IncidentStoreFailed Then pop.DeleteMessage(i)
                         ProcessedCount = ProcessedCount + 1
                         NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                         Refresh()
@@ -278,7 +279,7 @@ Public Class frmMontgomery_Galnolix_Importer
     End Sub
 
     Private Sub ReadIncidentGalnolix()
-
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
 
@@ -319,7 +320,7 @@ Public Class frmMontgomery_Galnolix_Importer
     End Sub
 
     Private Sub ReadIncidentMontgomery()
-
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
 
@@ -1562,6 +1563,7 @@ Public Class frmMontgomery_Galnolix_Importer
             End If
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -1646,6 +1648,7 @@ Public Class frmMontgomery_Galnolix_Importer
 
             Exit Sub
         Catch ex As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " + vbCr + ex.Message)
             LogListBox.Items.Add("")
             Cursor = Cursors.Default

@@ -31,6 +31,7 @@ Public Class frmOnondaga_Importer
 
     Dim myIncidentID As String = String.Empty
     Dim DuplicateIncident As Boolean = False
+    Dim IncidentStoreFailed As Boolean = False
 
     Dim incident_location As String = String.Empty
     Dim Municipality As String = String.Empty
@@ -140,7 +141,8 @@ Public Class frmOnondaga_Importer
     End Sub
     ''' <summary>
     ''' Downloads up to 25 messages and filters them by sender and subject. Matching messages are
-    ''' parsed and stored; every handled message is deleted from the mailbox.
+    ''' parsed and stored; every handled message is deleted from the mailbox, unless its duplicate
+    ''' check or insert failed.
     ''' </summary>
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
         Dim pop As Pop3Mail.Pop3 = Nothing
@@ -288,10 +290,10 @@ Public Class frmOnondaga_Importer
                                 ReadIncident()
 
                                 'Delete message from mailbox after it has been checked
-                                pop.DeleteMessage(currentcount)
+                                If Not IncidentStoreFailed Then pop.DeleteMessage(currentcount)
 
-                                ' The message has already been deleted whether or not ReadIncident
-                                ' stored anything. Parse failures remain only in the log lists.
+                                ' The message is deleted unless its duplicate check or insert
+                                ' failed. Parse failures remain only in the log lists.
                                 ImportCount = ImportCount + 1
                                 NumberOfProcessedTextBox.Text = ImportCount.ToString
                                 Me.Refresh()
@@ -441,7 +443,7 @@ Public Class frmOnondaga_Importer
                                 ReadIncident()
 
                                 'Delete message from mailbox after it has been checked
-                                imap.DeleteMessages(CStr(currentcount), False)
+                                If Not IncidentStoreFailed Then imap.DeleteMessages(CStr(currentcount), False)
 
                                 ImportCount = ImportCount + 1
                                 NumberOfProcessedTextBox.Text = ImportCount.ToString
@@ -521,6 +523,7 @@ Public Class frmOnondaga_Importer
     ''' shows a message and stores nothing.
     ''' </summary>
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
 
             ' RawIncidentListBox is the line buffer for ParseIncident and ReadUnitTimes. Clearing
@@ -1285,6 +1288,7 @@ Public Class frmOnondaga_Importer
         Catch ex As Exception
             ' A failed check counts as a duplicate, so nothing is inserted when the check cannot
             ' run.
+            IncidentStoreFailed = True
             DuplicateIncident = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1364,6 +1368,7 @@ Public Class frmOnondaga_Importer
             GetIncidentID()
 
         Catch ex As Exception
+            IncidentStoreFailed = True
             IncidentListBox.Items.Add("ERROR CREATING BASE MODULE " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
             Me.Cursor = Cursors.Default

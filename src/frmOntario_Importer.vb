@@ -48,6 +48,7 @@ Public Class frmOntario_Importer
     Friend FDID As String = frmLogin.DepartmentFDID
 
     Friend DuplicateIncident As Boolean = False
+    Friend IncidentStoreFailed As Boolean = False
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BindingsAsOnDotNet.Join(Me)
@@ -175,7 +176,7 @@ Public Class frmOntario_Importer
                                     LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                                 End Try
                                 ReadIncident()
-                                Pop3.DeleteMessage(i)
+                                If Not IncidentStoreFailed Then Pop3.DeleteMessage(i)
                                 ProcessedCount += 1
                                 NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                                 Me.Refresh()
@@ -263,7 +264,7 @@ Public Class frmOntario_Importer
                                     LogListBox.Items.Add("FAILURE TO DOWNLOAD ATTACHMENTS" & vbCr & ex.Message)
                                 End Try
                                 ReadIncident()
-                                Imap.DeleteMessages(CStr(i))
+                                If Not IncidentStoreFailed Then Imap.DeleteMessages(CStr(i))
                                 ProcessedCount += 1
                                 NumberOfProcessedTextBox.Text = ProcessedCount.ToString
                                 Me.Refresh()
@@ -320,6 +321,7 @@ Public Class frmOntario_Importer
     End Sub
 
     Private Sub ReadIncident()
+        IncidentStoreFailed = False
         Try
             RawIncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Add("")
@@ -812,6 +814,7 @@ Public Class frmOntario_Importer
                 SQLconnection.Dispose()
             End Using
         Catch ex As Exception
+            IncidentStoreFailed = True
             MessageBox.Show(ex.Message, "Error Checking for Duplicate Incidents", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -947,6 +950,7 @@ Public Class frmOntario_Importer
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception
+            IncidentStoreFailed = True
             LogListBox.Items.Add("DATABASE WRITE ERROR " & vbCr & ex.Message)
             LogListBox.Items.Add("")
             Me.Cursor = Cursors.Default
