@@ -87,6 +87,7 @@ Public Class frmOnondaga_Oswego_Importer
                 Exit Sub
             End If
             Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -230,6 +231,7 @@ Public Class frmOnondaga_Oswego_Importer
             LogListBox.Items.Add("ERROR" & ControlChars.Cr & ex.Message)
             Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If Pop IsNot Nothing AndAlso Pop.IsConnected Then Pop.Disconnect()
             Catch

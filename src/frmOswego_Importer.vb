@@ -160,6 +160,7 @@ Public Class frmOswego_Importer
                 Exit Sub
             Else
                 Me.Cursor = Cursors.WaitCursor
+                GetMailButton.Enabled = False
                 LogListBox.Items.Clear()
                 IncidentListBox.Items.Clear()
                 RawIncidentListBox.Items.Clear()
@@ -422,6 +423,7 @@ Public Class frmOswego_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
                 If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()

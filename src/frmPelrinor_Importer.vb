@@ -241,6 +241,7 @@ Public Class frmPelrinor_Importer
             End If
 
             Me.Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -581,6 +582,7 @@ Public Class frmPelrinor_Importer
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
             Me.Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             Try
                 If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
                 If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()
