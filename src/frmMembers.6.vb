@@ -245,16 +245,22 @@ Partial Public Class frmMembers
     ''' message; the FTP delete is tried only when the row delete succeeded.
     ''' </summary>
     Private Sub DeleteAttachment()
-        If InvokeRequired Then
-            Invoke(New MethodInvoker(AddressOf DeleteAttachment))
+        ' The name and member are read on the form's thread before anything else, because
+        ' LoadAttachmentList below reloads the list. After the reload, SelectedItem can no longer
+        ' be relied on.
+        Dim itemname As String = String.Empty
+        Dim MemberID As String = String.Empty
+        Try
+            Me.Invoke(New Action(Sub()
+                                     itemname = AttachmentsListBox.SelectedItem.ToString
+                                     MemberID = MemberIDTextBox1.Text
+                                 End Sub))
+        Catch
             Exit Sub
-        End If
-        ' The name is captured before anything else, because LoadAttachmentList below reloads the
-        ' list. After the reload, SelectedItem can no longer be relied on.
-        Dim itemname As String = AttachmentsListBox.SelectedItem.ToString
+        End Try
 
         Try
-            Cursor = Cursors.WaitCursor
+            SetCursorFromWorker(Cursors.WaitCursor)
             Using memberconnection As New MySqlConnection(MysqlDatabaseConnectionString)
             ' A row is removed only when customer, member and stored file name all match.
             Dim deletestring = "DELETE FROM MemberAttachments WHERE Customers_CustomerID = @Customers_CustomerID AND " &
@@ -262,7 +268,7 @@ Partial Public Class frmMembers
 
             Dim sqlcomm As New MySqlCommand(deletestring, memberconnection)
             sqlcomm.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
-            sqlcomm.Parameters.Add("@MemberInformation_MemberID", MySqlDbType.VarChar).Value = MemberIDTextBox1.Text
+            sqlcomm.Parameters.Add("@MemberInformation_MemberID", MySqlDbType.VarChar).Value = MemberID
             sqlcomm.Parameters.Add("@AttachmentFileName", MySqlDbType.VarChar).Value = itemname
             memberconnection.Open()
             sqlcomm.ExecuteNonQuery()
@@ -270,10 +276,10 @@ Partial Public Class frmMembers
             memberconnection.Dispose()
             End Using
             ' The list is reloaded after the row is gone but before the server file is deleted.
-            LoadAttachmentList()
-            Cursor = Cursors.Default
+            Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
@@ -290,7 +296,7 @@ Partial Public Class frmMembers
             response.Close()
 
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

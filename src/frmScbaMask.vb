@@ -881,16 +881,25 @@ Public Class frmScbaMask
     End Sub
 
     Private Sub DeleteAttachment()
-        Dim AttachmentFileName As String = CStr(Me.Invoke(New Func(Of String)(Function() AttachmentsListBox.SelectedItem.ToString)))
+        Dim AttachmentFileName As String = String.Empty
+        Dim ScbaMaskID As String = String.Empty
+        Try
+            Me.Invoke(New Action(Sub()
+                                     AttachmentFileName = AttachmentsListBox.SelectedItem.ToString
+                                     ScbaMaskID = ScbaMaskIDTextBox.Text
+                                 End Sub))
+        Catch
+            Exit Sub
+        End Try
         'first delete from database
         Try
-            Cursor = Cursors.WaitCursor
+            SetCursorFromWorker(Cursors.WaitCursor)
             Using DatabaseConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Dim Query As String = "DELETE FROM ScbaMaskAttachments WHERE Customers_CustomerID = @Customers_CustomerID" & _
                 " AND ScbaMaskInventory_ScbaMaskID = @ScbaMaskInventory_ScbaMaskID AND AttachmentFileName = @AttachmentFileName "
             Dim command As MySqlCommand = New MySqlCommand(Query, DatabaseConnection)
             command.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
-            command.Parameters.Add("@ScbaMaskInventory_ScbaMaskID", MySqlDbType.VarChar).Value = ScbaMaskIDTextBox.Text
+            command.Parameters.Add("@ScbaMaskInventory_ScbaMaskID", MySqlDbType.VarChar).Value = ScbaMaskID
             command.Parameters.Add("@AttachmentFileName", MySqlDbType.VarChar).Value = AttachmentFileName
             DatabaseConnection.Open()
             command.ExecuteNonQuery()
@@ -898,9 +907,9 @@ Public Class frmScbaMask
             DatabaseConnection.Dispose()
             End Using
             Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
@@ -915,7 +924,7 @@ Public Class frmScbaMask
             Dim response2 As FtpWebResponse = Ftp_Delete.GetResponse()
             response2.Close()
         Catch ex As Exception
-            Cursor = Cursors.Default
+            SetCursorFromWorker(Cursors.Default)
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
