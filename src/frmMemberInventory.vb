@@ -1055,11 +1055,13 @@ Public Class frmMemberInventory
             Cursor = Cursors.WaitCursor
 
             'Update database
-            Me.Validate()
-            ' Pending edits are saved before the report opens. Unlike SaveData, this save runs
-            ' whether or not InventoryButtonEdit is True.
-            Me.InventoryBindingSource.EndEdit()
-            Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            ' Pending edits are saved before the report opens. As in SaveData, only with edit
+            ' rights.
+            If InventoryButtonEdit = True Then
+                Me.Validate()
+                Me.InventoryBindingSource.EndEdit()
+                Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+            End If
 
             frmMemberInventoryReportViewer.ShowDialog()
 
