@@ -16,6 +16,7 @@ Partial Public Class frmIxnoto_Importer
                 Return
             End If
             Cursor = Cursors.WaitCursor
+            GetMailButton.Enabled = False
             LogListBox.Items.Clear()
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
@@ -294,6 +295,7 @@ Partial Public Class frmIxnoto_Importer
             LogListBox.Items.Add("ERROR" & vbCr & exp.Message)
             Cursor = Cursors.Default
         Finally
+            GetMailButton.Enabled = True
             ' Ends a session still open (an error or an empty mailbox): POP3 applies the deletions
             ' marked so far, and closing the IMAP folder removes the messages flagged deleted.
             Try
