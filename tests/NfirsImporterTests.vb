@@ -99,6 +99,10 @@ Public Class NfirsImporterTests
                                                                          ImporterTests.Mail(ImporterTests.Text("nfirs_ixsatra.txt"), subject:="Incident Close", from:="ixsatra@county.example"))
         Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05;" &
                      "24-005678|BRUSH FIRE|17||PINE|AVE||2024-06-08 11:40|2024-06-08 11:42|2024-06-08 11:47|2024-06-08 12:30", Incident(c))
+        'E1 does not take E11's dispatch time.
+        Dim d = importer.Run(Of Data_Demon.frmCaldavel_Ixsatra_Importer)("E1", ", PopEmailFilter_2 = 'ixsatra@county.example', PopSubjectFilter_2 = 'Close'",
+                                                                         ImporterTests.Mail(ImporterTests.Text("nfirs_ixsatra.txt").Replace("END", "E11 DISP 06/08/24 11:50:00" & vbLf & "END"), subject:="Incident Close", from:="ixsatra@county.example"))
+        Assert.Equal("24-005678|BRUSH FIRE|17||PINE|AVE||2024-06-08 11:40|2024-06-08 11:42|2024-06-08 11:47|2024-06-08 12:30", Incident(d))
         Assert.Equal(0, box.Count)
     End Sub
 
