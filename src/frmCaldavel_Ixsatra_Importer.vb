@@ -1191,7 +1191,7 @@ Public Class frmCaldavel_Ixsatra_Importer
         'read Dispatch / enroute / onscene times
         Try
             ' Uses the list bound to ApparatusList, the same list the Caldavel parser uses.
-            Dim ApparatusList As String() = Split(ApparatusTextBox.Text, ",")
+            Dim ApparatusList As String() = Split(ApparatusTextBox.Text, ",").Select(Function(apparatusEntry) apparatusEntry.Trim).ToArray()
             N = 0
             Temp = ""
             Length = 0

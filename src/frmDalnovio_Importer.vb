@@ -727,10 +727,9 @@ Public Class frmDalnovio_Importer
 
         'Highlight Times
         Try
-            ' Entries are not trimmed, so the list must be comma separated with no spaces to match
-            ' the trimmed row starts. An empty list yields one empty entry, and an empty prefix
-            ' matches every row that contains the status word.
-            Dim ApparatusSearchArray As String() = Split(ApparatusTextBox.Text, ",")
+            ' Entries are trimmed to match the trimmed row starts. An empty list yields one empty
+            ' entry, and an empty prefix matches every row that contains the status word.
+            Dim ApparatusSearchArray As String() = Split(ApparatusTextBox.Text, ",").Select(Function(apparatusEntry) apparatusEntry.Trim).ToArray()
             RowIndex = 0
             x = String.Empty
             s = 0
