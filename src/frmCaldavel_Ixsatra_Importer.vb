@@ -769,8 +769,8 @@ Public Class frmCaldavel_Ixsatra_Importer
         'read Dispatch / enroute / onscene times
         Try
             ' Split keeps spaces, so "46T5, 46E1" yields " 46E1", and only text with that leading
-            ' space matches. An empty list yields one empty string, and Contains("") matches every
-            ' status line.
+            ' space matches. An empty list yields one empty string, which matches only where no
+            ' letter or digit stands on either side, e.g. between two tabs.
             Dim ApparatusList As String() = Split(ApparatusTextBox.Text, ",")
             N = 0
             Temp = ""

@@ -727,8 +727,8 @@ Public Class frmDalnovio_Importer
 
         'Highlight Times
         Try
-            ' Entries are trimmed to match the trimmed row starts. An empty list yields one empty
-            ' entry, and an empty prefix matches every row that contains the status word.
+            ' Entries are trimmed to match the trimmed row starts. An empty entry matches only rows
+            ' that start with neither a letter nor a digit.
             Dim ApparatusSearchArray As String() = Split(ApparatusTextBox.Text, ",").Select(Function(apparatusEntry) apparatusEntry.Trim).ToArray()
             RowIndex = 0
             x = String.Empty

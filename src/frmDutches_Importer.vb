@@ -13,7 +13,8 @@ Imports MailBee.ImapMail
 ''' This form imports dispatch e-mails. It reads up to 25 messages, keeps those that pass the sender
 ''' and subject filters, and writes each body to a file. It parses closed reports from that file
 ''' into NERIS_core_mod_incident, NERIS_mod_civic_location and NERIS_mod_unit_response. Every
-''' message it looks at is deleted.
+''' message it looks at is deleted, unless its body could not be saved or its duplicate check or
+''' insert failed.
 ''' </summary>
 Public Class frmDutches_Importer
 

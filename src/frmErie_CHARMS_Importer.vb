@@ -138,7 +138,8 @@ Public Class frmErie_CHARMS_Importer
 
     ''' <summary>
     ''' Downloads up to 25 messages, then parses and stores the ones that pass the sender and
-    ''' subject filters. Every message it looks at is deleted.
+    ''' subject filters. Every message it looks at is deleted, unless its body could not be saved
+    ''' or its duplicate check or insert failed.
     ''' </summary>
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
         Dim Pop3 As MailBee.Pop3Mail.Pop3 = Nothing

@@ -121,7 +121,8 @@ Public Class frmErie_Importer
     End Sub
     ''' <summary>
     ''' Processes at most 25 messages per run. Every message read is deleted, whether it was
-    ''' imported, skipped as a duplicate or rejected by the filters.
+    ''' imported, skipped as a duplicate or rejected by the filters, unless its body could not be
+    ''' saved or its duplicate check or insert failed.
     ''' </summary>
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
         Try

@@ -163,7 +163,7 @@ Public Class frmGalnolix_Importer
 
     ''' <summary>
     ''' Downloads, filters and imports dispatch e-mails over POP or IMAP, then deletes every message
-    ''' it examined.
+    ''' it examined except one whose duplicate check or insert failed.
     ''' </summary>
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
         Dim objPOP As Pop3Mail.Pop3 = Nothing

@@ -155,7 +155,7 @@ Public Class frmIxsatra_Importer
     ''' <summary>
     ''' Handles at most 25 messages per click, working up from message index 1. Every message
     ''' examined is deleted from the server: imported ones, wrong-sender ones and wrong-subject ones
-    ''' alike.
+    ''' alike, unless its body could not be saved or its duplicate check or insert failed.
     ''' </summary>
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
 

@@ -1005,7 +1005,7 @@ Public Class frmJefferson_Importer
 
             Dim ApparatusList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
 
-            ' Each entry is compared with the start of a line, so "10" also matches lines for
+            ' Each entry must start a line as a whole name, so "10" does not match lines for
             ' "1011", and "CL" may appear anywhere in the line. Empty entries are left out. The
             ' latest CL time across all listed units becomes incident_close.
             For Each ApparatusInList As String In ApparatusList
@@ -1472,7 +1472,7 @@ Public Class frmJefferson_Importer
                 RawListIndex = RawListIndex + 1
             Loop
 
-            ' The line after the header. The same prefix matching as the close-time scan applies.
+            ' The line after the header. The same whole-name matching as the close-time scan applies.
             Dim start_index1 As Integer = RawListIndex
 
             Dim ApparatusList() As String = Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()

@@ -149,8 +149,8 @@ Public Class frmWyoming_Importer
 
     ''' <summary>
     ''' This processes up to 25 messages per click from POP or IMAP. Every examined message is
-    ''' deleted: accepted ones after ReadIncident, and the rest as an unknown sender or a wrong
-    ''' subject.
+    ''' deleted: accepted ones after ReadIncident unless their duplicate check or insert failed,
+    ''' and the rest as an unknown sender or a wrong subject.
     ''' </summary>
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
 
