@@ -1194,7 +1194,7 @@ Public Class frmMontgomery_Galnolix_Importer
 
         Municipality = Municipality.Replace("MINDEN", "FT. PLAIN")
         Municipality = Municipality.Replace("FT.PLAIN", "FT. PLAIN")
-        Municipality = Municipality.Replace("ST.JOHNSVILLE", "ST. JOHNSVILLE")
+        Municipality = Municipality.Replace("ST.JOHNSVILLE", "ST JOHNSVILLE")
         Municipality = Municipality.Replace("ST JOHNSVILLE VILLAGE", "ST. JOHNSVILLE")
 
         Municipality = Municipality.Replace("ST JOHNSVILLE", "ST. JOHNSVILLE")
