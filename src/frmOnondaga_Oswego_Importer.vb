@@ -777,6 +777,8 @@ Public Class frmOnondaga_Oswego_Importer
                 DatabaseConnection.Dispose()
             End If
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & ControlChars.Cr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 
@@ -1268,6 +1270,8 @@ Public Class frmOnondaga_Oswego_Importer
                 DatabaseConnection.Dispose()
             End If
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & ControlChars.Cr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 

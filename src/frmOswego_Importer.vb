@@ -1019,6 +1019,8 @@ Public Class frmOswego_Importer
                 conn.Dispose()
             End If
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
     ''' <summary>

@@ -1370,6 +1370,8 @@ Public Class frmPelrinor_Importer
             End If
 
         Catch ex As Exception
+            LogListBox.Items.Add("ERROR LOOKING UP ZIP CODE" & vbCr & ex.Message)
+            LogListBox.Items.Add("")
         End Try
     End Sub
 
