@@ -697,8 +697,9 @@ Public Class frmIxsatra_Importer
                 If LineLength > 4 Then
                     ' Takes up to 8 characters after "APT" as the unit value, and cuts the APT text
                     ' off the line, as a LOT match below is.
-                    If textLine.Contains(" APT") Then
-                        pos = textLine.LastIndexOf(" APT") + 1
+                    Dim AptMatch = System.Text.RegularExpressions.Regex.Match(textLine, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    If AptMatch.Success Then
+                        pos = AptMatch.Index
                         UnitValue = Trim(Mid(textLine, pos + 4, 8)).Trim
                         UnitPrefix = "APARTMENT"
                         textLine = Trim(Mid(textLine, 1, pos)).Trim

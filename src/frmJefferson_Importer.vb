@@ -756,8 +756,9 @@ Public Class frmJefferson_Importer
                     ' Only when a ';' is present. The unit number is up to 8 characters after the
                     ' last "APT", and the address is cut just before it. "123 MAIN ST; SMITH RES
                     ' APT 4B" leaves UnitValue "4B" and "123 MAIN ST; SMITH RES".
-                    If location > 10 AndAlso ItemText.Contains(" APT") Then
-                        start_position = ItemText.LastIndexOf(" APT") + 1
+                    Dim AptMatch = System.Text.RegularExpressions.Regex.Match(ItemText, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    If location > 10 AndAlso AptMatch.Success Then
+                        start_position = AptMatch.Index
                         UnitValue = Trim(Mid(ItemText, start_position + 4, 8)).Trim
 
                         UnitPrefix = "APARTMENT"

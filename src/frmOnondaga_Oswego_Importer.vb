@@ -430,8 +430,9 @@ Public Class frmOnondaga_Oswego_Importer
                 IndexInt = LineString.IndexOf("Address:")
                 LineString = Trim(Mid(LineString, IndexInt + 9, 75)).Trim
                 LineLength = LineString.Length
-                If LineLength > 10 AndAlso LineString.Contains(" APT") Then
-                    IndexInt = LineString.LastIndexOf(" APT") + 1
+                Dim AptMatch = System.Text.RegularExpressions.Regex.Match(LineString, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                If LineLength > 10 AndAlso AptMatch.Success Then
+                    IndexInt = AptMatch.Index
                     Apt = Trim(Mid(LineString, IndexInt + 4, 8)).Trim
                     LineString = Trim(Mid(LineString, 1, IndexInt)).Trim
                 End If

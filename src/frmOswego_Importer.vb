@@ -654,16 +654,19 @@ Public Class frmOswego_Importer
                 Line = Trim(Mid(Line, APos + 9, 75)).Trim
                 LineLength = Line.Length
                 If LineLength > 4 Then
-                    ' APT or RM starts a word; the unit text is cut off the address.
-                    If Line.Contains(" APT") Then
-                        APos = Line.LastIndexOf(" APT") + 1
+                    ' APT or RM starts a word and runs into no letter (APT5 and APT#5 count, APTS and RMC
+                    ' don't); the unit text is cut off the address.
+                    Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(Line, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    If UnitMatch.Success Then
+                        APos = UnitMatch.Index
                         ' Starts right after "APT" and keeps up to 8 characters.
                         UnitValue = Trim(Mid(Line, APos + 4, 8)).Trim
                         Line = Trim(Mid(Line, 1, APos)).Trim
                     End If
-                    ' Checked after APT, so when both appear the RM value wins.
-                    If Line.Contains(" RM") Then
-                        APos = Line.LastIndexOf(" RM") + 1
+                    ' Checked on the text left before APT, so the RM value wins only when RM comes first.
+                    UnitMatch = System.Text.RegularExpressions.Regex.Match(Line, "(?<![A-Z0-9])RM(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    If UnitMatch.Success Then
+                        APos = UnitMatch.Index
                         UnitValue = Trim(Mid(Line, APos + 3, 8)).Trim
                         Line = Trim(Mid(Line, 1, APos)).Trim
                     End If

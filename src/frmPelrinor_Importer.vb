@@ -871,8 +871,9 @@ Public Class frmPelrinor_Importer
                         ' "APT" is searched from the end. "12 OAK ST; APT 5" gives UnitValue "5"
                         ' (up to 8 characters after "APT") and UnitPrefix "APARTMENT", and leaves
                         ' "12 OAK ST;" for the next steps.
-                        If myString.Contains(" APT") Then
-                            myStringPosition = myString.LastIndexOf(" APT") + 1
+                        Dim AptMatch = System.Text.RegularExpressions.Regex.Match(myString, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If AptMatch.Success Then
+                            myStringPosition = AptMatch.Index
                             UnitValue = Trim(Mid(myString, myStringPosition + 4, 8)).Trim
                             UnitPrefix = "APARTMENT"
                             myString = Trim(Mid(myString, 1, myStringPosition)).Trim

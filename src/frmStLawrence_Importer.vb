@@ -665,8 +665,9 @@ Public Class frmStLawrence_Importer
                     length = tempString.Length
 
                     If length > 10 Then
-                        If tempString.Contains(" APT") Then
-                            location = tempString.LastIndexOf(" APT") + 1
+                        Dim AptMatch = System.Text.RegularExpressions.Regex.Match(tempString, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If AptMatch.Success Then
+                            location = AptMatch.Index
                             UnitValue = Trim(Mid(tempString, location + 4, 8)).Trim
                             UnitPrefix = "APARTMENT"
                             tempString = Trim(Mid(tempString, 1, location)).Trim  'Pull the apartment out of the address line

@@ -702,8 +702,9 @@ Public Class frmTioga_Importer
                 strLine = Microsoft.VisualBasic.Trim(Mid(strLine, index + 9, 75)).Trim
                 len = strLine.Length
                 If len > 4 Then
-                    If strLine.Contains(" APT") Then
-                        index = strLine.LastIndexOf(" APT") + 1
+                    Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(strLine, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    If UnitMatch.Success Then
+                        index = UnitMatch.Index
                         ' This takes up to 8 characters starting right after "APT".
                         UnitValue = Microsoft.VisualBasic.Trim(Mid(strLine, index + 4, 8)).Trim
                         UnitPrefix = "APARTMENT"
@@ -712,8 +713,8 @@ Public Class frmTioga_Importer
 
                     len = strLine.Length
                     If len > 10 Then
-                        ' The LOT text is cut from strLine as the APT text is. When both appear, LOT's
-                        ' value and prefix replace APT's because LOT is checked second.
+                        ' The LOT text is cut from strLine as the APT text is. LOT is looked for in the text
+                        ' left before APT, so its value and prefix replace APT's when LOT comes first.
                         If strLine.Contains("LOT") Then
                             index = strLine.LastIndexOf("LOT")
                             UnitValue = Microsoft.VisualBasic.Trim(Mid(strLine, index + 4, 8)).Trim

@@ -651,14 +651,16 @@ Public Class frmWelvivia_Importer
                 NoteLength = myNote.Length
 
                 If NoteLength > 4 Then
-                    If myNote.Contains(" APT") Then
-                        mypoint = myNote.LastIndexOf(" APT") + 1
+                    Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(myNote, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    If UnitMatch.Success Then
+                        mypoint = UnitMatch.Index
                         UnitValue = Trim(Mid(myNote, mypoint + 4, 8)).Trim
                         UnitPrefix = "APARTMENT"
                         myNote = Trim(Mid(myNote, 1, mypoint)).Trim
                     End If
-                    If myNote.Contains(" RM") Then
-                        mypoint = myNote.LastIndexOf(" RM") + 1
+                    UnitMatch = System.Text.RegularExpressions.Regex.Match(myNote, "(?<![A-Z0-9])RM(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    If UnitMatch.Success Then
+                        mypoint = UnitMatch.Index
                         UnitValue = Trim(Mid(myNote, mypoint + 3, 8)).Trim
                         myNote = Trim(Mid(myNote, 1, mypoint)).Trim
                     End If

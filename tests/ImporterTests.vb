@@ -287,6 +287,9 @@ Public Class ImporterTests
         Assert.Equal("F24-T00123|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|ST|||", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'A site named RIVERVIEW APTS keeps its name and is no apartment.
+        Dim s = Import(Of Data_Demon.frmTioga_Importer)("E1", ", CountyID = 'T'", Message(Sample("tioga.txt").Replace("ACME WAREHOUSE", "RIVERVIEW APTS")))
+        Assert.Equal("RIVERVIEW APTS|", Row("SELECT nl_site, nl_unit_value FROM NERIS_mod_civic_location WHERE Customers_CustomerID = @p0", s))
         Assert.Equal(0, box.Count)
     End Sub
 
