@@ -670,7 +670,7 @@ Public Class frmOnondaga_Oswego_Importer
                 LineString = RawIncidentListBox.Items(LineNumber)
                 Try ' get Company dispatch time
                     For Each Apparatus As String In ApparatusArray
-                        If Mid(LineString, 1, Apparatus.Length) = Apparatus And LineString.Contains("DISP") Then
+                        If Mid(LineString, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(LineString & " ", Apparatus.Length) And LineString.Contains("DISP") Then
                             IndexInt = LineString.IndexOf(":")
                             DispatchTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("/")
@@ -685,7 +685,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End Try
                 Try 'get company enroute time
                     For Each Apparatus As String In ApparatusArray
-                        If Mid(LineString, 1, Apparatus.Length) = Apparatus And (LineString.Contains("RESP") Or LineString.Contains("ENRT")) Then
+                        If Mid(LineString, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(LineString & " ", Apparatus.Length) And (LineString.Contains("RESP") Or LineString.Contains("ENRT")) Then
                             IndexInt = LineString.IndexOf(":")
                             If EnrouteTime > Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or EnrouteTime = "" Then EnrouteTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("/")
@@ -698,7 +698,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End Try
                 Try 'get company onscene time
                     For Each Apparatus As String In ApparatusArray
-                        If Mid(LineString, 1, Apparatus.Length) = Apparatus And LineString.Contains("ARRVD") Then
+                        If Mid(LineString, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(LineString & " ", Apparatus.Length) And LineString.Contains("ARRVD") Then
                             IndexInt = LineString.IndexOf(":")
                             If OnsceneTime > Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or OnsceneTime = "" Then OnsceneTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("/")
@@ -711,7 +711,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End Try
                 Try 'get company close time 
                     For Each Apparatus As String In ApparatusArray
-                        If Mid(LineString, 1, Apparatus.Length) = Apparatus And LineString.Contains("CLEAR") Then
+                        If Mid(LineString, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(LineString & " ", Apparatus.Length) And LineString.Contains("CLEAR") Then
                             IndexInt = LineString.IndexOf(":")
                             If CloseTime < Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or CloseTime = "" Then CloseTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("/")
@@ -1148,7 +1148,7 @@ Public Class frmOnondaga_Oswego_Importer
                 LineString = RawIncidentListBox.Items(LineNumber)
                 Try ' get Company dispatch time
                     For Each Apparatus As String In ApparatusArray
-                        If LineString.Contains(Apparatus) And LineString.Contains("DP") Then
+                        If LineHasUnit(LineString, Apparatus) And LineString.Contains("DP") Then
                             IndexInt = LineString.IndexOf(":")
                             If DispatchTime > Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or DispatchTime = "" Then DispatchTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("-")
@@ -1160,7 +1160,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End Try
                 Try 'get company enroute time
                     For Each Apparatus As String In ApparatusArray
-                        If LineString.Contains(Apparatus) And LineString.Contains("ER") Then
+                        If LineHasUnit(LineString, Apparatus) And LineString.Contains("ER") Then
                             IndexInt = LineString.IndexOf(":")
                             If EnrouteTime > Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or EnrouteTime = "" Then EnrouteTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("-")
@@ -1173,7 +1173,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End Try
                 Try 'get company onscene time
                     For Each Apparatus As String In ApparatusArray
-                        If LineString.Contains(Apparatus) And LineString.Contains("OS") Then
+                        If LineHasUnit(LineString, Apparatus) And LineString.Contains("OS") Then
                             IndexInt = LineString.IndexOf(":")
                             If OnsceneTime > Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or OnsceneTime = "" Then OnsceneTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("-")
@@ -1215,6 +1215,9 @@ Public Class frmOnondaga_Oswego_Importer
         CheckForDuplicates()
         UpdateDatabase()
     End Sub
+    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
 
     Private Sub LookupMunicipalityOnondaga()
         Try
