@@ -581,13 +581,15 @@ Public Class frmSolnolor_Importer
                     iList = rawText.IndexOf(";")
                     iLen = rawText.Length
                     If iLen > 10 Then
-                        If rawText.Contains(" APT") Then
-                            iList = rawText.LastIndexOf(" APT") + 1
+                        Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(rawText, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If UnitMatch.Success Then
+                            iList = UnitMatch.Index
                             UnitValue = Trim(Mid(rawText, iList + 4, 8)).Trim
                             UnitPrefix = "APARTMENT"
                         End If
-                        If rawText.Contains(" RM") Then
-                            iList = rawText.LastIndexOf(" RM") + 1
+                        UnitMatch = System.Text.RegularExpressions.Regex.Match(rawText, "(?<![A-Z0-9])RM(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If UnitMatch.Success Then
+                            iList = UnitMatch.Index
                             UnitValue = Trim(Mid(rawText, iList + 3, 8)).Trim
                             UnitPrefix = "ROOM"
                             If rawText.Contains("LOT") Then
