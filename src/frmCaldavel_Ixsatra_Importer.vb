@@ -1320,9 +1320,6 @@ Public Class frmCaldavel_Ixsatra_Importer
         CheckForDuplicates()
         UpdateDatabase()
     End Sub
-    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
-        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
-    End Function
 
     Private Sub GetMaxIncidentNumber()
         'Read MAX incident number from current DB so this incident can be given a unique NFIRS number

@@ -3,7 +3,6 @@ Imports System.ComponentModel
 Imports System.Data
 Imports MailBee
 Imports MySql.Data.MySqlClient
-Imports System.Text.RegularExpressions
 
 Partial Public Class frmIxnoto_Importer
     Inherits System.Windows.Forms.Form
@@ -389,10 +388,6 @@ Partial Public Class frmIxnoto_Importer
         End Try
 
     End Sub
-
-    Private Function LineHasUnit(ByVal Line As String, ByVal ID As String) As Boolean
-        Return Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & Regex.Escape(ID) & "(?![A-Za-z0-9])")
-    End Function
 
     Private Sub InsertUnitResponceTimes()
 

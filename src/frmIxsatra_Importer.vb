@@ -1549,9 +1549,6 @@ Public Class frmIxsatra_Importer
         End Try
 
     End Sub
-    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
-        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
-    End Function
 
 
     ''' <summary>

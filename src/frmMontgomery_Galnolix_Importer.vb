@@ -1468,9 +1468,6 @@ Public Class frmMontgomery_Galnolix_Importer
         Cursor = Cursors.Default
 
     End Sub
-    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
-        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
-    End Function
 
     Private Sub GetMaxIncidentNumber()
 

@@ -1613,9 +1613,6 @@ Public Class frmOnondaga_Importer
         End Try
 
     End Sub
-    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
-        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
-    End Function
     ''' <summary>
     ''' Writes one NERIS_mod_unit_response row from the current unit fields, linked to myIncidentID.
     ''' </summary>

@@ -1429,9 +1429,6 @@ Public Class frmWelvivia_Importer
             Return
         End Try
     End Sub
-    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
-        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
-    End Function
     Private Sub InsertUnitResponceTimes()
         Try
             Dim NullDateValue As Object = Nothing

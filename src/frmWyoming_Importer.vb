@@ -1505,9 +1505,6 @@ Public Class frmWyoming_Importer
             Me.Cursor = System.Windows.Forms.Cursors.Default
         End Try
     End Sub
-    Private Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
-        Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
-    End Function
     Private Sub InsertUnitResponceTimes()
         Try
             ' nullDate is an Object holding Nothing. Unset times are therefore passed to the
