@@ -1,9 +1,14 @@
 ''' <summary>
-''' The dispatch importers find a unit's run-time lines with LineHasUnit: the unit must stand in the line as a whole
-''' name, with no letter or digit on either side, so "E1" does not match a line of "E11".
+''' The dispatch importers find a unit's run-time lines with LineHasUnit, or LineStartsWithUnit where the unit must
+''' begin the line: the unit must stand in the line as a whole name, with no letter or digit on either side, so "E1"
+''' does not match a line of "E11".
 ''' </summary>
 Module ImporterUnitMatch
     Friend Function LineHasUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
         Return System.Text.RegularExpressions.Regex.IsMatch(Line, "(?<![A-Za-z0-9])" & System.Text.RegularExpressions.Regex.Escape(ApparatusText) & "(?![A-Za-z0-9])")
+    End Function
+
+    Friend Function LineStartsWithUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
+        Return Mid(Line, 1, ApparatusText.Length) = ApparatusText AndAlso Not Char.IsLetterOrDigit(Line & " ", ApparatusText.Length)
     End Function
 End Module

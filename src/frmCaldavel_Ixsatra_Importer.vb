@@ -1212,7 +1212,7 @@ Public Class frmCaldavel_Ixsatra_Importer
                         ' A dispatch line must begin with the apparatus ID, while the other
                         ' statuses only need to contain it. The last matching dispatch line wins,
                         ' with no earliest-time check.
-                        If Mid(Temp, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(Temp & " ", Apparatus.Length) And Temp.Contains("DISP") = True Then
+                        If LineStartsWithUnit(Temp, Apparatus) And Temp.Contains("DISP") = True Then
                             Position = Temp.IndexOf(":")
                             DispatchTime = Trim(Mid(Temp, Position - 2, 6)).Trim
                             ' Date read as 8 characters around the first "/", e.g. " 03/15/24"

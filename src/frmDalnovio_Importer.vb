@@ -750,7 +750,7 @@ Public Class frmDalnovio_Importer
                 'Check for DISPATCH 
                 Try
                     For Each App As String In ApparatusSearchArray
-                        If Mid(x, 1, App.Length) = App AndAlso Not Char.IsLetterOrDigit(x & " ", App.Length) And x.Contains("DISP") Then
+                        If LineStartsWithUnit(x, App) And x.Contains("DISP") Then
                             n = x.IndexOf(":")
                             ' Times are compared as strings, so keeping the earliest relies on
                             ' zero-padded HH:MM text. Mid starts three characters before the first
@@ -783,7 +783,7 @@ Public Class frmDalnovio_Importer
                     ' falls back to the dispatch date, and the on-scene and close blocks fall back
                     ' the same way to the stage before them.
                     For Each App As String In ApparatusSearchArray
-                        If Mid(x, 1, App.Length) = App AndAlso Not Char.IsLetterOrDigit(x & " ", App.Length) And (x.Contains("RESP") Or x.Contains("ENRT")) Then
+                        If LineStartsWithUnit(x, App) And (x.Contains("RESP") Or x.Contains("ENRT")) Then
                             n = x.IndexOf(":")
                             If EnrouteTime > Trim(Mid(x, n - 2, 6)).Trim Or EnrouteTime = "" Then
                                 EnrouteTime = Trim(Mid(x, n - 2, 6)).Trim
@@ -801,7 +801,7 @@ Public Class frmDalnovio_Importer
                 'Check for Onscene
                 Try
                     For Each App As String In ApparatusSearchArray
-                        If Mid(x, 1, App.Length) = App AndAlso Not Char.IsLetterOrDigit(x & " ", App.Length) And x.Contains("ARRVD") Then
+                        If LineStartsWithUnit(x, App) And x.Contains("ARRVD") Then
                             n = x.IndexOf(":")
                             If OnsceneTime > Trim(Mid(x, n - 2, 6)).Trim Or OnsceneTime = "" Then
                                 OnsceneTime = Trim(Mid(x, n - 2, 6)).Trim
@@ -820,7 +820,7 @@ Public Class frmDalnovio_Importer
                 'Check for Close
                 Try
                     For Each App As String In ApparatusSearchArray
-                        If Mid(x, 1, App.Length) = App AndAlso Not Char.IsLetterOrDigit(x & " ", App.Length) And x.Contains("CMPLT") Then
+                        If LineStartsWithUnit(x, App) And x.Contains("CMPLT") Then
                             n = x.IndexOf(":")
                             ' The close time keeps the latest value, while dispatch, enroute and
                             ' on-scene keep the earliest.

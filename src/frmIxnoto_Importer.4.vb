@@ -478,7 +478,7 @@ Partial Public Class frmIxnoto_Importer
                     ' The unit name must start the line here. An empty entry in
                     ' FireApparatusTextBox, such as a blank box or a trailing comma, is skipped.
                     If FireEngine = "" Then Continue For
-                    If (Mid(txt, 1, FireEngine.Length) = FireEngine AndAlso Not Char.IsLetterOrDigit(txt & " ", FireEngine.Length)) And txt.Contains("CMPLT") Then
+                    If LineStartsWithUnit(txt, FireEngine) And txt.Contains("CMPLT") Then
                         i = txt.Length
                         If i > 10 Then
                             If txt.Contains(":") = True Then

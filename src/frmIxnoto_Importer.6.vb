@@ -506,7 +506,7 @@ Partial Public Class frmIxnoto_Importer
                     ' A unit must start the line (first 40 characters only) and the line must show
                     ' CMPLT. An empty list entry, such as from a trailing comma, is skipped.
                     If arrString = "" Then Continue For
-                    If Mid$(WorkString, 1, arrString.Length) = arrString AndAlso Not Char.IsLetterOrDigit(WorkString & " ", arrString.Length) And WorkString.Contains("CMPLT") Then
+                    If LineStartsWithUnit(WorkString, arrString) And WorkString.Contains("CMPLT") Then
 
                         WorkLength = WorkString.Length
                         If WorkLength > 10 Then

@@ -1019,7 +1019,7 @@ Public Class frmJefferson_Importer
                 Do While RawListIndex < RawListCount
                     ItemText = CType(RawIncidentListBox.Items(RawListIndex), String)
                     Try
-                        If Mid(ItemText, 1, ApparatusInList.Length) = ApparatusInList AndAlso Not Char.IsLetterOrDigit(ItemText & " ", ApparatusInList.Length) And ItemText.Contains("CL") Then
+                        If LineStartsWithUnit(ItemText, ApparatusInList) And ItemText.Contains("CL") Then
                             location = ItemText.Length
                             If location > 10 AndAlso ItemText.Contains(":") Then
                                 start_position = ItemText.IndexOf(":")
@@ -1507,7 +1507,7 @@ Public Class frmJefferson_Importer
                     Try
                         ' "DI" may appear anywhere in the line. Exit Do keeps the first match, and
                         ' a line that fails to parse is skipped without leaving the loop.
-                        If Mid(ItemText, 1, ApparatusInList.Length) = ApparatusInList AndAlso Not Char.IsLetterOrDigit(ItemText & " ", ApparatusInList.Length) And ItemText.Contains("DI") AndAlso ItemText.Contains(":") Then
+                        If LineStartsWithUnit(ItemText, ApparatusInList) And ItemText.Contains("DI") AndAlso ItemText.Contains(":") Then
                             start_position = ItemText.IndexOf(":")
                             Dim myTime As String = Trim(Mid(ItemText, start_position - 1, 8)).Trim
 
@@ -1531,7 +1531,7 @@ Public Class frmJefferson_Importer
                 Do While RawListIndex < RawListCount
                     ItemText = CType(RawIncidentListBox.Items(RawListIndex), String)
                     Try
-                        If Mid(ItemText, 1, ApparatusInList.Length) = ApparatusInList AndAlso Not Char.IsLetterOrDigit(ItemText & " ", ApparatusInList.Length) And ItemText.Contains("EN") AndAlso ItemText.Contains(":") Then
+                        If LineStartsWithUnit(ItemText, ApparatusInList) And ItemText.Contains("EN") AndAlso ItemText.Contains(":") Then
                             start_position = ItemText.IndexOf(":")
                             Dim myTime As String = Trim(Mid(ItemText, start_position - 1, 8)).Trim
 
@@ -1557,7 +1557,7 @@ Public Class frmJefferson_Importer
                 Do While RawListIndex < RawListCount
                     ItemText = CType(RawIncidentListBox.Items(RawListIndex), String)
                     Try
-                        If Mid(ItemText, 1, ApparatusInList.Length) = ApparatusInList AndAlso Not Char.IsLetterOrDigit(ItemText & " ", ApparatusInList.Length) And ItemText.Contains("EN") AndAlso ItemText.Contains(":") Then
+                        If LineStartsWithUnit(ItemText, ApparatusInList) And ItemText.Contains("EN") AndAlso ItemText.Contains(":") Then
                             start_position = ItemText.IndexOf(":")
                             Dim myTime As String = Trim(Mid(ItemText, start_position - 1, 8)).Trim
 
@@ -1583,7 +1583,7 @@ Public Class frmJefferson_Importer
                     Try
                         ' Unlike incident_close, which takes the latest CL over all units, each
                         ' unit's clear time is its first CL line.
-                        If Mid(ItemText, 1, ApparatusInList.Length) = ApparatusInList AndAlso Not Char.IsLetterOrDigit(ItemText & " ", ApparatusInList.Length) And ItemText.Contains("CL") AndAlso ItemText.Contains(":") Then
+                        If LineStartsWithUnit(ItemText, ApparatusInList) And ItemText.Contains("CL") AndAlso ItemText.Contains(":") Then
                             start_position = ItemText.IndexOf(":")
                             Dim myTime As String = Trim(Mid(ItemText, start_position - 1, 8)).Trim
 

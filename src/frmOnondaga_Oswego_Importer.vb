@@ -670,7 +670,7 @@ Public Class frmOnondaga_Oswego_Importer
                 LineString = RawIncidentListBox.Items(LineNumber)
                 Try ' get Company dispatch time
                     For Each Apparatus As String In ApparatusArray
-                        If Mid(LineString, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(LineString & " ", Apparatus.Length) And LineString.Contains("DISP") Then
+                        If LineStartsWithUnit(LineString, Apparatus) And LineString.Contains("DISP") Then
                             IndexInt = LineString.IndexOf(":")
                             DispatchTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("/")
@@ -685,7 +685,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End Try
                 Try 'get company enroute time
                     For Each Apparatus As String In ApparatusArray
-                        If Mid(LineString, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(LineString & " ", Apparatus.Length) And (LineString.Contains("RESP") Or LineString.Contains("ENRT")) Then
+                        If LineStartsWithUnit(LineString, Apparatus) And (LineString.Contains("RESP") Or LineString.Contains("ENRT")) Then
                             IndexInt = LineString.IndexOf(":")
                             If EnrouteTime > Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or EnrouteTime = "" Then EnrouteTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("/")
@@ -698,7 +698,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End Try
                 Try 'get company onscene time
                     For Each Apparatus As String In ApparatusArray
-                        If Mid(LineString, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(LineString & " ", Apparatus.Length) And LineString.Contains("ARRVD") Then
+                        If LineStartsWithUnit(LineString, Apparatus) And LineString.Contains("ARRVD") Then
                             IndexInt = LineString.IndexOf(":")
                             If OnsceneTime > Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or OnsceneTime = "" Then OnsceneTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("/")
@@ -711,7 +711,7 @@ Public Class frmOnondaga_Oswego_Importer
                 End Try
                 Try 'get company close time 
                     For Each Apparatus As String In ApparatusArray
-                        If Mid(LineString, 1, Apparatus.Length) = Apparatus AndAlso Not Char.IsLetterOrDigit(LineString & " ", Apparatus.Length) And LineString.Contains("CLEAR") Then
+                        If LineStartsWithUnit(LineString, Apparatus) And LineString.Contains("CLEAR") Then
                             IndexInt = LineString.IndexOf(":")
                             If CloseTime < Trim(Mid(LineString, IndexInt - 2, 6)).Trim Or CloseTime = "" Then CloseTime = Trim(Mid(LineString, IndexInt - 2, 6)).Trim
                             IndexInt = LineString.IndexOf("/")

@@ -685,7 +685,7 @@ Public Class frmOntario_Importer
                 CurrentLine = CStr(RawIncidentListBox.Items.Item(ListItemIndex))
                 Try
                     For Each Fire_Truck As String In FireApparatus
-                        If Mid(CurrentLine, 1, Fire_Truck.Length) = Fire_Truck AndAlso Not Char.IsLetterOrDigit(CurrentLine & " ", Fire_Truck.Length) Then
+                        If LineStartsWithUnit(CurrentLine, Fire_Truck) Then
                             CurrentIndex = CurrentLine.IndexOf(":")
                             Dim DispatchTimeLine As String = Trim(Mid(CurrentLine, CurrentIndex + -1, 5)).Trim
                             Dim EnrouteTimeLine As String = Trim(Mid(CurrentLine, CurrentIndex + 8, 5)).Trim
@@ -699,7 +699,7 @@ Public Class frmOntario_Importer
 
                 Try
                     For Each Fire_Truck As String In FireApparatus
-                        If Mid(CurrentLine, 1, Fire_Truck.Length) = Fire_Truck AndAlso Not Char.IsLetterOrDigit(CurrentLine & " ", Fire_Truck.Length) Then
+                        If LineStartsWithUnit(CurrentLine, Fire_Truck) Then
                             CurrentIndex = CurrentLine.LastIndexOf(":")
                             Dim ClosedTimeLine As String = Trim(Mid(CurrentLine, CurrentIndex - 4, 5)).Trim
                             If (CloseTime < ClosedTimeLine Or CloseTime = "") And ClosedTimeLine <> "" Then CloseTime = ClosedTimeLine

@@ -914,7 +914,7 @@ Public Class frmOswego_Importer
 
                     ' The line must begin with the entry as a whole unit ID, so "200" does not match
                     ' "2001".
-                    If Mid(Line, 1, Item.Length) = Item AndAlso Not Char.IsLetterOrDigit(Line & " ", Item.Length) And Line.Contains("CLEAR") Then
+                    If LineStartsWithUnit(Line, Item) And Line.Contains("CLEAR") Then
                         LineLength = Line.Length
                         If LineLength > 10 AndAlso Line.Contains(":") Then
                             APos = Line.LastIndexOf(":")
@@ -1299,7 +1299,7 @@ Public Class frmOswego_Importer
                     Line = RawIncidentListBox.Items(i).trim
                     Try
                     'Get Enroute
-                    If Mid(Line, 1, Item.Length) = Item AndAlso Not Char.IsLetterOrDigit(Line & " ", Item.Length) And Line.Contains("RESP") AndAlso Line.Length > 10 AndAlso Line.Contains(":") Then
+                    If LineStartsWithUnit(Line, Item) And Line.Contains("RESP") AndAlso Line.Length > 10 AndAlso Line.Contains(":") Then
                         APos = Line.IndexOf(":")
                         Dim EnrouteTime As String = Trim(Mid(Line, APos - 2, 9)).Trim
                         If Line.Contains("/") Then
@@ -1309,7 +1309,7 @@ Public Class frmOswego_Importer
                         End If
                     End If
                     'Get On Scene
-                    If Mid(Line, 1, Item.Length) = Item AndAlso Not Char.IsLetterOrDigit(Line & " ", Item.Length) And Line.Contains("ARRVD") AndAlso Line.Length > 10 AndAlso Line.Contains(":") Then
+                    If LineStartsWithUnit(Line, Item) And Line.Contains("ARRVD") AndAlso Line.Length > 10 AndAlso Line.Contains(":") Then
                         APos = Line.IndexOf(":")
                         Dim OnSceneTime As String = Trim(Mid(Line, APos - 2, 9)).Trim
                         If Line.Contains("/") Then
@@ -1319,7 +1319,7 @@ Public Class frmOswego_Importer
                         End If
                     End If
 
-                    If Mid(Line, 1, Item.Length) = Item AndAlso Not Char.IsLetterOrDigit(Line & " ", Item.Length) And Line.Contains("CLEAR") AndAlso Line.Length > 10 AndAlso Line.Contains(":") Then
+                    If LineStartsWithUnit(Line, Item) And Line.Contains("CLEAR") AndAlso Line.Length > 10 AndAlso Line.Contains(":") Then
                         APos = Line.IndexOf(":")
                         Dim ClearTime As String = Trim(Mid(Line, APos - 2, 9)).Trim
                         If Line.Contains("/") Then

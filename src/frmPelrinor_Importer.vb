@@ -1795,7 +1795,7 @@ Public Class frmPelrinor_Importer
                         '------Fri Apr 8,2022 0835--------- Adding support for ENRT which seems to be Enroute to Hospital
                         'FrankinEMS            05/10/2020 22:37:09 -00 ENRT  
 
-                        If Mid(myString, 1, Item.Length) = Item AndAlso Not Char.IsLetterOrDigit(myString & " ", Item.Length) And (myString.Contains("RESP") Or
+                        If LineStartsWithUnit(myString, Item) And (myString.Contains("RESP") Or
                             myString.Contains("ENRT")) Then
 
                             If myString.Contains(":") Then
@@ -1827,7 +1827,7 @@ Public Class frmPelrinor_Importer
                     myString = RawIncidentListBox.Items.Item(Record)
                     Try
                         ' "ARRVD" or "ONSCN" marks arrival on scene.
-                        If Mid(myString, 1, Item.Length) = Item AndAlso Not Char.IsLetterOrDigit(myString & " ", Item.Length) And (myString.Contains("ARRVD") Or
+                        If LineStartsWithUnit(myString, Item) And (myString.Contains("ARRVD") Or
                             myString.Contains("ONSCN")) Then
                             If myString.Contains(":") Then
                                 myStringPosition = myString.IndexOf(":")
@@ -1857,7 +1857,7 @@ Public Class frmPelrinor_Importer
                     myString = RawIncidentListBox.Items.Item(Record)
                     Try
                         ' Uses the same status words as the incident close search.
-                        If Mid(myString, 1, Item.Length) = Item AndAlso Not Char.IsLetterOrDigit(myString & " ", Item.Length) And (myString.Contains("CLEAR") Or
+                        If LineStartsWithUnit(myString, Item) And (myString.Contains("CLEAR") Or
                                                                      myString.Contains("CMPLT") Or
                                                                      myString.Contains("FINIS") Or
                                                                      myString.Contains("Completed")) Then

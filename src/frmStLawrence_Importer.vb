@@ -911,7 +911,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And tempString.Contains("CMPLT") Then
+                        If LineStartsWithUnit(tempString, UnitID) And tempString.Contains("CMPLT") Then
                             length = tempString.Length
 
                             If length > 10 Then
@@ -1397,7 +1397,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And tempString.Contains("DISP") Then
+                        If LineStartsWithUnit(tempString, UnitID) And tempString.Contains("DISP") Then
 
                             If tempString.Contains(":") Then
                                 location = tempString.IndexOf(":")
@@ -1426,7 +1426,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And tempString.Contains("ENRT") Then
+                        If LineStartsWithUnit(tempString, UnitID) And tempString.Contains("ENRT") Then
 
                             If tempString.Contains(":") Then
                                 location = tempString.IndexOf(":")
@@ -1456,7 +1456,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And (tempString.Contains("ARRVD") Or tempString.Contains("ONSCN")) Then
+                        If LineStartsWithUnit(tempString, UnitID) And (tempString.Contains("ARRVD") Or tempString.Contains("ONSCN")) Then
 
                             If tempString.Contains(":") Then
                                 location = tempString.IndexOf(":")
@@ -1486,7 +1486,7 @@ Public Class frmStLawrence_Importer
 
                     tempString = RawIncidentListBox.Items(listCount)
                     Try
-                        If Mid(tempString, 1, UnitID.Length) = UnitID AndAlso Not Char.IsLetterOrDigit(tempString & " ", UnitID.Length) And tempString.Contains("CMPLT") Then
+                        If LineStartsWithUnit(tempString, UnitID) And tempString.Contains("CMPLT") Then
 
                             If tempString.Contains(":") Then
                                 location = tempString.IndexOf(":")
