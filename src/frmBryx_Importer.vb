@@ -272,7 +272,6 @@ Public Class frmBryx_Importer
 
                                 'write message body to a new file
                                 Try
-                                    ReportFailed = True
                                     If Not File.Exists(MessageFilePath) Then
                                         Dim fs As FileStream = File.Create(MessageFilePath)
                                         fs.Dispose()
@@ -285,7 +284,6 @@ Public Class frmBryx_Importer
                                     FileOpen(3, MessageFilePath, OpenMode.Output)
                                     PrintLine(3, bodyText)
                                     FileClose(3)
-                                    ReportFailed = False
 
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
@@ -314,7 +312,7 @@ Public Class frmBryx_Importer
                                 End Try
 
                                 'read incident report
-                                If Not ReportFailed Then ReadIncident()
+                                ReadIncident()
 
                                 'remove mail message---------------------------
                                 If Not ReportFailed Then mpopCon.DeleteMessage(AttLoop)
@@ -448,7 +446,6 @@ Public Class frmBryx_Importer
 
                                 'write message body to a new file
                                 Try
-                                    ReportFailed = True
                                     If Not File.Exists(MessageFilePath) Then
                                         Dim fs As FileStream = File.Create(MessageFilePath)
                                         fs.Dispose()
@@ -459,7 +456,6 @@ Public Class frmBryx_Importer
                                     FileOpen(3, MessageFilePath, OpenMode.Output)
                                     PrintLine(3, bodyText)
                                     FileClose(3)
-                                    ReportFailed = False
 
                                 Catch ex As Exception
                                     LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" & vbCr & ex.Message)
@@ -485,7 +481,7 @@ Public Class frmBryx_Importer
                                 End Try
 
                                 'read incident report
-                                If Not ReportFailed Then ReadIncident()
+                                ReadIncident()
 
                                 'remove mail message---------------------------
                                 If Not ReportFailed Then imapCon.DeleteMessages(CType(AttLoop, String), False)
@@ -576,6 +572,7 @@ Public Class frmBryx_Importer
     ''' input ParseIncident reads, so the Setup tab shows exactly what was parsed.
     ''' </summary>
     Private Sub ReadIncident()
+        ReportFailed = False
         Try
             RawIncidentListBox.Items.Clear()
 
