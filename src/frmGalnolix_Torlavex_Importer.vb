@@ -308,7 +308,6 @@ Public Class frmGalnolix_Torlavex_Importer
 
             Dim reader As New PdfReader(AttachmentFilePath)
             Dim strategy As ITextExtractionStrategy
-            strategy = New SimpleTextExtractionStrategy()
             Dim PageText As String
             Dim pageNo As Integer = 1
             Dim RowText As String = ""

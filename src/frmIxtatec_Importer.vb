@@ -86,7 +86,7 @@ Public Class frmIxtatec_Importer
             IncidentListBox.Items.Clear()
             RawIncidentListBox.Items.Clear()
             PdfReader = New iTextSharp.text.pdf.PdfReader(OpenIncidentFileDialog.FileName)
-            Dim oStrategy As iTextSharp.text.pdf.parser.ITextExtractionStrategy = New iTextSharp.text.pdf.parser.SimpleTextExtractionStrategy()
+            Dim oStrategy As iTextSharp.text.pdf.parser.ITextExtractionStrategy
             Dim sLine As String
             Dim Ndx As Integer = 1
             Dim TempSTR As String = ""

@@ -493,7 +493,7 @@ Public Class frmWyoming_Importer
 
             If File.Exists(AttachmentFilePath) Then
                 Dim reader As New PdfReader(AttachmentFilePath)
-                Dim strategy As New LocationTextExtractionStrategy()
+                Dim strategy As LocationTextExtractionStrategy
 
                 Dim MyPage As String
                 Dim LineCount As Integer = 1
