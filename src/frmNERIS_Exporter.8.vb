@@ -151,17 +151,13 @@ Partial Public Class frmNERIS_Exporter
                                     writer.WriteValue(reader("nonff_rescue_fire_relative_time".ToString.ToUpper))
                                 End If
                             End If
-                            writer.WriteEndObject()
-                            writer.WriteEndObject()
-                            ' The four closings end fire_removal, removal_or_nonremoval,
-                            ' ffrescue_or_nonffrescue and rescue, in that order.
-                            writer.WriteEndObject()
-                            writer.WriteEndObject()
-
-                        Case Else
+                            ' The two closings end fire_removal and removal_or_nonremoval.
                             writer.WriteEndObject()
                             writer.WriteEndObject()
                     End Select
+                    ' ffrescue_or_nonffrescue and rescue end whatever the mode.
+                    writer.WriteEndObject()
+                    writer.WriteEndObject()
                     writer.WriteEndObject()
                 End While
             End If
