@@ -177,29 +177,25 @@ Public Class frmOfficers
         End Try
     End Sub
     Private Sub LookUpGlobalMemberIdNumber()
-        Try
-            GlobalMemberId = ""
-            Using ConnecOfficerCreditInfo As New MySqlConnection(MysqlDatabaseConnectionString)
-                ConnecOfficerCreditInfo.Open()
-                Dim cmdtext As String = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
-                Using ComGetMemberInfo As New MySqlCommand(cmdtext, ConnecOfficerCreditInfo)
-                    ComGetMemberInfo.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-                    ComGetMemberInfo.Parameters.AddWithValue("@IDNumber", ID_NumberComboBox.Text)
-                    Dim DrGetmemberInfo As MySqlDataReader = ComGetMemberInfo.ExecuteReader(CommandBehavior.CloseConnection)
-                    If DrGetmemberInfo.HasRows Then
-                        While DrGetmemberInfo.Read
-                            GlobalMemberId = DrGetmemberInfo("MemberID").ToString
-                        End While
-                    End If
-                    DrGetmemberInfo.Close()
-                    ConnecOfficerCreditInfo.Close()
-                    ComGetMemberInfo.Dispose()
-                    ConnecOfficerCreditInfo.Dispose()
-                End Using
+        GlobalMemberId = ""
+        Using ConnecOfficerCreditInfo As New MySqlConnection(MysqlDatabaseConnectionString)
+            ConnecOfficerCreditInfo.Open()
+            Dim cmdtext As String = "SELECT MemberID FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND IDnumber = @IDNumber"
+            Using ComGetMemberInfo As New MySqlCommand(cmdtext, ConnecOfficerCreditInfo)
+                ComGetMemberInfo.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+                ComGetMemberInfo.Parameters.AddWithValue("@IDNumber", ID_NumberComboBox.Text)
+                Dim DrGetmemberInfo As MySqlDataReader = ComGetMemberInfo.ExecuteReader(CommandBehavior.CloseConnection)
+                If DrGetmemberInfo.HasRows Then
+                    While DrGetmemberInfo.Read
+                        GlobalMemberId = DrGetmemberInfo("MemberID").ToString
+                    End While
+                End If
+                DrGetmemberInfo.Close()
+                ConnecOfficerCreditInfo.Close()
+                ComGetMemberInfo.Dispose()
+                ConnecOfficerCreditInfo.Dispose()
             End Using
-        Catch ex As Exception
-            Throw
-        End Try
+        End Using
     End Sub
     Private Sub LookUpGlobalOfficerListPositionID()
         Try
