@@ -259,11 +259,9 @@ Public Class frmEditInventory
                     If CDbl(GlobalEqipmentLocationID) < 1 Then Exit Sub
                 End If
                 '=== Check for duplicates in the database
-                Dim BarcodeBeforeCheck As String = Inventory_NumberTextBox.Text
-                CheckForDuplicateBarcodeNumbers()
-                ' The duplicate check returns nothing to this caller. When it finds the barcode it
-                ' empties the barcode box, and the add stops here so the user can correct it.
-                If Inventory_NumberTextBox.Text <> BarcodeBeforeCheck Then Exit Sub
+                ' When the duplicate check finds the barcode it empties the barcode box, and the
+                ' add stops here so the user can correct it.
+                If CheckForDuplicateBarcodeNumbers() Then Exit Sub
                 ' The insert takes every value from the controls, not from the row added by
                 ' AddNew.
                 InventoryTableAdapter.InsertNewInventory(CInt(GlobalCustomerID),
@@ -429,11 +427,9 @@ Public Class frmEditInventory
                 ' only one of them runs.
                 If AddNewInventory = True Then
                     '=== Check for duplicates in the database
-                    Dim BarcodeBeforeCheck As String = Me.Inventory_NumberTextBox.Text
-                    CheckForDuplicateBarcodeNumbers()
                     ' As in the add path, a duplicate found here empties the barcode box and the
                     ' save stops with the form left open.
-                    If Me.Inventory_NumberTextBox.Text <> BarcodeBeforeCheck Then Exit Sub
+                    If CheckForDuplicateBarcodeNumbers() Then Exit Sub
                     Me.InventoryTableAdapter.InsertNewInventory(CInt(GlobalCustomerID),
                                                             GlobalMemberId,
                                                             GlobalEqipmentLocationID,
@@ -458,9 +454,7 @@ Public Class frmEditInventory
                 End If
                 If AddNewInventory = False Then
                     '=== Check for duplicates in the database
-                    Dim BarcodeBeforeCheck As String = Me.Inventory_NumberTextBox.Text
-                    CheckForDuplicateBarcodeNumbers()
-                    If Me.Inventory_NumberTextBox.Text <> BarcodeBeforeCheck Then Exit Sub
+                    If CheckForDuplicateBarcodeNumbers() Then Exit Sub
                     ' For an edit, the duplicate check runs only if the barcode was typed over
                     ' since load. The location comes from the bound text box, so the row keeps its
                     ' stored location. The equipment ID box must hold a whole number, or CInt
@@ -832,8 +826,9 @@ Public Class frmEditInventory
     Private Sub Inventory_NumberTextBox_TextChanged(sender As Object, e As EventArgs) Handles Inventory_NumberTextBox.TextChanged
         BarcodeChanged = True
     End Sub
-    Private Sub CheckForDuplicateBarcodeNumbers()
+    Private Function CheckForDuplicateBarcodeNumbers() As Boolean
         '=== Check for duplicates in the database
+        Dim DuplicateFound As Boolean = False
         Try
             Dim BarcodeToCheck As String = Inventory_NumberTextBox.Text
             ' An empty barcode is never looked up, so any number of items may be saved without
@@ -872,6 +867,7 @@ Public Class frmEditInventory
                         ' Clearing the box raises TextChanged and sets BarcodeChanged again.
                         Inventory_NumberTextBox.Text = String.Empty
                         Inventory_NumberTextBox.Focus()
+                        DuplicateFound = True
                     End If
                     reader.Close()
                     conn.Close()
@@ -882,5 +878,6 @@ Public Class frmEditInventory
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Finding Inventory", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-    End Sub
+        Return DuplicateFound
+    End Function
 End Class
