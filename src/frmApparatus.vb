@@ -573,7 +573,7 @@ Partial Public Class frmApparatus
             ' lock probe runs first.
             If Not File.Exists(FilePath) Then
                 ' The download and open run on a background thread so the form stays responsive.
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(FileName))
                 Thread4.IsBackground = True
                 Thread4.Start()
             Else
@@ -581,7 +581,7 @@ Partial Public Class frmApparatus
                 ' download open, and the catch below then reports the file as already open. Any
                 ' other error in this block shows that same message.
                 File.Open(FilePath, FileMode.Open, FileAccess.Read, FileShare.None).Close()
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(FileName))
                 Thread4.IsBackground = True
                 Thread4.Start()
             End If
@@ -590,13 +590,11 @@ Partial Public Class frmApparatus
             MessageBox.Show("File is aready open", "WARNING", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
-    Private Sub OpenAttachments()
+    Private Sub OpenAttachments(ByVal FileName As String)
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim SelectedAttachment As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
-            If SelectedAttachment <> Nothing Then
-                Dim FileName As String = SelectedAttachment.ToString
-                Dim FilePath = AttachmentLocalPath(SelectedAttachment.ToString)
+            If FileName <> Nothing Then
+                Dim FilePath = AttachmentLocalPath(FileName)
 
                 ' List entries are the stored server names with their prefix, so they go into the
                 ' URL unchanged.
@@ -787,7 +785,9 @@ Partial Public Class frmApparatus
         Try
             If AttachmentsListBox.SelectedItem <> Nothing Then
                 If MessageBox.Show("Are you sure you want to permanently delete this attachment?", "DELETE ATTACHMENT", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                    Thread3 = New Thread(AddressOf DeleteAttachment)
+                    Dim FTPFileName As String = AttachmentsListBox.SelectedItem.ToString
+                    Dim ApparatusID As String = ApparatusIDTextBox1.Text
+                    Thread3 = New Thread(Sub() DeleteAttachment(FTPFileName, ApparatusID))
                     Thread3.IsBackground = True
                     Thread3.Start()
                 End If
@@ -797,19 +797,9 @@ Partial Public Class frmApparatus
         Catch
         End Try
     End Sub
-    Private Sub DeleteAttachment()
-        ' The selection is read first, on the form's thread, because LoadAttachmentList further down
-        ' clears the list, after which SelectedItem is Nothing.
-        Dim FTPFileName As String = String.Empty
-        Dim ApparatusID As String = String.Empty
-        Try
-            Me.Invoke(New MethodInvoker(Sub()
-                                            FTPFileName = AttachmentsListBox.SelectedItem.ToString
-                                            ApparatusID = ApparatusIDTextBox1.Text
-                                        End Sub))
-        Catch
-            Exit Sub
-        End Try
+    Private Sub DeleteAttachment(ByVal FTPFileName As String, ByVal ApparatusID As String)
+        ' The selection is read by the click handler, on the form's thread, because
+        ' LoadAttachmentList further down clears the list, after which SelectedItem is Nothing.
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
             Using con As New MySqlConnection(MysqlDatabaseConnectionString)

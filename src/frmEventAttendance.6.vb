@@ -77,19 +77,19 @@ Partial Public Class frmEventAttendance
     Private Sub AttachmentsListBox_DoubleClick(sender As Object, e As EventArgs) Handles AttachmentsListBox.DoubleClick, Open_ToolStripMenuItem.Click
         Try
             'BUILD FULL ATTACHMENT PATH + SELECTED ITEM
-            AttachmentsListBox.SelectedItem.ToString()
+            Dim SearchTerm As String = AttachmentsListBox.SelectedItem.ToString()
             Dim currentFilePath As String = GetAttachmentLocalPath(AttachmentsListBox.SelectedItem.ToString)
             ' Both branches start the same download, so an existing local copy is always replaced
             ' by the server copy.
             If File.Exists(currentFilePath) = False Then
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(SearchTerm))
                 Thread4.IsBackground = True
                 Thread4.Start()
             Else
                 'Open file if it exists
                 Dim filestream As FileStream = File.Open(currentFilePath, FileMode.Open, FileAccess.Read, FileShare.None)
                 filestream.Close()
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(SearchTerm))
                 Thread4.IsBackground = True
                 Thread4.Start()
             End If
@@ -105,17 +105,15 @@ Partial Public Class frmEventAttendance
     ''' Runs on a background thread and downloads the selected attachment into AttachmentsFilePath,
     ''' overwriting any local copy, then opens it with its associated program.
     ''' </summary>
-    Private Sub OpenAttachments()
+    Private Sub OpenAttachments(ByVal SearchTerm As String)
         Try
             SetCursorFromThread(Cursors.WaitCursor)
             'CHECK OUT FILE
-            Dim selectedItem As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
-            If selectedItem <> Nothing Then
+            If SearchTerm <> Nothing Then
                 'GET FILENAME THEN DOWNLOAD IT
-                Dim SearchTerm As String = selectedItem.ToString
                 ' This throws before any download if the name resolves outside the attachments
                 ' folder, and the Catch reports it.
-                Dim currentFilePath As String = GetAttachmentLocalPath(selectedItem.ToString)
+                Dim currentFilePath As String = GetAttachmentLocalPath(SearchTerm)
                 Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" + ftpUrl + ":" + ftpPort + "/event_attachments/" + SearchTerm)
                 'Specify secure connection
                 System.Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
@@ -303,9 +301,11 @@ Partial Public Class frmEventAttendance
             If AttachmentsListBox.SelectedItem <> Nothing Then
                 If MessageBox.Show("Are you sure you want to permanently delete this attachment?", "DELETE ATTACHMENT", MessageBoxButtons.YesNo,
                        MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                    ' The selection is read inside DeleteAttachment when the thread runs, not
-                    ' here.
-                    Thread3 = New Threading.Thread(AddressOf DeleteAttachment)
+                    ' The selection and the event are read here, on the form's thread, and passed
+                    ' to DeleteAttachment.
+                    Dim SearchTerm As String = AttachmentsListBox.SelectedItem.ToString
+                    Dim EventID As String = EventIDTextBox.Text
+                    Thread3 = New Threading.Thread(Sub() DeleteAttachment(SearchTerm, EventID))
                     Thread3.IsBackground = True
                     Thread3.Start()
                 End If
@@ -315,11 +315,9 @@ Partial Public Class frmEventAttendance
         Catch
         End Try
     End Sub
-    Private Sub DeleteAttachment()
+    Private Sub DeleteAttachment(ByVal SearchTerm As String, ByVal EventID As String)
         'DELETE RECORDS FROM MYSQL DATABASE
-        Dim SearchTerm As String = Nothing
         Try
-            SearchTerm = CStr(Me.Invoke(New Func(Of String)(Function() AttachmentsListBox.SelectedItem.ToString)))
             SetCursorFromThread(Cursors.WaitCursor)
             Dim MysqlConnection As MySqlConnection
             Dim cmd As MySqlCommand
@@ -331,7 +329,7 @@ Partial Public Class frmEventAttendance
            " AND AttachmentFileName = @AttachmentFileName "
             cmd = New MySqlCommand(sql, MysqlConnection)
             cmd.Parameters.Add("@Customers_CustomerID", MySqlDbType.VarChar).Value = GlobalCustomerID
-            cmd.Parameters.Add("@Attendance_EventID", MySqlDbType.VarChar).Value = EventIDTextBox.Text
+            cmd.Parameters.Add("@Attendance_EventID", MySqlDbType.VarChar).Value = EventID
             cmd.Parameters.Add("@AttachmentFileName", MySqlDbType.VarChar).Value = SearchTerm
             Try
             MysqlConnection.Open()
@@ -340,15 +338,14 @@ Partial Public Class frmEventAttendance
             Finally
                 MysqlConnection.Dispose()
             End Try
-            ' This clears the list box, which is why the selected name was read into SearchTerm
-            ' first. The FTP delete below still needs that name.
+            ' This clears the list box, which is why the selected name is passed in as SearchTerm.
+            ' The FTP delete below still needs that name.
             Me.Invoke(New MethodInvoker(AddressOf LoadAttachmentList))
             SetCursorFromThread(Cursors.Default)
         Catch ex As Exception
             SetCursorFromThread(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        If SearchTerm Is Nothing Then Exit Sub
         'REMOVE FROM FTP
         Try
             Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" + ftpUrl + ":" + ftpPort + "/event_attachments/" + SearchTerm)

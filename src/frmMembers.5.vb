@@ -1151,7 +1151,7 @@ Partial Public Class frmMembers
 
                 'OPEN FILES USING ONE TIME THREAD SO NO ILLIGAL CROSS THREADING ERROR IS SHOWN.
 
-                Thread4 = New System.Threading.Thread(AddressOf OpenAttachments)
+                Thread4 = New System.Threading.Thread(Sub() OpenAttachments(fileName))
                 ' A background thread does not keep the application running after the main form
                 ' closes.
                 Thread4.IsBackground = True
@@ -1166,7 +1166,7 @@ Partial Public Class frmMembers
                 'THE FILE EXISTS AND IS NOT OPEN
 
                 'OPEN FILES USING ONE TIME THREAD SO NO ILLIGAL CROSS THREADING ERROR IS SHOWN.
-                Thread4 = New System.Threading.Thread(AddressOf OpenAttachments)
+                Thread4 = New System.Threading.Thread(Sub() OpenAttachments(fileName))
                 Thread4.IsBackground = True
                 Thread4.Start()
 

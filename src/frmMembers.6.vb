@@ -15,17 +15,14 @@ Partial Public Class frmMembers
     ''' UploadAttachment built. The copy is saved under AttachmentsFilePath with that same name, and
     ''' File.Create overwrites any earlier local copy.
     ''' </summary>
-    Private Sub OpenAttachments()
+    Private Sub OpenAttachments(ByVal fName As String)
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim fName As String
             Dim StrPath As String
-            Dim SelectedAttachment As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
             ' With nothing selected this does nothing and shows no message.
-            If SelectedAttachment = Nothing Then
+            If fName = Nothing Then
             Else
-                fName = SelectedAttachment.ToString
-                StrPath = Path.Combine(AttachmentsFilePath, SelectedAttachment.ToString)
+                StrPath = Path.Combine(AttachmentsFilePath, fName)
                 Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" & ftpUrl & ":" & ftpPort & "/member_attachments/" & fName)
 
                 ' This setting is process-wide, so every later secure connection in the
@@ -231,7 +228,9 @@ Partial Public Class frmMembers
                 If response = DialogResult.Yes Then
                     ' The delete is started from a separate thread. IsBackground means this thread does
                     ' not keep the process alive if the form closes while it runs.
-                    Thread3 = New Thread(AddressOf DeleteAttachment)
+                    Dim itemname As String = AttachmentsListBox.SelectedItem.ToString
+                    Dim MemberID As String = MemberIDTextBox1.Text
+                    Thread3 = New Thread(Sub() DeleteAttachment(itemname, MemberID))
                     Thread3.IsBackground = True
                     Thread3.Start()
                 End If
@@ -244,21 +243,10 @@ Partial Public Class frmMembers
     ''' Deletes the database row first, then the server file. Each step has its own catch and
     ''' message; the FTP delete is tried only when the row delete succeeded.
     ''' </summary>
-    Private Sub DeleteAttachment()
-        ' The name and member are read on the form's thread before anything else, because
+    Private Sub DeleteAttachment(ByVal itemname As String, ByVal MemberID As String)
+        ' The name and member are read by the click handler, on the form's thread, because
         ' LoadAttachmentList below reloads the list. After the reload, SelectedItem can no longer
         ' be relied on.
-        Dim itemname As String = String.Empty
-        Dim MemberID As String = String.Empty
-        Try
-            Me.Invoke(New Action(Sub()
-                                     itemname = AttachmentsListBox.SelectedItem.ToString
-                                     MemberID = MemberIDTextBox1.Text
-                                 End Sub))
-        Catch
-            Exit Sub
-        End Try
-
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
             Using memberconnection As New MySqlConnection(MysqlDatabaseConnectionString)

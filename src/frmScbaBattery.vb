@@ -791,7 +791,7 @@ Public Class frmScbaBattery
             ' Check if file exists in Attachments directory
             If Not System.IO.File.Exists(destFile) Then
                 ' File does not exist, call the FTP download function on a separate thread
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(fileName))
                 ' The download runs on a background thread so the form stays responsive. Being a
                 ' background thread, it does not keep the application alive.
                 Thread4.IsBackground = True
@@ -802,7 +802,7 @@ Public Class frmScbaBattery
                 Dim fs1 As IO.FileStream = IO.File.Open(destFile, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
                 fs1.Close()
                 ' No exceptions, call the FTP download function on a separate thread
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(fileName))
                 Thread4.IsBackground = True
                 Thread4.Start()
 
@@ -822,15 +822,13 @@ Public Class frmScbaBattery
         End Try
     End Sub
 
-    Private Sub OpenAttachments()
+    Private Sub OpenAttachments(ByVal fileName As String)
         ' Download an attachment from the ftp site. Save it to local attachments folder and open it.
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim selectedItem As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
 
-            If selectedItem <> Nothing Then
-                Dim fileName As String = selectedItem.ToString
-                Dim destFile As String = System.IO.Path.Combine(AttachmentsFilePath, selectedItem.ToString)
+            If fileName <> Nothing Then
+                Dim destFile As String = System.IO.Path.Combine(AttachmentsFilePath, fileName)
                 Dim Uri As String = "ftp://" + ftpUrl + ":" + ftpPort + "/scba_attachments/" + fileName
 
                 Dim request As System.Net.FtpWebRequest = DirectCast(Net.WebRequest.Create(Uri), Net.FtpWebRequest)
@@ -1029,7 +1027,9 @@ Public Class frmScbaBattery
 
                     ' The row delete and the server delete run on a background thread after
                     ' confirmation.
-                    Thread3 = New Thread(AddressOf DeleteAttachment)
+                    Dim DeleteFileName As String = AttachmentsListBox.SelectedItem.ToString
+                    Dim ScbaBatteryID As String = ScbaBatteryIDTextBox.Text
+                    Thread3 = New Thread(Sub() DeleteAttachment(DeleteFileName, ScbaBatteryID))
                     Thread3.IsBackground = True
                     Thread3.Start()
 
@@ -1042,19 +1042,9 @@ Public Class frmScbaBattery
 
     End Sub
 
-    Private Sub DeleteAttachment()
+    Private Sub DeleteAttachment(ByVal DeleteFileName As String, ByVal ScbaBatteryID As String)
 
         ' Delete current row from attachments table
-        Dim DeleteFileName As String = String.Empty
-        Dim ScbaBatteryID As String = String.Empty
-        Try
-            Me.Invoke(New Action(Sub()
-                                     DeleteFileName = AttachmentsListBox.SelectedItem.ToString
-                                     ScbaBatteryID = ScbaBatteryIDTextBox.Text
-                                 End Sub))
-        Catch
-            Exit Sub
-        End Try
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
             Using dbCon As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)

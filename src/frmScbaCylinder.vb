@@ -685,10 +685,10 @@ Public Class frmScbaCylinder
     Private Sub AttachmentsListBox_DoubleClick(sender As Object, e As EventArgs) Handles AttachmentsListBox.DoubleClick, Open_ToolStripMenuItem.Click
         Try
             ' With nothing selected this throws, so no download is started.
-            AttachmentsListBox.SelectedItem.ToString()
+            Dim fileToDownload As String = AttachmentsListBox.SelectedItem.ToString()
             Dim FileName As String = AttachmentLocalPath(AttachmentsListBox.SelectedItem.ToString)
             If Not File.Exists(FileName) Then
-                Thread4 = New Threading.Thread(AddressOf OpenAttachments)
+                Thread4 = New Threading.Thread(Sub() OpenAttachments(fileToDownload))
                 Thread4.IsBackground = True
                 Thread4.Start()
             Else
@@ -696,7 +696,7 @@ Public Class frmScbaCylinder
                 ' That lands in the catch and shows the warning, and the copy is not downloaded
                 ' over.
                 File.Open(FileName, FileMode.Open, FileAccess.Read, FileShare.None).Close()
-                Thread4 = New Threading.Thread(AddressOf OpenAttachments)
+                Thread4 = New Threading.Thread(Sub() OpenAttachments(fileToDownload))
                 Thread4.IsBackground = True
                 Thread4.Start()
             End If
@@ -710,12 +710,10 @@ Public Class frmScbaCylinder
     ''' replaces any existing local copy through File.Create, then opens it with the program Windows
     ''' associates with its type.
     ''' </summary>
-    Private Sub OpenAttachments()
+    Private Sub OpenAttachments(ByVal fileToDownload As String)
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim SelectedAttachment As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
-            If SelectedAttachment <> Nothing Then
-                Dim fileToDownload As String = SelectedAttachment.ToString()
+            If fileToDownload <> Nothing Then
                 Dim FileName As String = AttachmentLocalPath(fileToDownload)
                 Const ftpFolder = "scba_attachments"
                 Dim reqFTP As Net.FtpWebRequest
@@ -918,7 +916,9 @@ Public Class frmScbaCylinder
                 If intResponse = DialogResult.Yes Then
                     ' The delete runs on a background thread, marked as background so it does not
                     ' keep the process alive after the window closes.
-                    Thread3 = New Threading.Thread(AddressOf DeleteAttachment)
+                    Dim AttachmentFileName As String = AttachmentsListBox.SelectedItem.ToString()
+                    Dim ScbaCylinderID As String = ScbaCylinderIDTextBox.Text
+                    Thread3 = New Threading.Thread(Sub() DeleteAttachment(AttachmentFileName, ScbaCylinderID))
                     Thread3.IsBackground = True
                     Thread3.Start()
                 End If
@@ -932,19 +932,9 @@ Public Class frmScbaCylinder
     ''' Runs on a background thread. It removes the database rows first, then the server file. Each
     ''' step has its own Try; the server file is deleted only once the rows are gone.
     ''' </summary>
-    Private Sub DeleteAttachment()
-        ' The name is read once, on the form's thread, so the rows and the server file are removed
-        ' under the same name.
-        Dim AttachmentFileName As String = String.Empty
-        Dim ScbaCylinderID As String = String.Empty
-        Try
-            Me.Invoke(New MethodInvoker(Sub()
-                                            AttachmentFileName = AttachmentsListBox.SelectedItem.ToString()
-                                            ScbaCylinderID = ScbaCylinderIDTextBox.Text
-                                        End Sub))
-        Catch
-            Exit Sub
-        End Try
+    Private Sub DeleteAttachment(ByVal AttachmentFileName As String, ByVal ScbaCylinderID As String)
+        ' The name is read once, by the click handler on the form's thread, so the rows and the
+        ' server file are removed under the same name.
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
             Using MysqlConn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)

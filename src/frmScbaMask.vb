@@ -696,13 +696,13 @@ Public Class frmScbaMask
             'make sure file is not already open locally on users drive.
             Dim FileName As String = Path.Combine(AttachmentsFilePath, AttachmentsListBox.SelectedItem.ToString())
             If File.Exists(FileName) = False Then
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(variable))
                 Thread4.IsBackground = True
                 Thread4.Start()
             Else
                 Dim fs As FileStream = File.Open(FileName, FileMode.Open, FileAccess.Read, FileShare.None)
                 fs.Close()
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(variable))
                 Thread4.IsBackground = True
                 Thread4.Start()
             End If
@@ -712,13 +712,11 @@ Public Class frmScbaMask
         End Try
     End Sub
 
-    Private Sub OpenAttachments()
+    Private Sub OpenAttachments(ByVal FileName As String)
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim SelectedItem As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
-            If SelectedItem IsNot Nothing Then
-                Dim FileName As String = SelectedItem.ToString
-                Dim LocalFileName As String = Path.Combine(AttachmentsFilePath, SelectedItem.ToString)
+            If FileName IsNot Nothing Then
+                Dim LocalFileName As String = Path.Combine(AttachmentsFilePath, FileName)
                 Dim ftpRequest As System.Net.FtpWebRequest = CType(WebRequest.Create("ftp://" & ftpUrl & ":" & ftpPort & "/scba_attachments/" & FileName), Net.FtpWebRequest)
                 ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
                 ftpRequest.EnableSsl = True 'Enables ssl
@@ -868,7 +866,9 @@ Public Class frmScbaMask
         Try
             If AttachmentsListBox.SelectedItem <> Nothing Then
                 If MessageBox.Show("Are you sure you want to permanently delete this attachment?", "DELETE ATTACHMENT", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                    Thread3 = New Thread(AddressOf DeleteAttachment)
+                    Dim AttachmentFileName As String = AttachmentsListBox.SelectedItem.ToString
+                    Dim ScbaMaskID As String = ScbaMaskIDTextBox.Text
+                    Thread3 = New Thread(Sub() DeleteAttachment(AttachmentFileName, ScbaMaskID))
                     Thread3.IsBackground = True
                     Thread3.Start()
                 End If
@@ -880,17 +880,7 @@ Public Class frmScbaMask
         End Try
     End Sub
 
-    Private Sub DeleteAttachment()
-        Dim AttachmentFileName As String = String.Empty
-        Dim ScbaMaskID As String = String.Empty
-        Try
-            Me.Invoke(New Action(Sub()
-                                     AttachmentFileName = AttachmentsListBox.SelectedItem.ToString
-                                     ScbaMaskID = ScbaMaskIDTextBox.Text
-                                 End Sub))
-        Catch
-            Exit Sub
-        End Try
+    Private Sub DeleteAttachment(ByVal AttachmentFileName As String, ByVal ScbaMaskID As String)
         'first delete from database
         Try
             SetCursorFromWorker(Cursors.WaitCursor)

@@ -691,12 +691,12 @@ Public Class frmScbaPack
 
     Private Sub AttachmentsListBox_DoubleClick(sender As Object, e As EventArgs) Handles AttachmentsListBox.DoubleClick, Open_ToolStripMenuItem.Click 'SAME AS CLICK ON OPEN ICON
         Try
-            AttachmentsListBox.SelectedItem.ToString()
+            Dim remoteFile As String = AttachmentsListBox.SelectedItem.ToString()
             Dim localPath As String = GetAttachmentLocalPath(AttachmentsListBox.SelectedItem.ToString)
             ' Both branches download again; the existence check only decides whether the lock test
             ' runs first.
             If File.Exists(localPath) = False Then
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(remoteFile))
                 Thread4.IsBackground = True
                 Thread4.Start()
             Else
@@ -704,7 +704,7 @@ Public Class frmScbaPack
                 ' That lands in the catch and shows the already-open warning instead of
                 ' downloading over the file.
                 File.Open(localPath, FileMode.Open, FileAccess.Read, FileShare.None).Close()
-                Thread4 = New Thread(AddressOf OpenAttachments)
+                Thread4 = New Thread(Sub() OpenAttachments(remoteFile))
                 Thread4.IsBackground = True
                 Thread4.Start()
             End If
@@ -718,13 +718,11 @@ Public Class frmScbaPack
     ''' Runs on its own thread. Downloads the selected attachment into the local Attachments folder,
     ''' then opens it with the program Windows associates with its type.
     ''' </summary>
-    Private Sub OpenAttachments()
+    Private Sub OpenAttachments(ByVal remoteFile As String)
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
-            Dim SelectedAttachment As Object = Me.Invoke(New Func(Of Object)(Function() AttachmentsListBox.SelectedItem))
-            If SelectedAttachment <> Nothing Then
-                Dim remoteFile As String = SelectedAttachment.ToString
-                Dim localPath As String = GetAttachmentLocalPath(SelectedAttachment.ToString)
+            If remoteFile <> Nothing Then
+                Dim localPath As String = GetAttachmentLocalPath(remoteFile)
                 Dim ftpRequest As FtpWebRequest = CType(WebRequest.Create("ftp://" & ftpUrl & ":" & ftpPort & "/scba_attachments/" & remoteFile), FtpWebRequest)
                 ' Process-wide, not per request; it is set before the request is sent so the TLS
                 ' 1.2 choice applies to this connection.
@@ -919,7 +917,9 @@ Public Class frmScbaPack
             ' thread.
             If AttachmentsListBox.SelectedItem <> Nothing Then
                 If MessageBox.Show("Are you sure you want to permanently delete this attachment?", "DELETE ATTACHMENT", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                    Thread3 = New Thread(AddressOf DeleteAttachment)
+                    Dim ftpFilePath As String = AttachmentsListBox.SelectedItem.ToString
+                    Dim ScbaPackID As String = ScbaPackIDTextBox.Text
+                    Thread3 = New Thread(Sub() DeleteAttachment(ftpFilePath, ScbaPackID))
                     Thread3.IsBackground = True
                     Thread3.Start()
                 End If
@@ -935,19 +935,9 @@ Public Class frmScbaPack
     ''' Deletes the database row first and the FTP file second. The second block runs only when the
     ''' first succeeded, so a row that stays keeps its file.
     ''' </summary>
-    Private Sub DeleteAttachment()
-        ' Read once at the start, on the form's thread, so both steps use the same name, even after
-        ' the list is reloaded below.
-        Dim ftpFilePath As String = String.Empty
-        Dim ScbaPackID As String = String.Empty
-        Try
-            Me.Invoke(New MethodInvoker(Sub()
-                                            ftpFilePath = AttachmentsListBox.SelectedItem.ToString
-                                            ScbaPackID = ScbaPackIDTextBox.Text
-                                        End Sub))
-        Catch
-            Exit Sub
-        End Try
+    Private Sub DeleteAttachment(ByVal ftpFilePath As String, ByVal ScbaPackID As String)
+        ' Read once by the click handler, on the form's thread, so both steps use the same name,
+        ' even after the list is reloaded below.
         Try
             SetCursorFromWorker(Cursors.WaitCursor)
             Dim command As MySqlCommand
