@@ -345,8 +345,9 @@ Partial Public Class frmEventAttendance
         Catch ex As Exception
             SetCursorFromThread(Cursors.Default)
             MessageBox.Show(ex.Message, "Error deleting attacment from database", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
-        'REMOVE FROM FTP
+        'REMOVE FROM FTP (only when the row delete above succeeded)
         Try
             Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" + ftpUrl + ":" + ftpPort + "/event_attachments/" + SearchTerm)
             'Specify secure connection
