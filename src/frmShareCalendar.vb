@@ -56,7 +56,7 @@ Public Class frmShareCalendar
     ''' </summary>
     Private Sub LoadMailSettings()
         Try
-            Dim Conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using Conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Conn.Open()
             Dim SQLQuery As String = "SELECT smtpServerName, MyEmailAddress, MyEmailPassword, smtpPortNumber FROM FireStation WHERE Customers_CustomerID = @CustomerID"
             Dim Command As MySqlCommand = New MySqlCommand(SQLQuery, Conn)
@@ -81,6 +81,7 @@ Public Class frmShareCalendar
             Conn.Close()
             Command.Dispose()
             Conn.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Mail Settings", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -97,7 +98,7 @@ Public Class frmShareCalendar
 
             RecipiantListBox.Items.Clear()
 
-            Dim Conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using Conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
 
             Conn.Open()
 
@@ -125,6 +126,7 @@ Public Class frmShareCalendar
             Conn.Close()
             Command.Dispose()
             Conn.Dispose()
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Loading Members", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -155,7 +157,7 @@ Public Class frmShareCalendar
 
             EventListBox.Items.Clear()
 
-            Dim Conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+            Using Conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             Conn.Open()
             ' BETWEEN includes both ends, so selecting the 3rd to the 5th lists events on the 3rd,
             ' 4th and 5th. Only rows flagged DisplayOnCalendar appear.
@@ -182,6 +184,7 @@ Public Class frmShareCalendar
             Conn.Close()
             Command.Dispose()
             Conn.Dispose()
+            End Using
             For x As Integer = 0 To EventListBox.Items.Count - 1
                 EventListBox.SetItemChecked(x, True)
             Next
@@ -229,6 +232,8 @@ Public Class frmShareCalendar
             Dim selectedMembers As Int32 = 0
             Dim selectedEvents As Int32 = 0
             Dim result As String = String.Empty
+            Dim sharedEvents As Int32 = 0
+            Dim sharedMembers As Int32 = 0
 
             For f As Integer = 0 To RecipiantListBox.Items.Count - 1
                 If (RecipiantListBox.GetItemCheckState(f) = CheckState.Checked) Then
@@ -267,7 +272,8 @@ Public Class frmShareCalendar
                         EventID = CInt(Trim(Mid(EventCalString, StartSearch + 4, 20)).Trim)
                         ' Full details are read again by ID because the list text holds only the
                         ' date, time and description.
-                        Dim Conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
+                        EventTime = Nothing
+                        Using Conn As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
                         Conn.Open()
                         Dim SQLQuery As String = "SELECT Description, EventDate, StartTime, DrillLength, Location, Reminder FROM Attendance WHERE Customers_CustomerID = @CustomerID AND EventID = @EventID"
                         Dim Command As MySqlCommand = New MySqlCommand(SQLQuery, Conn)
@@ -290,8 +296,9 @@ Public Class frmShareCalendar
                         Conn.Close()
                         Command.Dispose()
                         Conn.Dispose()
+                        End Using
 
-                        If IsDate(EventTime) Then
+                        If EventTime <> Nothing Then
 
                             startDateString = EventTime.ToString("yyyyMMdd")
 
@@ -303,11 +310,12 @@ Public Class frmShareCalendar
                             ' "190000", books 00:00 to 23:59 of the event date.
                             If EventTimeString.Length = 4 Then
                                 DateStamp = startDateString & "T" & EventTimeString & "00"
-                                ' The start time is treated as an HHMM number and DrillLength is
-                                ' added as whole hours. For example, "1900" with DrillLength 2
-                                ' gives 1900 + 200 = 2100, so the end is T210000.
-                                EventTimeString2 = (CDbl(EventTimeString) + (DrillLength * 100)).ToString
-                                EndStamp = startDateString & "T" & EventTimeString2 & "00"
+                                ' The start time is read as HHMM and DrillLength is added as whole
+                                ' hours. For example, "1900" with DrillLength 2 ends at T210000, and
+                                ' an end past midnight falls on the next day.
+                                Dim EndTime As Date = EventTime.Date.AddHours(CDbl(EventTimeString.Substring(0, 2)) + DrillLength).AddMinutes(CDbl(EventTimeString.Substring(2, 2)))
+                                EventTimeString2 = EndTime.ToString("HHmm")
+                                EndStamp = EndTime.ToString("yyyyMMdd") & "T" & EventTimeString2 & "00"
                             Else
                                 DateStamp = startDateString & "T" & "000000"
                                 EndStamp = startDateString & "T235900"
@@ -380,6 +388,7 @@ Public Class frmShareCalendar
                                 ' This is checked once per event. Exit Sub ends the whole run, so
                                 ' events already sent stay sent and no summary is shown.
                                 If Not My.Computer.Network.IsAvailable Then
+                                    Me.Cursor = Cursors.Default
                                     MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                     ShareCalendarButton.Enabled = True
                                     Exit Sub
@@ -417,6 +426,7 @@ Public Class frmShareCalendar
                                 Dim itmLen As Int32 = 0
                                 Dim itmHash As Int32 = 0
                                 Dim eMailCheck As String = ""
+                                Dim addedMembers As Int32 = 0
 
                                 ' The pattern is not anchored, so text passes if any part of it
                                 ' looks like an address, and then the whole text is added.
@@ -433,6 +443,7 @@ Public Class frmShareCalendar
                                         eMailCheck = Mid(fullPath, itmHash + 1, itmLen - itmHash)
                                         If myCheck.IsMatch(eMailCheck) Then
                                             msg.To.AddFromString(eMailCheck)
+                                            addedMembers += 1
                                         Else
                                             ' An invalid address is reported and skipped. The
                                             ' message still goes to the other checked members.
@@ -449,6 +460,8 @@ Public Class frmShareCalendar
 
                                 ' Only events whose Send returned are listed in the summary.
                                 result = result & DrillDescription.ToUpper & vbCrLf
+                                sharedEvents += 1
+                                sharedMembers = Math.Max(sharedMembers, addedMembers)
 
                             Catch obj As MailBeeException
                                 Me.Cursor = Cursors.Default
@@ -461,10 +474,11 @@ Public Class frmShareCalendar
             Next
 
             Me.Cursor = Cursors.Default
-            MessageBox.Show(result & vbCrLf & CStr(selectedEvents) & " event(s) were shared successfully with " & CStr(selectedMembers) & " member(s)", "Data Demon", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(result & vbCrLf & CStr(sharedEvents) & " event(s) were shared successfully with " & CStr(sharedMembers) & " member(s)", "Data Demon", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ShareCalendarButton.Enabled = True
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MessageBox.Show(ex.Message, "Error Building Calendar.ics File", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ShareCalendarButton.Enabled = True
         End Try
