@@ -260,11 +260,14 @@ Public Class frmStockRoom
         Try
             Cursor = Cursors.WaitCursor
             ' Pending edits are saved before the table is refilled, because the refill clears the
-            ' Inventory table. Save errors are ignored so the search still runs.
+            ' Inventory table. A save error stops the search so the refill does not discard the edits.
             Me.Validate()
             Me.InventoryBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-        Catch
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            MessageBox.Show(ex.Message, "Find Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         Try
             Dim SearchFor As String = String.Empty
@@ -303,12 +306,13 @@ Public Class frmStockRoom
         'Update database, enable member form to be active / visible.
         Try
             Cursor = Cursors.WaitCursor
-            ' Save errors are swallowed here so the other forms below are still refreshed and
+            ' Save errors are reported here and the other forms below are still refreshed and
             ' enabled again.
             Me.Validate()
             Me.InventoryBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Try
             If frmMemberInventory.IsHandleCreated Then
