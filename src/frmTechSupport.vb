@@ -11,8 +11,8 @@ Public Class frmTechSupport
     Private Sub frmTechSupport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
-            ' This lets StartTeamViwer, which runs on Thread2, set Cursor and show a MessageBox
-            ' without a cross-thread exception.
+            ' This turns off the cross-thread exception check for controls; StartTeamViwer, which
+            ' runs on Thread2, passes its Cursor and MessageBox work to the UI thread.
             Control.CheckForIllegalCrossThreadCalls = False
 
             StartTeamViewerTimer.Interval = 10000
@@ -34,7 +34,7 @@ Public Class frmTechSupport
             ' Each tick builds a new counter, so its first NextValue has no earlier sample and
             ' reads 0. The second read after a 100 ms sleep gives the shown value. The sleep
             ' blocks the UI thread for that time on every tick.
-            Dim cpuCounter As New PerformanceCounter("Processor", "% Processor Time", "_Total")
+            Using cpuCounter As New PerformanceCounter("Processor", "% Processor Time", "_Total")
 
             Dim firstValue = cpuCounter.NextValue().ToString()
             Threading.Thread.Sleep(100)
@@ -42,6 +42,7 @@ Public Class frmTechSupport
             cpuLabel.Text = "CPU Usage = " & cpuCounter.NextValue().ToString() & "%"
 
             cpuLabel.Visible = True
+            End Using
 
         Catch
 
@@ -107,8 +108,10 @@ Public Class frmTechSupport
         Try
             Diagnostics.Process.Start(TeamViewerPathSupport)
         Catch ex As Exception
-            Cursor = Cursors.Default
-            MessageBox.Show(ex.Message, "Error Connecting to Team Viewer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                 Cursor = Cursors.Default
+                                                 MessageBox.Show(ex.Message, "Error Connecting to Team Viewer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                             End Sub))
         End Try
     End Sub
 
