@@ -50,7 +50,7 @@ Public Class frmTrainingReportByCourseReportViewer
 
             Dim CourseName As String = Nothing
 
-            Dim DBConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using DBConn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             DBConn.Open()
 
             Dim SQLStmnt As String = "SELECT DISTINCT CourseName FROM Training WHERE Customers_CustomerID = @CustomerID ORDER BY CourseName"
@@ -71,6 +71,7 @@ Public Class frmTrainingReportByCourseReportViewer
             DBConn.Close()
             DBCmnd.Dispose()
             DBConn.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading course names", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
