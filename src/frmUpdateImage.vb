@@ -96,7 +96,7 @@ Public Class frmUpdateImage
             If System.IO.Directory.Exists(PhotoFilePath) Then
                 ' download files
                 Dim SqlString As String = String.Empty
-                Dim MySQLConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+                Using MySQLConnection As New MySqlConnection(MysqlDatabaseConnectionString)
                 MySQLConnection.Open()
                 ' select all members
                 SqlString = "SELECT MemberId, FirstName, LastName FROM MemberInformation WHERE Customers_CustomerID = @CustomerID ORDER BY LastName, FirstName"
@@ -138,17 +138,19 @@ Public Class frmUpdateImage
                                 ftpWebRequest.Credentials = New NetworkCredential(ftpUser, ftpPW)
                                 ftpWebRequest.Method = WebRequestMethods.Ftp.DownloadFile
 
-                                Dim ftpResponse As FtpWebResponse = DirectCast(ftpWebRequest.GetResponse(), FtpWebResponse)
+                                Using ftpResponse As FtpWebResponse = DirectCast(ftpWebRequest.GetResponse(), FtpWebResponse)
                                 Dim ftpResponseStream As IO.Stream = ftpResponse.GetResponseStream()
 
                                 ' File.Create runs only after GetResponse succeeds, so a member
                                 ' with no photo on the server leaves any existing local file
                                 ' untouched. An existing file with this name is overwritten.
-                                Dim fileStream = File.Create(MemberPhotoLocation)
+                                Using fileStream = File.Create(MemberPhotoLocation)
                                 ftpResponseStream.CopyTo(fileStream)
 
                                 fileStream.Close()
+                                End Using
                                 ftpResponse.Close()
+                                End Using
 
                             Catch
                             End Try
@@ -165,6 +167,7 @@ Public Class frmUpdateImage
                 ' Always call Dispose.
                 cmd.Dispose()
                 MySQLConnection.Dispose()
+                End Using
                 ' reset text
                 lblFileName.Text = ""
             Else
@@ -232,6 +235,7 @@ Public Class frmUpdateImage
 
                     ' Get the FTP server's response.
                     Dim response As FtpWebResponse = DirectCast(request.GetResponse(), FtpWebResponse)
+                    response.Close()
                     ' set cursor to default 
                     Cursor = Cursors.Default
                     ' The window closes only after the server delete succeeds.
