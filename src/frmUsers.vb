@@ -7,6 +7,7 @@ Public Class frmUsers
     Friend CurrentUser As String = frmLogin.CurrentUser
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Friend CurrentUserIndex As Integer = 0
+    Private UserSaved As Boolean = False
 
     Private Sub frmUsers_Load(sender As Object, e As EventArgs) Handles Me.Load
         BindingsAsOnDotNet.Join(Me)
@@ -50,7 +51,8 @@ Public Class frmUsers
     Private Sub SaveUser()
         Try
             Dim pass As String = txtPassword.Text.Trim
-            CurrentUserIndex = UsersDataGridView.CurrentRow.Index
+            UserSaved = False
+            If UsersDataGridView.CurrentRow IsNot Nothing Then CurrentUserIndex = UsersDataGridView.CurrentRow.Index
 
             If txtUser.Text = "" Then
                 MessageBox.Show("The user can not be blank", "USER", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -60,6 +62,7 @@ Public Class frmUsers
                 Me.Validate()
                 UsersBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+                UserSaved = True
                 Me.UsersTableAdapter.Fill(Me.DataDemonDataSet.Users, CInt(GlobalCustomerID))                'refresh data'
                 Beep()
                 'return to last selected row'
@@ -118,6 +121,7 @@ Public Class frmUsers
                         Me.Validate()
                         UsersBindingSource.EndEdit()
                         Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
+                        UserSaved = True
                         Me.UsersTableAdapter.Fill(Me.DataDemonDataSet.Users, CInt(GlobalCustomerID))             'refresh data'
                         Beep()
                     End If
@@ -157,6 +161,7 @@ Public Class frmUsers
                 Exit Sub               'avoid error
             End If
             SaveUser()
+            If Not UserSaved Then Exit Sub
             UsersBindingSource.AddNew()
             txtUser.Text = ""
             txtPassword.Text = ""
@@ -182,7 +187,8 @@ Public Class frmUsers
 
                 If result = DialogResult.Yes Then
                     UsersBindingSource.RemoveCurrent()
-                    SaveUser()
+                    'with the last user gone no name is shown for SaveUser to check: the deletion is saved as it is
+                    If UsersBindingSource.Count = 0 Then Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet) Else SaveUser()
                 End If
             End If
 
