@@ -101,7 +101,7 @@ Public Class frmWaterLogs
             ' Clearing first lets this be called again without duplicating entries.
             txtMember.Items.Clear()
             ' Create Connection to Databaase
-            Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
 
             'Build Query String
@@ -111,11 +111,11 @@ Public Class frmWaterLogs
             Query = "SELECT IDNumber, LastName, FirstName, MI, Suffix FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND (Status = 'Active' OR Status = 'Inctive' OR Status = 'Probationary' OR Status = 'CAREER') ORDER BY LastName, FirstName"
 
             'Create Command
-            Dim Cmd As New MySqlCommand(Query, MysqlConn)
+            Using Cmd As New MySqlCommand(Query, MysqlConn)
             Cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
 
             'Create a data reader and Execute the command
-            Dim Reader As MySqlDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Using Reader As MySqlDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             'Read the data and store them in the list
             Dim IDNumber As String = ""
@@ -142,6 +142,9 @@ Public Class frmWaterLogs
             MysqlConn.Close()
             Cmd.Dispose()
             MysqlConn.Dispose()
+            End Using
+            End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -153,7 +156,7 @@ Public Class frmWaterLogs
             ' Clearing first lets this be called again without duplicating entries.
             txtVehicle.Items.Clear()
             ' Create Connection to Databaase
-            Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
 
             'Build Query String
@@ -161,11 +164,11 @@ Public Class frmWaterLogs
             Query = "SELECT Apparatus FROM ApparatusList WHERE Customers_CustomerID = @CustomerID ORDER BY Apparatus"
 
             'Create Command
-            Dim Cmd As New MySqlCommand(Query, MysqlConn)
+            Using Cmd As New MySqlCommand(Query, MysqlConn)
             Cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
 
             'Create a data reader and Execute the command
-            Dim Reader As MySqlDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Using Reader As MySqlDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             'Read the data and store them in the list
             If Reader.HasRows Then
@@ -179,6 +182,9 @@ Public Class frmWaterLogs
             MysqlConn.Close()
             Cmd.Dispose()
             MysqlConn.Dispose()
+            End Using
+            End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
