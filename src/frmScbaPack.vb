@@ -554,7 +554,7 @@ Public Class frmScbaPack
 
     Private Sub DataGridView_DataError1(sender As Object, e As DataGridViewDataErrorEventArgs) Handles TblScbaPackMaintDataGridView.DataError
         Try
-            Me.ScbaPackInventoryBindingSource.CancelEdit()
+            Me.ScbaPackMaintBindingSource.CancelEdit()
         Catch
         End Try
     End Sub
