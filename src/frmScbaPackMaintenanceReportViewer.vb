@@ -127,7 +127,7 @@ Public Class frmScbaPackMaintenanceReportViewer
             ' Clear the pack combo box
             IdNumberComboBox.Items.Clear()
 
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
             conn.Open()
 
             ' Populate the Pack combo box with all pack ID numbers from within your station.
@@ -157,6 +157,7 @@ Public Class frmScbaPackMaintenanceReportViewer
             End If
 
             reader.Close() : conn.Close() : comm.Dispose() : conn.Dispose()
+            End Using
 
             Exit Sub
 
@@ -176,7 +177,7 @@ Public Class frmScbaPackMaintenanceReportViewer
         ScbaPackID = String.Empty
         Try
 
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
 
             conn.Open()
 
@@ -198,6 +199,7 @@ Public Class frmScbaPackMaintenanceReportViewer
             End If
 
             reader.Close() : conn.Close() : command.Dispose() : conn.Dispose()
+            End Using
 
             Exit Sub
 
