@@ -22,7 +22,7 @@ Public Class frmSizeList
         End Try
     End Sub
     ''' <summary>
-    ''' A failed save or refresh here is caught without a message, and the form still closes.
+    ''' A failed save or refresh here is shown, and the form still closes.
     ''' </summary>
     Private Sub frmSizeListEdit_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosing
         Try

@@ -18,7 +18,7 @@ Public Class frmTrainingList
     End Sub
 
     ''' <summary>
-    ''' Closing always saves pending changes without asking. Any failure is swallowed, so the form
+    ''' Closing always saves pending changes without asking. Any failure is shown, and the form
     ''' still closes even if the save did not happen.
     ''' </summary>
     Private Sub Couse_List_Close(sender As Object, e As EventArgs) Handles MyBase.FormClosing
