@@ -145,7 +145,7 @@ Public Class CalendarTests
     Public Sub ShareSendsTheChosenEventsAsInvitationsToTheChosenMembers()
         Dim customer = NewDepartment()
         Dim day = New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(4)
-        NewEvent(customer, day, "Ladder drill")
+        NewEvent(customer, day, "Ladder drill", "07:30") '2 hours, so it ends at 09:30
         Db.Exec("UPDATE FireStation SET smtpServerName = '127.0.0.1', smtpPortNumber = @p0, MyEmailAddress = 'chief@station.example', MyEmailPassword = 'pw' WHERE Customers_CustomerID = @p1", MailServers.SmtpPort, customer)
         AddRecipient(customer)
         Using servers As New MailServers(), watcher As New DialogWatcher(), shown As New WhenShown("frmShareCalendar",
@@ -167,6 +167,7 @@ Public Class CalendarTests
             Dim mail = IO.Directory.GetFiles(IO.Path.Combine(servers.Dir, "home", "Maildir", "new")).Select(Function(n) IO.File.ReadAllText(n)).Single(Function(t) t.Contains("Ladder drill"))
             Assert.Contains("amy.adams@example.org", mail)
             Assert.Contains("text/calendar", mail)
+            Assert.Contains("DTEND;TZID=Eastern Standard Time:" & day.ToString("yyyyMMdd") & "T093000", mail)
             attendance.Close()
             Pump(300)
         End Using
