@@ -205,10 +205,13 @@ Public Class UsersTests
                     ClickRow(f.UsersDataGridView, "jdoe")
                     Assert.Equal("jdoe", f.txtUser.Text)
                     ClickOn(f.PicDelete)
+                    Assert.Equal(0L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer))
+                    Assert.Equal(1L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'admin'", customer))
+                    'the last user too: the deletion is saved at once, without an error
+                    ClickOn(f.PicDelete)
+                    Assert.Equal(0L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0", customer))
                 End Sub)
-            Assert.Contains("DELETE USER: Would you like to delete jdoe?", watcher.Seen)
-            Assert.Equal(0L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'jdoe'", customer))
-            Assert.Equal(1L, Count("SELECT COUNT(*) FROM Users WHERE Customers_CustomerID = @p0 AND UserName = 'admin'", customer))
+            Assert.Equal({"DELETE USER: Would you like to delete jdoe?", "DELETE USER: Would you like to delete admin?"}, watcher.Seen.ToArray())
         End Using
     End Sub
 
