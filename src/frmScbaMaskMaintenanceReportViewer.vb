@@ -92,7 +92,7 @@ Public Class frmScbaMaskMaintenanceReportViewer
             IdNumberComboBox.Items.Clear()
 
             'create database connection
-            Dim myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             myConnection.Open()
 
             ' Only masks belonging to the logged-in customer are listed, in MaskNumber order. If
@@ -119,6 +119,7 @@ Public Class frmScbaMaskMaintenanceReportViewer
             myConnection.Close()
             myCommand.Dispose()
             myConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -128,7 +129,7 @@ Public Class frmScbaMaskMaintenanceReportViewer
         ScbaMaskID = String.Empty
         Try
             'create database connection
-            Dim myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
+            Using myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             myConnection.Open()
 
             Dim SelectGlobalLoginQuery As String = "SELECT ScbaMaskID FROM ScbaMaskInventory" &
@@ -150,6 +151,7 @@ Public Class frmScbaMaskMaintenanceReportViewer
             myConnection.Close()
             myCommand.Dispose()
             myConnection.Dispose()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Looking up pack ID number", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
