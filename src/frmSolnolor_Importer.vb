@@ -135,6 +135,8 @@ Public Class frmSolnolor_Importer
     End Sub
 
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles GetMailButton.Click
+        Dim pop As Pop3 = Nothing
+        Dim imap As MailBee.ImapMail.Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -151,8 +153,8 @@ Public Class frmSolnolor_Importer
             Me.Refresh()
             Me.LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
-            Dim pop As New Pop3
-            Dim imap As New MailBee.ImapMail.Imap
+            pop = New Pop3
+            imap = New MailBee.ImapMail.Imap
             Dim i As Integer = 1
             Dim Hostname As String = PopHostTextBox.Text
             Dim Hostuser As String = UserNameTextBox.Text
@@ -380,6 +382,11 @@ Public Class frmSolnolor_Importer
             Exit Sub
         Finally
             GetMailButton.Enabled = True
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
+                If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub
@@ -592,11 +599,12 @@ Public Class frmSolnolor_Importer
                             iList = UnitMatch.Index
                             UnitValue = Trim(Mid(rawText, iList + 3, 8)).Trim
                             UnitPrefix = "ROOM"
-                            If rawText.Contains("LOT") Then
-                                iList = rawText.LastIndexOf("LOT")
-                                UnitValue = Trim(Mid(rawText, iList + 4, 8)).Trim
-                                UnitPrefix = "LOT"
-                            End If
+                        End If
+                        UnitMatch = System.Text.RegularExpressions.Regex.Match(rawText, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If UnitMatch.Success Then
+                            iList = UnitMatch.Index
+                            UnitValue = Trim(Mid(rawText, iList + 4, 8)).Trim
+                            UnitPrefix = "LOT"
                         End If
                     End If
                 End If
@@ -1097,8 +1105,11 @@ Public Class frmSolnolor_Importer
             cmd.Parameters.Add("@IncidentCloseReport", MySqlDbType.VarChar).Value = IncidentCloseReport
             cmd.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
             MysqlConn.Open()
-            cmd.ExecuteNonQuery()
-            MysqlConn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                MysqlConn.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
             GetIncidentID()
@@ -1171,8 +1182,11 @@ Public Class frmSolnolor_Importer
             cmd.Parameters.Add("@StructureName", MySqlDbType.VarChar).Value = StructureName
             cmd.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
             MysqlConn.Open()
-            cmd.ExecuteNonQuery()
-            MysqlConn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                MysqlConn.Close()
+            End Try
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " + Chr(13) + ex.Message)
             IncidentListBox.Items.Add("")
@@ -1392,7 +1406,7 @@ Public Class frmSolnolor_Importer
             Else
                 cmd.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
-            Dim EnrouteTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch)
@@ -1403,7 +1417,7 @@ Public Class frmSolnolor_Importer
                 EnrouteTimespan = Nothing
             End Try
             cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
                     ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute)
@@ -1415,8 +1429,11 @@ Public Class frmSolnolor_Importer
             End Try
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
             MysqlConn.Open()
-            cmd.ExecuteNonQuery()
-            MysqlConn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                MysqlConn.Close()
+            End Try
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             IncidentListBox.Items.Add("ERROR IMPORTING UNIT TIMES " & Chr(13) & ex.Message)
