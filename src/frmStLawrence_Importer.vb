@@ -134,7 +134,8 @@ Public Class frmStLawrence_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
-
+        Dim Pop3Client As MailBee.Pop3Mail.Pop3 = Nothing
+        Dim ImapClient As MailBee.ImapMail.Imap = Nothing
         Try
 
             If Not My.Computer.Network.IsAvailable Then
@@ -157,8 +158,8 @@ Public Class frmStLawrence_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim Pop3Client As New MailBee.Pop3Mail.Pop3
-            Dim ImapClient As New MailBee.ImapMail.Imap
+            Pop3Client = New MailBee.Pop3Mail.Pop3
+            ImapClient = New MailBee.ImapMail.Imap
             Dim InboxMessageCount As Integer = 1
             Dim PopHost As String = PopHostTextBox.Text
             Dim UserName As String = UserNameTextBox.Text
@@ -460,6 +461,11 @@ Public Class frmStLawrence_Importer
 
         Finally
             GetMailButton.Enabled = True
+            Try
+                If Pop3Client IsNot Nothing AndAlso Pop3Client.IsConnected Then Pop3Client.Disconnect()
+                If ImapClient IsNot Nothing AndAlso ImapClient.IsConnected Then ImapClient.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub
@@ -1223,8 +1229,11 @@ Public Class frmStLawrence_Importer
 
             'Open the database and write the data
             mainDBConnection.Open()
-            mainDB_SQLcommand.ExecuteNonQuery()
-            mainDBConnection.Close()
+            Try
+                mainDB_SQLcommand.ExecuteNonQuery()
+            Finally
+                mainDBConnection.Close()
+            End Try
 
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
@@ -1316,8 +1325,11 @@ Public Class frmStLawrence_Importer
 
             'Open the database and write the data
             mainDBConnection.Open()
-            mainDB_SQLcommand.ExecuteNonQuery()
-            mainDBConnection.Close()
+            Try
+                mainDB_SQLcommand.ExecuteNonQuery()
+            Finally
+                mainDBConnection.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1602,7 +1614,7 @@ Public Class frmStLawrence_Importer
                 mainDB_SQLcommand.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
 
-            Dim EnrouteTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
             Try
                 If Not UnitDispatch = Nothing And Not UnitEnroute = Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch)
@@ -1614,7 +1626,7 @@ Public Class frmStLawrence_Importer
             End Try
             mainDB_SQLcommand.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
 
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
                 If Not UnitEnroute = Nothing And Not UnitOnscene = Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
                     ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute)
@@ -1628,8 +1640,11 @@ Public Class frmStLawrence_Importer
 
             'Open the database and write the data
             mainDBConnection.Open()
-            mainDB_SQLcommand.ExecuteNonQuery()
-            mainDBConnection.Close()
+            Try
+                mainDB_SQLcommand.ExecuteNonQuery()
+            Finally
+                mainDBConnection.Close()
+            End Try
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
