@@ -139,6 +139,8 @@ Public Class frmTioga_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim popClient As MailBee.Pop3Mail.Pop3 = Nothing
+        Dim imapClient As MailBee.ImapMail.Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -159,8 +161,8 @@ Public Class frmTioga_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim popClient As MailBee.Pop3Mail.Pop3 = New MailBee.Pop3Mail.Pop3
-            Dim imapClient As MailBee.ImapMail.Imap = New MailBee.ImapMail.Imap
+            popClient = New MailBee.Pop3Mail.Pop3
+            imapClient = New MailBee.ImapMail.Imap
 
             Dim NewEmailsCount As Integer = 1
 
@@ -235,8 +237,7 @@ Public Class frmTioga_Importer
                                 Try
                                     ' The body goes through a file because ReadIncident and the
                                     ' Parse Incident button both read it from there. If the save
-                                    ' fails, ReadIncident still runs on whatever the file held
-                                    ' before.
+                                    ' fails, the email is skipped and kept for the next run.
                                     If System.IO.File.Exists(MessageFilePath) = False Then
                                         System.IO.File.Create(MessageFilePath).Dispose()
                                     End If
@@ -447,6 +448,11 @@ Public Class frmTioga_Importer
             Me.Cursor = Cursors.Default
         Finally
             GetMailButton.Enabled = True
+            Try
+                If popClient IsNot Nothing AndAlso popClient.IsConnected Then popClient.Disconnect()
+                If imapClient IsNot Nothing AndAlso imapClient.IsConnected Then imapClient.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
 
@@ -626,9 +632,9 @@ Public Class frmTioga_Importer
 
             Dim SearchText As String = AgencyCodeTextBox.Text.ToUpper.Trim
 
-            ' This drops the first 11 characters, the length of "Incident #:", and keeps up to 75
-            ' after them.
-            strLine = Mid(strLine, 12, 75).Trim
+            ' This drops the label, 11 characters for "Incident #:" or 9 for "Incident:", and
+            ' keeps up to 75 after it.
+            strLine = Mid(strLine, If(strLine.Contains("Incident #:"), 12, 10), 75).Trim
             ' The agency code is upper-cased but the line is not, so the line must carry the code
             ' in upper case. Only comma-separated pieces containing the code are kept; when
             ' several do, the last one wins.
@@ -748,13 +754,16 @@ Public Class frmTioga_Importer
                     Else
                         ' The line is split at the first space: the part before is the house
                         ' number, the rest the street. With no space, IndexOf returns -1 and the
-                        ' whole line is the street.
+                        ' whole line is the street, as it is when the first part holds no digit.
                         index = strLine.IndexOf(" ")
                         StreetNumber = Microsoft.VisualBasic.Trim(Mid(strLine, 1, Math.Max(index, 0))).Trim
                         StreetName = Microsoft.VisualBasic.Trim(Mid(strLine, Math.Max(index, 0) + 1, 50)).Trim.ToUpper
                         CrossStreet = ""
                         incident_location = "ADDRESS"
-                        If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                        If Not IsNumeric(StreetNumber) Then
+                            If Not StreetNumber Like "*#*" Then StreetName = Microsoft.VisualBasic.Trim(Mid(strLine, 1, 50)).Trim.ToUpper
+                            StreetNumber = ""
+                        End If
                     End If
 
                     ' The prefix tests look only at the first two or three characters. Example: "N
@@ -1193,8 +1202,11 @@ Public Class frmTioga_Importer
             SDASCmd1.Parameters.Add("@IncidentCloseReport", MySqlDbType.VarChar).Value = IncidentCloseReport
             SDASCmd1.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
             sdasConnection.Open()
-            SDASCmd1.ExecuteNonQuery()
-            sdasConnection.Close()
+            Try
+                SDASCmd1.ExecuteNonQuery()
+            Finally
+                sdasConnection.Close()
+            End Try
 
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
@@ -1285,8 +1297,11 @@ Public Class frmTioga_Importer
             CNO_SDASCmd1.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             CNO_sdasConnection.Open()
-            CNO_SDASCmd1.ExecuteNonQuery()
-            CNO_sdasConnection.Close()
+            Try
+                CNO_SDASCmd1.ExecuteNonQuery()
+            Finally
+                CNO_sdasConnection.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1567,15 +1582,14 @@ Public Class frmTioga_Importer
                 SDASCmd1.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
 
-            Dim Enroute As TimeSpan
+            Dim Enroute As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     ' Turnout time is enroute minus dispatch. Example: 13:45:30 to 13:48:10 gives
                     ' 00:02:40.
                     Enroute = UnitEnroute.Subtract(UnitDispatch)
                 Else
-                    ' Assigning Nothing to a TimeSpan makes it TimeSpan.Zero, so a missing time is
-                    ' sent as 00:00:00.
+                    ' A missing time is sent as NULL.
                     Enroute = Nothing
                 End If
             Catch
@@ -1583,7 +1597,7 @@ Public Class frmTioga_Importer
             End Try
             SDASCmd1.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = Enroute
 
-            Dim Arrived As TimeSpan
+            Dim Arrived As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
                     ' Travel time is on scene minus enroute. Example: 13:48:10 to 13:55:00 gives
@@ -1598,8 +1612,11 @@ Public Class frmTioga_Importer
             SDASCmd1.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = Arrived
 
             sdasConnection.Open()
-            SDASCmd1.ExecuteNonQuery()
-            sdasConnection.Close()
+            Try
+                SDASCmd1.ExecuteNonQuery()
+            Finally
+                sdasConnection.Close()
+            End Try
 
 
         Catch ex As Exception
