@@ -290,6 +290,9 @@ Public Class ImporterTests
         'A site named RIVERVIEW APTS keeps its name and is no apartment.
         Dim s = Import(Of Data_Demon.frmTioga_Importer)("E1", ", CountyID = 'T'", Message(Sample("tioga.txt").Replace("ACME WAREHOUSE", "RIVERVIEW APTS")))
         Assert.Equal("RIVERVIEW APTS|", Row("SELECT nl_site, nl_unit_value FROM NERIS_mod_civic_location WHERE Customers_CustomerID = @p0", s))
+        'A report labelled "Incident:" keeps its whole number; a unit without an en route time has no turnout or travel time (NULL, not 00:00:00).
+        Dim u = Import(Of Data_Demon.frmTioga_Importer)("E1", ", CountyID = 'T'", Message(Sample("tioga.txt").Replace("Incident #:", "Incident:").Replace("E1 ENRT 06/08/24 09:17:00" & vbLf, "")))
+        Assert.Equal("F24-T00123|1|1", Row("SELECT LocalIncidentNumber, time_turnout IS NULL, time_travel IS NULL FROM NERIS_core_mod_incident JOIN NERIS_mod_unit_response ON Incident_incidentID = IncidentID WHERE NERIS_core_mod_incident.Customers_CustomerID = @p0", u))
         Assert.Equal(0, box.Count)
     End Sub
 
