@@ -1856,7 +1856,7 @@ Public Class frmBryx_Importer
             End If
 
             'Enroute calculation  -------------------------------------------------------------------------------------
-            Dim Enroute_timespan As TimeSpan
+            Dim Enroute_timespan As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     Enroute_timespan = UnitEnroute.Subtract(UnitDispatch)
@@ -1869,7 +1869,7 @@ Public Class frmBryx_Importer
             comm.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = Enroute_timespan
 
             'Arrival calculation  -------------------------------------------------------------------------------------
-            Dim Arrived_timespan As TimeSpan
+            Dim Arrived_timespan As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
                     Arrived_timespan = UnitOnscene.Subtract(UnitEnroute)

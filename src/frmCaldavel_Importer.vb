@@ -1723,8 +1723,8 @@ Public Class frmCaldavel_Importer
 
             ' Turnout is enroute minus dispatch, and travel is on-scene minus enroute. Example:
             ' dispatch 10:00:00 and enroute 10:03:30 give 00:03:30. When either time is missing,
-            ' Nothing makes the span zero, so 00:00:00 is written, not NULL.
-            Dim timespan1 As TimeSpan
+            ' NULL is written.
+            Dim timespan1 As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     timespan1 = (UnitEnroute.Subtract(UnitDispatch))
@@ -1735,7 +1735,7 @@ Public Class frmCaldavel_Importer
                 timespan1 = Nothing
             End Try
             cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = timespan1
-            Dim timespan2 As TimeSpan
+            Dim timespan2 As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
                     timespan2 = (UnitOnscene.Subtract(UnitEnroute))

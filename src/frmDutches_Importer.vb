@@ -1802,7 +1802,7 @@ Public Class frmDutches_Importer
             End If
 
             'calculate Dispatch to Enroute time span
-            Dim Test01 As TimeSpan
+            Dim Test01 As Object
             Try
                 'test for both UnitDispatch and UnitEnroute are Date Objects
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
@@ -1816,12 +1816,11 @@ Public Class frmDutches_Importer
                 Test01 = Nothing
             End Try
 
-            ' A TimeSpan set to Nothing is zero, so a missing time is stored as 00:00:00, not
-            ' NULL.
+            ' A missing time is stored as NULL.
             cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = Test01
 
 
-            Dim Test02 As TimeSpan
+            Dim Test02 As Object
             Try
                 'test for both UnitEnroute and UnitOnscene are Date Objects
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then

@@ -1567,9 +1567,8 @@ Public Class frmErie_CHARMS_Importer
                 mySqlCmd.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
             ' Turnout is enroute minus dispatch. Example: dispatch 14:20:00 and enroute 14:22:30
-            ' give 00:02:30. When either time is missing, Nothing on a TimeSpan is zero, so
-            ' 00:00:00 is stored rather than no value.
-            Dim EnrouteDuration As TimeSpan
+            ' give 00:02:30. When either time is missing, NULL is stored.
+            Dim EnrouteDuration As Object
             Try
                 If UnitDispatch <> #12:00:00 AM# And UnitEnroute <> #12:00:00 AM# And IsDate(UnitDispatch) = True And IsDate(UnitEnroute) Then
                     EnrouteDuration = UnitEnroute.Subtract(UnitDispatch)
@@ -1581,8 +1580,8 @@ Public Class frmErie_CHARMS_Importer
             End Try
             mySqlCmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteDuration
 
-            ' Travel is on scene minus enroute. When either time is missing it is zero, as above.
-            Dim enrouteToSceneDuration As TimeSpan
+            ' Travel is on scene minus enroute. When either time is missing it is NULL, as above.
+            Dim enrouteToSceneDuration As Object
             Try
                 If UnitEnroute <> #12:00:00 AM# And UnitOnscene <> #12:00:00 AM# And IsDate(UnitEnroute) = True And IsDate(UnitOnscene) Then
                     enrouteToSceneDuration = UnitOnscene.Subtract(UnitEnroute)

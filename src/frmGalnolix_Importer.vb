@@ -1752,14 +1752,13 @@ Public Class frmGalnolix_Importer
             ' Turnout time is enroute minus dispatch. Example: dispatch 13:01:30 and enroute
             ' 13:04:00 give 00:02:30. Dispatch is estimated at 90 seconds after the call, so a
             ' unit that went enroute sooner gets a negative interval.
-            Dim EnrouteInterval As TimeSpan
+            Dim EnrouteInterval As Object
 
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     EnrouteInterval = UnitEnroute.Subtract(UnitDispatch)
                 Else
-                    ' Nothing for a TimeSpan is TimeSpan.Zero, so a missing time is stored as a
-                    ' zero interval.
+                    ' A missing time is stored as NULL.
                     EnrouteInterval = Nothing
                 End If
 
@@ -1770,7 +1769,7 @@ Public Class frmGalnolix_Importer
             cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteInterval
 
 
-            Dim ArrivedInterval As TimeSpan
+            Dim ArrivedInterval As Object
 
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then

@@ -846,19 +846,19 @@ Public Class frmIncidentImporter_ADI
             If transfer_to_facility = #12:00:00 AM# Then ADI_command.Parameters.Add("@transfer_to_facility", MySqlDbType.Datetime).Value = mynulldate Else ADI_command.Parameters.Add("@transfer_to_facility", MySqlDbType.Datetime).Value = transfer_to_facility
             If hospital_cleared = #12:00:00 AM# Then ADI_command.Parameters.Add("@hospital_cleared", MySqlDbType.Datetime).Value = mynulldate Else ADI_command.Parameters.Add("@hospital_cleared", MySqlDbType.Datetime).Value = hospital_cleared
 
-            Dim EnrouteTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
             Try
-                If UnitDispatch <> #12:00:00 AM# And UnitEnroute <> #12:00:00 AM# And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch) Else EnrouteTimespan = New TimeSpan
+                If UnitDispatch <> #12:00:00 AM# And UnitEnroute <> #12:00:00 AM# And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch) Else EnrouteTimespan = Nothing
             Catch
-                EnrouteTimespan = New TimeSpan
+                EnrouteTimespan = Nothing
             End Try
             ADI_command.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
 
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
-                If UnitEnroute <> #12:00:00 AM# And UnitOnscene <> #12:00:00 AM# And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute) Else ArrivedTimespan = New TimeSpan
+                If UnitEnroute <> #12:00:00 AM# And UnitOnscene <> #12:00:00 AM# And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute) Else ArrivedTimespan = Nothing
             Catch
-                ArrivedTimespan = New TimeSpan
+                ArrivedTimespan = Nothing
             End Try
             ADI_command.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
 

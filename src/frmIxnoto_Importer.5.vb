@@ -431,30 +431,29 @@ Partial Public Class frmIxnoto_Importer
             If hospital_cleared = Nothing Then myCMD.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = NullTime Else myCMD.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
 
             ' Turnout is en route minus dispatch. For example, dispatch at 14:02:10 and en route
-            ' at 14:03:40 gives 00:01:30. If either time is missing, the zero TimeSpan is stored
-            ' as 00:00:00, not NULL.
-            Dim t As TimeSpan
+            ' at 14:03:40 gives 00:01:30. If either time is missing, NULL is stored.
+            Dim t As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) = True And IsDate(UnitEnroute) = True Then
                     t = UnitEnroute.Subtract(UnitDispatch)
                 Else
-                    t = New TimeSpan
+                    t = Nothing
                 End If
             Catch
-                t = New TimeSpan
+                t = Nothing
             End Try
             myCMD.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = t
 
             Try
-                ' Travel is on scene minus en route. It is also stored as 00:00:00 when either
-                ' time is missing.
+                ' Travel is on scene minus en route. It is also NULL when either time is
+                ' missing.
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) = True And IsDate(UnitOnscene) = True Then
                     t = UnitOnscene.Subtract(UnitEnroute)
                 Else
-                    t = New TimeSpan
+                    t = Nothing
                 End If
             Catch
-                t = New TimeSpan
+                t = Nothing
             End Try
             myCMD.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = t
 

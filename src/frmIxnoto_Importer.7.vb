@@ -416,20 +416,19 @@ Partial Public Class frmIxnoto_Importer
             Else commandMysql.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
 
 
-            Dim EnrouteTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
             Try
                 ' Turnout is en-route minus dispatch; for example, dispatch 08:12:00 and en route
-                ' 08:15:42 give 00:03:42. Nothing for a TimeSpan is TimeSpan.Zero, so a missing
-                ' time stores 00:00:00 rather than NULL.
+                ' 08:15:42 give 00:03:42. A missing time stores NULL.
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch) Else EnrouteTimespan = Nothing
             Catch
                 EnrouteTimespan = Nothing
             End Try
             commandMysql.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
                 ' Travel is on-scene minus en-route; for example, 08:15:42 to 08:24:10 gives
-                ' 00:08:28. The same zero rule applies.
+                ' 00:08:28. The same NULL rule applies.
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute) Else ArrivedTimespan = Nothing
             Catch
                 ArrivedTimespan = Nothing

@@ -1643,13 +1643,12 @@ Public Class frmIxsatra_Importer
                 cmd.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
 
-            Dim EnrouteTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) = True And IsDate(UnitEnroute) = True Then
                     EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch)
                 Else
-                    ' Assigning Nothing to a TimeSpan gives TimeSpan.Zero, so a missing interval
-                    ' is stored as 00:00:00.
+                    ' A missing interval is stored as NULL.
                     EnrouteTimespan = Date1970
                 End If
             Catch
@@ -1657,7 +1656,7 @@ Public Class frmIxsatra_Importer
             End Try
             cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
 
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) = True And IsDate(UnitOnscene) = True Then
                     ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute)

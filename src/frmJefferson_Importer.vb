@@ -1708,9 +1708,9 @@ Public Class frmJefferson_Importer
                 MyInsertCommand.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
 
-            ' Turnout time is enroute minus dispatch: 13:45:30 to 13:47:10 gives 00:01:40. Nothing
-            ' for a TimeSpan is TimeSpan.Zero, so a missing time is stored as 00:00:00, not NULL.
-            Dim EnrouteTimespan As TimeSpan
+            ' Turnout time is enroute minus dispatch: 13:45:30 to 13:47:10 gives 00:01:40. A
+            ' missing time is stored as NULL.
+            Dim EnrouteTimespan As Object
             Try
                 If UnitDispatch <> System.DateTime.MinValue And UnitEnroute <> System.DateTime.MinValue And IsDate(UnitDispatch) = True And IsDate(UnitEnroute) = True Then
                     EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch)
@@ -1723,8 +1723,8 @@ Public Class frmJefferson_Importer
 
             MyInsertCommand.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
 
-            ' Travel time is on-scene minus enroute, with the same zero default.
-            Dim ArrivedTimespan As TimeSpan
+            ' Travel time is on-scene minus enroute, with the same NULL default.
+            Dim ArrivedTimespan As Object
             Try
                 If UnitEnroute <> System.DateTime.MinValue And UnitOnscene <> System.DateTime.MinValue And IsDate(UnitEnroute) = True And IsDate(UnitOnscene) = True Then
                     ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute)

@@ -1617,7 +1617,7 @@ Public Class frmMeldetec_Importer
                 sqlquery.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
 
-            Dim EnrouteTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch)
@@ -1628,7 +1628,7 @@ Public Class frmMeldetec_Importer
                 EnrouteTimespan = Nothing
             End Try
             sqlquery.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
                     ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute)

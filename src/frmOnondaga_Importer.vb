@@ -1717,8 +1717,8 @@ Public Class frmOnondaga_Importer
 
             ' Turnout is enroute minus dispatch, and travel is on-scene minus enroute. Example:
             ' dispatch 14:02:10 and enroute 14:04:40 give 00:02:30. When either time is missing,
-            ' Nothing is a zero TimeSpan, so 00:00:00 is stored, not NULL.
-            Dim Enroutetimespan As TimeSpan
+            ' NULL is stored.
+            Dim Enroutetimespan As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     Enroutetimespan = UnitEnroute.Subtract(UnitDispatch)
@@ -1730,7 +1730,7 @@ Public Class frmOnondaga_Importer
             End Try
             cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = Enroutetimespan
 
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
                     ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute)

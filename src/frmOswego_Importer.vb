@@ -1426,14 +1426,13 @@ Public Class frmOswego_Importer
                 comm.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
 
-            Dim EnrouteTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     ' Turnout = enroute − dispatch. For example, 14:38:05 − 14:35:20 = 00:02:45.
                     EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch)
                 Else
-                    ' A missing time leaves TimeSpan.Zero, so 00:00:00 is stored rather than
-                    ' nothing.
+                    ' A missing time is stored as NULL.
                     EnrouteTimespan = Nothing
                 End If
             Catch
@@ -1441,10 +1440,10 @@ Public Class frmOswego_Importer
             End Try
             comm.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
 
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
-                    ' Travel = on scene − enroute, with the same zero rule when either is missing.
+                    ' Travel = on scene − enroute, with the same NULL rule when either is missing.
                     ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute)
                 Else
                     ArrivedTimespan = Nothing

@@ -2035,7 +2035,7 @@ Public Class frmPelrinor_Importer
 
             '-------Time Spans -------------------
 
-            Dim EnrouteTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing _
                         And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
@@ -2044,8 +2044,7 @@ Public Class frmPelrinor_Importer
                     ' starts at the tone.
                     EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch)
                 Else
-                    ' Nothing for a TimeSpan is TimeSpan.Zero, so a missing time stores 00:00:00
-                    ' rather than an empty value.
+                    ' A missing time stores NULL.
                     EnrouteTimespan = Nothing
                 End If
             Catch
@@ -2053,7 +2052,7 @@ Public Class frmPelrinor_Importer
             End Try
             cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
 
-            Dim ArrivedTimespan As TimeSpan
+            Dim ArrivedTimespan As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing _
                         And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
