@@ -85,6 +85,7 @@ Public Class frmCalnoLio_Importer
 
     End Sub
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
+        Dim p3 As MailBee.Pop3Mail.Pop3 = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -101,7 +102,7 @@ Public Class frmCalnoLio_Importer
             Me.Refresh()
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
-            Dim p3 As New MailBee.Pop3Mail.Pop3
+            p3 = New MailBee.Pop3Mail.Pop3
             Dim MessageCount As Integer = 1
 
             Dim sPopHost As String = PopHostTextBox.Text
@@ -228,6 +229,10 @@ Public Class frmCalnoLio_Importer
             Exit Sub
         Finally
             GetMailButton.Enabled = True
+            Try
+                If p3 IsNot Nothing AndAlso p3.IsConnected Then p3.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub

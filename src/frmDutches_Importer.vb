@@ -220,6 +220,8 @@ Public Class frmDutches_Importer
 #Region " Get Mail & Read Mail "
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim pop3 As Pop3 = Nothing
+        Dim imap As Imap = Nothing
         Try
 
             If My.Computer.Network.IsAvailable = False Then
@@ -241,8 +243,8 @@ Public Class frmDutches_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim pop3 As New Pop3
-            Dim imap As New Imap
+            pop3 = New Pop3
+            imap = New Imap
             Dim TotalEmails As Integer = 1
             Dim PopHost As String = PopHostTextBox.Text
             Dim MailServer As String = UserNameTextBox.Text
@@ -534,6 +536,11 @@ Public Class frmDutches_Importer
             Me.Cursor = Cursors.Default
         Finally
             GetMailButton.Enabled = True
+            Try
+                If pop3 IsNot Nothing AndAlso pop3.IsConnected Then pop3.Disconnect()
+                If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub

@@ -125,6 +125,7 @@ Public Class frmErie_Importer
     ''' saved or its duplicate check or insert failed.
     ''' </summary>
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim Pop As Pop3 = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -142,7 +143,7 @@ Public Class frmErie_Importer
             Me.Refresh()
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
-            Dim Pop As New Pop3
+            Pop = New Pop3
             Dim NumberOfMessages As Integer = 1
             Dim POP_host As String = PopHostTextBox.Text
             Dim UserName As String = UserNameTextBox.Text
@@ -268,8 +269,7 @@ Public Class frmErie_Importer
 
                 Try
                     ' Deletions marked during the loop take effect when the session ends. An
-                    ' exception inside the loop skips this call and goes straight to the outer
-                    ' Catch.
+                    ' exception inside the loop skips this call; the Finally ends the session.
                     Pop.Disconnect()
                 Catch
                 End Try
@@ -295,6 +295,10 @@ Public Class frmErie_Importer
             Me.Cursor = Cursors.Default
         Finally
             GetMailButton.Enabled = True
+            Try
+                If Pop IsNot Nothing AndAlso Pop.IsConnected Then Pop.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub

@@ -106,6 +106,7 @@ Public Class frmGalnolix_Torlavex_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim pop As Pop3 = Nothing
 
 
         Try
@@ -130,7 +131,7 @@ Public Class frmGalnolix_Torlavex_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim pop As New Pop3
+            pop = New Pop3
 
             Dim InboxMessageCount As Integer = 1
             Dim PopHostName As String = PopHostTextBox.Text
@@ -298,6 +299,10 @@ Public Class frmGalnolix_Torlavex_Importer
             Exit Sub
         Finally
             GetMailButton.Enabled = True
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub

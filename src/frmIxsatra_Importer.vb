@@ -158,6 +158,8 @@ Public Class frmIxsatra_Importer
     ''' alike, unless its body could not be saved or its duplicate check or insert failed.
     ''' </summary>
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim Pop3 As MailBee.Pop3Mail.Pop3 = Nothing
+        Dim Imap As MailBee.ImapMail.Imap = Nothing
 
         Try
 
@@ -179,8 +181,8 @@ Public Class frmIxsatra_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Me.Refresh()
 
-            Dim Pop3 As New MailBee.Pop3Mail.Pop3
-            Dim Imap As New MailBee.ImapMail.Imap
+            Pop3 = New MailBee.Pop3Mail.Pop3
+            Imap = New MailBee.ImapMail.Imap
             Dim maxCount As Integer = 1
             Dim popHost As String = PopHostTextBox.Text
             Dim popUser As String = UserNameTextBox.Text
@@ -437,6 +439,11 @@ Public Class frmIxsatra_Importer
             Me.Cursor = Cursors.Default
         Finally
             GetMailButton.Enabled = True
+            Try
+                If Pop3 IsNot Nothing AndAlso Pop3.IsConnected Then Pop3.Disconnect()
+                If Imap IsNot Nothing AndAlso Imap.IsConnected Then Imap.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub

@@ -100,6 +100,7 @@ Public Class frmMontgomery_Galnolix_Importer
     End Sub
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
+        Dim pop As Pop3 = Nothing
 
         Try
 
@@ -121,7 +122,7 @@ Public Class frmMontgomery_Galnolix_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Refresh()
 
-            Dim pop As New Pop3
+            pop = New Pop3
             Dim LastEmail As Integer = 1
             Dim popHost As String = PopHostTextBox.Text
             Dim userName As String = UserNameTextBox.Text
@@ -274,6 +275,10 @@ Public Class frmMontgomery_Galnolix_Importer
             Exit Sub
         Finally
             GetMailButton.Enabled = True
+            Try
+                If pop IsNot Nothing AndAlso pop.IsConnected Then pop.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub
