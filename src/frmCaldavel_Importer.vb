@@ -1436,8 +1436,11 @@ Public Class frmCaldavel_Importer
             Cmd.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             Conn.Open()
-            Cmd.ExecuteNonQuery()
-            Conn.Close()
+            Try
+                Cmd.ExecuteNonQuery()
+            Finally
+                Conn.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1747,8 +1750,11 @@ Public Class frmCaldavel_Importer
             End Try
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = timespan2
             conn.Open()
-            cmd.ExecuteNonQuery()
-            conn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                conn.Close()
+            End Try
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default

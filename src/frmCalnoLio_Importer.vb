@@ -933,8 +933,11 @@ Public Class frmCalnoLio_Importer
             myCommand.Parameters.Add("@MyFDIDNumber", MySqlDbType.VarChar).Value = FDID
             myCommand.Parameters.Add("@MyState", MySqlDbType.VarChar).Value = "NY"
             myConnection.Open()
-            myCommand.ExecuteNonQuery()
-            myConnection.Close()
+            Try
+                myCommand.ExecuteNonQuery()
+            Finally
+                myConnection.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception

@@ -1368,8 +1368,11 @@ Public Class frmDutches_Importer
                 mySQLcmd.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
 
                 mySQLcn.Open()
-                mySQLcmd.ExecuteNonQuery()
-                mySQLcn.Close()
+                Try
+                    mySQLcmd.ExecuteNonQuery()
+                Finally
+                    mySQLcn.Close()
+                End Try
 
                 LogListBox.Items.Add("Database updated successfully")
                 LogListBox.Items.Add("")
@@ -1462,8 +1465,11 @@ Public Class frmDutches_Importer
             mySQLcmd.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             mySQLcn.Open()
-            mySQLcmd.ExecuteNonQuery()
-            mySQLcn.Close()
+            Try
+                mySQLcmd.ExecuteNonQuery()
+            Finally
+                mySQLcn.Close()
+            End Try
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
@@ -1842,8 +1848,11 @@ Public Class frmDutches_Importer
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = Test02
 
             cn.Open()
-            cmd.ExecuteNonQuery()
-            cn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                cn.Close()
+            End Try
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default

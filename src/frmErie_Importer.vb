@@ -920,8 +920,11 @@ Public Class frmErie_Importer
             UpdateDatabaseCommand.Parameters.Add("@MyState", MySqlDbType.VarChar).Value = "NY"
 
             ComputerUpdateDatabaseConnection.Open()
-            UpdateDatabaseCommand.ExecuteNonQuery()
-            ComputerUpdateDatabaseConnection.Close()
+            Try
+                UpdateDatabaseCommand.ExecuteNonQuery()
+            Finally
+                ComputerUpdateDatabaseConnection.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception

@@ -1636,8 +1636,11 @@ Public Class frmGalnolix_Torlavex_Importer
 
             SQLconnection.Open()
 
-            cmd.ExecuteNonQuery()
-            SQLconnection.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                SQLconnection.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
         Catch ex As Exception

@@ -1255,8 +1255,11 @@ Public Class frmIxsatra_Importer
             cmd.Parameters.Add("@IncidentCloseReport", MySqlDbType.VarChar).Value = IncidentCloseReport
             cmd.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
             mySqlConnection.Open()
-            cmd.ExecuteNonQuery()
-            mySqlConnection.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                mySqlConnection.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
 
@@ -1357,8 +1360,11 @@ Public Class frmIxsatra_Importer
             cmd.Parameters.Add("@StructureName", MySqlDbType.VarChar).Value = StructureName
             cmd.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
             mySqlConnection.Open()
-            cmd.ExecuteNonQuery()
-            mySqlConnection.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                mySqlConnection.Close()
+            End Try
 
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
@@ -1675,8 +1681,11 @@ Public Class frmIxsatra_Importer
             End Try
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
             mySqlConnection.Open()
-            cmd.ExecuteNonQuery()
-            mySqlConnection.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                mySqlConnection.Close()
+            End Try
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default

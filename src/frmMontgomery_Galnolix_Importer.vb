@@ -1643,8 +1643,11 @@ Public Class frmMontgomery_Galnolix_Importer
             AddIncidentDatabasecmd.Parameters.Add("@MyState", MySqlDbType.VarChar).Value = "NY"
 
             AddIncidentDatabaseConnection.Open()
-            AddIncidentDatabasecmd.ExecuteNonQuery()
-            AddIncidentDatabaseConnection.Close()
+            Try
+                AddIncidentDatabasecmd.ExecuteNonQuery()
+            Finally
+                AddIncidentDatabaseConnection.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
 
