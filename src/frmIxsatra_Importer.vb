@@ -618,8 +618,9 @@ Public Class frmIxsatra_Importer
                 Exit Sub
             End If
             Dim AgencyCode As String = AgencyCodeTextBox.Text.ToUpper.Trim
-            ' Drops the first 11 characters, the length of "Incident #:", and keeps up to 75 more.
-            textLine = Mid(textLine, 12, 75).Trim
+            ' Drops the label, 11 characters for "Incident #:" or 9 for "Incident:", and keeps up
+            ' to 75 more.
+            textLine = Mid(textLine, If(textLine.Contains("Incident #:"), 12, 10), 75).Trim
             ' Contains is case-sensitive and the code is upper-cased, so the mail must carry the
             ' code in upper case.
             If textLine.Contains(AgencyCode) Then
