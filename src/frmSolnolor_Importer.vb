@@ -628,6 +628,7 @@ Public Class frmSolnolor_Importer
                         incident_location = "ADDRESS"
                     End If
                     If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = rawText
                         StreetNumber = ""
                     End If
                 End If

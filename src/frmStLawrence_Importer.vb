@@ -728,6 +728,7 @@ Public Class frmStLawrence_Importer
 
 
                     If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(tempString, 1, 50)).Trim.ToUpper
                         StreetNumber = ""
                     End If
 
