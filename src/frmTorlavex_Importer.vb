@@ -58,7 +58,8 @@ Public Class frmTorlavex_Importer
 
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
 
-
+        Dim Pop3Client As Pop3 = Nothing
+        Dim ImapClient As Imap = Nothing
         Try
             If My.Computer.Network.IsAvailable = False Then
                 MessageBox.Show("Network Connection Failure", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -78,8 +79,8 @@ Public Class frmTorlavex_Importer
             LogListBox.Items.Add("Connecting to mail server........")
             Refresh()
 
-            Dim Pop3Client As New Pop3    'use with POP
-            Dim ImapClient As New Imap    'use with IMAP
+            Pop3Client = New Pop3    'use with POP
+            ImapClient = New Imap    'use with IMAP
 
             Dim InboxMessageNumber As Integer = 1
 
@@ -367,6 +368,11 @@ Public Class frmTorlavex_Importer
             Me.Cursor = Cursors.Default
         Finally
             GetMailButton.Enabled = True
+            Try
+                If Pop3Client IsNot Nothing AndAlso Pop3Client.IsConnected Then Pop3Client.Disconnect()
+                If ImapClient IsNot Nothing AndAlso ImapClient.IsConnected Then ImapClient.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub

@@ -131,8 +131,8 @@ Public Class frmWelvivia_Importer
         End Try
     End Sub
     Private Sub GetMailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetMailButton.Click
-        Dim myPOPMailServer As MailBee.Pop3Mail.Pop3
-        Dim myIMAPMailServer As MailBee.ImapMail.Imap
+        Dim myPOPMailServer As MailBee.Pop3Mail.Pop3 = Nothing
+        Dim myIMAPMailServer As MailBee.ImapMail.Imap = Nothing
         Dim msgCount As Integer = 1
         Dim myPopHost As String
         Dim myPopUsername As String
@@ -440,6 +440,11 @@ Public Class frmWelvivia_Importer
             Me.Cursor = Cursors.Default
         Finally
             GetMailButton.Enabled = True
+            Try
+                If myPOPMailServer IsNot Nothing AndAlso myPOPMailServer.IsConnected Then myPOPMailServer.Disconnect()
+                If myIMAPMailServer IsNot Nothing AndAlso myIMAPMailServer.IsConnected Then myIMAPMailServer.Disconnect()
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub ReadIncident()

@@ -153,7 +153,8 @@ Public Class frmWyoming_Importer
     ''' and the rest as an unknown sender or a wrong subject.
     ''' </summary>
     Private Sub GetMailButton_Click(sender As Object, e As EventArgs) Handles GetMailButton.Click
-
+        Dim pop3 As Pop3 = Nothing
+        Dim imap As Imap = Nothing
         Try
 
             If My.Computer.Network.IsAvailable = False Then
@@ -177,8 +178,8 @@ Public Class frmWyoming_Importer
 
                 Me.Refresh()
 
-                Dim pop3 As New Pop3
-                Dim imap As New Imap
+                pop3 = New Pop3
+                imap = New Imap
 
                 Dim MailCount As Integer = 1
                 Dim PopHost As String = PopHostTextBox.Text
@@ -479,6 +480,11 @@ Public Class frmWyoming_Importer
             Me.Cursor = System.Windows.Forms.Cursors.Default
         Finally
             GetMailButton.Enabled = True
+            Try
+                If pop3 IsNot Nothing AndAlso pop3.IsConnected Then pop3.Disconnect()
+                If imap IsNot Nothing AndAlso imap.IsConnected Then imap.Disconnect()
+            Catch
+            End Try
         End Try
 
     End Sub
