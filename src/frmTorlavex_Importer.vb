@@ -1247,8 +1247,11 @@ Public Class frmTorlavex_Importer
             cmd.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
 
             MysqlConn.Open()
-            cmd.ExecuteNonQuery()
-            MysqlConn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                MysqlConn.Close()
+            End Try
 
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
@@ -1329,8 +1332,11 @@ Public Class frmTorlavex_Importer
             cmd.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             MysqlConn.Open()
-            cmd.ExecuteNonQuery()
-            MysqlConn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                MysqlConn.Close()
+            End Try
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
@@ -1671,8 +1677,11 @@ Public Class frmTorlavex_Importer
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = TimeSpan
 
             MysqlConn.Open()
-            cmd.ExecuteNonQuery()
-            MysqlConn.Close()
+            Try
+                cmd.ExecuteNonQuery()
+            Finally
+                MysqlConn.Close()
+            End Try
 
 
         Catch ex As Exception

@@ -1192,8 +1192,11 @@ Public Class frmWelvivia_Importer
             Sqlcom.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
 
             MySqlConn.Open()
-            Sqlcom.ExecuteNonQuery()
-            MySqlConn.Close()
+            Try
+                Sqlcom.ExecuteNonQuery()
+            Finally
+                MySqlConn.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
             GetIncidentID()
@@ -1278,8 +1281,11 @@ Public Class frmWelvivia_Importer
             Sqlcom.Parameters.Add("@StructureName", MySqlDbType.VarChar).Value = StructureName
             Sqlcom.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
             MySqlConn.Open()
-            Sqlcom.ExecuteNonQuery()
-            MySqlConn.Close()
+            Try
+                Sqlcom.ExecuteNonQuery()
+            Finally
+                MySqlConn.Close()
+            End Try
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
@@ -1546,8 +1552,11 @@ Public Class frmWelvivia_Importer
             End Try
             Sqlcom.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
             MySqlConn.Open()
-            Sqlcom.ExecuteNonQuery()
-            MySqlConn.Close()
+            Try
+                Sqlcom.ExecuteNonQuery()
+            Finally
+                MySqlConn.Close()
+            End Try
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             IncidentListBox.Items.Add("ERROR IMPORTING UNIT TIMES " & vbCr & ex.Message)

@@ -1281,8 +1281,11 @@ Public Class frmWyoming_Importer
             cmdDBLocal.Parameters.Add("@incident_point", MySqlDbType.VarChar).Value = GpsPoint
 
             cnLocal.Open()
-            cmdDBLocal.ExecuteNonQuery()
-            cnLocal.Close()
+            Try
+                cmdDBLocal.ExecuteNonQuery()
+            Finally
+                cnLocal.Close()
+            End Try
             LogListBox.Items.Add("Database updated successfully")
             LogListBox.Items.Add("")
             ' The child rows need the generated IncidentID, and ExecuteNonQuery does not return
@@ -1366,8 +1369,11 @@ Public Class frmWyoming_Importer
             cmdDBLocal.Parameters.Add("@CrossStreet", MySqlDbType.VarChar).Value = CrossStreet
 
             cnLocal.Open()
-            cmdDBLocal.ExecuteNonQuery()
-            cnLocal.Close()
+            Try
+                cmdDBLocal.ExecuteNonQuery()
+            Finally
+                cnLocal.Close()
+            End Try
         Catch ex As Exception
             IncidentListBox.Items.Add("ERROR IMPORTING LOCATION " & vbCr & ex.Message)
             IncidentListBox.Items.Add("")
@@ -1624,8 +1630,11 @@ Public Class frmWyoming_Importer
             cmdDBLocal.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedDifferent
 
             cnLocal.Open()
-            cmdDBLocal.ExecuteNonQuery()
-            cnLocal.Close()
+            Try
+                cmdDBLocal.ExecuteNonQuery()
+            Finally
+                cnLocal.Close()
+            End Try
         Catch ex As Exception
             Me.Cursor = System.Windows.Forms.Cursors.Default
             IncidentListBox.Items.Add("ERROR IMPORTING UNIT TIMES " & vbCr & ex.Message)
