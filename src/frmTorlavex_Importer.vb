@@ -915,16 +915,12 @@ Public Class frmTorlavex_Importer
                                     dTime = Trim(Mid(TextLine, LineStart1 + 12, 20)).Trim
 
                                     If TextLine.Contains("Acknowledged:") Then
-                                        LineStart1 = TextLine.IndexOf("Acknowledged:")
+                                        LineStart2 = TextLine.IndexOf("Acknowledged:")
                                         dTime = Trim(Mid(TextLine, LineStart1 + 12, LineStart2 - (LineStart1 + 12))).Trim
-                                    End If
-
-                                    If TextLine.Contains("Arrived:") Then
-                                        LineStart1 = TextLine.IndexOf("Arrived:")
+                                    ElseIf TextLine.Contains("Arrived:") Then
+                                        LineStart2 = TextLine.IndexOf("Arrived:")
                                         dTime = Trim(Mid(TextLine, LineStart1 + 12, LineStart2 - (LineStart1 + 12))).Trim
-                                    End If
-
-                                    If TextLine.Contains("Cleared:") Then
+                                    ElseIf TextLine.Contains("Cleared:") Then
                                         LineStart2 = TextLine.IndexOf("Cleared:")
                                         dTime = Trim(Mid(TextLine, LineStart1 + 12, LineStart2 - (LineStart1 + 12))).Trim
                                     End If
@@ -1434,16 +1430,12 @@ Public Class frmTorlavex_Importer
                                     TimeLabel = Trim(Mid(TextLine, LineStart + 12, 20)).Trim
 
                                     If TextLine.Contains("Acknowledged:") Then
-                                        LineStart = TextLine.IndexOf("Acknowledged:")
+                                        LineLength = TextLine.IndexOf("Acknowledged:")
                                         TimeLabel = Trim(Mid(TextLine, LineStart + 12, LineLength - (LineStart + 12))).Trim
-                                    End If
-
-                                    If TextLine.Contains("Arrived:") Then
-                                        LineStart = TextLine.IndexOf("Arrived:")
+                                    ElseIf TextLine.Contains("Arrived:") Then
+                                        LineLength = TextLine.IndexOf("Arrived:")
                                         TimeLabel = Trim(Mid(TextLine, LineStart + 12, LineLength - (LineStart + 12))).Trim
-                                    End If
-
-                                    If TextLine.Contains("Cleared:") Then
+                                    ElseIf TextLine.Contains("Cleared:") Then
                                         LineLength = TextLine.IndexOf("Cleared:")
                                         TimeLabel = Trim(Mid(TextLine, LineStart + 12, LineLength - (LineStart + 12))).Trim
                                     End If
