@@ -1565,7 +1565,7 @@ Public Class frmTorlavex_Importer
             Dim MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
             Dim sql As String
             Dim cmd As MySqlCommand
-            Dim TimeSpan As TimeSpan
+            Dim TimeSpan As Object
 
             Dim NullValue As Object = Nothing
 

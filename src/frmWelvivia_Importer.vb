@@ -1526,8 +1526,8 @@ Public Class frmWelvivia_Importer
                 Sqlcom.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
 
-            Dim EnrouteTimespan As TimeSpan
-            Dim ArrivedTimespan As TimeSpan
+            Dim EnrouteTimespan As Object
+            Dim ArrivedTimespan As Object
 
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then

@@ -1597,15 +1597,14 @@ Public Class frmWyoming_Importer
                 cmdDBLocal.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
 
-            Dim Differnce As TimeSpan
+            Dim Differnce As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     ' Turnout time is enroute minus dispatch. Dispatch at 13:05:10 and enroute at
                     ' 13:07:40 store 00:02:30.
                     Differnce = UnitEnroute.Subtract(UnitDispatch)
                 Else
-                    ' TimeSpan is a value type, so Nothing here means TimeSpan.Zero. When a time
-                    ' is missing, 00:00:00 is stored, not Nothing as for the date columns.
+                    ' When a time is missing, NULL is stored, as for the date columns.
                     Differnce = Nothing
                 End If
             Catch
@@ -1614,7 +1613,7 @@ Public Class frmWyoming_Importer
             End Try
             cmdDBLocal.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = Differnce
 
-            Dim ArrivedDifferent As TimeSpan
+            Dim ArrivedDifferent As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
                     ' Travel time is on scene minus enroute. Enroute at 13:07:40 and on scene at

@@ -302,6 +302,9 @@ Public Class ImporterTests
         Assert.Equal("FD24-TOR00123 12345|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'A unit without its dispatched time has no turnout time (NULL, not 00:00:00); its travel time stays.
+        Dim d = Import(Of Data_Demon.frmTorlavex_Importer)("E1", "", Message(Sample("torlavex.txt").Replace("Dispatched: 06/08/2024 09:15:30" & vbLf, "")))
+        Assert.Equal("|00:05:00", Row("SELECT time_turnout, time_travel FROM NERIS_mod_unit_response WHERE Customers_CustomerID = @p0", d))
         Assert.Equal(0, box.Count)
     End Sub
 
