@@ -899,48 +899,47 @@ Public Class frmWyoming_Importer
                 If Not IsNumeric(StreetNumber) Then StreetNumber = ""
             End If
             ' These are leading direction prefixes. The first two characters must be the letter
-            ' plus a space, so a name such as "NORTH RD" is not cut. Stripping a prefix also
-            ' limits the rest of the name to 20 characters.
+            ' plus a space, so a name such as "NORTH RD" is not cut.
             If Microsoft.VisualBasic.Mid(StreetName, 1, 2).Contains("N ") Then
                 StreetPrefix = "N"
-                StreetName = Microsoft.VisualBasic.Mid(StreetName, 3, 20).Trim
+                StreetName = Microsoft.VisualBasic.Mid(StreetName, 3).Trim
             End If
 
             If Microsoft.VisualBasic.Mid(StreetName, 1, 2).Contains("S ") Then
                 StreetPrefix = "S"
-                StreetName = Microsoft.VisualBasic.Mid(StreetName, 3, 20).Trim
+                StreetName = Microsoft.VisualBasic.Mid(StreetName, 3).Trim
             End If
 
             If Microsoft.VisualBasic.Mid(StreetName, 1, 2).Contains("E ") Then
                 StreetPrefix = "E"
-                StreetName = Microsoft.VisualBasic.Mid(StreetName, 3, 20).Trim
+                StreetName = Microsoft.VisualBasic.Mid(StreetName, 3).Trim
             End If
 
             If Microsoft.VisualBasic.Mid(StreetName, 1, 2).Contains("W ") Then
                 StreetPrefix = "W"
-                StreetName = Microsoft.VisualBasic.Mid(StreetName, 3, 20).Trim
+                StreetName = Microsoft.VisualBasic.Mid(StreetName, 3).Trim
             End If
 
             ' Two-letter prefixes are tested after the single-letter ones. "NE MAIN" does not
             ' start with "N ", so it reaches this check intact.
             If Microsoft.VisualBasic.Mid(StreetName, 1, 3).Contains("NE ") Then
                 StreetPrefix = "NE"
-                StreetName = Microsoft.VisualBasic.Mid(StreetName, 4, 20).Trim
+                StreetName = Microsoft.VisualBasic.Mid(StreetName, 4).Trim
             End If
 
             If Microsoft.VisualBasic.Mid(StreetName, 1, 3).Contains("NW ") Then
                 StreetPrefix = "NW"
-                StreetName = Microsoft.VisualBasic.Mid(StreetName, 4, 20).Trim
+                StreetName = Microsoft.VisualBasic.Mid(StreetName, 4).Trim
             End If
 
             If Microsoft.VisualBasic.Mid(StreetName, 1, 3).Contains("SE ") Then
                 StreetPrefix = "SE"
-                StreetName = Microsoft.VisualBasic.Mid(StreetName, 4, 20).Trim
+                StreetName = Microsoft.VisualBasic.Mid(StreetName, 4).Trim
             End If
 
             If Microsoft.VisualBasic.Mid(StreetName, 1, 3).Contains("SW ") Then
                 StreetPrefix = "SW"
-                StreetName = Microsoft.VisualBasic.Mid(StreetName, 4, 20).Trim
+                StreetName = Microsoft.VisualBasic.Mid(StreetName, 4).Trim
             End If
 
             ' RT 278
