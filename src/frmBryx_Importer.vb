@@ -858,25 +858,24 @@ Public Class frmBryx_Importer
                 If Mid(StreetName, 1, 2).Contains("N ") Then
                     ' Prefix tests are case-sensitive and need a space after the letters. The
                     ' single-letter checks run first; "NE Main" passes them because its first two
-                    ' characters are "NE", not "N ". Whatever follows a prefix is cut to 20
-                    ' characters.
+                    ' characters are "NE", not "N ".
                     StreetPrefix = "N"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
 
                 If Mid(StreetName, 1, 2).Contains("S ") Then
                     StreetPrefix = "S"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
 
                 If Mid(StreetName, 1, 2).Contains("E ") Then
                     StreetPrefix = "E"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
 
                 If Mid(StreetName, 1, 2).Contains("W ") Then
                     StreetPrefix = "W"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
 
                 'Check for 2 character prefix "NW 498 MYstreet Rd" 
@@ -884,22 +883,22 @@ Public Class frmBryx_Importer
                     ' Two-letter prefixes drop three characters, the letters plus the space: "NW
                     ' Oak Ave" becomes "Oak Ave".
                     StreetPrefix = "NE"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
 
                 If Mid(StreetName, 1, 3).Contains("NW ") Then
                     StreetPrefix = "NW"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
 
                 If Mid(StreetName, 1, 3).Contains("SE ") Then
                     StreetPrefix = "SE"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
 
                 If Mid(StreetName, 1, 3).Contains("SW ") Then
                     StreetPrefix = "SW"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
 
                 'get the length of the Streetname ans see if we have a suffix "487 MYstreet Rd N"

@@ -503,35 +503,35 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'street prefix
                 If Mid(StreetName, 1, 2).Contains("N ") = True Then
                     StreetPrefix = "N"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
                 If Mid(StreetName, 1, 2).Contains("S ") = True Then
                     StreetPrefix = "S"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
                 If Mid(StreetName, 1, 2).Contains("E ") = True Then
                     StreetPrefix = "E"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
                 If Mid(StreetName, 1, 2).Contains("W ") = True Then
                     StreetPrefix = "W"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
                 If Mid(StreetName, 1, 3).Contains("NE ") = True Then
                     StreetPrefix = "NE"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
                 If Mid(StreetName, 1, 3).Contains("NW ") = True Then
                     StreetPrefix = "NW"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
                 If Mid(StreetName, 1, 3).Contains("SE ") = True Then
                     StreetPrefix = "SE"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
                 If Mid(StreetName, 1, 3).Contains("SW ") = True Then
                     StreetPrefix = "SW"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
 
                 'street suffix and street TYPE
@@ -1064,35 +1064,35 @@ Public Class frmCaldavel_Ixsatra_Importer
                 'street prefix
                 If Mid(StreetName, 1, 2).Contains("N ") = True Then
                     StreetPrefix = "N"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
                 If Mid(StreetName, 1, 2).Contains("S ") = True Then
                     StreetPrefix = "S"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
                 If Mid(StreetName, 1, 2).Contains("E ") = True Then
                     StreetPrefix = "E"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
                 If Mid(StreetName, 1, 2).Contains("W ") = True Then
                     StreetPrefix = "W"
-                    StreetName = Mid(StreetName, 3, 20).Trim
+                    StreetName = Mid(StreetName, 3).Trim
                 End If
                 If Mid(StreetName, 1, 3).Contains("NE ") = True Then
                     StreetPrefix = "NE"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
                 If Mid(StreetName, 1, 3).Contains("NW ") = True Then
                     StreetPrefix = "NW"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
                 If Mid(StreetName, 1, 3).Contains("SE ") = True Then
                     StreetPrefix = "SE"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
                 If Mid(StreetName, 1, 3).Contains("SW ") = True Then
                     StreetPrefix = "SW"
-                    StreetName = Mid(StreetName, 4, 20).Trim
+                    StreetName = Mid(StreetName, 4).Trim
                 End If
 
                 'street suffix and street TYPE

@@ -899,39 +899,38 @@ Public Class frmErie_CHARMS_Importer
 
             ' Direction prefixes are tested on the first two or three characters, one-letter forms
             ' before two-letter forms. "NE MAIN" fails the "N " test because its second character
-            ' is E, so only the two-letter test strips it. After any strip the name is capped at
-            ' 20 characters.
+            ' is E, so only the two-letter test strips it.
             If Mid(StreetName, 1, 2).Contains("N ") Then
                 StreetPrefix = "N"
-                StreetName = Mid(StreetName, 3, 20).Trim
+                StreetName = Mid(StreetName, 3).Trim
             End If
             If Mid(StreetName, 1, 2).Contains("S ") Then
                 StreetPrefix = "S"
-                StreetName = Mid(StreetName, 3, 20).Trim
+                StreetName = Mid(StreetName, 3).Trim
             End If
             If Mid(StreetName, 1, 2).Contains("E ") Then
                 StreetPrefix = "E"
-                StreetName = Mid(StreetName, 3, 20).Trim
+                StreetName = Mid(StreetName, 3).Trim
             End If
             If Mid(StreetName, 1, 2).Contains("W ") Then
                 StreetPrefix = "W"
-                StreetName = Mid(StreetName, 3, 20).Trim
+                StreetName = Mid(StreetName, 3).Trim
             End If
             If Mid(StreetName, 1, 3).Contains("NE ") Then
                 StreetPrefix = "NE"
-                StreetName = Mid(StreetName, 4, 20).Trim
+                StreetName = Mid(StreetName, 4).Trim
             End If
             If Mid(StreetName, 1, 3).Contains("NW ") Then
                 StreetPrefix = "NW"
-                StreetName = Mid(StreetName, 4, 20).Trim
+                StreetName = Mid(StreetName, 4).Trim
             End If
             If Mid(StreetName, 1, 3).Contains("SE ") Then
                 StreetPrefix = "SE"
-                StreetName = Mid(StreetName, 4, 20).Trim
+                StreetName = Mid(StreetName, 4).Trim
             End If
             If Mid(StreetName, 1, 3).Contains("SW ") Then
                 StreetPrefix = "SW"
-                StreetName = Mid(StreetName, 4, 20).Trim
+                StreetName = Mid(StreetName, 4).Trim
             End If
 
             tmpLength = StreetName.Length

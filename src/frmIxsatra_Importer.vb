@@ -754,46 +754,45 @@ Public Class frmIxsatra_Importer
                     End If
 
                     ' Leading direction. A single-letter test like "N " cannot match "NE ", so the
-                    ' order of the tests is safe. Each strip keeps at most 20 characters of the
-                    ' rest. "N MAIN ST" gives prefix "N" and "MAIN ST".
+                    ' order of the tests is safe. "N MAIN ST" gives prefix "N" and "MAIN ST".
                     If Mid(StreetName, 1, 2).Contains("N ") Then
                         StreetPrefix = "N"
-                        StreetName = Mid(StreetName, 3, 20).Trim
+                        StreetName = Mid(StreetName, 3).Trim
                     End If
 
                     If Mid(StreetName, 1, 2).Contains("S ") Then
                         StreetPrefix = "S"
-                        StreetName = Mid(StreetName, 3, 20).Trim
+                        StreetName = Mid(StreetName, 3).Trim
                     End If
 
                     If Mid(StreetName, 1, 2).Contains("E ") Then
                         StreetPrefix = "E"
-                        StreetName = Mid(StreetName, 3, 20).Trim
+                        StreetName = Mid(StreetName, 3).Trim
                     End If
 
                     If Mid(StreetName, 1, 2).Contains("W ") Then
                         StreetPrefix = "W"
-                        StreetName = Mid(StreetName, 3, 20).Trim
+                        StreetName = Mid(StreetName, 3).Trim
                     End If
 
                     If Mid(StreetName, 1, 3).Contains("NE ") Then
                         StreetPrefix = "NE"
-                        StreetName = Mid(StreetName, 4, 20).Trim
+                        StreetName = Mid(StreetName, 4).Trim
                     End If
 
                     If Mid(StreetName, 1, 3).Contains("NW ") Then
                         StreetPrefix = "NW"
-                        StreetName = Mid(StreetName, 4, 20).Trim
+                        StreetName = Mid(StreetName, 4).Trim
                     End If
 
                     If Mid(StreetName, 1, 3).Contains("SE ") Then
                         StreetPrefix = "SE"
-                        StreetName = Mid(StreetName, 4, 20).Trim
+                        StreetName = Mid(StreetName, 4).Trim
                     End If
 
                     If Mid(StreetName, 1, 3).Contains("SW ") Then
                         StreetPrefix = "SW"
-                        StreetName = Mid(StreetName, 4, 20).Trim
+                        StreetName = Mid(StreetName, 4).Trim
                     End If
 
                     ' The length is taken once here for all suffix tests, and the end of the

@@ -736,35 +736,35 @@ Public Class frmMeldetec_Importer
 
                 If Microsoft.VisualBasic.Mid(StreetName, 1, 2).Contains("N ") Then
                     StreetPrefix = "N"
-                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 3, 20).Trim
+                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 3).Trim
                 End If
                 If Microsoft.VisualBasic.Mid(StreetName, 1, 2).Contains("S ") Then
                     StreetPrefix = "S"
-                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 3, 20).Trim
+                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 3).Trim
                 End If
                 If Microsoft.VisualBasic.Mid(StreetName, 1, 2).Contains("E ") Then
                     StreetPrefix = "E"
-                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 3, 20).Trim
+                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 3).Trim
                 End If
                 If Microsoft.VisualBasic.Mid(StreetName, 1, 2).Contains("W ") Then
                     StreetPrefix = "W"
-                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 3, 20).Trim
+                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 3).Trim
                 End If
                 If Microsoft.VisualBasic.Mid(StreetName, 1, 3).Contains("NE ") Then
                     StreetPrefix = "NE"
-                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 4, 20).Trim
+                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 4).Trim
                 End If
                 If Microsoft.VisualBasic.Mid(StreetName, 1, 3).Contains("NW ") Then
                     StreetPrefix = "NW"
-                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 4, 20).Trim
+                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 4).Trim
                 End If
                 If Microsoft.VisualBasic.Mid(StreetName, 1, 3).Contains("SE ") Then
                     StreetPrefix = "SE"
-                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 4, 20).Trim
+                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 4).Trim
                 End If
                 If Microsoft.VisualBasic.Mid(StreetName, 1, 3).Contains("SW ") Then
                     StreetPrefix = "SW"
-                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 4, 20).Trim
+                    StreetName = Microsoft.VisualBasic.Mid(StreetName, 4).Trim
                 End If
                 TextLength = StreetName.Length
 
