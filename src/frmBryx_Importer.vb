@@ -848,7 +848,10 @@ Public Class frmBryx_Importer
                     CrossStreet = ""
 
                     'If spaces are recognized as the street number then remove to fix possible entry error
-                    If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                    If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(strline, 1, 50)).Trim
+                        StreetNumber = ""
+                    End If
                 End If
 
                 'Entry is the form of "N 123 Fox Fire Rd"  or "77 Indian Trail Ln" and so on and some are like "NW Fox Fire Rd"

@@ -830,6 +830,7 @@ Public Class frmCaldavel_Importer
                 End If
                 ' Only a numeric first word is kept as the house number.
                 If Not IsNumeric(StreetNumber) Then
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(Address, 1, 90)).Trim
                     StreetNumber = ""
                 End If
             End If

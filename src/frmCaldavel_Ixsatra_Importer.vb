@@ -497,7 +497,10 @@ Public Class frmCaldavel_Ixsatra_Importer
                     StreetName = Trim(Mid(Temp, Math.Max(Position, 0) + 1, 50)).Trim
                     Direction = "1"
                     CrossStreet = ""
-                    If IsNumeric(StreetNumber) = False Then StreetNumber = ""
+                    If IsNumeric(StreetNumber) = False Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(Temp, 1, 50)).Trim
+                        StreetNumber = ""
+                    End If
                 End If
 
                 'street prefix
@@ -1058,7 +1061,10 @@ Public Class frmCaldavel_Ixsatra_Importer
                     StreetName = Trim(Mid(Temp, Math.Max(Position, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     Direction = "1"
-                    If IsNumeric(StreetNumber) = False Then StreetNumber = ""
+                    If IsNumeric(StreetNumber) = False Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(Temp, 1, 50)).Trim
+                        StreetNumber = ""
+                    End If
                 End If
 
                 'street prefix

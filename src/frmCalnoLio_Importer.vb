@@ -417,6 +417,7 @@ Public Class frmCalnoLio_Importer
                     CrossStreet = ""
                 End If
                 If Not IsNumeric(StreetNumber) Then
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(ReadString, 1, 50)).Trim
                     StreetNumber = ""
                 End If
                 If Mid(StreetName, 1, 2).Contains("N ") Then

@@ -498,15 +498,18 @@ Public Class frmDalnovio_Importer
                     Direction = "2"
                 Else
                     n = AddressPart.IndexOf(" ")
-                    ' Splits at the first space. A first word that is not numeric is still removed
-                    ' from StreetName, and StreetNumber is then blanked. With no space, n is -1
-                    ' and Mid throws, leaving the street fields cleared.
+                    ' Splits at the first space. A first word that is not numeric blanks
+                    ' StreetNumber, and with no digit in it the whole text is the street name.
+                    ' With no space, n is -1 and Mid throws, leaving the street fields cleared.
                     StreetNumber = Trim(Mid(AddressPart, 1, n)).Trim
                     StreetName = Trim(Mid(AddressPart, n + 1, 50)).Trim
                     CrossStreet = ""
                     Direction = "1"
 
-                    If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                    If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(AddressPart, 1, 50)).Trim
+                        StreetNumber = ""
+                    End If
                 End If
 
                 'Highlight street prefix

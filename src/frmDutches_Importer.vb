@@ -840,6 +840,7 @@ Public Class frmDutches_Importer
                 End If
 
                 If IsNumeric(StreetNumber) = False Then
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim$(Mid$(AddressString, 1, 90)).Trim
                     StreetNumber = ""
                 End If
             End If

@@ -893,6 +893,7 @@ Public Class frmErie_CHARMS_Importer
                 End If
                 ' A first word that is not numeric is not kept as the number.
                 If IsNumeric(StreetNumber) = False Then
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(tmpString, 1, 90)).Trim
                     StreetNumber = ""
                 End If
             End If

@@ -517,6 +517,7 @@ Public Class frmErie_Importer
                     Direction = "1"
                     ' The first word is kept as the house number only if it is numeric.
                     If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(Lin, 1, 50)).Trim
                         StreetNumber = ""
                     End If
                 End If

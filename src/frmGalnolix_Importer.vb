@@ -872,6 +872,7 @@ Public Class frmGalnolix_Importer
                     ' comma cut.
                     StreetNumber = Trim(Mid(mysubstring, 1, commapos)).Trim
                     StreetName = Trim(Mid(mysubstring, commapos + 1, 50)).Trim
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(mysubstring, 1, 50)).Trim
                     If StreetName.Contains("-") Then
                         commapos = StreetName.IndexOf("-")
                         StreetName = Trim(Mid(StreetName, 1, commapos)).Trim

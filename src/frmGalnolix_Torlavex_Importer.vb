@@ -572,6 +572,7 @@ Public Class frmGalnolix_Torlavex_Importer
                     ColIndex = GetRowText.IndexOf(" ")
                     StreetNumber = Trim(Mid(GetRowText, 1, Math.Max(ColIndex, 0))).Trim
                     StreetName = Trim(Mid(GetRowText, Math.Max(ColIndex, 0) + 1, 50)).Trim
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(GetRowText, 1, 50)).Trim
                     If StreetName.Contains("-") Then
                         ColIndex = StreetName.IndexOf("-")
                         StreetName = Trim(Mid(StreetName, 1, ColIndex)).Trim
@@ -1318,6 +1319,7 @@ Public Class frmGalnolix_Torlavex_Importer
                     Direction = "1"
                 End If
                 If Not IsNumeric(StreetNumber) Then
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(MuniSplit, 1, 90)).Trim
                     StreetNumber = ""
                 End If
             End If

@@ -277,6 +277,7 @@ Partial Public Class frmIxnoto_Importer
                     incident_location = "ADDRESS"
                     '
                     If IsNumeric(StreetNumber) = False Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(txt, 1, 50)).Trim
                         StreetNumber = ""
                     End If
                 End If

@@ -302,6 +302,7 @@ Partial Public Class frmIxnoto_Importer
                     CrossStreet = ""
                     incident_location = "ADDRESS"
                     If IsNumeric(StreetNumber) = False Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid$(WorkString, 1, 50)).Trim
                         StreetNumber = ""
                     End If
                 End If

@@ -750,7 +750,10 @@ Public Class frmIxsatra_Importer
                         StreetName = Trim(Mid(textLine, Math.Max(pos, 0) + 1, 50)).Trim.ToUpper
                         CrossStreet = ""
                         incident_location = "ADDRESS"
-                        If IsNumeric(StreetNumber) = False Then StreetNumber = ""
+                        If IsNumeric(StreetNumber) = False Then
+                            If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(textLine, 1, 50)).Trim.ToUpper
+                            StreetNumber = ""
+                        End If
                     End If
 
                     ' Leading direction. A single-letter test like "N " cannot match "NE ", so the

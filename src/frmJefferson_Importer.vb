@@ -801,14 +801,17 @@ Public Class frmJefferson_Importer
                     incident_location = "INTERSECTION"
                 Else
                     ' Otherwise the first word is the house number: "123 MAIN ST" gives "123" and
-                    ' "MAIN ST". A non-numeric first word is cleared from StreetNumber and is not
-                    ' put back into StreetName. Text without a space is all street name.
+                    ' "MAIN ST". A non-numeric first word is cleared from StreetNumber; with no digit in
+                    ' it the whole text is the street name, as is text without a space.
                     start_position = ItemText.IndexOf(" ")
                     StreetNumber = Trim(Mid(ItemText, 1, Math.Max(start_position, 0))).Trim
                     StreetName = Trim(Mid(ItemText, Math.Max(start_position, 0) + 1, 50)).Trim.ToUpper
                     CrossStreet = ""
                     incident_location = "ADDRESS"
-                    If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                    If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(ItemText, 1, 50)).Trim.ToUpper
+                        StreetNumber = ""
+                    End If
                 End If
 
 

@@ -730,6 +730,7 @@ Public Class frmMeldetec_Importer
                         incident_location = "ADDRESS"
                     End If
                     If IsNumeric(StreetNumber) = False Then
+                        If Not StreetNumber Like "*#*" Then StreetName = (Trim(Microsoft.VisualBasic.Mid(TextListboxLine, 1, 90))).Trim
                         StreetNumber = ""
                     End If
                 End If

@@ -567,6 +567,7 @@ Public Class frmMontgomery_Galnolix_Importer
 
                     StreetNumber = Trim(Mid(myString, 1, Math.Max(myCounter, 0))).Trim
                     StreetName = Trim(Mid(myString, Math.Max(myCounter, 0) + 1, 50)).Trim
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(myString, 1, 50)).Trim
                     If StreetName.Contains("-") Then
                         myCounter = StreetName.IndexOf("-")
                         StreetName = Trim(Mid(StreetName, 1, myCounter)).Trim
@@ -1046,6 +1047,7 @@ Public Class frmMontgomery_Galnolix_Importer
                     CrossStreet = ""
 
                     If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(myString, 1, 50)).Trim
                         StreetNumber = ""
                     End If
 

@@ -388,6 +388,7 @@ Public Class frmMontgomery_Importer
                     Direction = "1"
                     CrossStreet = ""
                     If IsNumeric(StreetNumber) = False Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(detailLine, 1, 50)).Trim
                         StreetNumber = ""
                     End If
                 End If

@@ -762,13 +762,16 @@ Public Class frmOnondaga_Importer
                     ' The first word is the street number and the rest is the name. Example: "123
                     ' MAIN ST" gives x = 3, number "123" and name "MAIN ST". A line with no space
                     ' makes x = -1, and the whole line is the name. A non-numeric first word is
-                    ' blanked but still dropped from the name.
+                    ' blanked as the number, and with no digit in it the whole line is the name.
                     x = Line.IndexOf(" ")
                     StreetNumber = Trim(Mid(Line, 1, Math.Max(x, 0))).Trim
                     StreetName = Trim(Mid(Line, Math.Max(x, 0) + 1, 50)).Trim
                     incident_location = "ADDRESS"
                     CrossStreet = ""
-                    If IsNumeric(StreetNumber) = False Then StreetNumber = ""
+                    If IsNumeric(StreetNumber) = False Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(Line, 1, 50)).Trim
+                        StreetNumber = ""
+                    End If
                 End If
 
 

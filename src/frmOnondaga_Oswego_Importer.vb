@@ -453,7 +453,10 @@ Public Class frmOnondaga_Oswego_Importer
                     StreetName = Trim(Mid(LineString, Math.Max(IndexInt, 0) + 1, 50)).Trim
                     CrossStreet = ""
                     Direction = "1"
-                    If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                    If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(LineString, 1, 50)).Trim
+                        StreetNumber = ""
+                    End If
                 End If
                 StreetName = StreetName.Replace("STRT", "STATE ROUTE")
                 CrossStreet = CrossStreet.Replace("STRT", "STATE ROUTE")
@@ -894,7 +897,10 @@ Public Class frmOnondaga_Oswego_Importer
                     StreetName = Trim(Mid(LineString, Math.Max(IndexInt, 0) + 1, 50)).Trim
                     Direction = "1"
                     CrossStreet = ""
-                    If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                    If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(LineString, 1, 50)).Trim
+                        StreetNumber = ""
+                    End If
                 End If
                 If Mid(StreetName, 1, 2).Contains("N ") Then
                     StreetPrefix = "N"

@@ -546,7 +546,10 @@ Public Class frmOntario_Importer
                     CurrentIndex = CurrentLine.IndexOf(" ")
                     StreetNumber = Trim(Mid(CurrentLine, 1, Math.Max(CurrentIndex, 0))).Trim
                     StreetName = Trim(Mid(CurrentLine, Math.Max(CurrentIndex, 0) + 1, 50)).Trim
-                    If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                    If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(CurrentLine, 1, 50)).Trim
+                        StreetNumber = ""
+                    End If
                 End If
                 If Mid(StreetName, 1, 2).Contains("N ") Then
                     StreetPrefix = "N"

@@ -696,6 +696,7 @@ Public Class frmOswego_Importer
                     incident_location = "ADDRESS"
                     ' A non-numeric first word is not kept as the street number.
                     If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(Line, 1, 50)).Trim
                         StreetNumber = ""
                     End If
                 End If

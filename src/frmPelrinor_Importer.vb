@@ -926,7 +926,10 @@ Public Class frmPelrinor_Importer
                     CrossStreet = ""
                     incident_location = "ADDRESS"
 
-                    If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                    If Not IsNumeric(StreetNumber) Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(myString, 1, 50)).Trim.ToUpper
+                        StreetNumber = ""
+                    End If
 
                 End If
 

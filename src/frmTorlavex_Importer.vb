@@ -721,7 +721,10 @@ Public Class frmTorlavex_Importer
                     incident_location = "ADDRESS"
                 End If
 
-                If IsNumeric(StreetNumber) = False Then StreetNumber = ""
+                If IsNumeric(StreetNumber) = False Then
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(AddressLine, 1, 90)).Trim
+                    StreetNumber = ""
+                End If
 
             End If
 

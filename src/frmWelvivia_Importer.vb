@@ -691,6 +691,7 @@ Public Class frmWelvivia_Importer
                     CrossStreet = ""
                     incident_location = "ADDRESS"
                     If IsNumeric(StreetNumber) = False Then
+                        If Not StreetNumber Like "*#*" Then StreetName = Trim(Mid(myNote, 1, 50)).Trim
                         StreetNumber = ""
                     End If
 

@@ -896,7 +896,10 @@ Public Class frmWyoming_Importer
                 Istart = TextLine.IndexOf(" ")
                 StreetNumber = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, Math.Max(Istart, 0))).Trim
                 StreetName = Trim(Microsoft.VisualBasic.Mid(TextLine, Math.Max(Istart, 0) + 1, 50)).Trim
-                If Not IsNumeric(StreetNumber) Then StreetNumber = ""
+                If Not IsNumeric(StreetNumber) Then
+                    If Not StreetNumber Like "*#*" Then StreetName = Trim(Microsoft.VisualBasic.Mid(TextLine, 1, 50)).Trim
+                    StreetNumber = ""
+                End If
             End If
             ' These are leading direction prefixes. The first two characters must be the letter
             ' plus a space, so a name such as "NORTH RD" is not cut.
