@@ -715,8 +715,9 @@ Public Class frmIxsatra_Importer
 
                     LineLength = textLine.Length
                     If LineLength > 10 Then
-                        If textLine.Contains("LOT") Then
-                            pos = textLine.LastIndexOf("LOT")
+                        Dim LotMatch = System.Text.RegularExpressions.Regex.Match(textLine, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If LotMatch.Success Then
+                            pos = LotMatch.Index
                             UnitValue = Trim(Mid(textLine, pos + 4, 8)).Trim
                             UnitPrefix = "LOT"
                             textLine = Trim(Mid(textLine, 1, pos)).Trim

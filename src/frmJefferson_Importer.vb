@@ -772,8 +772,9 @@ Public Class frmJefferson_Importer
                     location = ItemText.Length
                     ' Runs on the text already cut at APT, so when both appear the LOT value
                     ' replaces the APT one.
-                    If location > 10 AndAlso ItemText.Contains("LOT") Then
-                        start_position = ItemText.LastIndexOf("LOT")
+                    Dim LotMatch = System.Text.RegularExpressions.Regex.Match(ItemText, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    If location > 10 AndAlso LotMatch.Success Then
+                        start_position = LotMatch.Index
                         UnitValue = Trim(Mid(ItemText, start_position + 4, 8)).Trim
                         UnitPrefix = "LOT"
                         ItemText = Trim(Mid(ItemText, 1, start_position)).Trim

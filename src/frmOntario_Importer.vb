@@ -532,13 +532,15 @@ Public Class frmOntario_Importer
                         CurrentIndex = CurrentLine.IndexOf(",")
                         CurrentLine = Trim(Mid(CurrentLine, CurrentIndex + 2, 75)).Trim
                     End If
-                    If CurrentLine.Contains("APT") Then
-                        IndexCount = CurrentLine.IndexOf("APT")
+                    Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(CurrentLine, "(?<![A-Z0-9])APT(?![A-Z])")
+                    If UnitMatch.Success Then
+                        IndexCount = UnitMatch.Index
                         Apt = Trim(Mid(CurrentLine, IndexCount, 10)).Trim
                         CurrentLine = Trim(Mid(CurrentLine, 1, IndexCount - 1)).Trim
                     End If
-                    If CurrentLine.Contains("LOT") Then
-                        IndexCount = CurrentLine.IndexOf("LOT")
+                    UnitMatch = System.Text.RegularExpressions.Regex.Match(CurrentLine, "(?<![A-Z0-9])LOT(?![A-Z])")
+                    If UnitMatch.Success Then
+                        IndexCount = UnitMatch.Index
                         Apt = Trim(Mid(CurrentLine, IndexCount, 10)).Trim
                         CurrentLine = Trim(Mid(CurrentLine, 1, IndexCount - 1)).Trim
                     End If

@@ -885,8 +885,9 @@ Public Class frmPelrinor_Importer
                     myStringPosition = myString.IndexOf(";")
                     myStringLength = myString.Length
                     If myStringLength > 10 Then
-                        If myString.Contains("LOT") Then
-                            myStringPosition = myString.LastIndexOf("LOT")
+                        Dim LotMatch = System.Text.RegularExpressions.Regex.Match(myString, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If LotMatch.Success Then
+                            myStringPosition = LotMatch.Index
                             UnitValue = Trim(Mid(myString, myStringPosition + 4, 8)).Trim
                             UnitPrefix = "LOT"
                             myString = Trim(Mid(myString, 1, myStringPosition)).Trim

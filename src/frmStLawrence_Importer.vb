@@ -688,8 +688,9 @@ Public Class frmStLawrence_Importer
                     length = tempString.Length
 
                     If length > 10 Then
-                        If tempString.Contains("LOT") Then
-                            location = tempString.LastIndexOf("LOT")
+                        Dim LotMatch = System.Text.RegularExpressions.Regex.Match(tempString, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If LotMatch.Success Then
+                            location = LotMatch.Index
                             UnitValue = Trim(Mid(tempString, location + 4, 8)).Trim
                             UnitPrefix = "LOT"
                             tempString = Trim(Mid(tempString, 1, location)).Trim  'Pull the lot out of the address line

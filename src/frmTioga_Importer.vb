@@ -721,8 +721,9 @@ Public Class frmTioga_Importer
                     If len > 10 Then
                         ' The LOT text is cut from strLine as the APT text is. LOT is looked for in the text
                         ' left before APT, so its value and prefix replace APT's when LOT comes first.
-                        If strLine.Contains("LOT") Then
-                            index = strLine.LastIndexOf("LOT")
+                        UnitMatch = System.Text.RegularExpressions.Regex.Match(strLine, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        If UnitMatch.Success Then
+                            index = UnitMatch.Index
                             UnitValue = Microsoft.VisualBasic.Trim(Mid(strLine, index + 4, 8)).Trim
                             UnitPrefix = "LOT"
                             ' This keeps everything before "LOT" as the street part.
