@@ -276,15 +276,15 @@ Public Class frmDalnovio_Importer
 
         Catch ex As Exception
             LogListBox.Items.Add("ERROR" & vbCr & ex.Message)
-            Try
-                If objPop3 IsNot Nothing Then objPop3.Disconnect()
-            Catch
-                'do nothing
-            End Try
             Cursor = Cursors.Default
             Exit Sub
         Finally
             GetMailButton.Enabled = True
+            Try
+                If objPop3 IsNot Nothing AndAlso objPop3.IsConnected Then objPop3.Disconnect()
+            Catch
+                'do nothing
+            End Try
         End Try
 
 
