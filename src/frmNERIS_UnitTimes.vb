@@ -105,39 +105,38 @@ Public Class frmNERIS_UnitTimes
 
 
             ' Travel time is enroute minus dispatch. For example, 14:02:10 to 14:03:40 gives
-            ' 00:01:30. If either end is blank, or the subtraction throws, a zero TimeSpan is
-            ' stored.
-            Dim TravelTime As New TimeSpan
+            ' 00:01:30. If either end is blank, or the subtraction throws, NULL is stored.
+            Dim TravelTime As TimeSpan?
             Try
                 If DispatchedNull = False And EnrouteNull = False Then
                     If IsDate(DispatchTime) = True And IsDate(EnrouteTime) = True Then
                         TravelTime = EnrouteTime.Subtract(DispatchTime)
                     Else
-                        TravelTime = New TimeSpan
+                        TravelTime = Nothing
                     End If
                 Else
-                    TravelTime = New TimeSpan
+                    TravelTime = Nothing
                 End If
             Catch
-                TravelTime = New TimeSpan
+                TravelTime = Nothing
             End Try
 
             ' Scene time is arrived minus enroute. For example, enroute 14:03:40 and arrived
-            ' 14:11:05 give 00:07:25. It is zero when either end is blank.
-            Dim SceneTime As New TimeSpan
+            ' 14:11:05 give 00:07:25. It is NULL when either end is blank.
+            Dim SceneTime As TimeSpan?
 
             Try
                 If EnrouteNull = False And ArrivedNull = False Then
                     If IsDate(ArrivedTime) = True And IsDate(EnrouteTime) = True Then
                         SceneTime = ArrivedTime.Subtract(EnrouteTime)
                     Else
-                        SceneTime = New TimeSpan
+                        SceneTime = Nothing
                     End If
                 Else
-                    SceneTime = New TimeSpan
+                    SceneTime = Nothing
                 End If
             Catch
-                SceneTime = New TimeSpan
+                SceneTime = Nothing
             End Try
             ' The row is located by customer, incident and UnitID, not by UnitResponseID, which
             ' was used to load it.
@@ -198,35 +197,35 @@ Public Class frmNERIS_UnitTimes
             End If
 
 
-            Dim TravelTime As New TimeSpan
+            Dim TravelTime As TimeSpan?
             Try
                 If DispatchedNull = False And EnrouteNull = False Then
                     If IsDate(DispatchTime) = True And IsDate(EnrouteTime) = True Then
                         TravelTime = EnrouteTime.Subtract(DispatchTime)
                     Else
-                        TravelTime = New TimeSpan
+                        TravelTime = Nothing
                     End If
                 Else
-                    TravelTime = New TimeSpan
+                    TravelTime = Nothing
                 End If
             Catch
-                TravelTime = New TimeSpan
+                TravelTime = Nothing
             End Try
 
-            Dim SceneTime As New TimeSpan
+            Dim SceneTime As TimeSpan?
 
             Try
                 If EnrouteNull = False And ArrivedNull = False Then
                     If IsDate(ArrivedTime) = True And IsDate(EnrouteTime) = True Then
                         SceneTime = ArrivedTime.Subtract(EnrouteTime)
                     Else
-                        SceneTime = New TimeSpan
+                        SceneTime = Nothing
                     End If
                 Else
-                    SceneTime = New TimeSpan
+                    SceneTime = Nothing
                 End If
             Catch
-                SceneTime = New TimeSpan
+                SceneTime = Nothing
             End Try
 
 

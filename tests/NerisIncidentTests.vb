@@ -380,6 +380,16 @@ Public Class NerisIncidentTests
             Assert.Equal("EMERGENT|00:02:00|00:07:30", CStr(Db.Scalar("SELECT CONCAT_WS('|', response_mode, time_turnout, time_travel) FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0 AND unit_id_reported = 'L2'", id)))
             'The cleared time was left blank, so none is stored.
             Assert.Equal(0, CInt(Db.Scalar("SELECT COUNT(time_unit_clear) FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0", id)))
+            'A unit saved with its times left blank has no turnout or travel time (NULL, not 00:00:00).
+            watcher.OnShown("frmNERIS_UnitTimes") = Sub(f)
+                                                       Dim t = CType(f, Data_Demon.frmNERIS_UnitTimes)
+                                                       t.Response_modeComboBox.SelectedItem = "EMERGENT"
+                                                       t.SaveUnitResponseTimesButton.PerformClick()
+                                                       If f.Visible Then f.Close()
+                                                   End Sub
+            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "E1").Cells(0)
+            Click(form, "EditUnit_Click")
+            Assert.Equal("EMERGENT", CStr(Db.Scalar("SELECT CONCAT_WS('|', response_mode, time_turnout, time_travel) FROM NERIS_mod_unit_response WHERE Incident_IncidentID = @p0 AND unit_id_reported = 'E1'", id)))
             Assert.True(form.Enabled)
         Finally
             form.Close()
