@@ -219,7 +219,7 @@ Public Class frmStockRoom
                     TblInventoryDataGridView.Enabled = True
                     Exit Sub
                 ElseIf CInt(MoveQty) < Quantity.Value Then                                                  'Decrement qty in stock room & create new inventory item equal to moveQty
-                    Dim Equipmentlocation As String = "Stock Room"
+                    Dim Equipmentlocation As String = GlobalStockRoomID
                     Dim Customers_CustomerID As String = ""
                     Dim MemberInformation_MemberID As String = ""
                     Dim InventoryItem As String = InventoryItemTextBox.Text

@@ -329,7 +329,8 @@ Public Class InventoryTests
         Dim customer = NewDepartment()
         AddItem(customer, "Stock Room", "BC299", "Boots")
         AddItem(customer, "Stock Room", "BC298", "Socks")
-        Using watcher As New DialogWatcher(), input As New Answers()
+        AddItem(customer, "Stock Room", "BC297", "Hood", quantity:=5)
+        Using watcher As New DialogWatcher(), input As New Answers("2")
             Dim members = Data_Demon.My.MyProject.Forms.frmMembers
             members.Show()
             Pump(2600)
@@ -355,6 +356,10 @@ Public Class InventoryTests
             SelectItem(stock.TblInventoryDataGridView, "BC298")
             ClickOn(stock.PicDeleteInventory)
             Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Inventory WHERE Customers_CustomerID = @p0 AND InventoryNumber = 'BC298'", customer)))
+            'Two of five issued: the other three stay in the stock room.
+            SelectItem(stock.TblInventoryDataGridView, "BC297")
+            ClickOn(stock.PicMoveInventory)
+            Assert.Equal(Location(customer, "Stock Room").ToString & "|3", ItemField(customer, "BC297", "EquipmentLocation_LocationID") & "|" & ItemField(customer, "BC297", "Quantity"))
             stock.Close()
             Pump(300)
 
