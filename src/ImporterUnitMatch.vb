@@ -11,4 +11,12 @@ Module ImporterUnitMatch
     Friend Function LineStartsWithUnit(ByVal Line As String, ByVal ApparatusText As String) As Boolean
         Return Mid(Line, 1, ApparatusText.Length) = ApparatusText AndAlso Not Char.IsLetterOrDigit(Line & " ", ApparatusText.Length)
     End Function
+
+    ''' <summary>
+    ''' Finds a unit word of an address (APT, RM, LOT) standing as a word of its own, so "CAMELOT" or "BAPTIST" holds
+    ''' none; a digit may follow it ("APT4"). The last one is found, or the first where Last is False.
+    ''' </summary>
+    Friend Function FindUnitWord(ByVal Address As String, ByVal Word As String, Optional ByVal Last As Boolean = True) As System.Text.RegularExpressions.Match
+        Return System.Text.RegularExpressions.Regex.Match(Address, "(?<![A-Z0-9])" & Word & "(?![A-Z])", If(Last, System.Text.RegularExpressions.RegexOptions.RightToLeft, System.Text.RegularExpressions.RegexOptions.None))
+    End Function
 End Module

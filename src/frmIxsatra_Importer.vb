@@ -705,7 +705,7 @@ Public Class frmIxsatra_Importer
                 If LineLength > 4 Then
                     ' Takes up to 8 characters after "APT" as the unit value, and cuts the APT text
                     ' off the line, as a LOT match below is.
-                    Dim AptMatch = System.Text.RegularExpressions.Regex.Match(textLine, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    Dim AptMatch = FindUnitWord(textLine, "APT")
                     If AptMatch.Success Then
                         pos = AptMatch.Index
                         UnitValue = Trim(Mid(textLine, pos + 4, 8)).Trim
@@ -715,7 +715,7 @@ Public Class frmIxsatra_Importer
 
                     LineLength = textLine.Length
                     If LineLength > 10 Then
-                        Dim LotMatch = System.Text.RegularExpressions.Regex.Match(textLine, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        Dim LotMatch = FindUnitWord(textLine, "LOT")
                         If LotMatch.Success Then
                             pos = LotMatch.Index
                             UnitValue = Trim(Mid(textLine, pos + 4, 8)).Trim

@@ -756,7 +756,7 @@ Public Class frmJefferson_Importer
                     ' Only when a ';' is present. The unit number is up to 8 characters after the
                     ' last "APT", and the address is cut just before it. "123 MAIN ST; SMITH RES
                     ' APT 4B" leaves UnitValue "4B" and "123 MAIN ST; SMITH RES".
-                    Dim AptMatch = System.Text.RegularExpressions.Regex.Match(ItemText, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    Dim AptMatch = FindUnitWord(ItemText, "APT")
                     If location > 10 AndAlso AptMatch.Success Then
                         start_position = AptMatch.Index
                         UnitValue = Trim(Mid(ItemText, start_position + 4, 8)).Trim
@@ -772,7 +772,7 @@ Public Class frmJefferson_Importer
                     location = ItemText.Length
                     ' Runs on the text already cut at APT, so when both appear the LOT value
                     ' replaces the APT one.
-                    Dim LotMatch = System.Text.RegularExpressions.Regex.Match(ItemText, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    Dim LotMatch = FindUnitWord(ItemText, "LOT")
                     If location > 10 AndAlso LotMatch.Success Then
                         start_position = LotMatch.Index
                         UnitValue = Trim(Mid(ItemText, start_position + 4, 8)).Trim

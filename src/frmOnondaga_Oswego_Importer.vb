@@ -430,7 +430,7 @@ Public Class frmOnondaga_Oswego_Importer
                 IndexInt = LineString.IndexOf("Address:")
                 LineString = Trim(Mid(LineString, IndexInt + 9, 75)).Trim
                 LineLength = LineString.Length
-                Dim AptMatch = System.Text.RegularExpressions.Regex.Match(LineString, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                Dim AptMatch = FindUnitWord(LineString, "APT")
                 If LineLength > 10 AndAlso AptMatch.Success Then
                     IndexInt = AptMatch.Index
                     Apt = Trim(Mid(LineString, IndexInt + 4, 8)).Trim

@@ -532,13 +532,13 @@ Public Class frmOntario_Importer
                         CurrentIndex = CurrentLine.IndexOf(",")
                         CurrentLine = Trim(Mid(CurrentLine, CurrentIndex + 2, 75)).Trim
                     End If
-                    Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(CurrentLine, "(?<![A-Z0-9])APT(?![A-Z])")
+                    Dim UnitMatch = FindUnitWord(CurrentLine, "APT", False)
                     If UnitMatch.Success Then
                         IndexCount = UnitMatch.Index
                         Apt = Trim(Mid(CurrentLine, IndexCount, 10)).Trim
                         CurrentLine = Trim(Mid(CurrentLine, 1, IndexCount - 1)).Trim
                     End If
-                    UnitMatch = System.Text.RegularExpressions.Regex.Match(CurrentLine, "(?<![A-Z0-9])LOT(?![A-Z])")
+                    UnitMatch = FindUnitWord(CurrentLine, "LOT", False)
                     If UnitMatch.Success Then
                         IndexCount = UnitMatch.Index
                         Apt = Trim(Mid(CurrentLine, IndexCount, 10)).Trim

@@ -656,7 +656,7 @@ Public Class frmOswego_Importer
                 If LineLength > 4 Then
                     ' APT or RM starts a word and runs into no letter (APT5 and APT#5 count, APTS and RMC
                     ' don't); the unit text is cut off the address.
-                    Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(Line, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    Dim UnitMatch = FindUnitWord(Line, "APT")
                     If UnitMatch.Success Then
                         APos = UnitMatch.Index
                         ' Starts right after "APT" and keeps up to 8 characters.
@@ -664,7 +664,7 @@ Public Class frmOswego_Importer
                         Line = Trim(Mid(Line, 1, APos)).Trim
                     End If
                     ' Checked on the text left before APT, so the RM value wins only when RM comes first.
-                    UnitMatch = System.Text.RegularExpressions.Regex.Match(Line, "(?<![A-Z0-9])RM(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    UnitMatch = FindUnitWord(Line, "RM")
                     If UnitMatch.Success Then
                         APos = UnitMatch.Index
                         UnitValue = Trim(Mid(Line, APos + 3, 8)).Trim

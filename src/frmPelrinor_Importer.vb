@@ -871,7 +871,7 @@ Public Class frmPelrinor_Importer
                         ' "APT" is searched from the end. "12 OAK ST; APT 5" gives UnitValue "5"
                         ' (up to 8 characters after "APT") and UnitPrefix "APARTMENT", and leaves
                         ' "12 OAK ST;" for the next steps.
-                        Dim AptMatch = System.Text.RegularExpressions.Regex.Match(myString, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        Dim AptMatch = FindUnitWord(myString, "APT")
                         If AptMatch.Success Then
                             myStringPosition = AptMatch.Index
                             UnitValue = Trim(Mid(myString, myStringPosition + 4, 8)).Trim
@@ -885,7 +885,7 @@ Public Class frmPelrinor_Importer
                     myStringPosition = myString.IndexOf(";")
                     myStringLength = myString.Length
                     If myStringLength > 10 Then
-                        Dim LotMatch = System.Text.RegularExpressions.Regex.Match(myString, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        Dim LotMatch = FindUnitWord(myString, "LOT")
                         If LotMatch.Success Then
                             myStringPosition = LotMatch.Index
                             UnitValue = Trim(Mid(myString, myStringPosition + 4, 8)).Trim

@@ -588,19 +588,19 @@ Public Class frmSolnolor_Importer
                     iList = rawText.IndexOf(";")
                     iLen = rawText.Length
                     If iLen > 10 Then
-                        Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(rawText, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        Dim UnitMatch = FindUnitWord(rawText, "APT")
                         If UnitMatch.Success Then
                             iList = UnitMatch.Index
                             UnitValue = Trim(Mid(rawText, iList + 4, 8)).Trim
                             UnitPrefix = "APARTMENT"
                         End If
-                        UnitMatch = System.Text.RegularExpressions.Regex.Match(rawText, "(?<![A-Z0-9])RM(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        UnitMatch = FindUnitWord(rawText, "RM")
                         If UnitMatch.Success Then
                             iList = UnitMatch.Index
                             UnitValue = Trim(Mid(rawText, iList + 3, 8)).Trim
                             UnitPrefix = "ROOM"
                         End If
-                        UnitMatch = System.Text.RegularExpressions.Regex.Match(rawText, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        UnitMatch = FindUnitWord(rawText, "LOT")
                         If UnitMatch.Success Then
                             iList = UnitMatch.Index
                             UnitValue = Trim(Mid(rawText, iList + 4, 8)).Trim

@@ -671,7 +671,7 @@ Public Class frmStLawrence_Importer
                     length = tempString.Length
 
                     If length > 10 Then
-                        Dim AptMatch = System.Text.RegularExpressions.Regex.Match(tempString, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        Dim AptMatch = FindUnitWord(tempString, "APT")
                         If AptMatch.Success Then
                             location = AptMatch.Index
                             UnitValue = Trim(Mid(tempString, location + 4, 8)).Trim
@@ -688,7 +688,7 @@ Public Class frmStLawrence_Importer
                     length = tempString.Length
 
                     If length > 10 Then
-                        Dim LotMatch = System.Text.RegularExpressions.Regex.Match(tempString, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        Dim LotMatch = FindUnitWord(tempString, "LOT")
                         If LotMatch.Success Then
                             location = LotMatch.Index
                             UnitValue = Trim(Mid(tempString, location + 4, 8)).Trim

@@ -708,7 +708,7 @@ Public Class frmTioga_Importer
                 strLine = Microsoft.VisualBasic.Trim(Mid(strLine, index + 9, 75)).Trim
                 len = strLine.Length
                 If len > 4 Then
-                    Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(strLine, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    Dim UnitMatch = FindUnitWord(strLine, "APT")
                     If UnitMatch.Success Then
                         index = UnitMatch.Index
                         ' This takes up to 8 characters starting right after "APT".
@@ -721,7 +721,7 @@ Public Class frmTioga_Importer
                     If len > 10 Then
                         ' The LOT text is cut from strLine as the APT text is. LOT is looked for in the text
                         ' left before APT, so its value and prefix replace APT's when LOT comes first.
-                        UnitMatch = System.Text.RegularExpressions.Regex.Match(strLine, "(?<![A-Z0-9])LOT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                        UnitMatch = FindUnitWord(strLine, "LOT")
                         If UnitMatch.Success Then
                             index = UnitMatch.Index
                             UnitValue = Microsoft.VisualBasic.Trim(Mid(strLine, index + 4, 8)).Trim

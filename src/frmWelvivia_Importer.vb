@@ -656,14 +656,14 @@ Public Class frmWelvivia_Importer
                 NoteLength = myNote.Length
 
                 If NoteLength > 4 Then
-                    Dim UnitMatch = System.Text.RegularExpressions.Regex.Match(myNote, "(?<![A-Z0-9])APT(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    Dim UnitMatch = FindUnitWord(myNote, "APT")
                     If UnitMatch.Success Then
                         mypoint = UnitMatch.Index
                         UnitValue = Trim(Mid(myNote, mypoint + 4, 8)).Trim
                         UnitPrefix = "APARTMENT"
                         myNote = Trim(Mid(myNote, 1, mypoint)).Trim
                     End If
-                    UnitMatch = System.Text.RegularExpressions.Regex.Match(myNote, "(?<![A-Z0-9])RM(?![A-Z])", System.Text.RegularExpressions.RegexOptions.RightToLeft)
+                    UnitMatch = FindUnitWord(myNote, "RM")
                     If UnitMatch.Success Then
                         mypoint = UnitMatch.Index
                         UnitValue = Trim(Mid(myNote, mypoint + 3, 8)).Trim
