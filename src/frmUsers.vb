@@ -7,7 +7,6 @@ Public Class frmUsers
     Friend CurrentUser As String = frmLogin.CurrentUser
     Friend GlobalCustomerID As String = frmLogin.GlobalCustomerID
     Friend CurrentUserIndex As Integer = 0
-    Private UserSaved As Boolean = False
 
     Private Sub frmUsers_Load(sender As Object, e As EventArgs) Handles Me.Load
         BindingsAsOnDotNet.Join(Me)
@@ -48,21 +47,20 @@ Public Class frmUsers
         SaveUser()
     End Sub
 
-    Private Sub SaveUser()
+    Private Function SaveUser() As Boolean
         Try
             Dim pass As String = txtPassword.Text.Trim
-            UserSaved = False
             If UsersDataGridView.CurrentRow IsNot Nothing Then CurrentUserIndex = UsersDataGridView.CurrentRow.Index
 
             If txtUser.Text = "" Then
                 MessageBox.Show("The user can not be blank", "USER", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 UsersBindingSource.CancelEdit()
-                Exit Sub               'avoid error
+                Exit Function          'avoid error
             ElseIf pass = "" Then  'passwords are disabled from view
                 Me.Validate()
                 UsersBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-                UserSaved = True
+                SaveUser = True
                 Me.UsersTableAdapter.Fill(Me.DataDemonDataSet.Users, CInt(GlobalCustomerID))                'refresh data'
                 Beep()
                 'return to last selected row'
@@ -76,7 +74,7 @@ Public Class frmUsers
             If txtUser.Text = "" Then
                 MessageBox.Show("The user can not be blank", "USER", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 UsersBindingSource.CancelEdit()
-                Exit Sub               'avoid error
+                Exit Function          'avoid error
             ElseIf pass <> "" Then
 
                 If pass.Length < 8 Then
@@ -121,7 +119,7 @@ Public Class frmUsers
                         Me.Validate()
                         UsersBindingSource.EndEdit()
                         Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
-                        UserSaved = True
+                        SaveUser = True
                         Me.UsersTableAdapter.Fill(Me.DataDemonDataSet.Users, CInt(GlobalCustomerID))             'refresh data'
                         Beep()
                     End If
@@ -136,7 +134,7 @@ Public Class frmUsers
             MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
-    End Sub
+    End Function
 
     Private Sub ViewPasswordRequirementsButton_Click(sender As Object, e As EventArgs) Handles ViewPasswordRequirementsButton.Click
         MessageBox.Show("Minimum Password Requirements:" & vbNewLine & vbNewLine & "8 characters" &
@@ -160,8 +158,7 @@ Public Class frmUsers
                 UsersBindingSource.CancelEdit()
                 Exit Sub               'avoid error
             End If
-            SaveUser()
-            If Not UserSaved Then Exit Sub
+            If Not SaveUser() Then Exit Sub
             UsersBindingSource.AddNew()
             txtUser.Text = ""
             txtPassword.Text = ""
