@@ -111,11 +111,11 @@ Public Class frmWaterLogs
             Query = "SELECT IDNumber, LastName, FirstName, MI, Suffix FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND (Status = 'Active' OR Status = 'Inctive' OR Status = 'Probationary' OR Status = 'CAREER') ORDER BY LastName, FirstName"
 
             'Create Command
-            Using Cmd As New MySqlCommand(Query, MysqlConn)
+            Dim Cmd As New MySqlCommand(Query, MysqlConn)
             Cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
 
             'Create a data reader and Execute the command
-            Using Reader As MySqlDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Dim Reader As MySqlDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             'Read the data and store them in the list
             Dim IDNumber As String = ""
@@ -143,8 +143,6 @@ Public Class frmWaterLogs
             Cmd.Dispose()
             MysqlConn.Dispose()
             End Using
-            End Using
-            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -164,11 +162,11 @@ Public Class frmWaterLogs
             Query = "SELECT Apparatus FROM ApparatusList WHERE Customers_CustomerID = @CustomerID ORDER BY Apparatus"
 
             'Create Command
-            Using Cmd As New MySqlCommand(Query, MysqlConn)
+            Dim Cmd As New MySqlCommand(Query, MysqlConn)
             Cmd.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
 
             'Create a data reader and Execute the command
-            Using Reader As MySqlDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
+            Dim Reader As MySqlDataReader = Cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
             'Read the data and store them in the list
             If Reader.HasRows Then
@@ -182,8 +180,6 @@ Public Class frmWaterLogs
             MysqlConn.Close()
             Cmd.Dispose()
             MysqlConn.Dispose()
-            End Using
-            End Using
             End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Database Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
