@@ -425,9 +425,9 @@ Partial Public Class frmIncidents
                 'Loads Incident Attendance Table
                 IncidentAttendanceTableAdapter.FillByMember(Me.DataDemonDataSet.IncidentAttendance, 0, 0)
 
-                ' CInt(0) is turned into the text "0" when assigned to Text.
-                TotalAttendanceValueLabel.Text = CInt(0)
-                TotalPersonnelValueLabel.Text = CInt(0)
+                ' The number 0 is turned into the text "0" when assigned to Text.
+                TotalAttendanceValueLabel.Text = 0
+                TotalPersonnelValueLabel.Text = 0
 
                 ' The radio-button loaders run on both the empty and non-empty paths, so they
                 ' refresh even when the year has no incidents.
@@ -507,8 +507,8 @@ Partial Public Class frmIncidents
             IncidentListDataGridView.Enabled = True
             NewIncident = False
             IncidentAttendanceTableAdapter.FillByMember(Me.DataDemonDataSet.IncidentAttendance, 0, 0)
-            TotalAttendanceValueLabel.Text = CInt(0)
-            TotalPersonnelValueLabel.Text = CInt(0)
+            TotalAttendanceValueLabel.Text = 0
+            TotalPersonnelValueLabel.Text = 0
         End Try
 
     End Sub
