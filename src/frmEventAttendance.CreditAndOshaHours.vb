@@ -16,7 +16,7 @@ Partial Public Class frmEventAttendance
             Dim strSQL3 As String = "SELECT StationName FROM StationList WHERE Customers_CustomerID = @CustomerID ORDER BY StationName"
             Using SQLcommand3 As New MySqlCommand(strSQL3, SQLconnection3)
             ' The customer ID is sent as a parameter and passed as a string.
-            SQLcommand3.Parameters.AddWithValue("@CustomerID", CStr(GlobalCustomerID))
+            SQLcommand3.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' CloseConnection closes the connection as soon as the reader is closed. The later
             ' Close on the connection then does nothing.
             Dim SQLreader3 As MySqlDataReader = SQLcommand3.ExecuteReader(CommandBehavior.CloseConnection)

@@ -212,7 +212,7 @@ Partial Public Class frmEventAttendance
             ' Catch then ends the paste with nothing uploaded and no message.
             For Each i In data.GetData(DataFormats.FileDrop)
                 Dim file As String = i
-                SourcePath = Path.GetFullPath(file.ToString)
+                SourcePath = Path.GetFullPath(file)
                 UploadAttachment()
             Next
             LoadAttachmentList()
