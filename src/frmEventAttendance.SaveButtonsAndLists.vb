@@ -337,15 +337,15 @@ Partial Public Class frmEventAttendance
                 AttendanceLinkBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(DataDemonDataSet)
 
-                Dim TempTest As String = String.Empty
+                Dim AttendanceID As String = String.Empty
 
 
                 For Each row As DataGridViewRow In TblAttendanceLinkDataGridView.SelectedRows
 
                     ' Column 8 is taken by position. Reordering the grid's columns changes which
                     ' value is passed to DeleteAttendance.
-                    TempTest = TblAttendanceLinkDataGridView.Rows(row.Index).Cells(8).Value.ToString
-                    Me.AttendanceLinkTableAdapter.DeleteAttendance(TempTest, GlobalCustomerID)
+                    AttendanceID = TblAttendanceLinkDataGridView.Rows(row.Index).Cells(8).Value.ToString
+                    Me.AttendanceLinkTableAdapter.DeleteAttendance(AttendanceID, GlobalCustomerID)
 
                 Next
 
