@@ -849,8 +849,8 @@ Partial Public Class frmCalendar
             Using MysqlConn As New MySqlConnection(MysqlDatabaseConnectionString)
             MysqlConn.Open()
             ' Only rows for GlobalCustomerID that have DisplayOnCalendar set are listed.
-            Dim StatusCmd As String = "SELECT EventDate  FROM Attendance WHERE EventDate BETWEEN @FirstDate AND @LastDate AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true"
-            Using StatusSqlCommand As New MySqlCommand(StatusCmd, MysqlConn)
+            Dim StatusSql As String = "SELECT EventDate  FROM Attendance WHERE EventDate BETWEEN @FirstDate AND @LastDate AND Customers_CustomerID = @CustomerID AND DisplayOnCalendar = true"
+            Using StatusSqlCommand As New MySqlCommand(StatusSql, MysqlConn)
             ' The dates are sent as "yyyy-MM-dd" strings, a form MySQL reads as a date. Unlike the
             ' list format below, "-" is a literal character, not a culture separator.
             StatusSqlCommand.Parameters.AddWithValue("@FirstDate", FirstDateString)
