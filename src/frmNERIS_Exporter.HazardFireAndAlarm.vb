@@ -42,7 +42,7 @@ Partial Public Class frmNERIS_Exporter
                     ' Both NULL and empty strings are skipped, so the key is left out rather than
                     ' sent blank. The same pattern repeats for the optional text fields below.
                     If IsDBNull(reader("hazsit_disposition")) = False Then
-                        If reader("hazsit_disposition".ToString()) <> "" Then
+                        If reader("hazsit_disposition") <> "" Then
                             writer.WritePropertyName("disposition")
                             writer.WriteValue((reader("hazsit_disposition").ToString().ToUpper()))
 
@@ -54,7 +54,7 @@ Partial Public Class frmNERIS_Exporter
                         If (reader("hazsit_evacuated") >= 0) Then
 
                             writer.WritePropertyName("evacuated")
-                            writer.WriteValue((reader("hazsit_evacuated".ToString())))
+                            writer.WriteValue((reader("hazsit_evacuated")))
 
 
                         End If
@@ -70,15 +70,15 @@ Partial Public Class frmNERIS_Exporter
                         writer.WritePropertyName("release_occurred")
                         writer.WriteValue(True)
                         If IsDBNull(reader("chemical_dot_class")) = False Then
-                            If (reader("chemical_dot_class".ToString()) <> "") Then
+                            If (reader("chemical_dot_class") <> "") Then
                                 writer.WritePropertyName("dot_class")
-                                writer.WriteValue((reader("chemical_dot_class".ToString().ToUpper())))
+                                writer.WriteValue((reader("chemical_dot_class".ToUpper())))
                             End If
                         End If
                         If IsDBNull(reader("chemical_name")) = False Then
-                            If (reader("chemical_name".ToString()) <> "") Then
+                            If (reader("chemical_name") <> "") Then
                                 writer.WritePropertyName("name")
-                                writer.WriteValue((reader("chemical_name".ToString().ToUpper())))
+                                writer.WriteValue((reader("chemical_name".ToUpper())))
 
                             End If
                         End If
@@ -88,23 +88,23 @@ Partial Public Class frmNERIS_Exporter
                         writer.WriteStartObject()
 
                         If IsDBNull(reader("chemical_release_cause")) = False Then
-                            If (reader("chemical_release_cause".ToString()) <> "") Then
+                            If (reader("chemical_release_cause") <> "") Then
                                 writer.WritePropertyName("cause")
-                                writer.WriteValue((reader("chemical_release_cause".ToString().ToUpper())))
+                                writer.WriteValue((reader("chemical_release_cause".ToUpper())))
 
                             End If
                         End If
                         If IsDBNull(reader("chemical_physical_state")) = False Then
-                            If (reader("chemical_physical_state".ToString()) <> "") Then
+                            If (reader("chemical_physical_state") <> "") Then
                                 writer.WritePropertyName("physical_state")
-                                writer.WriteValue((reader("chemical_physical_state".ToString().ToUpper())))
+                                writer.WriteValue((reader("chemical_physical_state".ToUpper())))
 
                             End If
                         End If
                         If IsDBNull(reader("chemical_release_into")) = False Then
-                            If (reader("chemical_release_into".ToString()) <> "") Then
+                            If (reader("chemical_release_into") <> "") Then
                                 writer.WritePropertyName("released_into")
-                                writer.WriteValue((reader("chemical_release_into".ToString().ToUpper())))
+                                writer.WriteValue((reader("chemical_release_into".ToUpper())))
 
                             End If
                         End If
@@ -154,17 +154,17 @@ Partial Public Class frmNERIS_Exporter
                     writer.WriteStartObject()
 
                     If IsDBNull(reader("fire_water_supply")) = False Then
-                        If (reader("fire_water_supply".ToString()) <> "") Then
+                        If (reader("fire_water_supply") <> "") Then
                             writer.WritePropertyName("water_supply")
-                            writer.WriteValue((reader("fire_water_supply".ToString().ToUpper())))
+                            writer.WriteValue((reader("fire_water_supply".ToUpper())))
 
                         End If
                     End If
 
                     If IsDBNull(reader("fire_investigation_need")) = False Then
-                        If (reader("fire_investigation_need".ToString()) <> "") Then
+                        If (reader("fire_investigation_need") <> "") Then
                             writer.WritePropertyName("investigation_needed")
-                            writer.WriteValue((reader("fire_investigation_need".ToString().ToUpper())))
+                            writer.WriteValue((reader("fire_investigation_need".ToUpper())))
 
                         End If
                     End If
@@ -172,7 +172,7 @@ Partial Public Class frmNERIS_Exporter
                     writer.WritePropertyName("investigation_types")
                     writer.WriteStartArray()
                     If IsDBNull(reader("fire_investigation_type")) = False Then
-                        Dim fireinvestigationTypes As String = reader("fire_investigation_type".ToString().ToUpper())
+                        Dim fireinvestigationTypes As String = reader("fire_investigation_type".ToUpper())
                         ' A NULL or empty value writes the single entry "NONE", so the array is
                         ' never empty for that case.
                         If fireinvestigationTypes = String.Empty Then
@@ -202,7 +202,7 @@ Partial Public Class frmNERIS_Exporter
                     writer.WritePropertyName("suppression_appliances")
                     writer.WriteStartArray()
                     If IsDBNull(reader("fire_suppression_appliance")) = False Then
-                        Dim writesuppression_appliances As String = reader("fire_suppression_appliance".ToString().ToUpper())
+                        Dim writesuppression_appliances As String = reader("fire_suppression_appliance".ToUpper())
                         If writesuppression_appliances = String.Empty Then
                             writer.WriteValue("NONE")
 
@@ -230,25 +230,25 @@ Partial Public Class frmNERIS_Exporter
                         writer.WritePropertyName("type")
                         writer.WriteValue(("STRUCTURE"))
                         If IsDBNull(reader("structure_arrival_conditions")) = False Then
-                            If (reader("structure_arrival_conditions".ToString()) <> "") Then
+                            If (reader("structure_arrival_conditions") <> "") Then
                                 writer.WritePropertyName("arrival_condition")
-                                writer.WriteValue((reader("structure_arrival_conditions".ToString().ToUpper())))
+                                writer.WriteValue((reader("structure_arrival_conditions".ToUpper())))
 
                             End If
                         End If
 
                         If IsDBNull(reader("structure_fire_cause")) = False Then
-                            If (reader("structure_fire_cause".ToString()) <> "") Then
+                            If (reader("structure_fire_cause") <> "") Then
                                 writer.WritePropertyName("cause")
-                                writer.WriteValue((reader("structure_fire_cause".ToString().ToUpper())))
+                                writer.WriteValue((reader("structure_fire_cause".ToUpper())))
 
                             End If
                         End If
 
                         If IsDBNull(reader("structure_damage")) = False Then
-                            If (reader("structure_damage".ToString()) <> "") Then
+                            If (reader("structure_damage") <> "") Then
                                 writer.WritePropertyName("damage_type")
-                                writer.WriteValue((reader("structure_damage".ToString().ToUpper())))
+                                writer.WriteValue((reader("structure_damage".ToUpper())))
 
                             End If
                         End If
@@ -256,14 +256,14 @@ Partial Public Class frmNERIS_Exporter
                         ' floor.
                         If IsDBNull(reader("structure_floor_of_origin")) = False Then
                             writer.WritePropertyName("floor_of_origin")
-                            writer.WriteValue((reader("structure_floor_of_origin".ToString().ToUpper())))
+                            writer.WriteValue((reader("structure_floor_of_origin".ToUpper())))
 
                         End If
                         If IsDBNull(reader("structure_room_of_origin")) = False Then
 
-                            If (reader("structure_room_of_origin".ToString()) <> "") Then
+                            If (reader("structure_room_of_origin") <> "") Then
                                 writer.WritePropertyName("room_of_origin_type")
-                                writer.WriteValue((reader("structure_room_of_origin".ToString().ToUpper())))
+                                writer.WriteValue((reader("structure_room_of_origin".ToUpper())))
 
                             End If
                         End If
@@ -282,14 +282,14 @@ Partial Public Class frmNERIS_Exporter
                         ' written.
                         If IsDBNull(reader("outside_fire_acres_burned")) = False Then
                             writer.WritePropertyName("acres_burned")
-                            writer.WriteValue((reader("outside_fire_acres_burned".ToString())))
+                            writer.WriteValue((reader("outside_fire_acres_burned")))
 
                         End If
 
                         If IsDBNull(reader("outside_fire_cause")) = False Then
-                            If (reader("outside_fire_cause".ToString()) <> "") Then
+                            If (reader("outside_fire_cause") <> "") Then
                                 writer.WritePropertyName("cause")
-                                writer.WriteValue((reader("outside_fire_cause".ToString().ToUpper())))
+                                writer.WriteValue((reader("outside_fire_cause".ToUpper())))
 
                             End If
                         End If
@@ -336,7 +336,7 @@ Partial Public Class frmNERIS_Exporter
 
                     ' A NULL presence writes no "smoke_alarm" property for this row.
                     If IsDBNull(reader("smoke_alarm_presence")) = False Then
-                        If CStr(reader("smoke_alarm_presence".ToString().ToUpper())) = "PRESENT" Then
+                        If CStr(reader("smoke_alarm_presence".ToUpper())) = "PRESENT" Then
                             ' A PRESENT alarm with a NULL operation writes no "smoke_alarm" at
                             ' all, not even its presence.
                             If IsDBNull(reader("smoke_alarm_operation")) = False Then
@@ -359,7 +359,7 @@ Partial Public Class frmNERIS_Exporter
                                 ' A NULL type gives an empty array. Unlike the fire arrays, "NONE"
                                 ' is never written here.
                                 If IsDBNull(reader("smoke_alarm_type")) = False Then
-                                    Dim writesmoke_alarm_type As String = reader("smoke_alarm_type".ToString().ToUpper())
+                                    Dim writesmoke_alarm_type As String = reader("smoke_alarm_type".ToUpper())
 
                                     Dim stringParts As Array = writesmoke_alarm_type.Split(","c)
                                     If writesmoke_alarm_type.Length > 2 Then
@@ -393,9 +393,9 @@ Partial Public Class frmNERIS_Exporter
                                     writer.WritePropertyName("type")
                                     writer.WriteValue(("OPERATED_ALERTED_OCCUPANT"))
                                     If IsDBNull(reader("smoke_alarm_operation_action")) = False Then
-                                        If reader("smoke_alarm_operation_action".ToString()) <> "" Then
+                                        If reader("smoke_alarm_operation_action") <> "" Then
                                             writer.WritePropertyName("occupant_action")
-                                            writer.WriteValue((reader("smoke_alarm_operation_action".ToString().ToUpper())))
+                                            writer.WriteValue((reader("smoke_alarm_operation_action".ToUpper())))
 
                                         End If
                                     End If
@@ -412,9 +412,9 @@ Partial Public Class frmNERIS_Exporter
                                     writer.WritePropertyName("type")
                                     writer.WriteValue(("FAILED_TO_OPERATE"))
                                     If IsDBNull(reader("smoke_alarm_operation_fail")) = False Then
-                                        If reader("smoke_alarm_operation_fail".ToString()) <> "" Then
+                                        If reader("smoke_alarm_operation_fail") <> "" Then
                                             writer.WritePropertyName("failure_reason")
-                                            writer.WriteValue((reader("smoke_alarm_operation_fail".ToString().ToUpper())))
+                                            writer.WriteValue((reader("smoke_alarm_operation_fail".ToUpper())))
 
                                         End If
                                     End If
@@ -428,9 +428,9 @@ Partial Public Class frmNERIS_Exporter
                                     writer.WriteStartObject()
 
                                     If IsDBNull(reader("smoke_alarm_operation")) = False Then
-                                        If (reader("smoke_alarm_operation".ToString()) <> "") Then
+                                        If (reader("smoke_alarm_operation") <> "") Then
                                             writer.WritePropertyName("type")
-                                            writer.WriteValue((reader("smoke_alarm_operation".ToString().ToUpper())))
+                                            writer.WriteValue((reader("smoke_alarm_operation".ToUpper())))
 
                                         End If
                                     End If
@@ -449,9 +449,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("presence")
                             writer.WriteStartObject()
                             If IsDBNull(reader("smoke_alarm_presence")) = False Then
-                                If (reader("smoke_alarm_presence".ToString()) <> "") Then
+                                If (reader("smoke_alarm_presence") <> "") Then
                                     writer.WritePropertyName("type")
-                                    writer.WriteValue((reader("smoke_alarm_presence".ToString().ToUpper())))
+                                    writer.WriteValue((reader("smoke_alarm_presence".ToUpper())))
 
                                 End If
                             End If
@@ -461,7 +461,7 @@ Partial Public Class frmNERIS_Exporter
                     End If
                     ' A NULL presence writes no "fire_alarm" property for this row.
                     If IsDBNull(reader("fire_alarm_presence")) = False Then
-                        If CStr(reader("fire_alarm_presence".ToString().ToUpper())) = "PRESENT" Then
+                        If CStr(reader("fire_alarm_presence".ToUpper())) = "PRESENT" Then
                             writer.WritePropertyName("fire_alarm")
                             writer.WriteStartObject()
                             writer.WritePropertyName("presence")
@@ -473,17 +473,17 @@ Partial Public Class frmNERIS_Exporter
                             ' This list is written as one value and is not split on commas, unlike
                             ' the smoke and other alarm types.
                             If IsDBNull(reader("fire_alarm_type")) = False Then
-                                If (reader("fire_alarm_type".ToString()) <> "") Then
-                                    writer.WriteValue((reader("fire_alarm_type".ToString().ToUpper())))
+                                If (reader("fire_alarm_type") <> "") Then
+                                    writer.WriteValue((reader("fire_alarm_type".ToUpper())))
 
                                 End If
                             End If
                             writer.WriteEndArray()
                             ' "operation_type" is written inside "presence", after "alarm_types".
                             If IsDBNull(reader("fire_alarm_operation")) = False Then
-                                If (reader("fire_alarm_operation".ToString()) <> "") Then
+                                If (reader("fire_alarm_operation") <> "") Then
                                     writer.WritePropertyName("operation_type")
-                                    writer.WriteValue((reader("fire_alarm_operation".ToString().ToUpper())))
+                                    writer.WriteValue((reader("fire_alarm_operation".ToUpper())))
 
                                 End If
                             End If
@@ -496,9 +496,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("presence")
                             writer.WriteStartObject()
                             If IsDBNull(reader("fire_alarm_presence")) = False Then
-                                If (reader("fire_alarm_presence".ToString()) <> "") Then
+                                If (reader("fire_alarm_presence") <> "") Then
                                     writer.WritePropertyName("type")
-                                    writer.WriteValue((reader("fire_alarm_presence".ToString().ToUpper())))
+                                    writer.WriteValue((reader("fire_alarm_presence".ToUpper())))
 
                                 End If
                             End If
@@ -508,7 +508,7 @@ Partial Public Class frmNERIS_Exporter
                     End If
                     ' A NULL presence writes no "other_alarm" property for this row.
                     If IsDBNull(reader("other_alarm_presence")) = False Then
-                        If CStr(reader("other_alarm_presence".ToString().ToUpper())) = "PRESENT" Then
+                        If CStr(reader("other_alarm_presence".ToUpper())) = "PRESENT" Then
                             writer.WritePropertyName("other_alarm")
                             writer.WriteStartObject()
                             writer.WritePropertyName("presence")
@@ -521,7 +521,7 @@ Partial Public Class frmNERIS_Exporter
                             ' The same comma split and length rule applies as for the smoke alarm
                             ' types. No operation data is written for other alarms.
                             If IsDBNull(reader("other_alarm_type")) = False Then
-                                Dim writeother_alarm_type As String = reader("other_alarm_type".ToString().ToUpper())
+                                Dim writeother_alarm_type As String = reader("other_alarm_type".ToUpper())
 
                                 Dim stringParts As Array = writeother_alarm_type.Split(","c)
                                 If writeother_alarm_type.Length > 2 Then
@@ -543,9 +543,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("presence")
                             writer.WriteStartObject()
                             If IsDBNull(reader("other_alarm_presence")) = False Then
-                                If (reader("other_alarm_presence".ToString()) <> "") Then
+                                If (reader("other_alarm_presence") <> "") Then
                                     writer.WritePropertyName("type")
-                                    writer.WriteValue((reader("other_alarm_presence".ToString().ToUpper())))
+                                    writer.WriteValue((reader("other_alarm_presence".ToUpper())))
 
                                 End If
                             End If

@@ -31,64 +31,64 @@ Partial Public Class frmNERIS_Exporter
                     ' The DBNull test guards the empty-string test, so a null value and "" both
                     ' mean the property is omitted.
                     If IsDBNull(daILT("csop_postal_comm")) = False Then
-                        If daILT("csop_postal_comm".ToString) <> "" Then
+                        If daILT("csop_postal_comm") <> "" Then
                             writer.WritePropertyName("postal_community")
-                            writer.WriteValue(daILT("csop_postal_comm".ToString.ToUpper))
+                            writer.WriteValue(daILT("csop_postal_comm".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("csop_postal_code")) = False Then
-                        If daILT("csop_postal_code".ToString) <> "" Then
+                        If daILT("csop_postal_code") <> "" Then
                             writer.WritePropertyName("postal_code")
-                            writer.WriteValue(daILT("csop_postal_code".ToString.ToUpper))
+                            writer.WriteValue(daILT("csop_postal_code".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("csop_county")) = False Then
-                        If daILT("csop_county".ToString) <> "" Then
+                        If daILT("csop_county") <> "" Then
                             writer.WritePropertyName("county")
-                            writer.WriteValue(daILT("csop_county".ToString.ToUpper))
+                            writer.WriteValue(daILT("csop_county".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("csop_state")) = False Then
-                        If daILT("csop_state".ToString) <> "" Then
+                        If daILT("csop_state") <> "" Then
                             writer.WritePropertyName("state")
-                            writer.WriteValue(daILT("csop_state".ToString.ToUpper))
+                            writer.WriteValue(daILT("csop_state".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("csop_country")) = False Then
-                        If daILT("csop_country".ToString) <> "" Then
+                        If daILT("csop_country") <> "" Then
                             writer.WritePropertyName("country")
-                            writer.WriteValue(daILT("csop_country".ToString.ToUpper))
+                            writer.WriteValue(daILT("csop_country".ToUpper))
                         End If
                     End If
 
                     If IsDBNull(daILT("nl_site")) = False Then
-                        If daILT("nl_site".ToString) <> "" Then
+                        If daILT("nl_site") <> "" Then
                             writer.WritePropertyName("site")
-                            writer.WriteValue(daILT("nl_site".ToString.ToUpper))
+                            writer.WriteValue(daILT("nl_site".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("nl_subsite")) = False Then
-                        If daILT("nl_subsite".ToString) <> "" Then
+                        If daILT("nl_subsite") <> "" Then
                             writer.WritePropertyName("subsite")
-                            writer.WriteValue(daILT("nl_subsite".ToString.ToUpper))
+                            writer.WriteValue(daILT("nl_subsite".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("nl_structure")) = False Then
-                        If daILT("nl_structure".ToString) <> "" Then
+                        If daILT("nl_structure") <> "" Then
                             writer.WritePropertyName("structure")
-                            writer.WriteValue(daILT("nl_structure".ToString.ToUpper))
+                            writer.WriteValue(daILT("nl_structure".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("nl_unit_pre_type")) = False Then
-                        If daILT("nl_unit_pre_type".ToString) <> "" Then
+                        If daILT("nl_unit_pre_type") <> "" Then
                             writer.WritePropertyName("unit_prefix")
-                            writer.WriteValue(daILT("nl_unit_pre_type".ToString.ToUpper))
+                            writer.WriteValue(daILT("nl_unit_pre_type".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("nl_unit_value")) = False Then
-                        If daILT("nl_unit_value".ToString) <> "" Then
+                        If daILT("nl_unit_value") <> "" Then
                             writer.WritePropertyName("unit_value")
-                            writer.WriteValue(daILT("nl_unit_value".ToString.ToUpper))
+                            writer.WriteValue(daILT("nl_unit_value".ToUpper))
                         End If
                     End If
 
@@ -97,20 +97,20 @@ Partial Public Class frmNERIS_Exporter
                     ' columns are filled. The HIGHWAY and INTERSECTION blocks below also sit
                     ' inside this null check, so a null nl_additional_info skips them too.
                     If IsDBNull(daILT("nl_additional_info")) = False Then
-                        If daILT("nl_additional_info".ToString) <> "" Then
+                        If daILT("nl_additional_info") <> "" Then
                             incident_classification = daILT("nl_additional_info").ToString.ToUpper
 
                             If IsDBNull(daILT("place")) = False Then
-                                If daILT("place".ToString) <> "" Then
+                                If daILT("place") <> "" Then
                                     writer.WritePropertyName("place_type")
-                                    writer.WriteValue(daILT("place".ToString.ToUpper))
+                                    writer.WriteValue(daILT("place".ToUpper))
                                 End If
                             End If
 
                             If IsDBNull(daILT("sn_pre_dir")) = False Then
-                                If daILT("sn_pre_dir".ToString) <> "" Then
+                                If daILT("sn_pre_dir") <> "" Then
                                     writer.WritePropertyName("street_prefix_direction")
-                                    writer.WriteValue(daILT("sn_pre_dir".ToString.ToUpper))
+                                    writer.WriteValue(daILT("sn_pre_dir".ToUpper))
                                 End If
                             End If
 
@@ -119,28 +119,28 @@ Partial Public Class frmNERIS_Exporter
                                 ' written.
                                 If daILT("an_number") > 0 Then
                                     writer.WritePropertyName("number")
-                                    writer.WriteValue(daILT("an_number".ToString))
+                                    writer.WriteValue(daILT("an_number"))
                                 End If
                             End If
 
                             If IsDBNull(daILT("sn_street_name")) = False Then
-                                If daILT("sn_street_name".ToString) <> "" Then
+                                If daILT("sn_street_name") <> "" Then
                                     writer.WritePropertyName("street")
-                                    writer.WriteValue(daILT("sn_street_name".ToString.ToUpper))
+                                    writer.WriteValue(daILT("sn_street_name".ToUpper))
                                 End If
                             End If
 
                             If IsDBNull(daILT("sn_post_type")) = False Then
-                                If daILT("sn_post_type".ToString) <> "" Then
+                                If daILT("sn_post_type") <> "" Then
                                     writer.WritePropertyName("street_postfix")
-                                    writer.WriteValue(daILT("sn_post_type".ToString.ToUpper))
+                                    writer.WriteValue(daILT("sn_post_type".ToUpper))
                                 End If
                             End If
 
                             If IsDBNull(daILT("sn_post_directional")) = False Then
-                                If daILT("sn_post_directional".ToString) <> "" Then
+                                If daILT("sn_post_directional") <> "" Then
                                     writer.WritePropertyName("street_postfix_direction")
-                                    writer.WriteValue(daILT("sn_post_directional".ToString.ToUpper))
+                                    writer.WriteValue(daILT("sn_post_directional".ToUpper))
                                 End If
                             End If
                         End If
@@ -149,15 +149,15 @@ Partial Public Class frmNERIS_Exporter
                         ' rows.
                         If incident_classification = "HIGHWAY" Then
                             If IsDBNull(daILT("sn_dir_of_travel")) = False Then
-                                If daILT("sn_dir_of_travel".ToString) <> "" Then
+                                If daILT("sn_dir_of_travel") <> "" Then
                                     writer.WritePropertyName("direction_of_travel")
-                                    writer.WriteValue(daILT("sn_dir_of_travel".ToString.ToUpper))
+                                    writer.WriteValue(daILT("sn_dir_of_travel".ToUpper))
                                 End If
                             End If
                             If IsDBNull(daILT("an_distance_marker")) = False Then
-                                If daILT("an_distance_marker".ToString) <> "" Then
+                                If daILT("an_distance_marker") <> "" Then
                                     writer.WritePropertyName("distance_marker")
-                                    writer.WriteValue(daILT("an_distance_marker".ToString.ToUpper))
+                                    writer.WriteValue(daILT("an_distance_marker".ToUpper))
                                 End If
                             End If
                         End If
@@ -170,9 +170,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteStartArray()
                             writer.WriteStartObject()
                             If IsDBNull(daILT("cross_street")) = False Then
-                                If daILT("cross_street".ToString) <> "" Then
+                                If daILT("cross_street") <> "" Then
                                     writer.WritePropertyName("street")
-                                    writer.WriteValue(daILT("cross_street".ToString.ToUpper))
+                                    writer.WriteValue(daILT("cross_street".ToUpper))
                                 End If
                             End If
                             writer.WritePropertyName("cross_street_modifier")
@@ -231,19 +231,19 @@ Partial Public Class frmNERIS_Exporter
                     writer.WritePropertyName("use_type")
                     ' Type and subtype are joined with "||"; for example, use_type A and
                     ' use_subtype B give "A||B".
-                    writer.WriteValue(daILT("use_type".ToString.ToUpper) & "||" & daILT("use_subtype".ToString.ToUpper))
+                    writer.WriteValue(daILT("use_type".ToUpper) & "||" & daILT("use_subtype".ToUpper))
                     ' The round trip through text gives the same result as CBool(use_secondary).
                     ' secondary_use is written only when that is True.
                     If CBool(CBool(daILT("use_secondary")).ToString.ToLower) = True Then
                         writer.WritePropertyName("secondary_use")
-                        writer.WriteValue(daILT("use_type_secondary".ToString.ToUpper) & "||" & daILT("use_subtype_secondary".ToString.ToUpper))
+                        writer.WriteValue(daILT("use_type_secondary".ToUpper) & "||" & daILT("use_subtype_secondary".ToUpper))
                     End If
 
                     ' A vacancy cause is written only when the location is not in use, the
                     ' opposite of the in_use flag above.
                     If CBool(CBool(daILT("use_status")).ToString.ToLower) = False Then
                         writer.WritePropertyName("vacancy_cause")
-                        writer.WriteValue(daILT("use_vacancy".ToString.ToUpper))
+                        writer.WriteValue(daILT("use_vacancy".ToUpper))
                     End If
 
                     writer.WriteEndObject()
@@ -291,7 +291,7 @@ Partial Public Class frmNERIS_Exporter
                     ' boundaries could no longer be told apart. Single "|" and spaces are dropped.
                     ' CStr on a null value throws. An empty string yields one primary entry with
                     ' an empty type.
-                    Dim FType As Array = CStr(daILT("incident_final_type".ToString())). _
+                    Dim FType As Array = CStr(daILT("incident_final_type")). _
                         Replace("||", "^"). _
                         Replace("|", ""). _
                         Replace(",", "||"). _
@@ -348,7 +348,7 @@ Partial Public Class frmNERIS_Exporter
                     Dim ArrayTypes As Array
                     ' A DBNull value cannot be converted to a String, so it throws here and ends
                     ' the section in the Catch.
-                    Dim SDCT As String = daILT("incident_actions_taken".ToString)
+                    Dim SDCT As String = daILT("incident_actions_taken")
                     SDCT = SDCT.Replace("||", "^")
                     SDCT = SDCT.Replace("|", "")
                     SDCT = SDCT.Replace(",", "||")
@@ -448,7 +448,7 @@ Partial Public Class frmNERIS_Exporter
                         If IsDBNull(daILT("incident_aid_department_name")) = False Then
                             ' Names are split on "," without trimming, so the text between commas
                             ' is looked up as is, leading spaces included.
-                            Dim Str As String = daILT("incident_aid_department_name".ToString)
+                            Dim Str As String = daILT("incident_aid_department_name")
                             Dim strArry As Array = Str.Split(",")
                             ' A list of two characters or fewer counts as no partners. In that
                             ' case, as with a null list, the aids array is written empty.
@@ -473,7 +473,7 @@ Partial Public Class frmNERIS_Exporter
 
                                         Do While dardFD.Read
 
-                                            Dim aid_department As String = dardFD("NERIS_ID".ToString.ToUpper)
+                                            Dim aid_department As String = dardFD("NERIS_ID".ToUpper)
 
                                             ' Rows with an empty NERIS id are skipped.
                                             If aid_department <> "" Then
@@ -543,27 +543,27 @@ Partial Public Class frmNERIS_Exporter
                     writer.WriteStartArray()
                     writer.WriteStartObject()
                     If IsDBNull(daILT("patient_evaluation_care")) = False Then
-                        If daILT("patient_evaluation_care".ToString) <> "" Then
+                        If daILT("patient_evaluation_care") <> "" Then
                             writer.WritePropertyName("patient_care_evaluation")
-                            writer.WriteValue(daILT("patient_evaluation_care".ToString.ToUpper))
+                            writer.WriteValue(daILT("patient_evaluation_care".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("patient_care_report")) = False Then
-                        If daILT("patient_care_report".ToString) <> "" Then
+                        If daILT("patient_care_report") <> "" Then
                             writer.WritePropertyName("patient_care_report_id")
-                            writer.WriteValue(daILT("patient_care_report".ToString.ToUpper))
+                            writer.WriteValue(daILT("patient_care_report".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("patient_improved_status")) = False Then
-                        If daILT("patient_improved_status".ToString) <> "" Then
+                        If daILT("patient_improved_status") <> "" Then
                             writer.WritePropertyName("patient_status")
-                            writer.WriteValue(daILT("patient_improved_status".ToString.ToUpper))
+                            writer.WriteValue(daILT("patient_improved_status".ToUpper))
                         End If
                     End If
                     If IsDBNull(daILT("medical_disposition")) = False Then
-                        If daILT("medical_disposition".ToString) <> "" Then
+                        If daILT("medical_disposition") <> "" Then
                             writer.WritePropertyName("transport_disposition")
-                            writer.WriteValue(daILT("medical_disposition".ToString.ToUpper))
+                            writer.WriteValue(daILT("medical_disposition".ToUpper))
                         End If
                     End If
                     writer.WriteEndObject()

@@ -30,21 +30,21 @@ Partial Public Class frmNERIS_Exporter
                     writer.WritePropertyName("type")
                     writer.WriteValue("NONFF")
                     If Not IsDBNull(reader("nonff_rescue_birth_month_year")) Then
-                        If reader("nonff_rescue_birth_month_year".ToString) <> "" Then
+                        If reader("nonff_rescue_birth_month_year") <> "" Then
                             writer.WritePropertyName("birth_month_year")
-                            writer.WriteValue(reader("nonff_rescue_birth_month_year".ToString))
+                            writer.WriteValue(reader("nonff_rescue_birth_month_year"))
                         End If
                     End If
                     If Not IsDBNull(reader("nonff_rescue_gender")) Then
-                        If reader("nonff_rescue_gender".ToString) <> "" Then
+                        If reader("nonff_rescue_gender") <> "" Then
                             writer.WritePropertyName("gender")
-                            writer.WriteValue(reader("nonff_rescue_gender".ToString.ToUpper))
+                            writer.WriteValue(reader("nonff_rescue_gender".ToUpper))
                         End If
                     End If
                     If Not IsDBNull(reader("nonff_rescue_race")) Then
-                        If reader("nonff_rescue_race".ToString) <> "" Then
+                        If reader("nonff_rescue_race") <> "" Then
                             writer.WritePropertyName("race")
-                            writer.WriteValue(reader("nonff_rescue_race".ToString.ToUpper))
+                            writer.WriteValue(reader("nonff_rescue_race".ToUpper))
                         End If
                     End If
                     writer.WritePropertyName("casualty")
@@ -56,15 +56,15 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("injury_or_noninjury")
                             writer.WriteStartObject()
                             If Not IsDBNull(reader("nonff_casualty_casualty_type")) Then
-                                If reader("nonff_casualty_casualty_type".ToString) <> "" Then
+                                If reader("nonff_casualty_casualty_type") <> "" Then
                                     writer.WritePropertyName("type")
-                                    writer.WriteValue(reader("nonff_casualty_casualty_type".ToString.ToUpper))
+                                    writer.WriteValue(reader("nonff_casualty_casualty_type".ToUpper))
                                 End If
                             End If
                             If Not IsDBNull(reader("nonff_casualty_casualty_cause")) Then
-                                If reader("nonff_casualty_casualty_cause".ToString) <> "" Then
+                                If reader("nonff_casualty_casualty_cause") <> "" Then
                                     writer.WritePropertyName("cause")
-                                    writer.WriteValue(reader("nonff_casualty_casualty_cause".ToString.ToUpper))
+                                    writer.WriteValue(reader("nonff_casualty_casualty_cause".ToUpper))
                                 End If
                             End If
                             writer.WriteEndObject()
@@ -83,9 +83,9 @@ Partial Public Class frmNERIS_Exporter
                     writer.WritePropertyName("ffrescue_or_nonffrescue")
                     writer.WriteStartObject()
                     If Not IsDBNull(reader("nonff_rescue_type")) Then
-                        If reader("nonff_rescue_type".ToString) <> "" Then
+                        If reader("nonff_rescue_type") <> "" Then
                             writer.WritePropertyName("type")
-                            writer.WriteValue(reader("nonff_rescue_type".ToString.ToUpper))
+                            writer.WriteValue(reader("nonff_rescue_type".ToUpper))
                         End If
                     End If
                     Dim Rescue_Act As String = reader("nonff_rescue_type").ToString
@@ -95,7 +95,7 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("actions")
                             writer.WriteStartArray()
                             If Not IsDBNull(reader("nonff_rescue_actions")) Then
-                                Dim actions As String = reader("nonff_rescue_actions".ToString.ToUpper)
+                                Dim actions As String = reader("nonff_rescue_actions".ToUpper)
                                 Dim actionArray = actions.Split(",")
                                 ' A value of two characters or fewer yields an empty actions
                                 ' array. Otherwise each comma-separated piece is written as is, so
@@ -112,7 +112,7 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteStartArray()
                             ' The impediments array always holds exactly one entry, taken from the
                             ' column.
-                            writer.WriteValue(reader("nonff_rescue_impedance_type".ToString.ToUpper))
+                            writer.WriteValue(reader("nonff_rescue_impedance_type".ToUpper))
                             writer.WriteEndArray()
                     End Select
                     Select Case reader("nonff_rescue_primary_mode").ToString
@@ -122,21 +122,21 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("type")
                             writer.WriteValue("REMOVAL_FROM_STRUCTURE")
                             If Not IsDBNull(reader("nonff_rescue_removal_path_type")) Then
-                                If reader("nonff_rescue_removal_path_type".ToString) <> "" Then
+                                If reader("nonff_rescue_removal_path_type") <> "" Then
                                     writer.WritePropertyName("rescue_path_type")
-                                    writer.WriteValue(reader("nonff_rescue_removal_path_type".ToString.ToUpper))
+                                    writer.WriteValue(reader("nonff_rescue_removal_path_type".ToUpper))
                                 End If
                             End If
                             If Not IsDBNull(reader("nonff_rescue_elevation_type")) Then
-                                If reader("nonff_rescue_elevation_type".ToString) <> "" Then
+                                If reader("nonff_rescue_elevation_type") <> "" Then
                                     writer.WritePropertyName("elevation_type")
-                                    writer.WriteValue(reader("nonff_rescue_elevation_type".ToString.ToUpper))
+                                    writer.WriteValue(reader("nonff_rescue_elevation_type".ToUpper))
                                 End If
                             End If
                             If Not IsDBNull(reader("nonff_rescue_room_type")) Then
-                                If reader("nonff_rescue_room_type".ToString) <> "" Then
+                                If reader("nonff_rescue_room_type") <> "" Then
                                     writer.WritePropertyName("room_type")
-                                    writer.WriteValue(reader("nonff_rescue_room_type".ToString.ToUpper))
+                                    writer.WriteValue(reader("nonff_rescue_room_type".ToUpper))
                                 End If
                             End If
                             writer.WritePropertyName("gas_isolation")
@@ -146,9 +146,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("fire_removal")
                             writer.WriteStartObject()
                             If Not IsDBNull(reader("nonff_rescue_fire_relative_time")) Then
-                                If reader("nonff_rescue_fire_relative_time".ToString) <> "" Then
+                                If reader("nonff_rescue_fire_relative_time") <> "" Then
                                     writer.WritePropertyName("relative_suppression_time")
-                                    writer.WriteValue(reader("nonff_rescue_fire_relative_time".ToString.ToUpper))
+                                    writer.WriteValue(reader("nonff_rescue_fire_relative_time".ToUpper))
                                 End If
                             End If
                             ' The two closings end fire_removal and removal_or_nonremoval.

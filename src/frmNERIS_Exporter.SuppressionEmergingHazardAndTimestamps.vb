@@ -38,7 +38,7 @@ Partial Public Class frmNERIS_Exporter
                     If IsDBNull(reader1("fire_Suppression_presence")) = False Then
                         ' Only PRESENT builds the full structure; any other non-null presence
                         ' takes the Else branch, which writes presence.type alone.
-                        If CStr(reader1("fire_Suppression_presence".ToString.ToUpper)) = "PRESENT" Then
+                        If CStr(reader1("fire_Suppression_presence".ToUpper)) = "PRESENT" Then
                             writer.WritePropertyName("fire_suppression")
                             writer.WriteStartObject() 'open outer container
                             writer.WritePropertyName("presence")
@@ -52,26 +52,26 @@ Partial Public Class frmNERIS_Exporter
                             ' sprinklers_activated is written only for the two OPERATED_ outcomes;
                             ' failure_reason below only for OPERATED_NOT_EFFECTIVE and
                             ' NO_OPERATION.
-                            If IsDBNull(reader1("fire_suppression_operation")) = False AndAlso (reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_NOT_EFFECTIVE" Or reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_EFFECTIVE") Then
+                            If IsDBNull(reader1("fire_suppression_operation")) = False AndAlso (reader1("fire_suppression_operation".ToUpper) = "OPERATED_NOT_EFFECTIVE" Or reader1("fire_suppression_operation".ToUpper) = "OPERATED_EFFECTIVE") Then
                                 writer.WritePropertyName("sprinklers_activated")
-                                writer.WriteValue(reader1("fire_suppression_operation_sprinkler".ToString))
+                                writer.WriteValue(reader1("fire_suppression_operation_sprinkler"))
                             End If
                             If IsDBNull(reader1("fire_suppression_operation")) = False Then
-                                If reader1("fire_suppression_operation".ToString) <> "" Then
+                                If reader1("fire_suppression_operation") <> "" Then
                                     writer.WritePropertyName("type")
-                                    writer.WriteValue(reader1("fire_suppression_operation".ToString.ToUpper))
+                                    writer.WriteValue(reader1("fire_suppression_operation".ToUpper))
                                 End If
                             End If
-                            If IsDBNull(reader1("fire_suppression_operation")) = False AndAlso (reader1("fire_suppression_operation".ToString.ToUpper) = "OPERATED_NOT_EFFECTIVE" Or reader1("fire_suppression_operation".ToString.ToUpper) = "NO_OPERATION") Then
+                            If IsDBNull(reader1("fire_suppression_operation")) = False AndAlso (reader1("fire_suppression_operation".ToUpper) = "OPERATED_NOT_EFFECTIVE" Or reader1("fire_suppression_operation".ToUpper) = "NO_OPERATION") Then
                                 writer.WritePropertyName("failure_reason")
-                                writer.WriteValue(reader1("fire_suppression_operation_failure".ToString.ToUpper))
+                                writer.WriteValue(reader1("fire_suppression_operation_failure".ToUpper))
                             End If
                             writer.WriteEndObject() 'close effectiveness
                             writer.WriteEndObject() 'close operation_type
                             writer.WritePropertyName("suppression_types")
                             writer.WriteStartArray()
                             If IsDBNull(reader1("fire_suppression_type")) = False Then
-                                Dim str1 As String = reader1("fire_suppression_type".ToString.ToUpper)
+                                Dim str1 As String = reader1("fire_suppression_type".ToUpper)
                                 ' Each comma-separated piece becomes its own object; pieces are
                                 ' not trimmed, so "X, Y" yields "X" and " Y".
                                 Dim SplitString1 As Array = str1.Split(",")
@@ -84,9 +84,9 @@ Partial Public Class frmNERIS_Exporter
                                         ' full_partial comes from one column, so every suppression
                                         ' type object repeats the same value.
                                         If IsDBNull(reader1("fire_suppression_full_partial")) = False Then
-                                            If reader1("fire_suppression_full_partial".ToString) <> "" Then
+                                            If reader1("fire_suppression_full_partial") <> "" Then
                                                 writer.WritePropertyName("full_partial")
-                                                writer.WriteValue(reader1("fire_suppression_full_partial".ToString.ToUpper))
+                                                writer.WriteValue(reader1("fire_suppression_full_partial".ToUpper))
                                             End If
                                         End If
                                         writer.WritePropertyName("type")
@@ -105,9 +105,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("presence")
                             writer.WriteStartObject() 'open presence
                             If IsDBNull(reader1("fire_suppression_presence")) = False Then
-                                If reader1("fire_suppression_presence".ToString) <> "" Then
+                                If reader1("fire_suppression_presence") <> "" Then
                                     writer.WritePropertyName("type")
-                                    writer.WriteValue(reader1("fire_suppression_presence".ToString.ToUpper))
+                                    writer.WriteValue(reader1("fire_suppression_presence".ToUpper))
                                 End If
                             End If
 
@@ -118,17 +118,17 @@ Partial Public Class frmNERIS_Exporter
                     If IsDBNull(reader1("cooking_fire_Suppression_presence")) = False Then
                         ' Same split rule as fire_suppression_type, but cooking suppression types
                         ' are written as a plain string array, not objects.
-                        If CStr(reader1("cooking_fire_Suppression_presence".ToString.ToUpper)) = "PRESENT" Then
+                        If CStr(reader1("cooking_fire_Suppression_presence".ToUpper)) = "PRESENT" Then
                             writer.WritePropertyName("cooking_fire_suppression")
                             writer.WriteStartObject() 'open outer container
                             writer.WritePropertyName("presence")
                             writer.WriteStartObject() 'open presence
                             writer.WritePropertyName("type")
-                            writer.WriteValue(reader1("cooking_fire_suppression_presence".ToString.ToUpper))
+                            writer.WriteValue(reader1("cooking_fire_suppression_presence".ToUpper))
                             writer.WritePropertyName("suppression_types")
                             writer.WriteStartArray()
                             If IsDBNull(reader1("cooking_fire_suppression_type")) = False Then
-                                Dim str1 As String = reader1("cooking_fire_suppression_type".ToString.ToUpper)
+                                Dim str1 As String = reader1("cooking_fire_suppression_type".ToUpper)
                                 Dim SplitString1 As Array = str1.Split(",")
                                 If str1.Length > 2 Then
                                     For intIndex = 0 To SplitString1.Length - 1
@@ -145,9 +145,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("presence")
                             writer.WriteStartObject() 'open presence
                             If IsDBNull(reader1("cooking_fire_suppression_presence")) = False Then
-                                If reader1("cooking_fire_suppression_presence".ToString) <> "" Then
+                                If reader1("cooking_fire_suppression_presence") <> "" Then
                                     writer.WritePropertyName("type")
-                                    writer.WriteValue(reader1("cooking_fire_suppression_presence".ToString.ToUpper))
+                                    writer.WriteValue(reader1("cooking_fire_suppression_presence".ToUpper))
                                 End If
                             End If
 
@@ -197,25 +197,25 @@ Partial Public Class frmNERIS_Exporter
                     ' This null check encloses only the electric block; powergen_hazards below
                     ' does not depend on elec_category.
                     If IsDBNull(reader1("elec_category")) = False Then
-                        If reader1("elec_category".ToString) <> "" Then
+                        If reader1("elec_category") <> "" Then
                             ' The array always holds exactly one hazard object per row.
                             writer.WritePropertyName("electric_hazards")
                             writer.WriteStartArray()
                             writer.WriteStartObject()
                             If IsDBNull(reader1("elec_target")) = False Then
-                                If reader1("elec_target".ToString) <> "" Then
+                                If reader1("elec_target") <> "" Then
                                     writer.WritePropertyName("source_or_target")
-                                    writer.WriteValue(reader1("elec_target".ToString.ToUpper))
+                                    writer.WriteValue(reader1("elec_target".ToUpper))
                                 End If
 
                             End If
                             Dim fullstring As String
                             ' Joins the levels with "||". For example, category A, type B and
                             ' subtype C give "A||B||C", and without a subtype it is "A||B".
-                            fullstring = reader1("elec_category".ToString.ToUpper) & "||" & reader1("elec_type".ToString.ToUpper)
+                            fullstring = reader1("elec_category".ToUpper) & "||" & reader1("elec_type".ToUpper)
                             If IsDBNull(reader1("elec_subtype")) = False Then
-                                If reader1("elec_subtype".ToString) <> "" Then
-                                    fullstring = fullstring & "||" & reader1("elec_subtype".ToString.ToUpper)
+                                If reader1("elec_subtype") <> "" Then
+                                    fullstring = fullstring & "||" & reader1("elec_subtype".ToUpper)
                                 End If
                             End If
                             writer.WritePropertyName("type")
@@ -230,8 +230,8 @@ Partial Public Class frmNERIS_Exporter
                             writer.WritePropertyName("suppression_types")
                             writer.WriteStartArray()
                             If IsDBNull(reader1("elec_suppress")) = False Then
-                                If reader1("elec_suppress".ToString) <> "" Then
-                                    writer.WriteValue(reader1("elec_suppress".ToString.ToUpper))
+                                If reader1("elec_suppress") <> "" Then
+                                    writer.WriteValue(reader1("elec_suppress".ToUpper))
                                 End If
                             End If
                             writer.WriteEndArray()
@@ -243,8 +243,8 @@ Partial Public Class frmNERIS_Exporter
                         ' Any non-empty hardware type opens pv_other; PHOTOVOLTAICS alone adds the
                         ' PV-specific fields.
                         If IsDBNull(reader1("powergen_hardware_type")) = False Then
-                            If reader1("powergen_hardware_type".ToString) <> "" Then
-                                Dim powergen_hardware_type As String = reader1("powergen_hardware_type".ToString.ToUpper)
+                            If reader1("powergen_hardware_type") <> "" Then
+                                Dim powergen_hardware_type As String = reader1("powergen_hardware_type".ToUpper)
                                 writer.WritePropertyName("powergen_hazards")
                                 writer.WriteStartArray()
                                 writer.WriteStartObject() 'open container
@@ -254,24 +254,24 @@ Partial Public Class frmNERIS_Exporter
                                     writer.WritePropertyName("type")
                                     writer.WriteValue("PHOTOVOLTAICS")
                                     If IsDBNull(reader1("powergen_pv_type")) = False Then
-                                        If reader1("powergen_pv_type".ToString) <> "" Then
+                                        If reader1("powergen_pv_type") <> "" Then
                                             writer.WritePropertyName("source_or_target")
-                                            writer.WriteValue(reader1("powergen_pv_type".ToString.ToUpper))
+                                            writer.WriteValue(reader1("powergen_pv_type".ToUpper))
                                         End If
                                     End If
                                     ' pv_type is filled from powergen_pv_ignition and written even
                                     ' when that column is empty.
                                     writer.WritePropertyName("pv_type")
-                                    writer.WriteValue(reader1("powergen_pv_ignition".ToString.ToUpper))
+                                    writer.WriteValue(reader1("powergen_pv_ignition".ToUpper))
 
                                     writer.WriteEndObject() 'close  pv_other
                                     writer.WriteEndObject() 'close container
                                     writer.WriteEndArray() 'close powergen  array
                                 Else
                                     If IsDBNull(reader1("powergen_hardware_type")) = False Then
-                                        If reader1("powergen_hardware_type".ToString) <> "" Then
+                                        If reader1("powergen_hardware_type") <> "" Then
                                             writer.WritePropertyName("type")
-                                            writer.WriteValue(reader1("powergen_hardware_type".ToString.ToUpper))
+                                            writer.WriteValue(reader1("powergen_hardware_type".ToUpper))
                                         End If
                                     End If
                                     writer.WriteEndObject() 'close pv_other
@@ -286,9 +286,9 @@ Partial Public Class frmNERIS_Exporter
                     writer.WritePropertyName("csst_hazard")
                     writer.WriteStartObject()
                     If IsDBNull(reader1("csst_grounded")) = False Then
-                        If reader1("csst_grounded".ToString) <> "" Then
+                        If reader1("csst_grounded") <> "" Then
                             writer.WritePropertyName("grounded")
-                            writer.WriteValue(reader1("csst_grounded".ToString.ToUpper))
+                            writer.WriteValue(reader1("csst_grounded".ToUpper))
                         End If
 
                     End If
@@ -300,9 +300,9 @@ Partial Public Class frmNERIS_Exporter
                     End If
 
                     If IsDBNull(reader1("csst_lightning")) = False Then
-                        If reader1("csst_lightning".ToString) <> "" Then
+                        If reader1("csst_lightning") <> "" Then
                             writer.WritePropertyName("lightning_suspected")
-                            writer.WriteValue(reader1("csst_lightning".ToString.ToUpper))
+                            writer.WriteValue(reader1("csst_lightning".ToUpper))
                         End If
 
                     End If

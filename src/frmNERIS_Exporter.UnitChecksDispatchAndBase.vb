@@ -320,7 +320,7 @@ Partial Public Class frmNERIS_Exporter
         Dim errorcount As Integer
         Try
             Me.Cursor = Cursors.Default
-            errorcount = CInt(ErrorListBox.Items.Count)
+            errorcount = ErrorListBox.Items.Count
             ' The count includes the blank line and header that each check adds, not just error
             ' messages. Only more than 20 lines in total, or ErrorsPresent set by a failed check,
             ' stops the incident from being marked checked.
@@ -567,7 +567,7 @@ Partial Public Class frmNERIS_Exporter
             Using FireCountReader As MySql.Data.MySqlClient.MySqlDataReader = FireCountCommand.ExecuteReader(CommandBehavior.CloseConnection)
             If FireCountReader.HasRows Then
                 While FireCountReader.Read()
-                    myIncidentTypeString = FireCountReader.Item("incident_final_type".ToString.ToUpper)
+                    myIncidentTypeString = FireCountReader.Item("incident_final_type".ToUpper)
 
                     writer.WritePropertyName("dispatch")
                     writer.WriteStartObject()
@@ -670,7 +670,7 @@ Partial Public Class frmNERIS_Exporter
                 While FireCountReader.Read()
 
 
-                    myIncidentTypeString = FireCountReader.Item("incident_final_type".ToString.ToUpper)
+                    myIncidentTypeString = FireCountReader.Item("incident_final_type".ToUpper)
 
                     writer.WritePropertyName("base")
                     writer.WriteStartObject()
@@ -694,22 +694,22 @@ Partial Public Class frmNERIS_Exporter
                     ' displacement_causes is always written, as an empty array when the cause is
                     ' NULL or blank. The narratives below are omitted entirely when NULL or blank.
                     writer.WriteStartArray()
-                    If IsDBNull(FireCountReader.Item("incident_displaced_cause")) = False AndAlso FireCountReader.Item("incident_displaced_cause".ToString) <> "" Then
+                    If IsDBNull(FireCountReader.Item("incident_displaced_cause")) = False AndAlso FireCountReader.Item("incident_displaced_cause") <> "" Then
                         ' ToUpper is applied to the column name, not to the data. The reader still
                         ' finds the column, and the value is written exactly as stored. The same
                         ' holds for the narrative fields below.
-                        writer.WriteValue(FireCountReader.Item("incident_displaced_cause".ToString.ToUpper))
+                        writer.WriteValue(FireCountReader.Item("incident_displaced_cause".ToUpper))
                     End If
 
                     writer.WriteEndArray()
 
-                    If IsDBNull(FireCountReader.Item("incident_narrative_outcome")) = False AndAlso FireCountReader.Item("incident_narrative_outcome".ToString) <> "" Then
+                    If IsDBNull(FireCountReader.Item("incident_narrative_outcome")) = False AndAlso FireCountReader.Item("incident_narrative_outcome") <> "" Then
                         writer.WritePropertyName("outcome_narrative")
-                        writer.WriteValue(FireCountReader.Item("incident_narrative_outcome".ToString.ToUpper))
+                        writer.WriteValue(FireCountReader.Item("incident_narrative_outcome".ToUpper))
                     End If
-                    If IsDBNull(FireCountReader.Item("incident_narrative_impedance")) = False AndAlso FireCountReader.Item("incident_narrative_impedance".ToString) <> "" Then
+                    If IsDBNull(FireCountReader.Item("incident_narrative_impedance")) = False AndAlso FireCountReader.Item("incident_narrative_impedance") <> "" Then
                         writer.WritePropertyName("impediment_narrative")
-                        writer.WriteValue(FireCountReader.Item("incident_narrative_impedance".ToString.ToUpper))
+                        writer.WriteValue(FireCountReader.Item("incident_narrative_impedance".ToUpper))
                     End If
 
 

@@ -44,7 +44,7 @@ Partial Public Class frmNERIS_Exporter
                     writer.WriteValue(Dispatch_Incident_Type)
 
                     writer.WritePropertyName("reported_unit_id")
-                    writer.WriteValue(Reader2("unit_id_reported".ToString.ToUpper()))
+                    writer.WriteValue(Reader2("unit_id_reported".ToUpper()))
 
                     writer.WritePropertyName("unable_to_dispatch")
                     ' Logged units always report False here. Only the STATION placeholder reports
@@ -52,13 +52,13 @@ Partial Public Class frmNERIS_Exporter
                     writer.WriteValue(False)
 
                     writer.WritePropertyName("response_mode")
-                    writer.WriteValue(Reader2("response_mode".ToString().ToUpper))
+                    writer.WriteValue(Reader2("response_mode".ToUpper))
 
                     writer.WritePropertyName("transport_mode")
-                    writer.WriteValue(Reader2("transport_mode".ToString().ToUpper))
+                    writer.WriteValue(Reader2("transport_mode".ToUpper))
 
                     writer.WritePropertyName("staffing")
-                    writer.WriteValue(Reader2("unit_staffing_reported".ToString))
+                    writer.WriteValue(Reader2("unit_staffing_reported"))
 
                     ' IsDate is False for a NULL column, so a missing timestamp leaves its key out
                     ' of the object. The offset in zzz comes from the machine's local zone: a
@@ -136,7 +136,7 @@ Partial Public Class frmNERIS_Exporter
                             End If
                             If IsDate(Reader2("time_enroute_hospital")) Then
                                 writer.WritePropertyName("hospital_destination")
-                                writer.WriteValue(Reader2("hospital_destination".ToString.ToUpper))
+                                writer.WriteValue(Reader2("hospital_destination".ToUpper))
                             End If
                         End If
                         writer.WriteEndObject()
@@ -202,30 +202,30 @@ Partial Public Class frmNERIS_Exporter
 
                     ' Text fields are omitted when NULL or empty rather than written as null or
                     ' "".
-                    If Not IsDBNull(Reader2("ff_rescue_birth_month_year")) AndAlso (Reader2("ff_rescue_birth_month_year".ToString) <> "") Then
+                    If Not IsDBNull(Reader2("ff_rescue_birth_month_year")) AndAlso (Reader2("ff_rescue_birth_month_year") <> "") Then
                         writer.WritePropertyName("birth_month_year")
-                        writer.WriteValue(Reader2("ff_rescue_birth_month_year".ToString))
+                        writer.WriteValue(Reader2("ff_rescue_birth_month_year"))
 
                     End If
-                    If Not IsDBNull(Reader2("ff_rescue_gender")) AndAlso (Reader2("ff_rescue_gender".ToString) <> "") Then
+                    If Not IsDBNull(Reader2("ff_rescue_gender")) AndAlso (Reader2("ff_rescue_gender") <> "") Then
                         writer.WritePropertyName("gender")
-                        writer.WriteValue(Reader2("ff_rescue_gender".ToString.ToUpper))
+                        writer.WriteValue(Reader2("ff_rescue_gender".ToUpper))
 
                     End If
-                    If Not IsDBNull(Reader2("ff_rescue_race")) AndAlso (Reader2("ff_rescue_race".ToString) <> "") Then
+                    If Not IsDBNull(Reader2("ff_rescue_race")) AndAlso (Reader2("ff_rescue_race") <> "") Then
                         writer.WritePropertyName("race")
-                        writer.WriteValue(Reader2("ff_rescue_race".ToString.ToUpper))
+                        writer.WriteValue(Reader2("ff_rescue_race".ToUpper))
 
                     End If
-                    If Not IsDBNull(Reader2("ff_casualty_rank")) AndAlso (Reader2("ff_casualty_rank".ToString) <> "") Then
+                    If Not IsDBNull(Reader2("ff_casualty_rank")) AndAlso (Reader2("ff_casualty_rank") <> "") Then
                         writer.WritePropertyName("rank")
-                        writer.WriteValue(Reader2("ff_casualty_rank".ToString.ToUpper))
+                        writer.WriteValue(Reader2("ff_casualty_rank".ToUpper))
 
                     End If
                     ' Years of service are omitted when NULL or zero.
                     If Not IsDBNull(Reader2("ff_casualty_service")) AndAlso (Reader2("ff_casualty_service") > 0) Then
                         writer.WritePropertyName("years_of_service")
-                        writer.WriteValue(Reader2("ff_casualty_service".ToString))
+                        writer.WriteValue(Reader2("ff_casualty_service"))
 
                     End If
 
@@ -238,41 +238,41 @@ Partial Public Class frmNERIS_Exporter
                         Case "INJURED_NONFATAL", "INJURED_FATAL"
                             writer.WritePropertyName("injury_or_noninjury")
                             writer.WriteStartObject()
-                            If Not IsDBNull(Reader2("ff_casualty_type")) AndAlso (Reader2("ff_casualty_type".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_casualty_type")) AndAlso (Reader2("ff_casualty_type") <> "") Then
                                 writer.WritePropertyName("type")
-                                writer.WriteValue(Reader2("ff_casualty_type".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_casualty_type".ToUpper))
 
                             End If
-                            If Not IsDBNull(Reader2("ff_casualty_cause")) AndAlso (Reader2("ff_casualty_cause".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_casualty_cause")) AndAlso (Reader2("ff_casualty_cause") <> "") Then
                                 writer.WritePropertyName("cause")
-                                writer.WriteValue(Reader2("ff_casualty_cause".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_casualty_cause".ToUpper))
 
                             End If
                             writer.WritePropertyName("ff_injury_details")
                             writer.WriteStartObject()
-                            If Not IsDBNull(Reader2("ff_casualty_reported_unit_id")) AndAlso (Reader2("ff_casualty_reported_unit_id".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_casualty_reported_unit_id")) AndAlso (Reader2("ff_casualty_reported_unit_id") <> "") Then
                                 writer.WritePropertyName("reported_unit_id")
-                                writer.WriteValue(Reader2("ff_casualty_reported_unit_id".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_casualty_reported_unit_id".ToUpper))
 
                             End If
-                            If Not IsDBNull(Reader2("ff_casualty_classification")) AndAlso (Reader2("ff_casualty_classification".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_casualty_classification")) AndAlso (Reader2("ff_casualty_classification") <> "") Then
                                 writer.WritePropertyName("job_classification")
-                                writer.WriteValue(Reader2("ff_casualty_classification".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_casualty_classification".ToUpper))
 
                             End If
-                            If Not IsDBNull(Reader2("ff_casualty_duty_type")) AndAlso (Reader2("ff_casualty_duty_type".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_casualty_duty_type")) AndAlso (Reader2("ff_casualty_duty_type") <> "") Then
                                 writer.WritePropertyName("duty_type")
-                                writer.WriteValue(Reader2("ff_casualty_duty_type".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_casualty_duty_type".ToUpper))
 
                             End If
-                            If Not IsDBNull(Reader2("ff_casualty_action")) AndAlso (Reader2("ff_casualty_action".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_casualty_action")) AndAlso (Reader2("ff_casualty_action") <> "") Then
                                 writer.WritePropertyName("action_type")
-                                writer.WriteValue(Reader2("ff_casualty_action".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_casualty_action".ToUpper))
 
                             End If
-                            If Not IsDBNull(Reader2("ff_casualty_incident_timeline")) AndAlso (Reader2("ff_casualty_incident_timeline".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_casualty_incident_timeline")) AndAlso (Reader2("ff_casualty_incident_timeline") <> "") Then
                                 writer.WritePropertyName("incident_stage")
-                                writer.WriteValue(Reader2("ff_casualty_incident_timeline".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_casualty_incident_timeline".ToUpper))
 
                             End If
 
@@ -290,7 +290,7 @@ Partial Public Class frmNERIS_Exporter
                             ' commas with no trimming: "HELMET,GLOVES" gives ["HELMET","GLOVES"],
                             ' and "A, B" gives ["A"," B"].
                             If Not IsDBNull(Reader2("ff_casualty_ppe")) Then
-                                Dim table_entry As String = Reader2("ff_casualty_ppe".ToString.ToUpper())
+                                Dim table_entry As String = Reader2("ff_casualty_ppe".ToUpper())
                                 Select Case table_entry
                                     Case String.Empty
                                         writer.WriteValue("NONE")
@@ -335,9 +335,9 @@ Partial Public Class frmNERIS_Exporter
 
 
                     writer.WriteStartObject()
-                    If Not IsDBNull(Reader2("ff_rescue_type")) AndAlso (Reader2("ff_rescue_type".ToString) <> "") Then
+                    If Not IsDBNull(Reader2("ff_rescue_type")) AndAlso (Reader2("ff_rescue_type") <> "") Then
                         writer.WritePropertyName("type")
-                        writer.WriteValue(Reader2("ff_rescue_type".ToString.ToUpper))
+                        writer.WriteValue(Reader2("ff_rescue_type".ToUpper))
 
                     End If
                     writer.WritePropertyName("actions")
@@ -345,7 +345,7 @@ Partial Public Class frmNERIS_Exporter
                     ' NULL actions leave an empty array. Otherwise the same comma split and length
                     ' rule as PPE applies, without the "NONE" fallback.
                     If Not IsDBNull(Reader2("ff_rescue_actions")) Then
-                        Dim table_entry As String = Reader2("ff_rescue_actions".ToString.ToUpper())
+                        Dim table_entry As String = Reader2("ff_rescue_actions".ToUpper())
 
                         Dim items As Array = table_entry.Split(CChar(","))
 
@@ -364,7 +364,7 @@ Partial Public Class frmNERIS_Exporter
 
                     writer.WriteStartArray()
                     ' Always exactly one element, whatever the column holds.
-                    writer.WriteValue(Reader2("ff_rescue_impedance_type".ToString.ToUpper))
+                    writer.WriteValue(Reader2("ff_rescue_impedance_type".ToUpper))
                     writer.WriteEndArray()
 
                     ' Only REMOVAL_FROM_STRUCTURE carries path, elevation, room, gas, fire-removal
@@ -375,19 +375,19 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteStartObject()
                             writer.WritePropertyName("type")
                             writer.WriteValue("REMOVAL_FROM_STRUCTURE")
-                            If Not IsDBNull(Reader2("ff_rescue_removal_path_type")) AndAlso (Reader2("ff_rescue_removal_path_type".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_rescue_removal_path_type")) AndAlso (Reader2("ff_rescue_removal_path_type") <> "") Then
                                 writer.WritePropertyName("rescue_path_type")
-                                writer.WriteValue(Reader2("ff_rescue_removal_path_type".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_rescue_removal_path_type".ToUpper))
 
                             End If
-                            If Not IsDBNull(Reader2("ff_rescue_elevation_type")) AndAlso (Reader2("ff_rescue_elevation_type".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_rescue_elevation_type")) AndAlso (Reader2("ff_rescue_elevation_type") <> "") Then
                                 writer.WritePropertyName("elevation_type")
-                                writer.WriteValue(Reader2("ff_rescue_elevation_type".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_rescue_elevation_type".ToUpper))
 
                             End If
-                            If Not IsDBNull(Reader2("ff_rescue_room_type")) AndAlso (Reader2("ff_rescue_room_type".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_rescue_room_type")) AndAlso (Reader2("ff_rescue_room_type") <> "") Then
                                 writer.WritePropertyName("room_type")
-                                writer.WriteValue(Reader2("ff_rescue_room_type".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_rescue_room_type".ToUpper))
                             End If
 
                             ' CBool throws on NULL, so a removal row needs a gas isolation value.
@@ -397,9 +397,9 @@ Partial Public Class frmNERIS_Exporter
 
                             writer.WritePropertyName("fire_removal")
                             writer.WriteStartObject()
-                            If Not IsDBNull(Reader2("ff_rescue_fire_relative_time")) AndAlso (Reader2("ff_rescue_fire_relative_time".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_rescue_fire_relative_time")) AndAlso (Reader2("ff_rescue_fire_relative_time") <> "") Then
                                 writer.WritePropertyName("relative_suppression_time")
-                                writer.WriteValue(Reader2("ff_rescue_fire_relative_time".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_rescue_fire_relative_time".ToUpper))
 
                             End If
                             writer.WriteEndObject()
@@ -420,9 +420,9 @@ Partial Public Class frmNERIS_Exporter
                                 writer.WritePropertyName("mayday")
                                 writer.WriteValue(CBool(Reader2("ff_rescue_mayday")))
 
-                                If Not IsDBNull(Reader2("ff_rescue_mayday_relative_time")) AndAlso (Reader2("ff_rescue_mayday_relative_time".ToString) <> "") Then
+                                If Not IsDBNull(Reader2("ff_rescue_mayday_relative_time")) AndAlso (Reader2("ff_rescue_mayday_relative_time") <> "") Then
                                     writer.WritePropertyName("relative_suppression_time")
-                                    writer.WriteValue(Reader2("ff_rescue_mayday_relative_time".ToString.ToUpper))
+                                    writer.WriteValue(Reader2("ff_rescue_mayday_relative_time".ToUpper))
 
                                 End If
 
@@ -439,9 +439,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteStartObject()
                             ' Omitting the type when NULL or empty leaves removal_or_nonremoval as
                             ' an empty object.
-                            If Not IsDBNull(Reader2("ff_rescue_primary_mode")) AndAlso (Reader2("ff_rescue_primary_mode".ToString) <> "") Then
+                            If Not IsDBNull(Reader2("ff_rescue_primary_mode")) AndAlso (Reader2("ff_rescue_primary_mode") <> "") Then
                                 writer.WritePropertyName("type")
-                                writer.WriteValue(Reader2("ff_rescue_primary_mode".ToString.ToUpper))
+                                writer.WriteValue(Reader2("ff_rescue_primary_mode".ToUpper))
 
                             End If
 
