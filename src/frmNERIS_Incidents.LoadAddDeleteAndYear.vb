@@ -165,7 +165,7 @@ Partial Public Class frmNERIS_Incidents
                 ' year now shown in the grid.
                 GetGreatestIncidentNumber()
 
-                NERIS_core_mod_incidentTableAdapter.InsertIncident(CInt(GlobalCustomerID), neris_id, CDate(SelectedDate), CStr(MaxIncidentNumber), CDate(CurrentDate))
+                NERIS_core_mod_incidentTableAdapter.InsertIncident(CInt(GlobalCustomerID), neris_id, SelectedDate, CStr(MaxIncidentNumber), CurrentDate)
 
                 Dim GetNewIncidentID As String = String.Empty
                 Dim sSQLcmd As String
@@ -225,7 +225,7 @@ Partial Public Class frmNERIS_Incidents
         Try
             ' Cells(2) is read as the incident number. Rows whose value is empty or not an Integer
             ' are skipped.
-            Dim RowCount As Integer = CInt(IncidentListDataGridView.RowCount)
+            Dim RowCount As Integer = IncidentListDataGridView.RowCount
             Dim SubjectString As String = ""
             Dim MaxInt As Integer = 0
             Dim CurrentInt As Integer = 0
