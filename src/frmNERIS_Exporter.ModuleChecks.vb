@@ -41,10 +41,10 @@ Partial Public Class frmNERIS_Exporter
                 ' Every matching row is checked in turn, so duplicate rows repeat each message
                 ' once per row.
                 While reader.Read
-                    Dim Incsite As String = reader("nl_additional_info").ToString
+                    Dim LocationKind As String = reader("nl_additional_info").ToString
                     ' ToString on a NULL column gives an empty string, so NULL and "" are both
                     ' reported as blank.
-                    If Incsite = "" Then
+                    If LocationKind = "" Then
                         ErrorListBox.Items.Add("      Location can not be blank")
                     End If
                     Dim PostalComm As String = reader("csop_postal_comm").ToString
@@ -99,8 +99,8 @@ Partial Public Class frmNERIS_Exporter
                     End If
                     ' This uses the same message text as the blank nl_additional_info check, so
                     ' two identical lines can come from two different columns.
-                    Dim LocoeType As String = reader("nl_site").ToString
-                    If reader("nl_additional_info").ToString = "LOCALE" And LocoeType = "" Then
+                    Dim SiteName As String = reader("nl_site").ToString
+                    If reader("nl_additional_info").ToString = "LOCALE" And SiteName = "" Then
                         ErrorListBox.Items.Add("      Location can not be blank")
                     End If
 

@@ -344,18 +344,18 @@ Partial Public Class frmNERIS_Exporter
 
                 ' Set the Incident as checked
                 Dim querystringM As String
-                Dim IncidentChecked As MySql.Data.MySqlClient.MySqlConnection
-                IncidentChecked = New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+                Dim IncidentCheckedConnection As MySql.Data.MySqlClient.MySqlConnection
+                IncidentCheckedConnection = New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
                 ' CustomerID is included so that only this customer's incident row is updated.
                 querystringM = "UPDATE NERIS_core_mod_incident SET IncidentChecked=TRUE  WHERE IncidentID = @IncidentID AND Customers_CustomerID = @CustomerID"
-                Dim SetincidentCheckedCommand = New MySql.Data.MySqlClient.MySqlCommand(querystringM, IncidentChecked)
+                Dim SetincidentCheckedCommand = New MySql.Data.MySqlClient.MySqlCommand(querystringM, IncidentCheckedConnection)
                 SetincidentCheckedCommand.Parameters.AddWithValue("@IncidentID", IncidentID)
                 SetincidentCheckedCommand.Parameters.AddWithValue("@CustomerID", CustomerID)
-                IncidentChecked.Open()
+                IncidentCheckedConnection.Open()
                 SetincidentCheckedCommand.ExecuteNonQuery()
 
-                IncidentChecked.Close()
-                IncidentChecked.Dispose()
+                IncidentCheckedConnection.Close()
+                IncidentCheckedConnection.Dispose()
 
                 ' only users allowed to send incident reports can submit incidents to NERIS
                 If SendIncidentReports = False Then
@@ -555,19 +555,19 @@ Partial Public Class frmNERIS_Exporter
         Try
             Dim dNullDate As String = Nothing
 
-            Dim FireCountConnection As MySql.Data.MySqlClient.MySqlConnection
-            FireCountConnection = New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
-            FireCountConnection.Open()
-            Dim FireCountCommand As MySql.Data.MySqlClient.MySqlCommand
-            Dim FirequerystringM As String
-            FirequerystringM = "SELECT* FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND IncidentID = @IncidentID"
-            FireCountCommand = New MySql.Data.MySqlClient.MySqlCommand(FirequerystringM, FireCountConnection)
-            FireCountCommand.Parameters.AddWithValue("@CustomerID", CustomerID)
-            FireCountCommand.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Using FireCountReader As MySql.Data.MySqlClient.MySqlDataReader = FireCountCommand.ExecuteReader(CommandBehavior.CloseConnection)
-            If FireCountReader.HasRows Then
-                While FireCountReader.Read()
-                    myIncidentTypeString = FireCountReader.Item("incident_final_type".ToUpper)
+            Dim IncidentConnection As MySql.Data.MySqlClient.MySqlConnection
+            IncidentConnection = New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            IncidentConnection.Open()
+            Dim IncidentCommand As MySql.Data.MySqlClient.MySqlCommand
+            Dim IncidentquerystringM As String
+            IncidentquerystringM = "SELECT* FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND IncidentID = @IncidentID"
+            IncidentCommand = New MySql.Data.MySqlClient.MySqlCommand(IncidentquerystringM, IncidentConnection)
+            IncidentCommand.Parameters.AddWithValue("@CustomerID", CustomerID)
+            IncidentCommand.Parameters.AddWithValue("@IncidentID", IncidentID)
+            Using IncidentReader As MySql.Data.MySqlClient.MySqlDataReader = IncidentCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            If IncidentReader.HasRows Then
+                While IncidentReader.Read()
+                    myIncidentTypeString = IncidentReader.Item("incident_final_type".ToUpper)
 
                     writer.WritePropertyName("dispatch")
                     writer.WriteStartObject()
@@ -575,14 +575,14 @@ Partial Public Class frmNERIS_Exporter
                     writer.WritePropertyName("incident_number")
                     ' The "DD" prefix matches the incident_number written in "base", so the
                     ' dispatch and incident sections carry the same number.
-                    writer.WriteValue("DD" & CStr(FireCountReader.Item("IncidentID")))
+                    writer.WriteValue("DD" & CStr(IncidentReader.Item("IncidentID")))
 
 
                     writer.WritePropertyName("automatic_alarm")
                     writer.WriteValue(False)
 
-                    If IsDate(FireCountReader.Item("DispatchDate")) Then
-                        Dim call_create As DateTime = CType(FireCountReader.Item("DispatchDate"), DateTime)
+                    If IsDate(IncidentReader.Item("DispatchDate")) Then
+                        Dim call_create As DateTime = CType(IncidentReader.Item("DispatchDate"), DateTime)
                         'incident call create 
                         writer.WritePropertyName("call_create")
                         ' "T" is not a format specifier, so it is copied as a literal. zzz adds
@@ -601,8 +601,8 @@ Partial Public Class frmNERIS_Exporter
 
                     ' call_arrival and call_answered come from the same DispatchDate as
                     ' call_create, so all three always hold the same value.
-                    If IsDate(FireCountReader.Item("DispatchDate")) Then
-                        Dim call_arrival As DateTime = CType(FireCountReader.Item("DispatchDate"), DateTime)
+                    If IsDate(IncidentReader.Item("DispatchDate")) Then
+                        Dim call_arrival As DateTime = CType(IncidentReader.Item("DispatchDate"), DateTime)
                         ' incident call arrival        
                         writer.WritePropertyName("call_arrival")
                         writer.WriteValue(call_arrival.ToString("yyyy-MM-ddTHH:mm:sszzz"))
@@ -613,8 +613,8 @@ Partial Public Class frmNERIS_Exporter
 
 
                     End If
-                    If IsDate(FireCountReader.Item("DispatchDate")) Then
-                        Dim call_answered As DateTime = CType(FireCountReader.Item("DispatchDate"), DateTime)
+                    If IsDate(IncidentReader.Item("DispatchDate")) Then
+                        Dim call_answered As DateTime = CType(IncidentReader.Item("DispatchDate"), DateTime)
                         ' incident call answered        
                         writer.WritePropertyName("call_answered")
                         writer.WriteValue(call_answered.ToString("yyyy-MM-ddTHH:mm:sszzz"))
@@ -623,8 +623,8 @@ Partial Public Class frmNERIS_Exporter
                         writer.WritePropertyName("call_answered")
                         writer.WriteValue(dNullDate)
                     End If
-                    If IsDate(FireCountReader.Item("close_date_time")) Then
-                        Dim call_incident_clear As DateTime = CType(FireCountReader.Item("close_date_time"), DateTime)
+                    If IsDate(IncidentReader.Item("close_date_time")) Then
+                        Dim call_incident_clear As DateTime = CType(IncidentReader.Item("close_date_time"), DateTime)
                         ' incident clear       
                         writer.WritePropertyName("incident_clear")
                         writer.WriteValue(call_incident_clear.ToString("yyyy-MM-ddTHH:mm:sszzz"))
@@ -636,10 +636,10 @@ Partial Public Class frmNERIS_Exporter
 
                 End While
             End If
-            FireCountReader.Close()
-            FireCountConnection.Close()
-            FireCountCommand.Dispose()
-            FireCountConnection.Dispose()
+            IncidentReader.Close()
+            IncidentConnection.Close()
+            IncidentCommand.Dispose()
+            IncidentConnection.Dispose()
             End Using
 
         Catch ex As Exception
@@ -656,69 +656,69 @@ Partial Public Class frmNERIS_Exporter
 
 
 
-            Dim FireCountConnection As MySql.Data.MySqlClient.MySqlConnection
-            FireCountConnection = New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
-            FireCountConnection.Open()
-            Dim FireCountCommand As MySql.Data.MySqlClient.MySqlCommand
-            Dim FirequerystringM As String
-            FirequerystringM = "SELECT* FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND IncidentID = @IncidentID"
-            FireCountCommand = New MySql.Data.MySqlClient.MySqlCommand(FirequerystringM, FireCountConnection)
-            FireCountCommand.Parameters.AddWithValue("@CustomerID", CustomerID)
-            FireCountCommand.Parameters.AddWithValue("@IncidentID", IncidentID)
-            Using FireCountReader As MySql.Data.MySqlClient.MySqlDataReader = FireCountCommand.ExecuteReader(CommandBehavior.CloseConnection)
-            If FireCountReader.HasRows Then
-                While FireCountReader.Read()
+            Dim IncidentConnection As MySql.Data.MySqlClient.MySqlConnection
+            IncidentConnection = New MySql.Data.MySqlClient.MySqlConnection(MysqlDatabaseConnectionString)
+            IncidentConnection.Open()
+            Dim IncidentCommand As MySql.Data.MySqlClient.MySqlCommand
+            Dim IncidentquerystringM As String
+            IncidentquerystringM = "SELECT* FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND IncidentID = @IncidentID"
+            IncidentCommand = New MySql.Data.MySqlClient.MySqlCommand(IncidentquerystringM, IncidentConnection)
+            IncidentCommand.Parameters.AddWithValue("@CustomerID", CustomerID)
+            IncidentCommand.Parameters.AddWithValue("@IncidentID", IncidentID)
+            Using IncidentReader As MySql.Data.MySqlClient.MySqlDataReader = IncidentCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            If IncidentReader.HasRows Then
+                While IncidentReader.Read()
 
 
-                    myIncidentTypeString = FireCountReader.Item("incident_final_type".ToUpper)
+                    myIncidentTypeString = IncidentReader.Item("incident_final_type".ToUpper)
 
                     writer.WritePropertyName("base")
                     writer.WriteStartObject()
                     writer.WritePropertyName("department_neris_id")
                     writer.WriteValue(department_neris_id)
                     writer.WritePropertyName("incident_number")
-                    writer.WriteValue("DD" & CStr(FireCountReader.Item("IncidentID")))
+                    writer.WriteValue("DD" & CStr(IncidentReader.Item("IncidentID")))
 
                     ' The column's default (b'0') gives an untouched box a value to cast. A NULL
                     ' leaves people_present out.
-                    If IsDBNull(FireCountReader.Item("incident_people_present")) = False Then
+                    If IsDBNull(IncidentReader.Item("incident_people_present")) = False Then
                         writer.WritePropertyName("people_present")
-                        writer.WriteValue(CType(FireCountReader.Item("incident_people_present"), Boolean))
+                        writer.WriteValue(CType(IncidentReader.Item("incident_people_present"), Boolean))
                     End If
                     writer.WritePropertyName("animals_rescued")
-                    writer.WriteValue(FireCountReader.Item("incident_rescue_animal"))
+                    writer.WriteValue(IncidentReader.Item("incident_rescue_animal"))
                     writer.WritePropertyName("displacement_count")
-                    writer.WriteValue(FireCountReader.Item("incident_displaced_number"))
+                    writer.WriteValue(IncidentReader.Item("incident_displaced_number"))
                     ' Displacement Causes ARRAY
                     writer.WritePropertyName("displacement_causes")
                     ' displacement_causes is always written, as an empty array when the cause is
                     ' NULL or blank. The narratives below are omitted entirely when NULL or blank.
                     writer.WriteStartArray()
-                    If IsDBNull(FireCountReader.Item("incident_displaced_cause")) = False AndAlso FireCountReader.Item("incident_displaced_cause") <> "" Then
+                    If IsDBNull(IncidentReader.Item("incident_displaced_cause")) = False AndAlso IncidentReader.Item("incident_displaced_cause") <> "" Then
                         ' ToUpper is applied to the column name, not to the data. The reader still
                         ' finds the column, and the value is written exactly as stored. The same
                         ' holds for the narrative fields below.
-                        writer.WriteValue(FireCountReader.Item("incident_displaced_cause".ToUpper))
+                        writer.WriteValue(IncidentReader.Item("incident_displaced_cause".ToUpper))
                     End If
 
                     writer.WriteEndArray()
 
-                    If IsDBNull(FireCountReader.Item("incident_narrative_outcome")) = False AndAlso FireCountReader.Item("incident_narrative_outcome") <> "" Then
+                    If IsDBNull(IncidentReader.Item("incident_narrative_outcome")) = False AndAlso IncidentReader.Item("incident_narrative_outcome") <> "" Then
                         writer.WritePropertyName("outcome_narrative")
-                        writer.WriteValue(FireCountReader.Item("incident_narrative_outcome".ToUpper))
+                        writer.WriteValue(IncidentReader.Item("incident_narrative_outcome".ToUpper))
                     End If
-                    If IsDBNull(FireCountReader.Item("incident_narrative_impedance")) = False AndAlso FireCountReader.Item("incident_narrative_impedance") <> "" Then
+                    If IsDBNull(IncidentReader.Item("incident_narrative_impedance")) = False AndAlso IncidentReader.Item("incident_narrative_impedance") <> "" Then
                         writer.WritePropertyName("impediment_narrative")
-                        writer.WriteValue(FireCountReader.Item("incident_narrative_impedance".ToUpper))
+                        writer.WriteValue(IncidentReader.Item("incident_narrative_impedance".ToUpper))
                     End If
 
 
                 End While
             End If
-            FireCountReader.Close()
-            FireCountConnection.Close()
-            FireCountCommand.Dispose()
-            FireCountConnection.Dispose()
+            IncidentReader.Close()
+            IncidentConnection.Close()
+            IncidentCommand.Dispose()
+            IncidentConnection.Dispose()
             End Using
 
         Catch ex As Exception
