@@ -292,9 +292,9 @@ Partial Public Class frmNERIS_Incidents
 
                     ' Read the ID before the refill below, because the refill rebinds this text
                     ' box.
-                    Dim nerisID As String = FireIDTextBox.Text
+                    Dim moduleID As String = FireIDTextBox.Text
 
-                    Me.NERIS_mod_fireTableAdapter.DeleteFireModule(nerisID, GlobalCustomerID)
+                    Me.NERIS_mod_fireTableAdapter.DeleteFireModule(moduleID, GlobalCustomerID)
                     ' Refilling with zero customer and incident keys replaces the loaded fire
                     ' rows. When nothing matches, the ID box empties and its TextChanged handler
                     ' resets the caption and panel.
@@ -360,9 +360,9 @@ Partial Public Class frmNERIS_Incidents
                     MedicalPanel.Visible = False
 
                     ' Read before the refill rebinds MedicalIDTextBox.
-                    Dim nerisID As String = MedicalIDTextBox.Text
+                    Dim moduleID As String = MedicalIDTextBox.Text
 
-                    Me.NERIS_mod_medicalTableAdapter.DeleteMedicalModule(nerisID, GlobalCustomerID)
+                    Me.NERIS_mod_medicalTableAdapter.DeleteMedicalModule(moduleID, GlobalCustomerID)
                     ' The zero-key refill replaces the loaded medical rows, which empties the ID
                     ' box and triggers its handler.
                     Me.NERIS_mod_medicalTableAdapter.FillByIncidentID(Me.DataDemonDataSet.NERIS_mod_medical, 0, 0)
@@ -428,9 +428,9 @@ Partial Public Class frmNERIS_Incidents
                     HazardsPanel.Visible = False
 
                     ' Read before the refill rebinds HazardIDTextBox.
-                    Dim nerisID As String = HazardIDTextBox.Text
+                    Dim moduleID As String = HazardIDTextBox.Text
 
-                    Me.NERIS_mod_hazardTableAdapter.DeleteHazardModule(nerisID, GlobalCustomerID)
+                    Me.NERIS_mod_hazardTableAdapter.DeleteHazardModule(moduleID, GlobalCustomerID)
                     Me.NERIS_mod_hazardTableAdapter.FillByIncidentID(Me.DataDemonDataSet.NERIS_mod_hazard, 0, 0)
                     AddHazMatModuleButton.Text = "Add Module"
 
@@ -496,9 +496,9 @@ Partial Public Class frmNERIS_Incidents
                     EmergingHazardsPanel.Visible = False
 
                     ' Read before the refill rebinds EmergingHazardIDTextBox.
-                    Dim nerisID As String = EmergingHazardIDTextBox.Text
+                    Dim moduleID As String = EmergingHazardIDTextBox.Text
 
-                    Me.NERIS_mod_emerging_hazardTableAdapter.DeleteEmergingHazardModule(nerisID, GlobalCustomerID)
+                    Me.NERIS_mod_emerging_hazardTableAdapter.DeleteEmergingHazardModule(moduleID, GlobalCustomerID)
                     Me.NERIS_mod_emerging_hazardTableAdapter.FillByIncidentID(Me.DataDemonDataSet.NERIS_mod_emerging_hazard, 0, 0)
                     AddEmergingHazardsButton.Text = "Add Module"
 
@@ -578,9 +578,9 @@ Partial Public Class frmNERIS_Incidents
 
 
                     ' Read before the refill rebinds RiskIDTextBox.
-                    Dim nerisID As String = RiskIDTextBox.Text
+                    Dim moduleID As String = RiskIDTextBox.Text
 
-                    Me.NERIS_mod_risk_reductionTableAdapter.DeleteRiskReductionModule(nerisID, GlobalCustomerID)
+                    Me.NERIS_mod_risk_reductionTableAdapter.DeleteRiskReductionModule(moduleID, GlobalCustomerID)
                     Me.NERIS_mod_risk_reductionTableAdapter.FillByIncidentID(Me.DataDemonDataSet.NERIS_mod_risk_reduction, 0, 0)
                     AddFireAlarmModuleButton.Text = "Add Module"
                     ' Both captions revert because both buttons share the one module just deleted.
@@ -635,10 +635,10 @@ Partial Public Class frmNERIS_Incidents
                     AutomaticSuppressionPanel.Visible = False
 
 
-                    Dim nerisID As String = RiskIDTextBox.Text
+                    Dim moduleID As String = RiskIDTextBox.Text
 
                     ' Deletes the shared risk reduction row, which removes the alarm data as well.
-                    Me.NERIS_mod_risk_reductionTableAdapter.DeleteRiskReductionModule(nerisID, GlobalCustomerID)
+                    Me.NERIS_mod_risk_reductionTableAdapter.DeleteRiskReductionModule(moduleID, GlobalCustomerID)
                     Me.NERIS_mod_risk_reductionTableAdapter.FillByIncidentID(Me.DataDemonDataSet.NERIS_mod_risk_reduction, 0, 0)
                     AddFireAlarmModuleButton.Text = "Add Module"
                     AddFireSuppressionButton.Text = "Add Module"

@@ -569,8 +569,8 @@ Partial Public Class frmNERIS_Incidents
                                      "DELETE MODULE", MessageBoxButtons.YesNo,
                                      MessageBoxIcon.Question) = DialogResult.Yes Then
                     LocationUsePanel.Visible = False
-                    Dim nerisID As String = LocationUseIDTextBox.Text
-                    Me.NERIS_mod_location_useTableAdapter.DeleteLocationUseModule(nerisID, GlobalCustomerID)
+                    Dim moduleID As String = LocationUseIDTextBox.Text
+                    Me.NERIS_mod_location_useTableAdapter.DeleteLocationUseModule(moduleID, GlobalCustomerID)
                     Me.NERIS_mod_location_useTableAdapter.FillByIncidentID(Me.DataDemonDataSet.NERIS_mod_location_use, 0, 0)
                     AddLocationUseModuleButton.Text = "Add Module"
                 End If
