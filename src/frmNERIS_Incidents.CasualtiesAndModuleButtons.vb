@@ -131,8 +131,7 @@ Partial Public Class frmNERIS_Incidents
 
                 ' Column 0 of the grid holds the casualty ID. With no current row this throws, and
                 ' the empty Catch leaves the dialog unopened.
-                Dim selectedRowIndex As Integer = NERIS_mod_rescue_ffDataGridView.CurrentRow.Index
-                SelectedCasialtyID = NERIS_mod_rescue_ffDataGridView.Item(0, selectedRowIndex).Value.ToString
+                SelectedCasialtyID = NERIS_mod_rescue_ffDataGridView.Item(0, NERIS_mod_rescue_ffDataGridView.CurrentRow.Index).Value.ToString
 
                 ' If editrow is selected
                 If SelectedCasialtyID <> "" Then
@@ -211,8 +210,7 @@ Partial Public Class frmNERIS_Incidents
                 AddNewCasualty = False
                 SelectedCasialtyID = String.Empty
 
-                Dim selectedRowIndex As Integer = NERIS_mod_rescue_nonffDataGridView.CurrentRow.Index
-                SelectedCasialtyID = NERIS_mod_rescue_nonffDataGridView.Item(0, selectedRowIndex).Value.ToString
+                SelectedCasialtyID = NERIS_mod_rescue_nonffDataGridView.Item(0, NERIS_mod_rescue_nonffDataGridView.CurrentRow.Index).Value.ToString
 
                 ' If editrow is selected
                 If SelectedCasialtyID <> "" Then

@@ -358,8 +358,7 @@ Partial Public Class frmNERIS_Incidents
                 AddLocationUseModuleButton.Visible = True
 
                 ' Column 0 holds IncidentID, as set by the Rows.Add order in LoadIncidentList.
-                Dim SelectedIncidentRow As Integer = IncidentListDataGridView.CurrentRow.Index
-                CurrentSelectedIncident = IncidentListDataGridView.Item(0, SelectedIncidentRow).Value
+                CurrentSelectedIncident = IncidentListDataGridView.Item(0, IncidentListDataGridView.CurrentRow.Index).Value
 
                 NERIS_core_mod_incidentTableAdapter.FillByIncidentID(DataDemonDataSet.NERIS_core_mod_incident, GlobalCustomerID, CurrentSelectedIncident)
                 NERIS_mod_civic_locationTableAdapter.FillByIncidentID(DataDemonDataSet.NERIS_mod_civic_location, GlobalCustomerID, CurrentSelectedIncident)

@@ -150,8 +150,7 @@ Partial Public Class frmNERIS_Incidents
 
     Private Sub PicAdd_Click(sender As Object, e As EventArgs) Handles PicAdd.Click
         Try
-            Dim result As DialogResult = MessageBox.Show("Would you like to add a new incident ?", "ADD INCIDENT", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If result = DialogResult.Yes Then
+            If MessageBox.Show("Would you like to add a new incident ?", "ADD INCIDENT", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Cursor = Cursors.WaitCursor
                 IncidentListDataGridView.Enabled = False
                 NewIncident = True
@@ -293,8 +292,7 @@ Partial Public Class frmNERIS_Incidents
             ' Delete is refused without edit rights, even though the button is also hidden.
             If IncidentsButtonEdit = False Then Exit Sub
 
-            Dim result As DialogResult = MessageBox.Show("Would you like to delete " & IncidentNumberNumericUpDown.Value & "?", "DELETE INCIDENT", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If result = DialogResult.Yes Then
+            If MessageBox.Show("Would you like to delete " & IncidentNumberNumericUpDown.Value & "?", "DELETE INCIDENT", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Cursor = Cursors.WaitCursor
                 IncidentListDataGridView.Enabled = False
                 ' The prompt shows the incident number, but the delete uses
