@@ -197,8 +197,7 @@ Partial Public Class frmNERIS_Exporter
                     Me.Cursor = Cursors.WaitCursor
                     ' The request body is read from Incident.json in NERISFilePath, so that file
                     ' must be written before posting.
-                    Dim result As String = NERISFilePath & "\Incident.json"
-                    Dim json_results = client.CallApiAsync("POST", "/incident/" & department_neris_id, result, Nothing)
+                    Dim json_results = client.CallApiAsync("POST", "/incident/" & department_neris_id, NERISFilePath & "\Incident.json", Nothing)
 
                 Else
                     Me.Cursor = Cursors.Default
@@ -233,8 +232,7 @@ Partial Public Class frmNERIS_Exporter
                         ' digits.
                         If System.Text.RegularExpressions.Regex.IsMatch(Incident_Neris_id, "^FD\d{8}\|[\w\d\-\:]+\|\d{10}$") Then
                             Me.Cursor = Cursors.WaitCursor
-                            Dim result As String = NERISFilePath & "\Incident.json"
-                            Dim json_results = client.CallApiAsync("PUT", "/incident/" & department_neris_id & "/" & Incident_Neris_id, result, Nothing)
+                            Dim json_results = client.CallApiAsync("PUT", "/incident/" & department_neris_id & "/" & Incident_Neris_id, NERISFilePath & "\Incident.json", Nothing)
                         Else
                             Me.Cursor = Cursors.Default
                             MessageBox.Show("Incident ID is not complient with the NERIS standard.", "Warning")
