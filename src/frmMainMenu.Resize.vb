@@ -1,4 +1,4 @@
-' Layout of the main menu on resize. Compiles once frmMainMenu.2.vb is in the build (resizeform).
+' Layout of the main menu on resize.
 Partial Public Class frmMainMenu
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,4 @@
-' Start of the main menu. Compiles once frmMainMenu.4.vb is in the build (SetCurrentYear,
-' QueryCurrentAlarms).
+' Start of the main menu.
 Partial Public Class frmMainMenu
     Inherits System.Windows.Forms.Form
 
