@@ -24,7 +24,7 @@ Public Module AccessFile
     End Function
 End Module
 
-'The ADI importer (issue 24), opened by the incident screen's importer button for a customer whose ImporterName
+'The ADI importer, opened by the incident screen's importer button for a customer whose ImporterName
 'holds "ADI": it reads the dispatch centre's ADI log, an Access file, picked in its Setup tab.
 Public Class AdiImporterTests
 

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Data_Demon
 
-'Apparatus, fuel and water logs, equipment maintenance (issue 14): the forms driven as the program joins them.
+'Apparatus, fuel and water logs, equipment maintenance: the forms driven as the program joins them.
 Public Class ApparatusTests
     Implements IDisposable
 

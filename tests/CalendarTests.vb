@@ -2,7 +2,7 @@ Imports System.Globalization
 Imports System.Reflection
 Imports Data_Demon
 
-'Calendar, event attendance and sharing (issue 8), driven as the program joins them.
+'Calendar, event attendance and sharing, driven as the program joins them.
 Public Class CalendarTests
 
     Private Shared Sub Invoke(target As Object, method As String, ParamArray args() As Object)
@@ -315,7 +315,7 @@ Public Class CalendarTests
         Next
     End Sub
 
-    'Issue 31: an event added after one with two attendees leaves that event's total at 2.
+    'An event added after one with two attendees leaves that event's total at 2.
     <Fact>
     Public Sub AddingAnEventKeepsTheTotalOfTheEventBefore()
         Dim customer = NewDepartment()
@@ -333,7 +333,7 @@ Public Class CalendarTests
         End Using
     End Sub
 
-    'Issue 31: after an attendee's hours are edited on one event, another event shows its two attendees and keeps its total.
+    'After an attendee's hours are edited on one event, another event shows its two attendees and keeps its total.
     <Fact>
     Public Sub AnHoursEditLeavesTheAttendeesOfOtherEventsShowing()
         Dim customer = NewDepartment()

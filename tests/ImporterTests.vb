@@ -6,7 +6,7 @@ Imports MailKit
 Imports MailKit.Net.Imap
 Imports MimeKit
 
-'Dispatch importers that write NERIS incidents (issue 12): each importer form, behind the licence check, reads
+'Dispatch importers that write NERIS incidents: each importer form, behind the licence check, reads
 'a dispatch message from a local dovecot mailbox, writes the incident, its location and its units, and
 'deletes the message.
 Public Class ImporterTests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Data_Demon
 
-'Equipment inventory, stock room and checklists (issue 15): the forms driven as the program joins them.
+'Equipment inventory, stock room and checklists: the forms driven as the program joins them.
 Public Class InventoryTests
     Implements IDisposable
 
@@ -372,7 +372,7 @@ Public Class InventoryTests
         End Using
     End Sub
 
-    'Issue 31: after an item was edited from the Inventory tile, the member's grid lists only the member's items while
+    'After an item was edited from the Inventory tile, the member's grid lists only the member's items while
     'the stock room opened from it adds an item, and after it closes.
     <Fact>
     Public Sub TheMembersGridKeepsToTheMemberAroundTheStockRoom()

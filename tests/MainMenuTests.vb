@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-'Main menu (issue "Start, build file..."): the dashboard that Load fills, and the idle log-out.
+'Main menu: the dashboard that Load fills, and the idle log-out.
 Public Class MainMenuTests
 
     <Fact>

@@ -3,7 +3,7 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports System.Reflection
 
-'Main menu tiles (issue 4): current alerts, search, download updates, tech support, express text, driven from
+'Main menu tiles: current alerts, search, download updates, tech support, express text, driven from
 'the main menu's own tiles.
 Public Class MainMenuTilesTests
 

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Data_Demon
 
-'Members (issue 7): frmMembers and the forms it opens, driven as the program joins them.
+'Members: frmMembers and the forms it opens, driven as the program joins them.
 Public Class MembersTests
 
     Private Shared Sub ClickOn(c As Control)

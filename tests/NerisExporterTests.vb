@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Text.RegularExpressions
 
-'Submit incidents to NERIS (issue 10): frmNERIS_Incidents' Check Errors button opens frmNERIS_Exporter, which checks
+'Submit incidents to NERIS: frmNERIS_Incidents' Check Errors button opens frmNERIS_Exporter, which checks
 'the incident's modules, writes NERIS\Incident.json and sends it through NerisApiClient to the local NERIS stand-in
 '(stubs/neris_api_server.py), which the NerisApiBaseUrl setting points at.
 Public Class NerisExporterTests

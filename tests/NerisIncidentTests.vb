@@ -1,4 +1,4 @@
-'NERIS incident reports (issue "NERIS incident reports"): frmNERIS_Incidents as the Incidents tile opens it.
+'NERIS incident reports: frmNERIS_Incidents as the Incidents tile opens it.
 Public Class NerisIncidentTests
     Implements IDisposable
 

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports MimeKit
 
-'Dispatch importers that write NFIRS incidents (issue 13): each importer form, behind the licence check, reads a
+'Dispatch importers that write NFIRS incidents: each importer form, behind the licence check, reads a
 'dispatch message (body, PDF or text attachment) from the local dovecot mailbox of ImporterTests and writes an
 'Incidents row with its address, type and times; times come from the units listed in FireStation.ApparatusList.
 Public Class NfirsImporterTests

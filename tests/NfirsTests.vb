@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 
-'NFIRS incident reports (issue 11): frmIncidents as the Incidents tile opens it for an NFIRS department, and
+'NFIRS incident reports: frmIncidents as the Incidents tile opens it for an NFIRS department, and
 'the forms it opens, behind the licence check.
 Public Class NfirsTests
     Implements IDisposable
@@ -444,7 +444,7 @@ Public Class NfirsTests
         End Using
     End Sub
 
-    'Renumbering on a freshly opened screen (issue 32 item 3) offers and stores the year's next number.
+    'Renumbering on a freshly opened screen offers and stores the year's next number.
     <Fact>
     Public Sub RenumberOnAFreshScreenOffersTheYearsNextNumber()
         Dim customer = Db.NewCustomer()
@@ -472,7 +472,7 @@ Public Class NfirsTests
         f.Close()
     End Sub
 
-    'A fire incident with detector present and mobile property involved and burned (issue 32 item 2): the screen
+    'A fire incident with detector present and mobile property involved and burned: the screen
     'opened again from the Incidents tile shows both codes, and closing it (which saves) keeps them.
     <Fact>
     Public Sub DetectorAndMobilePropertyCodesShowAndStayOnReopening()
@@ -506,7 +506,7 @@ Public Class NfirsTests
         Assert.Equal("111 Structure fire|1|3", CStr(Db.Scalar("SELECT CONCAT_WS('|', IncidentTypeNFIRS, DetectorPresent, MobilePropertyInvolved) FROM Incidents WHERE IncidentID = @p0", id)))
     End Sub
 
-    'Add Attendance (issue 32 item 1): unit E7, then members 7 and 12, double-clicked into the attendance tree are
+    'Add Attendance: unit E7, then members 7 and 12, double-clicked into the attendance tree are
     'saved to the incident and listed on the screen and in the tree when the dialog opens again.
     <Fact>
     Public Sub AttendanceTreeSavesTheMembersAddedToTheIncident()

@@ -1,4 +1,4 @@
-'Reports › Attendance (issue 18): each leaf is opened from frmReportSelectorTree (ReportsTests.Report) on the
+'Reports › Attendance: each leaf is opened from frmReportSelectorTree (ReportsTests.Report) on the
 'department of ReportsTests.Seed plus the events below, and shows the rows its query gives for 2024 and its event
 'type, and none for 2022, a year with no events. Leaves that ReportsTests checks (attendees of a drill or meeting,
 'drill completion, incidents by member, incident percentage, member points) are not repeated here.

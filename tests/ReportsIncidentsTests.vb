@@ -1,4 +1,4 @@
-'Reports (issue 19): each leaf of the Apparatus, Incidents, Inventory and SCBA branches (with the seven NFIRS
+'Reports: each leaf of the Apparatus, Incidents, Inventory and SCBA branches (with the seven NFIRS
 'entries joined to Incidents) shows the rows its query computes for the chosen period, on records made here.
 'The Logs leaves, Incident List Filtered, the maintenance leaves and Pack Inventory are checked in ReportsTests.
 Public Class ReportsIncidentsTests

@@ -1,4 +1,4 @@
-'Reports, issue 17 (Members, Education, Chief's Report): each leaf opened from frmReportSelectorTree on the department
+'Reports (Members, Education, Chief's Report): each leaf opened from frmReportSelectorTree on the department
 'that ReportsTests.Seed makes (Adams 101, Baker 102, Clark 103), with the extra member data each report reads.
 Public Class ReportsMembersTests
 

@@ -1,6 +1,6 @@
 Imports System.IO
 
-'Reports (issues 17, 18, 19): each report is opened from its leaf in frmReportSelectorTree, as the main menu's
+'Reports: each report is opened from its leaf in frmReportSelectorTree, as the main menu's
 'Reports tile opens the selector, on a department seeded with members, events, incidents, logs and equipment.
 Public Class ReportsTests
 
@@ -173,7 +173,7 @@ Public Class ReportsTests
         Next
     End Sub
 
-    ' ---- Members (issue 17)
+    ' ---- Members
 
     <Fact>
     Public Sub MemberPointsListsEachMembersEventsAndIncidentsInTheDates()
@@ -205,7 +205,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- Education (issue 17)
+    ' ---- Education
 
     <Fact>
     Public Sub CourseCompletionListsTheCoursesCompletedInTheDates()
@@ -218,7 +218,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- ISO (issue 17)
+    ' ---- ISO
 
     <Fact>
     Public Sub IsoDrillHoursKeepOnlyIsoDrillsAndStructureFirePersonnelOnlyItsResponders()
@@ -240,7 +240,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- LOSAP (issue 17)
+    ' ---- LOSAP
 
     <Fact>
     Public Sub LosapCapsEachActivityAtTheDepartmentsMaximumCredit()
@@ -262,7 +262,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- OSHA (issue 17)
+    ' ---- OSHA
 
     <Fact>
     Public Sub OshaReportListsTheSafetyTopicsOfEachAttendance()
@@ -275,7 +275,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- Attendance (issue 18)
+    ' ---- Attendance
 
     <Fact>
     Public Sub AttendeesListKeepsTheEventTypeOfItsLeafAndTheDates()
@@ -316,7 +316,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- Incidents (issue 19)
+    ' ---- Incidents
 
     <Fact>
     Public Sub IncidentListFilteredKeepsTheChosenDispatchInformation()
@@ -345,7 +345,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- Apparatus (issue 19)
+    ' ---- Apparatus
 
     <Fact>
     Public Sub CompletedAndScheduledMaintenanceFollowTheirOwnDates()
@@ -362,7 +362,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- Logs (issue 19)
+    ' ---- Logs
 
     <Fact>
     Public Sub FuelAndWaterLogsListTheEntriesInTheDates()
@@ -378,7 +378,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- Inventory and SCBA (issue 19)
+    ' ---- Inventory and SCBA
 
     <Fact>
     Public Sub InventoryAndScbaInventoryListTheDepartmentsItems()
@@ -393,7 +393,7 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ' ---- Export to CSV (issue 19)
+    ' ---- Export to CSV
 
     'A second database on the server holds the same tables (tests/database.sh loads datademon_other).
     <Fact>

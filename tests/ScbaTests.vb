@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Data_Demon
 
-'SCBA packs, cylinders, masks and batteries (issue 16), reached from the main menu's SCBA tile: the pack form, and
+'SCBA packs, cylinders, masks and batteries, reached from the main menu's SCBA tile: the pack form, and
 'from it the cylinder, mask and battery forms.
 Public Class ScbaTests
     Inherits UsersScbaScreens

@@ -1,6 +1,6 @@
 Imports System.IO
 
-'Start and log in (issue "Start, build file..."): the program's own frmLogin, as My.Application starts it.
+'Start and log in: the program's own frmLogin, as My.Application starts it.
 Public Class StartTests
 
     <Fact>

@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 
-'Station settings, mail setup, LOSAP setup and the NERIS department entity (issue 5).
+'Station settings, mail setup, LOSAP setup and the NERIS department entity.
 Public Module StationUi
     'Raises a control's Click as the user's click does (the Save pictures have no PerformClick).
     Public Sub Click(c As Control)

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports MySql.Data.MySqlClient
 
-'Typed DataSet and TableAdapters (issue "Typed DataSet..."): every adapter's SELECT queries run against src/schema.sql.
+'Typed DataSet and TableAdapters: every adapter's SELECT queries run against src/schema.sql.
 Public Class TableAdapterTests
 
     <Fact>

@@ -121,7 +121,7 @@ Public MustInherit Class UsersScbaScreens
     End Function
 End Class
 
-'Users, officers and contacts (issue 6), reached from their main-menu tiles.
+'Users, officers and contacts, reached from their main-menu tiles.
 Public Class UsersTests
     Inherits UsersScbaScreens
 
