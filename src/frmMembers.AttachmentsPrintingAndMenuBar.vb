@@ -125,7 +125,7 @@ Partial Public Class frmMembers
             ' When the clipboard holds no file list, GetData returns Nothing and this loop throws.
             ' The catch then ends the paste silently, without reloading the list.
             For Each File As String In data.GetData(DataFormats.FileDrop)
-                SourcePath = Path.GetFullPath(File.ToString)
+                SourcePath = Path.GetFullPath(File)
                 UploadAttachment()
             Next File
             LoadAttachmentList()

@@ -1101,7 +1101,7 @@ Partial Public Class frmMembers
 
 
                     'LOAD DISTINCT ATTACHMENTFILENAME INTO FILE ATTACHMENT LIST BOX
-                    AttachmentsListBox.Items.Add(CType(reader("AttachmentFileName"), Object).ToString)
+                    AttachmentsListBox.Items.Add(reader("AttachmentFileName").ToString)
 
                 End While
 
