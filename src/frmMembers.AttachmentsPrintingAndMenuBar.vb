@@ -88,8 +88,7 @@ Partial Public Class frmMembers
             ' Each dropped file is uploaded in turn, and the list is reloaded once at the end.
             ' UploadAttachment reports its own errors and never throws, so one bad file does not
             ' stop the rest.
-            Dim AttachmentArray As String() = CType(e.Data.GetData(DataFormats.FileDrop), String())
-            For Each attachment As String In AttachmentArray
+            For Each attachment As String In CType(e.Data.GetData(DataFormats.FileDrop), String())
                 ' UploadAttachment takes its input only from SourcePath, so this field must be set
                 ' before every call.
                 SourcePath = attachment
@@ -176,8 +175,7 @@ Partial Public Class frmMembers
             ' "doc12_MID345! scan.pdf". The same string goes to the server and to
             ' AttachmentFileName. Open and delete rely on the two being identical.
             NewAttachmentFileName = "doc" & GlobalCustomerID & "_MID" & MemberIDTextBox1.Text & "! " & fname
-            Dim DestinationFile As String = "ftp://" & ftpUrl & ":" & ftpPort & "/member_attachments/" & NewAttachmentFileName
-            Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create(DestinationFile)
+            Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://" & ftpUrl & ":" & ftpPort & "/member_attachments/" & NewAttachmentFileName)
             System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls12
             request.EnableSsl = True
             request.Credentials = New Net.NetworkCredential(ftpUser, ftpPW)
@@ -280,8 +278,7 @@ Partial Public Class frmMembers
             request.Method = System.Net.WebRequestMethods.Ftp.DeleteFile
             ' GetResponse sends the delete command. A server error such as a missing file raises
             ' an exception that is reported below. The response body itself is not read.
-            Dim response As System.Net.FtpWebResponse = request.GetResponse
-            response.Close()
+            request.GetResponse.Close()
 
         Catch ex As Exception
             SetCursorFromWorker(Cursors.Default)

@@ -239,12 +239,11 @@ Partial Public Class frmMembers
             ' Ten spaces as the custom format make the picker look empty. It is blanked first so a
             ' member without a date never shows the previous member's value.
             DateOfBirth.CustomFormat = "          "
-            Dim dobxLen As Integer = Me.DateOfBirthTextBox.Text.LastIndexOf("/")
             ' The year is the four characters after the last slash. Mid is 1-based, so +2 skips
             ' the slash itself. For example, "03/14/1985" gives LastIndexOf 5, and Mid(text, 7, 4)
             ' = "1985", which passes. A 1/1/1900 value stays blank. Empty text makes CInt throw,
             ' and the catch leaves the picker blank.
-            If CInt(Mid(DateOfBirthTextBox.Text, dobxLen + 2, 4)) > 1901 Then
+            If CInt(Mid(DateOfBirthTextBox.Text, DateOfBirthTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 DateOfBirth.CustomFormat = "MM/dd/yyyy"
             End If
         Catch
@@ -252,8 +251,7 @@ Partial Public Class frmMembers
 
         Try
             HireDate.CustomFormat = "          "
-            Dim memxLen As Integer = Me.HireDateTextBox.Text.LastIndexOf("/")
-            If CInt(Mid(HireDateTextBox.Text, memxLen + 2, 4)) > 1901 Then
+            If CInt(Mid(HireDateTextBox.Text, HireDateTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 HireDate.CustomFormat = "MM/dd/yyyy"
             End If
         Catch
@@ -261,8 +259,7 @@ Partial Public Class frmMembers
 
         Try
             RetireDate.CustomFormat = "          "
-            Dim retxLen As Integer = Me.RetireDateTextBox.Text.LastIndexOf("/")
-            If CInt(Mid(RetireDateTextBox.Text, retxLen + 2, 4)) > 1901 Then
+            If CInt(Mid(RetireDateTextBox.Text, RetireDateTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 RetireDate.CustomFormat = "MM/dd/yyyy"
             End If
         Catch
@@ -272,8 +269,7 @@ Partial Public Class frmMembers
         Try
 
             InteriorStartDate.CustomFormat = "          "
-            Dim dolpxLen As Integer = Me.InteriorDutyStartDateTextBox.Text.LastIndexOf("/")
-            If CInt(Mid(InteriorDutyStartDateTextBox.Text, dolpxLen + 2, 4)) > 1901 Then
+            If CInt(Mid(InteriorDutyStartDateTextBox.Text, InteriorDutyStartDateTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 InteriorStartDate.CustomFormat = "MM/dd/yyyy"
             End If
 
@@ -284,8 +280,7 @@ Partial Public Class frmMembers
 
 
             InteriorEndDate.CustomFormat = "          "
-            Dim doepxLen As Integer = Me.InteriorDutyStopDateTextBox.Text.LastIndexOf("/")
-            If CInt(Mid(InteriorDutyStopDateTextBox.Text, doepxLen + 2, 4)) > 1901 Then
+            If CInt(Mid(InteriorDutyStopDateTextBox.Text, InteriorDutyStopDateTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 InteriorEndDate.CustomFormat = "MM/dd/yyyy"
             End If
 
@@ -294,8 +289,7 @@ Partial Public Class frmMembers
 
         Try
             EMSExpDate.CustomFormat = "          "
-            Dim emsxLen As Integer = Me.EMSExpDateTextBox.Text.LastIndexOf("/")
-            If CInt(Mid(EMSExpDateTextBox.Text, emsxLen + 2, 4)) > 1901 Then
+            If CInt(Mid(EMSExpDateTextBox.Text, EMSExpDateTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 EMSExpDate.CustomFormat = "MM/dd/yyyy"
             End If
         Catch
@@ -303,8 +297,7 @@ Partial Public Class frmMembers
 
         Try
             CPRExpDate.CustomFormat = "          "
-            Dim cprxLen As Integer = Me.CPRExpDateTextBox.Text.LastIndexOf("/")
-            If CInt(Mid(CPRExpDateTextBox.Text, cprxLen + 2, 4)) > 1901 Then
+            If CInt(Mid(CPRExpDateTextBox.Text, CPRExpDateTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 CPRExpDate.CustomFormat = "MM/dd/yyyy"
             End If
         Catch
@@ -314,8 +307,7 @@ Partial Public Class frmMembers
 
 
             FirstAidExpDate.CustomFormat = "          "
-            Dim fxLen As Integer = Me.FirstAidExpDateTextBox.Text.LastIndexOf("/")
-            If CInt(Mid(FirstAidExpDateTextBox.Text, fxLen + 2, 4)) > 1901 Then
+            If CInt(Mid(FirstAidExpDateTextBox.Text, FirstAidExpDateTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 FirstAidExpDate.CustomFormat = "MM/dd/yyyy"
             End If
         Catch
@@ -325,8 +317,7 @@ Partial Public Class frmMembers
 
 
             DriversLicenceExpDate.CustomFormat = "          "
-            Dim dLixLen As Integer = Me.DriversLicenceExpDateTextBox.Text.LastIndexOf("/")
-            If CInt(Mid(DriversLicenceExpDateTextBox.Text, dLixLen + 2, 4)) > 1901 Then
+            If CInt(Mid(DriversLicenceExpDateTextBox.Text, DriversLicenceExpDateTextBox.Text.LastIndexOf("/") + 2, 4)) > 1901 Then
                 DriversLicenceExpDate.CustomFormat = "MM/dd/yyyy"
             End If
         Catch
