@@ -26,7 +26,6 @@ Partial Public Class frmMainMenu
             Dim StartDateString As String = String.Empty
             Dim EndDateString As String = String.Empty
             Dim CountCommand As String
-            Dim CountCommandReader As MySqlDataReader
 
             ' Open connection to MySQL
             CountConnectionReader = New MySqlConnection(MySqlDatabaseConnectionString)
@@ -206,7 +205,6 @@ Partial Public Class frmMainMenu
             Dim StartDateString As String = String.Empty
             Dim EndDateString As String = String.Empty
             Dim CountCommand As String
-            Dim CountCommandReader As MySqlDataReader
 
             ' Open connection to MySQL
             CountConnectionReader = New MySqlConnection(MySqlDatabaseConnectionString)
@@ -431,8 +429,7 @@ Partial Public Class frmMainMenu
                                 ' A name with no space gives -1 here, and Mid then throws. The
                                 ' empty Catch keeps the 20-character trimmed value, because each
                                 ' step has already been assigned back to element.
-                                Dim Position As Integer = element.LastIndexOf(" ")
-                                element = Mid(element, 1, Position).Trim
+                                element = Mid(element, 1, element.LastIndexOf(" ")).Trim
                             Catch
                             End Try
 
