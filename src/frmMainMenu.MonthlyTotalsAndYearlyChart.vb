@@ -42,113 +42,113 @@ Partial Public Class frmMainMenu
             'Calculate month starting count
             StartDate = SelectedYear & "-02-01 00:00:00"
             EndDate = SelectedYear & "-02-29 23:59:59"
-            Dim SRQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim SRMySqlCommand As MySqlCommand = New MySqlCommand(SRQuery, NFIRSMySqlConn)
-            SRMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            SRMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            SRMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            FebCount = CInt(SRMySqlCommand.ExecuteScalar())
-            SRMySqlCommand.Dispose()
+            Dim FebQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim FebMySqlCommand As MySqlCommand = New MySqlCommand(FebQuery, NFIRSMySqlConn)
+            FebMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            FebMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            FebMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            FebCount = CInt(FebMySqlCommand.ExecuteScalar())
+            FebMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-03-01 00:00:00"
             EndDate = SelectedYear & "-03-31 23:59:59"
-            Dim ODQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim ODMySqlCommand = New MySqlCommand(ODQuery, NFIRSMySqlConn)
-            ODMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            ODMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            ODMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            MarCount = CInt(ODMySqlCommand.ExecuteScalar())
-            ODMySqlCommand.Dispose()
+            Dim MarQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim MarMySqlCommand = New MySqlCommand(MarQuery, NFIRSMySqlConn)
+            MarMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            MarMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            MarMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            MarCount = CInt(MarMySqlCommand.ExecuteScalar())
+            MarMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-04-01 00:00:00"
             EndDate = SelectedYear & "-04-30 23:59:59"
-            Dim LCQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim LCMySqlCommand = New MySqlCommand(LCQuery, NFIRSMySqlConn)
-            LCMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            LCMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            LCMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            AprCount = CInt(LCMySqlCommand.ExecuteScalar())
-            LCMySqlCommand.Dispose()
+            Dim AprQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim AprMySqlCommand = New MySqlCommand(AprQuery, NFIRSMySqlConn)
+            AprMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            AprMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            AprMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            AprCount = CInt(AprMySqlCommand.ExecuteScalar())
+            AprMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-05-01 00:00:00"
             EndDate = SelectedYear & "-05-31 23:59:59"
-            Dim CLQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim CLMySqlCommand = New MySqlCommand(CLQuery, NFIRSMySqlConn)
-            CLMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            CLMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            CLMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            MayCount = CInt(CLMySqlCommand.ExecuteScalar())
-            CLMySqlCommand.Dispose()
+            Dim MayQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim MayMySqlCommand = New MySqlCommand(MayQuery, NFIRSMySqlConn)
+            MayMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            MayMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            MayMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            MayCount = CInt(MayMySqlCommand.ExecuteScalar())
+            MayMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-06-01 00:00:00"
             EndDate = SelectedYear & "-06-30 23:59:59"
-            Dim SPQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim SPMySqlCommand = New MySqlCommand(SPQuery, NFIRSMySqlConn)
-            SPMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            SPMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            SPMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            JunCount = CInt(SPMySqlCommand.ExecuteScalar())
-            SPMySqlCommand.Dispose()
+            Dim JunQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim JunMySqlCommand = New MySqlCommand(JunQuery, NFIRSMySqlConn)
+            JunMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            JunMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            JunMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            JunCount = CInt(JunMySqlCommand.ExecuteScalar())
+            JunMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-07-01"
             EndDate = SelectedYear & "-07-31 23:59:59"
-            Dim SUQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim SUMySqlCommand = New MySqlCommand(SUQuery, NFIRSMySqlConn)
-            SUMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            SUMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            SUMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            JulCount = CInt(SUMySqlCommand.ExecuteScalar())
-            SUMySqlCommand.Dispose()
+            Dim JulQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim JulMySqlCommand = New MySqlCommand(JulQuery, NFIRSMySqlConn)
+            JulMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            JulMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            JulMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            JulCount = CInt(JulMySqlCommand.ExecuteScalar())
+            JulMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-08-01 00:00:00"
             EndDate = SelectedYear & "-08-31 23:59:59"
-            Dim AQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim AMySqlCommand = New MySqlCommand(AQuery, NFIRSMySqlConn)
-            AMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            AMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            AMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            AugCount = CInt(AMySqlCommand.ExecuteScalar())
-            AMySqlCommand.Dispose()
+            Dim AugQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim AugMySqlCommand = New MySqlCommand(AugQuery, NFIRSMySqlConn)
+            AugMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            AugMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            AugMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            AugCount = CInt(AugMySqlCommand.ExecuteScalar())
+            AugMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-09-01 00:00:00"
             EndDate = SelectedYear & "-09-30 23:59:59"
-            Dim SQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim SMySqlCommand = New MySqlCommand(SQuery, NFIRSMySqlConn)
-            SMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            SMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            SMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            SepCount = CInt(SMySqlCommand.ExecuteScalar())
-            SMySqlCommand.Dispose()
+            Dim SepQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim SepMySqlCommand = New MySqlCommand(SepQuery, NFIRSMySqlConn)
+            SepMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SepMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SepMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            SepCount = CInt(SepMySqlCommand.ExecuteScalar())
+            SepMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-10-01 00:00:00"
             EndDate = SelectedYear & "-10-31 23:59:59"
-            Dim OQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim OMySqlCommand = New MySqlCommand(OQuery, NFIRSMySqlConn)
-            OMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            OMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            OMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            OctCount = CInt(OMySqlCommand.ExecuteScalar())
-            OMySqlCommand.Dispose()
+            Dim OctQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim OctMySqlCommand = New MySqlCommand(OctQuery, NFIRSMySqlConn)
+            OctMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            OctMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            OctMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            OctCount = CInt(OctMySqlCommand.ExecuteScalar())
+            OctMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-11-01 00:00:00"
             EndDate = SelectedYear & "-11-30 23:59:59"
-            Dim NQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim NMySqlCommand = New MySqlCommand(NQuery, NFIRSMySqlConn)
-            NMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            NMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            NMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            NovCount = CInt(NMySqlCommand.ExecuteScalar())
-            NMySqlCommand.Dispose()
+            Dim NovQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim NovMySqlCommand = New MySqlCommand(NovQuery, NFIRSMySqlConn)
+            NovMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            NovMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            NovMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            NovCount = CInt(NovMySqlCommand.ExecuteScalar())
+            NovMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-12-01 00:00:00"
             EndDate = SelectedYear & "-12-31 23:59:59"
-            Dim DQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim DMySqlCommand = New MySqlCommand(DQuery, NFIRSMySqlConn)
-            DMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            DMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            DMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            DecCount = CInt(DMySqlCommand.ExecuteScalar())
-            DMySqlCommand.Dispose()
+            Dim DecQuery As String = "SELECT Count(*) FROM Incidents WHERE Customers_CustomerID = @CustomerID AND DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
+            Dim DecMySqlCommand = New MySqlCommand(DecQuery, NFIRSMySqlConn)
+            DecMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            DecMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            DecMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            DecCount = CInt(DecMySqlCommand.ExecuteScalar())
+            DecMySqlCommand.Dispose()
             NFIRSMySqlConn.Close()
             NFIRSMySqlConn.Dispose()
         Catch ex As Exception
@@ -195,113 +195,113 @@ Partial Public Class frmMainMenu
             'Calculate month starting count
             StartDate = SelectedYear & "-02-01 00:00:00"
             EndDate = SelectedYear & "-02-29 23:59:59"
-            Dim SRQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim SRMySqlCommand As MySqlCommand = New MySqlCommand(SRQuery, NERISMySqlConn)
-            SRMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            SRMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            SRMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            FebCount += CInt(SRMySqlCommand.ExecuteScalar())
-            SRMySqlCommand.Dispose()
+            Dim FebQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim FebMySqlCommand As MySqlCommand = New MySqlCommand(FebQuery, NERISMySqlConn)
+            FebMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            FebMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            FebMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            FebCount += CInt(FebMySqlCommand.ExecuteScalar())
+            FebMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-03-01 00:00:00"
             EndDate = SelectedYear & "-03-31 23:59:59"
-            Dim ODQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim ODMySqlCommand = New MySqlCommand(ODQuery, NERISMySqlConn)
-            ODMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            ODMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            ODMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            MarCount += CInt(ODMySqlCommand.ExecuteScalar())
-            ODMySqlCommand.Dispose()
+            Dim MarQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim MarMySqlCommand = New MySqlCommand(MarQuery, NERISMySqlConn)
+            MarMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            MarMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            MarMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            MarCount += CInt(MarMySqlCommand.ExecuteScalar())
+            MarMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-04-01 00:00:00"
             EndDate = SelectedYear & "-04-30 23:59:59"
-            Dim LCQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim LCMySqlCommand = New MySqlCommand(LCQuery, NERISMySqlConn)
-            LCMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            LCMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            LCMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            AprCount += CInt(LCMySqlCommand.ExecuteScalar())
-            LCMySqlCommand.Dispose()
+            Dim AprQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim AprMySqlCommand = New MySqlCommand(AprQuery, NERISMySqlConn)
+            AprMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            AprMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            AprMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            AprCount += CInt(AprMySqlCommand.ExecuteScalar())
+            AprMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-05-01 00:00:00"
             EndDate = SelectedYear & "-05-31 23:59:59"
-            Dim CLQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim CLMySqlCommand = New MySqlCommand(CLQuery, NERISMySqlConn)
-            CLMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            CLMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            CLMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            MayCount += CInt(CLMySqlCommand.ExecuteScalar())
-            CLMySqlCommand.Dispose()
+            Dim MayQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim MayMySqlCommand = New MySqlCommand(MayQuery, NERISMySqlConn)
+            MayMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            MayMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            MayMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            MayCount += CInt(MayMySqlCommand.ExecuteScalar())
+            MayMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-06-01 00:00:00"
             EndDate = SelectedYear & "-06-30 23:59:59"
-            Dim SPQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim SPMySqlCommand = New MySqlCommand(SPQuery, NERISMySqlConn)
-            SPMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            SPMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            SPMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            JunCount += CInt(SPMySqlCommand.ExecuteScalar())
-            SPMySqlCommand.Dispose()
+            Dim JunQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim JunMySqlCommand = New MySqlCommand(JunQuery, NERISMySqlConn)
+            JunMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            JunMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            JunMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            JunCount += CInt(JunMySqlCommand.ExecuteScalar())
+            JunMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-07-01 00:00:00"
             EndDate = SelectedYear & "-07-31 23:59:59"
-            Dim SUQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim SUMySqlCommand = New MySqlCommand(SUQuery, NERISMySqlConn)
-            SUMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            SUMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            SUMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            JulCount += CInt(SUMySqlCommand.ExecuteScalar())
-            SUMySqlCommand.Dispose()
+            Dim JulQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim JulMySqlCommand = New MySqlCommand(JulQuery, NERISMySqlConn)
+            JulMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            JulMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            JulMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            JulCount += CInt(JulMySqlCommand.ExecuteScalar())
+            JulMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-08-01 00:00:00"
             EndDate = SelectedYear & "-08-31 23:59:59"
-            Dim AQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim AMySqlCommand = New MySqlCommand(AQuery, NERISMySqlConn)
-            AMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            AMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            AMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            AugCount += CInt(AMySqlCommand.ExecuteScalar())
-            AMySqlCommand.Dispose()
+            Dim AugQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim AugMySqlCommand = New MySqlCommand(AugQuery, NERISMySqlConn)
+            AugMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            AugMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            AugMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            AugCount += CInt(AugMySqlCommand.ExecuteScalar())
+            AugMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-09-01 00:00:00"
             EndDate = SelectedYear & "-09-30 23:59:59"
-            Dim SQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim SMySqlCommand = New MySqlCommand(SQuery, NERISMySqlConn)
-            SMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            SMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            SMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            SepCount += CInt(SMySqlCommand.ExecuteScalar())
-            SMySqlCommand.Dispose()
+            Dim SepQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim SepMySqlCommand = New MySqlCommand(SepQuery, NERISMySqlConn)
+            SepMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            SepMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            SepMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            SepCount += CInt(SepMySqlCommand.ExecuteScalar())
+            SepMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-10-01 00:00:00"
             EndDate = SelectedYear & "-10-31 23:59:59"
-            Dim OQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim OMySqlCommand = New MySqlCommand(OQuery, NERISMySqlConn)
-            OMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            OMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            OMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            OctCount += CInt(OMySqlCommand.ExecuteScalar())
-            OMySqlCommand.Dispose()
+            Dim OctQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim OctMySqlCommand = New MySqlCommand(OctQuery, NERISMySqlConn)
+            OctMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            OctMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            OctMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            OctCount += CInt(OctMySqlCommand.ExecuteScalar())
+            OctMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-11-01 00:00:00"
             EndDate = SelectedYear & "-11-30 23:59:59"
-            Dim NQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim NMySqlCommand = New MySqlCommand(NQuery, NERISMySqlConn)
-            NMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            NMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            NMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            NovCount += CInt(NMySqlCommand.ExecuteScalar())
-            NMySqlCommand.Dispose()
+            Dim NovQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim NovMySqlCommand = New MySqlCommand(NovQuery, NERISMySqlConn)
+            NovMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            NovMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            NovMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            NovCount += CInt(NovMySqlCommand.ExecuteScalar())
+            NovMySqlCommand.Dispose()
             'Calculate month starting count
             StartDate = SelectedYear & "-12-01 00:00:00"
             EndDate = SelectedYear & "-12-31 23:59:59"
-            Dim DQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim DMySqlCommand = New MySqlCommand(DQuery, NERISMySqlConn)
-            DMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
-            DMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
-            DMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
-            DecCount += CInt(DMySqlCommand.ExecuteScalar())
-            DMySqlCommand.Dispose()
+            Dim DecQuery As String = "SELECT Count(*) FROM NERIS_core_mod_incident WHERE Customers_CustomerID = @CustomerID AND DispatchDate BETWEEN @StartDate AND @EndDate"
+            Dim DecMySqlCommand = New MySqlCommand(DecQuery, NERISMySqlConn)
+            DecMySqlCommand.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
+            DecMySqlCommand.Parameters.AddWithValue("@StartDate", StartDate)
+            DecMySqlCommand.Parameters.AddWithValue("@EndDate", EndDate)
+            DecCount += CInt(DecMySqlCommand.ExecuteScalar())
+            DecMySqlCommand.Dispose()
             NERISMySqlConn.Close()
             NERISMySqlConn.Dispose()
         Catch ex As Exception

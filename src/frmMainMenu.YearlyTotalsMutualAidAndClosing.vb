@@ -18,7 +18,7 @@ Partial Public Class frmMainMenu
     ''' fields.
     ''' </summary>
     Public Sub GetYearlyIncidentTotalsNFIRS()
-        Dim CountConnectionReader As MySqlConnection = Nothing
+        Dim CountConnection As MySqlConnection = Nothing
         Try
             'Gets the yearly incident count for each of the last 10 years.
 
@@ -28,8 +28,8 @@ Partial Public Class frmMainMenu
             Dim CountCommand As String
 
             ' Open connection to MySQL
-            CountConnectionReader = New MySqlConnection(MySqlDatabaseConnectionString)
-            CountConnectionReader.Open()
+            CountConnection = New MySqlConnection(MySqlDatabaseConnectionString)
+            CountConnection.Open()
 
             'Get Year0 Count (Current Year)
             StartDateString = CurrentYear & "-01" & "-01 00:00:00"
@@ -38,7 +38,7 @@ Partial Public Class frmMainMenu
                                       "FROM Incidents " &
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
-            Dim IncidentCountCommand1 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand1 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand1.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand1.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand1.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -54,7 +54,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand2 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand2 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand2.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand2.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand2.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -69,7 +69,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand3 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand3 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand3.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand3.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand3.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -84,7 +84,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand4 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand4 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand4.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand4.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand4.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -99,7 +99,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand5 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand5 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand5.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand5.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand5.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -114,7 +114,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand6 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand6 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand6.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand6.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand6.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -129,7 +129,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand7 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand7 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand7.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand7.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand7.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -144,7 +144,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand8 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand8 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand8.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand8.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand8.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -159,7 +159,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand9 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand9 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand9.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand9.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand9.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -174,7 +174,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDateNFIRS BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand10 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand10 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand10.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand10.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand10.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -182,13 +182,13 @@ Partial Public Class frmMainMenu
             IncidentCountCommand10.Dispose()
 
             ' Close and dispose of connections.
-            CountConnectionReader.Close()
-            CountConnectionReader.Dispose()
+            CountConnection.Close()
+            CountConnection.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error loading yearly NFIRS incident count", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If CountConnectionReader IsNot Nothing Then CountConnectionReader.Dispose()
+            If CountConnection IsNot Nothing Then CountConnection.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -197,7 +197,7 @@ Partial Public Class frmMainMenu
     ''' second time.
     ''' </summary>
     Public Sub GetYearlyIncidentTotalsNERIS()
-        Dim CountConnectionReader As MySqlConnection = Nothing
+        Dim CountConnection As MySqlConnection = Nothing
         Try
             'Adds the yearly incident count for each of the last 10 years from the NERIS incidents.
 
@@ -207,8 +207,8 @@ Partial Public Class frmMainMenu
             Dim CountCommand As String
 
             ' Open connection to MySQL
-            CountConnectionReader = New MySqlConnection(MySqlDatabaseConnectionString)
-            CountConnectionReader.Open()
+            CountConnection = New MySqlConnection(MySqlDatabaseConnectionString)
+            CountConnection.Open()
 
             'Get Year0 Count (Current Year)
             StartDateString = CurrentYear & "-01" & "-01 00:00:00"
@@ -219,7 +219,7 @@ Partial Public Class frmMainMenu
                                       "FROM NERIS_core_mod_incident " &
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
-            Dim IncidentCountCommand1 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand1 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand1.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand1.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand1.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -236,7 +236,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand2 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand2 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand2.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand2.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand2.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -251,7 +251,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand3 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand3 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand3.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand3.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand3.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -266,7 +266,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand4 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand4 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand4.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand4.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand4.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -281,7 +281,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand5 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand5 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand5.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand5.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand5.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -296,7 +296,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand6 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand6 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand6.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand6.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand6.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -311,7 +311,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand7 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand7 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand7.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand7.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand7.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -326,7 +326,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand8 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand8 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand8.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand8.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand8.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -341,7 +341,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand9 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand9 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand9.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand9.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand9.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -356,7 +356,7 @@ Partial Public Class frmMainMenu
                                       "WHERE Customers_CustomerID = @CustomerID AND " &
                                       "DispatchDate BETWEEN @StartDate AND @EndDate"
 
-            Dim IncidentCountCommand10 As New MySqlCommand(CountCommand, CountConnectionReader)
+            Dim IncidentCountCommand10 As New MySqlCommand(CountCommand, CountConnection)
             IncidentCountCommand10.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             IncidentCountCommand10.Parameters.AddWithValue("@StartDate", StartDateString)
             IncidentCountCommand10.Parameters.AddWithValue("@EndDate", EndDateString)
@@ -364,14 +364,14 @@ Partial Public Class frmMainMenu
             IncidentCountCommand10.Dispose()
 
             ' Close and dispose of connections.
-            CountConnectionReader.Close()
-            CountConnectionReader.Dispose()
+            CountConnection.Close()
+            CountConnection.Dispose()
 
         Catch ex As Exception
             ' As with the NFIRS method, years after a failing query keep only their NFIRS count.
             MessageBox.Show(ex.Message, "Error loading yearly NERIS incident count", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            If CountConnectionReader IsNot Nothing Then CountConnectionReader.Dispose()
+            If CountConnection IsNot Nothing Then CountConnection.Dispose()
         End Try
     End Sub
     ''' <summary>
