@@ -24,13 +24,13 @@ Public Class frmAccountabilityTagsReportViewer
             Dim PhotoFileName As String = PhotoFilePath & "pic" & GlobalCustomerID & "_MID" & frmMembers.GlobalMemberID & ".jpg"
 
             If System.IO.File.Exists(PhotoFileName) Then
-                PhotoPath = Convert.ToString("file:///" & PhotoFileName)
+                PhotoPath = "file:///" & PhotoFileName
             Else
                 ' If neither the member photo nor this fallback exists, PhotoPath stays empty and
                 ' the report gets an empty photo path.
                 Dim PhotoFile As String = ApplicationPath & "\MaltCross.jpg"
                 If System.IO.File.Exists(PhotoFile) Then
-                    PhotoPath = Convert.ToString("file:///" & PhotoFile)
+                    PhotoPath = "file:///" & PhotoFile
                 End If
             End If
 
@@ -80,7 +80,7 @@ Public Class frmAccountabilityTagsReportViewer
                     Rank = Convert.ToString(DbDataReader("Rank"))
                     StateFireIDNo = Convert.ToString(DbDataReader("StateFireIDNumber"))
                     StateEMSIDNo = Convert.ToString(DbDataReader("StateEMSIDNumber"))
-                    HAZMATLevel = Convert.ToString(DbDataReader("HAZMATLevel".ToString))
+                    HAZMATLevel = Convert.ToString(DbDataReader("HAZMATLevel"))
                     EmergencyContact = Convert.ToString(DbDataReader("EmergencyContact"))
                     EmergencyPhone = Convert.ToString(DbDataReader("EmergencyPhone"))
                     Physician = Convert.ToString(DbDataReader("Physician"))

@@ -19,7 +19,7 @@ Public Class frmIncidentAttendanceMonthReportViewer
 
         Try
             Dim CurrentDate As DateTime = Now().Date
-            Dim CurrentYear As String = CDate(CurrentDate).ToString("yyyy")
+            Dim CurrentYear As String = CurrentDate.ToString("yyyy")
             Dim FirstDay As String
             Dim LastDay As String
 
