@@ -325,7 +325,7 @@ Public Class frmAddEventAttendance
                 ' taken next reflects the inserts and deletes made here.
                 frmEventAttendance.AttendanceLinkTableAdapter.FillByEventID(frmEventAttendance.DataDemonDataSet.AttendanceLink, CInt(GlobalCustomerID), CInt(frmEventAttendance.EventIDTextBox.Text))
                 frmEventAttendance.TotalAttendanceValueLabel.Text = frmEventAttendance.TblAttendanceLinkDataGridView.RowCount.ToString
-                frmEventAttendance.TotalAttendanceNumericUpDown.Value = CInt(frmEventAttendance.TblAttendanceLinkDataGridView.RowCount)
+                frmEventAttendance.TotalAttendanceNumericUpDown.Value = frmEventAttendance.TblAttendanceLinkDataGridView.RowCount
 
                 ' SaveEvent runs after the totals are set, so the saved event carries the new
                 ' count.

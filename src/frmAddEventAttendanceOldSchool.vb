@@ -250,7 +250,7 @@ Public Class frmAddEventAttendanceOldSchool
             If frmEventAttendance.IsHandleCreated Then
                 frmEventAttendance.AttendanceLinkTableAdapter.FillByEventID(frmEventAttendance.DataDemonDataSet.AttendanceLink, CInt(GlobalCustomerID), CInt(frmEventAttendance.EventIDTextBox.Text))
                 frmEventAttendance.TotalAttendanceValueLabel.Text = frmEventAttendance.TblAttendanceLinkDataGridView.RowCount.ToString
-                frmEventAttendance.TotalAttendanceNumericUpDown.Value = CInt(frmEventAttendance.TblAttendanceLinkDataGridView.RowCount)
+                frmEventAttendance.TotalAttendanceNumericUpDown.Value = frmEventAttendance.TblAttendanceLinkDataGridView.RowCount
 
                 frmEventAttendance.SaveEvent()
                 frmEventAttendance.Show()

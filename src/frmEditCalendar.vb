@@ -388,7 +388,7 @@ Public Class frmEditCalendar
                     ' if the first Tuesday is the 3rd, the third Tuesday is 3 + 14 = the 17th.
                     CurrentDate = CurrentDate.AddDays((StartWeekOfMonth - 1) * 7)
                     If CurrentDate.Month <> SelectedMonth Then CurrentDate = CurrentDate.AddDays(-7)
-                    OccurenceCheckedListBox.Items.Add(CType(CurrentDate, Date).ToLongDateString)
+                    OccurenceCheckedListBox.Items.Add(CurrentDate.ToLongDateString)
                 Next
             End If
             If RadioButton2.Checked Then
@@ -403,7 +403,7 @@ Public Class frmEditCalendar
                     Do Until CurrentDate.Day = Math.Min(StartDay, DateTime.DaysInMonth(StartYear, SelectedMonth))
                         CurrentDate = CurrentDate.AddDays(1)
                     Loop
-                    OccurenceCheckedListBox.Items.Add(CType(CurrentDate, Date).ToLongDateString)
+                    OccurenceCheckedListBox.Items.Add(CurrentDate.ToLongDateString)
                 Next
             End If
             ' Every date starts out checked. The user unchecks the dates that should not be
