@@ -144,7 +144,7 @@ Public Class frmEditQualifications
             If dataReader.HasRows Then
                 'read a record and get values 
                 While dataReader.Read
-                    Qualified_to_OperateComboBox.Items.Add(CType(dataReader("QualifiedToOperate"), Object).ToString()) 'Read from the database and add it to th combobox
+                    Qualified_to_OperateComboBox.Items.Add(dataReader("QualifiedToOperate").ToString()) 'Read from the database and add it to th combobox
                 End While
             End If
             dataReader.Close() 'Close the Data Reader
@@ -173,7 +173,7 @@ Public Class frmEditQualifications
             If dataReader.HasRows Then
                 'read a record and get values 
                 While dataReader.Read
-                    Approved_ByComboBox.Items.Add(CType(dataReader("ApprovedBy"), Object).ToString()) 'Read from the database and add it to th combobox
+                    Approved_ByComboBox.Items.Add(dataReader("ApprovedBy").ToString()) 'Read from the database and add it to th combobox
                 End While
             End If
             dataReader.Close() 'Close the Data Reader
