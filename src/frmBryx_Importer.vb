@@ -424,7 +424,7 @@ Public Class frmBryx_Importer
                         'get header info
                         from = msgsCollection(AttLoop - 1).From.Email.Trim
                         Dim sendto As String = msgsCollection(AttLoop - 1).To.ToString.Trim
-                        mysubject = msgsCollection(AttLoop - 1).Subject.ToString.Trim
+                        mysubject = msgsCollection(AttLoop - 1).Subject.Trim
                         ' Same filter rules as the POP branch; failing messages are flagged
                         ' deleted.
                         LogListBox.Items.Add("From: " & from)

@@ -363,7 +363,7 @@ Public Class frmCaldavel_Importer
                     For m As Integer = 1 To RecordCount
                         EmailFrom = imapMessages.Item(m - 1).From.Email.Trim
                         EmailTo = imapMessages.Item(m - 1).To.ToString.Trim
-                        EmailSubject = imapMessages.Item(m - 1).Subject.ToString.Trim
+                        EmailSubject = imapMessages.Item(m - 1).Subject.Trim
 
                         LogListBox.Items.Add("From: " & EmailFrom)
                         LogListBox.Items.Add("Subject: " & EmailSubject)

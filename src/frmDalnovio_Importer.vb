@@ -298,7 +298,7 @@ Public Class frmDalnovio_Importer
             ' here before parsing, and any change to its items changes the parse.
             Dim MessageFile As New System.IO.StreamReader(MessageFilePath)
             Do While MessageFile.EndOfStream <> True
-                RawIncidentListBox.Items.Add(CStr(MessageFile.ReadLine))
+                RawIncidentListBox.Items.Add(MessageFile.ReadLine)
             Loop
             MessageFile.Close()
             MessageFile.Dispose()

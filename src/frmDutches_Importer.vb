@@ -432,7 +432,7 @@ Public Class frmDutches_Importer
                     For numindex As Integer = 1 To NumberOfImports2Do
                         InboxEmailFrom = headers(numindex - 1).From.Email.Trim()
                         InboxEmailTo = headers(numindex - 1).To.ToString().Trim()
-                        InboxEmailSubject = headers(numindex - 1).Subject.ToString.Trim
+                        InboxEmailSubject = headers(numindex - 1).Subject.Trim
                         LogListBox.Items.Add("From: " & InboxEmailFrom)
                         LogListBox.Items.Add("Subject: " & InboxEmailSubject)
 

@@ -326,7 +326,7 @@ Public Class frmErie_CHARMS_Importer
                     For M As Integer = 1 To MessageDownloadLimit
                         From = ImapHeaders.Item(M - 1).From.Email.Trim
                         [To] = ImapHeaders.Item(M - 1).To.ToString.Trim
-                        Subject = ImapHeaders.Item(M - 1).Subject.ToString.Trim
+                        Subject = ImapHeaders.Item(M - 1).Subject.Trim
                         LogListBox.Items.Add("From: " & From)
                         LogListBox.Items.Add("Subject: " & Subject)
                         If From = AcceptEmailFrom Or AcceptEmailFrom = "" Then
