@@ -167,7 +167,7 @@ Public Class frmErie_Importer
 
             Me.Cursor = Cursors.WaitCursor
             Pop.Connect(POP_host, POP_port_int, False)
-            Pop.Login(UserName, Password, CType(4095, AuthenticationMethods))
+            Pop.Login(UserName, Password, AuthenticationMethods.All)
 
             NumberOfMessages = Pop.InboxMessageCount
             InboxCountTextBox.Text = NumberOfMessages.ToString

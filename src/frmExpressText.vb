@@ -179,7 +179,7 @@ Public Class frmExpressText
             Dim smtpPath = Application.StartupPath & "\Data\SMTP_log.txt"
             oSmtp.Log.Enabled = True
             oSmtp.Log.Filename = smtpPath
-            oSmtp.Log.Format = CType(2, LogFormatOptions)
+            oSmtp.Log.Format = LogFormatOptions.Extended
             oSmtp.Log.DisableOnException = True
             ' The log is cleared on each send, so it only holds the latest run.
             oSmtp.Log.Clear()
