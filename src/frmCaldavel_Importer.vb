@@ -1728,28 +1728,28 @@ Public Class frmCaldavel_Importer
             ' Turnout is enroute minus dispatch, and travel is on-scene minus enroute. Example:
             ' dispatch 10:00:00 and enroute 10:03:30 give 00:03:30. When either time is missing,
             ' NULL is written.
-            Dim timespan1 As Object
+            Dim TurnoutTime As Object
             Try
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
-                    timespan1 = (UnitEnroute.Subtract(UnitDispatch))
+                    TurnoutTime = (UnitEnroute.Subtract(UnitDispatch))
                 Else
-                    timespan1 = Nothing
+                    TurnoutTime = Nothing
                 End If
             Catch
-                timespan1 = Nothing
+                TurnoutTime = Nothing
             End Try
-            cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = timespan1
-            Dim timespan2 As Object
+            cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = TurnoutTime
+            Dim TravelTime As Object
             Try
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
-                    timespan2 = (UnitOnscene.Subtract(UnitEnroute))
+                    TravelTime = (UnitOnscene.Subtract(UnitEnroute))
                 Else
-                    timespan2 = Nothing
+                    TravelTime = Nothing
                 End If
             Catch
-                timespan2 = Nothing
+                TravelTime = Nothing
             End Try
-            cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = timespan2
+            cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = TravelTime
             conn.Open()
             Try
                 cmd.ExecuteNonQuery()

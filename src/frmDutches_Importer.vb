@@ -1816,37 +1816,37 @@ Public Class frmDutches_Importer
             End If
 
             'calculate Dispatch to Enroute time span
-            Dim Test01 As Object
+            Dim TurnoutTime As Object
             Try
                 'test for both UnitDispatch and UnitEnroute are Date Objects
                 If UnitDispatch <> Nothing And UnitEnroute <> Nothing And IsDate(UnitDispatch) And IsDate(UnitEnroute) Then
                     ' Turnout is Enroute minus Dispatch, and travel is Onscene minus Enroute. For
                     ' example, 14:05:00 to 14:07:10 gives 00:02:10.
-                    Test01 = UnitEnroute.Subtract(UnitDispatch)
+                    TurnoutTime = UnitEnroute.Subtract(UnitDispatch)
                 Else
-                    Test01 = Nothing
+                    TurnoutTime = Nothing
                 End If
             Catch
-                Test01 = Nothing
+                TurnoutTime = Nothing
             End Try
 
             ' A missing time is stored as NULL.
-            cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = Test01
+            cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = TurnoutTime
 
 
-            Dim Test02 As Object
+            Dim TravelTime As Object
             Try
                 'test for both UnitEnroute and UnitOnscene are Date Objects
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) And IsDate(UnitOnscene) Then
-                    Test02 = UnitOnscene.Subtract(UnitEnroute)
+                    TravelTime = UnitOnscene.Subtract(UnitEnroute)
                 Else
-                    Test02 = Nothing
+                    TravelTime = Nothing
                 End If
             Catch
-                Test02 = Nothing
+                TravelTime = Nothing
             End Try
 
-            cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = Test02
+            cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = TravelTime
 
             cn.Open()
             Try
