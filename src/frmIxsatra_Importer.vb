@@ -1569,14 +1569,14 @@ Public Class frmIxsatra_Importer
 
 
     ''' <summary>
-    ''' Any unset time is replaced by Date1970, which holds Nothing. Turnout = enroute - dispatch
+    ''' Any unset time is replaced by NoTime, which holds Nothing. Turnout = enroute - dispatch
     ''' and travel = onscene - enroute. For dispatch 14:30:00, enroute 14:32:15 and onscene
     ''' 14:40:15, turnout is 00:02:15 and travel is 00:08:00.
     ''' </summary>
     Private Sub InsertUnitResponceTimes()
 
         Try
-            Dim Date1970 As Object = Nothing
+            Dim NoTime As Object = Nothing
             Dim mySqlConnection As MySqlConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             If mySqlConnection.State = ConnectionState.Open Then mySqlConnection.Close()
             Dim sqlCmd As String = "INSERT INTO NERIS_mod_unit_response" _
@@ -1600,62 +1600,62 @@ Public Class frmIxsatra_Importer
             cmd.Parameters.Add("@UnitTransportMode", MySqlDbType.VarChar).Value = UnitTransportMode
             cmd.Parameters.Add("@hospital_destination", MySqlDbType.VarChar).Value = hospital_destination
             If UnitDispatch = Nothing Then
-                cmd.Parameters.Add("@UnitDispatch", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@UnitDispatch", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@UnitDispatch", MySqlDbType.DateTime).Value = UnitDispatch
             End If
             If UnitEnroute = Nothing Then
-                cmd.Parameters.Add("@UnitEnroute", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@UnitEnroute", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@UnitEnroute", MySqlDbType.DateTime).Value = UnitEnroute
             End If
             If UnitOnscene = Nothing Then
-                cmd.Parameters.Add("@UnitOnscene", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@UnitOnscene", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@UnitOnscene", MySqlDbType.DateTime).Value = UnitOnscene
             End If
             If UnitClear = Nothing Then
-                cmd.Parameters.Add("@UnitClear", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@UnitClear", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@UnitClear", MySqlDbType.DateTime).Value = UnitClear
             End If
             If UnitStaging = Nothing Then
-                cmd.Parameters.Add("@UnitStaging", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@UnitStaging", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@UnitStaging", MySqlDbType.DateTime).Value = UnitStaging
             End If
             If UnitCanceled = Nothing Then
-                cmd.Parameters.Add("@UnitCanceled", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@UnitCanceled", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@UnitCanceled", MySqlDbType.DateTime).Value = UnitCanceled
             End If
             If at_patient = Nothing Then
-                cmd.Parameters.Add("@at_patient", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@at_patient", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@at_patient", MySqlDbType.DateTime).Value = at_patient
             End If
             If enroute_to_hospital = Nothing Then
-                cmd.Parameters.Add("@enroute_to_hospital", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@enroute_to_hospital", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@enroute_to_hospital", MySqlDbType.DateTime).Value = enroute_to_hospital
             End If
             If arrived_at_hospital = Nothing Then
-                cmd.Parameters.Add("@arrived_at_hospital", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@arrived_at_hospital", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@arrived_at_hospital", MySqlDbType.DateTime).Value = arrived_at_hospital
             End If
             If transfer_to_agency = Nothing Then
-                cmd.Parameters.Add("@transfer_to_agency", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@transfer_to_agency", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@transfer_to_agency", MySqlDbType.DateTime).Value = transfer_to_agency
             End If
             If transfer_to_facility = Nothing Then
-                cmd.Parameters.Add("@transfer_to_facility", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@transfer_to_facility", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@transfer_to_facility", MySqlDbType.DateTime).Value = transfer_to_facility
             End If
             If hospital_cleared = Nothing Then
-                cmd.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = Date1970
+                cmd.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = NoTime
             Else
                 cmd.Parameters.Add("@hospital_cleared", MySqlDbType.DateTime).Value = hospital_cleared
             End If
@@ -1666,10 +1666,10 @@ Public Class frmIxsatra_Importer
                     EnrouteTimespan = UnitEnroute.Subtract(UnitDispatch)
                 Else
                     ' A missing interval is stored as NULL.
-                    EnrouteTimespan = Date1970
+                    EnrouteTimespan = NoTime
                 End If
             Catch
-                EnrouteTimespan = Date1970
+                EnrouteTimespan = NoTime
             End Try
             cmd.Parameters.Add("@EnrouteTimespan", MySqlDbType.Time).Value = EnrouteTimespan
 
@@ -1678,10 +1678,10 @@ Public Class frmIxsatra_Importer
                 If UnitEnroute <> Nothing And UnitOnscene <> Nothing And IsDate(UnitEnroute) = True And IsDate(UnitOnscene) = True Then
                     ArrivedTimespan = UnitOnscene.Subtract(UnitEnroute)
                 Else
-                    ArrivedTimespan = Date1970
+                    ArrivedTimespan = NoTime
                 End If
             Catch
-                ArrivedTimespan = Date1970
+                ArrivedTimespan = NoTime
             End Try
             cmd.Parameters.Add("@ArrivedTimespan", MySqlDbType.Time).Value = ArrivedTimespan
             mySqlConnection.Open()
