@@ -732,8 +732,7 @@ Public Class frmCalnoLio_Importer
     End Sub
     Private Sub GetMaxIncidentNumber()
         Try
-            Dim ReportDate As Date = Now.Date
-            IncidentNumber = ReportDate.ToString("yy") + "00001"
+            IncidentNumber = Now.Date.ToString("yy") + "00001"
             Dim myConnection As New MySqlConnection(MysqlDatabaseConnectionString)
             myConnection.Open()
             Dim mySelectQuery As String = "SELECT MAX(IncidentNFIRS) FROM Incidents WHERE Customers_CustomerID = @CustomerID"

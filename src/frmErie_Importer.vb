@@ -745,8 +745,7 @@ Public Class frmErie_Importer
     ''' </summary>
     Private Sub GetMaxIncidentNumber()
         Try
-            Dim NowDateTime As Date = Now.Date
-            Dim ThisDayIs As String = NowDateTime.ToString("yy")
+            Dim ThisDayIs As String = Now.Date.ToString("yy")
             ' When no incidents exist, MAX returns NULL, which is not numeric, so the default
             ' stays: two-digit year plus "00001", e.g. "2400001" in 2024.
             IncidentNumber = ThisDayIs & "00001"

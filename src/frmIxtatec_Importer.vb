@@ -405,8 +405,7 @@ Public Class frmIxtatec_Importer
     Private Sub GetMaxIncidentNumber()
         Dim myConnection As MySqlConnection = Nothing
         Try
-            Dim RightNow As DateTime = Now.Date
-            IncidentNumber = RightNow.ToString("yy") & "00001"
+            IncidentNumber = Now.Date.ToString("yy") & "00001"
             myConnection = New MySqlConnection(MysqlDatabaseConnectionString)
             myConnection.Open()
             Dim mySQL As String = "Select MAX(IncidentNFIRS) FROM Incidents WHERE Customers_CustomerID = @Customers_CustomerID"
