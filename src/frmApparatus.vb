@@ -743,10 +743,9 @@ Partial Public Class frmApparatus
             request.Credentials = New NetworkCredential(ftpUser, ftpPW)
             request.Method = WebRequestMethods.Ftp.UploadFile
 
-            Dim FilePath As String = SourcePath
             ' The whole file is read into memory. The size check above bounds it at 5,000,000
             ' bytes.
-            Dim bytes As Byte() = System.IO.File.ReadAllBytes(FilePath)
+            Dim bytes As Byte() = System.IO.File.ReadAllBytes(SourcePath)
 
             Using Stream As System.IO.Stream = request.GetRequestStream
             Stream.Write(bytes, 0, bytes.Length)

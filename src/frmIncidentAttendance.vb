@@ -68,8 +68,7 @@ Public Class frmIncidentAttendance
 
                 ' The new unit is the last root node. Selecting it lets the next member
                 ' double-click go straight under it.
-                Dim m As Integer = IncidentAttendanceTreeView.Nodes.Count
-                IncidentAttendanceTreeView.SelectedNode = IncidentAttendanceTreeView.Nodes(m - 1)
+                IncidentAttendanceTreeView.SelectedNode = IncidentAttendanceTreeView.Nodes(IncidentAttendanceTreeView.Nodes.Count - 1)
                 PossitionListBox.SelectedIndex = 0
             End If
         Catch ex As Exception

@@ -402,8 +402,7 @@ Public Class frmInventoryCheck
             ' inventory row. With no current row the lookup throws and only the cursor is reset.
             If InventoryTabControl.SelectedIndex = 1 Then
                 Me.Cursor = Cursors.WaitCursor
-                Dim MyRow As Integer = InventoryDataGridView.CurrentRow.Index
-                Dim InvItem As String = InventoryDataGridView.Rows(MyRow).Cells(6).Value
+                Dim InvItem As String = InventoryDataGridView.Rows(InventoryDataGridView.CurrentRow.Index).Cells(6).Value
 
                 ScannedInventoryTableAdapter.Fill(DataDemonDataSet.ScannedInventory, GlobalCustomerID, InvItem)
                 Me.Cursor = Cursors.Default

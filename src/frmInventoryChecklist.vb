@@ -36,8 +36,7 @@ Public Class frmInventoryChecklist
             ' The timer stays off at load. It is only switched on when a combo box drop-down
             ' closes, so barcode focus forcing starts after the first selection.
             FocusTimer.Enabled = False
-            Dim CurrentTime As DateTime = Now
-            lblTimeStamp.Text = "Timestamp: " & CurrentTime.ToString
+            lblTimeStamp.Text = "Timestamp: " & Now.ToString
             lblUser.Text = "User: " & CurrentUser
             lblItemCount.Text = "Item Count: "
             InventoryDataGridView.EnableHeadersVisualStyles = False
