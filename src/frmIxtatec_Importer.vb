@@ -198,14 +198,14 @@ Public Class frmIxtatec_Importer
                     row = row + 1
                     Continue While
                 End If
-                Dim ReportedDateOfIncident As String = Splitter(0).ToString.Trim
-                Dim ReportedType As String = Splitter(1).ToString.Trim
-                Dim ReportedDispatched As String = Splitter(2).ToString.Trim
-                Dim ReportedEnroute As String = Splitter(3).ToString.Trim
-                Dim ReportedOnscene As String = Splitter(4).ToString.Trim
-                Dim ReportedClear As String = Splitter(5).ToString.Trim
-                Dim ReportedStation As String = Splitter(6).ToString.Trim
-                Dim ReportedApparatus As String = Splitter(7).ToString.Trim
+                Dim ReportedDateOfIncident As String = Splitter(0).Trim
+                Dim ReportedType As String = Splitter(1).Trim
+                Dim ReportedDispatched As String = Splitter(2).Trim
+                Dim ReportedEnroute As String = Splitter(3).Trim
+                Dim ReportedOnscene As String = Splitter(4).Trim
+                Dim ReportedClear As String = Splitter(5).Trim
+                Dim ReportedStation As String = Splitter(6).Trim
+                Dim ReportedApparatus As String = Splitter(7).Trim
                 Try
                     DispatchDate = CDate(ReportedDateOfIncident)
                     EnrouteDate = DispatchDate
