@@ -745,10 +745,10 @@ Public Class frmErie_Importer
     ''' </summary>
     Private Sub GetMaxIncidentNumber()
         Try
-            Dim ThisDayIs As String = Now.Date.ToString("yy")
+            Dim ThisYear As String = Now.Date.ToString("yy")
             ' When no incidents exist, MAX returns NULL, which is not numeric, so the default
             ' stays: two-digit year plus "00001", e.g. "2400001" in 2024.
-            IncidentNumber = ThisDayIs & "00001"
+            IncidentNumber = ThisYear & "00001"
 
             Dim GetMaxIncidentNumber As New MySqlConnection(MysqlDatabaseConnectionString)
             GetMaxIncidentNumber.Open()

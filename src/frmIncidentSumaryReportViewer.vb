@@ -43,10 +43,10 @@ Public Class frmIncidentSumaryReportViewer
 
             Dim StationLabel As String = frmMainMenu.lblCurrentStation.Text
             Dim StationParameter As New ReportParameter("StationParameter", StationLabel)
-            Dim LocalStartDateTimePicker As String = StartDateTimePicker.Value
-            Dim StartDateParameter As New ReportParameter("StartDateParameter", LocalStartDateTimePicker)
-            Dim LocalEndDateTimePicker As String = EndDateTimePicker.Value
-            Dim EndDateParameter As New ReportParameter("EndDateParameter", LocalEndDateTimePicker)
+            Dim StartDateText As String = StartDateTimePicker.Value
+            Dim StartDateParameter As New ReportParameter("StartDateParameter", StartDateText)
+            Dim EndDateText As String = EndDateTimePicker.Value
+            Dim EndDateParameter As New ReportParameter("EndDateParameter", EndDateText)
 
             'Load start and end dates
             Dim StartDateAM As Date = StartDateTimePicker.Value.ToString("yyyy-MM-dd") & " 00:00:00"
