@@ -169,8 +169,8 @@ Public Class frmWyoming_Importer
                 LogListBox.Items.Clear()
                 IncidentListBox.Items.Clear()
                 RawIncidentListBox.Items.Clear()
-                NumberOfProcessedTextBox.Text = CInt(0)
-                UnknowSenderCountTextBox.Text = CInt(0)
+                NumberOfProcessedTextBox.Text = 0
+                UnknowSenderCountTextBox.Text = 0
                 LogListBox.Items.Add("Import Started")
                 Me.Refresh()
 
@@ -195,7 +195,7 @@ Public Class frmWyoming_Importer
                 Dim MailOutCount As Integer = 0
                 ' This caps each run at 25 messages. With 40 messages in the box, 25 are handled
                 ' and 15 remain for the next click; with 10 messages, all 10 are handled.
-                Dim ProcessMessageCount As Integer = CInt(25)
+                Dim ProcessMessageCount As Integer = 25
 
                 Dim PopMailLogFilePath As String = ApplicationPath & "\Data\POP_log.txt"
 
