@@ -159,7 +159,7 @@ Partial Public Class frmNERIS_Exporter
                     ' With several matching rows the last one wins. With no row the ID stays
                     ' empty. A NULL neris_id fails the String conversion and is reported through
                     ' the catch.
-                    Me.department_neris_id = dr("neris_id".ToString.ToUpper)
+                    Me.department_neris_id = dr("neris_id".ToUpper)
                 Loop
             End If
 
@@ -212,7 +212,7 @@ Partial Public Class frmNERIS_Exporter
                     Me.Incident_Neris_id = dr!incident_neris_id.ToString
                     ' Assigning a NULL column to a String throws, which skips the remaining flags
                     ' and lands in the catch below.
-                    Dim x As String = dr("incident_final_type".ToString)
+                    Dim x As String = dr("incident_final_type")
 
 
                     If x.Contains("|FIRE") Then Me.Fire = True
