@@ -18,11 +18,11 @@ Public Class frmMemberID_CardReportViewer
             Dim PhotoFileName As String = PhotoFilePath & "pic" & GlobalCustomerID & "_MID" & frmMembers.GlobalMemberID & ".jpg"
 
             If System.IO.File.Exists(PhotoFileName) Then
-                PhotoPath = Convert.ToString("file:///" & PhotoFileName)
+                PhotoPath = "file:///" & PhotoFileName
             Else
                 Dim PhotoFile As String = ApplicationPath & "\MaltCross.jpg"
                 If System.IO.File.Exists(PhotoFile) Then
-                    PhotoPath = Convert.ToString("file:///" & PhotoFile)
+                    PhotoPath = "file:///" & PhotoFile
                 End If
             End If
 
