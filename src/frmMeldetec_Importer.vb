@@ -656,9 +656,7 @@ Public Class frmMeldetec_Importer
             If stationindnumber.Length = 3 Then stationindnumber = "00" & stationindnumber
             If stationindnumber.Length = 2 Then stationindnumber = "000" & stationindnumber
             If stationindnumber.Length = 1 Then stationindnumber = "0000" & stationindnumber
-            Dim IncidentMo As String = stationmonth
-            Dim IncidentNu As String = stationindnumber
-            Dim incidentnum = IncidentMo + IncidentNu
+            Dim incidentnum = stationmonth + stationindnumber
             Incident_Number = CInt(incidentnum)
             Incident_Number += Convert.ToDouble(NfirsIncidentNumberOffset.Value)
         Catch ex As Exception
