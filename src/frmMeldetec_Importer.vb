@@ -178,7 +178,7 @@ Public Class frmMeldetec_Importer
             Dim POP_Port As Integer = popPortNumber.Value
             Dim FromEmail As String = String.Empty
             Dim ToEmail As String = String.Empty
-            Dim E_mailubject As String = String.Empty
+            Dim EmailSubject As String = String.Empty
             Dim NumberOfProcessed As Integer = 0
             Dim DeletedEmail As Integer = 0
             Dim NumberToProcess As Integer = 25
@@ -222,17 +222,17 @@ Public Class frmMeldetec_Importer
                     For i As Integer = 1 To NumberToProcess
                         FromEmail = MailServer.DownloadMessageHeader(i).From.Email.Trim()
                         ToEmail = MailServer.DownloadMessageHeader(i).To.AsString.Trim
-                        E_mailubject = MailServer.DownloadMessageHeader(i).Subject.Trim()
+                        EmailSubject = MailServer.DownloadMessageHeader(i).Subject.Trim()
                         LogListBox.Items.Add("From: " & FromEmail)
-                        LogListBox.Items.Add("Subject: " & E_mailubject)
+                        LogListBox.Items.Add("Subject: " & EmailSubject)
 
                         If FromEmail = AcceptedEmailAddress Or AcceptedEmailAddress = "" Then
-                            If E_mailubject.Contains(SubjectLineFilter) Or SubjectLineFilter = "" Then
+                            If EmailSubject.Contains(SubjectLineFilter) Or SubjectLineFilter = "" Then
 
-                                Dim _bob As Object = MailServer.DownloadEntireMessage(i)
+                                Dim downloadedMessage As Object = MailServer.DownloadEntireMessage(i)
 
                                 ' Save Message Body into file(last message);  Will be processed function ReadIncident()
-                                Dim incidentresults As String = _bob.bodyPlainText.ToString
+                                Dim incidentresults As String = downloadedMessage.bodyPlainText.ToString
                                 Try
                                     If Not (IO.File.Exists(MessageFilePath)) Then
                                         Dim MyStream As System.IO.FileStream = System.IO.File.Create(MessageFilePath)
@@ -253,9 +253,9 @@ Public Class frmMeldetec_Importer
                                         Dim MyStream As System.IO.FileStream = System.IO.File.Create(AttachmentFilePath)
                                         MyStream.Dispose()
                                     End If
-                                    If _bob.HasAttachments Then
+                                    If downloadedMessage.HasAttachments Then
                                         ' Save each attachment into the Attachment folder
-                                        For Each attachment As MailBee.Mime.Attachment In _bob.attachments
+                                        For Each attachment As MailBee.Mime.Attachment In downloadedMessage.attachments
                                             attachment.Save(AttachmentFilePath, True)
                                         Next
                                     End If
@@ -358,17 +358,17 @@ Public Class frmMeldetec_Importer
                     For i As Integer = 1 To NumberToProcess
                         FromEmail = mColl(i - 1).From.Email.Trim()
                         ToEmail = mColl(i - 1).To.ToString.Trim
-                        E_mailubject = mColl(i - 1).Subject.ToString.Trim()
+                        EmailSubject = mColl(i - 1).Subject.ToString.Trim()
                         LogListBox.Items.Add("From: " & FromEmail)
-                        LogListBox.Items.Add("Subject: " & E_mailubject)
+                        LogListBox.Items.Add("Subject: " & EmailSubject)
 
                         If FromEmail = AcceptedEmailAddress Or AcceptedEmailAddress = "" Then
-                            If E_mailubject.Contains(SubjectLineFilter) Or SubjectLineFilter = "" Then
+                            If EmailSubject.Contains(SubjectLineFilter) Or SubjectLineFilter = "" Then
 
-                                Dim _bob As Object = MailServer2.DownloadEntireMessage(i, False)
+                                Dim downloadedMessage As Object = MailServer2.DownloadEntireMessage(i, False)
 
                                 ' Save Message Body into file (last message);  Will be processed function ReadIncident()
-                                Dim incidentresults As String = _bob.bodyPlainText.ToString
+                                Dim incidentresults As String = downloadedMessage.bodyPlainText.ToString
 
                                 Try
                                     If Not (IO.File.Exists(MessageFilePath)) Then
@@ -390,9 +390,9 @@ Public Class frmMeldetec_Importer
                                         Dim MyStream As System.IO.FileStream = System.IO.File.Create(AttachmentFilePath)
                                         MyStream.Dispose()
                                     End If
-                                    If _bob.HasAttachments Then
+                                    If downloadedMessage.HasAttachments Then
                                         ' Save each attachment into the Attachment folder
-                                        For Each attachment As MailBee.Mime.Attachment In _bob.attachments
+                                        For Each attachment As MailBee.Mime.Attachment In downloadedMessage.attachments
                                             attachment.Save(AttachmentFilePath, True)
                                         Next
                                     End If
