@@ -175,7 +175,7 @@ Public Class frmMontgomery_Galnolix_Importer
                         Dim Msg = pop.DownloadEntireMessage(i)
                         Msg.MakePlainBodyFromHtmlBody()
 
-                        Dim MriessageBody As String = Msg.bodyPlainText.ToString()
+                        Dim MessageBody As String = Msg.bodyPlainText.ToString()
 
                         'WRITE MESSAGE BODY TO TEXT FILE ON THE HARD DRIVE
                         Try
@@ -183,7 +183,7 @@ Public Class frmMontgomery_Galnolix_Importer
                                 System.IO.File.Create(MessageFilePath).Dispose()
                             End If
                             FileOpen(3, MessageFilePath, OpenMode.Output)
-                            PrintLine(3, MriessageBody)
+                            PrintLine(3, MessageBody)
                             FileClose(3)
                         Catch ex As Exception
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" + vbCr + ex.Message)
@@ -212,7 +212,7 @@ Public Class frmMontgomery_Galnolix_Importer
 
                         Dim Msg = pop.DownloadEntireMessage(i)
                         Msg.MakePlainBodyFromHtmlBody()
-                        Dim MriessageBody As String = Msg.bodyPlainText.ToString()
+                        Dim MessageBody As String = Msg.bodyPlainText.ToString()
 
                         'WRITE MESSAGE BODY TO TEXT FILE ON THE HARD DRIVE
                         Try
@@ -220,7 +220,7 @@ Public Class frmMontgomery_Galnolix_Importer
                                 System.IO.File.Create(MessageFilePath).Dispose()
                             End If
                             FileOpen(3, MessageFilePath, OpenMode.Output)
-                            PrintLine(3, MriessageBody)
+                            PrintLine(3, MessageBody)
                             FileClose(3)
                         Catch ex As Exception
                             LogListBox.Items.Add("FAILURE TO SAVE MSG BODY" + vbCr + ex.Message)
