@@ -818,10 +818,10 @@ Public Class frmSolnolor_Importer
                 rawText = RawIncidentListBox.Items(n)
                 n = n + 1
             Loop
-            Dim timestamp As Integer = n
+            Dim runTimesStart As Integer = n
             For Each item In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 item = item.Trim
-                n = timestamp
+                n = runTimesStart
                 rawText = ""
                 iLen = 0
                 iList = 0
@@ -863,11 +863,11 @@ Public Class frmSolnolor_Importer
                 rawText = RawIncidentListBox.Items(n)
                 n = n + 1
             Loop
-            Dim timestamp As Integer = n
+            Dim runTimesStart As Integer = n
             For Each item In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 item = item.Trim
                 UnitID = item
-                n = timestamp
+                n = runTimesStart
                 rawText = ""
                 iLen = 0
                 iList = 0
@@ -1228,7 +1228,7 @@ Public Class frmSolnolor_Importer
                 rawText = RawIncidentListBox.Items(n)
                 n = n + 1
             Loop
-            Dim timestamp As Integer = n
+            Dim runTimesStart As Integer = n
             For Each item In Split(ApparatusTextBox.Text, ",").Where(Function(apparatusEntry) apparatusEntry.Trim <> "").ToArray()
                 item = item.Trim
 
@@ -1246,7 +1246,7 @@ Public Class frmSolnolor_Importer
                 transfer_to_facility = Nothing
                 hospital_cleared = Nothing
 
-                n = timestamp
+                n = runTimesStart
                 UnitEnroute = Nothing
                 Do While n < iLst
                     rawText = RawIncidentListBox.Items(n)
@@ -1269,7 +1269,7 @@ Public Class frmSolnolor_Importer
                     n = n + 1
                 Loop
 
-                n = timestamp
+                n = runTimesStart
                 UnitOnscene = Nothing
                 Do While n < iLst
                     rawText = RawIncidentListBox.Items(n)
@@ -1292,7 +1292,7 @@ Public Class frmSolnolor_Importer
                     n = n + 1
                 Loop
 
-                n = timestamp
+                n = runTimesStart
                 UnitClear = Nothing
                 Do While n < iLst
                     rawText = RawIncidentListBox.Items(n)
