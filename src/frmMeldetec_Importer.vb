@@ -647,7 +647,7 @@ Public Class frmMeldetec_Importer
         'Put Incident Number into Correct Format
         Try
 
-            Dim stationmonth = (Trim(Microsoft.VisualBasic.Mid(LocalIncidentNumber, 1, 2))).Trim
+            Dim incidentYear = (Trim(Microsoft.VisualBasic.Mid(LocalIncidentNumber, 1, 2))).Trim
             Dim stationindnumber = (Trim(Microsoft.VisualBasic.Mid(LocalIncidentNumber, 6, 4))).Trim
             If stationindnumber.Length = 5 Then
                 stationindnumber = stationindnumber & ""
@@ -656,7 +656,7 @@ Public Class frmMeldetec_Importer
             If stationindnumber.Length = 3 Then stationindnumber = "00" & stationindnumber
             If stationindnumber.Length = 2 Then stationindnumber = "000" & stationindnumber
             If stationindnumber.Length = 1 Then stationindnumber = "0000" & stationindnumber
-            Dim incidentnum = stationmonth + stationindnumber
+            Dim incidentnum = incidentYear + stationindnumber
             Incident_Number = CInt(incidentnum)
             Incident_Number += Convert.ToDouble(NfirsIncidentNumberOffset.Value)
         Catch ex As Exception
