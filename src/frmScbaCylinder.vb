@@ -819,7 +819,7 @@ Public Class frmScbaCylinder
             ' With no files on the clipboard, GetData returns Nothing and the loop throws. The
             ' catch then only resets the cursor.
             For Each PastedPath As String In TempPath.GetData(DataFormats.FileDrop)
-                SourcePath = IO.Path.GetFullPath(PastedPath.ToString)
+                SourcePath = IO.Path.GetFullPath(PastedPath)
                 UploadAttachment()
             Next
             LoadAttachmentList()
