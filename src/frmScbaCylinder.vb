@@ -815,10 +815,10 @@ Public Class frmScbaCylinder
     Private Sub ToolStripMenuItem1_Paste_Click(sender As Object, e As EventArgs) Handles Paste_ToolStripMenuItem.Click
         Try
             Cursor = Cursors.WaitCursor
-            Dim TempPath As IDataObject = Clipboard.GetDataObject
+            Dim clipboardData As IDataObject = Clipboard.GetDataObject
             ' With no files on the clipboard, GetData returns Nothing and the loop throws. The
             ' catch then only resets the cursor.
-            For Each PastedPath As String In TempPath.GetData(DataFormats.FileDrop)
+            For Each PastedPath As String In clipboardData.GetData(DataFormats.FileDrop)
                 SourcePath = IO.Path.GetFullPath(PastedPath)
                 UploadAttachment()
             Next
