@@ -104,13 +104,31 @@ Public Class frmNERIS_UnitTimes
             End If
 
 
-            ' Travel time is enroute minus dispatch. For example, 14:02:10 to 14:03:40 gives
+            ' Turnout time is enroute minus dispatch. For example, 14:02:10 to 14:03:40 gives
             ' 00:01:30. If either end is blank, or the subtraction throws, NULL is stored.
-            Dim TravelTime As TimeSpan?
+            Dim TurnoutTime As TimeSpan?
             Try
                 If DispatchedNull = False And EnrouteNull = False Then
                     If IsDate(DispatchTime) = True And IsDate(EnrouteTime) = True Then
-                        TravelTime = EnrouteTime.Subtract(DispatchTime)
+                        TurnoutTime = EnrouteTime.Subtract(DispatchTime)
+                    Else
+                        TurnoutTime = Nothing
+                    End If
+                Else
+                    TurnoutTime = Nothing
+                End If
+            Catch
+                TurnoutTime = Nothing
+            End Try
+
+            ' Travel time is arrived minus enroute. For example, enroute 14:03:40 and arrived
+            ' 14:11:05 give 00:07:25. It is NULL when either end is blank.
+            Dim TravelTime As TimeSpan?
+
+            Try
+                If EnrouteNull = False And ArrivedNull = False Then
+                    If IsDate(ArrivedTime) = True And IsDate(EnrouteTime) = True Then
+                        TravelTime = ArrivedTime.Subtract(EnrouteTime)
                     Else
                         TravelTime = Nothing
                     End If
@@ -120,27 +138,9 @@ Public Class frmNERIS_UnitTimes
             Catch
                 TravelTime = Nothing
             End Try
-
-            ' Scene time is arrived minus enroute. For example, enroute 14:03:40 and arrived
-            ' 14:11:05 give 00:07:25. It is NULL when either end is blank.
-            Dim SceneTime As TimeSpan?
-
-            Try
-                If EnrouteNull = False And ArrivedNull = False Then
-                    If IsDate(ArrivedTime) = True And IsDate(EnrouteTime) = True Then
-                        SceneTime = ArrivedTime.Subtract(EnrouteTime)
-                    Else
-                        SceneTime = Nothing
-                    End If
-                Else
-                    SceneTime = Nothing
-                End If
-            Catch
-                SceneTime = Nothing
-            End Try
             ' The row is located by customer, incident and UnitID, not by UnitResponseID, which
             ' was used to load it.
-            NERIS_mod_unit_responseTableAdapter.UpdateTimes(DispatchTime, EnrouteTime, ArrivedTime, CanceledTime, StagedTime, ClearDateTime, ClosedTime, TravelTime, SceneTime, ResponseModeIn, GlobalCustomerID, CurrentSelectedIncident, UnitID)
+            NERIS_mod_unit_responseTableAdapter.UpdateTimes(DispatchTime, EnrouteTime, ArrivedTime, CanceledTime, StagedTime, ClearDateTime, ClosedTime, TurnoutTime, TravelTime, ResponseModeIn, GlobalCustomerID, CurrentSelectedIncident, UnitID)
             ' The incidents grid is refilled only if that form's handle exists, then it is shown
             ' and this form closes. On error the form stays open with the edits intact.
             If frmNERIS_Incidents.IsHandleCreated = True Then
@@ -197,11 +197,27 @@ Public Class frmNERIS_UnitTimes
             End If
 
 
-            Dim TravelTime As TimeSpan?
+            Dim TurnoutTime As TimeSpan?
             Try
                 If DispatchedNull = False And EnrouteNull = False Then
                     If IsDate(DispatchTime) = True And IsDate(EnrouteTime) = True Then
-                        TravelTime = EnrouteTime.Subtract(DispatchTime)
+                        TurnoutTime = EnrouteTime.Subtract(DispatchTime)
+                    Else
+                        TurnoutTime = Nothing
+                    End If
+                Else
+                    TurnoutTime = Nothing
+                End If
+            Catch
+                TurnoutTime = Nothing
+            End Try
+
+            Dim TravelTime As TimeSpan?
+
+            Try
+                If EnrouteNull = False And ArrivedNull = False Then
+                    If IsDate(ArrivedTime) = True And IsDate(EnrouteTime) = True Then
+                        TravelTime = ArrivedTime.Subtract(EnrouteTime)
                     Else
                         TravelTime = Nothing
                     End If
@@ -212,24 +228,8 @@ Public Class frmNERIS_UnitTimes
                 TravelTime = Nothing
             End Try
 
-            Dim SceneTime As TimeSpan?
 
-            Try
-                If EnrouteNull = False And ArrivedNull = False Then
-                    If IsDate(ArrivedTime) = True And IsDate(EnrouteTime) = True Then
-                        SceneTime = ArrivedTime.Subtract(EnrouteTime)
-                    Else
-                        SceneTime = Nothing
-                    End If
-                Else
-                    SceneTime = Nothing
-                End If
-            Catch
-                SceneTime = Nothing
-            End Try
-
-
-            NERIS_mod_unit_responseTableAdapter.UpdateTimes(DispatchTime, EnrouteTime, ArrivedTime, CanceledTime, StagedTime, ClearDateTime, ClosedTime, TravelTime, SceneTime, ResponseModeIn, GlobalCustomerID, CurrentSelectedIncident, UnitID)
+            NERIS_mod_unit_responseTableAdapter.UpdateTimes(DispatchTime, EnrouteTime, ArrivedTime, CanceledTime, StagedTime, ClearDateTime, ClosedTime, TurnoutTime, TravelTime, ResponseModeIn, GlobalCustomerID, CurrentSelectedIncident, UnitID)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Saving Selected Units", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
