@@ -184,7 +184,7 @@ Public Class frmDalnovio_Importer
                             ' attachments are resolved at run time, which needs Option Strict Off.
                             Dim MailMessage As Object = objPop3.DownloadEntireMessage(popindex)
                             MailMessage.MakePlainBodyFromHtmlBody()
-                            Dim MSG_Body As String = MailMessage.bodyPlainText.ToString.Trim
+                            Dim MSG_Body As String = MailMessage.bodyPlainText.Trim
 
                             'Save message body to text file
                             Try

@@ -386,7 +386,7 @@ Public Class frmGalnolix_Importer
 
                         FromAddress = headerc(Index - 1).From.Email.Trim
                         ToAddress = headerc(Index - 1).To.ToString.Trim
-                        SubjectLine = headerc(Index - 1).Subject.ToString.Trim
+                        SubjectLine = headerc(Index - 1).Subject.Trim
 
                         Me.LogListBox.Items.Add("From: " & FromAddress)
                         Me.LogListBox.Items.Add("Subject: " & SubjectLine)

@@ -205,7 +205,7 @@ Partial Public Class frmIxnoto_Importer
                     For i As Integer = 1 To MailStartFrom
                         CurrentMailSender = collection(i - 1).From.Email.Trim
                         CurrentMailTo = collection(i - 1).To.ToString.Trim
-                        CurrentMailSubject = collection(i - 1).Subject.ToString.Trim
+                        CurrentMailSubject = collection(i - 1).Subject.Trim
                         LogListBox.Items.Add("From: " & CurrentMailSender)
                         LogListBox.Items.Add("Subject: " & CurrentMailSubject)
 

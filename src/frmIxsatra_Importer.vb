@@ -351,7 +351,7 @@ Public Class frmIxsatra_Importer
                     For i As Integer = 1 To WorkingCount
                         fromAddress = msgs(i - 1).From.Email.Trim
                         Dim toAddress As String = msgs(i - 1).To.ToString.Trim
-                        subject = msgs(i - 1).Subject.ToString.Trim
+                        subject = msgs(i - 1).Subject.Trim
                         LogListBox.Items.Add("From: " & fromAddress)
                         LogListBox.Items.Add("Subject: " & subject)
                         If fromAddress = acceptFrom Or acceptFrom = "" Then

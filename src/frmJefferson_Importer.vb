@@ -416,7 +416,7 @@ Public Class frmJefferson_Importer
 
                         sender1 = msgs(index - 1).From.Email.Trim
                         recipient = msgs(index - 1).To.ToString.Trim
-                        subject = msgs(index - 1).Subject.ToString.Trim
+                        subject = msgs(index - 1).Subject.Trim
 
                         LogListBox.Items.Add("From: " & sender1)
                         LogListBox.Items.Add("Subject: " & subject)

@@ -358,7 +358,7 @@ Public Class frmMeldetec_Importer
                     For i As Integer = 1 To NumberToProcess
                         FromEmail = mColl(i - 1).From.Email.Trim()
                         ToEmail = mColl(i - 1).To.ToString.Trim
-                        EmailSubject = mColl(i - 1).Subject.ToString.Trim()
+                        EmailSubject = mColl(i - 1).Subject.Trim()
                         LogListBox.Items.Add("From: " & FromEmail)
                         LogListBox.Items.Add("Subject: " & EmailSubject)
 

@@ -389,7 +389,7 @@ Public Class frmOnondaga_Importer
 
                         SenderEmail = MailMessageCollection.Item(currentcount - 1).From.Email.Trim
                         RecipientEmail = MailMessageCollection.Item(currentcount - 1).To.ToString.Trim
-                        MessageSubject = MailMessageCollection.Item(currentcount - 1).Subject.ToString.Trim
+                        MessageSubject = MailMessageCollection.Item(currentcount - 1).Subject.Trim
 
                         LogListBox.Items.Add("From: " & SenderEmail)
                         LogListBox.Items.Add("Subject: " & MessageSubject)

@@ -236,7 +236,7 @@ Public Class frmOntario_Importer
                     For i As Integer = 1 To TotalMessageCount
                         SenderEmail = oHeaders.Item(i - 1).From.Email.Trim
                         ReceiverEmail = oHeaders.Item(i - 1).To.ToString.Trim
-                        EmailSubjectLine = oHeaders.Item(i - 1).Subject.ToString.Trim
+                        EmailSubjectLine = oHeaders.Item(i - 1).Subject.Trim
                         LogListBox.Items.Add("From: " & SenderEmail)
                         LogListBox.Items.Add("Subject: " & EmailSubjectLine)
                         If SenderEmail = Accept_Email_From Or Accept_Email_From = "" Then

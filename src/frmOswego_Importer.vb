@@ -334,7 +334,7 @@ Public Class frmOswego_Importer
                         For Item As Integer = 1 To RecordsToImport
                             FromString = messageHeaders(Item - 1).From.Email.Trim
                             ToString = messageHeaders(Item - 1).To.ToString.Trim
-                            SubjectString = messageHeaders(Item - 1).Subject.ToString.Trim
+                            SubjectString = messageHeaders(Item - 1).Subject.Trim
                             LogListBox.Items.Add("From: " & FromString)
                             LogListBox.Items.Add("Subject: " & SubjectString)
                             If FromString = EmailFrom Or EmailFrom = "" Then

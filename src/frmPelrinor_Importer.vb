@@ -479,7 +479,7 @@ Public Class frmPelrinor_Importer
                         ' hence i - 1.
                         from = messages(i - 1).From.Email.Trim
                         Dim MsgTo As String = messages(i - 1).To.ToString.Trim
-                        subject = messages(i - 1).Subject.ToString.Trim
+                        subject = messages(i - 1).Subject.Trim
 
                         LogListBox.Items.Add("From: " & from)
                         LogListBox.Items.Add("Subject: " & subject)

@@ -297,7 +297,7 @@ Public Class frmSolnolor_Importer
                     For j = 1 To maxImports
                         SenderEmail = message(j - 1).From.Email.Trim
                         RecipientEmail = message(j - 1).To.ToString.Trim
-                        SubjectLine = message(j - 1).Subject.ToString.Trim
+                        SubjectLine = message(j - 1).Subject.Trim
                         Me.LogListBox.Items.Add("From: " & SenderEmail)
                         Me.LogListBox.Items.Add("Subject: " & SubjectLine)
                         If SenderEmail = AcceptFrom Or AcceptFrom = "" Then

@@ -348,7 +348,7 @@ Public Class frmTioga_Importer
                     For i = 1 To emailMax
                         from = AllMessageHeaders(i - 1).From.Email.Trim
                         toEmail = AllMessageHeaders(i - 1).To.ToString.Trim()
-                        subject = AllMessageHeaders(i - 1).Subject.ToString.Trim()
+                        subject = AllMessageHeaders(i - 1).Subject.Trim()
 
                         LogListBox.Items.Add("From: " + from)
                         LogListBox.Items.Add("Subject: " + subject)

@@ -338,7 +338,7 @@ Public Class frmWelvivia_Importer
                         ' Use .Trim because some ISPs will pad the variables with spaces
                         MailSender = MessageCol(i - 1).From.Email.Trim
                         Recipient = MessageCol(i - 1).To.ToString.Trim
-                        Subject = MessageCol(i - 1).Subject.ToString.Trim
+                        Subject = MessageCol(i - 1).Subject.Trim
                         LogListBox.Items.Add("From: " & MailSender)
                         LogListBox.Items.Add("Subject: " & Subject)
 

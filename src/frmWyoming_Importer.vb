@@ -379,7 +379,7 @@ Public Class frmWyoming_Importer
 
                             SenderEmailAddress = messages(i - 1).From.Email.Trim
                             Dim MessageRecipient = messages(i - 1).To.ToString.Trim
-                            SenderSubject = messages(i - 1).Subject.ToString.Trim
+                            SenderSubject = messages(i - 1).Subject.Trim
 
                             LogListBox.Items.Add("From: " & SenderEmailAddress)
                             LogListBox.Items.Add("Subject: " & SenderSubject)
