@@ -1368,7 +1368,7 @@ Public Class frmNFIRSExporter
 
             ' Only these three host names get the changed server option.
             If smtpServerName = "smtp.live.com" Or smtpServerName = "smtp.office365.com" Or smtpServerName = "smtp-mail.outlook.com" Then
-                MailBeeSmtp.SmtpServers(0).SmtpOptions = CType(1, ExtendedSmtpOptions)
+                MailBeeSmtp.SmtpServers(0).SmtpOptions = ExtendedSmtpOptions.NoChunking
                 IncidentListBox.Items.Add("CHUNKING disabled")
             End If
 
@@ -1383,7 +1383,7 @@ Public Class frmNFIRSExporter
             Dim MailBeeLogFile As String = ApplicationPath & "\Data\SMTP_log.txt"
             MailBeeSmtp.Log.Enabled = True
             MailBeeSmtp.Log.Filename = MailBeeLogFile
-            MailBeeSmtp.Log.Format = CType(2, MailBee.LogFormatOptions)
+            MailBeeSmtp.Log.Format = MailBee.LogFormatOptions.Extended
             MailBeeSmtp.Log.DisableOnException = True
             MailBeeSmtp.Log.Clear()
             Me.Cursor = Cursors.WaitCursor

@@ -418,7 +418,7 @@ Public Class frmShareCalendar
                                 Dim logPath As String = ApplicationPath & "\Data\SMTP_log.txt"
                                 ComposeSmtp.Log.Enabled = True
                                 ComposeSmtp.Log.Filename = logPath
-                                ComposeSmtp.Log.Format = CType(2, LogFormatOptions)
+                                ComposeSmtp.Log.Format = LogFormatOptions.Extended
                                 ComposeSmtp.Log.DisableOnException = True
                                 ComposeSmtp.Log.Clear()
 
