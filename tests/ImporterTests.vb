@@ -77,6 +77,16 @@ Public Class ImporterTests
         Return File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(ImporterTests).Assembly.Location), "data", name))
     End Function
 
+    'Runs an import while the database refuses new rows of the table (a trigger stands in for a database that is down).
+    Friend Shared Sub Refusing(table As String, import As Action)
+        Db.Exec("CREATE TRIGGER refuse_insert BEFORE INSERT ON " & table & " FOR EACH ROW SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Database unavailable'")
+        Try
+            import()
+        Finally
+            Db.Exec("DROP TRIGGER refuse_insert")
+        End Try
+    End Sub
+
     'The incident, its location and its units as one line each, to compare with what the message held.
     Private Shared Function Row(sql As String, customer As Integer) As String
         Dim parts As New List(Of String)
@@ -218,6 +228,9 @@ Public Class ImporterTests
         Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
+        'A report whose incident the database refuses stays on the server.
+        Refusing("NERIS_core_mod_incident", Sub() Import(Of Data_Demon.frmMeldetec_Importer)("E1", ", CountyID = 'FD'", Message(Sample("meldetec.txt"))))
+        Assert.Equal(1, box.Count)
     End Sub
 
     <Fact>
@@ -279,6 +292,12 @@ Public Class ImporterTests
         Assert.Equal("123||MAIN|Street|||", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
+        'A report whose incident the database refuses stays on the server, and the next run imports it.
+        Refusing("NERIS_core_mod_incident", Sub() Import(Of Data_Demon.frmStLawrence_Importer)("E1", "", Message(Sample("stlawrence.txt"))))
+        Assert.Equal(1, box.Count)
+        Dim d = Import(Of Data_Demon.frmStLawrence_Importer)("E1", "")
+        Assert.Equal("24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(d))
+        Assert.Equal(0, box.Count)
     End Sub
 
     <Fact>
@@ -315,6 +334,9 @@ Public Class ImporterTests
         Assert.Equal("123||MAIN|Street|||SPRINGFIELD", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
+        'A report whose incident the database refuses stays on the server.
+        Refusing("NERIS_core_mod_incident", Sub() Import(Of Data_Demon.frmWelvivia_Importer)("E1", ", CountyID = 'WFD'", Message(Sample("welvivia.txt"))))
+        Assert.Equal(1, box.Count)
     End Sub
 
     <Fact>

@@ -68,6 +68,9 @@ Public Class NfirsImporterTests
     Public Sub Dalnovio()
         Dim c = importer.Run(Of Data_Demon.frmDalnovio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_dalnovio.txt")))
         Assert.Equal("24-001234|STRUCTURE FIRE|123||MAIN|ST|SPRINGFIELD|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        'A report whose incident the database refuses stays on the server.
+        ImporterTests.Refusing("Incidents", Sub() importer.Run(Of Data_Demon.frmDalnovio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_dalnovio.txt"))))
+        Assert.Equal(1, box.Count)
     End Sub
 
     'A call that runs past midnight keeps the dates of its unit rows.
