@@ -1560,7 +1560,7 @@ Public Class frmJefferson_Importer
                 Do While RawListIndex < RawListCount
                     ItemText = CType(RawIncidentListBox.Items(RawListIndex), String)
                     Try
-                        If LineStartsWithUnit(ItemText, ApparatusInList) And ItemText.Contains("EN") AndAlso ItemText.Contains(":") Then
+                        If LineStartsWithUnit(ItemText, ApparatusInList) And ItemText.Contains("AR") AndAlso ItemText.Contains(":") Then
                             start_position = ItemText.IndexOf(":")
                             Dim myTime As String = Trim(Mid(ItemText, start_position - 1, 8)).Trim
 

@@ -211,13 +211,12 @@ Public Class ImporterTests
         Assert.Equal(0, box.Count)
     End Sub
 
-    'The on-scene search looks for "EN" as the enroute search does, so a unit arrives when it goes enroute.
     <Fact>
     Public Sub Jefferson()
         Dim c = Import(Of Data_Demon.frmJefferson_Importer)("E1", "", Message(Sample("jefferson.txt")))
         Assert.Equal("24-001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||WATERTOWN", Location(c))
-        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:17|2024-06-08 10:05", Units(c))
+        Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
         Assert.Equal(0, box.Count)
     End Sub
 
