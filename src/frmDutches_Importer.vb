@@ -1015,9 +1015,9 @@ Public Class frmDutches_Importer
                 ListBoxIndex = ListBoxIndex + 1
             Loop
 
-            If LineContents.Contains("Common Name:") Then
-                iPos = LineContents.IndexOf("Common Name:")
-                Site1 = Trim$(Mid$(LineContents, iPos + 13, 20)).Trim
+            If LineContents.Contains("Common Names:") Then
+                iPos = LineContents.IndexOf("Common Names:")
+                Site1 = Trim$(Mid$(LineContents, iPos + 14, 20)).Trim
                 LineContents = Trim$(Mid$(LineContents, 1, iPos - 1)).Trim
 
             End If

@@ -162,6 +162,9 @@ Public Class ImporterTests
         Assert.Equal("FD24-00001234|STRUCTURE FIRE|2024-06-08 09:15", Incident(c))
         Assert.Equal("123||MAIN|Street|||MILLBROOK", Location(c))
         Assert.Equal("E1|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Units(c))
+        'The common names line gives the site name.
+        Dim d = Import(Of Data_Demon.frmDutches_Importer)("E1", ", CountyID = 'ARFD'", Message(Sample("dutches.txt").Replace("Cross Streets", "Common Names: ACME WAREHOUSE" & vbLf & "Cross Streets")))
+        Assert.Equal("ACME WAREHOUSE", Row("SELECT nl_site FROM NERIS_mod_civic_location WHERE Customers_CustomerID = @p0", d))
         Assert.Equal(0, box.Count)
     End Sub
 
