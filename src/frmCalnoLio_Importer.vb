@@ -378,7 +378,7 @@ Public Class frmCalnoLio_Importer
                 FindRecord = ReadString.IndexOf("Cross Street:")
                 If ReadString.Contains("Municipality:") Then
                     EndRecord = ReadString.IndexOf("Municipality:")
-                    CrossStreet = Trim(Mid(ReadString, FindRecord + 15, EndRecord - FindRecord - 15))
+                    CrossStreet = Trim(Mid(ReadString, FindRecord + 15, Math.Max(EndRecord - FindRecord - 15, 0)))
                 End If
             End If
         End If

@@ -52,6 +52,11 @@ Public Class NfirsImporterTests
         'A street type of three letters leaves the street name.
         Dim d = importer.Run(Of Data_Demon.frmCalnoLio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt").Replace("MAIN ST", "PARK AVE")))
         Assert.Equal("24-001234|STRUCTURE FIRE|123||PARK|AVE|SPRINGFIELD|2024-06-08 09:15|2024-06-08 |2024-06-08 09:22|2024-06-08 10:05", Incident(d))
+        'A report without a complaint number after a repeated one goes in; so does one whose municipality comes before the cross street.
+        Dim u = importer.Run(Of Data_Demon.frmCalnoLio_Importer)("E1", "", ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt")), ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt")),
+                                                                 ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt").Replace("Complaint #24-001234", "")),
+                                                                 ImporterTests.Mail(ImporterTests.Text("nfirs_calnolio.txt").Replace("24-001234", "24-001235").Replace("Cross Street:   Municipality: SPRINGFIELD  Business: ACME", "Municipality: SPRINGFIELD  Business: ACME  Cross Street:")))
+        Assert.Equal(";24-001234;24-001235", ImporterTests.Rows("SELECT LocalIncidentNumber FROM Incidents WHERE Customers_CustomerID = @p0 ORDER BY LocalIncidentNumber", u))
     End Sub
 
     <Fact>
