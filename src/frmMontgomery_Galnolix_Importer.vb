@@ -946,6 +946,7 @@ Public Class frmMontgomery_Galnolix_Importer
         CallerName = String.Empty
         CallerPhone = String.Empty
         Naritive = String.Empty
+        DuplicateIncident = False
 
 
         'FIND CALL NUMBER AND DISPATCH DATE

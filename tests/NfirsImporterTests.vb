@@ -155,6 +155,13 @@ Public Class NfirsImporterTests
         Dim c = importer.Run(Of Data_Demon.frmMontgomery_Galnolix_Importer)("E1", ", PopEmailFilter_2 = 'montgomery@county.example'",
                                                                             ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=ImporterTests.PdfOf(ImporterTests.Text("nfirs_galnolix.txt").Replace("123 MAIN ST - HILLTOWN", "17 PINE AVE - LAKEVILLE"))))
         Assert.Equal("24-012345|STRUCTURE FIRE|17||PINE|AVE|LAKEVILLE|2024-06-08 09:15|2024-06-08 09:17|2024-06-08 09:22|2024-06-08 10:05", Incident(c))
+        'A Montgomery report, from the second sender, after a repeated Galnolix report goes in.
+        Dim galnolix = ImporterTests.PdfOf(ImporterTests.Text("nfirs_galnolix.txt"))
+        Dim d = importer.Run(Of Data_Demon.frmMontgomery_Galnolix_Importer)("E1", ", PopEmailFilter_2 = 'montgomery@county.example'",
+                                                                            ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=galnolix),
+                                                                            ImporterTests.Mail("See attached", attachment:="incident.pdf", attachmentData:=galnolix),
+                                                                            ImporterTests.Mail(ImporterTests.Text("nfirs_montgomery.txt"), from:="montgomery@county.example"))
+        Assert.Equal(";24-012345", ImporterTests.Rows("SELECT LocalIncidentNumber FROM Incidents WHERE Customers_CustomerID = @p0 ORDER BY LocalIncidentNumber", d))
         Assert.Equal(0, box.Count)
     End Sub
 End Class
