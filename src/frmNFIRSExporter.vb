@@ -341,6 +341,7 @@ Public Class frmNFIRSExporter
                     MutualAidType = READER.Item("MutualAidType").ToString.Trim
                     MutualAidFDID = READER.Item("ThierFDIDNumber").ToString.Trim
                     MutualAidState = READER.Item("MutualAidThierState").ToString.ToUpper.Trim
+                    MutualAidIncident = READER.Item("ThierIncidentNumber").ToString.Trim
                     SuppressionAparatus = READER.Item("ApparatusSupression").ToString.Trim
                     EmsAparatus = READER.Item("ApparatusEMS").ToString.Trim
                     OtherAparatus = READER.Item("ApparatusOther").ToString.Trim

@@ -364,6 +364,34 @@ Public Class NfirsTests
             exporter.Close()
         End Using
     End Sub
+
+    'Aid given to another department's incident: the checked flat file names the other department's incident number
+    'in its 1020 record.
+    <Fact>
+    Public Sub AidGivenWithNoDetectorPresentIsCheckedIntoTheFlatFile()
+        StationUi.InstallMailBee()
+        Dim customer = Db.NewCustomer()
+        Db.Exec("UPDATE FireStation SET smtpPortNumber = 25 WHERE Customers_CustomerID = @p0", customer)
+        Dim number = CInt(Now.ToString("yy") & "00008")
+        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, State, TransactionType, MutualAidType, ThierFDIDNumber, MutualAidThierState, ThierIncidentNumber, DetectorPresent, " &
+                "DispatchDateNFIRS, DispatchTimeNFIRS, OnSceneDateNFIRS, OnsceneTimeNFIRS, CloseDateNFIRS, CloseTimeNFIRS, AthorizationDate, OfficerInCharge, OfficerFilingReport, IncidentTypeNFIRS, " &
+                "PrimaryActionTaken, Direction, LocNumberPost, LocStreetName, LocStreetType, City, ZipCode) VALUES (@p0, @p1, 'NY', 0, 3, '54321', 'NY', '2600123', 0, @p2, '1400', @p2, '1410', @p2, '1500', @p2, " &
+                "'SMITH', 'JONES', '311 Medical assist, assist EMS crew', '32 Provide basic life support (BLS)', 1, '12', 'MAIN', 'ST', 'TOWN', '12345')", customer, number, Today)
+        Dim f = OpenIncidents(customer)
+        Using watcher As New DialogWatcher()
+            Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentListDataGridView.Rows.Count = 1 AndAlso f.IncidentListDataGridView.Enabled, 10))
+            Grids.ClickRow(f.IncidentListDataGridView, CStr(number))
+            Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentNFIRSTextBox.Text = CStr(number), 10))
+            StationUi.Click(f.PicCheckErrors)
+            Dim exporter = Data_Demon.My.MyProject.Forms.frmNFIRSExporter
+            StationUi.Click(exporter.PicCheckErrors)
+            Assert.Equal("", StationUi.Items(exporter.ErrorListBox))
+            Dim flat = CStr(Db.Scalar("SELECT FlatFileNFIRS FROM Incidents WHERE Customers_CustomerID = @p0", customer))
+            Assert.Contains("^000^1020^^54321^NY^2600123^", flat)
+            exporter.Close()
+        End Using
+    End Sub
+
     'Firefighter and civilian casualties of the incident, from the casualties tab's buttons.
     <Fact>
     Public Sub CasualtiesAreAddedToTheIncident()
