@@ -596,7 +596,7 @@ Public Class frmNFIRSExporter
 
             'Logic changed to reflect code change after 1/1/2021
             If DetAlertOcc = "1" Or DetAlertOcc = "2" Or DetAlertOcc = "3" Then DetAlertOcc = "1" 'DetAlertOcc = Not detector present
-            If DetAlertOcc = "4" Or DetPresence = "2" Then DetAlertOcc = "2" 'DetAlertOcc = Detector Not present
+            If DetAlertOcc = "4" Or DetPresence = "N" Then DetAlertOcc = "2" 'DetAlertOcc = Detector Not present
             If DetAlertOcc = "" Or DetAlertOcc = "9" Or DetPresence = "U" Then DetAlertOcc = "U"
             '1101 Flat File Dependencies. If a field in this appendix has a null value for a particular incident type, then the delimiters for the 
             'same exist in the record but with nothing inbetween them. Printed on one line.

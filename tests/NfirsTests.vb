@@ -365,8 +365,8 @@ Public Class NfirsTests
         End Using
     End Sub
 
-    'Aid given to another department's incident: the checked flat file names the other department's incident number
-    'in its 1020 record.
+    'Aid given to another department's incident, at a place where no detector was present: the checked flat file names
+    'the other department's incident number in its 1020 record, and its 1005 record says the detector did not alert.
     <Fact>
     Public Sub AidGivenWithNoDetectorPresentIsCheckedIntoTheFlatFile()
         StationUi.InstallMailBee()
@@ -388,6 +388,8 @@ Public Class NfirsTests
             Assert.Equal("", StationUi.Items(exporter.ErrorListBox))
             Dim flat = CStr(Db.Scalar("SELECT FlatFileNFIRS FROM Incidents WHERE Customers_CustomerID = @p0", customer))
             Assert.Contains("^000^1020^^54321^NY^2600123^", flat)
+            'No deaths or injuries, the detector did not alert (2), no hazardous materials, property use none.
+            Assert.Contains("^0^0^0^0^2^^NN^NNN^", flat)
             exporter.Close()
         End Using
     End Sub
