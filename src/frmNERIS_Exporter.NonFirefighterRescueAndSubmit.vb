@@ -139,10 +139,11 @@ Partial Public Class frmNERIS_Exporter
                                     writer.WriteValue(reader("nonff_rescue_room_type".ToUpper))
                                 End If
                             End If
-                            writer.WritePropertyName("gas_isolation")
-                            ' This column must be non-NULL. A NULL makes the conversion throw, and
-                            ' the Catch then drops this row and all remaining rows.
-                            writer.WriteValue(CBool(reader("nonff_rescue_gas_isolation")))
+                            ' A NULL gas isolation leaves gas_isolation out.
+                            If Not IsDBNull(reader("nonff_rescue_gas_isolation")) Then
+                                writer.WritePropertyName("gas_isolation")
+                                writer.WriteValue(CBool(reader("nonff_rescue_gas_isolation")))
+                            End If
                             writer.WritePropertyName("fire_removal")
                             writer.WriteStartObject()
                             If Not IsDBNull(reader("nonff_rescue_fire_relative_time")) Then

@@ -276,13 +276,17 @@ Partial Public Class frmNERIS_Exporter
 
                             End If
 
-                            ' CBool throws on NULL, so these flag columns must always hold a
-                            ' value.
-                            writer.WritePropertyName("unit_continuity")
-                            writer.WriteValue(CBool(Reader2("ff_casualty_unit_cont")))
+                            ' A NULL flag (a box left alone on the casualty screen) leaves its key
+                            ' out.
+                            If Not IsDBNull(Reader2("ff_casualty_unit_cont")) Then
+                                writer.WritePropertyName("unit_continuity")
+                                writer.WriteValue(CBool(Reader2("ff_casualty_unit_cont")))
+                            End If
 
-                            writer.WritePropertyName("incident_command")
-                            writer.WriteValue(CBool(Reader2("ff_casualty_incident_command")))
+                            If Not IsDBNull(Reader2("ff_casualty_incident_command")) Then
+                                writer.WritePropertyName("incident_command")
+                                writer.WriteValue(CBool(Reader2("ff_casualty_incident_command")))
+                            End If
 
                             writer.WritePropertyName("ppe_items")
                             writer.WriteStartArray()
@@ -390,9 +394,11 @@ Partial Public Class frmNERIS_Exporter
                                 writer.WriteValue(Reader2("ff_rescue_room_type".ToUpper))
                             End If
 
-                            ' CBool throws on NULL, so a removal row needs a gas isolation value.
-                            writer.WritePropertyName("gas_isolation")
-                            writer.WriteValue(CBool(Reader2("ff_rescue_gas_isolation")))
+                            ' A NULL gas isolation leaves gas_isolation out.
+                            If Not IsDBNull(Reader2("ff_rescue_gas_isolation")) Then
+                                writer.WritePropertyName("gas_isolation")
+                                writer.WriteValue(CBool(Reader2("ff_rescue_gas_isolation")))
+                            End If
 
 
                             writer.WritePropertyName("fire_removal")
@@ -410,10 +416,9 @@ Partial Public Class frmNERIS_Exporter
                             writer.WriteEndObject()
 
 
-                            ' The mayday object appears only when the flag is true. A NULL flag
-                            ' throws here, and the RIT flag must be non-NULL whenever mayday is
-                            ' set.
-                            If Reader2("ff_rescue_mayday") Then
+                            ' The mayday object appears only when the flag is true; a NULL flag
+                            ' counts as not set. A NULL RIT flag leaves rit_activated out.
+                            If Not IsDBNull(Reader2("ff_rescue_mayday")) AndAlso Reader2("ff_rescue_mayday") Then
                                 writer.WritePropertyName("mayday")
                                 writer.WriteStartObject()
 
@@ -426,8 +431,10 @@ Partial Public Class frmNERIS_Exporter
 
                                 End If
 
-                                writer.WritePropertyName("rit_activated")
-                                writer.WriteValue(CBool(Reader2("ff_rescue_rit_activated")))
+                                If Not IsDBNull(Reader2("ff_rescue_rit_activated")) Then
+                                    writer.WritePropertyName("rit_activated")
+                                    writer.WriteValue(CBool(Reader2("ff_rescue_rit_activated")))
+                                End If
 
                                 writer.WriteEndObject()
 

@@ -248,6 +248,23 @@ Public Class NerisExporterTests
         Assert.Contains("""type"": ""REMOVAL_FROM_STRUCTURE""", sent)
     End Sub
 
+    'Rescues as the casualty screens save them when their check boxes are left alone (NULL): a firefighter injured and
+    'removed from a structure during a mayday, another removed from a structure, then a civilian removed from a
+    'structure. All three are sent whole.
+    <Fact>
+    Public Sub RescuesWithTheirCheckBoxesLeftAloneAreSentWhole()
+        Dim id = CompleteIncident()
+        Db.Exec("INSERT INTO NERIS_mod_rescue_ff (Customers_CustomerID, Incident_IncidentID, ff_casualty_type, ff_rescue_primary_mode, ff_rescue_mayday) VALUES (@p0, @p1, 'INJURED_NONFATAL', 'REMOVAL_FROM_STRUCTURE', 1), (@p0, @p1, NULL, 'REMOVAL_FROM_STRUCTURE', NULL)", customer, id)
+        Db.Exec("INSERT INTO NERIS_mod_rescue_nonff (Customers_CustomerID, Incident_IncidentID, nonff_rescue_primary_mode) VALUES (@p0, @p1, 'REMOVAL_FROM_STRUCTURE')", customer, id)
+        Using watcher As New DialogWatcher()
+            CloseAll(Submit(id, watcher, "Incident submitted to NERIS."))
+        End Using
+        Dim rescues = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(Directory.GetFiles(store, "001-POST-*").Single()))("casualty_rescues")
+        Assert.Equal({"FF", "FF", "NONFF"}, rescues.Select(Function(r) CStr(r("type"))))
+        Assert.True(CBool(rescues(0)("rescue")("mayday")("mayday")))
+        Assert.NotNull(rescues(2)("rescue")("ffrescue_or_nonffrescue")("removal_or_nonremoval")("fire_removal"))
+    End Sub
+
     'An outside fire whose emerging hazard module holds only a solar panel (no electric hazard, no CSST answer): the
     'panel is sent.
     <Fact>
