@@ -473,9 +473,9 @@ Partial Public Class frmNERIS_Exporter
 
                                         Do While dardFD.Read
 
-                                            Dim aid_department As String = dardFD("NERIS_ID".ToUpper)
+                                            Dim aid_department As String = dardFD("NERIS_ID".ToUpper).ToString
 
-                                            ' Rows with an empty NERIS id are skipped.
+                                            ' Rows with an empty or NULL NERIS id are skipped.
                                             If aid_department <> "" Then
                                                 If aid_department <> department_neris_id Then
                                                     writer.WriteStartObject()

@@ -265,6 +265,21 @@ Public Class NerisExporterTests
         Assert.NotNull(rescues(2)("rescue")("ffrescue_or_nonffrescue")("removal_or_nonremoval")("fire_removal"))
     End Sub
 
+    'Aid received from two departments of the mutual aid list, one listed without a NERIS ID (NULL): the incident is
+    'sent with the aid of the one that has an ID.
+    <Fact>
+    Public Sub AidFromADepartmentListedWithoutANerisIdIsSentWithoutIt()
+        Dim id = CompleteIncident()
+        Db.Exec("INSERT INTO MutualAidList (Customers_CustomerID, FDIDNumber, Department) VALUES (@p0, '54321', 'OLDTOWN FD')", customer)
+        Db.Exec("INSERT INTO MutualAidList (Customers_CustomerID, Department, NERIS_ID) VALUES (@p0, 'NEWTOWN FD', 'FD87654321')", customer)
+        Db.Exec("UPDATE NERIS_core_mod_incident SET incident_aid_direction = 'RECEIVED', incident_aid_type = 'AUTOMATIC_AID', incident_aid_department_name = 'OLDTOWN FD,NEWTOWN FD' WHERE IncidentID = @p0", id)
+        Using watcher As New DialogWatcher()
+            CloseAll(Submit(id, watcher, "Incident submitted to NERIS."))
+        End Using
+        Dim aids = Newtonsoft.Json.Linq.JObject.Parse(File.ReadAllText(Directory.GetFiles(store, "001-POST-*").Single()))("aids")
+        Assert.Equal({"FD87654321"}, aids.Select(Function(a) CStr(a("department_neris_id"))))
+    End Sub
+
     'An outside fire whose emerging hazard module holds only a solar panel (no electric hazard, no CSST answer): the
     'panel is sent.
     <Fact>
