@@ -438,6 +438,8 @@ Partial Public Class frmNERIS_Exporter
             ' writer must already be attached to sw before this runs. Every module writes through
             ' this one writer, in the order below.
             writer.Formatting = Formatting.Indented
+            ' Lines the checks left on the File Errors tab. A module that fails below adds its own.
+            Dim FileErrorCount As Integer = FileErrorListBox.Items.Count
 
             Dispatch_Incident_Type = "DISPATCH"
             ' This opens the root object. CreateDispatch opens the "dispatch" object, which the
@@ -518,6 +520,13 @@ Partial Public Class frmNERIS_Exporter
             ' JSON document.
             sw.Flush()
             sw.Close()
+
+            ' A module that failed may have left its objects open, so nothing is written or sent.
+            If FileErrorListBox.Items.Count > FileErrorCount Then
+                Cursor = Cursors.Default
+                MessageBox.Show("Incident file could not be created. Check File Errors for details.", "Error Creating Incident", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
 
             Dim filePath As String
             filePath = NERISFilePath & "\Incident.json"
@@ -644,8 +653,8 @@ Partial Public Class frmNERIS_Exporter
 
         Catch ex As Exception
             Cursor = Cursors.Default
-            ' Failures are only listed here, not raised, so the export goes on and the file is
-            ' still written and sent.
+            ' Failures are only listed here, not raised. The export goes on, and the listed
+            ' failure stops it before the file is written and sent.
             FileErrorListBox.Items.Add("json file Export Failed Incident Dispatch")
             FileErrorListBox.Items.Add((ex.Message))
         End Try

@@ -167,8 +167,8 @@ Partial Public Class frmNERIS_Exporter
             Command2.Dispose()
             connect.Dispose()
         Catch ex As Exception
-            ' Failures are listed on the form and not rethrown, so the caller continues as if this
-            ' section were written.
+            ' Failures are listed on the form and not rethrown, so the caller goes on with the
+            ' next section; the listed failure stops the export before the file is written.
             Cursor = Cursors.Default
             FileErrorListBox.Items.Add("json file Export Failed  Unit Response")
             FileErrorListBox.Items.Add(ex.Message)
