@@ -98,7 +98,7 @@ Public Class frmFuelLogs
             customerData.Open()
             ' Only members whose Status is exactly one of the listed values appear in the
             ' dropdown.
-            Dim globalCustomerSql As String = "SELECT * FROM MemberInformation WHERE Customers_CustomerID = @CustomerID" & " AND (Status = 'Active' OR Status = 'Inctive' OR Status = 'Probationary' OR Status = 'CAREER')" & " ORDER BY LastName, FirstName"
+            Dim globalCustomerSql As String = "SELECT * FROM MemberInformation WHERE Customers_CustomerID = @CustomerID" & " AND (Status = 'Active' OR Status = 'Inactive' OR Status = 'Probationary' OR Status = 'CAREER')" & " ORDER BY LastName, FirstName"
             Dim sqlMysql As New MySql.Data.MySqlClient.MySqlCommand(globalCustomerSql, customerData)
             sqlMysql.Parameters.AddWithValue("@CustomerID", GlobalCustomerID)
             ' CloseConnection makes closing the reader close the connection as well.

@@ -108,7 +108,7 @@ Public Class frmWaterLogs
             Dim Query As String
             ' Only members of this customer with one of the listed Status values are offered. The
             ' customer ID goes in as a parameter, not spliced into the text.
-            Query = "SELECT IDNumber, LastName, FirstName, MI, Suffix FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND (Status = 'Active' OR Status = 'Inctive' OR Status = 'Probationary' OR Status = 'CAREER') ORDER BY LastName, FirstName"
+            Query = "SELECT IDNumber, LastName, FirstName, MI, Suffix FROM MemberInformation WHERE Customers_CustomerID = @CustomerID AND (Status = 'Active' OR Status = 'Inactive' OR Status = 'Probationary' OR Status = 'CAREER') ORDER BY LastName, FirstName"
 
             'Create Command
             Dim Cmd As New MySqlCommand(Query, MysqlConn)

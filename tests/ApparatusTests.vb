@@ -201,7 +201,7 @@ Public Class ApparatusTests
     Public Sub AddEditAndDeleteFuelLogEntries()
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ApparatusList (Customers_CustomerID, Apparatus) VALUES (@p0, 'Engine 1')", customer)
-        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '101', 'Smith', 'Ann', 'Active')", customer)
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '101', 'Smith', 'Ann', 'Active'), (@p0, '102', 'Jones', 'Bo', 'Inactive')", customer)
         Db.Exec("INSERT INTO FuelUsage (Customers_CustomerID, Vehicle, Gallons, FuelType, Odometer, Cost, Notes, FuelDate) VALUES (@p0, 'Engine 1', 10, 'Gas', '9000', 0, 'Earlier', '2024-01-01')", customer)
         Using watcher As New DialogWatcher()
             Dim f = Forms.frmFuelLogs
@@ -209,6 +209,7 @@ Public Class ApparatusTests
             Pump(300)
             Assert.Contains("Engine 1", f.txtVehicle.Items.Cast(Of String))
             Assert.Contains("101  Smith, Ann    ", f.txtMember.Items.Cast(Of String))
+            Assert.Contains("102  Jones, Bo    ", f.txtMember.Items.Cast(Of String))
             ClickOn(f.PicAdd)
             f.txtVehicle.Text = "Engine 1"
             f.txtFuelType.Text = "Diesel"
@@ -240,6 +241,7 @@ Public Class ApparatusTests
         Dim customer = NewDepartment()
         Db.Exec("INSERT INTO ApparatusList (Customers_CustomerID, Apparatus) VALUES (@p0, 'Tanker 3')", customer)
         Db.Exec("INSERT INTO WaterUsage (Customers_CustomerID, Vehicle, Gallons, Notes, DateUsed) VALUES (@p0, 'Tanker 3', 1000, 'Drill', '2024-01-01')", customer)
+        Db.Exec("INSERT INTO MemberInformation (Customers_CustomerID, IDNumber, LastName, FirstName, Status) VALUES (@p0, '102', 'Jones', 'Bo', 'Inactive')", customer)
         Using watcher As New DialogWatcher()
             Dim fuel = Forms.frmFuelLogs
             fuel.Show()
@@ -268,6 +270,7 @@ Public Class ApparatusTests
             f = Forms.frmWaterLogs
             f.Show()
             Pump(300)
+            Assert.Contains("102  Jones, Bo    ", f.txtMember.Items.Cast(Of String))
             ClickRow(f.WaterDataGridView, "Brush fire")
             watcher.Answer = DialogResult.Yes
             ClickOn(f.PicDelete)
