@@ -413,11 +413,13 @@ Public Class NfirsTests
             Dim civ = Data_Demon.My.MyProject.Forms.frmCivilianCasualties
             civ.C_Last_NameTextBox.Text = "DOE"
             civ.C_First_NameTextBox.Text = "JOHN"
+            'where the casualty was when injured is an area code, as the area of fire origin
+            civ.C_Specific_LocationComboBox.SelectedItem = civ.C_Specific_LocationComboBox.Items.Cast(Of String).First(Function(i) i.StartsWith("21 Bedroom"))
             StationUi.Click(civ.PicSAve)
             civ.Close()
             Assert.Equal("", String.Join(" / ", watcher.Seen))
             Assert.Equal("7|1 Male|2 Minor|1|" & f.IncidentNFIRSTextBox.Text, CStr(Db.Scalar("SELECT CONCAT_WS('|', IDNumber, Gender, Severity, CasualtyNumber, IncidentNFIRS) FROM FireServiceCasualty WHERE Customers_CustomerID = @p0 AND Incidents_IncidentID = @p1", customer, id)))
-            Assert.Equal("DOE|JOHN|1", CStr(Db.Scalar("SELECT CONCAT_WS('|', LastName, FirstName, CasualtyNumber) FROM CivillianFireCasualty WHERE Customers_CustomerID = @p0 AND Incidents_IncidentID = @p1", customer, id)))
+            Assert.Equal("DOE|JOHN|1|21", CStr(Db.Scalar("SELECT CONCAT_WS('|', LastName, FirstName, CasualtyNumber, LEFT(SpecificLocation, 2)) FROM CivillianFireCasualty WHERE Customers_CustomerID = @p0 AND Incidents_IncidentID = @p1", customer, id)))
         End Using
     End Sub
 
