@@ -59,6 +59,8 @@ Partial Public Class DataDemonDataSet
         
         Private columnFundraiserCredit As Global.System.Data.DataColumn
         
+        Private columnMemberPointsReportID As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub New()
@@ -207,6 +209,14 @@ Partial Public Class DataDemonDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property MemberPointsReportIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMemberPointsReportID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -285,6 +295,7 @@ Partial Public Class DataDemonDataSet
             Me.columnPoints = MyBase.Columns("Points")
             Me.columnHours = MyBase.Columns("Hours")
             Me.columnFundraiserCredit = MyBase.Columns("FundraiserCredit")
+            Me.columnMemberPointsReportID = MyBase.Columns("MemberPointsReportID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -318,6 +329,8 @@ Partial Public Class DataDemonDataSet
             MyBase.Columns.Add(Me.columnHours)
             Me.columnFundraiserCredit = New Global.System.Data.DataColumn("FundraiserCredit", GetType(ULong), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFundraiserCredit)
+            Me.columnMemberPointsReportID = New Global.System.Data.DataColumn("MemberPointsReportID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMemberPointsReportID)
             Me.columnCustomers_CustomerID.AllowDBNull = false
             Me.columnIDNumber.MaxLength = 255
             Me.columnLastName.MaxLength = 255
@@ -327,6 +340,10 @@ Partial Public Class DataDemonDataSet
             Me.columnStatus.MaxLength = 255
             Me.columnActivity.MaxLength = 255
             Me.columnDescription.MaxLength = 255
+            Me.columnMemberPointsReportID.AutoIncrement = true
+            Me.columnMemberPointsReportID.AutoIncrementSeed = -1
+            Me.columnMemberPointsReportID.AutoIncrementStep = -1
+            Me.columnMemberPointsReportID.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -674,6 +691,17 @@ Partial Public Class DataDemonDataSet
             End Get
             Set
                 Me(Me.tableMemberPointsReport.FundraiserCreditColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property MemberPointsReportID() As Integer
+            Get
+                Return CType(Me(Me.tableMemberPointsReport.MemberPointsReportIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableMemberPointsReport.MemberPointsReportIDColumn) = value
             End Set
         End Property
         

@@ -30,4 +30,19 @@ Public Class TableAdapterTests
         End Using
         Assert.Empty(failures)
     End Sub
+
+    'A member points report row edited through its adapter changes that row alone, not the customer's other rows.
+    <Fact>
+    Public Sub MemberPointsReportRowsAreSavedOneByOne()
+        Dim customer = Db.NewCustomer()
+        Db.BehindLicence(customer)
+        Db.Exec("INSERT INTO MemberPointsReport (Customers_CustomerID, LastName, Activity, Points) VALUES (@p0, 'Adams', 'Drill', 1), (@p0, 'Baker', 'Drill', 1)", customer)
+        Dim report = Function() Convert.ToString(Db.Scalar("SELECT GROUP_CONCAT(CONCAT_WS(' ', LastName, Points) ORDER BY LastName SEPARATOR '|') FROM MemberPointsReport WHERE Customers_CustomerID = @p0", customer))
+        Dim adapter As New Data_Demon.DataDemonDataSetTableAdapters.MemberPointsReportTableAdapter()
+        Dim table As New Data_Demon.DataDemonDataSet.MemberPointsReportDataTable()
+        adapter.Fill(table, customer)
+        table(0).Points = 5
+        adapter.Update(table)
+        Assert.Equal("Adams 5.00|Baker 1.00", report())
+    End Sub
 End Class

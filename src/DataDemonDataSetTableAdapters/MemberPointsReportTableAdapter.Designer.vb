@@ -141,6 +141,7 @@ Namespace DataDemonDataSetTableAdapters
             tableMapping.ColumnMappings.Add("Points", "Points")
             tableMapping.ColumnMappings.Add("Hours", "Hours")
             tableMapping.ColumnMappings.Add("FundraiserCredit", "FundraiserCredit")
+            tableMapping.ColumnMappings.Add("MemberPointsReportID", "MemberPointsReportID")
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
@@ -280,7 +281,7 @@ Namespace DataDemonDataSetTableAdapters
                 "tomerID = @p1, Members_MemberID = @p2, IDNumber = @p3, LastName = @p4, FirstName"& _ 
                 " = @p5, MI = @p6, Suffix = @p7, Status = @p8, EventDate = @p9, Activity = @p10, "& _ 
                 "Description = @p11, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Points = @p12, Hours = @p13, FundraiserCredit ="& _ 
-                " @p14"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Customers_CustomerID = @p16)"
+                " @p14"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (MemberPointsReportID = @p15) AND (Customers_CustomerID = @p16)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@p1"
@@ -404,6 +405,14 @@ Namespace DataDemonDataSetTableAdapters
             param.SourceVersion = Global.System.Data.DataRowVersion.Current
             Me._adapter.UpdateCommand.Parameters.Add(param)
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+            param.ParameterName = "@p15"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "MemberPointsReportID"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@p16"
             param.DbType = Global.System.Data.DbType.Int32
             param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
@@ -428,7 +437,7 @@ Namespace DataDemonDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Customers_CustomerID, Members_MemberID, IDNumber, LastName, FirstName, MI,"& _ 
                 " Suffix, Status, EventDate, Activity, Description, Points, Hours, FundraiserCred"& _ 
-                "it FROM MemberPointsReport WHERE (Customers_CustomerID = @CustomerID) ORDER BY L"& _ 
+                "it, MemberPointsReportID FROM MemberPointsReport WHERE (Customers_CustomerID = @CustomerID) ORDER BY L"& _ 
                 "astName, FirstName"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -443,7 +452,7 @@ Namespace DataDemonDataSetTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT        Customers_CustomerID, Members_MemberID, IDNumber, LastName, Fir"& _ 
                 "stName, MI, Suffix, Status, EventDate, Activity, Description, Points, Hours, Fun"& _ 
-                "draiserCredit"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            MemberPointsReport"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Customers_Custo"& _ 
+                "draiserCredit, MemberPointsReportID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            MemberPointsReport"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Customers_Custo"& _ 
                 "merID = @CustomerID) AND (Members_MemberID = @MemberID)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY LastNam"& _ 
                 "e, FirstName"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -467,7 +476,7 @@ Namespace DataDemonDataSetTableAdapters
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT        Customers_CustomerID, Members_MemberID, IDNumber, LastName, Fir"& _ 
                 "stName, MI, Suffix, Status, EventDate, Activity, Description, Points, Hours, Fun"& _ 
-                "draiserCredit"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            MemberPointsReport"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Customers_Custo"& _ 
+                "draiserCredit, MemberPointsReportID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            MemberPointsReport"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE        (Customers_Custo"& _ 
                 "merID = @CustomerID)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -707,7 +716,7 @@ Namespace DataDemonDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
-        Public Overloads Overridable Function Update(ByVal p1 As Integer, ByVal p2 As Global.System.Nullable(Of Integer), ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal p6 As String, ByVal p7 As String, ByVal p8 As String, ByVal p9 As Global.System.Nullable(Of Date), ByVal p10 As String, ByVal p11 As String, ByVal p12 As Global.System.Nullable(Of Decimal), ByVal p13 As Global.System.Nullable(Of Decimal), ByVal p14 As Object, ByVal p16 As Integer) As Integer
+        Public Overloads Overridable Function Update(ByVal p1 As Integer, ByVal p2 As Global.System.Nullable(Of Integer), ByVal p3 As String, ByVal p4 As String, ByVal p5 As String, ByVal p6 As String, ByVal p7 As String, ByVal p8 As String, ByVal p9 As Global.System.Nullable(Of Date), ByVal p10 As String, ByVal p11 As String, ByVal p12 As Global.System.Nullable(Of Decimal), ByVal p13 As Global.System.Nullable(Of Decimal), ByVal p14 As Object, ByVal p15 As Integer, ByVal p16 As Integer) As Integer
             Me.Adapter.UpdateCommand.Parameters(0).Value = CType(p1,Integer)
             If (p2.HasValue = true) Then
                 Me.Adapter.UpdateCommand.Parameters(1).Value = CType(p2.Value,Integer)
@@ -774,7 +783,8 @@ Namespace DataDemonDataSetTableAdapters
             Else
                 Me.Adapter.UpdateCommand.Parameters(13).Value = p14
             End If
-            Me.Adapter.UpdateCommand.Parameters(14).Value = CType(p16,Integer)
+            Me.Adapter.UpdateCommand.Parameters(14).Value = CType(p15,Integer)
+            Me.Adapter.UpdateCommand.Parameters(15).Value = CType(p16,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
