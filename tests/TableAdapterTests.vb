@@ -31,7 +31,8 @@ Public Class TableAdapterTests
         Assert.Empty(failures)
     End Sub
 
-    'A member points report row edited through its adapter changes that row alone, not the customer's other rows.
+    'A member points report row edited, then deleted, through its adapter changes that row alone, not the
+    'customer's other rows.
     <Fact>
     Public Sub MemberPointsReportRowsAreSavedOneByOne()
         Dim customer = Db.NewCustomer()
@@ -44,5 +45,8 @@ Public Class TableAdapterTests
         table(0).Points = 5
         adapter.Update(table)
         Assert.Equal("Adams 5.00|Baker 1.00", report())
+        table(0).Delete()
+        adapter.Update(table)
+        Assert.Equal("Baker 1.00", report())
     End Sub
 End Class
