@@ -137,8 +137,8 @@ Partial Public Class frmMembers
 
                 'Load Photo
                 Try
-                    ' The photo lookup runs on a separate thread so the grid is not held up by
-                    ' file checks. IsBackground lets the application exit without waiting for it.
+                    ' The photo lookup is started on a separate thread, which hands it to the form's
+                    ' thread. IsBackground lets the application exit without waiting for it.
                     Thread5 = New Thread(AddressOf LoadPhoto)
                     Thread5.IsBackground = True
                     Thread5.Start()
@@ -442,6 +442,15 @@ Partial Public Class frmMembers
     ''' file exists, the previous image is left in place.
     ''' </summary>
     Public Sub LoadPhoto()
+        ' Picking a member starts this on a thread of its own, which hands it to the form's thread;
+        ' a form closed in the meantime has no photo left to show.
+        If Me.InvokeRequired Then
+            Try
+                Me.Invoke(New MethodInvoker(AddressOf LoadPhoto))
+            Catch
+            End Try
+            Exit Sub
+        End If
         Try
             ' Mono loads an ImageLocation at once, not at the next paint as .NET does, and refuses a second load while one runs.
             PicMember.WaitOnLoad = True
