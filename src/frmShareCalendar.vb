@@ -31,8 +31,7 @@ Public Class frmShareCalendar
 
     Private Sub ExpressText_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' SendMessage runs on a worker thread and reads and changes controls directly. This
-            ' setting turns off the cross-thread check that would otherwise throw.
+            ' This shared setting turns off the cross-thread check for every form, not only this one.
             Control.CheckForIllegalCrossThreadCalls = False
 
             ' The license is set and data loaded only when the DLL sits beside the executable.
@@ -198,18 +197,23 @@ Public Class frmShareCalendar
         ' Every exit from SendMessage sets Enabled back to True. Keep that on any new exit path,
         ' or the button stays disabled.
         ShareCalendarButton.Enabled = False
-        ' Sending runs on a background thread so the form stays responsive. Being a background
-        ' thread, it does not keep the process alive once the app closes.
+        ' The send is started on a separate thread, which hands the work to the form's thread. Being
+        ' a background thread, it does not keep the process alive once the app closes.
         Thread3 = New Threading.Thread(AddressOf SendMessage)
         Thread3.IsBackground = True
         Thread3.Start()
     End Sub
 
     ''' <summary>
-    ''' Builds one invitation per checked event and sends it to every checked member. Runs on
-    ''' Thread3, not the UI thread.
+    ''' Builds one invitation per checked event and sends it to every checked member. Started on
+    ''' Thread3, it runs on the form's thread.
     ''' </summary>
     Private Sub SendMessage()
+
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf SendMessage))
+            Exit Sub
+        End If
 
         Try
             Dim EventCalString As String = String.Empty

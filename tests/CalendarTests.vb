@@ -133,11 +133,12 @@ Public Class CalendarTests
         Invoke(share, "MonthCalendar_mouseup", share.MonthCalendar, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
-    'The send button runs SendMessage on a thread of its own, whose message boxes race Mono's UI thread;
-    'the test runs SendMessage on the UI thread instead.
+    'Share clicked; the send is done when its thread ends, and Share can be clicked again.
     Private Shared Sub Send(share As frmShareCalendar)
-        Invoke(share, "SendMessage")
+        ClickOn(share.ShareCalendarButton)
+        Assert.True(DialogWatcher.PumpUntil(Function() Not share.Thread3.IsAlive, 30))
         Pump(300)
+        Assert.True(share.ShareCalendarButton.Enabled)
     End Sub
 
     'Opened by the event attendance's send button.
