@@ -312,8 +312,9 @@ Public Class NfirsTests
         End Using
     End Sub
 
-    'A complete incident is checked (its flat file stored), then the month's file is written and mailed to the
-    'state's address through the local SMTP server; the incident is marked sent.
+    'A complete incident, aid given to another department's incident at a place where no detector was present, is
+    'checked (its flat file stored), then the month's file is written and mailed to the state's address through the
+    'local SMTP server; the incident is marked sent.
     <Fact>
     Public Sub ExportWritesTheFlatFileAndMailsItToTheState()
         StationUi.InstallMailBee()
@@ -325,9 +326,9 @@ Public Class NfirsTests
         Dim customer = Db.NewCustomer()
         Db.Exec("UPDATE FireStation SET smtpServerName = '127.0.0.1', smtpPortNumber = @p0, MyEmailAddress = 'chief@station.example', MyEmailPassword = 'pw' WHERE Customers_CustomerID = @p1", MailServers.SmtpPort, customer)
         Dim number = CInt(Now.ToString("yy") & "00007")
-        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, State, TransactionType, MutualAidType, DispatchDateNFIRS, DispatchTimeNFIRS, EnrouteDateNFIRS, EnrouteTimeNFIRS, " &
+        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, State, TransactionType, MutualAidType, ThierFDIDNumber, MutualAidThierState, ThierIncidentNumber, DetectorPresent, DispatchDateNFIRS, DispatchTimeNFIRS, EnrouteDateNFIRS, EnrouteTimeNFIRS, " &
                 "OnSceneDateNFIRS, OnsceneTimeNFIRS, CloseDateNFIRS, CloseTimeNFIRS, AthorizationDate, OfficerInCharge, OfficerFilingReport, IncidentTypeNFIRS, PrimaryActionTaken, " &
-                "Direction, LocNumberPost, LocStreetName, LocStreetType, City, ZipCode, MyFDIDNumber, MyState, LosapPoints, ErrorChecked, SentToNFIRS) VALUES (@p0, @p1, 'NY', 0, 0, @p2, '1400', @p2, '1402', @p2, '1410', @p2, '1500', @p2, " &
+                "Direction, LocNumberPost, LocStreetName, LocStreetType, City, ZipCode, MyFDIDNumber, MyState, LosapPoints, ErrorChecked, SentToNFIRS) VALUES (@p0, @p1, 'NY', 0, 3, '54321', 'NY', '2600123', 0, @p2, '1400', @p2, '1402', @p2, '1410', @p2, '1500', @p2, " &
                 "'SMITH', 'JONES', '311 Medical assist, assist EMS crew', '32 Provide basic life support (BLS)', 1, '12', 'MAIN', 'ST', 'TOWN', '12345', '12345', 'NY', 1, 0, 0)", customer, number, Today)
         Dim f = OpenIncidents(customer)
         Using servers As New MailServers(), watcher As New DialogWatcher()
@@ -344,6 +345,9 @@ Public Class NfirsTests
             Dim flat = CStr(Db.Scalar("SELECT FlatFileNFIRS FROM Incidents WHERE Customers_CustomerID = @p0", customer))
             Assert.Contains("12345^NY^" & Today.ToString("yyyyMMdd") & "^" & number & "^000^1000^", flat)
             Assert.Contains("^000^1010^^^1^12^^MAIN^ST^^^TOWN^NY^12345^", flat)
+            Assert.Contains("^000^1020^^54321^NY^2600123^", flat)
+            'No deaths or injuries, the detector did not alert (2), no hazardous materials, property use none.
+            Assert.Contains("^0^0^0^0^2^^NN^NNN^", flat)
             Assert.Equal(1L, CLng(Db.Scalar("SELECT ErrorChecked + 0 FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
 
             StationUi.Click(exporter.PicSend)
@@ -361,35 +365,6 @@ Public Class NfirsTests
                 Assert.Contains(flat.ToUpper().Split({vbCrLf}, StringSplitOptions.None)(0), Text.Encoding.ASCII.GetString(content.ToArray()))
             End Using
             Assert.Equal(1L, CLng(Db.Scalar("SELECT SentToNFIRS + 0 FROM Incidents WHERE Customers_CustomerID = @p0", customer)))
-            exporter.Close()
-        End Using
-    End Sub
-
-    'Aid given to another department's incident, at a place where no detector was present: the checked flat file names
-    'the other department's incident number in its 1020 record, and its 1005 record says the detector did not alert.
-    <Fact>
-    Public Sub AidGivenWithNoDetectorPresentIsCheckedIntoTheFlatFile()
-        StationUi.InstallMailBee()
-        Dim customer = Db.NewCustomer()
-        Db.Exec("UPDATE FireStation SET smtpPortNumber = 25 WHERE Customers_CustomerID = @p0", customer)
-        Dim number = CInt(Now.ToString("yy") & "00008")
-        Db.Exec("INSERT INTO Incidents (Customers_CustomerID, IncidentNFIRS, State, TransactionType, MutualAidType, ThierFDIDNumber, MutualAidThierState, ThierIncidentNumber, DetectorPresent, " &
-                "DispatchDateNFIRS, DispatchTimeNFIRS, OnSceneDateNFIRS, OnsceneTimeNFIRS, CloseDateNFIRS, CloseTimeNFIRS, AthorizationDate, OfficerInCharge, OfficerFilingReport, IncidentTypeNFIRS, " &
-                "PrimaryActionTaken, Direction, LocNumberPost, LocStreetName, LocStreetType, City, ZipCode) VALUES (@p0, @p1, 'NY', 0, 3, '54321', 'NY', '2600123', 0, @p2, '1400', @p2, '1410', @p2, '1500', @p2, " &
-                "'SMITH', 'JONES', '311 Medical assist, assist EMS crew', '32 Provide basic life support (BLS)', 1, '12', 'MAIN', 'ST', 'TOWN', '12345')", customer, number, Today)
-        Dim f = OpenIncidents(customer)
-        Using watcher As New DialogWatcher()
-            Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentListDataGridView.Rows.Count = 1 AndAlso f.IncidentListDataGridView.Enabled, 10))
-            Grids.ClickRow(f.IncidentListDataGridView, CStr(number))
-            Assert.True(DialogWatcher.PumpUntil(Function() f.IncidentNFIRSTextBox.Text = CStr(number), 10))
-            StationUi.Click(f.PicCheckErrors)
-            Dim exporter = Data_Demon.My.MyProject.Forms.frmNFIRSExporter
-            StationUi.Click(exporter.PicCheckErrors)
-            Assert.Equal("", StationUi.Items(exporter.ErrorListBox))
-            Dim flat = CStr(Db.Scalar("SELECT FlatFileNFIRS FROM Incidents WHERE Customers_CustomerID = @p0", customer))
-            Assert.Contains("^000^1020^^54321^NY^2600123^", flat)
-            'No deaths or injuries, the detector did not alert (2), no hazardous materials, property use none.
-            Assert.Contains("^0^0^0^0^2^^NN^NNN^", flat)
             exporter.Close()
         End Using
     End Sub
