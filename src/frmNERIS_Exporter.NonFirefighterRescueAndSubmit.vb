@@ -260,8 +260,8 @@ Partial Public Class frmNERIS_Exporter
         Try
 
             ' Success is only recognised when the response mentions "DD" followed by this
-            ' incident's local ID. Whichever branch runs (or none), the message box and Close
-            ' below always follow.
+            ' incident's local ID. A response that no branch matches is shown as an error and
+            ' the form stays open; the text is kept in Response.json.
             If NERIS_Responce.Contains("neris_id") And NERIS_Responce.Contains("DD" & myIncidentID) Then
 
                 Dim serializer As New System.Web.Script.Serialization.JavaScriptSerializer()
@@ -289,6 +289,10 @@ Partial Public Class frmNERIS_Exporter
                 End If
             ElseIf NERIS_Responce.Contains("last_modified") Then
                 Update_incident_last_modified_date()
+            Else
+                Me.Cursor = Cursors.Default
+                MessageBox.Show("Incident not accepted by NERIS." & vbCr & NERIS_Responce, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
 
             Me.Cursor = Cursors.Default

@@ -143,6 +143,15 @@ Public Class NerisExporterTests
         Assert.Equal(2, Received().Length)
         Assert.StartsWith("002-PUT-", Received()(1))
         Assert.Contains("second floor", File.ReadAllText(Path.Combine(store, Received()(1))))
+        'An ID that NERIS doesn't know is refused (404): the user is told, and the submission isn't recorded.
+        Db.Exec("UPDATE NERIS_core_mod_incident SET incident_neris_id = 'FD12345678|DD0-00000000|1700000000', SubmitTimestamp = '2020-01-01' WHERE IncidentID = @p0", id)
+        Using watcher As New DialogWatcher()
+            Dim exporter = Submit(id, watcher, "Incident not accepted by NERIS.")
+            Assert.Contains(watcher.Seen, Function(s) s.Contains("Incident not found"))
+            Assert.DoesNotContain(watcher.Seen, Function(s) s.Contains("Incident submitted to NERIS."))
+            CloseAll(exporter)
+        End Using
+        Assert.Equal(#1/1/2020#, CDate(Db.Scalar("SELECT SubmitTimestamp FROM NERIS_core_mod_incident WHERE IncidentID = @p0", id)))
     End Sub
 
     'A complete incident filled through the incident screen only, as a user does it ("people present" untouched): Check
