@@ -1073,10 +1073,10 @@ Public Class frmDutches_Importer
 
             If LineContents.Contains("First Unit Dispatched:") Then
                 iPos = LineContents.IndexOf("Dispatched:")
-                IncidentCreateString = Trim$(Mid$(LineContents, iPos + 14, 20)).Trim
-                ' The time text starts two characters past the colon of "Dispatched:" and is up to
-                ' 20 characters long. If it fails to parse, incident_create stays MinValue and the
-                ' clear time starts from that.
+                IncidentCreateString = Trim$(Mid$(LineContents, iPos + 13, 20)).Trim
+                ' The time text starts after the colon of "Dispatched:" and the one space that
+                ' follows it, and is up to 20 characters long. If it fails to parse,
+                ' incident_create stays MinValue and the clear time starts from that.
                 incident_create = Convert.ToDateTime(IncidentCreateString)
 
             End If

@@ -165,6 +165,9 @@ Public Class ImporterTests
         'The common names line gives the site name.
         Dim d = Import(Of Data_Demon.frmDutches_Importer)("E1", ", CountyID = 'ARFD'", Message(Sample("dutches.txt").Replace("Cross Streets", "Common Names: ACME WAREHOUSE" & vbLf & "Cross Streets")))
         Assert.Equal("ACME WAREHOUSE", Row("SELECT nl_site FROM NERIS_mod_civic_location WHERE Customers_CustomerID = @p0", d))
+        'One space after "First Unit Dispatched:": the date is read whole.
+        Dim e = Import(Of Data_Demon.frmDutches_Importer)("E1", ", CountyID = 'ARFD'", Message(Sample("dutches.txt").Replace("Dispatched:  06/08", "Dispatched: 12/08")))
+        Assert.Equal("FD24-00001234|STRUCTURE FIRE|2024-12-08 09:15", Incident(e))
         Assert.Equal(0, box.Count)
     End Sub
 
