@@ -310,14 +310,15 @@ Public Class frmMaintenance
     Private Sub frmMaintenance_Closing(sender As Object, e As EventArgs) Handles MyBase.FormClosing
         Try
             Cursor = Cursors.WaitCursor
-            ' Changes are saved on close only with edit permission. Errors are swallowed and
+            ' Changes are saved on close only with edit permission. A failed save is shown, and
             ' Cancel is never set, so the form always closes.
             If EquipmentMaintButtonEdit Then
                 Me.Validate()
                 Me.EquipmentMaintBindingSource.EndEdit()
                 Me.TableAdapterManager.UpdateAll(Me.DataDemonDataSet)
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
