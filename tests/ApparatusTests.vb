@@ -343,14 +343,11 @@ Public Class ApparatusTests
             Assert.Empty(watcher.Seen.Where(Function(s) s.Contains("Error")))
 
             'a delete the database refuses is reported, and so is the save that closing the form tries again
-            Db.Exec("CREATE TRIGGER refuse_delete BEFORE DELETE ON EquipmentMaint FOR EACH ROW SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Database unavailable'")
-            Try
-                watcher.Answer = DialogResult.Yes
-                ClickOn(f.PicDeleteMaintenance)
-                f.Close()
-            Finally
-                Db.Exec("DROP TRIGGER refuse_delete")
-            End Try
+            watcher.Answer = DialogResult.Yes
+            ImporterTests.Refusing("EquipmentMaint", Sub()
+                                                         ClickOn(f.PicDeleteMaintenance)
+                                                         f.Close()
+                                                     End Sub, "DELETE")
             Assert.Equal({"Delete Error: Database unavailable", "Save Error: Database unavailable"}, watcher.Seen.Where(Function(s) s.Contains("Error")))
         End Using
     End Sub

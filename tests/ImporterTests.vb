@@ -77,13 +77,14 @@ Public Class ImporterTests
         Return File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(ImporterTests).Assembly.Location), "data", name))
     End Function
 
-    'Runs an import while the database refuses new rows of the table (a trigger stands in for a database that is down).
-    Friend Shared Sub Refusing(table As String, import As Action)
-        Db.Exec("CREATE TRIGGER refuse_insert BEFORE INSERT ON " & table & " FOR EACH ROW SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Database unavailable'")
+    'Runs an import while the database refuses new rows of the table, or the statement given (a trigger stands in for a
+    'database that is down).
+    Friend Shared Sub Refusing(table As String, import As Action, Optional statement As String = "INSERT")
+        Db.Exec("CREATE TRIGGER refuse_" & statement & " BEFORE " & statement & " ON " & table & " FOR EACH ROW SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Database unavailable'")
         Try
             import()
         Finally
-            Db.Exec("DROP TRIGGER refuse_insert")
+            Db.Exec("DROP TRIGGER refuse_" & statement)
         End Try
     End Sub
 
